@@ -1,0 +1,14 @@
+Partial Public NotInheritable Class CheckedSelectionDialog
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Private Sub HandleEventSafely(ByVal e As Object, ByVal o As System.EventArgs)
+        Try
+            SharedHolder042.Initialize(Me)
+        Catch ex As Exception
+            ErrorReporter.LogClosingException(ex, Me, e, o)
+            ' Bare Throw rethrows ex and keeps its original stack trace.
+            Throw
+        End Try
+    End Sub
+
+End Class

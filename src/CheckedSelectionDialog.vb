@@ -1,0 +1,79 @@
+Imports DevExpress.XtraEditors
+Imports DevExpress.XtraRichEdit
+Imports DevExpress.Utils
+Imports DevExpress.XtraEditors.Repository
+Imports DevExpress.XtraEditors.Controls
+Imports DevExpress.XtraBars
+
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
+Partial Public NotInheritable Class CheckedSelectionDialog
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    'Required by the Windows Form Designer
+    Private _components As System.ComponentModel.IContainer
+
+    ''' <summary>
+    ''' WithEvents lets event handlers attach through Handles clauses, and assigning a new control
+    ''' to one of these fields moves those handlers to it.
+    ''' </summary>
+    Friend WithEvents _svgImageCollection As DevExpress.Utils.SvgImageCollection
+    Friend WithEvents _nameLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _listNameEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _contentLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _groupLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _contentComboBox As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents _roleLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _groupNameComboBox As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents _columnsLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _deleteButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents _saveButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents _closeButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents _descriptionLabel2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _descriptionMemo As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents _roleIdCheckedComboBox As DevExpress.XtraEditors.CheckedComboBoxEdit
+    Friend WithEvents _columnsCheckedComboBox As DevExpress.XtraEditors.CheckedComboBoxEdit
+    Friend WithEvents _idLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _groupControl As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents _simpleButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents _iconLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _openFileDialog As DevExpress.XtraEditors.XtraOpenFileDialog
+    Friend WithEvents _pictureEdit As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents _gridControl As DevExpress.XtraGrid.GridControl
+    Friend WithEvents _gridView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents _descriptionLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _filterEditor As DevExpress.DataAccess.UI.FilterEditorControl
+
+    Dim _recordId As Integer
+    Dim _fieldTitles As New Dictionary(Of String, String)
+    Dim _currentListName As String
+    Dim _currentGroupName As String
+
+
+    ''' <summary>
+    ''' Stores the list id for the record this dialog edits. Any integer is accepted; the
+    ''' constructor does not check that such a record exists.
+    ''' </summary>
+    Public Sub New(ByVal ListeIdi As Integer)
+
+        ' This call is required by the designer.
+        InitializeComponent()
+
+        ' Add any initialization after the InitializeComponent() call.
+
+        _recordId = ListeIdi
+    End Sub
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        ' _components stays Nothing when the designer adds no components to the container, so this
+        ' check avoids a NullReferenceException.
+        If disposing AndAlso _components Is Nothing = False Then
+            _components.Dispose()
+        End If
+        ' Runs whether disposing is True or False, so the base form always releases its own
+        ' resources.
+        MyBase.Dispose(disposing)
+    End Sub
+
+End Class

@@ -1,0 +1,284 @@
+Partial Public NotInheritable Class MainForm
+    Inherits DevExpress.XtraEditors.XtraForm
+
+
+    Private Sub OpenDocumentItemClick(ByVal e As System.Object, ByVal o As DevExpress.XtraBars.ItemClickEventArgs)
+        Dim ddsdasad As DataGridForm = Nothing
+        Try
+            ' The screen opens only when HasAccess returns False; a True result leaves the handler
+            ' without doing anything. Every menu handler in this class follows the same pattern.
+            If AccessChecker.HasAccess(CurrentUser, ResourceStrings2.GetString2(2692), ResourceStrings2.GetString2(21668), EmbeddedData.ReadInt32(3112) <> 0) Then
+            Else
+                ddsdasad = New DataGridForm(ResourceStrings2.GetString2(21704))
+                ZoomLevels.Launch(ddsdasad, Me)
+                SharedHolder107.Activate(ddsdasad)
+            End If
+        Catch ex As Exception
+            ' ddsdasad is still Nothing here when the failure happened before or during
+            ' construction, so the reporter can receive a null form.
+            ErrorReporter.HandleItemClickError(ex, Me, e, o, ddsdasad)
+            ' A bare Throw rethrows the same exception with its original stack trace after it has
+            ' been reported.
+            Throw
+        End Try
+    End Sub
+    Private Sub OpenAlternateDocumentClick(ByVal e As System.Object, ByVal o As DevExpress.XtraBars.ItemClickEventArgs)
+        Dim ddsdasad As DataGridForm = Nothing
+        Try
+            If AccessChecker.HasAccess(CurrentUser, ResourceStrings2.GetString2(2841), ResourceStrings2.GetString2(21668), EmbeddedData.ReadInt32(3116) <> 0) Then
+            Else
+                ddsdasad = New DataGridForm(ResourceStrings2.GetString2(21725))
+                ZoomLevels.Launch(ddsdasad, Me)
+                SharedHolder107.Activate(ddsdasad)
+            End If
+        Catch ex As Exception
+            ErrorReporter.HandleItemClickError(ex, Me, e, o, ddsdasad)
+            Throw
+        End Try
+    End Sub
+    Private Sub OpenSummaryItemClick(ByVal e As System.Object, ByVal o As DevExpress.XtraBars.ItemClickEventArgs)
+        Dim ddsdasad As ReportForm2 = Nothing
+        Try
+            If AccessChecker.HasAccess(CurrentUser, ResourceStrings2.GetString2(21740), ResourceStrings2.GetString2(21543), EmbeddedData.ReadInt32(3120) <> 0) Then
+            Else
+                ddsdasad = New ReportForm2(ResourceStrings2.GetString2(21740))
+                ZoomLevels.Launch(ddsdasad, Me)
+                SharedHolder107.Activate(ddsdasad)
+            End If
+        Catch ex As Exception
+            ErrorReporter.HandleItemClickError(ex, Me, e, o, ddsdasad)
+            Throw
+        End Try
+    End Sub
+    Private Sub OpenDetailItemClick2(ByVal e As System.Object, ByVal o As DevExpress.XtraBars.ItemClickEventArgs)
+        Dim ddsdasad As DashboardForm = Nothing
+        Try
+
+            If AccessChecker.HasAccess(CurrentUser, ResourceStrings2.GetString2(21769), ResourceStrings2.GetString2(21800), EmbeddedData.ReadInt32(3124) <> 0) Then
+            Else
+                ' The load mode comes from a stored integer. CType to an enum does not check that
+                ' the value is a defined member.
+                ddsdasad = New DashboardForm(CType(EmbeddedData.ReadInt32(3128), DashboardForm.LoadMode))
+                ZoomLevels.Launch(ddsdasad, Me)
+                SharedHolder107.Activate(ddsdasad)
+            End If
+        Catch ex As Exception
+            ErrorReporter.HandleItemClickError(ex, Me, e, o, ddsdasad)
+            Throw
+        End Try
+    End Sub
+    Private Sub OpenNewRecordItemClick(ByVal e As System.Object, ByVal o As DevExpress.XtraBars.ItemClickEventArgs)
+        Dim ddsdasad As GridForm2 = Nothing
+        Try
+            If AccessChecker.HasAccess(CurrentUser, ResourceStrings2.GetString2(4633), ResourceStrings2.GetString2(21823), EmbeddedData.ReadInt32(3132) <> 0) Then
+            Else
+                ddsdasad = New GridForm2()
+                ZoomLevels.Launch(ddsdasad, Me)
+                SharedHolder107.Activate(ddsdasad)
+
+            End If
+        Catch ex As Exception
+            ErrorReporter.HandleItemClickError(ex, Me, e, o, ddsdasad)
+            Throw
+        End Try
+    End Sub
+    Private Sub OpenHistoryItemClick(ByVal e As System.Object, ByVal o As DevExpress.XtraBars.ItemClickEventArgs)
+        Dim dd As DocumentDefinitionForm = Nothing
+        Try
+            If AccessChecker.HasAccess(CurrentUser, ResourceStrings2.GetString2(4869), ResourceStrings2.GetString2(21866), EmbeddedData.ReadInt32(3136) <> 0) Then
+            Else
+                dd = New DocumentDefinitionForm
+                ZoomLevels.Launch(dd, Me)
+                SharedHolder107.Activate(dd)
+            End If
+        Catch ex As Exception
+            ErrorReporter.HandleItemClickError(ex, Me, e, o, dd)
+            Throw
+        End Try
+    End Sub
+    Private Sub LaunchExternalProgram(ByVal e As System.Object, ByVal o As DevExpress.XtraBars.ItemClickEventArgs)
+        Dim ex As Exception = Nothing
+        Try
+            Try
+                ' The program path is the directory from GetDirectory joined with a fixed file
+                ' name. The window style, the flag and the final integer all come from stored
+                ' values.
+                NumberFormats.RunProgram(NickelHolder.Combine(InstanceHolder0432.GetDirectory(), ResourceStrings2.GetString2(21903)), CType(EmbeddedData.ReadInt32(3140), AppWinStyle), EmbeddedData.ReadInt32(3144) <> 0, EmbeddedData.ReadInt32(3148))
+            Catch ex
+            End Try
+
+        Catch outerEx As Exception
+            ErrorReporter.HandleItemClickError(outerEx, Me, e, o, ex)
+            Throw
+        End Try
+    End Sub
+    ''' <summary>
+    ''' Applies stored grid settings to the two lookup editors, user first and then identity. If the
+    ''' first call throws, the second editor is left untouched and the error is reported and
+    ''' rethrown.
+    ''' </summary>
+    Private Sub ReadUserIdentity()
+
+        Try
+            PageScraper.ApplyGridSettings(UserLookup, EmbeddedData.ReadInt32(3152))
+            PageScraper.ApplyGridSettings(IdentityLookup, EmbeddedData.ReadInt32(3156))
+
+        Catch ex As Exception
+            ErrorReporter.HandleMethodError(ex, Me)
+            Throw
+        End Try
+    End Sub
+    Private Sub RunStartupTask(ByVal e As System.Object, ByVal o As System.EventArgs)
+        Dim Ayarlar As PageScraper.CellStatus = Nothing
+        Dim AyarGrupID As Integer = 0
+        Dim ex As Exception = Nothing
+        Try
+            Try
+                ' The group ID is read from StartupEditor's current value before any dialog opens.
+                AyarGrupID = InstanceHolder70.Convert2(ProtectedInstanceHolder007.GetValue(StartupEditor))
+                Ayarlar = CType(EmbeddedData.ReadInt32(3160), PageScraper.CellStatus)
+                PageScraper.ShowExportDialog(Ayarlar, InstanceHolder02.ToText(AyarGrupID), InstanceHolder212.GetOwner(Me), EmbeddedData.ReadInt32(3164) <> 0)
+                ' The editor is cleared only after the dialog call returns. If that call throws,
+                ' the inner catch skips this line and the typed value stays in place.
+                TextSetter.SetText(StartupEditor, "")
+            Catch ex
+            End Try
+        Catch outerEx As Exception
+            ErrorReporter.HandleEventError(outerEx, Me, e, o, Ayarlar, AyarGrupID, ex)
+            Throw
+        End Try
+
+    End Sub
+    Private Sub CheckAndOpenSession(ByVal e As System.Object, ByVal o As System.EventArgs)
+        Dim dddasd As GridEditForm = Nothing
+        Dim AyarGrupID As Integer = 0
+        Dim ex As Exception = Nothing
+        Try
+            Try
+                AyarGrupID = InstanceHolder70.Convert2(ProtectedInstanceHolder007.GetValue(SessionEditor))
+                ' The group-specific right is checked first. Its resource name is the group ID's
+                ' text joined with a fixed suffix, so each settings group has its own entry. If
+                ' either check returns True the screen is not opened, and the second check runs
+                ' only when the first returns False.
+                If AccessChecker.HasAccess(CurrentUser, NickelHolder.Combine(InstanceHolder02.ToText(AyarGrupID), ResourceStrings2.GetString2(21956)), ResourceStrings2.GetString2(22003), EmbeddedData.ReadInt32(3168) <> 0) = True Then
+
+                ElseIf AccessChecker.HasAccess(CurrentUser, ResourceStrings2.GetString2(11893), ResourceStrings2.GetString2(22024), EmbeddedData.ReadInt32(3172) <> 0) = True Then
+
+                Else
+                    ' The editor is built for the group ID read above. If that conversion throws,
+                    ' this line is never reached because control jumps straight to the inner
+                    ' catch.
+                    dddasd = New GridEditForm(AyarGrupID)
+                    ZoomLevels.Launch(dddasd, Me)
+                    SharedHolder107.Activate(dddasd)
+                End If
+            Catch ex
+            End Try
+
+        Catch outerEx As Exception
+            ErrorReporter.HandleEventError(outerEx, Me, e, o, dddasd, AyarGrupID, ex)
+            Throw
+        End Try
+    End Sub
+    Private Sub ApplyConfiguredFlags(ByVal e As System.Object, ByVal o As System.EventArgs)
+        Dim status As PageScraper.CellStatus = Nothing
+        Try
+
+            Dim b = ProtectedInstanceHolder007.GetValue(FlagsEditor)
+            Dim AyarGrupID = b
+            ' The comparisons run in order and only the first match opens a dialog. A value that
+            ' matches none of them opens nothing.
+            If PopoverHost.Compare(AyarGrupID, ResourceStrings2.GetString2(5989), EmbeddedData.ReadInt32(3176) <> 0) Then
+                ' Only this branch and the main and start page handlers pass a non-empty second
+                ' argument; the others pass "".
+                PageScraper.ShowExportDialog(CType(EmbeddedData.ReadInt32(3180), PageScraper.CellStatus), ResourceStrings2.GetString2(21255), InstanceHolder212.GetOwner(Me), EmbeddedData.ReadInt32(3184) <> 0)
+            ElseIf PopoverHost.Compare(AyarGrupID, ResourceStrings2.GetString2(6014), EmbeddedData.ReadInt32(3188) <> 0) Then
+                PageScraper.ShowExportDialog(CType(EmbeddedData.ReadInt32(3192), PageScraper.CellStatus), "", InstanceHolder212.GetOwner(Me), EmbeddedData.ReadInt32(3196) <> 0)
+            ElseIf PopoverHost.Compare(AyarGrupID, ResourceStrings2.GetString2(6047), EmbeddedData.ReadInt32(3200) <> 0) Then
+                PageScraper.ShowExportDialog(CType(EmbeddedData.ReadInt32(3204), PageScraper.CellStatus), "", InstanceHolder212.GetOwner(Me), EmbeddedData.ReadInt32(3208) <> 0)
+            ElseIf PopoverHost.Compare(AyarGrupID, ResourceStrings2.GetString2(6092), EmbeddedData.ReadInt32(3212) <> 0) Then
+                PageScraper.ShowExportDialog(CType(EmbeddedData.ReadInt32(3216), PageScraper.CellStatus), "", InstanceHolder212.GetOwner(Me), EmbeddedData.ReadInt32(3220) <> 0)
+            ElseIf PopoverHost.Compare(AyarGrupID, ResourceStrings2.GetString2(6125), EmbeddedData.ReadInt32(3224) <> 0) Then
+                PageScraper.ShowExportDialog(CType(EmbeddedData.ReadInt32(3228), PageScraper.CellStatus), "", InstanceHolder212.GetOwner(Me), EmbeddedData.ReadInt32(3232) <> 0)
+            ElseIf PopoverHost.Compare(AyarGrupID, ResourceStrings2.GetString2(3257), EmbeddedData.ReadInt32(3236) <> 0) Then
+                PageScraper.ShowExportDialog(CType(EmbeddedData.ReadInt32(3240), PageScraper.CellStatus), "", InstanceHolder212.GetOwner(Me), EmbeddedData.ReadInt32(3244) <> 0)
+            End If
+
+            ' Cleared after the If chain whether or not any branch matched, but skipped when a
+            ' dialog call throws.
+            TextSetter.SetText(FlagsEditor, "")
+
+        Catch ex As Exception
+            ErrorReporter.HandleItemClickError(ex, Me, e, o, status)
+            Throw
+        End Try
+
+    End Sub
+    Private Sub OpenMainPage(ByVal e As System.Object, ByVal o As DevExpress.XtraBars.ItemClickEventArgs)
+        Try
+            PageScraper.ShowExportDialog(CType(EmbeddedData.ReadInt32(3248), PageScraper.CellStatus), ResourceStrings2.GetString2(21255), InstanceHolder212.GetOwner(Me), EmbeddedData.ReadInt32(3252) <> 0)
+        Catch ex As Exception
+            ' Errors here go through LogClosingException rather than the item-click reporter, and
+            ' then propagate.
+            ErrorReporter.LogClosingException(ex, Me, e, o)
+            Throw
+        End Try
+
+    End Sub
+    Private Sub NavigateToBlankPage(ByVal e As System.Object, ByVal o As DevExpress.XtraBars.ItemClickEventArgs)
+        Try
+            PageScraper.ShowExportDialog(CType(EmbeddedData.ReadInt32(3256), PageScraper.CellStatus), "", InstanceHolder212.GetOwner(Me), EmbeddedData.ReadInt32(3260) <> 0)
+        Catch ex As Exception
+            ErrorReporter.LogClosingException(ex, Me, e, o)
+            Throw
+        End Try
+
+    End Sub
+    Private Sub NavigateToInboxPage(ByVal e As System.Object, ByVal o As DevExpress.XtraBars.ItemClickEventArgs)
+        Try
+            PageScraper.ShowExportDialog(CType(EmbeddedData.ReadInt32(3264), PageScraper.CellStatus), "", InstanceHolder212.GetOwner(Me), EmbeddedData.ReadInt32(3268) <> 0)
+        Catch ex As Exception
+            ErrorReporter.LogClosingException(ex, Me, e, o)
+            Throw
+        End Try
+    End Sub
+    Private Sub NavigateToReportsPage(ByVal e As System.Object, ByVal o As DevExpress.XtraBars.ItemClickEventArgs)
+        Try
+            PageScraper.ShowExportDialog(CType(EmbeddedData.ReadInt32(3272), PageScraper.CellStatus), "", InstanceHolder212.GetOwner(Me), EmbeddedData.ReadInt32(3276) <> 0)
+        Catch ex As Exception
+            ErrorReporter.LogClosingException(ex, Me, e, o)
+            Throw
+        End Try
+    End Sub
+    Private Sub NavigateToSettingsPage(ByVal e As System.Object, ByVal o As DevExpress.XtraBars.ItemClickEventArgs)
+        Try
+            PageScraper.ShowExportDialog(CType(EmbeddedData.ReadInt32(3280), PageScraper.CellStatus), "", InstanceHolder212.GetOwner(Me), EmbeddedData.ReadInt32(3284) <> 0)
+        Catch ex As Exception
+            ErrorReporter.LogClosingException(ex, Me, e, o)
+            Throw
+        End Try
+    End Sub
+    Private Sub OpenStartPage(ByVal e As System.Object, ByVal o As DevExpress.XtraBars.ItemClickEventArgs)
+        Try
+            PageScraper.ShowExportDialog(CType(EmbeddedData.ReadInt32(3288), PageScraper.CellStatus), ResourceStrings2.GetString2(21255), InstanceHolder212.GetOwner(Me), EmbeddedData.ReadInt32(3292) <> 0)
+        Catch ex As Exception
+            ErrorReporter.LogClosingException(ex, Me, e, o)
+            Throw
+        End Try
+    End Sub
+    Private Sub OpenTemplatesItemClick(ByVal e As System.Object, ByVal o As DevExpress.XtraBars.ItemClickEventArgs)
+        Dim ddsdasad As AccountMovementForm = Nothing
+        Try
+            If AccessChecker.HasAccess(CurrentUser, ResourceStrings2.GetString2(22069), ResourceStrings2.GetString2(22116), EmbeddedData.ReadInt32(3296) <> 0) Then
+            Else
+                ddsdasad = New AccountMovementForm()
+                ZoomLevels.Launch(ddsdasad, Me)
+                SharedHolder107.Activate(ddsdasad)
+            End If
+        Catch ex As Exception
+            ErrorReporter.HandleItemClickError(ex, Me, e, o, ddsdasad)
+            Throw
+        End Try
+    End Sub
+
+End Class

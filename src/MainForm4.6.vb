@@ -1,0 +1,195 @@
+Partial Public NotInheritable Class MainForm4
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Private Sub LoadGridData(Optional e As DevExpress.XtraBars.Navigation.AccordionControlElement = Nothing)
+
+        Dim table As DataTable
+
+        Try
+
+            ' Bails out before any element-specific work or the check below runs.
+            If SharedHolder048.c8a1ec3a5ce87197b4fd0b30211f1ec4e(Yew.c10979748b38de911641157d6c7fb43f4(e), "", EmbeddedData.ReadInt32(65932) <> 0) = EmbeddedData.ReadInt32(65936) Then Exit Sub
+
+            ' Everything below depends on this test, including the final call made for every
+            ' element that passes it.
+            If PhotoHolder073.c8a1ec3a5ce87197b4fd0b30211f1ec4e(SharedHolder792.c8a1ec3a5ce87197b4fd0b30211f1ec4e(Hazel.c8a1ec3a5ce87197b4fd0b30211f1ec4e(TypeHolder22.c10979748b38de911641157d6c7fb43f4(e), "", EmbeddedData.ReadInt32(65940) <> 0), SharedHolder1003.c10979748b38de911641157d6c7fb43f4(e))) Then
+
+                ' These branches are separate Ifs rather than ElseIf, so each one is tested
+                ' against the same element in turn.
+                If SharedHolder048.c8a1ec3a5ce87197b4fd0b30211f1ec4e(Yew.c10979748b38de911641157d6c7fb43f4(e), Yew.c10979748b38de911641157d6c7fb43f4(cd6e53452b957cef5661b4ddeca00d555), EmbeddedData.ReadInt32(65944) <> 0) = EmbeddedData.ReadInt32(65948) Then ReloadData()
+
+                If SharedHolder048.c8a1ec3a5ce87197b4fd0b30211f1ec4e(Yew.c10979748b38de911641157d6c7fb43f4(e), Yew.c10979748b38de911641157d6c7fb43f4(c912a949ccc7d1487cca8b8a191541803), EmbeddedData.ReadInt32(65952) <> 0) = EmbeddedData.ReadInt32(65956) Then
+                    ' The query is keyed by _recordId. The table is bound before the access
+                    ' settings are applied to the view.
+                    table = AppStartup.QueryTable(TextFormatter.c8a1ec3a5ce87197b4fd0b30211f1ec4e(ResourceStrings2.GetString2(340336), InstanceHolder02.c8a1ec3a5ce87197b4fd0b30211f1ec4e(_recordId), ResourceStrings2.GetString2(340810)), CType(EmbeddedData.ReadInt32(65960), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(65964))
+                    InstanceHolder013.c10979748b38de911641157d6c7fb43f4(cb2a3f43c62de65c366cf7e32042dc926, table)
+                    AccessChecker.c62d652597d87feaf69090b669a3150fd(c3bd2a7a4fbe41d3b0b4015a79f7ec5ee, EmbeddedData.ReadInt32(65968) <> 0, EmbeddedData.ReadInt32(65972) <> 0, EmbeddedData.ReadInt32(65976) <> 0, EmbeddedData.ReadInt32(65980) <> 0, EmbeddedData.ReadInt32(65984) <> 0, ResourceStrings2.GetString2(340861), CType(EmbeddedData.ReadInt32(65988), DevExpress.XtraGrid.Views.Base.ScrollVisibility))
+                End If
+
+                If SharedHolder048.c8a1ec3a5ce87197b4fd0b30211f1ec4e(Yew.c10979748b38de911641157d6c7fb43f4(e), Yew.c10979748b38de911641157d6c7fb43f4(ca95936c55443dd2ed3a5560d5ec85297), EmbeddedData.ReadInt32(65992) <> 0) = EmbeddedData.ReadInt32(65996) Then
+                    Dim gridResult As Object = PageScraper.LoadVerticalGridData(ce67f42ec9b5231e568837d889d9136de, _recordId)
+                End If
+
+                If SharedHolder048.c8a1ec3a5ce87197b4fd0b30211f1ec4e(Yew.c10979748b38de911641157d6c7fb43f4(e), Yew.c10979748b38de911641157d6c7fb43f4(c241bcb64962d5cda3452a176549a55b0), EmbeddedData.ReadInt32(66000) <> 0) = EmbeddedData.ReadInt32(66004) Then PageScraper.c85859a4697acac8c6a6acd88cd37edbb(ce6d3db5d4e762b20dce039543ceeee7a, EmbeddedData.ReadInt32(66008) <> 0)
+
+                ' Passes both _recordId and _ownerId. The other branches use only one of the two
+                ' ids.
+                If SharedHolder048.c8a1ec3a5ce87197b4fd0b30211f1ec4e(Yew.c10979748b38de911641157d6c7fb43f4(e), Yew.c10979748b38de911641157d6c7fb43f4(cef2361e15fb21d5fefc91f6b8d6d4358), EmbeddedData.ReadInt32(66012) <> 0) = EmbeddedData.ReadInt32(66016) Then PageScraper.PopulateGrid(c957da7f1b8ca41fc078a18b4f1c36507, _recordId, c8199bf790fc09ee826b1e198cd01ffe3, cd83c9b23ef5f60e653e0fab4e2632219, c91a7a6df830b69476d61eda53f3c55b7, cbe5d34d3e639658997f7431a15be1ed4, cb226023c9453fd6e3e6d98301a81e036, ResourceStrings2.GetString2(55478), _ownerId)
+
+                TopazHolder.c10979748b38de911641157d6c7fb43f4(e, ResourceStrings2.GetString2(21258))
+
+            End If
+
+        Catch ex As Exception
+        End Try
+
+    End Sub
+
+    Private Sub OnExpandStateChanged(sender As Object, e As DevExpress.XtraBars.Navigation.ExpandStateChangedEventArgs)
+
+        ' Applies the same guard as LoadGridData before handing over the element.
+        If SharedHolder048.c8a1ec3a5ce87197b4fd0b30211f1ec4e(Yew.c10979748b38de911641157d6c7fb43f4(EddyHolder.c10979748b38de911641157d6c7fb43f4(e)), "", EmbeddedData.ReadInt32(66020) <> 0) = EmbeddedData.ReadInt32(66024) Then Exit Sub
+
+        LoadGridData(EddyHolder.c10979748b38de911641157d6c7fb43f4(e))
+
+    End Sub
+
+    Private Sub OpenEditDialog(sender As Object, e As EventArgs)
+
+        Dim dialog As New DataEntryForm2(EmbeddedData.ReadInt32(66028), ResourceStrings2.GetString2(317719), _recordId, _ownerId, DefaultHolder55.c8a1ec3a5ce87197b4fd0b30211f1ec4e(InstanceHolder162.c8a1ec3a5ce87197b4fd0b30211f1ec4e(InstanceHolder63.c10979748b38de911641157d6c7fb43f4(SharedHolder014.c10979748b38de911641157d6c7fb43f4(c3f32c4649c89c3dce15d0b4fb6db82e0)), ResourceStrings2.GetString2(340904))), ThistleHolder.c8a1ec3a5ce87197b4fd0b30211f1ec4e())
+        Dim result As DialogResult = Falcon.c10979748b38de911641157d6c7fb43f4(dialog)
+        ' Reads the outcome from the dialog itself after it closes, and reloads only on that one
+        ' outcome.
+        If SharedHolder104.c10979748b38de911641157d6c7fb43f4(dialog) = EmbeddedData.ReadInt32(66032) Then
+            ReloadData()
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' Queries by _ownerId rather than _recordId.
+    ''' </summary>
+    Private Sub ReloadData()
+
+        Dim table As DataTable = AppStartup.QueryTable(NickelHolder.c8a1ec3a5ce87197b4fd0b30211f1ec4e(ResourceStrings2.GetString2(340945), InstanceHolder02.c8a1ec3a5ce87197b4fd0b30211f1ec4e(_ownerId)), CType(EmbeddedData.ReadInt32(66036), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(66040))
+
+        ' Only the second outcome binds the new table. On the first outcome the previously bound
+        ' data stays and only the close permission changes.
+        If PhotoHolder117.c10979748b38de911641157d6c7fb43f4(SharedInstanceHolder062.c10979748b38de911641157d6c7fb43f4(table)) = EmbeddedData.ReadInt32(66044) Then
+            ProtectedHolder125.SetAllowClose(ce94ad50b4b1b0e2719cca1472f6c2c67, ExportContext.IsAllowed(CType(EmbeddedData.ReadInt32(66048), ExportContext.ButtonKind), CType(EmbeddedData.ReadInt32(66052), ExportContext.IconKind)))
+        ElseIf PhotoHolder117.c10979748b38de911641157d6c7fb43f4(SharedInstanceHolder062.c10979748b38de911641157d6c7fb43f4(table)) = EmbeddedData.ReadInt32(66056) Then
+            ProtectedHolder125.SetAllowClose(ce94ad50b4b1b0e2719cca1472f6c2c67, EmbeddedData.ReadInt32(66060) <> 0)
+            InstanceHolder013.c10979748b38de911641157d6c7fb43f4(ce057466012f904963cbffc07ef1f2adc, table)
+        End If
+
+    End Sub
+
+    Private Sub ShowConfirmAndReload(sender As Object, e As EventArgs)
+
+        Dim dialog As DataEntryForm2
+
+        Try
+            dialog = New DataEntryForm2(InstanceHolder70.Convert2(ProtectedInstanceHolder026.c10979748b38de911641157d6c7fb43f4(cb3affb188210fae7946df382d3425a6c, ResourceStrings2.GetString2(20649))), "", EmbeddedData.ReadInt32(66064), EmbeddedData.ReadInt32(66068), "", DateTime.MinValue)
+            Dim result As DialogResult = Falcon.c10979748b38de911641157d6c7fb43f4(dialog)
+            ' Reloads on either of two dialog outcomes, unlike OpenEditDialog.
+            If SharedHolder104.c10979748b38de911641157d6c7fb43f4(dialog) = EmbeddedData.ReadInt32(66072) Or SharedHolder104.c10979748b38de911641157d6c7fb43f4(dialog) = EmbeddedData.ReadInt32(66076) Then
+                ReloadData()
+            End If
+        Catch ex As Exception
+        End Try
+
+    End Sub
+
+    Private Sub OnNavButtonClick(sender As Object, e As DevExpress.XtraBars.Docking2010.BaseButtonEventArgs)
+
+        InstanceHolder372.c10979748b38de911641157d6c7fb43f4(c6b0393348c0676385749b5f245b89609, cbda44fb4a701b0b57cc82f96209c5088, PhotoHolder035.c10979748b38de911641157d6c7fb43f4(cbda44fb4a701b0b57cc82f96209c5088))
+
+    End Sub
+
+    Private Sub OnCellValueChanged(sender As Object, e As DevExpress.XtraGrid.Views.Base.CellValueChangedEventArgs)
+
+        ' Changes in other columns do not touch the stored total.
+        If SharedHolder048.c8a1ec3a5ce87197b4fd0b30211f1ec4e(SlotHolder025.c10979748b38de911641157d6c7fb43f4(SharedInstanceHolder082.c10979748b38de911641157d6c7fb43f4(e)), ResourceStrings2.GetString2(321294), EmbeddedData.ReadInt32(66080) <> 0) = EmbeddedData.ReadInt32(66084) Then
+            ExportSummaryReport()
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' A deleted row always changes the total, so no column test is needed.
+    ''' </summary>
+    Private Sub OnRowDeleted(sender As Object, e As DevExpress.Data.RowDeletedEventArgs)
+
+        ExportSummaryReport()
+
+    End Sub
+
+    Private Sub OnRowObjectChanged(sender As Object, e As DevExpress.XtraGrid.Views.Base.RowObjectEventArgs)
+
+        Try
+            If InstanceHolder772.c10979748b38de911641157d6c7fb43f4(e) = EmbeddedData.ReadInt32(66088) Then
+                ExportSummaryReport()
+            End If
+        Catch ex As Exception
+        End Try
+
+    End Sub
+
+    Private Sub OnValidateRow(sender As Object, e As DevExpress.XtraGrid.Views.Base.ValidateRowEventArgs)
+
+        ' The message both decides whether the row is rejected and becomes the row's error text.
+        Dim message As String = GridRowValidator.ValidateRowKey(sender, e, _recordId, _activeIndex)
+
+        If If(SharedHolder048.c8a1ec3a5ce87197b4fd0b30211f1ec4e(message, "", EmbeddedData.ReadInt32(66092) <> 0) = EmbeddedData.ReadInt32(66096), 1, 0) = EmbeddedData.ReadInt32(66100) Then
+            SharedHolder128.c10979748b38de911641157d6c7fb43f4(e, message)
+            InstanceHolder303.c10979748b38de911641157d6c7fb43f4(e, EmbeddedData.ReadInt32(66104) <> 0)
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' Runs after every cell change in the totalled column, every row deletion and some row-object
+    ''' changes, so each edit rewrites the stored total. Any exception is swallowed, so a failed
+    ''' save leaves no message.
+    ''' </summary>
+    Private Sub ExportSummaryReport()
+
+        Dim affected As Integer
+        Dim total As Decimal
+
+        Try
+            ' This call and the total read below both work on the same view, so keep it ahead of
+            ' that read.
+            SingletonHolder45.c10979748b38de911641157d6c7fb43f4(c1fe0bb7bb01f3a136de149538e608f4b)
+            ' The column name must match the one checked in OnCellValueChanged; both use the same
+            ' resource string.
+            total = SharedHolder812.c8a1ec3a5ce87197b4fd0b30211f1ec4e(InstanceHolder124.c10979748b38de911641157d6c7fb43f4(SharedInstanceHolder147.c10979748b38de911641157d6c7fb43f4(SharedHolder068.c10979748b38de911641157d6c7fb43f4(ColumnCollectionGetter.c10979748b38de911641157d6c7fb43f4(c1fe0bb7bb01f3a136de149538e608f4b), ResourceStrings2.GetString2(321294)))))
+
+            ' The array size and the six indices are read separately. If they disagree, the
+            ' assignments throw, the catch swallows it, and nothing is saved.
+            Dim parts As String() = StringArrayFactory.CreateArray(EmbeddedData.ReadInt32(66108))
+            parts(EmbeddedData.ReadInt32(66112)) = ResourceStrings2.GetString2(341237)
+            ' The total is formatted here before it is put into the command text. The record id
+            ' and the active index follow as the key parts.
+            parts(EmbeddedData.ReadInt32(66116)) = TypeHolder78.c10979748b38de911641157d6c7fb43f4(SharedHolder072.c8a1ec3a5ce87197b4fd0b30211f1ec4e(total), ResourceStrings2.GetString2(36914), ResourceStrings2.GetString2(48356))
+            parts(EmbeddedData.ReadInt32(66120)) = ResourceStrings2.GetString2(122180)
+            parts(EmbeddedData.ReadInt32(66124)) = InstanceHolder02.c8a1ec3a5ce87197b4fd0b30211f1ec4e(_recordId)
+            parts(EmbeddedData.ReadInt32(66128)) = ResourceStrings2.GetString2(120604)
+            parts(EmbeddedData.ReadInt32(66132)) = InstanceHolder02.c8a1ec3a5ce87197b4fd0b30211f1ec4e(_activeIndex)
+
+            affected = AppStartup.ExecuteCommand(Cobalt.c8a1ec3a5ce87197b4fd0b30211f1ec4e(parts), CType(EmbeddedData.ReadInt32(66136), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(66140), "", Nothing, "", DefaultOptions.c26dc39bd2ebde6c6861fd53a2b686cfb)
+
+            ' When too few rows are affected, the user is told and the method returns. The call
+            ' that passes the total on is then skipped.
+            If affected < EmbeddedData.ReadInt32(66144) Then
+                Dim answer As MsgBoxResult = MessageBoxHelper.ShowMessage(ResourceStrings2.GetString2(341322), CType(EmbeddedData.ReadInt32(66148), MsgBoxStyle), SessionSettings.Value)
+                Exit Sub
+            End If
+
+            HelpHost.c10979748b38de911641157d6c7fb43f4(cb45562f655c98c060b3eb38471d40eb0, c1ccc0448d64966de376df6f41638c31a, EmbeddedData.ReadInt32(66152), total)
+
+        Catch ex As Exception
+        End Try
+
+    End Sub
+End Class

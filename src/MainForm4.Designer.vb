@@ -1,0 +1,200 @@
+Imports DevExpress.XtraEditors
+Imports DevExpress.XtraGrid
+Imports DevExpress.XtraGrid.Views.Grid
+Imports DevExpress.XtraVerticalGrid
+
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
+Partial Public NotInheritable Class MainForm4
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    'Required by the Windows Form Designer
+    Private _components As System.ComponentModel.IContainer
+
+
+    Friend WithEvents _vGridProgressInfo As VGridControl
+    Friend WithEvents _categoryStructure As DevExpress.XtraVerticalGrid.Rows.CategoryRow
+
+    Friend WithEvents _rowAdministration As DevExpress.XtraVerticalGrid.Rows.EditorRow
+
+
+    Friend WithEvents _rowBuildingOwner As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents _rowPermitDate As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents _rowAddress As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents _rowPap As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents _rowArea As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents _rowYdk As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents _categoryLevel As DevExpress.XtraVerticalGrid.Rows.CategoryRow
+    Friend WithEvents _rowLevel1 As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents _rowLevel2 As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents _rowLevel3 As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents _rowLevel4 As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents _rowTotal As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents _categoryCost As DevExpress.XtraVerticalGrid.Rows.CategoryRow
+    Friend WithEvents _rowItem1 As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents _rowPreviousLevel As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents _rowItem3a As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents _rowItem3 As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents _rowItem3b As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents _rowItem4 As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents _rowItem5 As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents _rowItem6 As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents _rowItem7 As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents _categoryDeduction As DevExpress.XtraVerticalGrid.Rows.CategoryRow
+    Friend WithEvents _rowItem8 As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents _rowItem9 As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents _rowItem10 As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents _rowItem11 As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents _rowItem12 As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents _rowItem13 As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents _rowItem14a As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents _rowItem14b As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents _rowItem14c As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents _rowItem14d As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents _rowItem14e As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents _rowItemF As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents _multiEditorProps1 As DevExpress.XtraVerticalGrid.Rows.MultiEditorRowProperties
+    Friend WithEvents _multiEditorProps2 As DevExpress.XtraVerticalGrid.Rows.MultiEditorRowProperties
+    Friend WithEvents _dockManager As DevExpress.XtraBars.Docking.DockManager
+    Friend WithEvents _dockPanel2 As DevExpress.XtraBars.Docking.DockPanel
+    Friend WithEvents _dockPanel2Container As DevExpress.XtraBars.Docking.ControlContainer
+    Friend WithEvents _dockPanel1 As DevExpress.XtraBars.Docking.DockPanel
+    Friend WithEvents _dockPanel1Container As DevExpress.XtraBars.Docking.ControlContainer
+    Friend WithEvents _vGridDates As VGridControl
+    Friend WithEvents _rowTraining As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents _rowPermit As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents _rowContract As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents _rowShellConstruction As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents _rowSiteHandover As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents _rowEarthwork As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents _rowFoundation As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents _rowGroundFloor As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents _rowBasement As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents _rowSubcontractor As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents _rowFloor As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents _rowRoof As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents _rowWaterInstall As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents _rowHeatingInstall As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents _rowSewerage As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents _rowMechanical As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents _rowElectrical As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents _rowTermination As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents _rowWorkEnd As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents _rowOccupancy As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents _rowYdsUpdate As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents _rowPermitRejected As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents _rowProgressCancel As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents _gridFiles As GridControl
+    Friend WithEvents _gridViewFiles As GridView
+    Friend WithEvents _fileColumn49 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents _fileColumn50 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents _fileColumn51 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents _memoNotes As MemoEdit
+    Friend WithEvents _groupMain As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents _labelControl5 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _labelControl4 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _labelControl3 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _labelControl2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _labelControl1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _buttonClose As SimpleButton
+    Friend WithEvents _buttonSave As SimpleButton
+    Friend WithEvents _textInvoiceNo As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _dateCollection As DateEdit
+    Friend WithEvents _dateLevelApproval As DateEdit
+    Friend WithEvents _dateMunicipalityIssue As DateEdit
+    Friend WithEvents _labelControl6 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _textCollectionAmount As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _dateInvoice As DateEdit
+    Friend WithEvents _labelControl7 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _rowLevel5 As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents _rowLevel6 As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents _gridOtherDeductions As GridControl
+    Friend WithEvents _gridViewOther As GridView
+    Friend WithEvents _gridDeductions As GridControl
+    Friend WithEvents _gridViewDeductions As GridView
+    Friend WithEvents _columnDeduction71 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents _columnAccountDate As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents _columnAccountDescription As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents _columnFile13 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents _columnAmount As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents _vGridExtraInfo As VGridControl
+    Friend WithEvents _repositoryText As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
+    Friend WithEvents _repositoryCombo As DevExpress.XtraEditors.Repository.RepositoryItemComboBox
+    Friend WithEvents _repositoryDate As DevExpress.XtraEditors.Repository.RepositoryItemDateEdit
+    Friend WithEvents _repositoryCheck As DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit
+    Friend WithEvents _repositoryNote As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
+    Friend WithEvents _categoryDeductionDetail As DevExpress.XtraVerticalGrid.Rows.CategoryRow
+    Friend WithEvents _rowDeductionNo As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents _rowDeductionDate As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents _rowBuildingNo As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents _buttonNewTask As SimpleButton
+    Friend WithEvents _accordionMain As DevExpress.XtraBars.Navigation.AccordionControl
+    Friend WithEvents _accordionContainer1 As DevExpress.XtraBars.Navigation.AccordionContentContainer
+    Friend WithEvents _accordionContainer2 As DevExpress.XtraBars.Navigation.AccordionContentContainer
+    Friend WithEvents _accordionContainer3 As DevExpress.XtraBars.Navigation.AccordionContentContainer
+    Friend WithEvents _accordionElementTasks As DevExpress.XtraBars.Navigation.AccordionControlElement
+    Friend WithEvents _accordionElementDeductions As DevExpress.XtraBars.Navigation.AccordionControlElement
+    Friend WithEvents _accordionElementLabCari As DevExpress.XtraBars.Navigation.AccordionControlElement
+    Friend WithEvents _accordionContainer4 As DevExpress.XtraBars.Navigation.AccordionContentContainer
+    Friend WithEvents _accordionElementCollection As DevExpress.XtraBars.Navigation.AccordionControlElement
+    Friend WithEvents _accordionElementDates As DevExpress.XtraBars.Navigation.AccordionControlElement
+    Friend WithEvents _accordionElementCreateDoc As DevExpress.XtraBars.Navigation.AccordionControlElement
+    Friend WithEvents _accordionElementExtraInfo As DevExpress.XtraBars.Navigation.AccordionControlElement
+    Friend WithEvents _accordionContainer5 As DevExpress.XtraBars.Navigation.AccordionContentContainer
+    Friend WithEvents _accordionContainer6 As DevExpress.XtraBars.Navigation.AccordionContentContainer
+    Friend WithEvents _accordionContainer7 As DevExpress.XtraBars.Navigation.AccordionContentContainer
+    Friend WithEvents _gridTasks As GridControl
+    Friend WithEvents _gridViewTasks As GridView
+    Friend WithEvents _columnTask42 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents _columnTask101 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents _columnTask102 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents _columnTask104 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents _columnTask105 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents _columnTask106 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents _columnCompleted As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents _columnTask43 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents _groupTasks As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents _contextMenuMain As ContextMenuStrip
+    Friend WithEvents _menuCreateDoc As ToolStripMenuItem
+    Friend WithEvents _menuTasks As ToolStripMenuItem
+    Friend WithEvents _menuDeductions As ToolStripMenuItem
+    Friend WithEvents _menuLabCariMovements As ToolStripMenuItem
+    Friend WithEvents _menuBuildingDates As ToolStripMenuItem
+    Friend WithEvents _menuUserCredentials As ToolStripMenuItem
+    Friend WithEvents _categoryInvoice As DevExpress.XtraVerticalGrid.Rows.CategoryRow
+    Friend WithEvents _rowInvoiceBase As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents _rowInvoiceVat As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents _rowInvoiceTotal As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents _rowWithholdingContractor As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents _rowWithholding As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents _rowWithholdingVat As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents _categoryPayment As DevExpress.XtraVerticalGrid.Rows.CategoryRow
+    Friend WithEvents _rowLabInvoiceTotal As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents _rowPayableVatIncl As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents _rowPayableVatExcl As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents _rowPayableLabDeduction As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents _rowInvoiceSubtotal As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents _labelControl8 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _repositoryNumeric As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
+    Friend WithEvents _repositoryPercent As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
+    Friend WithEvents _repositoryDigits As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
+    Friend WithEvents _dateMunicipalityApproval As DateEdit
+    Friend WithEvents _labelControl9 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _repositoryTextEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
+    Friend WithEvents _columnFile1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents _itemButtonEdit As DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit
+    Friend WithEvents _buttonPrintInvoice As SimpleButton
+    Friend WithEvents _idRow As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents _dateMalmudurluk As DateEdit
+    Friend WithEvents _infoLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _itemNineRow As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents _repositoryWithholding As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
+    Friend WithEvents _buttonUydsOpen As SimpleButton
+    Friend WithEvents _discountPercentRow As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents _mainRow As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents _hiddenItemRow As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents _buttonShowTask As SimpleButton
+    Friend WithEvents _buttonCreateTask As SimpleButton
+    Private _ownerId As Integer
+    Private _activeIndex As Integer
+    Private _recordId As Integer
+End Class

@@ -1,0 +1,62 @@
+Partial Public NotInheritable Class PageScraper
+    ''' <summary>
+    ''' Keeps this method out of JIT inlining and optimization.
+    ''' </summary>
+    <System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.NoInlining Or System.Runtime.CompilerServices.MethodImplOptions.NoOptimization)>
+    Public Shared Sub ShowTrayNotification(e As Boolean,
+                                           o As Boolean,
+                                           Optional q As String = "Tray",
+                                           Optional r As ImportForm2 = Nothing,
+                                           Optional s As String = "",
+                                           Optional t As String = "",
+                                           Optional u As Boolean = False)
+        ' Stays 0 unless the database command runs, and goes into the error report either way.
+        Dim vNumber As Integer
+        Dim lastError As Exception = Nothing
+        Try
+            Dim args As String()
+            Try
+                If QuartzHolder.IsEmpty(r) Then Sable.ShowStatus(ResourceStrings2.GetString2(808431)) Else r.AppendNote(ResourceStrings2.GetString2(808431))
+                ' The database command runs only when q passes this comparison.
+                If SharedHolder048.Compare(q, ResourceStrings2.GetString2(195827), EmbeddedData.ReadInt32(211464) <> 0) = EmbeddedData.ReadInt32(211468) Then vNumber = AppStartup.ExecuteCommand(TextFormatter.Format(ResourceStrings2.GetString2(808502), ExportContext.AuthCredentials.Current, ResourceStrings2.GetString2(35428)), CType(EmbeddedData.ReadInt32(211472), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(211476), "", Nothing, "", DefaultOptions.NoParameters)
+                If o Then
+                    ' Both branches send s, t and the current firm name; u picks a direct message
+                    ' over a broadcast.
+                    If u Then
+                        Dim sTo As String = NickelHolder.Concat(InstanceHolder0432.GetValue, ResourceStrings2.GetString2(808662))
+                        args = StringArrayFactory.CreateArray(EmbeddedData.ReadInt32(211480))
+                        args(EmbeddedData.ReadInt32(211484)) = s
+                        args(EmbeddedData.ReadInt32(211488)) = ResourceStrings2.GetString2(96991)
+                        args(EmbeddedData.ReadInt32(211492)) = t
+                        args(EmbeddedData.ReadInt32(211496)) = ResourceStrings2.GetString2(96991)
+                        args(EmbeddedData.ReadInt32(211500)) = MainForm._currentFirmName
+                        CommandKind.SendMessage(sTo, Cobalt.Join(args))
+                    Else
+                        args = StringArrayFactory.CreateArray(EmbeddedData.ReadInt32(211504))
+                        args(EmbeddedData.ReadInt32(211508)) = InstanceHolder0432.GetValue
+                        args(EmbeddedData.ReadInt32(211512)) = ResourceStrings2.GetString2(499495)
+                        args(EmbeddedData.ReadInt32(211516)) = s
+                        args(EmbeddedData.ReadInt32(211520)) = ResourceStrings2.GetString2(96991)
+                        args(EmbeddedData.ReadInt32(211524)) = t
+                        args(EmbeddedData.ReadInt32(211528)) = ResourceStrings2.GetString2(96991)
+                        args(EmbeddedData.ReadInt32(211532)) = MainForm._currentFirmName
+                        CommandKind.Broadcast(Cobalt.Join(args), InstanceHolder02.FromCode(EmbeddedData.ReadInt32(211536)))
+                    End If
+                End If
+                ' Any earlier failure jumps to the handler, so the session is not ended then.
+                If e Then DialogHost.EndSession()
+            Catch ex As Exception
+                ' Failures are logged and swallowed here, so callers never see them.
+                InstanceHolder252.LogError(ex)
+                lastError = ex
+                If If(QuartzHolder.IsEmpty(r), 1, 0) = EmbeddedData.ReadInt32(211540) Then r.AppendNote(NickelHolder.Concat(ResourceStrings2.GetString2(807144), InstanceHolder403.Describe(lastError)))
+                SharedInstanceHolder121.Reset()
+            End Try
+        Catch ex1 As Exception
+            ' Only reached if the handler itself throws; the report carries every argument and the
+            ' earlier error, then the exception is rethrown.
+            ErrorReporter.Report(ex1, e, o, q, r, s, t, u, vNumber, lastError)
+            Throw
+        End Try
+    End Sub
+End Class

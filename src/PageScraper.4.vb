@@ -1,0 +1,62 @@
+Imports System.Data.SqlClient
+Imports HtmlAgilityPack
+Imports DevExpress.XtraEditors.Controls
+Imports DevExpress.XtraEditors.Repository
+Imports DevExpress.XtraEditors
+Imports DevExpress.XtraGrid.Views.Grid
+Imports DevExpress.XtraGrid.Columns
+Imports DevExpress.Spreadsheet
+Imports DevExpress.XtraBars
+Imports DevExpress.XtraGrid
+Partial Public NotInheritable Class PageScraper
+    Public Shared Function IsPageValid(e As String) As Boolean
+
+
+        Try
+
+            Sable.ShowStatus("Email Gönderiliyor")
+            e = DragHandlers.Normalize(e)
+
+            Dim doc As HtmlDocument = New HtmlDocument()
+
+            doc.LoadHtml(SharedHolder151.GetContent(e))
+
+            Dim Kime As String = doc.GetElementbyId("confirm-email").Attributes("value").Value
+            Dim baslik As String = doc.GetElementbyId("confirm-subject").Attributes("value").Value
+            Dim IcerikNode As String = doc.GetElementbyId("confirm-content").Attributes("value").Value
+
+
+            If Kime = "" Then
+                CommandKind.WriteLog("", "" & e, ExportContext.AuthCredentials.Mail, ExportContext.AuthCredentials.Warning, Nothing, ErrorHolder.Error)
+                ShowBalloonTip("", "E-Mail hesap adresi boş olamaz." & vbNewLine & "Kullanıcı İşlemlerinden detayları girilmeli.", ToolTipIcon.Info, 5000, Nothing, ErrorNotificationHolder.ErrorNotification)
+                Return False
+            End If
+
+
+            Dim sonuc As Integer = AppStartup.ExecuteCommand("" & baslik & "" & IcerikNode & "" & Kime & "", CommandKind.DbConnection.Main, "", 0, "", Nothing, "", DefaultOptions.Value)
+
+            If sonuc < 1 Then
+                MsgBox("İşlem Hatalı Oldu. Mesaj Gönderilemedi.", MsgBoxStyle.Exclamation, SessionSettings.Value)
+                Return False
+            End If
+
+        Catch ex As Exception
+
+            If PhotoHolder046.IsActive() Then
+                CommandKind.SetErrorCode(999)
+                InstanceHolder12.Run()
+            End If
+            If e Like "Error in email address" Then
+                Return False
+            Else
+                Return False
+            End If
+
+
+        End Try
+
+        Return True
+
+    End Function
+
+End Class

@@ -1,0 +1,46 @@
+Imports DravatraUI = DevExpress.Utils
+Imports DevExpress.XtraGrid
+Partial Public NotInheritable Class SpreadsheetRibbonForm
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    Enum ActionMode As Integer
+        First = 1
+        Second = 2
+        Third = 6
+        Fourth = 7
+    End Enum
+
+    Private Sub HandleLoad(sender As Object, e As System.EventArgs)
+        ' Declared outside the Try so the error reporter receives it. It is still 0 if reading or
+        ' converting the stored value fails.
+        Dim count As Integer
+        Try
+            count = InstanceHolder70.Convert2(ProtectedInstanceHolder007.GetValue(_GlobalData.ProgramName))
+            WriteReport(count)
+        Catch ex As Exception
+            ErrorReporter.HandleItemClickError(ex, Me, sender, e, count)
+            ' A bare Throw rethrows the same exception with its original stack trace after
+            ' reporting.
+            Throw
+        End Try
+    End Sub
+    Private Sub HandleFormClosed(sender As System.Object, e As System.EventArgs)
+        Try
+            ShowStartupMessage()
+
+        Catch ex As Exception
+            ErrorReporter.LogClosingException(ex, Me, sender, e)
+            Throw
+        End Try
+    End Sub
+    Private Sub HandleFormShown(sender As System.Object, e As System.EventArgs)
+        Try
+            ShowStartupMessage()
+
+        Catch ex As Exception
+            ErrorReporter.LogClosingException(ex, Me, sender, e)
+            Throw
+        End Try
+    End Sub
+
+End Class
