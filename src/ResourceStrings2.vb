@@ -1,0 +1,9 @@
+Imports System.Text
+
+''' <summary>The program's hidden strings; each read goes through ResourceDecoder.</summary>
+Friend NotInheritable Class ResourceStrings2
+
+    Friend Shared Function GetString2(id As Integer) As String
+        Return Encoding.UTF8.GetString(ResourceDecoder.Decode(id, Nothing))
+    End Function
+End Class
