@@ -8,5 +8,10 @@ Partial Public NotInheritable Class ChoiceSet
         ''' </summary>
         Option98 = 98
         Option99 = 99
+        Add = Option1
+        Update = Option2
+        Delete = Option3
+        CopyFromUser = Option98
+        AddColumn = Option99
     End Enum
 End Class

@@ -153,6 +153,11 @@ Partial Public NotInheritable Class ChoiceSet
         End Try
     End Function
 
+    Private Shared Function CheckSchema(ByVal withEntries As Boolean) As Boolean
+        CheckSchema = TryLoadTable()
+        If CheckSchema AndAlso withEntries Then RegisterEntries()
+    End Function
+
 #End Region
 
 End Class

@@ -54,12 +54,12 @@ Partial Public NotInheritable Class EntryDialog
         _itemCount = o
         ' This runs after InitializeComponent, because the lookups that receive these tables below
         ' must already exist.
-        Dim FirmaList As DataTable = QueryTable(TUM_SATISALACAKTAKI_CARILER, CommandKind.DbConnection.Main, "", TBL_CARILER.CARI_ISIM)
+        Dim FirmaList As DataTable = AppStartup.QueryTable(TUM_SATISALACAKTAKI_CARILER, CommandKind.DbConnection.Main, "")
         Dim IslemKalem As DataTable = IslemKalemTable(TUM_ISLEM_KALEMLERI)
         FillSearchLookupWith(SearchLookUpYibf, UserTanimliYibf)
         TxtFirma.Properties.DataSource = FirmaList
         TxtIslemKalem.Properties.DataSource = IslemKalem
-        ApplyGridSettings(GridView2, 0)
+        PageScraper.ApplyGridSettings(SearchLookUpYibf, 0)
     End Sub
 
     'Form overrides dispose to clean up the component list.

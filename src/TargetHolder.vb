@@ -1,3 +1,5 @@
+Imports DevExpress.XtraWaitForm
+
 Friend NotInheritable Class TargetHolder
     ''' <summary>
     ''' Nothing until a progress form is assigned; one slot for the whole process.

@@ -40,6 +40,7 @@ Partial Public NotInheritable Class EntryDialog
             Me.SearchLookUpEdit3 = New DevExpress.XtraEditors.SearchLookUpEdit()
             Me.SimpleButton3 = New DevExpress.XtraEditors.SimpleButton()
             Me.SimpleButton4 = New DevExpress.XtraEditors.SimpleButton()
+            Me.spnQuantity = New DevExpress.XtraEditors.SpinEdit()
             CType(Me.SearchLookUpEdit1.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
             CType(Me.SearchLookUpEdit1View, System.ComponentModel.ISupportInitialize).BeginInit()
             CType(Me.DateEdit1.Properties.CalendarTimeProperties, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -412,6 +413,23 @@ Partial Public NotInheritable Class EntryDialog
             CType(Me.SearchLookUpEdit3.Properties, System.ComponentModel.ISupportInitialize).EndInit()
             Me.ResumeLayout(EmbeddedData.ReadInt32(59416) <> 0)
             Me.PerformLayout()
+            Me.TxtFirma = Me.SearchLookUpEdit1
+            Me.TxtIslemKalem = Me.SearchLookUpEdit2
+            Me.SearchLookUpYibf = Me.SearchLookUpEdit3
+            Me.lookupCustomer = Me.SearchLookUpEdit1
+            Me.lookupItems = Me.SearchLookUpEdit2
+            Me.lookupGroup = Me.SearchLookUpEdit3
+            Me.radioSource = Me.ComboBoxEdit1
+            Me.txtValue = Me.TextEdit1
+            Me.txtName = Me.TextEdit3
+            Me.spnQuantity.Name = "spnQuantity"
+            Me.spnQuantity.Location = New System.Drawing.Point(Me.TextEdit2.Left, Me.TextEdit2.Bottom + 6)
+            Me.Controls.Add(Me.spnQuantity)
+            AddHandler Me.Load, AddressOf HandleFormLoad
+            AddHandler Me.Load, AddressOf LoadOrderDetails
+            AddHandler Me.radioSource.SelectedIndexChanged, AddressOf LoadGridData
+            AddHandler Me.SimpleButton3.Click, AddressOf ShowNewItemDialog
+            AddHandler Me.SimpleButton4.Click, AddressOf ShowItemEditor
 
         Catch ex As Exception
             ExceptionReporter.HandleErr(ex, Me)

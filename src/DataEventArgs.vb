@@ -1,0 +1,4 @@
+' Event data of DataEventHandler (SharedEditors.vb).
+Friend Class DataEventArgs
+    Inherits EventArgs
+End Class

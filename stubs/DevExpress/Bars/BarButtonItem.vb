@@ -1,0 +1,19 @@
+' Stands in for DevExpress.XtraBars.BarButtonItem (DevExpress).
+Namespace DevExpress.XtraBars
+    Public Class BarButtonItem
+        Inherits BarItem
+
+        Public Sub New()
+        End Sub
+
+        Public Sub New(manager As BarManager, caption As String)
+            Me.Caption = caption
+            If manager IsNot Nothing Then manager.Items.Add(Me)
+        End Sub
+
+        Public Property ButtonStyle As BarButtonStyle
+        Public Property ActAsDropDown As Boolean
+        Public Property DropDownControl As Object
+        Public Property Down As Boolean
+    End Class
+End Namespace

@@ -1,0 +1,44 @@
+' Stands in for DevExpress.XtraBars.Docking.DockManager (DevExpress): its panels are docked controls of its form.
+Namespace DevExpress.XtraBars.Docking
+    Public Class DockManager
+        Inherits Component
+        Implements ISupportInitialize
+
+        Public Event VisibilityChanged As VisibilityChangedEventHandler
+        Public Event EndSizing As DockPanelEventHandler
+
+        Public Sub New()
+        End Sub
+
+        Public Sub New(container As IContainer)
+            If container IsNot Nothing Then container.Add(Me)
+        End Sub
+
+        Public Property Form As ContainerControl
+        Public ReadOnly Property RootPanels As New BarCollection(Of DockPanel)
+        Public ReadOnly Property AutoHideContainers As New BarCollection(Of AutoHideContainer)
+        Public ReadOnly Property TopZIndexControls As New System.Collections.Specialized.StringCollection
+
+        Friend Sub RaiseVisibilityChanged(e As VisibilityChangedEventArgs)
+            RaiseEvent VisibilityChanged(Me, e)
+        End Sub
+
+        Friend Sub RaiseEndSizing(e As DockPanelEventArgs)
+            RaiseEvent EndSizing(Me, e)
+        End Sub
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+            For Each panel As DockPanel In RootPanels
+                panel.DockManager = Me
+            Next
+            For Each container As AutoHideContainer In AutoHideContainers
+                For Each panel As DockPanel In container.Controls.OfType(Of DockPanel)()
+                    panel.DockManager = Me
+                Next
+            Next
+        End Sub
+    End Class
+End Namespace

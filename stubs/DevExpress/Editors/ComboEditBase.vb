@@ -1,0 +1,91 @@
+' Stands in for DevExpress: the common part of the drop-down editors (ComboBoxEdit, LookUpEdit, ...), a ComboBox with an EditValue.
+Imports DevExpress.XtraEditors.Controls
+Imports DevExpress.XtraEditors.Repository
+Namespace DevExpress.XtraEditors
+    Public Class ComboEditBase
+        Inherits ComboBox
+        Private _value As Object
+        Private _setting As Boolean
+        Private _props As RepositoryItem
+        Public Sub New()
+            _props = CreateProperties()
+            _props.OwnerEdit = Me
+        End Sub
+        Protected Overridable Function CreateProperties() As RepositoryItem
+            Return New RepositoryItemComboBox()
+        End Function
+        Public ReadOnly Property Properties As RepositoryItem
+            Get
+                Return _props
+            End Get
+        End Property
+        Public Property ToolTip As String = ""
+        Public Property SuperTip As DevExpress.Utils.SuperToolTip
+        Public Property EnterMoveNextControl As Boolean
+        Public ReadOnly Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel()
+        Public Property [ReadOnly] As Boolean
+            Get
+                Return _props.ReadOnly
+            End Get
+            Set(value As Boolean)
+                _props.ReadOnly = value
+            End Set
+        End Property
+        Public Event EditValueChanged As EventHandler
+        Public Event EditValueChanging As ChangingEventHandler
+        <Browsable(False), DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>
+        Public Property EditValue As Object
+            Get
+                Return _value
+            End Get
+            Set(value As Object)
+                If Object.Equals(value, _value) Then Return
+                Dim a As New ChangingEventArgs(_value, value)
+                RaiseEvent EditValueChanging(Me, a)
+                _props.RaiseEditValueChanging(Me, a)
+                If a.Cancel Then Return
+                _value = value
+                ShowValue()
+                RaiseEvent EditValueChanged(Me, EventArgs.Empty)
+                _props.RaiseEditValueChanged(Me)
+            End Set
+        End Property
+        Protected Sub ShowValue()
+            Quiet(Sub() WriteValue(_value))
+        End Sub
+        Protected Sub Quiet(action As Action)
+            Dim was = _setting
+            _setting = True
+            Try
+                action()
+            Finally
+                _setting = was
+            End Try
+        End Sub
+        Protected Overridable Sub WriteValue(value As Object)
+            Dim i = If(value Is Nothing, -1, Items.IndexOf(value))
+            SelectedIndex = i
+            If i < 0 AndAlso DropDownStyle <> ComboBoxStyle.DropDownList Then Text = If(value Is Nothing, "", value.ToString())
+        End Sub
+        Protected Overridable Function ReadValue() As Object
+            If SelectedIndex >= 0 Then Return SelectedItem
+            Return If(DropDownStyle = ComboBoxStyle.DropDownList, Nothing, Text)
+        End Function
+        Private Sub TakeValue()
+            If _setting Then Return
+            Dim v = ReadValue()
+            If Object.Equals(v, _value) Then Return
+            _value = v
+            RaiseEvent EditValueChanged(Me, EventArgs.Empty)
+            _props.RaiseEditValueChanged(Me)
+        End Sub
+        Protected Overrides Sub OnSelectedIndexChanged(e As EventArgs)
+            MyBase.OnSelectedIndexChanged(e)
+            TakeValue()
+        End Sub
+        Protected Overrides Sub OnTextChanged(e As EventArgs)
+            MyBase.OnTextChanged(e)
+            If DropDownStyle <> ComboBoxStyle.DropDownList Then TakeValue()
+        End Sub
+    End Class
+End Namespace

@@ -1,0 +1,8 @@
+' Stands in for DevExpress: DevExpress.XtraEditors.DropDownButton, a SimpleButton that may show a drop-down.
+Namespace DevExpress.XtraEditors
+    Public Class DropDownButton
+        Inherits SimpleButton
+        Public Property DropDownControl As Object
+        Public Property ShowArrowButton As Boolean = True
+    End Class
+End Namespace

@@ -1,0 +1,14 @@
+' Stands in for DevExpress: DevExpress.Utils.KeyShortcut and ToolTipAnchor.
+Namespace DevExpress.Utils
+    Public Class KeyShortcut
+        Public Sub New(key As Keys)
+            Me.Key = key
+        End Sub
+        Public ReadOnly Property Key As Keys
+    End Class
+    Public Enum ToolTipAnchor
+        [Default]
+        Cursor
+        [Object]
+    End Enum
+End Namespace

@@ -1,0 +1,10 @@
+' Stands in for DevExpress: DevExpress.XtraEditors.Repository.RepositoryItemSpinEdit.
+Namespace DevExpress.XtraEditors.Repository
+    Public Class RepositoryItemSpinEdit
+        Inherits RepositoryItemButtonEdit
+        Public Property MinValue As Decimal
+        Public Property MaxValue As Decimal
+        Public Property Increment As Decimal = 1D
+        Public Property IsFloatValue As Boolean = True
+    End Class
+End Namespace

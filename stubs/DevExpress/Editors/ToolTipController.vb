@@ -1,0 +1,17 @@
+' Stands in for DevExpress: DevExpress.Utils.ToolTipController.
+Namespace DevExpress.Utils
+    Public Class ToolTipController
+        Inherits Component
+        Public Sub New()
+        End Sub
+        Public Sub New(container As IContainer)
+            container.Add(Me)
+        End Sub
+        Public Property AllowHtmlText As Boolean
+        Public Property AutoPopDelay As Integer
+        Public Property InitialDelay As Integer
+        Public Property Rounded As Boolean
+        Public Property ShowBeak As Boolean
+        Public ReadOnly Property Appearance As New AppearanceObject()
+    End Class
+End Namespace
