@@ -4,30 +4,22 @@ Namespace DevExpress.Utils
         Public Property HAlignment As HorzAlignment
         Public Property VAlignment As VertAlignment
         Public Property WordWrap As WordWrap
-        Public Property Trimming As Trimming
     End Class
     Public Class AppearanceOptions
         Public Property UseFont As Boolean
         Public Property UseForeColor As Boolean
         Public Property UseBackColor As Boolean
-        Public Property UseBorderColor As Boolean
         Public Property UseTextOptions As Boolean
-        Public Property UseImage As Boolean
     End Class
     Public Class AppearanceObject
         Public Property Font As Font = Control.DefaultFont
         Public Property ForeColor As Color
         Public Property BackColor As Color
-        Public Property BackColor2 As Color
         Public Property BorderColor As Color
         Public Property FontSizeDelta As Integer
-        Public Property GradientMode As Drawing2D.LinearGradientMode
         Public Property Image As Image
         Public ReadOnly Property TextOptions As New TextOptions()
         Public ReadOnly Property Options As New AppearanceOptions()
-        Public Sub Reset()
-            Font = Control.DefaultFont : ForeColor = Color.Empty : BackColor = Color.Empty : BackColor2 = Color.Empty : BorderColor = Color.Empty
-        End Sub
     End Class
     Public Class SerializableAppearanceObject
         Inherits AppearanceObject

@@ -19,14 +19,8 @@ Namespace DevExpress.XtraEditors
                 Return _props
             End Get
         End Property
-        Public Property ToolTip As String = ""
-        Public Property ToolTipController As DevExpress.Utils.ToolTipController
-        Public Property SuperTip As DevExpress.Utils.SuperToolTip
-        Public Property EnterMoveNextControl As Boolean
-        Public ReadOnly Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel()
         Public Event EditValueChanged As EventHandler
         Public Event EditValueChanging As ChangingEventHandler
-        <Browsable(False), DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>
         Public Property EditValue As Object
             Get
                 Return _value
@@ -66,9 +60,6 @@ Namespace DevExpress.XtraEditors
                 End If
             End If
             MyBase.OnTextChanged(e)
-        End Sub
-        Public Overridable Sub Reset()
-            EditValue = Nothing
         End Sub
     End Class
 End Namespace

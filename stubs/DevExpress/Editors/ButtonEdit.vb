@@ -21,7 +21,7 @@ Namespace DevExpress.XtraEditors
             Controls.Clear()
             For Each b In Properties.Buttons
                 Dim eb = b
-                Dim c As New Button() With {.Text = If(b.Caption <> "", b.Caption, "..."), .Width = 20, .Dock = DockStyle.Right, .Visible = b.Visible, .Enabled = b.Enabled, .Cursor = Cursors.Default}
+                Dim c As New Button() With {.Text = If(b.Caption <> "", b.Caption, If(b.Kind = ButtonPredefines.Combo, "v", "...")), .Width = 20, .Dock = DockStyle.Right, .Visible = b.Visible, .Enabled = b.Enabled, .Cursor = Cursors.Default}
                 AddHandler c.Click, Sub() PerformClick(eb)
                 Controls.Add(c)
             Next

@@ -12,18 +12,13 @@ Namespace DevExpress.XtraEditors
                 Return _props
             End Get
         End Property
-        Public Property ToolTip As String = ""
-        Public Property SuperTip As DevExpress.Utils.SuperToolTip
-        Public Property EnterMoveNextControl As Boolean
-        Public ReadOnly Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel()
         Public Event EditValueChanged As EventHandler
-        <Browsable(False), DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>
         Public Property EditValue As Object
             Get
-                Return Checked
+                Return If(Checked, _props.ValueChecked, _props.ValueUnchecked)
             End Get
             Set(value As Object)
-                Checked = value IsNot Nothing AndAlso Not TypeOf value Is DBNull AndAlso CBool(value)
+                Checked = Object.Equals(value, _props.ValueChecked) OrElse (TypeOf value Is Boolean AndAlso CBool(value)) OrElse (IsNumeric(value) AndAlso CDbl(value) <> 0)
             End Set
         End Property
         Protected Overrides Sub OnCheckedChanged(e As EventArgs)

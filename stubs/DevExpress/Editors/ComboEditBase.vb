@@ -19,10 +19,6 @@ Namespace DevExpress.XtraEditors
                 Return _props
             End Get
         End Property
-        Public Property ToolTip As String = ""
-        Public Property SuperTip As DevExpress.Utils.SuperToolTip
-        Public Property EnterMoveNextControl As Boolean
-        Public ReadOnly Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel()
         Public Property [ReadOnly] As Boolean
             Get
                 Return _props.ReadOnly
@@ -33,7 +29,6 @@ Namespace DevExpress.XtraEditors
         End Property
         Public Event EditValueChanged As EventHandler
         Public Event EditValueChanging As ChangingEventHandler
-        <Browsable(False), DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>
         Public Property EditValue As Object
             Get
                 Return _value
@@ -78,6 +73,14 @@ Namespace DevExpress.XtraEditors
             _value = v
             RaiseEvent EditValueChanged(Me, EventArgs.Empty)
             _props.RaiseEditValueChanged(Me)
+        End Sub
+        Protected Overrides Sub OnHandleCreated(e As EventArgs)
+            MyBase.OnHandleCreated(e)
+            ShowValue()
+        End Sub
+        Protected Overrides Sub OnDropDownStyleChanged(e As EventArgs)
+            MyBase.OnDropDownStyleChanged(e)
+            ShowValue()
         End Sub
         Protected Overrides Sub OnSelectedIndexChanged(e As EventArgs)
             MyBase.OnSelectedIndexChanged(e)

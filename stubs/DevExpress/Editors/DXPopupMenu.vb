@@ -21,26 +21,8 @@ Namespace DevExpress.Utils.Menu
             RaiseEvent Click(Me, EventArgs.Empty)
         End Sub
     End Class
-    Public Class DXMenuCheckItem
-        Inherits DXMenuItem
-        Public Property Checked As Boolean
-    End Class
-    Public Class DXSubMenuItem
+    Public Class DXPopupMenu
         Inherits DXMenuItem
         Public ReadOnly Property Items As New List(Of DXMenuItem)()
-    End Class
-    Public Class DXPopupMenu
-        Inherits DXSubMenuItem
-        Public Function ToContextMenuStrip() As ContextMenuStrip
-            Dim m As New ContextMenuStrip()
-            For Each it In Items
-                If Not it.Visible Then Continue For
-                Dim src = it
-                Dim t As New ToolStripMenuItem(it.Caption, it.Image, Sub(s, e) src.OnClick())
-                t.Enabled = it.Enabled
-                m.Items.Add(t)
-            Next
-            Return m
-        End Function
     End Class
 End Namespace

@@ -3,6 +3,5 @@ Namespace DevExpress.XtraEditors
     Public Class DropDownButton
         Inherits SimpleButton
         Public Property DropDownControl As Object
-        Public Property ShowArrowButton As Boolean = True
     End Class
 End Namespace

@@ -11,19 +11,13 @@ Namespace DevExpress.XtraEditors.Controls
             Me.Kind = kind
         End Sub
         Public Sub New(kind As ButtonPredefines, caption As String, width As Integer, enabled As Boolean, visible As Boolean, isLeft As Boolean, imageOptions As EditorButtonImageOptions, shortcut As DevExpress.Utils.KeyShortcut, appearance As DevExpress.Utils.AppearanceObject, appearanceHovered As DevExpress.Utils.AppearanceObject, appearancePressed As DevExpress.Utils.AppearanceObject, appearanceDisabled As DevExpress.Utils.AppearanceObject, toolTip As String, tag As Object, superTip As DevExpress.Utils.SuperToolTip, toolTipAnchor As DevExpress.Utils.ToolTipAnchor)
-            Me.Kind = kind : Me.Caption = caption : Me.Width = width : Me.Enabled = enabled : Me.Visible = visible : Me.IsLeft = isLeft
-            Me.ImageOptions = imageOptions : Me.Shortcut = shortcut : Me.ToolTip = toolTip : Me.Tag = tag : Me.SuperTip = superTip
+            Me.Kind = kind : Me.Caption = caption : Me.Enabled = enabled : Me.Visible = visible : Me.ImageOptions = imageOptions : Me.Tag = tag
         End Sub
-        Public Property Shortcut As DevExpress.Utils.KeyShortcut
-        Public Property SuperTip As DevExpress.Utils.SuperToolTip
         Public Property Kind As ButtonPredefines
         Public Property Caption As String = ""
         Public Property Visible As Boolean = True
         Public Property Enabled As Boolean = True
-        Public Property IsLeft As Boolean
-        Public Property Width As Integer = -1
         Public Property Tag As Object
-        Public Property ToolTip As String = ""
         Public Property ImageOptions As New EditorButtonImageOptions()
         Public ReadOnly Property Appearance As New DevExpress.Utils.AppearanceObject()
     End Class

@@ -9,7 +9,6 @@ Namespace DevExpress.XtraEditors
         Private _showCaption As Boolean = True
         Public ReadOnly Property Appearance As New AppearanceObject()
         Public ReadOnly Property AppearanceCaption As New AppearanceObject()
-        Public ReadOnly Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel()
         Public Property BorderStyle As BorderStyles
         Public Property GroupStyle As GroupStyle
         Public Property Borders As BorderStyles

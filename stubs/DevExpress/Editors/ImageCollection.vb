@@ -8,9 +8,5 @@ Namespace DevExpress.Utils
             container.Add(Me)
         End Sub
         Public ReadOnly Property Images As New List(Of Image)()
-        Public Property ImageSize As Size = New Size(16, 16)
-        Public Sub AddImage(image As Image)
-            Images.Add(image)
-        End Sub
     End Class
 End Namespace

@@ -2,9 +2,7 @@
 Namespace DevExpress.Utils
     Public Class KeyShortcut
         Public Sub New(key As Keys)
-            Me.Key = key
         End Sub
-        Public ReadOnly Property Key As Keys
     End Class
     Public Enum ToolTipAnchor
         [Default]

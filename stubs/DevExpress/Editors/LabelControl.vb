@@ -4,8 +4,6 @@ Namespace DevExpress.XtraEditors
     Public Class LabelControlImageOptions
         Public Property Image As Image
         Public Property ImageIndex As Integer = -1
-        Public Property ImageList As Object
-        Public Property Alignment As ContentAlignment
     End Class
     Public Class LabelControl
         Inherits Label
@@ -14,10 +12,7 @@ Namespace DevExpress.XtraEditors
         End Sub
         Public ReadOnly Property Appearance As New AppearanceObject()
         Public ReadOnly Property ImageOptions As New LabelControlImageOptions()
-        Public Property AllowHtmlString As Boolean
         Public Property ImageAlignToText As ImageAlignToText
-        Public Property LineVisible As Boolean
-        Public Property ToolTip As String = ""
         Public Property SuperTip As SuperToolTip
         Public Shadows Property AutoSizeMode As LabelAutoSizeMode
             Get

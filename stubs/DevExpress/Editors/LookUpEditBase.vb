@@ -46,9 +46,6 @@ Namespace DevExpress.XtraEditors
             If DataSource IsNot Nothing AndAlso ValueMember <> "" Then Return SelectedValue
             Return SelectedItem
         End Function
-        Public Function GetSelectedDataRow() As Object
-            Return If(SelectedIndex >= 0, SelectedItem, Nothing)
-        End Function
     End Class
     Public Class LookUpEdit
         Inherits LookUpEditBase
@@ -58,17 +55,6 @@ Namespace DevExpress.XtraEditors
         Public Shadows ReadOnly Property Properties As RepositoryItemLookUpEdit
             Get
                 Return DirectCast(MyBase.Properties, RepositoryItemLookUpEdit)
-            End Get
-        End Property
-    End Class
-    Public Class GridLookUpEdit
-        Inherits LookUpEditBase
-        Protected Overrides Function CreateProperties() As RepositoryItem
-            Return New RepositoryItemGridLookUpEdit()
-        End Function
-        Public Shadows ReadOnly Property Properties As RepositoryItemGridLookUpEdit
-            Get
-                Return DirectCast(MyBase.Properties, RepositoryItemGridLookUpEdit)
             End Get
         End Property
     End Class

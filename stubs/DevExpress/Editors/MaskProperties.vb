@@ -15,10 +15,5 @@ Namespace DevExpress.XtraEditors.Mask
         Public Property MaskType As MaskType
         Public Property EditMask As String = ""
         Public Property BeepOnError As Boolean
-        Public Property UseMaskAsDisplayFormat As Boolean
-        Public Property ShowPlaceHolders As Boolean = True
-        Public Property IgnoreMaskBlank As Boolean = True
-        Public Property SaveLiteral As Boolean = True
-        Public Property PlaceHolder As Char = "_"c
     End Class
 End Namespace

@@ -6,7 +6,6 @@ Namespace DevExpress.XtraEditors
         Inherits Panel
         Implements ISupportInitialize
         Public ReadOnly Property Appearance As New AppearanceObject()
-        Public ReadOnly Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel()
         Public Shadows Property BorderStyle As BorderStyles
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub

@@ -13,10 +13,7 @@ Namespace DevExpress.XtraEditors
                 Return _props
             End Get
         End Property
-        Public Property ToolTip As String = ""
-        Public ReadOnly Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel()
         Public Event EditValueChanged As EventHandler
-        <Browsable(False), DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>
         Public Property EditValue As Object
             Get
                 Return If(_value, Image)
@@ -26,7 +23,11 @@ Namespace DevExpress.XtraEditors
                 If TypeOf value Is Image Then
                     Image = DirectCast(value, Image)
                 ElseIf TypeOf value Is Byte() AndAlso DirectCast(value, Byte()).Length > 0 Then
-                    Image = Image.FromStream(New IO.MemoryStream(DirectCast(value, Byte())))
+                    Try
+                        Image = Image.FromStream(New IO.MemoryStream(DirectCast(value, Byte())))
+                    Catch ex As ArgumentException
+                        Image = Nothing
+                    End Try
                 Else
                     Image = Nothing
                 End If

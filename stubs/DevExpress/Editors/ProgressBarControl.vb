@@ -22,7 +22,6 @@ Namespace DevExpress.XtraEditors
                 RaiseEvent EditValueChanged(Me, EventArgs.Empty)
             End Set
         End Property
-        <Browsable(False), DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>
         Public Property EditValue As Object
             Get
                 Return Position
@@ -31,11 +30,5 @@ Namespace DevExpress.XtraEditors
                 Position = If(v Is Nothing OrElse TypeOf v Is DBNull, 0, CInt(v))
             End Set
         End Property
-    End Class
-    Public Class MarqueeProgressBarControl
-        Inherits ProgressBarControl
-        Public Sub New()
-            Style = ProgressBarStyle.Marquee
-        End Sub
     End Class
 End Namespace

@@ -28,7 +28,6 @@ Namespace DevExpress.XtraEditors
                 y += 22
             Next
         End Sub
-        <Browsable(False), DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>
         Public Property SelectedIndex As Integer
             Get
                 Return _index
@@ -44,7 +43,6 @@ Namespace DevExpress.XtraEditors
                 _props.RaiseEditValueChanged(Me)
             End Set
         End Property
-        <Browsable(False), DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>
         Public Property EditValue As Object
             Get
                 Return If(_index >= 0 AndAlso _index < _props.Items.Count, _props.Items(_index).Value, Nothing)

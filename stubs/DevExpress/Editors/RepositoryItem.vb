@@ -9,18 +9,12 @@ Namespace DevExpress.XtraEditors.Repository
         Friend OwnerEdit As Control
         Public Property Name As String = ""
         Public Property AutoHeight As Boolean = True
-        Public Property AllowFocused As Boolean = True
         Public Property NullText As String = ""
         Public Property BorderStyle As BorderStyles
         Public Property EditValueChangedFiringMode As EditValueChangedFiringMode
-        Public Property Tag As Object
         Public ReadOnly Property Appearance As New AppearanceObject()
-        Public ReadOnly Property AppearanceDisabled As New AppearanceObject()
-        Public ReadOnly Property AppearanceFocused As New AppearanceObject()
-        Public ReadOnly Property AppearanceReadOnly As New AppearanceObject()
         Public ReadOnly Property DisplayFormat As New FormatInfo()
         Public ReadOnly Property EditFormat As New FormatInfo()
-        Public ReadOnly Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel()
         Public Property [ReadOnly] As Boolean
             Get
                 Return _readOnly

@@ -5,7 +5,6 @@ Namespace DevExpress.XtraEditors.Repository
         Inherits RepositoryItemButtonEdit
         Private _items As ComboBoxItemCollection
         Public Property DropDownRows As Integer = 7
-        Public Property Sorted As Boolean
         Public Property AutoComplete As Boolean = True
         Public ReadOnly Property Items As ComboBoxItemCollection
             Get

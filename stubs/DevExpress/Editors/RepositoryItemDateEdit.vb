@@ -8,7 +8,5 @@ Namespace DevExpress.XtraEditors.Repository
         Public ReadOnly Property CalendarTimeProperties As New RepositoryItemTimeEdit()
         Public Property MinValue As Date
         Public Property MaxValue As Date
-        Public Property ShowClear As Boolean = True
-        Public Property ShowToday As Boolean = True
     End Class
 End Namespace

@@ -54,7 +54,7 @@ Namespace DevExpress.XtraEditors.Repository
     Public Class RepositoryItemLookUpEdit
         Inherits RepositoryItemLookUpEditBase
     End Class
-    Public Class RepositoryItemGridLookUpEditBase
+    Public Class RepositoryItemSearchLookUpEdit
         Inherits RepositoryItemLookUpEditBase
         Public Property PopupView As DevExpress.XtraGrid.Views.Grid.GridView
         Public Property View As DevExpress.XtraGrid.Views.Grid.GridView
@@ -65,11 +65,5 @@ Namespace DevExpress.XtraEditors.Repository
                 PopupView = value
             End Set
         End Property
-    End Class
-    Public Class RepositoryItemGridLookUpEdit
-        Inherits RepositoryItemGridLookUpEditBase
-    End Class
-    Public Class RepositoryItemSearchLookUpEdit
-        Inherits RepositoryItemGridLookUpEditBase
     End Class
 End Namespace

@@ -8,7 +8,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property CustomHeight As Integer
         Public Property ContextMenuStrip As ContextMenuStrip
         Public Property ShowCameraMenuItem As CameraMenuItemVisibility
-        Public Property PictureAlignment As ContentAlignment = ContentAlignment.MiddleCenter
         Public Property SizeMode As PictureSizeMode
             Get
                 Return _sizeMode

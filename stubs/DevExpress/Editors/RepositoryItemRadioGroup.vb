@@ -4,6 +4,5 @@ Namespace DevExpress.XtraEditors.Repository
     Public Class RepositoryItemRadioGroup
         Inherits RepositoryItem
         Public ReadOnly Property Items As New RadioGroupItemCollection()
-        Public Property Columns As Integer
     End Class
 End Namespace

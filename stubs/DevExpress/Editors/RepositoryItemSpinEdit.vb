@@ -5,6 +5,5 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property MinValue As Decimal
         Public Property MaxValue As Decimal
         Public Property Increment As Decimal = 1D
-        Public Property IsFloatValue As Boolean = True
     End Class
 End Namespace

@@ -8,8 +8,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property NullValuePrompt As String = ""
         Public Property NullValuePromptShowForEmptyValue As Boolean
         Public Property AllowNullInput As DevExpress.Utils.DefaultBoolean = DevExpress.Utils.DefaultBoolean.Default
-        Public Property UseSystemPasswordChar As Boolean
-        Public Property CharacterCasing As CharacterCasing
         Public ReadOnly Property Mask As New MaskProperties()
         Public Property MaxLength As Integer
             Get

@@ -16,11 +16,9 @@ Namespace DevExpress.XtraEditors
             End Set
         End Property
         Public Property ImageIndex As Integer = -1
-        Public Property ImageList As Object
         Public Property ImageToTextAlignment As ImageAlignToText
         Public Property Location As ImageLocation
         Public Property SvgImage As Object
-        Public Property SvgImageSize As Size
     End Class
     Public Class SimpleButton
         Inherits Button
@@ -29,11 +27,7 @@ Namespace DevExpress.XtraEditors
         End Sub
         Public ReadOnly Property Appearance As New AppearanceObject()
         Public ReadOnly Property ImageOptions As SimpleButtonImageOptions
-        Public ReadOnly Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel()
         Public Property ButtonStyle As BorderStyles
         Public Property AllowFocus As Boolean = True
-        Public Property AllowHtmlDraw As DefaultBoolean
-        Public Property ToolTip As String = ""
-        Public Property SuperTip As SuperToolTip
     End Class
 End Namespace

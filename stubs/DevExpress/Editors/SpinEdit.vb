@@ -27,11 +27,17 @@ Namespace DevExpress.XtraEditors
             If Decimal.TryParse(text, d) Then Return d
             Return Nothing
         End Function
+        Private Sub Spin(up As Boolean)
+            Dim v = Value + If(up, Properties.Increment, -Properties.Increment)
+            If Properties.MaxValue > Properties.MinValue Then v = Math.Min(Math.Max(v, Properties.MinValue), Properties.MaxValue)
+            Value = v
+        End Sub
+        Protected Overrides Sub OnButtonPressed(button As DevExpress.XtraEditors.Controls.EditorButton)
+            Spin(True)
+        End Sub
         Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
             If e.KeyCode = Keys.Up OrElse e.KeyCode = Keys.Down Then
-                Dim v = Value + If(e.KeyCode = Keys.Up, Properties.Increment, -Properties.Increment)
-                If Properties.MaxValue > Properties.MinValue Then v = Math.Min(Math.Max(v, Properties.MinValue), Properties.MaxValue)
-                Value = v
+                Spin(e.KeyCode = Keys.Up)
                 e.Handled = True
             End If
             MyBase.OnKeyDown(e)

@@ -15,9 +15,6 @@ Namespace DevExpress.Utils
     Public Class ToolTipTitleItem
         Inherits ToolTipItem
     End Class
-    Public Class ToolTipSeparatorItem
-        Inherits BaseToolTipItem
-    End Class
     Public Class SuperToolTip
         Public ReadOnly Property Items As New List(Of BaseToolTipItem)()
     End Class

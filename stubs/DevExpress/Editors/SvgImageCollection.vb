@@ -7,6 +7,5 @@ Namespace DevExpress.Utils
         Public Sub New(container As IContainer)
             container.Add(Me)
         End Sub
-        Public Property ImageSize As Size = New Size(16, 16)
     End Class
 End Namespace

@@ -7,11 +7,6 @@ Namespace DevExpress.Utils
         Public Sub New(container As IContainer)
             container.Add(Me)
         End Sub
-        Public Property AllowHtmlText As Boolean
-        Public Property AutoPopDelay As Integer
-        Public Property InitialDelay As Integer
-        Public Property Rounded As Boolean
-        Public Property ShowBeak As Boolean
         Public ReadOnly Property Appearance As New AppearanceObject()
     End Class
 End Namespace

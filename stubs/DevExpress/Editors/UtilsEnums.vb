@@ -22,15 +22,6 @@ Namespace DevExpress.Utils
         Wrap
         NoWrap
     End Enum
-    Public Enum Trimming
-        [Default]
-        None
-        Character
-        Word
-        EllipsisCharacter
-        EllipsisWord
-        EllipsisPath
-    End Enum
     Public Enum FormatType
         None
         Numeric

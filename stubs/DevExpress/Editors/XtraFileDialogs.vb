@@ -6,16 +6,11 @@ Namespace DevExpress.XtraEditors
         Public Property Filter As String = ""
         Public Property FilterIndex As Integer = 1
         Public Property Title As String = ""
-        Public Property InitialDirectory As String = ""
-        Public Property DefaultExt As String = ""
-        Public Property RestoreDirectory As Boolean
-        Public Property CheckFileExists As Boolean = True
         Public Property FileNames As String() = New String() {}
         Protected MustOverride Function CreateDialog() As FileDialog
         Public Function ShowDialog(Optional owner As IWin32Window = Nothing) As DialogResult
             Using d = CreateDialog()
                 d.FileName = FileName : d.Filter = Filter : d.FilterIndex = FilterIndex : d.Title = Title
-                d.InitialDirectory = InitialDirectory : d.DefaultExt = DefaultExt : d.RestoreDirectory = RestoreDirectory : d.CheckFileExists = CheckFileExists
                 Dim r = d.ShowDialog(owner)
                 If r = DialogResult.OK Then
                     FileName = d.FileName : FileNames = d.FileNames : FilterIndex = d.FilterIndex
@@ -39,15 +34,12 @@ Namespace DevExpress.XtraEditors
     Public Class XtraSaveFileDialog
         Inherits XtraFileDialogBase
         Public Sub New()
-            CheckFileExists = False
         End Sub
         Public Sub New(container As IContainer)
-            Me.New()
             container.Add(Me)
         End Sub
-        Public Property OverwritePrompt As Boolean = True
         Protected Overrides Function CreateDialog() As FileDialog
-            Return New SaveFileDialog() With {.OverwritePrompt = OverwritePrompt}
+            Return New SaveFileDialog()
         End Function
     End Class
 End Namespace

@@ -6,8 +6,6 @@ Namespace DevExpress.XtraTab
         Private _owner As TabControl
         Private _index As Integer
         Public ReadOnly Property Appearance As New DevExpress.Utils.AppearanceObject()
-        Public Property PageEnabled As Boolean = True
-        Public Property Tooltip As String = ""
         Public Property PageVisible As Boolean
             Get
                 Return _visible
