@@ -56,7 +56,7 @@ Friend NotInheritable Class ConstructorDelegateBinder
                 If cnt > 4 Then
                     i = 4
                     Do While i < cnt
-                        cgn.Emit(OpCodes.Ldarg_S, i)
+                        cgn.Emit(OpCodes.Ldarg_S, CByte(i))
                         i += 1
                     Loop
                 End If

@@ -71,7 +71,7 @@ Partial Public NotInheritable Class EditDialog
         '
         'CheckOtoSutunGenislik
         '
-        Me.CheckOtoSutunGenislik.Location = New System.Drawing.Point(11, 27)
+        Me.CheckOtoSutunGenislik.Location = New System.Drawing.Point(11, 100)
         Me.CheckOtoSutunGenislik.Name = "CheckOtoSutunGenislik"
         Me.CheckOtoSutunGenislik.Properties.Caption = "Otomatik Sütun Genişliği"
         Me.CheckOtoSutunGenislik.Properties.GlyphAlignment = DevExpress.Utils.HorzAlignment.Far
@@ -94,7 +94,7 @@ Partial Public NotInheritable Class EditDialog
         Me.GroupControlGrid.Controls.Add(Me.TextEditGridBaslikYukseklik)
         Me.GroupControlGrid.Location = New System.Drawing.Point(11, 46)
         Me.GroupControlGrid.Name = "GroupControlGrid"
-        Me.GroupControlGrid.Size = New System.Drawing.Size(485, 137)
+        Me.GroupControlGrid.Size = New System.Drawing.Size(485, 220)
         Me.GroupControlGrid.TabIndex = 3
         Me.GroupControlGrid.Text = "Grid Ayarları"
         Me.GroupControlGrid.Visible = False

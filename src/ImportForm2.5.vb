@@ -20,7 +20,7 @@ Partial Public NotInheritable Class ImportForm2
     ''' </summary>
     Private Function TrySave() As Boolean
         AppendNote(StringTable.GetString2(456083))
-        InstanceHolder332.Assign(noteLabel, "")
+        InstanceHolder332.Assign(LabelControl1, "")
 
         Try
             Dim result = PhotoHolder046.GetValue()
@@ -71,8 +71,8 @@ Partial Public NotInheritable Class ImportForm2
             With Me
                 .AppendNote(StringTable.GetString2(457666))
 
-                If If(SharedHolder048.Compare(SlotHolder141.ToText(TypeHolder104.GetValue(serviceStatusEdit)), DocumentFormatEnum.DefaultStatus, EmbeddedData.ReadInt32(126208) <> 0) = EmbeddedData.ReadInt32(126212), 1, 0) = EmbeddedData.ReadInt32(126216) Then
-                    SingletonHolder49.SetValue(serviceStatusEdit, DocumentFormatEnum.DefaultStatus)
+                If If(SharedHolder048.Compare(SlotHolder141.ToText(TypeHolder104.GetValue(ButtonEdit1)), DocumentFormatEnum.DefaultStatus, EmbeddedData.ReadInt32(126208) <> 0) = EmbeddedData.ReadInt32(126212), 1, 0) = EmbeddedData.ReadInt32(126216) Then
+                    SingletonHolder49.SetValue(ButtonEdit1, DocumentFormatEnum.DefaultStatus)
                     Exit Sub
                 End If
 
@@ -100,12 +100,12 @@ Partial Public NotInheritable Class ImportForm2
 
         If If(kontrol, 1, 0) = EmbeddedData.ReadInt32(126240) Then
 
-            ProtectedInstanceHolder037.SetPosition(stepIndicator, EmbeddedData.ReadInt32(126244))
+            ProtectedInstanceHolder037.SetPosition(ProgressBarControl1, EmbeddedData.ReadInt32(126244))
         Else
 
             ' The position depends on IsEnabled first, then on whether the named file exists in
             ' the directory.
-            ProtectedInstanceHolder037.SetPosition(stepIndicator, InstanceHolder70.Convert2(SharedHolder051.Map(AccessFlags.IsEnabled(), EmbeddedData.ReadInt32(126248), ObjectIdentityProvider.Unwrap(SharedHolder051.Map(AccessFlags.FileExists(NickelHolder.Join(InstanceHolder0432.GetDirectory(), StringTable.GetString2(453620))), EmbeddedData.ReadInt32(126252), EmbeddedData.ReadInt32(126256))))))
+            ProtectedInstanceHolder037.SetPosition(ProgressBarControl1, InstanceHolder70.Convert2(SharedHolder051.Map(AccessFlags.IsEnabled(), EmbeddedData.ReadInt32(126248), ObjectIdentityProvider.Unwrap(SharedHolder051.Map(AccessFlags.FileExists(NickelHolder.Join(InstanceHolder0432.GetDirectory(), StringTable.GetString2(453620))), EmbeddedData.ReadInt32(126252), EmbeddedData.ReadInt32(126256))))))
 
             Dim notePath = NickelHolder.Join(_fileName, StringTable.GetString2(457835))
             ' Step is changed before the command runs, so it stays changed if the command throws.

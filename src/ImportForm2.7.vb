@@ -15,15 +15,15 @@ Partial Public NotInheritable Class ImportForm2
                 NickelHolder.Invoke(ResourceStrings2.GetString2(470238),
                                     CommandKind.BuildFilter(
                                     ResourceStrings2.GetString2(20593),
-                                    PhotoHolder128.Run(.startEdit),
-                                    PhotoHolder128.Run(.endEdit),
+                                    PhotoHolder128.Run(.DateEdit1),
+                                    PhotoHolder128.Run(.DateEdit2),
                                     EmbeddedData.ReadInt32(131204) <> 0,
                                     ResourceStrings2.GetString2(19945))),
                 CType(EmbeddedData.ReadInt32(131208), CommandKind.DbConnection),
                 "",
                 EmbeddedData.ReadInt32(131212))
-            InstanceHolder013.Run(.dataGrid, table)
-            AccessChecker.ConfigureView(.gridView,
+            InstanceHolder013.Run(.GridControl3, table)
+            AccessChecker.ConfigureView(.GridView3,
                                         EmbeddedData.ReadInt32(131216) <> 0,
                                         EmbeddedData.ReadInt32(131220) <> 0,
                                         EmbeddedData.ReadInt32(131224) <> 0,
@@ -35,7 +35,7 @@ Partial Public NotInheritable Class ImportForm2
     End Sub
 
     Private Sub OnRefreshRequested(sender As Object, e As EventArgs)
-        SharedHolder044.Run(Me.gridView)
+        SharedHolder044.Run(Me.GridView3)
     End Sub
 
     ''' <summary>
@@ -87,21 +87,21 @@ Partial Public NotInheritable Class ImportForm2
     End Sub
 
     Private Sub ApplyLayout()
-        PhotoHolder127.Run(Me.firstSection, EmbeddedData.ReadInt32(131288) <> 0)
-        ProtectedHolder32.Run(Me.firstSection)
-        PhotoHolder127.Run(Me.secondSection, EmbeddedData.ReadInt32(131292) <> 0)
-        ProtectedHolder32.Run(Me.secondSection)
-        PhotoHolder127.Run(Me.thirdSection, EmbeddedData.ReadInt32(131296) <> 0)
-        ProtectedHolder32.Run(Me.thirdSection)
+        PhotoHolder127.Run(Me.GroupControl1, EmbeddedData.ReadInt32(131288) <> 0)
+        ProtectedHolder32.Run(Me.GroupControl1)
+        PhotoHolder127.Run(Me.GroupControl2, EmbeddedData.ReadInt32(131292) <> 0)
+        ProtectedHolder32.Run(Me.GroupControl2)
+        PhotoHolder127.Run(Me.GroupControl3, EmbeddedData.ReadInt32(131296) <> 0)
+        ProtectedHolder32.Run(Me.GroupControl3)
     End Sub
 
     ''' <summary>
-    ''' The note is written twice: once through Sable, and once into noteMemo. ThistleHolder is
+    ''' The note is written twice: once through Sable, and once into MemoEdit1. ThistleHolder is
     ''' invoked separately for each, so the two copies do not share one value.
     ''' </summary>
     Public Sub AppendNote(message As String)
         Sable.Invoke(TextFormatter.Invoke(Atoll.Invoke(ThistleHolder.Invoke()), ResourceStrings2.GetString2(470740), message))
-        Dim memo As DevExpress.XtraEditors.MemoEdit = Me.noteMemo
+        Dim memo As DevExpress.XtraEditors.MemoEdit = Me.MemoEdit1
         Dim parts As String() = StringArrayFactory.CreateArray(EmbeddedData.ReadInt32(131300))
         parts(EmbeddedData.ReadInt32(131304)) = Atoll.Invoke(ThistleHolder.Invoke())
         parts(EmbeddedData.ReadInt32(131308)) = ResourceStrings2.GetString2(470740)
@@ -109,7 +109,7 @@ Partial Public NotInheritable Class ImportForm2
         parts(EmbeddedData.ReadInt32(131316)) = ResourceStrings2.GetString2(20604)
         ' The memo's current text is read back into the parts, so earlier notes are kept.
         ' Their position relative to the new line is set by the stored indices.
-        parts(EmbeddedData.ReadInt32(131320)) = ReaderHost.Run(Me.noteMemo)
+        parts(EmbeddedData.ReadInt32(131320)) = ReaderHost.Run(Me.MemoEdit1)
         Orbit.Run(memo, Cobalt.Invoke(parts))
     End Sub
 
@@ -118,8 +118,8 @@ Partial Public NotInheritable Class ImportForm2
     ''' margin. This keeps a fixed gap to the form edge as the window is resized.
     ''' </summary>
     Private Sub OnResize(sender As Object, e As EventArgs)
-        ProtectedInstanceHolder013.Run(Me.contentControl, SingletonHolder16.Run(Me) - BrambleHolder.Run(Me.contentControl) - EmbeddedData.ReadInt32(131324))
-        SingletonHolder29.Run(Me.contentControl, DialogTexts.Run(Me) - ControlLocationReader.Run(Me.contentControl) - EmbeddedData.ReadInt32(131328))
+        ProtectedInstanceHolder013.Run(Me.WebBrowser1, SingletonHolder16.Run(Me) - BrambleHolder.Run(Me.WebBrowser1) - EmbeddedData.ReadInt32(131324))
+        SingletonHolder29.Run(Me.WebBrowser1, DialogTexts.Run(Me) - ControlLocationReader.Run(Me.WebBrowser1) - EmbeddedData.ReadInt32(131328))
     End Sub
 
     Private Sub OnShown(sender As Object, e As EventArgs)
@@ -139,11 +139,11 @@ Partial Public NotInheritable Class ImportForm2
     End Sub
 
     Private Sub OnSelectionChanged(sender As Object, e As EventArgs)
-        Dim value As Object = SharedInstanceHolder036.Run(ProtectedHolder72.Run(Me.contentControl), ResourceStrings2.GetString2(463962))
+        Dim value As Object = SharedInstanceHolder036.Run(ProtectedHolder72.Run(Me.WebBrowser1), ResourceStrings2.GetString2(463962))
     End Sub
 
     Private Sub OnValidateInput(sender As Object, e As EventArgs)
-        Dim isValid As Boolean = AccessChecker.CheckInput(Me.inputEdit, "")
+        Dim isValid As Boolean = AccessChecker.CheckInput(Me.GridView2, "")
     End Sub
 
     ''' <summary>

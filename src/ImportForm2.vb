@@ -1,27 +1,83 @@
 Partial Public NotInheritable Class ImportForm2
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Public WithEvents Browser As System.Windows.Forms.WebBrowser
-    Friend WithEvents MainPanel As DevExpress.XtraEditors.PanelControl
-    Friend WithEvents StatusLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents ProgressBar As DevExpress.XtraEditors.ProgressBarControl
-    Friend WithEvents PrimaryButton As DevExpress.XtraEditors.SimpleButton
+    Public WithEvents WebBrowser1 As System.Windows.Forms.WebBrowser
+    Friend WithEvents PanelControl1 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ProgressBarControl1 As DevExpress.XtraEditors.ProgressBarControl
+    Friend WithEvents SimpleButton1 As DevExpress.XtraEditors.SimpleButton
     ''' <summary>
-    ''' Windows Forms timers raise Tick on the UI thread, so handlers can touch Browser and the
+    ''' Windows Forms timers raise Tick on the UI thread, so handlers can touch WebBrowser1 and the
     ''' controls directly.
     ''' </summary>
-    Public WithEvents UpdateTimer As System.Windows.Forms.Timer
-    Public WithEvents RefreshTimer As System.Windows.Forms.Timer
-    Public WithEvents PollTimer As System.Windows.Forms.Timer
-    Friend WithEvents SecondaryButton As DevExpress.XtraEditors.SimpleButton
-    ''' <summary>
-    ''' In this class, CancelButton and HelpButton name these fields and hide the Form properties of
-    ''' the same name.
-    ''' </summary>
-    Friend WithEvents CancelButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents HelpButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents SaveButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents ApplyButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents ResetButton As DevExpress.XtraEditors.SimpleButton
+    Public WithEvents Timer1 As System.Windows.Forms.Timer
+    Public WithEvents Timer2 As System.Windows.Forms.Timer
+    Public WithEvents Timer3 As System.Windows.Forms.Timer
+    Friend WithEvents SimpleButton2 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SimpleButton3 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SimpleButton4 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SimpleButton5 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SimpleButton6 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SimpleButton7 As DevExpress.XtraEditors.SimpleButton
 
+    Private components As System.ComponentModel.IContainer
+    Private recordUpdated As Boolean
+    Public Parameters As String
+    Public ReadOnly Property Reports As New List(Of PageScraper.Report)
+    Public ReadOnly Property ContactList As New List(Of PageScraper.ContactDetails)
+    Public ReadOnly Property PendingActions As New List(Of PageScraper.ActionItem)
+
+    Public Sub New(ByVal status As PageScraper.CellStatus, ByVal document As PageScraper.Document, ByVal notify As Boolean)
+        InitializeComponent()
+        [Step] = status
+        Navigator = document
+        ShowNotifications = notify
+        AddHandler Load, AddressOf OnFormLoad
+        AddHandler Shown, AddressOf OnShown
+        AddHandler Resize, AddressOf OnResize
+        AddHandler FormClosing, AddressOf HandleFormClosing
+        AddHandler Closing, AddressOf OnFormClosing
+        AddHandler WebBrowser1.DocumentCompleted, AddressOf OnDocumentCompleted
+        AddHandler WebBrowser1.Navigated, AddressOf OnBrowserNavigated
+        AddHandler WebBrowser1.Navigating, AddressOf OnBrowserNavigating
+        AddHandler Timer1.Tick, AddressOf OnTimerTick
+        AddHandler ButtonEdit1.EditValueChanged, AddressOf HandleStatusToggle
+        AddHandler ButtonEdit1.ButtonPressed, AddressOf OnButtonPressed
+        AddHandler SimpleButton17.Click, AddressOf OnRefreshRequested
+        AddHandler GridView3.FocusedRowChanged, AddressOf OnSelectionChanged
+        AddHandler GridControl2.VisibleChanged, AddressOf OnValidateInput
+        AddHandler DockManager1.VisibilityChanged, AddressOf OnPanelChanged
+    End Sub
+
+    Public ReadOnly Property NextButton As DevExpress.XtraEditors.SimpleButton
+        Get
+            Return SimpleButton2
+        End Get
+    End Property
+
+    Public ReadOnly Property ImportButton As DevExpress.XtraEditors.SimpleButton
+        Get
+            Return SimpleButton3
+        End Get
+    End Property
+
+    Public ReadOnly Property StatusControl As DevExpress.XtraEditors.SimpleButton
+        Get
+            Return SimpleButton1
+        End Get
+    End Property
+
+    Public ReadOnly Property Indicator As DevExpress.XtraEditors.ProgressBarControl
+        Get
+            Return ProgressBarControl1
+        End Get
+    End Property
+
+    Private Sub FinishStep()
+        Close()
+    End Sub
+
+    Private Sub UpdateView(ByVal position As Integer)
+        ProtectedInstanceHolder037.SetPosition(ProgressBarControl1, position)
+    End Sub
 End Class

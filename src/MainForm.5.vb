@@ -9,7 +9,7 @@ Partial Public NotInheritable Class MainForm
 
         Try
 
-            Dim sent As Boolean = AppStartup.TrySendContent(StringTable.GetString(17421), StringTable.GetString(17442), StringTable.GetString(17455), Xeric.Invoke(SlotHolder101.GetValue(CurrentSession)))
+            Dim sent As Boolean = AppStartup.TrySendContent(StringTable.GetString(17421), StringTable.GetString(17442), StringTable.GetString(17455), Xeric.Invoke(SlotHolder101.GetValue(AnnouncementItem)))
 
             Try
 

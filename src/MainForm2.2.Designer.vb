@@ -1,6 +1,31 @@
 Partial Class MainForm2
 Inherits DevExpress.XtraEditors.XtraForm
 
+    Friend WithEvents GridControl1 As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridView1 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents grdColumn_SiraNo, grdColumn_BTipAck, grdColumn_BKayitZamanAck, grdColumn_BAciklamaAck, grdColumn_BSource, grdColumn_BKaynakEkran, grdColumn_BAlanName, grdColumn_BTableName, grdColumn_BKullanici, grdColumn_BKayitZamani, grdColumn_BGuid, grdColumn_BJSON, grdColumn_BMesaj, grdColumn_Sec As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents RepositoryItemPictureEdit2 As DevExpress.XtraEditors.Repository.RepositoryItemPictureEdit
+    Friend WithEvents SimpleButton1, btnAktar, Btn_IncludeKeyPart, Btn_NotIncludeKeyPart, btnInternet2KeyPart, btnInternet2Part, SimpleButton2 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents DockManager1 As DevExpress.XtraBars.Docking.DockManager
+    Friend WithEvents AutoHideContainer1 As DevExpress.XtraBars.Docking.AutoHideContainer
+    Friend WithEvents DockPanel1 As DevExpress.XtraBars.Docking.DockPanel
+    Friend WithEvents DockPanel1_Container As DevExpress.XtraBars.Docking.ControlContainer
+    Friend WithEvents lblProsses1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Parts_InternetBasliklar, Parts_AnahtarKelimeler As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents CheckEditIsCaseSensetive As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents ButtonEdit1 As DevExpress.XtraEditors.ButtonEdit
+    Friend WithEvents wbInternet As System.Windows.Forms.WebBrowser
+    Friend WithEvents ContextBaslikYeniSatir As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ContextBaslikYeniSatir_DB, ContextBaslikYeniSatir_AK As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents SplashScreenManager1 As DevExpress.XtraSplashScreen.SplashScreenManager
+    Friend MainGrid As DevExpress.XtraGrid.GridControl
+    Friend RecordsView, Messages As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WebBrowser1, DocumentEditor, Browser As System.Windows.Forms.WebBrowser
+    Friend SelectionButton, DetailGroupGrid As DevExpress.XtraEditors.SimpleButton
+    Friend CountdownLabel As DevExpress.XtraEditors.LabelControl
+    Friend ProgressPanel As DevExpress.XtraSplashScreen.SplashScreenManager
+
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
@@ -421,6 +446,32 @@ Inherits DevExpress.XtraEditors.XtraForm
             CType(Me.ButtonEdit1.Properties, System.ComponentModel.ISupportInitialize).EndInit()
             Me.ContextBaslikYeniSatir.ResumeLayout(False)
             Me.ResumeLayout(False)
+            Me.MainGrid = Me.GridControl1
+            Me.RecordsView = Me.GridView1
+            Me.Messages = Me.GridView1
+            Me.WebBrowser1 = Me.wbInternet
+            Me.DocumentEditor = Me.wbInternet
+            Me.Browser = Me.wbInternet
+            Me.SelectionButton = Me.btnInternet2KeyPart
+            Me.DetailGroupGrid = Me.btnInternet2KeyPart
+            Me.CountdownLabel = Me.lblProsses1
+            Me.ProgressPanel = Me.SplashScreenManager1
+            Me.GridContextMenu = Me.ContextBaslikYeniSatir
+            Me.wbInternet.ObjectForScripting = New BrowserBridge(Me, Me.wbInternet, DocumentFormatEnum.DownloadOptions.None)
+            AddHandler Me.Load, AddressOf Me.OnFormLoad
+            AddHandler Me.Shown, AddressOf Me.OnStartupTick
+            AddHandler Me.FormClosing, AddressOf Me.OnShutdownRequested
+            AddHandler Me.SimpleButton1.Click, AddressOf Me.OnStartupTick
+            AddHandler Me.btnAktar.Click, AddressOf Me.OnFormLoad2
+            AddHandler Me.btnInternet2KeyPart.Click, AddressOf Me.ImportButtonClick
+            AddHandler Me.btnInternet2Part.Click, AddressOf Me.ResetButtonClick
+            AddHandler Me.SimpleButton2.Click, AddressOf Me.OnShowInfo
+            AddHandler Me.ContextBaslikYeniSatir_DB.Click, AddressOf Me.ExportButtonClick
+            AddHandler Me.ContextBaslikYeniSatir_AK.Click, AddressOf Me.OnDownloadRequested
+            AddHandler Me.GridView1.PopupMenuShowing, AddressOf Me.OnGridPopupMenuShowing
+            AddHandler Me.ButtonEdit1.ButtonClick, AddressOf Me.OnButtonPressed
+            AddHandler Me.wbInternet.Navigated, AddressOf Me.OnNavigated
+            AddHandler Me.wbInternet.DocumentCompleted, AddressOf Me.OnDocumentCompleted
 
         Catch ex As Exception
             ExceptionReporter.Report(ex, Me)

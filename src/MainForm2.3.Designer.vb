@@ -4,8 +4,8 @@ Partial Public NotInheritable Class MainForm2
     Friend WithEvents DataGrid As DevExpress.XtraGrid.GridControl
     Friend WithEvents MainGridView As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents FirstButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents DockManager As DevExpress.XtraBars.Docking.DockManager
-    Friend WithEvents DockPanel As DevExpress.XtraBars.Docking.DockPanel
+    Friend DockManager As DevExpress.XtraBars.Docking.DockManager
+    Friend DockPanel As DevExpress.XtraBars.Docking.DockPanel
     Friend WithEvents PanelContainer As DevExpress.XtraBars.Docking.ControlContainer
     Friend WithEvents SecondButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents ThirdButton As DevExpress.XtraEditors.SimpleButton

@@ -4,8 +4,8 @@ Partial Public NotInheritable Class MainForm2
     Friend WithEvents ActionButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents SearchEdit As DevExpress.XtraEditors.ButtonEdit
     Friend WithEvents AutoHidePanel As DevExpress.XtraBars.Docking.AutoHideContainer
-    Friend WithEvents SplashManager As DevExpress.XtraSplashScreen.SplashScreenManager
-    Friend WithEvents MenuSeparator As ToolStripSeparator
+    Friend SplashManager As DevExpress.XtraSplashScreen.SplashScreenManager
+    Friend MenuSeparator As ToolStripSeparator
     Friend WithEvents CommandMenuItem As ToolStripMenuItem
     Friend WithEvents IdColumn As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents NameColumn As DevExpress.XtraGrid.Columns.GridColumn
@@ -48,6 +48,23 @@ Partial Public NotInheritable Class MainForm2
         periodEnd = New Date(currentDate.Year, currentDate.Month, EmbeddedData.ReadInt32(134048))
         PageScraper.LoadRecordsSince(grid, periodEnd, baseQuery & ResourceStrings2.GetString2(392712) & periodFilter & ResourceStrings2.GetString2(474096), ResourceStrings2.GetString2(474278), EmbeddedData.ReadInt32(134052) <> 0)
         SharedHolder53.Apply(DetailGroupGrid, ResourceStrings2.GetString2(473544))
+    End Sub
+
+    Friend Sub AppendLogEntry(text As String)
+        Parts_InternetBasliklar.Text &= Date.Now & " " & text & vbCrLf
+    End Sub
+
+    Friend Sub PopulateEditor()
+        WebBrowser1.Navigate(ExportContext.EditorSettings)
+    End Sub
+
+    Friend Sub HandleLookupChange(recordId As Integer, data As String)
+        AppendLogEntry(recordId & " " & data)
+        PopulateEditor()
+    End Sub
+
+    Private Sub ApplyDockingState()
+        DockPanel1.Visibility = DevExpress.XtraBars.Docking.DockVisibility.Hidden
     End Sub
 
 End Class

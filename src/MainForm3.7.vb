@@ -44,7 +44,7 @@ Partial Public NotInheritable Class MainForm3
 			Next
 			' Captions are cleared before this call, so the refresh sees them empty. The handler
 			' receives Nothing for both sender and args.
-			OnAccordionElementClick(Nothing, Nothing)
+			OnAccordionElementClick()
 		Catch ex As Exception
 		End Try
 	End Sub

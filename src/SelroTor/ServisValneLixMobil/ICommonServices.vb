@@ -3,7 +3,9 @@ Option Explicit On
 
 
 Imports App.Forms
-Namespace Global.SelroTor.ServisValneLixMobil
+Namespace Global.SelroTor
+Public Class ServisValneLixMobil
+    Inherits ServisYapDenMobil
     
     ''' <summary>
     ''' The client endpoint in config must name this contract as
@@ -32,4 +34,5 @@ Namespace Global.SelroTor.ServisValneLixMobil
         <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/ICommonServices/PingService", ReplyAction:="http://tempuri.org/ICommonServices/PingServiceResponse")>  _
         Function PingServiceAsync() As System.Threading.Tasks.Task(Of Boolean)
     End Interface
+End Class
 End Namespace

@@ -3,7 +3,8 @@ Option Explicit On
 
 
 Imports App.Forms
-Namespace Global.SelroTor.ServisValneLixMobil
+Namespace Global.SelroTor
+Partial Public Class ServisYapDenMobil
     
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "4.0.0.0"),  _
@@ -123,4 +124,5 @@ Namespace Global.SelroTor.ServisValneLixMobil
             End Set
         End Property
     End Class
+End Class
 End Namespace

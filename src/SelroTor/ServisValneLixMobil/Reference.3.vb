@@ -3,7 +3,8 @@ Option Explicit On
 
 
 Imports App.Forms
-Namespace Global.SelroTor.ServisValneLixMobil
+Namespace Global.SelroTor
+Partial Public Class ServisYapDenMobil
     
     ''' <summary>
     ''' The service matches on the contract name and namespace, not the VB class name, so changing
@@ -313,4 +314,5 @@ Namespace Global.SelroTor.ServisValneLixMobil
         End Property
     End Class
     
+End Class
 End Namespace

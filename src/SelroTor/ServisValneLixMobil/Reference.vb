@@ -1,5 +1,6 @@
 Imports App.Forms
-Namespace Global.SelroTor.ServisValneLixMobil
+Namespace Global.SelroTor
+Partial Public Class ServisYapDenMobil
 
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "4.0.0.0"),  _
      System.SerializableAttribute(),  _
@@ -112,4 +113,5 @@ Namespace Global.SelroTor.ServisValneLixMobil
             End Set
         End Property
     End Class
+End Class
 End Namespace

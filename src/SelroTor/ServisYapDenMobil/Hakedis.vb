@@ -1,5 +1,6 @@
 Imports App.Forms
-Namespace Global.SelroTor.ServisYapDenMobil
+Namespace Global.SelroTor
+Partial Public Class ServisYapDenMobil
     
     ''' <summary>
     ''' The contract name and namespace must match the peer's Hakedis type, or its members will not
@@ -238,4 +239,5 @@ Namespace Global.SelroTor.ServisYapDenMobil
             End Set
         End Property
     End Class
+End Class
 End Namespace

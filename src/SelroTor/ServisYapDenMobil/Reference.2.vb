@@ -3,7 +3,8 @@ Option Explicit On
 
 
 Imports App.Forms
-Namespace Global.SelroTor.ServisYapDenMobil
+Namespace Global.SelroTor
+Partial Public Class ServisYapDenMobil
     
     ''' <summary>
     ''' The Name and Namespace in DataContractAttribute must match what the service sends; changing
@@ -115,4 +116,5 @@ Namespace Global.SelroTor.ServisYapDenMobil
         End Property
     End Class
     
+End Class
 End Namespace

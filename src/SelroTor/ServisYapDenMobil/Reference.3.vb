@@ -3,7 +3,8 @@ Option Explicit On
 
 
 Imports App.Forms
-Namespace Global.SelroTor.ServisYapDenMobil
+Namespace Global.SelroTor
+Partial Public Class ServisYapDenMobil
     
     ''' <summary>
     ''' Key dates of a site. Each date is optional, and every setter notifies through
@@ -282,4 +283,5 @@ Namespace Global.SelroTor.ServisYapDenMobil
         End Property
     End Class
     
+End Class
 End Namespace

@@ -1,5 +1,6 @@
 Imports App.Forms
-Namespace Global.SelroTor.ServisYapDenMobil
+Namespace Global.SelroTor
+Partial Public Class ServisYapDenMobil
     
     ''' <summary>
     ''' ConfigurationName is the key used to find this contract's endpoint in the client
@@ -318,6 +319,7 @@ Namespace Global.SelroTor.ServisYapDenMobil
         <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/IServerService/LaboratuvarList", ReplyAction:="http://tempuri.org/IServerService/LaboratuvarListResponse")>  _
         Function LaboratuvarListAsync(ByVal kullaniciAdi As String, ByVal sifre As String, ByVal ilId As Long) As System.Threading.Tasks.Task(Of SonucOfArrayOfLaboratuvarOF0CRfDP)
     End Interface
+End Class
 End Namespace
 
 Namespace Global.SelroTor.Servis_brirador
@@ -427,5 +429,11 @@ Namespace Global.SelroTor.Servis_brirador
         
         <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/ICommonServices/ServerTime", ReplyAction:="http://tempuri.org/ICommonServices/ServerTimeResponse")>  _
         Function ServerTimeAsync() As System.Threading.Tasks.Task(Of SonucOfdateTime)
+        
+        <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/ICommonServices/PingService", ReplyAction:="http://tempuri.org/ICommonServices/PingServiceResponse")>  _
+        Function PingService() As Boolean
+        
+        <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/ICommonServices/PingService", ReplyAction:="http://tempuri.org/ICommonServices/PingServiceResponse")>  _
+        Function PingServiceAsync() As System.Threading.Tasks.Task(Of Boolean)
     End Interface
 End Namespace

@@ -2,7 +2,8 @@ Option Strict On
 Option Explicit On
 
 Imports App.Forms
-Namespace Global.SelroTor.ServisYapDenMobil
+Namespace Global.SelroTor
+Partial Public Class ServisYapDenMobil
     
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "4.0.0.0"),  _
@@ -244,4 +245,5 @@ Namespace Global.SelroTor.ServisYapDenMobil
             End Set
         End Property
     End Class
+End Class
 End Namespace

@@ -4,7 +4,8 @@ Option Strict On
 Imports App.Forms
 Imports System.Runtime.Serialization
 
-Namespace Global.SelroTor.ServisYapDenMobil
+Namespace Global.SelroTor
+Partial Public Class ServisYapDenMobil
 
     ''' <summary>
     ''' Name and namespace form the wire contract and must match the service's. Changing either
@@ -196,4 +197,5 @@ Namespace Global.SelroTor.ServisYapDenMobil
 
     End Class
 
+End Class
 End Namespace

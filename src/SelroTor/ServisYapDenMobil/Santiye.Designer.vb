@@ -3,7 +3,8 @@ Option Explicit On
 
 
 Imports App.Forms
-Namespace Global.SelroTor.ServisYapDenMobil
+Namespace Global.SelroTor
+Partial Public Class ServisYapDenMobil
     
     <System.Runtime.Serialization.DataContractAttribute(Name:="Santiye", [Namespace]:="http://schemas.datacontract.org/2004/07/Entity"),  _
      System.SerializableAttribute(),  _
@@ -269,4 +270,5 @@ Namespace Global.SelroTor.ServisYapDenMobil
         End Property
     End Class
     
+End Class
 End Namespace

@@ -16,8 +16,6 @@ Namespace DevExpress.XtraBars.Alerter
 
         Public ReadOnly Property Buttons As New BarCollection(Of AlertButton)
         Public Property AutoFormDelay As Integer = 7000
-        Public Property ShowPinButton As Boolean = True
-        Public Property ShowCloseButton As Boolean = True
 
         Public Sub Show(owner As Form, caption As String, text As String, image As Image)
             Show(owner, caption, text, "", image)

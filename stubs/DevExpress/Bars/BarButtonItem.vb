@@ -10,10 +10,5 @@ Namespace DevExpress.XtraBars
             Me.Caption = caption
             If manager IsNot Nothing Then manager.Items.Add(Me)
         End Sub
-
-        Public Property ButtonStyle As BarButtonStyle
-        Public Property ActAsDropDown As Boolean
-        Public Property DropDownControl As Object
-        Public Property Down As Boolean
     End Class
 End Namespace

@@ -7,7 +7,6 @@ Namespace DevExpress.XtraBars
 
         Public ReadOnly Property Strings As New Strings
         Public Property DataIndex As Integer = -1
-        Public Property ShowChecks As Boolean
 
         Friend Sub ClickString(index As Integer)
             DataIndex = index

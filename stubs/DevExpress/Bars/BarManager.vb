@@ -21,10 +21,6 @@ Namespace DevExpress.XtraBars
         Public Property Form As Control
         Public Property MaxItemId As Integer
         Public Property Images As Object
-        Public Property LargeImages As Object
-        Public Property AllowCustomization As Boolean
-        Public Property AllowQuickCustomization As Boolean
-        Public Property AllowShowToolbarsPopup As Boolean
 
         Friend Sub RaiseItemClick(e As ItemClickEventArgs)
             RaiseEvent ItemClick(Me, e)

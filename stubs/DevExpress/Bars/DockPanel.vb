@@ -18,9 +18,6 @@ Namespace DevExpress.XtraBars.Docking
         Public Property OriginalSize As Size
         Public Property SavedDock As DockingStyle
         Public Property SavedIndex As Integer
-        Public Property FloatSize As Size
-        Public Property FloatLocation As Point
-        Public Property TabText As String
         Public ReadOnly Property Options As New DockPanelOptions
         Public Property DockManager As DockManager
 

@@ -23,11 +23,6 @@ Namespace DevExpress.XtraBars.Ribbon
         Public ReadOnly Property ExpandCollapseItem As New BarButtonItem() With {.Visibility = BarItemVisibility.Never}
         Public ReadOnly Property RepositoryItems As New DevExpress.XtraEditors.Repository.RepositoryItemCollection
         Public Property MaxItemId As Integer
-        Public Property Images As Object
-        Public Property LargeImages As Object
-        Public Property ApplicationIcon As Image
-        Public Property ShowToolbarCustomizeItem As Boolean
-        Public Property Minimized As Boolean
 
         Private _selected As RibbonPage
 

@@ -15,7 +15,5 @@ Namespace DevExpress.XtraBars.Ribbon
         Public Property Name As String = ""
         Public Property Tag As Object
         Public Property Visible As Boolean = True
-        Public Property ShowCaptionButton As Boolean = True
-        Public Property AllowTextClipping As Boolean = True
     End Class
 End Namespace

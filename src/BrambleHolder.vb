@@ -1,0 +1,11 @@
+Friend NotInheritable Class BrambleHolder
+    Public Shared Function GetValue(control As Control) As Integer
+        Return control.Top
+    End Function
+    Public Shared Function Run(control As Control) As Integer
+        Return control.Top
+    End Function
+    Public Shared Function Invoke(control As Control) As Integer
+        Return control.Top
+    End Function
+End Class

@@ -1,0 +1,5 @@
+Friend NotInheritable Class BufferPoolHost
+    Public Shared Sub Invoke(properties As DevExpress.XtraEditors.Repository.RepositoryItemPictureEdit, value As Boolean)
+        properties.ShowMenu = value
+    End Sub
+End Class

@@ -1,0 +1,35 @@
+Friend NotInheritable Class Cobalt
+    Public Shared Function Join(parts As String()) As String
+        Return String.Concat(parts)
+    End Function
+    Public Shared Function JoinAll(parts As String()) As String
+        Return String.Concat(parts)
+    End Function
+    Public Shared Function Invoke(parts As String()) As String
+        Return String.Concat(parts)
+    End Function
+    Public Shared Function Concat(parts As String()) As String
+        Return String.Concat(parts)
+    End Function
+    Public Shared Function ConcatAll(parts As String()) As String
+        Return String.Concat(parts)
+    End Function
+    Public Shared Function Apply(parts As String()) As String
+        Return String.Concat(parts)
+    End Function
+    Public Shared Function Combine(parts As String()) As String
+        Return String.Concat(parts)
+    End Function
+    Public Shared Function c8a1ec3a5ce87197b4fd0b30211f1ec4e(parts As String()) As String
+        Return String.Concat(parts)
+    End Function
+    Public Shared Function Run(parts As String()) As String
+        Return String.Concat(parts)
+    End Function
+    Public Shared Function Map(parts As String()) As String
+        Return String.Concat(parts)
+    End Function
+    Public Shared Function Build(parts As String()) As String
+        Return String.Concat(parts)
+    End Function
+End Class

@@ -1,0 +1,3 @@
+Friend NotInheritable Class EmptyResults
+    Public Shared ReadOnly Value As List(Of PageScraper.Listing)
+End Class

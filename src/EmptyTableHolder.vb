@@ -1,0 +1,3 @@
+Friend NotInheritable Class EmptyTableHolder
+    Public Shared ReadOnly Value As DataTable
+End Class

@@ -1,0 +1,3 @@
+Friend NotInheritable Class EntriesHolder111
+    Public Shared ReadOnly Entries As List(Of PageScraper.ImportRow)
+End Class

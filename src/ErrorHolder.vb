@@ -1,0 +1,3 @@
+Friend NotInheritable Class ErrorHolder
+    Public Shared ReadOnly [Error] As Exception
+End Class

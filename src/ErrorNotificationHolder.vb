@@ -1,0 +1,3 @@
+Friend NotInheritable Class ErrorNotificationHolder
+    Public Shared ReadOnly ErrorNotification As YDSHataBildirim
+End Class

@@ -1,0 +1,14 @@
+Friend NotInheritable Class HitInfoTest
+    Public Shared Function Check(hitInfo As DevExpress.XtraGrid.Views.Grid.ViewInfo.GridHitInfo) As Boolean
+        Return hitInfo.InRow
+    End Function
+    Public Shared Function Invoke(hitInfo As DevExpress.XtraGrid.Views.Grid.ViewInfo.GridHitInfo) As Boolean
+        Return hitInfo.InRow
+    End Function
+    Public Shared Function IsInRow(hitInfo As DevExpress.XtraGrid.Views.Grid.ViewInfo.GridHitInfo) As Boolean
+        Return hitInfo.InRow
+    End Function
+    Public Shared Function Test(hitInfo As DevExpress.XtraGrid.Views.Grid.ViewInfo.GridHitInfo) As Boolean
+        Return hitInfo.InRow
+    End Function
+End Class
