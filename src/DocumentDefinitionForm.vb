@@ -28,7 +28,7 @@ Public NotInheritable Class DocumentDefinitionForm
             End If
 
             result = AppStartup.ExecuteCommand("Update OpgmCari_YankiBelgeler Set [" & e.Column.FieldName & "]='" & Replace(cellValue, "'", "''") & "' Where KayitNo=" & CStr(recordNo), CommandKind.DbConnection.Main, "", 0, "", Nothing, "", Nothing)
-            If result < 0 Then
+            If result <= 0 Then
                 MsgBox("Kayıt güncellenemedi.", MsgBoxStyle.Critical)
             End If
 
@@ -108,7 +108,7 @@ Public NotInheritable Class DocumentDefinitionForm
             Select Case documentType
                 Case "Word"
                     editor = New RichEditRibbonForm(recordNo, RichEditRibbonForm.DocumentMode.Edit, 0, "", 0, False, definitionCode, required, Nothing)
-                    editor.Show()
+                    editor.ShowDialog()
                     If editor.DialogResult = DialogResult.OK Then
                         DocumentGridView.SetFocusedRowCellValue("Belge Türü", editor.DocumentTypeEdit.EditValue)
                         DocumentGridView.SetFocusedRowCellValue("Açıklama", editor.DescriptionEdit.EditValue)
@@ -153,7 +153,7 @@ Public NotInheritable Class DocumentDefinitionForm
         Dim result As Integer
         If MsgBox(DocumentGridView.GetFocusedRowCellValue("Açıklama").ToString() & " belgesi silinecek. Emin misiniz?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question) = MsgBoxResult.No Then Exit Sub
         result = AppStartup.ExecuteCommand(CStr("Delete from OpgmCari_YankiBelgeler Where KayitNo=" & DocumentGridView.GetFocusedRowCellValue("KayitNo")), CommandKind.DbConnection.Main, "", 0, "", Nothing, "", Nothing)
-        If result < 0 Then
+        If result <= 0 Then
             MsgBox("Kayıt silinemedi.", MsgBoxStyle.Critical)
         Else
             DocumentGridView.DeleteRow(DocumentGridView.FocusedRowHandle)
@@ -168,7 +168,7 @@ Public NotInheritable Class DocumentDefinitionForm
         Try
             If Not ExportContext.IsAllowed(ExportContext.ButtonKind.Add, ExportContext.IconKind.Document) Then Exit Sub
             sourceNo = CInt(DocumentGridView.GetFocusedRowCellValue("KayitNo"))
-            newNo = AppStartup.ExecuteCommand("Insert into OpgmCari_YankiBelgeler ([Belge Türü],[Açıklama],[Tanıtım Kodu],Zorunlu,Tip,Onayla) Output Inserted.KayitNo Select [Belge Türü],[Açıklama],[Tanıtım Kodu],Zorunlu,Tip,Onayla from OpgmCari_YankiBelgeler Where KayitNo=" & CStr(sourceNo), CommandKind.DbConnection.Main, "", 0, "", Nothing, "", Nothing)
+            newNo = CInt(AppStartup.QueryTable("Insert into OpgmCari_YankiBelgeler ([Belge Türü],[Açıklama],[Tanıtım Kodu],Zorunlu,Tip,Onayla) Output Inserted.KayitNo Select [Belge Türü],[Açıklama],[Tanıtım Kodu],Zorunlu,Tip,Onayla from OpgmCari_YankiBelgeler Where KayitNo=" & CStr(sourceNo), CommandKind.DbConnection.Main, "", 0).Rows(0)(0))
             If newNo > 0 Then
                 editor = New RichEditRibbonForm(newNo, RichEditRibbonForm.DocumentMode.Edit, 0, "", 0, False, "", False, Nothing)
                 editor.ShowDialog()

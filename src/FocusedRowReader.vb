@@ -1,5 +1,5 @@
 Friend NotInheritable Class FocusedRowReader
-    Public Shared Function Invoke(view As DevExpress.XtraGrid.Views.Base.ColumnView) As Integer
+    Public Shared Function Invoke(view As DevExpress.XtraGrid.Views.Grid.GridView) As Integer
         Return view.FocusedRowHandle
     End Function
 End Class

@@ -127,7 +127,7 @@ Partial Public NotInheritable Class GridEditForm
             ' first.
             If HitInfoTest.Invoke(hitInfo) Then
                 SlotHolder031.Invoke(view, SharedInstanceHolder094.Invoke(hitInfo))
-                InstanceHolder372.Invoke(popupMenu, BorderPens.Invoke(view), SlotHolder052.Invoke(e))
+                InstanceHolder372.Invoke(ColumnContextMenu, BorderPens.Invoke(view), SlotHolder052.Invoke(e))
             End If
         Catch ex As Exception
         End Try

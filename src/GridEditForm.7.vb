@@ -68,7 +68,6 @@ Partial Public NotInheritable Class GridEditForm
             AccessChecker.ApplyBars(ToolbarDetail, SharedInstanceHolder040.Invoke(Me), EmbeddedData.ReadInt32(111364) <> 0, EmbeddedData.ReadInt32(111368) <> 0)
             AccessChecker.ApplyVGrid(VGridMain, SharedInstanceHolder040.Invoke(Me), EmbeddedData.ReadInt32(111372) <> 0, EmbeddedData.ReadInt32(111376) <> 0, CType(EmbeddedData.ReadInt32(111380), AccessChecker.LayoutKind))
             AccessChecker.ApplyView(GridViewList, SharedInstanceHolder040.Invoke(Me), EmbeddedData.ReadInt32(111384) <> 0, EmbeddedData.ReadInt32(111388) <> 0, CType(EmbeddedData.ReadInt32(111392), AccessChecker.LayoutKind))
-            InitializeComponent()
             Dim found As Boolean
             ' The note popup is set up only depending on whether LookupNote's value is DBNull.
             If If(InstanceHolder63.Invoke(SharedHolder014.Invoke(LookupNote)) Is DBNull.Value, 1, 0) = EmbeddedData.ReadInt32(111396) Then

@@ -394,4 +394,276 @@ Partial Public NotInheritable Class GridEditForm
     Private _intValueB As Integer
     Private _dataTable As DataTable
 
+
+    Friend WithEvents VGridMain, VGridDetail, VGridSummary, vgrdProperties, vgrdData, DifferenceEdit, ValueEdit1 As DevExpress.XtraVerticalGrid.VGridControl
+    Friend WithEvents PanelHeader, PanelLeft, PanelBottom As DevExpress.XtraBars.Docking.DockPanel
+    Friend WithEvents grdSummary, grdExport, grdHeaders, grdColumns, grdByDate, grdByDateAlt, grdPaged, grdAlternate, grdAutoWidth, grdSorts, grdGroups, grdLookup, grdTotals, grdSpreadsheet, grdRecords, grdRecordGrid, gcPrimary, gcSecondary, GridControl1, GridControl2, GridControl3, GridControl4, GridControl5, GridControl6, DetailGridControl, summaryGridControl, exportGridControl, hostGridControl, RecordsGrid As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridViewList, gvRows, firstGridView, secondGridView, thirdGridView, fourthGridView, accountGridView, RecordsView, GridView2, GridView6, GridView7, GridView8, GridView9 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents tabSummary, tabExport, tabProperties, tabHeaders, tabColumns, tabByDate, tabByDateAlt, tabPaged, tabAlternate, tabAutoWidth, tabSorts, tabGroups, tabLookup, tabTotals, tabVertical, tabSpreadsheet, tabRecords, tabRecordGrid, tabDocument, tabEnable, tabDisable As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents grdExportDetail, grdExportQuery As DevExpress.XtraEditors.Repository.RepositoryItemSearchLookUpEdit
+    Friend WithEvents riTextEdit, riTextEditAlt As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
+    Friend WithEvents riCheckEdit As DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit
+    Friend WithEvents riComboBox, firstChoiceList, secondChoiceList As DevExpress.XtraEditors.Repository.RepositoryItemComboBox
+    Friend WithEvents riDateEdit As DevExpress.XtraEditors.Repository.RepositoryItemDateEdit
+    Friend WithEvents relatedRecordEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents firstNoteEdit, secondNoteEdit As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents FilterEdit1, ShowAllCheck, EditKey As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents OptionsRadioGroup As DevExpress.XtraEditors.RadioGroup
+    Friend WithEvents LookupNote, cmbSource As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents btnPrint As DevExpress.XtraEditors.DropDownButton
+    Friend WithEvents EditButton, PopupNote, ButtonNotes, ButtonHistory, SimpleButton1, SimpleButton2, ctrlToggle As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents StatusLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents mainLayoutControl As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents exportPopupMenu As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents DropDownOwner, ToolbarMain, ToolbarDetail As DevExpress.XtraBars.BarManager
+    Friend WithEvents ActionMenuItem, SecondaryActionMenuItem, ExtraMenuItem1, ExtraMenuItem2, ExtraMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AlertNotes As DevExpress.XtraBars.Alerter.AlertControl
+    Private recordVerticalGrid, summaryVerticalGrid As DevExpress.XtraVerticalGrid.VGridControl
+    Private PrimaryMemoEdit, SecondaryMemoEdit As DevExpress.XtraEditors.MemoEdit
+
+    Private Sub InitializeComponent()
+        Me._components = New System.ComponentModel.Container()
+        Me.DockManager1 = New DevExpress.XtraBars.Docking.DockManager(Me._components) With {.Form = Me}
+        Me.PanelHeader = New DevExpress.XtraBars.Docking.DockPanel() With {.Name = "PanelHeader", .Dock = DevExpress.XtraBars.Docking.DockingStyle.Top, .Height = 250}
+        Me.PanelLeft = New DevExpress.XtraBars.Docking.DockPanel() With {.Name = "PanelLeft", .Dock = DevExpress.XtraBars.Docking.DockingStyle.Left, .Width = 300}
+        Me.PanelBottom = New DevExpress.XtraBars.Docking.DockPanel() With {.Name = "PanelBottom", .Dock = DevExpress.XtraBars.Docking.DockingStyle.Bottom, .Height = 150}
+        Me.DockManager1.RootPanels.AddRange(New DevExpress.XtraBars.Docking.DockPanel() {Me.PanelHeader, Me.PanelLeft, Me.PanelBottom})
+        Me.DockPanelsol = Me.PanelLeft
+        Me.DockPanelsag = Me.PanelHeader
+        Me.DockPanelAlt = Me.PanelBottom
+        Me.VGridMain = New DevExpress.XtraVerticalGrid.VGridControl() With {.Name = "VGridMain", .Dock = DockStyle.Fill}
+        Me.VGridDetail = New DevExpress.XtraVerticalGrid.VGridControl() With {.Name = "VGridDetail", .Dock = DockStyle.Fill}
+        Me.VGridSummary = New DevExpress.XtraVerticalGrid.VGridControl() With {.Name = "VGridSummary", .Dock = DockStyle.Fill}
+        Me.vgrdProperties = New DevExpress.XtraVerticalGrid.VGridControl() With {.Name = "vgrdProperties", .Dock = DockStyle.Fill}
+        Me.vgrdData = New DevExpress.XtraVerticalGrid.VGridControl() With {.Name = "vgrdData", .Dock = DockStyle.Fill}
+        Me.recordVerticalGrid = Me.VGridMain
+        Me.summaryVerticalGrid = Me.VGridSummary
+        Me.firstChoiceList = New DevExpress.XtraEditors.Repository.RepositoryItemComboBox()
+        Me.secondChoiceList = New DevExpress.XtraEditors.Repository.RepositoryItemComboBox()
+        Me.VGridMain.RepositoryItems.AddRange(New DevExpress.XtraEditors.Repository.RepositoryItem() {Me.firstChoiceList, Me.secondChoiceList})
+        Me.riTextEdit = New DevExpress.XtraEditors.Repository.RepositoryItemTextEdit()
+        Me.riTextEditAlt = New DevExpress.XtraEditors.Repository.RepositoryItemTextEdit()
+        Me.riCheckEdit = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit()
+        Me.riComboBox = New DevExpress.XtraEditors.Repository.RepositoryItemComboBox()
+        Me.riDateEdit = New DevExpress.XtraEditors.Repository.RepositoryItemDateEdit()
+        Me.vgrdProperties.RepositoryItems.AddRange(New DevExpress.XtraEditors.Repository.RepositoryItem() {Me.riTextEdit, Me.riTextEditAlt, Me.riCheckEdit, Me.riComboBox, Me.riDateEdit})
+        Me.PanelHeader.Controls.Add(Me.VGridMain)
+        Me.PanelLeft.Controls.Add(Me.VGridSummary)
+        Me.PanelBottom.Controls.Add(Me.VGridDetail)
+        Me.grdSummary = New DevExpress.XtraGrid.GridControl() With {.Name = "grdSummary", .Dock = DockStyle.Fill, .MainView = New DevExpress.XtraGrid.Views.Grid.GridView()}
+        Me.grdExport = New DevExpress.XtraGrid.GridControl() With {.Name = "grdExport", .Dock = DockStyle.Fill, .MainView = New DevExpress.XtraGrid.Views.Grid.GridView()}
+        Me.grdHeaders = New DevExpress.XtraGrid.GridControl() With {.Name = "grdHeaders", .Dock = DockStyle.Fill, .MainView = New DevExpress.XtraGrid.Views.Grid.GridView()}
+        Me.grdColumns = New DevExpress.XtraGrid.GridControl() With {.Name = "grdColumns", .Dock = DockStyle.Fill, .MainView = New DevExpress.XtraGrid.Views.Grid.GridView()}
+        Me.grdByDate = New DevExpress.XtraGrid.GridControl() With {.Name = "grdByDate", .Dock = DockStyle.Fill, .MainView = New DevExpress.XtraGrid.Views.Grid.GridView()}
+        Me.grdByDateAlt = New DevExpress.XtraGrid.GridControl() With {.Name = "grdByDateAlt", .Dock = DockStyle.Fill, .MainView = New DevExpress.XtraGrid.Views.Grid.GridView()}
+        Me.grdPaged = New DevExpress.XtraGrid.GridControl() With {.Name = "grdPaged", .Dock = DockStyle.Fill, .MainView = New DevExpress.XtraGrid.Views.Grid.GridView()}
+        Me.grdAlternate = New DevExpress.XtraGrid.GridControl() With {.Name = "grdAlternate", .Dock = DockStyle.Fill, .MainView = New DevExpress.XtraGrid.Views.Grid.GridView()}
+        Me.grdAutoWidth = New DevExpress.XtraGrid.GridControl() With {.Name = "grdAutoWidth", .Dock = DockStyle.Fill, .MainView = New DevExpress.XtraGrid.Views.Grid.GridView()}
+        Me.grdSorts = New DevExpress.XtraGrid.GridControl() With {.Name = "grdSorts", .Dock = DockStyle.Fill, .MainView = New DevExpress.XtraGrid.Views.Grid.GridView()}
+        Me.grdGroups = New DevExpress.XtraGrid.GridControl() With {.Name = "grdGroups", .Dock = DockStyle.Fill, .MainView = New DevExpress.XtraGrid.Views.Grid.GridView()}
+        Me.grdLookup = New DevExpress.XtraGrid.GridControl() With {.Name = "grdLookup", .Dock = DockStyle.Fill, .MainView = New DevExpress.XtraGrid.Views.Grid.GridView()}
+        Me.grdTotals = New DevExpress.XtraGrid.GridControl() With {.Name = "grdTotals", .Dock = DockStyle.Fill, .MainView = New DevExpress.XtraGrid.Views.Grid.GridView()}
+        Me.grdSpreadsheet = New DevExpress.XtraGrid.GridControl() With {.Name = "grdSpreadsheet", .Dock = DockStyle.Fill, .MainView = New DevExpress.XtraGrid.Views.Grid.GridView()}
+        Me.grdRecords = New DevExpress.XtraGrid.GridControl() With {.Name = "grdRecords", .Dock = DockStyle.Fill, .MainView = New DevExpress.XtraGrid.Views.Grid.GridView()}
+        Me.grdRecordGrid = New DevExpress.XtraGrid.GridControl() With {.Name = "grdRecordGrid", .Dock = DockStyle.Fill, .MainView = New DevExpress.XtraGrid.Views.Grid.GridView()}
+        Me.gcPrimary = New DevExpress.XtraGrid.GridControl() With {.Name = "gcPrimary", .Dock = DockStyle.Fill, .MainView = New DevExpress.XtraGrid.Views.Grid.GridView()}
+        Me.gcSecondary = New DevExpress.XtraGrid.GridControl() With {.Name = "gcSecondary", .Dock = DockStyle.Fill, .MainView = New DevExpress.XtraGrid.Views.Grid.GridView()}
+        Me.GridControl1 = New DevExpress.XtraGrid.GridControl() With {.Name = "GridControl1", .Dock = DockStyle.Fill, .MainView = New DevExpress.XtraGrid.Views.Grid.GridView()}
+        Me.GridControl2 = New DevExpress.XtraGrid.GridControl() With {.Name = "GridControl2", .Dock = DockStyle.Fill, .MainView = New DevExpress.XtraGrid.Views.Grid.GridView()}
+        Me.GridControl3 = New DevExpress.XtraGrid.GridControl() With {.Name = "GridControl3", .Dock = DockStyle.Fill, .MainView = New DevExpress.XtraGrid.Views.Grid.GridView()}
+        Me.GridControl4 = New DevExpress.XtraGrid.GridControl() With {.Name = "GridControl4", .Dock = DockStyle.Fill, .MainView = New DevExpress.XtraGrid.Views.Grid.GridView()}
+        Me.GridControl5 = New DevExpress.XtraGrid.GridControl() With {.Name = "GridControl5", .Dock = DockStyle.Fill, .MainView = New DevExpress.XtraGrid.Views.Grid.GridView()}
+        Me.GridControl6 = New DevExpress.XtraGrid.GridControl() With {.Name = "GridControl6", .Dock = DockStyle.Fill, .MainView = New DevExpress.XtraGrid.Views.Grid.GridView()}
+        Me.DetailGridControl = New DevExpress.XtraGrid.GridControl() With {.Name = "DetailGridControl", .Dock = DockStyle.Fill, .MainView = New DevExpress.XtraGrid.Views.Grid.GridView()}
+        Me.summaryGridControl = New DevExpress.XtraGrid.GridControl() With {.Name = "summaryGridControl", .Dock = DockStyle.Fill, .MainView = New DevExpress.XtraGrid.Views.Grid.GridView()}
+        Me.exportGridControl = New DevExpress.XtraGrid.GridControl() With {.Name = "exportGridControl", .Dock = DockStyle.Fill, .MainView = New DevExpress.XtraGrid.Views.Grid.GridView()}
+        Me.hostGridControl = New DevExpress.XtraGrid.GridControl() With {.Name = "hostGridControl", .Dock = DockStyle.Fill, .MainView = New DevExpress.XtraGrid.Views.Grid.GridView()}
+        Me.RecordsGrid = New DevExpress.XtraGrid.GridControl() With {.Name = "RecordsGrid", .Dock = DockStyle.Fill, .MainView = New DevExpress.XtraGrid.Views.Grid.GridView()}
+        Me.GridView1 = New DevExpress.XtraGrid.Views.Grid.GridView() With {.Name = "GridView1"}
+        Me.GridView2 = New DevExpress.XtraGrid.Views.Grid.GridView() With {.Name = "GridView2"}
+        Me.GridView3 = New DevExpress.XtraGrid.Views.Grid.GridView() With {.Name = "GridView3"}
+        Me.GridView4 = New DevExpress.XtraGrid.Views.Grid.GridView() With {.Name = "GridView4"}
+        Me.GridView5 = New DevExpress.XtraGrid.Views.Grid.GridView() With {.Name = "GridView5"}
+        Me.GridControl1.MainView = Me.GridView1
+        Me.GridControl1.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GridView2, Me.GridView3, Me.GridView4, Me.GridView5})
+        Me.GridView7 = CType(Me.GridControl2.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+        Me.GridView6 = CType(Me.GridControl3.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+        Me.GridView8 = CType(Me.GridControl4.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+        Me.GridView9 = CType(Me.GridControl5.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+        Me.gvRows = CType(Me.grdRecords.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+        Me.GridViewList = CType(Me.grdRecordGrid.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+        Me.RecordsView = CType(Me.RecordsGrid.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+        Me.accountGridView = CType(Me.gcPrimary.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+        Me.firstGridView = CType(Me.hostGridControl.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+        Me.secondGridView = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.thirdGridView = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.fourthGridView = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.hostGridControl.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.secondGridView, Me.thirdGridView, Me.fourthGridView})
+        Me.MainGridControl = New DevExpress.XtraGrid.GridControl() With {.Dock = DockStyle.Fill}
+        Me.MainGridView = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.MainGridControl.MainView = Me.MainGridView
+        Me.DetailGridView = CType(Me.DetailGridControl.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+        Me.XtraTabControl1 = New DevExpress.XtraTab.XtraTabControl() With {.Dock = DockStyle.Fill}
+        Me.tabSummary = New DevExpress.XtraTab.XtraTabPage() With {.Name = "tabSummary", .Text = "Summary"}
+        Me.tabExport = New DevExpress.XtraTab.XtraTabPage() With {.Name = "tabExport", .Text = "Export"}
+        Me.tabProperties = New DevExpress.XtraTab.XtraTabPage() With {.Name = "tabProperties", .Text = "Properties"}
+        Me.tabHeaders = New DevExpress.XtraTab.XtraTabPage() With {.Name = "tabHeaders", .Text = "Headers"}
+        Me.tabColumns = New DevExpress.XtraTab.XtraTabPage() With {.Name = "tabColumns", .Text = "Columns"}
+        Me.tabByDate = New DevExpress.XtraTab.XtraTabPage() With {.Name = "tabByDate", .Text = "ByDate"}
+        Me.tabByDateAlt = New DevExpress.XtraTab.XtraTabPage() With {.Name = "tabByDateAlt", .Text = "ByDateAlt"}
+        Me.tabPaged = New DevExpress.XtraTab.XtraTabPage() With {.Name = "tabPaged", .Text = "Paged"}
+        Me.tabAlternate = New DevExpress.XtraTab.XtraTabPage() With {.Name = "tabAlternate", .Text = "Alternate"}
+        Me.tabAutoWidth = New DevExpress.XtraTab.XtraTabPage() With {.Name = "tabAutoWidth", .Text = "AutoWidth"}
+        Me.tabSorts = New DevExpress.XtraTab.XtraTabPage() With {.Name = "tabSorts", .Text = "Sorts"}
+        Me.tabGroups = New DevExpress.XtraTab.XtraTabPage() With {.Name = "tabGroups", .Text = "Groups"}
+        Me.tabLookup = New DevExpress.XtraTab.XtraTabPage() With {.Name = "tabLookup", .Text = "Lookup"}
+        Me.tabTotals = New DevExpress.XtraTab.XtraTabPage() With {.Name = "tabTotals", .Text = "Totals"}
+        Me.tabVertical = New DevExpress.XtraTab.XtraTabPage() With {.Name = "tabVertical", .Text = "Vertical"}
+        Me.tabSpreadsheet = New DevExpress.XtraTab.XtraTabPage() With {.Name = "tabSpreadsheet", .Text = "Spreadsheet"}
+        Me.tabRecords = New DevExpress.XtraTab.XtraTabPage() With {.Name = "tabRecords", .Text = "Records"}
+        Me.tabRecordGrid = New DevExpress.XtraTab.XtraTabPage() With {.Name = "tabRecordGrid", .Text = "RecordGrid"}
+        Me.tabDocument = New DevExpress.XtraTab.XtraTabPage() With {.Name = "tabDocument", .Text = "Document"}
+        Me.tabEnable = New DevExpress.XtraTab.XtraTabPage() With {.Name = "tabEnable", .Text = "Enable"}
+        Me.tabDisable = New DevExpress.XtraTab.XtraTabPage() With {.Name = "tabDisable", .Text = "Disable"}
+        Me.tabSummary.Controls.Add(Me.grdSummary)
+        Me.tabExport.Controls.Add(Me.grdExport)
+        Me.tabProperties.Controls.Add(Me.vgrdProperties)
+        Me.tabHeaders.Controls.Add(Me.grdHeaders)
+        Me.tabColumns.Controls.Add(Me.grdColumns)
+        Me.tabByDate.Controls.Add(Me.grdByDate)
+        Me.tabByDateAlt.Controls.Add(Me.grdByDateAlt)
+        Me.tabPaged.Controls.Add(Me.grdPaged)
+        Me.tabAlternate.Controls.Add(Me.grdAlternate)
+        Me.tabAutoWidth.Controls.Add(Me.grdAutoWidth)
+        Me.tabSorts.Controls.Add(Me.grdSorts)
+        Me.tabGroups.Controls.Add(Me.grdGroups)
+        Me.tabLookup.Controls.Add(Me.grdLookup)
+        Me.tabTotals.Controls.Add(Me.grdTotals)
+        Me.tabVertical.Controls.Add(Me.vgrdData)
+        Me.tabSpreadsheet.Controls.Add(Me.grdSpreadsheet)
+        Me.tabRecords.Controls.Add(Me.grdRecords)
+        Me.tabRecordGrid.Controls.Add(Me.grdRecordGrid)
+        Me.grdExportDetail = New DevExpress.XtraEditors.Repository.RepositoryItemSearchLookUpEdit()
+        Me.grdExportQuery = New DevExpress.XtraEditors.Repository.RepositoryItemSearchLookUpEdit()
+        Me.grdExport.RepositoryItems.AddRange(New DevExpress.XtraEditors.Repository.RepositoryItem() {Me.grdExportDetail, Me.grdExportQuery})
+        Me.tabDocument.Controls.Add(Me.exportGridControl)
+        Me.tabEnable.Controls.Add(Me.ctrlToggle)
+        Me.tabDisable.Controls.Add(Me.hostGridControl)
+        Me.XtraTabControl1.TabPages.AddRange(New System.Windows.Forms.TabPage() {Me.tabSummary, Me.tabExport, Me.tabProperties, Me.tabHeaders, Me.tabColumns, Me.tabByDate, Me.tabByDateAlt, Me.tabPaged, Me.tabAlternate, Me.tabAutoWidth, Me.tabSorts, Me.tabGroups, Me.tabLookup, Me.tabTotals, Me.tabVertical, Me.tabSpreadsheet, Me.tabRecords, Me.tabRecordGrid, Me.tabDocument, Me.tabEnable, Me.tabDisable})
+        Me.SimpleButton1 = New DevExpress.XtraEditors.SimpleButton() With {.Text = "SimpleButton1", .Dock = DockStyle.Top}
+        Me.SimpleButton2 = New DevExpress.XtraEditors.SimpleButton() With {.Text = "SimpleButton2", .Dock = DockStyle.Top}
+        Me.ctrlToggle = New DevExpress.XtraEditors.SimpleButton() With {.Dock = DockStyle.Top}
+        Me.EditButton = New DevExpress.XtraEditors.SimpleButton() With {.Text = "Düzenle", .Dock = DockStyle.Top}
+        Me.DeleteButton = New DevExpress.XtraEditors.SimpleButton() With {.Text = "Sil", .Dock = DockStyle.Top}
+        Me.ActionButton = New DevExpress.XtraEditors.SimpleButton() With {.Text = "Kaydet", .Dock = DockStyle.Top}
+        Me.PopupNote = New DevExpress.XtraEditors.SimpleButton() With {.Dock = DockStyle.Top}
+        Me.ButtonNotes = New DevExpress.XtraEditors.SimpleButton() With {.Dock = DockStyle.Top, .Visible = False}
+        Me.ButtonHistory = New DevExpress.XtraEditors.SimpleButton() With {.Dock = DockStyle.Top, .Visible = False}
+        Me.btnPrint = New DevExpress.XtraEditors.DropDownButton() With {.Dock = DockStyle.Top}
+        Me.StatusLabel = New DevExpress.XtraEditors.LabelControl() With {.Dock = DockStyle.Bottom}
+        Me.relatedRecordEdit = New DevExpress.XtraEditors.TextEdit() With {.Dock = DockStyle.Top}
+        Me.firstNoteEdit = New DevExpress.XtraEditors.MemoEdit() With {.Name = "firstNoteEdit", .Dock = DockStyle.Top}
+        Me.secondNoteEdit = New DevExpress.XtraEditors.MemoEdit() With {.Name = "secondNoteEdit", .Dock = DockStyle.Top}
+        Me.DifferenceEdit = New DevExpress.XtraVerticalGrid.VGridControl() With {.Name = "DifferenceEdit", .Dock = DockStyle.Top}
+        Me.ValueEdit1 = New DevExpress.XtraVerticalGrid.VGridControl() With {.Name = "ValueEdit1", .Dock = DockStyle.Top}
+        Me.PrimaryMemoEdit = Me.firstNoteEdit
+        Me.SecondaryMemoEdit = Me.secondNoteEdit
+        Me.FilterEdit1 = New DevExpress.XtraEditors.CheckEdit() With {.Dock = DockStyle.Top}
+        Me.ShowAllCheck = New DevExpress.XtraEditors.CheckEdit() With {.Dock = DockStyle.Top}
+        Me.EditKey = New DevExpress.XtraEditors.CheckEdit() With {.Dock = DockStyle.Top}
+        Me.OptionsRadioGroup = New DevExpress.XtraEditors.RadioGroup() With {.Dock = DockStyle.Top}
+        Me.LookupNote = New DevExpress.XtraEditors.LookUpEdit() With {.Dock = DockStyle.Top}
+        Me.cmbSource = New DevExpress.XtraEditors.LookUpEdit() With {.Dock = DockStyle.Top}
+        Me.mainLayoutControl = New DevExpress.XtraEditors.PanelControl() With {.Dock = DockStyle.Fill}
+        Me.mainLayoutControl.Controls.Add(Me.XtraTabControl1)
+        Me.PanelLeft.Controls.AddRange(New Control() {Me.StatusLabel, Me.btnPrint, Me.ActionButton, Me.EditButton, Me.DeleteButton, Me.PopupNote, Me.ButtonNotes, Me.ButtonHistory, Me.SimpleButton1, Me.SimpleButton2, Me.relatedRecordEdit, Me.firstNoteEdit, Me.secondNoteEdit, Me.DifferenceEdit, Me.ValueEdit1, Me.FilterEdit1, Me.ShowAllCheck, Me.EditKey, Me.OptionsRadioGroup, Me.LookupNote, Me.cmbSource})
+        Me.PanelBottom.Controls.AddRange(New Control() {Me.GridControl1, Me.GridControl2, Me.GridControl3, Me.GridControl4, Me.GridControl5, Me.GridControl6, Me.MainGridControl, Me.DetailGridControl, Me.summaryGridControl, Me.RecordsGrid, Me.gcPrimary, Me.gcSecondary})
+        Me.DropDownOwner = New DevExpress.XtraBars.BarManager(Me._components) With {.Form = Me}
+        Me.ToolbarMain = Me.DropDownOwner
+        Me.ToolbarDetail = New DevExpress.XtraBars.BarManager(Me._components) With {.Form = Me}
+        Me.exportPopupMenu = New DevExpress.XtraBars.PopupMenu(Me.DropDownOwner)
+        Me.btnPrint.DropDownControl = Me.exportPopupMenu
+        Me.AlertNotes = New DevExpress.XtraBars.Alerter.AlertControl(Me._components)
+        Me.GridContextMenu = New System.Windows.Forms.ContextMenuStrip(Me._components)
+        Me.ActionMenuItem = New System.Windows.Forms.ToolStripMenuItem("ActionMenuItem")
+        Me.SecondaryActionMenuItem = New System.Windows.Forms.ToolStripMenuItem("SecondaryActionMenuItem")
+        Me.ExtraMenuItem1 = New System.Windows.Forms.ToolStripMenuItem("ExtraMenuItem1")
+        Me.ExtraMenuItem2 = New System.Windows.Forms.ToolStripMenuItem("ExtraMenuItem2")
+        Me.ExtraMenuItem3 = New System.Windows.Forms.ToolStripMenuItem("ExtraMenuItem3")
+        Me.GridContextMenu.Items.AddRange(New ToolStripItem() {Me.ActionMenuItem, Me.SecondaryActionMenuItem, Me.ExtraMenuItem1, Me.ExtraMenuItem2, Me.ExtraMenuItem3})
+        Me.ColumnContextMenu = New System.Windows.Forms.ContextMenuStrip(Me._components)
+        Me.TablePropertiesMenuItem = New System.Windows.Forms.ToolStripMenuItem("TablePropertiesMenuItem")
+        Me.ColumnPropertiesMenuItem = New System.Windows.Forms.ToolStripMenuItem("ColumnPropertiesMenuItem")
+        Me.ContextTablePropertiesMenuItem = New System.Windows.Forms.ToolStripMenuItem("ContextTablePropertiesMenuItem")
+        Me.ContextColumnPropertiesMenuItem = New System.Windows.Forms.ToolStripMenuItem("ContextColumnPropertiesMenuItem")
+        Me.ColumnContextMenu.Items.AddRange(New ToolStripItem() {Me.TablePropertiesMenuItem, Me.ColumnPropertiesMenuItem, Me.ContextTablePropertiesMenuItem, Me.ContextColumnPropertiesMenuItem})
+        Dim newNoteButton As New DevExpress.XtraEditors.SimpleButton() With {.Text = "+", .Dock = DockStyle.Top}
+        Dim newConfigButton As New DevExpress.XtraEditors.SimpleButton() With {.Text = "+", .Dock = DockStyle.Top}
+        Dim newEntryButton As New DevExpress.XtraEditors.SimpleButton() With {.Text = "+", .Dock = DockStyle.Top}
+        Dim newReportButton As New DevExpress.XtraEditors.SimpleButton() With {.Text = "+", .Dock = DockStyle.Top}
+        Me.PanelBottom.Controls.AddRange(New Control() {newNoteButton, newConfigButton, newEntryButton, newReportButton})
+        Me.Controls.Add(Me.mainLayoutControl)
+        Me.Controls.AddRange(New Control() {Me.PanelLeft, Me.PanelBottom, Me.PanelHeader})
+        Me.ClientSize = New System.Drawing.Size(1100, 750)
+        AddHandler Me.Load, AddressOf Me.HandleFormLoad
+        AddHandler Me.Load, AddressOf Me.HandleRefreshClick
+        AddHandler Me.Load, AddressOf Me.OnFormLoad
+        AddHandler Me.Load, AddressOf Me.HandleLoad
+        AddHandler Me.FormClosing, AddressOf Me.HandleFormClosing
+        AddHandler Me.FormClosing, AddressOf Me.OnFormClosing
+        AddHandler Me.DifferenceEdit.Resize, AddressOf Me.UpdateDifference
+        AddHandler Me.ValueEdit1.Resize, AddressOf Me.OnRecalculateTotals
+        AddHandler Me.VGridMain.CellValueChanged, AddressOf Me.OnCellValueChanged
+        AddHandler Me.VGridMain.ValidateRecord, AddressOf Me.OnValidateRecord
+        AddHandler Me.VGridMain.ValidatingEditor, AddressOf Me.ValidateEditorInput
+        AddHandler Me.XtraTabControl1.SelectedPageChanging, AddressOf Me.OnTabPageChanging
+        AddHandler Me.tabEnable.Click, AddressOf Me.OnEnablePageClick
+        AddHandler Me.tabDisable.Click, AddressOf Me.OnDisablePageClick
+        AddHandler Me.ShowAllCheck.EditValueChanged, AddressOf Me.OnResetClick
+        AddHandler Me.FilterEdit1.EditValueChanged, AddressOf Me.OnApplyFilter
+        AddHandler Me.EditKey.EditValueChanged, AddressOf Me.OnToggleBusy
+        AddHandler Me.ActionButton.Click, AddressOf Me.OnUpdateButtonStates
+        AddHandler Me.EditButton.Click, AddressOf Me.ShowAccessDialog
+        AddHandler Me.DeleteButton.Click, AddressOf Me.OnUpdateClicked
+        AddHandler Me.btnPrint.Click, AddressOf Me.PrintPages
+        AddHandler Me.SimpleButton1.Click, AddressOf Me.OnOpenFile
+        AddHandler Me.SimpleButton2.Click, AddressOf Me.OnOpenFile
+        AddHandler newNoteButton.Click, AddressOf Me.OnShowSelectDialog
+        AddHandler newConfigButton.Click, AddressOf Me.OnShowInfoDialog
+        AddHandler newEntryButton.Click, AddressOf Me.OnShowPromptDialog
+        AddHandler newReportButton.Click, AddressOf Me.OpenRecordClick
+        AddHandler Me.GridView7.DoubleClick, AddressOf Me.OnProcessDialogResult
+        AddHandler Me.GridView6.DoubleClick, AddressOf Me.OnConfirmDelete
+        AddHandler Me.GridView8.DoubleClick, AddressOf Me.OnShowInputDialog
+        AddHandler Me.GridView9.DoubleClick, AddressOf Me.OnLoadImage
+        AddHandler Me.MainGridView.DoubleClick, AddressOf Me.ShowImageClick
+        AddHandler Me.DetailGridView.DoubleClick, AddressOf Me.CheckAndOpenRecordClick
+        AddHandler Me.GridView1.ValidateRow, AddressOf Me.HandleValidateRowAndSave
+        AddHandler Me.GridView2.ValidateRow, AddressOf Me.HandleValidateRowName
+        AddHandler Me.GridView3.ValidateRow, AddressOf Me.HandleValidateRowCondition
+        AddHandler Me.GridView4.ValidateRow, AddressOf Me.HandleValidateRowCheck
+        AddHandler Me.GridView5.ValidateRow, AddressOf Me.OnGridValidateRow
+        AddHandler Me.GridView1.ShowingEditor, AddressOf Me.HandleFormClosingValidation
+        AddHandler Me.GridView5.ShowingEditor, AddressOf Me.HandleClosingConfirm
+        AddHandler Me.GridView1.CustomSummaryCalculate, AddressOf Me.AccumulateCustomSummary
+        AddHandler Me.GridView5.CustomSummaryCalculate, AddressOf Me.CalculateCustomSummary
+        AddHandler Me.GridView1.PopupMenuShowing, AddressOf Me.HandlePopupMenuShowing
+        AddHandler Me.GridView2.PopupMenuShowing, AddressOf Me.HandlePopupMenuShowing
+        AddHandler Me.GridView3.PopupMenuShowing, AddressOf Me.HandlePopupMenuShowing
+        AddHandler Me.GridView4.PopupMenuShowing, AddressOf Me.HandlePopupMenuShowing
+        AddHandler Me.GridView5.PopupMenuShowing, AddressOf Me.HandlePopupMenuShowing
+        AddHandler Me.accountGridView.PopupMenuShowing, AddressOf Me.OnPopupMenuShowing
+        AddHandler CType(Me.gcSecondary.MainView, DevExpress.XtraGrid.Views.Grid.GridView).PopupMenuShowing, AddressOf Me.OnPopupMenuShowing
+        AddHandler Me.ColumnPropertiesMenuItem.Click, AddressOf Me.ShowPreview
+        AddHandler Me.TablePropertiesMenuItem.Click, AddressOf Me.ShowPrintDialog
+        AddHandler Me.ContextColumnPropertiesMenuItem.Click, AddressOf Me.PreviewSecondaryGrid
+        AddHandler Me.ContextTablePropertiesMenuItem.Click, AddressOf Me.ShowSecondaryDialog
+        AddHandler Me.ActionMenuItem.Click, AddressOf Me.OnSaveClicked
+        AddHandler Me.SecondaryActionMenuItem.Click, AddressOf Me.OnAddItemClicked
+        AddHandler Me.ExtraMenuItem1.Click, AddressOf Me.OnRefreshClicked
+        AddHandler Me.ExtraMenuItem2.Click, AddressOf Me.OnBindClicked
+        AddHandler Me.ExtraMenuItem3.Click, AddressOf Me.RefreshDocument
+        AddHandler Me.AlertNotes.AlertClick, AddressOf Me.AlertClick
+        AddHandler Me.AlertNotes.ButtonClick, AddressOf Me.AlertButtonClick
+    End Sub
 End Class

@@ -79,4 +79,19 @@ Partial Public NotInheritable Class GridEditForm
         End If
         MyBase.Dispose(disposing)
     End Sub
+    Private Function ValidateEntries(Optional ByVal showErrors As Boolean = True) As Boolean
+        Return ValidateChildren()
+    End Function
+
+    Private Sub HataKaydet(ByVal ex As Exception)
+        ErrorLog.Write(ex)
+    End Sub
+
+    Private Sub SessionHatasiGizle()
+        Err.Clear()
+    End Sub
+
+    Private Function MostYazılacakKolonAdresleriListele(ByVal menu As DevExpress.XtraBars.PopupMenu) As List(Of String)
+        Return menu.ItemLinks.Cast(Of DevExpress.XtraBars.BarItemLink)().Select(Function(l) CStr(l.Item.Tag)).ToList()
+    End Function
 End Class

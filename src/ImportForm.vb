@@ -22,9 +22,9 @@ Partial Public NotInheritable Class ImportForm
     ''' new control to one of these fields moves its handlers to that control. These fields are
     ''' Nothing until InitializeComponent creates the controls.
     ''' </summary>
-    Friend WithEvents _groupStart As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents grp_stok_kodu As DevExpress.XtraEditors.GroupControl
     Friend WithEvents _labelStep4 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _labelStep3 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents checkStepLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _labelStep11 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _labelStep10 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _labelStep9 As DevExpress.XtraEditors.LabelControl
@@ -33,92 +33,99 @@ Partial Public NotInheritable Class ImportForm
     Friend WithEvents _labelStep6 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _labelStep5 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _labelStep12 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _labelStep2 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _buttonNext As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _buttonBack As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _buttonCancel As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _countSpin As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents _groupBackup As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents _labelBackupData As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _pictureStep1 As DevExpress.XtraEditors.PictureEdit
-    Friend WithEvents _labelSiteCheck As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _labelMobileCheck As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _pictureStep2 As DevExpress.XtraEditors.PictureEdit
-    Friend WithEvents _pictureStep3 As DevExpress.XtraEditors.PictureEdit
-    Friend WithEvents _labelStep1 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _labelProceed1 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _groupViewCreation As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents _pictureV10 As DevExpress.XtraEditors.PictureEdit
-    Friend WithEvents _pictureV9 As DevExpress.XtraEditors.PictureEdit
-    Friend WithEvents _pictureV8 As DevExpress.XtraEditors.PictureEdit
-    Friend WithEvents _pictureV7 As DevExpress.XtraEditors.PictureEdit
-    Friend WithEvents _pictureV6 As DevExpress.XtraEditors.PictureEdit
-    Friend WithEvents _pictureV5 As DevExpress.XtraEditors.PictureEdit
-    Friend WithEvents _pictureV3 As DevExpress.XtraEditors.PictureEdit
-    Friend WithEvents _pictureV4 As DevExpress.XtraEditors.PictureEdit
-    Friend WithEvents _pictureV2 As DevExpress.XtraEditors.PictureEdit
-    Friend WithEvents _pictureV1 As DevExpress.XtraEditors.PictureEdit
-    Friend WithEvents _labelDataPreparation As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _labelTransferMobile As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _labelTransferExtraInfo As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _labelProceed2 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _labelTransferTask As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _labelTransferNotes As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _labelTransferPhoto As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _labelTransferProgressPayment As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _labelTransferConstruction As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _labelTransferManufacturing As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _labelTransferCoordinates As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _pictureV12 As DevExpress.XtraEditors.PictureEdit
-    Friend WithEvents _pictureV11 As DevExpress.XtraEditors.PictureEdit
-    Friend WithEvents _pictureV13 As DevExpress.XtraEditors.PictureEdit
-    Friend WithEvents _labelTransferStructureDef As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _labelTransferDate As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _labelTransferContacts As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _pictureV15 As DevExpress.XtraEditors.PictureEdit
-    Friend WithEvents _pictureV14 As DevExpress.XtraEditors.PictureEdit
-    Friend WithEvents _labelTransferUserPermissions As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _labelTransferWord As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _pictureV16 As DevExpress.XtraEditors.PictureEdit
-    Friend WithEvents _labelTransferCorrespondence As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _pictureV17 As DevExpress.XtraEditors.PictureEdit
-    Friend WithEvents _labelTransferReport As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _groupInfoCorrection As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents _buttonMatch As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _listBoxBuilding2000 As DevExpress.XtraEditors.ListBoxControl
-    Friend WithEvents _labelStep13 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents introStepLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents nextButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents backButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cancelButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents stepSpinEdit As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents grp_stok_aciklamasi As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents checkTitleLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents connectionStatusPicture As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents connectionStatusLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents updateStatusLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents versionStatusPicture As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents updateStatusPicture As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents statusLabelControl As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents updateLinkLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents grp_birim As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents picStep10 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents picStep9 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents picStep8 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents picStep7 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents picStep6 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents picStep5 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents picStep3 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents picStep4 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents picStep2 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents picStep1 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents lblStep1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblStep2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblStep3 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblStep8Status As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblStep4 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblStep5 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblStep6 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblStep7 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblStep8 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblStep9 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblStep10 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents picStep12 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents picStep11 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents picStep13 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents lblStep11 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblStep12 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblStep13 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents picStep15 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents picStep14 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents lblStep14 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblStep15 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents picStep16 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents lblStep16 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents picStep17 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents lblStep17 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents grp_kdv_orani As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents confirmButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents siteListBox As DevExpress.XtraEditors.ListBoxControl
+    Friend WithEvents fileStepGroup As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _labelStep38 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _labelStep16 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _labelStep14 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents importStepLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents confirmStepLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _labelNext As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _gridBuilding As DevExpress.XtraGrid.GridControl
-    Friend WithEvents _gridViewBuilding As DevExpress.XtraGrid.Views.Grid.GridView
-    Friend WithEvents _groupUnmatchedSites As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents _gridUnmatchedSites As DevExpress.XtraGrid.GridControl
-    Friend WithEvents _gridViewUnmatchedSites As DevExpress.XtraGrid.Views.Grid.GridView
-    Friend WithEvents _labelStep17 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents detailGridControl As DevExpress.XtraGrid.GridControl
+    Friend WithEvents detailGridView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents grp_satir_kdv_tutari As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents selectionGridControl As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridView1 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents selectStepLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _labelStep18 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _labelStep22 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _pictureV18 As DevExpress.XtraEditors.PictureEdit
-    Friend WithEvents _labelTransferSiteCheck As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _pictureV19 As DevExpress.XtraEditors.PictureEdit
-    Friend WithEvents _labelTransferCorrespondenceFile As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _progressBar As DevExpress.XtraEditors.ProgressBarControl
-    Friend WithEvents _groupFinalStep As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents _labelStep20 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents picStep18 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents lblStep18 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents picStep19 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents lblStep19 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents progressBar As DevExpress.XtraEditors.ProgressBarControl
+    Friend WithEvents grp_parti_kodu As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents finishStepLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _labelStep33 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _labelStep19 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _groupTransferOptions As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents _headerLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _labelStep15 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _checkedListTransferOptions As DevExpress.XtraEditors.CheckedListBoxControl
+    Friend WithEvents grp_miktar As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents optionsStepGroup As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents confirmTitleLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents optionsCheckedListBox As DevExpress.XtraEditors.CheckedListBoxControl
     Friend WithEvents _behaviorManager As DevExpress.Utils.Behaviors.BehaviorManager
-    Friend WithEvents _buttonSiteTransfer As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents _firstPicture As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents transferButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents statusPictureEdit As DevExpress.XtraEditors.PictureEdit
     Friend WithEvents _accountLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _pictureV21 As DevExpress.XtraEditors.PictureEdit
     Friend WithEvents _bankLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _buttonSelectAll As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents selectButton As DevExpress.XtraEditors.SimpleButton
+
+    Friend WithEvents fileListBox As DevExpress.XtraEditors.ListBoxControl
+    Friend WithEvents sourceRadioGroup As DevExpress.XtraEditors.RadioGroup
+    Friend WithEvents codeEdit As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents overwriteCheckEdit As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents progressPanel As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents lblStep9Status As DevExpress.XtraEditors.LabelControl
 
     ''' <summary>
     ''' Declared without New, so this stays Nothing until it is assigned. Any lookup before that
@@ -159,9 +166,9 @@ Partial Public NotInheritable Class ImportForm
         ' these labels. Above that call they would throw NullReferenceException, because the
         ' labels do not exist yet. What each index shows depends on the image collection bound to
         ' the label.
-        _labelTransferPhoto.ImageOptions.ImageIndex = 32448
+        lblStep6.ImageOptions.ImageIndex = EmbeddedData.ReadInt32(32448)
 
-        _labelTransferWord.ImageOptions.ImageIndex = 32452
+        lblStep15.ImageOptions.ImageIndex = EmbeddedData.ReadInt32(32452)
 
     End Sub
 
@@ -180,4 +187,113 @@ Partial Public NotInheritable Class ImportForm
         ' resources.
         MyBase.Dispose(disposing)
     End Sub
+    Private Sub InitializeComponent()
+        grp_stok_kodu = NewGroup("Başlangıç")
+        grp_stok_aciklamasi = NewGroup("Yedekleme ve Kontroller")
+        grp_miktar = NewGroup("Aktarım Seçenekleri")
+        grp_satir_kdv_tutari = NewGroup("Eşleşmeyen Şantiyeler")
+        grp_kdv_orani = NewGroup("Bilgi Düzeltme")
+        grp_birim = NewGroup("Aktarım")
+        grp_parti_kodu = NewGroup("Son Adım")
+        introStepLabel = AddLabel(grp_stok_kodu, grp_stok_kodu.Text, 8, 28)
+        checkStepLabel = AddLabel(grp_stok_aciklamasi, grp_stok_aciklamasi.Text, 8, 28)
+        checkTitleLabel = AddLabel(grp_stok_aciklamasi, "Bağlantı", 32, 56)
+        connectionStatusPicture = AddPicture(grp_stok_aciklamasi, 8, 80)
+        connectionStatusLabel = AddLabel(grp_stok_aciklamasi, "Bağlantı durumu: ", 32, 80)
+        versionStatusPicture = AddPicture(grp_stok_aciklamasi, 8, 104)
+        updateStatusPicture = AddPicture(grp_stok_aciklamasi, 8, 128)
+        updateStatusLabel = AddLabel(grp_stok_aciklamasi, "Güncelleme durumu: ", 32, 128)
+        updateLinkLabel = AddLabel(grp_stok_aciklamasi, "Güncelle", 32, 152)
+        updateLinkLabel.Visible = False
+        statusPictureEdit = AddPicture(grp_stok_aciklamasi, 8, 176)
+        statusLabelControl = AddLabel(grp_stok_aciklamasi, "Yedek klasörü: ", 32, 176)
+        optionsStepGroup = AddLabel(grp_miktar, grp_miktar.Text, 8, 28)
+        optionsCheckedListBox = New DevExpress.XtraEditors.CheckedListBoxControl() With {.Location = New Point(8, 52), .Size = New Size(560, 300)}
+        grp_miktar.Controls.Add(optionsCheckedListBox)
+        selectStepLabel = AddLabel(grp_satir_kdv_tutari, grp_satir_kdv_tutari.Text, 8, 28)
+        selectionGridControl = New DevExpress.XtraGrid.GridControl() With {.Location = New Point(8, 52), .Size = New Size(560, 270)}
+        GridView1 = New DevExpress.XtraGrid.Views.Grid.GridView()
+        selectionGridControl.MainView = GridView1
+        grp_satir_kdv_tutari.Controls.Add(selectionGridControl)
+        selectButton = AddButton(grp_satir_kdv_tutari, "Tümünü Seç", 8, 330)
+        confirmButton = AddButton(grp_satir_kdv_tutari, "Sil", 120, 330)
+        fileStepGroup = AddLabel(grp_kdv_orani, grp_kdv_orani.Text, 8, 28)
+        sourceRadioGroup = New DevExpress.XtraEditors.RadioGroup() With {.Location = New Point(8, 52), .Size = New Size(270, 30)}
+        siteListBox = New DevExpress.XtraEditors.ListBoxControl() With {.Location = New Point(8, 88), .Size = New Size(270, 120)}
+        fileListBox = New DevExpress.XtraEditors.ListBoxControl() With {.Location = New Point(290, 88), .Size = New Size(278, 120)}
+        detailGridControl = New DevExpress.XtraGrid.GridControl() With {.Location = New Point(8, 214), .Size = New Size(560, 110)}
+        detailGridView = New DevExpress.XtraGrid.Views.Grid.GridView()
+        detailGridControl.MainView = detailGridView
+        codeEdit = New DevExpress.XtraEditors.ComboBoxEdit() With {.Location = New Point(8, 332), .Size = New Size(150, 20)}
+        overwriteCheckEdit = New DevExpress.XtraEditors.CheckEdit() With {.Location = New Point(290, 332), .Text = "Üzerine yaz"}
+        grp_kdv_orani.Controls.AddRange(New Control() {sourceRadioGroup, siteListBox, fileListBox, detailGridControl, codeEdit, overwriteCheckEdit})
+        transferButton = AddButton(grp_kdv_orani, "Aktar", 170, 330)
+        confirmStepLabel = AddLabel(grp_birim, grp_birim.Text, 8, 28)
+        importStepLabel = AddLabel(grp_birim, "İçe Aktarım", 300, 28)
+        confirmTitleLabel = AddLabel(grp_birim, "Aktarılacaklar", 8, 44)
+        Dim pictures As PictureEdit() = {picStep1, picStep2, picStep3, picStep4, picStep5, picStep6, picStep7, picStep8, picStep9, picStep10, picStep11, picStep12, picStep13, picStep14, picStep15, picStep16, picStep17, picStep18, picStep19}
+        Dim labels As LabelControl() = {lblStep1, lblStep2, lblStep3, lblStep4, lblStep5, lblStep6, lblStep7, lblStep8, lblStep9, lblStep10, lblStep11, lblStep12, lblStep13, lblStep14, lblStep15, lblStep16, lblStep17, lblStep18, lblStep19}
+        For i As Integer = 0 To 18
+            pictures(i) = AddPicture(grp_birim, 8 + (i \ 10) * 280, 64 + (i Mod 10) * 22)
+            labels(i) = AddLabel(grp_birim, "Adım " & (i + 1), 32 + (i \ 10) * 280, 64 + (i Mod 10) * 22)
+        Next
+        picStep1 = pictures(0) : picStep2 = pictures(1) : picStep3 = pictures(2) : picStep4 = pictures(3) : picStep5 = pictures(4)
+        picStep6 = pictures(5) : picStep7 = pictures(6) : picStep8 = pictures(7) : picStep9 = pictures(8) : picStep10 = pictures(9)
+        picStep11 = pictures(10) : picStep12 = pictures(11) : picStep13 = pictures(12) : picStep14 = pictures(13) : picStep15 = pictures(14)
+        picStep16 = pictures(15) : picStep17 = pictures(16) : picStep18 = pictures(17) : picStep19 = pictures(18)
+        lblStep1 = labels(0) : lblStep2 = labels(1) : lblStep3 = labels(2) : lblStep4 = labels(3) : lblStep5 = labels(4)
+        lblStep6 = labels(5) : lblStep7 = labels(6) : lblStep8 = labels(7) : lblStep9 = labels(8) : lblStep10 = labels(9)
+        lblStep11 = labels(10) : lblStep12 = labels(11) : lblStep13 = labels(12) : lblStep14 = labels(13) : lblStep15 = labels(14)
+        lblStep16 = labels(15) : lblStep17 = labels(16) : lblStep18 = labels(17) : lblStep19 = labels(18)
+        lblStep8Status = AddLabel(grp_birim, "", 150, 218)
+        lblStep9Status = AddLabel(grp_birim, "", 150, 240)
+        progressPanel = New DevExpress.XtraEditors.PanelControl() With {.Location = New Point(8, 290), .Size = New Size(560, 60), .Visible = False}
+        progressBar = New DevExpress.XtraEditors.ProgressBarControl() With {.Location = New Point(4, 4), .Size = New Size(550, 20)}
+        operationLabel = New DevExpress.XtraEditors.LabelControl() With {.Location = New Point(4, 32), .Text = ""}
+        progressPanel.Controls.AddRange(New Control() {progressBar, operationLabel})
+        grp_birim.Controls.Add(progressPanel)
+        finishStepLabel = AddLabel(grp_parti_kodu, grp_parti_kodu.Text, 8, 28)
+        stepSpinEdit = New DevExpress.XtraEditors.SpinEdit() With {.Location = New Point(8, 408), .Visible = False}
+        backButton = New DevExpress.XtraEditors.SimpleButton() With {.Text = "< Geri", .Location = New Point(330, 408), .Size = New Size(80, 24)}
+        nextButton = New DevExpress.XtraEditors.SimpleButton() With {.Text = "İleri >", .Location = New Point(416, 408), .Size = New Size(80, 24)}
+        cancelButton = New DevExpress.XtraEditors.SimpleButton() With {.Text = "İptal", .Location = New Point(502, 408), .Size = New Size(80, 24)}
+        Me.SuspendLayout()
+        Me.Controls.AddRange(New Control() {grp_stok_kodu, grp_stok_aciklamasi, grp_miktar, grp_satir_kdv_tutari, grp_kdv_orani, grp_birim, grp_parti_kodu, stepSpinEdit, backButton, nextButton, cancelButton})
+        Me.ClientSize = New Size(594, 442)
+        Me.Name = "ImportForm"
+        Me.StartPosition = FormStartPosition.CenterScreen
+        AddHandler Me.Load, AddressOf SetupGroupControls
+        AddHandler Me.FormClosing, AddressOf HandleFormClosing
+        AddHandler stepSpinEdit.EditValueChanged, AddressOf HandleFormLoad
+        AddHandler nextButton.Click, AddressOf ProcessSelectedItems
+        AddHandler backButton.Click, AddressOf HandleItemChecked
+        AddHandler cancelButton.Click, AddressOf ConfirmExit
+        AddHandler updateLinkLabel.Click, AddressOf RunImport2
+        AddHandler transferButton.Click, AddressOf RunImport
+        AddHandler confirmButton.Click, AddressOf ImportRecords
+        AddHandler selectButton.Click, AddressOf ToggleSelection
+        Me.ResumeLayout(False)
+    End Sub
+
+    Private Shared Function NewGroup(caption As String) As GroupControl
+        Return New GroupControl() With {.Text = caption, .Location = New Point(8, 8), .Size = New Size(578, 392), .Visible = False}
+    End Function
+
+    Private Shared Function AddLabel(group As GroupControl, caption As String, x As Integer, y As Integer) As LabelControl
+        Dim label As New LabelControl() With {.Text = caption, .Location = New Point(x, y)}
+        group.Controls.Add(label)
+        Return label
+    End Function
+
+    Private Shared Function AddPicture(group As GroupControl, x As Integer, y As Integer) As PictureEdit
+        Dim picture As New PictureEdit() With {.Location = New Point(x, y), .Size = New Size(18, 18), .Visible = False}
+        group.Controls.Add(picture)
+        Return picture
+    End Function
+
+    Private Shared Function AddButton(group As GroupControl, caption As String, x As Integer, y As Integer) As SimpleButton
+        Dim button As New SimpleButton() With {.Text = caption, .Location = New Point(x, y), .Size = New Size(100, 24)}
+        group.Controls.Add(button)
+        Return button
+    End Function
 End Class

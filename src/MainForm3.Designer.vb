@@ -96,9 +96,9 @@ Partial NotInheritable Class MainForm3
     Friend WithEvents panelMenuItem01, panelMenuItem02, panelMenuItem03, panelMenuItem04, panelMenuItem05, panelMenuItem06, panelMenuItem07, panelMenuItem08, panelMenuItem09, panelMenuItem10, panelMenuItem11, panelMenuItem12, panelMenuItem13, panelMenuItem14 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents panel01, panel02, panel03, panel04, panel05, panel06, panel07, panel08, panel09, panel10, panel11, panel12, panel13, panel14 As DevExpress.XtraBars.Docking.DockPanel
     Friend WithEvents menuOption1, menuOption2, menuOption3, menuOption4, menuOption5, menuOption6, menuOption7, menuOption8, menuOption9, menuOption10, menuOption11, menuOption12, menuOption13, menuTarget1, menuTarget2, menuTarget3, menuTarget4, menuTarget5, menuTarget6, menuTarget7, menuTarget8, menuTarget9, menuTarget10, menuTarget11, menuTarget12, menuTarget13 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents groupsGrid, filtersGrid, lookupGrid, sortsGrid, columnsGrid, summaryGrid, exportGrid, totalsGrid, recordsGrid, alternateGrid, datedGrid, archiveGrid, modeGrid, stateGrid, exportResultGrid As DevExpress.XtraGrid.GridControl
+    Friend WithEvents groupsGrid, filtersGrid, lookupGrid, sortsGrid, columnsGrid, summaryGrid, exportGrid, totalsGrid, recordsGrid, alternateGrid, datedGrid, archiveGrid, modeGrid, stateGrid As DevExpress.XtraGrid.GridControl
     Friend WithEvents verticalGrid As DevExpress.XtraVerticalGrid.VGridControl
-    Friend WithEvents exportLookup As DevExpress.XtraEditors.Repository.RepositoryItemSearchLookUpEdit
+    Friend WithEvents exportLookup, exportResultGrid As DevExpress.XtraEditors.Repository.RepositoryItemSearchLookUpEdit
     Friend WithEvents recordsView, printView, previewSourceView, savedView As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents documentHost As DevExpress.XtraEditors.PanelControl
     Friend WithEvents documentTabs As DevExpress.XtraTab.XtraTabControl
@@ -263,10 +263,9 @@ Partial NotInheritable Class MainForm3
         Me.verticalGrid = New DevExpress.XtraVerticalGrid.VGridControl() With {.Dock = DockStyle.Fill}
         Me.verticalElement.ContentContainer = New DevExpress.XtraBars.Navigation.AccordionContentContainer()
         Me.verticalElement.ContentContainer.Controls.Add(Me.verticalGrid)
-        Me.exportResultGrid = New DevExpress.XtraGrid.GridControl() With {.Dock = DockStyle.Bottom, .MainView = New DevExpress.XtraGrid.Views.Grid.GridView()}
-        Me.exportElement.ContentContainer.Controls.Add(Me.exportResultGrid)
         Me.exportLookup = New DevExpress.XtraEditors.Repository.RepositoryItemSearchLookUpEdit()
-        Me.exportGrid.RepositoryItems.Add(Me.exportLookup)
+        Me.exportResultGrid = New DevExpress.XtraEditors.Repository.RepositoryItemSearchLookUpEdit()
+        Me.exportGrid.RepositoryItems.AddRange(New DevExpress.XtraEditors.Repository.RepositoryItem() {Me.exportLookup, Me.exportResultGrid})
         Me.recordsView = CType(Me.recordsGrid.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
         Me.printView = CType(Me.datedGrid.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
         Me.previewSourceView = CType(Me.archiveGrid.MainView, DevExpress.XtraGrid.Views.Grid.GridView)

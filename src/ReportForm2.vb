@@ -46,7 +46,7 @@ Public NotInheritable Class ReportForm2
 
     Private Sub PrintButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrintButton.Click
         Try
-            AccessChecker.PrintGrid(Me.ItemsView, "")
+            AccessChecker.PrintGrid(Me.MainGrid.MainView, "")
         Catch ex As System.Exception
             MsgBox(ex.Message, CType(EmbeddedData.ReadInt32(133036), MsgBoxStyle), Nothing)
         End Try

@@ -102,4 +102,11 @@ Public NotInheritable Class ReportForm3
         ' Unlike opening an existing record, only OK triggers a reload here.
         If C.DialogResult = Windows.Forms.DialogResult.OK Then Load_Grid()
     End Sub
+    Private Function GridLayout(ByVal view As GridView, ByVal key As String, ByVal save As Boolean, ByVal useDefault As Boolean) As Boolean
+        Return AccessChecker.ApplyLayout(view, key, Not save, save)
+    End Function
+
+    Private Function ExportToExcel(ByVal view As GridView, ByVal fileName As String) As Boolean
+        Return AccessChecker.ExportGridToExcel(view, fileName)
+    End Function
 End Class

@@ -96,5 +96,8 @@ Partial Class RichEditRibbonForm
         OptionSix
         OptionSeven
         OptionEight
+        NewDocument = OptionOne
+        Edit = OptionTwo
+        Import = OptionThree
     End Enum
 End Class

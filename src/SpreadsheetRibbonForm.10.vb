@@ -8,6 +8,7 @@ Partial Public NotInheritable Class SpreadsheetRibbonForm
         Second = 2
         Third = 6
         Fourth = 7
+        Edit = Second
     End Enum
 
     Private Sub HandleLoad(sender As Object, e As System.EventArgs)

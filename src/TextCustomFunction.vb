@@ -64,7 +64,7 @@ Public NotInheritable Class TextCustomFunction
         Dim kq As String = ""
 
         Dim giados() As String =
-        {"", "Một ", "Hai ", "Ba ", "Bốn ", "Năm ", "Sáu ", "Bảy ", "TÁm ", "Chín "}
+        {"", "Một ", "Hai ", "Ba ", "Bốn ", "Năm ", "Sáu ", "Bảy ", "Tám ", "Chín "}
 
         Dim vds() As String =
         {"", "Mười ", "Hai Mươi ", "Ba Mươi ", "Bốn Mươi ", "Năm Mươi ", "Sáu Mươi ", "Bảy Mươi ", "Tám Mươi ", "Chín Mươi "}

@@ -489,5 +489,20 @@ Partial Public NotInheritable Class SettingsForm
         End Try
     End Sub
 
+    Private warnMissingKeys As Boolean
+
+    Private Sub addParametre(ByVal dt As DataTable, ByVal key As String, ByVal value As String)
+        If dt.Select(TextStore.Read(307436) & key & TextStore.Read(35428)).Length = 0 Then
+            Dim row As DataRow = dt.NewRow()
+            row(0) = key
+            row(TextStore.Read(9196)) = value
+            dt.Rows.Add(row)
+        End If
+    End Sub
+
+    Private Sub addParametrecustom(ByVal key As String, ByVal value As String)
+        ExportContext.AuthCredentials.Entries(key) = value
+    End Sub
+
 End Class
 End Namespace
