@@ -41,6 +41,7 @@ Partial Public NotInheritable Class MainForm
             Dim bubaslikgoster As Boolean = False
             Dim ImageX As System.Drawing.Image = Nothing
             Dim sayac As Integer
+            islemizindurumu = False
 
             ' A DBNull image leaves ImageX as Nothing, so the button gets the default 32x32 icon
             ' instead.

@@ -52,7 +52,7 @@ Partial Public NotInheritable Class MainForm3
                 PhotoHolder025.Invoke(panelMenuItem01, EmbeddedData.ReadInt32(121352) <> 0)
             End If
             If If(DocumentFormatEnum.IsAllowed(CType(EmbeddedData.ReadInt32(121356), DocumentFormatEnum.ButtonKind), CType(EmbeddedData.ReadInt32(121360), DocumentFormatEnum.IconKind)), 1, 0) = EmbeddedData.ReadInt32(121364) Then
-                TypeHolder115.Invoke(panel01, EmbeddedData.ReadInt32(121368) <> 0)
+                TypeHolder115.Invoke(panel02, EmbeddedData.ReadInt32(121368) <> 0)
                 TypeHolder134.Invoke(panelMenuItem02, EmbeddedData.ReadInt32(121372) <> 0)
                 PhotoHolder025.Invoke(panelMenuItem02, EmbeddedData.ReadInt32(121376) <> 0)
             End If

@@ -4,8 +4,14 @@ Imports DevExpress.XtraGrid.Views.Grid.ViewInfo
 Partial Public NotInheritable Class ReportForm
     Inherits DevExpress.XtraEditors.XtraForm
 
+    Private ReadOnly Property SelectedRow As DataRow
+        Get
+            Return MainGridView.GetFocusedDataRow()
+        End Get
+    End Property
+
     Private Sub OnEditClick(sender As Object, e As EventArgs)
-        Dim form1 As New EditDialog(SelectedRow, Nothing, "")
+        Dim form1 As New EditDialog(MainGridView, Nothing, "")
         Dim result As DialogResult = form1.ShowDialog
     End Sub
 
@@ -32,7 +38,7 @@ Partial Public NotInheritable Class ReportForm
             Try
                 ' A null link maps to 1 and a filled one to 0; the item is enabled only when
                 ' that flag equals the stored value.
-                OpenRecordMenuItem.Enabled = If(SelectedRow(ResourceStrings2.GetString2(16747)) Is DBNull.Value, 1, 0) = EmbeddedData.ReadInt32(95516)
+                ContextMenuItem2.Enabled = If(SelectedRow(ResourceStrings2.GetString2(16747)) Is DBNull.Value, 1, 0) = EmbeddedData.ReadInt32(95516)
             Catch ex As Exception
 
             End Try

@@ -458,6 +458,15 @@ Partial Public NotInheritable Class ReportForm
             InstanceHolder164.Invoke(InstanceHolder105.Invoke(EndDateEdit))
             EnabledSetter.Invoke(GridContextMenu, EmbeddedData.ReadInt32(95384) <> 0)
             SharedHolder09.Invoke(Me, EmbeddedData.ReadInt32(95388) <> 0)
+            AddHandler ContextMenuItem1.Click, AddressOf OnSaveClick
+            AddHandler ContextMenuItem2.Click, AddressOf OnOpenRecordClick
+            AddHandler ContextMenuItem4.Click, AddressOf OnEditClick
+            AddHandler AddButton.Click, AddressOf OnNewItemClick
+            AddHandler RefreshButton.Click, AddressOf OnLoadComplete
+            AddHandler MainGridView.PopupMenuShowing, AddressOf OnGridPopupMenuShowing
+            AddHandler Me.Load, AddressOf OnFormLoad
+            AddHandler Me.Shown, AddressOf OnFormShown
+            AddHandler Me.FormClosing, AddressOf OnFormClosing
         Catch ex As System.Exception
             ExceptionReporter.Report(ex, Me, conditionExpression1, conditionExpression2, conditionExpression3, formatRule1, formatRule2, formatRule3, detailLevelNode)
             Throw

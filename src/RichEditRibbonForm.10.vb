@@ -83,6 +83,12 @@ Partial Class RichEditRibbonForm
             SharedHolder1342.Apply(SharedInstanceHolder062.Apply(tbl), __row)
         End If
     End Sub
+    Private Function FindFieldNames(text As String) As String()
+        Return text.Split(New Char() {" "c, ControlChars.Tab, ControlChars.Cr, ControlChars.Lf}, StringSplitOptions.RemoveEmptyEntries).Distinct().ToArray()
+    End Function
+    Private Sub UpdateDocumentInfo(document As DevExpress.XtraRichEdit.API.Native.Document)
+        InfoStaticItem.Caption = CStr(document.Range.Length)
+    End Sub
     Private Sub FormLoadHandler(sender As Object, e As EventArgs)
         BuildReport()
     End Sub

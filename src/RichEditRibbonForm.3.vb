@@ -14,7 +14,7 @@ Partial NotInheritable Class RichEditRibbonForm
     Friend WithEvents ChangeParagraphBackColor As DevExpress.XtraRichEdit.UI.ChangeParagraphBackColorItem
     Friend WithEvents GalleryChangeStyle As DevExpress.XtraRichEdit.UI.GalleryChangeStyleItem
     Friend WithEvents Find As DevExpress.XtraRichEdit.UI.FindItem
-    Friend WithEvents Replace As DevExpress.XtraRichEdit.UI.ReplaceItem
+    Friend WithEvents ReplaceItem As DevExpress.XtraRichEdit.UI.ReplaceItem
     Friend WithEvents InsertPageBreak As DevExpress.XtraRichEdit.UI.InsertPageBreakItem2
     Friend WithEvents InsertTable As DevExpress.XtraRichEdit.UI.InsertTableItem
     Friend WithEvents InsertPicture As DevExpress.XtraRichEdit.UI.InsertPictureItem

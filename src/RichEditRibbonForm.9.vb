@@ -11,6 +11,11 @@ Partial Public NotInheritable Class RichEditRibbonForm
     Private _outputName As String
     Private _isDraft As Boolean
     Private _filePath As String
+    Private _hasChanges As Boolean
+    Private _selectedIndex As Integer
+    Private _groupName As String
+    Private _variableList As String()
+    Private ReadOnly Başlık_Biçimi As Color = Color.Blue
 
     Private Function TrySaveDocument() As Boolean
         Dim recordId As String

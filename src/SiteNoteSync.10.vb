@@ -1,7 +1,7 @@
 Partial Public NotInheritable Class SiteNoteSync
     ''' <summary>
-    ''' Pushes local site notes to the mobile service one row at a time. Every path, including full
-    ''' success, returns False.
+    ''' Pushes local site notes to the mobile service one row at a time. Only a full pass returns
+    ''' True.
     ''' </summary>
     Public Shared Function SyncSiteNotes2(parentForm As DevExpress.XtraEditors.XtraForm, Optional siteId As Integer = 0) As Boolean
         Try
@@ -111,7 +111,7 @@ Partial Public NotInheritable Class SiteNoteSync
                 End If
             Next
             SharedHolder5.CloseForm(False)
-            Return False
+            Return True
         Catch ex As Exception
             ' Any exception, such as a service fault or a failed conversion, is logged. The
             ' progress form is then closed before the error message is shown.

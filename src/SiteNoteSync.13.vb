@@ -6,14 +6,14 @@ Partial Public NotInheritable Class SiteNoteSync
 
     ''' <summary>
     ''' Asks the user first, then asks the server to delete the sites for e and o. It returns True
-    ''' on cancel and after any server reply; only an exception ends with the default False.
+    ''' after any server reply; a refusal or an exception ends with False.
     ''' </summary>
     Public Shared Function DeleteCompanySites(e As String, o As String) As Boolean
 
         Try
             Dim q = MsgBox(My.Resources.Resource.Silmek_istediginizden_emin_misini, MsgBoxStyle.Question + MsgBoxStyle.YesNo, Application.ProductName)
-            ' A refusal returns True, the same as a finished call.
-            If q = MsgBoxResult.No Then Return True
+            ' A refusal returns False, so the caller does not go on as if the sites were deleted.
+            If q = MsgBoxResult.No Then Return False
 
             Dim r As New ServiceModel.BasicHttpBinding
             Dim s As New ServiceModel.EndpointAddress(EndpointUrl)

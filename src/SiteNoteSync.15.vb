@@ -2,7 +2,7 @@ Imports System.ServiceModel
 Imports DevExpress.Utils
 Imports SelroTor
 
-Partial Public Module SiteNoteSync
+Partial Public NotInheritable Class SiteNoteSync
 
 #Region "  Servis Bağlantı Tanımları, Sabitler, Global Değişkenler, Enums"
 
@@ -17,7 +17,7 @@ Partial Public Module SiteNoteSync
     ''' Returns True when nothing is pending or the server accepts the reported ids, otherwise
     ''' False, including after the outer handler runs.
     ''' </summary>
-    Public Function SyncUnsentPhotos(Optional SunucuyaGonderildi As Long = 0) As Boolean
+    Public Shared Function SyncUnsentPhotos(Optional SunucuyaGonderildi As Long = 0) As Boolean
         Dim basicHttp As BasicHttpBinding
         Dim dtFoto As DataTable
         Dim EndpointAdresi As EndpointAddress
@@ -58,10 +58,10 @@ Partial Public Module SiteNoteSync
             result = New ServisYapDenMobil.SonucOfArrayOfImalatFotoOF0CRfDP
 
 
-            ' A positive SunucuyaGonderildi replaces SessionSettings.Value as the filter.
+            ' A positive SunucuyaGonderildi is the filter; otherwise there is none.
             result = client.EslenmemisImalatFotoList(ExportContext.AuthCredentials.LoginCredentials.FirmaKodu,
                                                      ExportContext.AuthCredentials.LoginCredentials.SubeKodu,
-                                                     CType(IIf(SunucuyaGonderildi > 0, SunucuyaGonderildi, SessionSettings.Value), Long?))
+                                                     CType(IIf(SunucuyaGonderildi > 0, SunucuyaGonderildi, Nothing), Long?))
 
 
             ' An empty list means nothing is pending, which counts as success.
@@ -172,4 +172,4 @@ Partial Public Module SiteNoteSync
 
 #End Region
 
-End Module
+End Class

@@ -36,7 +36,7 @@ Partial Public NotInheritable Class SiteNoteSync
             client = New ServerServiceClient(binding, endpoint)
 
             result = New SonucOfArrayOfSantiyeNotOF0CRfDP
-            result = client.EslenmemisSantiyeNotList(ExportContext.AuthCredentials.LoginCredentials.UserName, ExportContext.AuthCredentials.LoginCredentials.Password, CType(SharedHolder051.Map(filterId > EmbeddedData.ReadInt32(149960), filterId, SessionSettings.Value), Long?))
+            result = client.EslenmemisSantiyeNotList(ExportContext.AuthCredentials.LoginCredentials.UserName, ExportContext.AuthCredentials.LoginCredentials.Password, CType(SharedHolder051.Map(filterId > EmbeddedData.ReadInt32(149960), filterId, Nothing), Long?))
 
             If result.Deger.Count = EmbeddedData.ReadInt32(149964) Then Return EmbeddedData.ReadInt32(149968) <> 0
 

@@ -17,8 +17,8 @@ Partial Public NotInheritable Class SiteNoteSync
             table.Columns.Add(StringTable.GetString(279905), GetType(DateTime))
 
             Dim binding As New BasicHttpBinding()
-            binding.SendTimeout = TimeSpan.FromMilliseconds(150380)
-            binding.ReceiveTimeout = TimeSpan.FromMilliseconds(150384)
+            binding.SendTimeout = TimeSpan.FromMilliseconds(EmbeddedData.ReadInt32(150380))
+            binding.ReceiveTimeout = TimeSpan.FromMilliseconds(EmbeddedData.ReadInt32(150384))
 
             ' ServiceKey is used as the endpoint address and must hold a valid URI before this
             ' call; otherwise the constructor throws and the fallback table is returned.

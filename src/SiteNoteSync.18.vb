@@ -68,7 +68,7 @@ Partial Public NotInheritable Class SiteNoteSync
             islemNo = AppStartup.ExecuteCommand("", AccessFlags.DbConnection.GirenVeri, "", enmVeriTabani.dt_VideoIcerikLists, "", Nothing, StringTable.GetString2(526996), girenIslemCiltleriVeri)
             Return dtbTumVeriler
         Catch exp As Exception
-            Dim sma As String = CType(exp.InnerException, WebException).Message
+            Dim sma As String = TryCast(exp.InnerException, WebException)?.Message
             If sma = "No connection could be made because the target machine actively refused it" Then
 
                 MsgBox("VT004", vbExclamation + vbSystemModal, SessionSettings.Value)

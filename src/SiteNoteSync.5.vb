@@ -62,7 +62,7 @@ Partial Public NotInheritable Class SiteNoteSync 'Santiye
                     santiyeve.Belediye = Mid(dt.Rows(i)(StringTable.GetString(505671)).ToString, EmbeddedData.ReadInt32(146868), EmbeddedData.ReadInt32(146872))
                 End If
                 Dim tPayi As Decimal = 0
-                If santiyeve.DenetimYuzde < tPayi Then
+                If santiyeve.DenetimYuzde = tPayi Then
                     If dt.Rows(i)(StringTable.GetString(78426)) IsNot DBNull.Value Then
                         santiyeve.DenetimYuzde = CDec(dt.Rows(i)(StringTable.GetString(78426)))
                     End If
@@ -134,10 +134,10 @@ Partial Public NotInheritable Class SiteNoteSync 'Santiye
                         Else
                             If santiyeSonuc.Aciklama = StringTable.GetString(506011) Then
                                 If santiyeve.YibfNo = 0 Then
-                                    ' A True result returns at once. Later rows are skipped,
-                                    ' and CloseForm further down is not reached.
+                                    ' A True result closes the wait form and returns at once.
+                                    ' Later rows are skipped.
                                     If PageScraper.SubmitWithPrompt(CStr(1)) Then
-                                        Return True
+                                        SplashScreenManager.CloseForm(False) : Return True
                                     End If
                                     Dim cvpAlert As MsgBoxResult = MsgBox(StringTable.GetString(506062), vbOKOnly + vbExclamation, SessionSettings.Value)
                                 End If

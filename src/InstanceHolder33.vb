@@ -1,0 +1,11 @@
+Friend NotInheritable Class InstanceHolder33
+    Public Shared Function GetGlyph(item As DevExpress.XtraBars.BarItem) As DevExpress.XtraBars.BarItemImageOptions
+        Return item.ImageOptions
+    End Function
+    Public Shared Function Invoke(item As DevExpress.XtraBars.BarItem) As DevExpress.XtraBars.BarItemImageOptions
+        Return item.ImageOptions
+    End Function
+    Public Shared Function Apply(item As DevExpress.XtraBars.BarItem) As DevExpress.XtraBars.BarItemImageOptions
+        Return item.ImageOptions
+    End Function
+End Class

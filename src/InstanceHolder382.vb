@@ -1,0 +1,5 @@
+Friend NotInheritable Class InstanceHolder382
+    Public Shared Function Run(value As Double) As Double
+        Return Math.Floor(value)
+    End Function
+End Class

@@ -1,0 +1,5 @@
+Friend NotInheritable Class InstanceHolder792
+    Public Shared Sub Apply(control As Control, value As Boolean)
+        control.Visible = value
+    End Sub
+End Class

@@ -1,0 +1,17 @@
+Friend NotInheritable Class LightHost
+    Public Shared Function Invoke(edit As DevExpress.XtraEditors.ComboBoxEdit) As Integer
+        Return edit.SelectedIndex
+    End Function
+    Public Shared Function GetIndex(edit As DevExpress.XtraEditors.ComboBoxEdit) As Integer
+        Return edit.SelectedIndex
+    End Function
+    Public Shared Function Apply(edit As DevExpress.XtraEditors.ComboBoxEdit) As Integer
+        Return edit.SelectedIndex
+    End Function
+    Public Shared Function GetValue(edit As DevExpress.XtraEditors.ComboBoxEdit) As Integer
+        Return edit.SelectedIndex
+    End Function
+    Public Shared Function Run(edit As DevExpress.XtraEditors.ComboBoxEdit) As Integer
+        Return edit.SelectedIndex
+    End Function
+End Class

@@ -1,0 +1,5 @@
+Friend NotInheritable Class Nectar
+    Public Shared Sub Apply(options As DevExpress.XtraGrid.Views.Grid.GridOptionsSelection, value As Boolean)
+        options.EnableAppearanceFocusedCell = value
+    End Sub
+End Class

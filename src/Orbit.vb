@@ -1,0 +1,17 @@
+Friend NotInheritable Class Orbit
+    Public Shared Sub Invoke(control As Control, text As String)
+        control.Text = text
+    End Sub
+    Public Shared Sub SetText(control As Control, text As String)
+        control.Text = text
+    End Sub
+    Public Shared Sub Apply(control As Control, text As String)
+        control.Text = text
+    End Sub
+    Public Shared Sub Run(control As Control, text As String)
+        control.Text = text
+    End Sub
+    Public Shared Sub SetValue(control As Control, text As String)
+        control.Text = text
+    End Sub
+End Class

@@ -1,0 +1,8 @@
+Friend NotInheritable Class Orchid
+    Public Shared Sub SetImage(notifyIcon As NotifyIcon, icon As Icon)
+        notifyIcon.Icon = icon
+    End Sub
+    Public Shared Sub Start(notifyIcon As NotifyIcon, icon As Icon)
+        notifyIcon.Icon = icon
+    End Sub
+End Class

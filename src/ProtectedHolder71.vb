@@ -1,0 +1,8 @@
+Friend NotInheritable Class ProtectedHolder71
+    Public Shared Function Invoke(document As HtmlAgilityPack.HtmlDocument, id As String) As HtmlAgilityPack.HtmlNode
+        Return document.GetElementbyId(id)
+    End Function
+    Public Shared Function SelectNode(document As HtmlAgilityPack.HtmlDocument, id As String) As HtmlAgilityPack.HtmlNode
+        Return document.GetElementbyId(id)
+    End Function
+End Class

@@ -1,0 +1,8 @@
+Friend NotInheritable Class ProtectedInstanceHolder039
+    Public Shared Function Apply(control As Control) As String
+        Return control.Text
+    End Function
+    Public Shared Function GetText(control As Control) As String
+        Return control.Text
+    End Function
+End Class

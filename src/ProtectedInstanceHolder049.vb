@@ -1,0 +1,8 @@
+Friend NotInheritable Class ProtectedInstanceHolder049
+    Public Shared Sub Apply(form As Form, icon As Icon)
+        form.Icon = icon
+    End Sub
+    Public Shared Sub Invoke(form As Form, icon As Icon)
+        form.Icon = icon
+    End Sub
+End Class

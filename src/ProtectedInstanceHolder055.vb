@@ -1,0 +1,8 @@
+Friend NotInheritable Class ProtectedInstanceHolder055
+    Public Shared Sub SetImageName(item As DevExpress.XtraBars.BarItem, caption As String)
+        item.Caption = caption
+    End Sub
+    Public Shared Sub Apply(item As DevExpress.XtraBars.BarItem, caption As String)
+        item.Caption = caption
+    End Sub
+End Class

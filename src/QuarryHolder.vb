@@ -1,0 +1,5 @@
+Friend NotInheritable Class QuarryHolder
+    Public Shared Function Text() As String
+        Return String.Empty
+    End Function
+End Class

@@ -1,0 +1,3 @@
+Friend NotInheritable Class ReportUserHolder
+    Public Shared ReportUser As Servis_brirador.YapDenRaporKullanici
+End Class

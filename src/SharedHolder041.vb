@@ -1,0 +1,5 @@
+Friend NotInheritable Class SharedHolder041
+    Friend Shared Function Invoke(target As Control) As Boolean
+        Return target.Enabled
+    End Function
+End Class

@@ -1,0 +1,23 @@
+Friend NotInheritable Class SharedHolder042
+    Friend Shared Sub Apply(form As Form)
+        form.Close()
+    End Sub
+    Friend Shared Sub CloseForm(form As Form)
+        form.Close()
+    End Sub
+    Friend Shared Sub Initialize(form As Form)
+        form.Close()
+    End Sub
+    Friend Shared Sub Invoke(form As Form)
+        form.Close()
+    End Sub
+    Friend Shared Sub InvokeInstance(form As Form)
+        form.Close()
+    End Sub
+    Friend Shared Sub Run(form As Form)
+        form.Close()
+    End Sub
+    Friend Shared Sub ShowForm(form As Form)
+        form.Show()
+    End Sub
+End Class

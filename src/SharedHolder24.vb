@@ -1,0 +1,5 @@
+Friend NotInheritable Class SharedHolder24
+    Friend Shared Function GetToken() As String
+        Return Environment.NewLine
+    End Function
+End Class

@@ -1,0 +1,17 @@
+Imports DevExpress.XtraGrid.Columns
+Imports DevExpress.XtraGrid.Views.Grid.ViewInfo
+
+Friend NotInheritable Class SharedInstanceHolder094
+    Friend Shared Function GetRowHandle(hitInfo As GridHitInfo) As Integer
+        Return hitInfo.RowHandle
+    End Function
+    Friend Shared Function Invoke(hitInfo As GridHitInfo) As Integer
+        Return hitInfo.RowHandle
+    End Function
+    Friend Shared Function Read(hitInfo As GridHitInfo) As Integer
+        Return hitInfo.RowHandle
+    End Function
+    Friend Shared Function GetColumn(hitInfo As GridHitInfo) As GridColumn
+        Return hitInfo.Column
+    End Function
+End Class

@@ -1,0 +1,7 @@
+Imports DevExpress.XtraBars.Docking
+
+Friend NotInheritable Class SlotHolder005
+    Friend Shared Sub Execute(manager As DockManager, path As String)
+        manager.RestoreLayoutFromXml(path)
+    End Sub
+End Class

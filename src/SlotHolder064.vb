@@ -1,0 +1,22 @@
+Imports DevExpress.XtraBars
+
+Friend NotInheritable Class SlotHolder064
+    Friend Shared Sub Apply(item As ToolStripItem, text As String)
+        item.Text = text
+    End Sub
+    Friend Shared Sub Invoke(item As ToolStripItem, text As String)
+        item.Text = text
+    End Sub
+    Friend Shared Sub SetCaption(item As ToolStripItem, text As String)
+        item.Text = text
+    End Sub
+    Friend Shared Sub Apply(item As BarItem, caption As String)
+        item.Caption = caption
+    End Sub
+    Friend Shared Sub Invoke(item As BarItem, caption As String)
+        item.Caption = caption
+    End Sub
+    Friend Shared Sub SetCaption(item As BarItem, caption As String)
+        item.Caption = caption
+    End Sub
+End Class

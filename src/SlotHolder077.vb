@@ -1,0 +1,5 @@
+Friend NotInheritable Class SlotHolder077
+    Friend Shared Sub Invoke(options As Object, value As Boolean)
+        options.AllowMove = value
+    End Sub
+End Class

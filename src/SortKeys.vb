@@ -1,0 +1,5 @@
+Friend NotInheritable Class SortKeys
+    Friend Shared Function Invoke() As String()
+        Return Environment.GetCommandLineArgs()
+    End Function
+End Class

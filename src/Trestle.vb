@@ -1,0 +1,7 @@
+Friend NotInheritable Class Trestle
+    Friend Shared ReadOnly Property Charts As ImportForm2
+        Get
+            Return My.Forms.ImportForm2
+        End Get
+    End Property
+End Class

@@ -1,0 +1,7 @@
+Imports DevExpress.XtraEditors.Controls
+
+Friend NotInheritable Class UndoStacks
+    Friend Shared Sub Add(items As CheckedListBoxItemCollection, item As CheckedListBoxItem)
+        items.Add(item)
+    End Sub
+End Class
