@@ -375,6 +375,9 @@ Partial Public NotInheritable Class AuthorizedPersonForm
             Me.GroupControl3.PerformLayout()
             CType(Me.TextEdit17.Properties, System.ComponentModel.ISupportInitialize).EndInit()
             Me.ResumeLayout(EmbeddedData.ReadInt32(73608) <> 0)
+            AddHandler Me.Load, AddressOf Me.LoadRecordData
+            AddHandler Me.SimpleButton1.Click, AddressOf Me.HandleFormLoad
+            AddHandler Me.SimpleButton2.Click, AddressOf Me.OnSaveClick
         Catch ex As Exception
             ErrorReporter.Report(ex, Me)
             Throw

@@ -20,11 +20,11 @@ Imports DevExpress.XtraSpreadsheet.Commands
 Partial Public NotInheritable Class DataEntryForm
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Friend WithEvents NameEditRepository As RepositoryItemTextEdit
-    Friend WithEvents CategoryRepository As RepositoryItemComboBox
-    Friend WithEvents DateRepository As RepositoryItemDateEdit
-    Friend WithEvents ActiveRepository As RepositoryItemCheckEdit
-    Friend WithEvents NoteRepository As RepositoryItemTextEdit
+    Friend WithEvents RepositoryTextEdit1 As RepositoryItemTextEdit
+    Friend WithEvents RepositoryComboBox1 As RepositoryItemComboBox
+    Friend WithEvents RepositoryDateEdit1 As RepositoryItemDateEdit
+    Friend WithEvents RepositoryCheckEdit1 As RepositoryItemCheckEdit
+    Friend WithEvents RepositoryTextEdit2 As RepositoryItemTextEdit
 
     Friend WithEvents SaveButton2 As SimpleButton
     Friend WithEvents CancelButton2 As SimpleButton

@@ -25,4 +25,109 @@ Partial Class DataEntryForm
     Friend WithEvents DataGrid2 As DevExpress.XtraGrid.GridControl
     Friend WithEvents DataGridView2 As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents DataColumn As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents MemoField2 As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents MemoField3 As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents AmountTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents EditorsPanel As FlowLayoutPanel
+
+    Private Function RunImport(showAll As Boolean) As Boolean
+        Dim viewSetup As Object = PageScraper.SetupView(viewControl, showAll)
+        Return RowCounter.Invoke(DocumentGridView) > 0
+    End Function
+
+    Private Sub InitializeComponent()
+        _components = New System.ComponentModel.Container()
+        _dockManager = New DevExpress.XtraBars.Docking.DockManager(_components)
+        dockPanel1 = New DevExpress.XtraBars.Docking.DockPanel()
+        dockPanel2 = New DevExpress.XtraBars.Docking.DockPanel()
+        dockPanel3 = New DevExpress.XtraBars.Docking.DockPanel()
+        _dockPanelContainer = New DevExpress.XtraBars.Docking.ControlContainer()
+        _dockPanel4Container = New DevExpress.XtraBars.Docking.ControlContainer()
+        _dockPanel3Container = New DevExpress.XtraBars.Docking.ControlContainer()
+        _structureGridControl = New DevExpress.XtraGrid.GridControl()
+        DetailGridView = New DevExpress.XtraGrid.Views.Grid.GridView()
+        PropertyGrid = New DevExpress.XtraVerticalGrid.VGridControl()
+        viewControl = New DevExpress.XtraGrid.GridControl()
+        DocumentGridView = New DevExpress.XtraGrid.Views.Grid.GridView()
+        MainGridControl = New DevExpress.XtraGrid.GridControl()
+        EntryGridView = New DevExpress.XtraGrid.Views.Grid.GridView()
+        recordLookUpEdit = New DevExpress.XtraEditors.SearchLookUpEdit()
+        firstSearchLookUpEdit = New DevExpress.XtraEditors.SearchLookUpEdit()
+        secondSearchLookUpEdit = New DevExpress.XtraEditors.SearchLookUpEdit()
+        DocumentDateEdit = New DevExpress.XtraEditors.DateEdit()
+        StartDateEdit = New DevExpress.XtraEditors.DateEdit()
+        EndDateEdit = New DevExpress.XtraEditors.DateEdit()
+        TextField1 = New DevExpress.XtraEditors.ComboBoxEdit()
+        TextField2 = New DevExpress.XtraEditors.SpinEdit()
+        TextField3 = New DevExpress.XtraEditors.SpinEdit()
+        TextField4 = New DevExpress.XtraEditors.TextEdit()
+        TextField5 = New DevExpress.XtraEditors.TextEdit()
+        NumericEdit1 = New DevExpress.XtraEditors.ComboBoxEdit()
+        CategoryComboEdit = New DevExpress.XtraEditors.ComboBoxEdit()
+        MemoField1 = New DevExpress.XtraEditors.MemoEdit()
+        MemoField2 = New DevExpress.XtraEditors.MemoEdit()
+        MemoField3 = New DevExpress.XtraEditors.MemoEdit()
+        ActiveCheckEdit = New DevExpress.XtraEditors.CheckEdit()
+        TotalEdit = New DevExpress.XtraEditors.SpinEdit()
+        AmountTextEdit = New DevExpress.XtraEditors.TextEdit()
+        BracketTextEdit = New DevExpress.XtraEditors.TextEdit()
+        PhotoSlider = New DevExpress.XtraEditors.Controls.ImageSlider()
+        PhotoPicture = New DevExpress.XtraEditors.PictureEdit()
+        PhotoInfoControl = New DevExpress.XtraEditors.SimpleButton()
+        barItem1 = New DevExpress.XtraEditors.SimpleButton()
+        barItem2 = New DevExpress.XtraEditors.SimpleButton()
+        barItem3 = New DevExpress.XtraEditors.SimpleButton()
+        barItem4 = New DevExpress.XtraEditors.SimpleButton()
+        barItem5 = New DevExpress.XtraEditors.SimpleButton()
+        RepositoryTextEdit1 = New DevExpress.XtraEditors.Repository.RepositoryItemTextEdit()
+        RepositoryCheckEdit1 = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit()
+        RepositoryComboBox1 = New DevExpress.XtraEditors.Repository.RepositoryItemComboBox()
+        RepositoryTextEdit2 = New DevExpress.XtraEditors.Repository.RepositoryItemTextEdit()
+        RepositoryDateEdit1 = New DevExpress.XtraEditors.Repository.RepositoryItemDateEdit()
+        EditorsPanel = New FlowLayoutPanel()
+        SuspendLayout()
+        _dockManager.Form = Me
+        _structureGridControl.MainView = DetailGridView
+        _structureGridControl.Dock = DockStyle.Fill
+        _dockPanelContainer.Controls.Add(_structureGridControl)
+        dockPanel1.Controls.Add(_dockPanelContainer)
+        dockPanel1.Dock = DevExpress.XtraBars.Docking.DockingStyle.Left
+        PropertyGrid.Dock = DockStyle.Fill
+        _dockPanel4Container.Controls.Add(PropertyGrid)
+        dockPanel2.Controls.Add(_dockPanel4Container)
+        dockPanel2.Dock = DevExpress.XtraBars.Docking.DockingStyle.Right
+        viewControl.MainView = DocumentGridView
+        viewControl.Dock = DockStyle.Fill
+        _dockPanel3Container.Controls.Add(viewControl)
+        dockPanel3.Controls.Add(_dockPanel3Container)
+        dockPanel3.Dock = DevExpress.XtraBars.Docking.DockingStyle.Bottom
+        MainGridControl.MainView = EntryGridView
+        MainGridControl.Size = New Size(400, 150)
+        PhotoSlider.Size = New Size(300, 200)
+        PhotoPicture.Size = New Size(150, 150)
+        MemoField1.Size = New Size(300, 60)
+        EditorsPanel.Dock = DockStyle.Fill
+        EditorsPanel.AutoScroll = True
+        EditorsPanel.Controls.AddRange(New Control() {recordLookUpEdit, firstSearchLookUpEdit, secondSearchLookUpEdit, DocumentDateEdit, StartDateEdit, EndDateEdit, TextField1, TextField2, TextField3, TextField4, TextField5, NumericEdit1, CategoryComboEdit, ActiveCheckEdit, TotalEdit, AmountTextEdit, BracketTextEdit, MemoField1, MemoField2, MemoField3, MainGridControl, PhotoSlider, PhotoPicture, PhotoInfoControl, barItem1, barItem2, barItem3, barItem4, barItem5})
+        Controls.Add(EditorsPanel)
+        Controls.AddRange(New Control() {dockPanel3, dockPanel2, dockPanel1})
+        ClientSize = New Size(1000, 650)
+        AddHandler Load, AddressOf HandleExportClick
+        AddHandler Load, AddressOf OnFormLoad
+        AddHandler FormClosing, AddressOf OnFormClosing
+        AddHandler PhotoInfoControl.Click, AddressOf OnPhotoBrowseClick
+        AddHandler PhotoSlider.Click, AddressOf OnPrintImageClick
+        AddHandler EntryGridView.ValidateRow, AddressOf OnRowValidating
+        AddHandler CategoryComboEdit.ButtonPressed, AddressOf OnRowButtonPressed
+        AddHandler DocumentGridView.DoubleClick, AddressOf OnEditClick
+        AddHandler ActiveCheckEdit.CheckedChanged, AddressOf OnFilterChanged
+        AddHandler DocumentDateEdit.EditValueChanged, AddressOf OnExportScheduleClick
+        AddHandler AmountTextEdit.EditValueChanged, AddressOf OnCalculateBracketClick
+        AddHandler PropertyGrid.ValidatingEditor, AddressOf HandleValidateEditor
+        AddHandler TextField1.ButtonClick, AddressOf HandleShowSettingsDialog
+        AddHandler NumericEdit1.ButtonClick, AddressOf HandleShowSimpleDialog
+        AddHandler _structureGridControl.Click, AddressOf HandleRefreshRequested
+        AddHandler DetailGridView.FocusedRowChanged, AddressOf HandleFocusedRowChanged
+        ResumeLayout(False)
+    End Sub
 End Class

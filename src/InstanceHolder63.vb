@@ -1,17 +1,17 @@
 Friend NotInheritable Class InstanceHolder63
-    Public Shared Function Invoke(edit As DevExpress.XtraEditors.BaseEdit) As Object
-        Return edit.EditValue
+    Public Shared Function Invoke(properties As DevExpress.XtraVerticalGrid.Rows.RowProperties) As Object
+        Return properties.Value
     End Function
-    Public Shared Function ToText(edit As DevExpress.XtraEditors.BaseEdit) As Object
-        Return edit.EditValue
+    Public Shared Function ToText(properties As DevExpress.XtraVerticalGrid.Rows.RowProperties) As Object
+        Return properties.Value
     End Function
-    Public Shared Function InvokeInstance(edit As DevExpress.XtraEditors.BaseEdit) As Object
-        Return edit.EditValue
+    Public Shared Function InvokeInstance(properties As DevExpress.XtraVerticalGrid.Rows.RowProperties) As Object
+        Return properties.Value
     End Function
-    Public Shared Function c10979748b38de911641157d6c7fb43f4(edit As DevExpress.XtraEditors.BaseEdit) As Object
-        Return edit.EditValue
+    Public Shared Function c10979748b38de911641157d6c7fb43f4(properties As DevExpress.XtraVerticalGrid.Rows.RowProperties) As Object
+        Return properties.Value
     End Function
-    Public Shared Function Resolve(edit As DevExpress.XtraEditors.BaseEdit) As Object
-        Return edit.EditValue
+    Public Shared Function Resolve(properties As DevExpress.XtraVerticalGrid.Rows.RowProperties) As Object
+        Return properties.Value
     End Function
 End Class

@@ -1,5 +1,5 @@
 Friend NotInheritable Class InstanceHolder683
-    Public Shared Sub SetValue(edit As DevExpress.XtraEditors.BaseEdit, value As Object)
+    Public Shared Sub SetValue(edit As Object, value As Object)
         edit.EditValue = value
     End Sub
 End Class

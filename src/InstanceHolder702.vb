@@ -1,5 +1,5 @@
 Friend NotInheritable Class InstanceHolder702
-    Public Shared Function Invoke(control As Control) As Image
-        Return control.BackgroundImage
+    Public Shared Function Invoke(item As DevExpress.XtraBars.BarItem) As Image
+        Return item.Glyph
     End Function
 End Class

@@ -1,5 +1,5 @@
 Friend NotInheritable Class InstanceHolder92
-    Public Shared Sub Invoke(edit As DevExpress.XtraEditors.BaseEdit, value As Object)
+    Public Shared Sub Invoke(edit As Object, value As Object)
         edit.EditValue = value
     End Sub
 End Class

@@ -1,5 +1,5 @@
 Friend NotInheritable Class ListSetter
-    Public Shared Sub SetEditValue(edit As DevExpress.XtraEditors.BaseEdit, value As Object)
+    Public Shared Sub SetEditValue(edit As Object, value As Object)
         edit.EditValue = value
     End Sub
 End Class

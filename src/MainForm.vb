@@ -169,7 +169,7 @@ Partial Public NotInheritable Class MainForm
     Friend WithEvents _ribbonPageYapDen2000 As DevExpress.XtraBars.Ribbon.RibbonPage
     Friend WithEvents _barButtonItem30 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents _barButtonYeniListe As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents _barEditItem1 As DevExpress.XtraBars.BarEditItem
+    Friend WithEvents ExternalAppPathItem As DevExpress.XtraBars.BarEditItem
     Friend WithEvents _repositoryItemButtonEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit
     Friend WithEvents _barButtonItemVeriguncelleme As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents _barButtonItemDagitimSozlesme As DevExpress.XtraBars.BarButtonItem
@@ -211,7 +211,6 @@ Partial Public NotInheritable Class MainForm
     Friend WithEvents AnnouncementItem As DevExpress.XtraBars.BarCheckItem
     Friend WithEvents NewsList As DevExpress.XtraBars.BarListItem
     Friend WithEvents BarStatusItem1, BarStatusItem2, BarStatusItem3, BarStatusItem4, BarStatusItem5 As DevExpress.XtraBars.BarButtonItem
-    Friend WithEvents ExternalAppPathItem As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents MLT1, MLT2, MLT3, MLT4 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
     Friend WithEvents SF5, DF6, Ac21, PairMNGBtn, MnkEntegratrBtn, MnkGirisBtn, MnkEntegratrBakimBtn, BagirsakBakimBtn As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents BarBtnSfrIadeIrs, BarBtnSfrIadeTL, BarBtnSfrMail, BarBtnSfrPositioningFast, BarBtnIptListesiGuncelle As DevExpress.XtraBars.BarButtonItem
@@ -277,6 +276,9 @@ Partial Public NotInheritable Class MainForm
         Me._barEditItem3 = NewEditItem("Personel Aç", UserLookup)
         Me.StartupEditor = NewEditItem("YİBF", IdentityLookup)
         Me.FlagsEditor = NewEditItem("Hızlı Menü", _repositoryItemHizliMenu)
+        Me._repositoryItemButtonEdit1 = New DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit()
+        Me.ExternalAppPathItem = NewEditItem("Program", _repositoryItemButtonEdit1)
+        AddHandler ExternalAppPathItem.ItemClick, AddressOf LaunchExternalAppClick
         Me.AnnouncementItem = New DevExpress.XtraBars.BarCheckItem() With {.Name = "AnnouncementItem", .Caption = "AnnouncementItem"}
         Me.NewsList = New DevExpress.XtraBars.BarListItem() With {.Name = "NewsList", .Caption = "Haberler"}
         Me.BarFilterList = New DevExpress.XtraBars.BarListItem() With {.Name = "BarFilterList", .Caption = "Personel YDS"}
@@ -307,7 +309,6 @@ Partial Public NotInheritable Class MainForm
         Me._barButtonItemYardim = NewButton("Yardim", "Yardım", AddressOf EmptyItemClick)
         Me._barButtonYeniListe = NewButton("YeniListe", "Yeni Liste", AddressOf OpenNewItemClick)
         Me._barButtonItem30 = NewButton("barButtonItem30", "barButtonItem30", AddressOf OpenEditItemClick)
-        Me.ExternalAppPathItem = NewButton("ExternalAppPathItem", "ExternalAppPathItem", AddressOf LaunchExternalAppClick)
         Me.BarStatusItem1 = NewButton("BarStatusItem1", "BarStatusItem1", AddressOf OpenStatusItemClick)
         Me.BarStatusItem2 = NewButton("BarStatusItem2", "BarStatusItem2", AddressOf OpenStatusItemClick)
         Me.BarStatusItem3 = NewButton("BarStatusItem3", "BarStatusItem3", AddressOf OpenStatusItemClick)

@@ -13,10 +13,10 @@ Partial NotInheritable Class MainForm4
     Friend WithEvents EditorRow10 As DevExpress.XtraVerticalGrid.Rows.EditorRow
     Friend WithEvents MultiRowProperties1 As DevExpress.XtraVerticalGrid.Rows.MultiEditorRowProperties
     Friend WithEvents MultiRowProperties2 As DevExpress.XtraVerticalGrid.Rows.MultiEditorRowProperties
-    Friend WithEvents DockManager As DevExpress.XtraBars.Docking.DockManager
-    Friend WithEvents DockPanel1 As DevExpress.XtraBars.Docking.DockPanel
+    Friend DockManager As DevExpress.XtraBars.Docking.DockManager
+    Friend DockPanel1 As DevExpress.XtraBars.Docking.DockPanel
     Friend WithEvents ControlContainer1 As DevExpress.XtraBars.Docking.ControlContainer
-    Friend WithEvents DockPanel2 As DevExpress.XtraBars.Docking.DockPanel
+    Friend DockPanel2 As DevExpress.XtraBars.Docking.DockPanel
     Friend WithEvents ControlContainer2 As DevExpress.XtraBars.Docking.ControlContainer
     Friend WithEvents VerticalGrid As DevExpress.XtraVerticalGrid.VGridControl
     Friend WithEvents EditorRow11 As DevExpress.XtraVerticalGrid.Rows.EditorRow

@@ -2,17 +2,17 @@ Partial Public NotInheritable Class MainForm4
     Inherits DevExpress.XtraEditors.XtraForm
 
     Friend WithEvents ItemColumn As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents ItemButtonEdit As DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit
+    Friend ItemButtonEdit As DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit
     Friend WithEvents PrintInvoiceButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents IdRow As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend IdRow As DevExpress.XtraVerticalGrid.Rows.EditorRow
     Friend WithEvents DueDateEdit2 As DevExpress.XtraEditors.DateEdit
-    Friend WithEvents InfoLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents ItemNineRow As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend InfoLabel As DevExpress.XtraEditors.LabelControl
+    Friend ItemNineRow As DevExpress.XtraVerticalGrid.Rows.EditorRow
     Friend WithEvents WithholdingEdit As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
     Friend WithEvents OpenUydsButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents DiscountPercentRow As DevExpress.XtraVerticalGrid.Rows.EditorRow
-    Friend WithEvents MainRow As DevExpress.XtraVerticalGrid.Rows.EditorRow
-    Friend WithEvents HiddenItemRow As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend DiscountPercentRow As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend MainRow As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend HiddenItemRow As DevExpress.XtraVerticalGrid.Rows.EditorRow
     Friend WithEvents ShowTaskButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents CreateTaskButton As DevExpress.XtraEditors.SimpleButton
 

@@ -9,7 +9,7 @@ Partial NotInheritable Class MainForm4
     Friend WithEvents DueDateLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents NameRow As DevExpress.XtraVerticalGrid.Rows.EditorRow
     Friend WithEvents DateRow As DevExpress.XtraVerticalGrid.Rows.EditorRow
-    Friend WithEvents MainGrid As DevExpress.XtraGrid.GridControl
+    Friend WithEvents MainGrid As DevExpress.XtraVerticalGrid.VGridControl
     Friend WithEvents MainGridView As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents DetailGrid As DevExpress.XtraGrid.GridControl
     Friend WithEvents DetailGridView As DevExpress.XtraGrid.Views.Grid.GridView

@@ -197,4 +197,199 @@ Partial Public NotInheritable Class MainForm4
     Private _ownerId As Integer
     Private _activeIndex As Integer
     Private _recordId As Integer
+    Private GorevOlustur, MainRibbon, LinkedGrid, cb45562f655c98c060b3eb38471d40eb0, ce67f42ec9b5231e568837d889d9136de, c957da7f1b8ca41fc078a18b4f1c36507 As VGridControl
+    Private codeEdit, textEdit1, textEdit2, Edit1, Edit8 As DevExpress.XtraEditors.TextEdit
+    Private valueEdit, amountEdit1, amountEdit2, amountEdit3, amountEdit4, amountEdit5, Edit2, Edit3, Edit4, Edit5, Edit6, Edit7 As DateEdit
+    Private CloseItem, ActionItem1, PaymentEdit, PaymentCheck, AddButton, EditButton, ce94ad50b4b1b0e2719cca1472f6c2c67 As SimpleButton
+    Private UserInfoItem, AmountEdit As DevExpress.XtraBars.Docking.DockPanel
+    Private EditPanel, cbda44fb4a701b0b57cc82f96209c5088 As Control
+    Private MenuBar, c6b0393348c0676385749b5f245b89609 As ContextMenuStrip
+    Private RecordsView, DocumentsView, SourceEdit, SubGrid, c1fe0bb7bb01f3a136de149538e608f4b, c3bd2a7a4fbe41d3b0b4015a79f7ec5ee, cb3affb188210fae7946df382d3425a6c As GridView
+    Private cb2a3f43c62de65c366cf7e32042dc926, ce057466012f904963cbffc07ef1f2adc, ce6d3db5d4e762b20dce039543ceeee7a As GridControl
+    Private cd6e53452b957cef5661b4ddeca00d555, c912a949ccc7d1487cca8b8a191541803, ca95936c55443dd2ed3a5560d5ec85297, c241bcb64962d5cda3452a176549a55b0, cef2361e15fb21d5fefc91f6b8d6d4358 As DevExpress.XtraBars.Navigation.AccordionControlElement
+    Private c1ccc0448d64966de376df6f41638c31a, c3f32c4649c89c3dce15d0b4fb6db82e0 As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Private c8199bf790fc09ee826b1e198cd01ffe3, cbe5d34d3e639658997f7431a15be1ed4 As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
+    Private cd83c9b23ef5f60e653e0fab4e2632219 As DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit
+    Private c91a7a6df830b69476d61eda53f3c55b7 As DevExpress.XtraEditors.Repository.RepositoryItemComboBox
+    Private cb226023c9453fd6e3e6d98301a81e036 As DevExpress.XtraEditors.Repository.RepositoryItemDateEdit
+
+    Private Function NewGrid(ByRef view As GridView) As GridControl
+        Dim grid As New GridControl() With {.Dock = DockStyle.Fill}
+        view = New GridView()
+        grid.MainView = view
+        Return grid
+    End Function
+
+    Private Function NewElement(ByRef container As DevExpress.XtraBars.Navigation.AccordionContentContainer, name As String, content As Control) As DevExpress.XtraBars.Navigation.AccordionControlElement
+        container = New DevExpress.XtraBars.Navigation.AccordionContentContainer()
+        container.Controls.Add(content)
+        Return New DevExpress.XtraBars.Navigation.AccordionControlElement(DevExpress.XtraBars.Navigation.ElementStyle.Item) With {.Name = name, .Text = name, .ContentContainer = container}
+    End Function
+
+    Private Sub InitializeComponent()
+        Me._components = New System.ComponentModel.Container()
+        Me._vGridProgressInfo = New VGridControl() With {.Dock = DockStyle.Fill}
+        Me._rowTotal = New DevExpress.XtraVerticalGrid.Rows.EditorRow() With {.Name = "_rowTotal"}
+        Me._idRow = New DevExpress.XtraVerticalGrid.Rows.EditorRow() With {.Name = "_idRow"}
+        Me._vGridProgressInfo.Rows.AddRange(New DevExpress.XtraVerticalGrid.Rows.BaseRow() {Me._idRow, Me._rowTotal})
+        Me._groupMain = New DevExpress.XtraEditors.GroupControl() With {.Dock = DockStyle.Top, .Height = 120}
+        Me._textInvoiceNo = New DevExpress.XtraEditors.TextEdit()
+        Me._dateInvoice = New DateEdit()
+        Me._dateCollection = New DateEdit()
+        Me._dateLevelApproval = New DateEdit()
+        Me._dateMunicipalityIssue = New DateEdit()
+        Me._dateMunicipalityApproval = New DateEdit()
+        Me._dateMalmudurluk = New DateEdit()
+        Me._textCollectionAmount = New DevExpress.XtraEditors.TextEdit()
+        Me._memoNotes = New MemoEdit()
+        Me._buttonSave = New SimpleButton() With {.Text = "_buttonSave"}
+        Me._buttonClose = New SimpleButton() With {.Text = "_buttonClose"}
+        Me._buttonPrintInvoice = New SimpleButton() With {.Text = "_buttonPrintInvoice"}
+        Me._buttonUydsOpen = New SimpleButton() With {.Text = "_buttonUydsOpen"}
+        Me._buttonCreateTask = New SimpleButton() With {.Text = "_buttonCreateTask"}
+        Me._buttonShowTask = New SimpleButton() With {.Text = "_buttonShowTask"}
+        Dim flow As New FlowLayoutPanel() With {.Dock = DockStyle.Fill}
+        flow.Controls.AddRange(New Control() {Me._textInvoiceNo, Me._dateInvoice, Me._dateCollection, Me._dateLevelApproval, Me._dateMunicipalityIssue, Me._dateMunicipalityApproval, Me._dateMalmudurluk, Me._textCollectionAmount, Me._memoNotes, Me._buttonSave, Me._buttonClose, Me._buttonPrintInvoice, Me._buttonUydsOpen, Me._buttonCreateTask, Me._buttonShowTask})
+        Me._groupMain.Controls.Add(flow)
+        Me.DetailGrid = Me.NewGrid(Me.DetailGridView)
+        Me._columnFile1 = New DevExpress.XtraGrid.Columns.GridColumn() With {.Name = "_columnFile1", .Visible = True}
+        Me._itemButtonEdit = New DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit()
+        Me._columnFile1.ColumnEdit = Me._itemButtonEdit
+        Me.DetailGrid.RepositoryItems.Add(Me._itemButtonEdit)
+        Me.DetailGridView.Columns.Add(Me._columnFile1)
+        Me._gridTasks = Me.NewGrid(Me._gridViewTasks)
+        Me._gridDeductions = Me.NewGrid(Me._gridViewDeductions)
+        Me._gridOtherDeductions = Me.NewGrid(Me._gridViewOther)
+        Me._gridFiles = Me.NewGrid(Me._gridViewFiles)
+        Me._vGridDates = New VGridControl() With {.Dock = DockStyle.Fill}
+        Me._vGridExtraInfo = New VGridControl() With {.Dock = DockStyle.Fill}
+        Me._repositoryText = New DevExpress.XtraEditors.Repository.RepositoryItemTextEdit()
+        Me._repositoryCheck = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit()
+        Me._repositoryCombo = New DevExpress.XtraEditors.Repository.RepositoryItemComboBox()
+        Me._repositoryNote = New DevExpress.XtraEditors.Repository.RepositoryItemTextEdit()
+        Me._repositoryDate = New DevExpress.XtraEditors.Repository.RepositoryItemDateEdit()
+        Me._vGridExtraInfo.RepositoryItems.AddRange(New DevExpress.XtraEditors.Repository.RepositoryItem() {Me._repositoryText, Me._repositoryCheck, Me._repositoryCombo, Me._repositoryNote, Me._repositoryDate})
+        Me._buttonNewTask = New SimpleButton() With {.Text = "_buttonNewTask", .Dock = DockStyle.Top}
+        Me.RefreshButton = New SimpleButton() With {.Text = "RefreshButton", .Dock = DockStyle.Top}
+        Me._accordionMain = New DevExpress.XtraBars.Navigation.AccordionControl() With {.Dock = DockStyle.Fill}
+        Me._accordionElementTasks = Me.NewElement(Me._accordionContainer1, "_accordionElementTasks", Me._gridTasks)
+        Me._accordionContainer1.Controls.Add(Me._buttonNewTask)
+        Me._accordionElementDeductions = Me.NewElement(Me._accordionContainer2, "_accordionElementDeductions", Me._gridDeductions)
+        Me._accordionElementLabCari = Me.NewElement(Me._accordionContainer3, "_accordionElementLabCari", Me._gridOtherDeductions)
+        Me._accordionContainer3.Controls.Add(Me.RefreshButton)
+        Me._accordionElementDates = Me.NewElement(Me._accordionContainer4, "_accordionElementDates", Me._vGridDates)
+        Me._accordionElementExtraInfo = Me.NewElement(Me._accordionContainer5, "_accordionElementExtraInfo", Me._vGridExtraInfo)
+        Me._accordionElementCreateDoc = Me.NewElement(Me._accordionContainer6, "_accordionElementCreateDoc", Me._gridFiles)
+        Me._accordionMain.Elements.AddRange(New DevExpress.XtraBars.Navigation.AccordionControlElement() {Me._accordionElementTasks, Me._accordionElementDeductions, Me._accordionElementLabCari, Me._accordionElementDates, Me._accordionElementExtraInfo, Me._accordionElementCreateDoc})
+        Me._dockManager = New DevExpress.XtraBars.Docking.DockManager(Me._components) With {.Form = Me}
+        Me._dockPanel1 = New DevExpress.XtraBars.Docking.DockPanel() With {.Name = "_dockPanel1", .Dock = DevExpress.XtraBars.Docking.DockingStyle.Right, .Width = 350}
+        Me._dockPanel1.Controls.Add(Me._accordionMain)
+        Me._dockManager.RootPanels.Add(Me._dockPanel1)
+        Me._contextMenuMain = New ContextMenuStrip(Me._components)
+        Me._menuCreateDoc = New ToolStripMenuItem("_menuCreateDoc")
+        Me._menuTasks = New ToolStripMenuItem("_menuTasks")
+        Me._menuDeductions = New ToolStripMenuItem("_menuDeductions")
+        Me._menuLabCariMovements = New ToolStripMenuItem("_menuLabCariMovements")
+        Me._menuBuildingDates = New ToolStripMenuItem("_menuBuildingDates")
+        Me._menuUserCredentials = New ToolStripMenuItem("_menuUserCredentials")
+        Me._contextMenuMain.Items.AddRange(New ToolStripItem() {Me._menuCreateDoc, Me._menuTasks, Me._menuDeductions, Me._menuLabCariMovements, Me._menuBuildingDates, Me._menuUserCredentials})
+        Me._groupMain.ContextMenuStrip = Me._contextMenuMain
+        Me.MainGrid = Me._vGridProgressInfo
+        Me.GorevOlustur = Me._vGridProgressInfo
+        Me.MainRibbon = Me._vGridProgressInfo
+        Me.cb45562f655c98c060b3eb38471d40eb0 = Me._vGridProgressInfo
+        Me.c1ccc0448d64966de376df6f41638c31a = Me._rowTotal
+        Me.c3f32c4649c89c3dce15d0b4fb6db82e0 = Me._idRow
+        Me.LinkedGrid = Me._vGridDates
+        Me.ce67f42ec9b5231e568837d889d9136de = Me._vGridDates
+        Me.c957da7f1b8ca41fc078a18b4f1c36507 = Me._vGridExtraInfo
+        Me.c8199bf790fc09ee826b1e198cd01ffe3 = Me._repositoryText
+        Me.cd83c9b23ef5f60e653e0fab4e2632219 = Me._repositoryCheck
+        Me.c91a7a6df830b69476d61eda53f3c55b7 = Me._repositoryCombo
+        Me.cbe5d34d3e639658997f7431a15be1ed4 = Me._repositoryNote
+        Me.cb226023c9453fd6e3e6d98301a81e036 = Me._repositoryDate
+        Me.codeEdit = Me._textInvoiceNo
+        Me.Edit1 = Me._textInvoiceNo
+        Me.valueEdit = Me._dateInvoice
+        Me.Edit2 = Me._dateInvoice
+        Me.amountEdit1 = Me._dateCollection
+        Me.Edit3 = Me._dateCollection
+        Me.amountEdit2 = Me._dateLevelApproval
+        Me.Edit4 = Me._dateLevelApproval
+        Me.amountEdit3 = Me._dateMunicipalityIssue
+        Me.Edit5 = Me._dateMunicipalityIssue
+        Me.amountEdit4 = Me._dateMunicipalityApproval
+        Me.Edit6 = Me._dateMunicipalityApproval
+        Me.amountEdit5 = Me._dateMalmudurluk
+        Me.Edit7 = Me._dateMalmudurluk
+        Me.DueDateEdit2 = Me._dateMalmudurluk
+        Me.textEdit1 = Me._textCollectionAmount
+        Me.Edit8 = Me._textCollectionAmount
+        Me.textEdit2 = Me._memoNotes
+        Me.CloseItem = Me._buttonSave
+        Me.ActionItem1 = Me._buttonPrintInvoice
+        Me.PrintInvoiceButton = Me._buttonPrintInvoice
+        Me.OpenUydsButton = Me._buttonUydsOpen
+        Me.PaymentEdit = Me._buttonCreateTask
+        Me.AddButton = Me._buttonCreateTask
+        Me.CreateTaskButton = Me._buttonCreateTask
+        Me.PaymentCheck = Me._buttonShowTask
+        Me.EditButton = Me._buttonShowTask
+        Me.ShowTaskButton = Me._buttonShowTask
+        Me.ce94ad50b4b1b0e2719cca1472f6c2c67 = Me._buttonNewTask
+        Me.DockManager = Me._dockManager
+        Me.DockPanel1 = Me._dockPanel1
+        Me.UserInfoItem = Me._dockPanel1
+        Me.AmountEdit = Me._dockPanel1
+        Me.EditPanel = Me._groupMain
+        Me.cbda44fb4a701b0b57cc82f96209c5088 = Me._groupMain
+        Me.MenuBar = Me._contextMenuMain
+        Me.c6b0393348c0676385749b5f245b89609 = Me._contextMenuMain
+        Me.RecordsView = Me._gridViewOther
+        Me.DocumentsView = Me._gridViewFiles
+        Me.SourceEdit = Me.DetailGridView
+        Me.SubGrid = Me.DetailGridView
+        Me.c1fe0bb7bb01f3a136de149538e608f4b = Me.DetailGridView
+        Me.ItemColumn = Me._columnFile1
+        Me.ItemButtonEdit = Me._itemButtonEdit
+        Me.IdRow = Me._idRow
+        Me.cb3affb188210fae7946df382d3425a6c = Me._gridViewTasks
+        Me.ce057466012f904963cbffc07ef1f2adc = Me._gridTasks
+        Me.cb2a3f43c62de65c366cf7e32042dc926 = Me._gridDeductions
+        Me.c3bd2a7a4fbe41d3b0b4015a79f7ec5ee = Me._gridViewDeductions
+        Me.ce6d3db5d4e762b20dce039543ceeee7a = Me._gridOtherDeductions
+        Me.cd6e53452b957cef5661b4ddeca00d555 = Me._accordionElementTasks
+        Me.c912a949ccc7d1487cca8b8a191541803 = Me._accordionElementDeductions
+        Me.c241bcb64962d5cda3452a176549a55b0 = Me._accordionElementLabCari
+        Me.ca95936c55443dd2ed3a5560d5ec85297 = Me._accordionElementDates
+        Me.cef2361e15fb21d5fefc91f6b8d6d4358 = Me._accordionElementExtraInfo
+        Me.Controls.Add(Me.DetailGrid)
+        Me.Controls.Add(Me._vGridProgressInfo)
+        Me.Controls.Add(Me._groupMain)
+        Me.Controls.Add(Me._dockPanel1)
+        Me._vGridProgressInfo.Dock = DockStyle.Top
+        Me._vGridProgressInfo.Height = 250
+        Me.ClientSize = New System.Drawing.Size(1100, 700)
+        Me.Text = "MainForm4"
+        AddHandler Me.Load, AddressOf Me.GenerateReport
+        AddHandler Me.FormClosing, AddressOf Me.HandleFormClosing
+        AddHandler Me._buttonClose.Click, AddressOf Me.HandleFormLoad
+        AddHandler Me._buttonSave.Click, AddressOf Me.ConfirmAndClose
+        AddHandler Me._buttonUydsOpen.Click, AddressOf Me.OnFormLoad
+        AddHandler Me._buttonPrintInvoice.Click, AddressOf Me.ApplyWindowState
+        AddHandler Me._buttonCreateTask.Click, AddressOf Me.OnAddButtonClick
+        AddHandler Me._buttonShowTask.Click, AddressOf Me.OnEditButtonClick
+        AddHandler Me._buttonNewTask.Click, AddressOf Me.OpenEditDialog
+        AddHandler Me.RefreshButton.Click, AddressOf Me.OnRefreshClick
+        AddHandler Me._gridViewTasks.DoubleClick, AddressOf Me.ShowConfirmAndReload
+        AddHandler Me._gridViewFiles.DoubleClick, AddressOf Me.SaveRecord
+        AddHandler Me._vGridProgressInfo.ValidatingEditor, AddressOf Me.ValidateGridEditor
+        AddHandler Me._vGridProgressInfo.Resize, AddressOf Me.CalculateBalance
+        AddHandler Me._accordionMain.ExpandStateChanged, AddressOf Me.OnExpandStateChanged
+        AddHandler Me.DetailGridView.CellValueChanged, AddressOf Me.OnCellValueChanged
+        AddHandler Me.DetailGridView.RowDeleted, AddressOf Me.OnRowDeleted
+        AddHandler Me.DetailGridView.RowUpdated, AddressOf Me.OnRowObjectChanged
+        AddHandler Me.DetailGridView.ValidateRow, AddressOf Me.OnValidateRow
+        AddHandler Me._itemButtonEdit.ButtonPressed, AddressOf Me.OnSaveButtonPressed
+    End Sub
 End Class

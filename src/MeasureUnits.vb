@@ -1,5 +1,5 @@
 Friend NotInheritable Class MeasureUnits
-    Public Shared Function CreateList() As List(Of HtmlAgilityPack.HtmlNode)
-        Return New List(Of HtmlAgilityPack.HtmlNode)()
+    Public Shared Function CreateList() As List(Of PageScraper.ContactDetails)
+        Return New List(Of PageScraper.ContactDetails)()
     End Function
 End Class

@@ -109,6 +109,13 @@ Partial Public NotInheritable Class PageScraper
         Group92 = 92
         Group93 = 93
         Group94 = 94
+        Goruntu = 100
+        Telefon = 101
+        DigerEkipmanlar = 102
+        Aydinlatma = 103
+        Guvenlik = 104
+        Aglanti = 105
+        Yazdirma = 106
     End Enum
 
     ''' <summary>
@@ -203,6 +210,7 @@ Partial Public NotInheritable Class PageScraper
     Enum ResponseKind As Integer
         Primary = 1
         Secondary = 2
+        Yaslandirma = 3
     End Enum
 
     Structure ContactDetails
@@ -281,7 +289,14 @@ Partial Public NotInheritable Class PageScraper
         ''' This array is Nothing until assigned, so check for that before reading its Length.
         ''' </summary>
         Dim FileNames() As String
+        Dim Mode As Integer
+        Dim Total As Integer
+        Dim CurrentState As NavigatorState
     End Structure
+
+    Enum NavigatorState As Integer
+        Checking = 1
+    End Enum
 
 
     Enum ItemKind As Integer
@@ -341,6 +356,20 @@ Partial Public NotInheritable Class PageScraper
         JeolojiMuhendisi = 40
         JeoFizikMuhendisi = 41
         Diger = 99
+        Kameralar = 100
+        Ekranlar = 101
+        Bariyerler = 102
+        Sway = 103
+        Telefon = 104
+        MeydanTelefonu = 105
+        SeriTelefonu = 106
+        SeriTablet = 107
+        Yazici = 108
+        OgrenciNfc = 109
+        Radyo = 110
+        RadarVideoBirlestirme = 111
+        ReleProgram = 112
+        UpsDosyasi = 113
     End Enum
 
 End Class

@@ -2,9 +2,6 @@ Friend NotInheritable Class PhotoHolder080
     Public Shared Function ToText(value As Object) As String
         Return CStr(value)
     End Function
-    Public Shared Function Extract(text As String, start As Integer, length As Integer) As String
-        Return Mid(text, start, length)
-    End Function
     Public Shared Function Apply(value As Object) As String
         Return CStr(value)
     End Function

@@ -1,5 +1,5 @@
 Friend NotInheritable Class PhotoHolder125
-    Public Shared Sub Invoke(Of TKey, TValue)(dictionary As Dictionary(Of TKey, TValue), key As TKey, value As TValue)
+    Public Shared Sub Invoke(dictionary As IDictionary, key As Object, value As Object)
         dictionary.Add(key, value)
     End Sub
 End Class

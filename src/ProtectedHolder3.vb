@@ -1,8 +1,8 @@
 Friend NotInheritable Class ProtectedHolder3
-    Public Shared Sub Execute(edit As DevExpress.XtraEditors.BaseEdit, value As Object)
+    Public Shared Sub Execute(edit As Object, value As Object)
         edit.EditValue = value
     End Sub
-    Public Shared Sub Run(edit As DevExpress.XtraEditors.BaseEdit, value As Object)
+    Public Shared Sub Run(edit As Object, value As Object)
         edit.EditValue = value
     End Sub
 End Class
