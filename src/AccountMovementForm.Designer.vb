@@ -568,6 +568,14 @@ Partial Public NotInheritable Class AccountMovementForm
         CType(Me.LocationLookUpEdit, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.LocationLookUpView, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
+        AddHandler Me.ShowButton.Click, AddressOf Me.OnRefreshRequested
+        AddHandler Me.NewButton.Click, AddressOf Me.OnAddRecordClick
+        AddHandler Me.AddMemberButton.Click, AddressOf Me.OnEditSettingsClick
+        AddHandler Me.DeleteMenuItem.Click, AddressOf Me.OnDeleteRecordClick
+        AddHandler Me.MainGridView.PopupMenuShowing, AddressOf Me.OnGridPopupMenuShowing
+        AddHandler Me.MainGridView.ValidateRow, AddressOf Me.OnValidateRecordRow
+        AddHandler Me.Load, AddressOf Me.OnFormLoadConfigureGrid
+        AddHandler Me.FormClosing, AddressOf Me.OnFormClosingSaveLayout
 
     End Sub
 

@@ -427,6 +427,7 @@ Partial NotInheritable Class ComponentHostForm
             InstanceHolder164.Apply(PopupMenu2)
             SharedHolder09.Apply(Me, EmbeddedData.ReadInt32(90372) <> 0)
             InstanceHolder083.Apply(Me)
+            JoinControls()
         Catch ex As System.Exception
             ExceptionReporter.HandleFormError(ex, Me, resources)
             Throw

@@ -1,15 +1,15 @@
 Partial Public NotInheritable Class ComponentHostForm
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Friend WithEvents FilterGroup As DevExpress.XtraEditors.GroupControl
+    Friend FilterGroup As DevExpress.XtraEditors.GroupControl
     Friend WithEvents SummaryGroup As DevExpress.XtraEditors.GroupControl
     Friend WithEvents DataGrid As DevExpress.XtraGrid.GridControl
     Friend WithEvents DataGridView As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents RefreshButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents StartDateEdit As DevExpress.XtraEditors.DateEdit
+    Friend StartDateEdit As DevExpress.XtraEditors.DateEdit
     Friend WithEvents CloseButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents StatusLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents EndDateEdit As DevExpress.XtraEditors.DateEdit
+    Friend EndDateEdit As DevExpress.XtraEditors.DateEdit
     Friend WithEvents ToolbarManager As DevExpress.XtraBars.BarManager
     Friend WithEvents TopDock As DevExpress.XtraBars.BarDockControl
     Friend WithEvents BottomDock As DevExpress.XtraBars.BarDockControl

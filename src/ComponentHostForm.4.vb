@@ -10,7 +10,7 @@ Partial Public NotInheritable Class ComponentHostForm
 #Region "Active Page Kayıt ve Çağır Yönetimi"
 
     Friend WithEvents ResultGrid As DevExpress.XtraGrid.Views.Grid.GridView
-    Friend WithEvents CellEditor As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
+    Friend CellEditor As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
     Private Sub HandleFormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
         ' The layout key is the form text plus the selected id, so each record keeps its own
         ' layout. The save key and flags must match the ones used in HandleFormShown.
@@ -24,8 +24,8 @@ Partial Public NotInheritable Class ComponentHostForm
 
 
 #Region "Ribbon - MenuButtonItem Yönetimi"
-    Friend Shadows WithEvents ContextMenu As DevExpress.XtraBars.PopupMenu
-    Friend WithEvents QuickRadialMenu As DevExpress.XtraBars.Ribbon.RadialMenu
+    Friend Shadows ContextMenu As DevExpress.XtraBars.PopupMenu
+    Friend QuickRadialMenu As DevExpress.XtraBars.Ribbon.RadialMenu
     Friend WithEvents ShowItemButton As DevExpress.XtraBars.BarButtonItem
 #End Region
 

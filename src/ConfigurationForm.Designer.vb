@@ -35,7 +35,7 @@ Partial Public NotInheritable Class ConfigurationForm
         Me.lblAccount = New DevExpress.XtraEditors.LabelControl()
         Me.btnEditJournal = New DevExpress.XtraEditors.ButtonEdit()
         Me.cmbType = New DevExpress.XtraEditors.ComboBoxEdit()
-        Me.dlgOpenFile = New DevExpress.XtraEditors.XtraOpenFileDialog(Me._components)
+        Me.OptionEdit = New DevExpress.XtraEditors.XtraOpenFileDialog(Me._components)
         CType(Me.grpButtons, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.grpButtons.SuspendLayout()
         CType(Me.dockManagerMain, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -342,9 +342,9 @@ Partial Public NotInheritable Class ConfigurationForm
         Me.cmbType.Size = New System.Drawing.Size(179, 20)
         Me.cmbType.TabIndex = 1
         '
-        'dlgOpenFile
+        'OptionEdit
         '
-        Me.dlgOpenFile.FileName = ""
+        Me.OptionEdit.FileName = ""
         '
         'ConfigurationForm
         '
@@ -375,6 +375,12 @@ Partial Public NotInheritable Class ConfigurationForm
         CType(Me.btnEditJournal.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.cmbType.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
+        AddHandler Me.btnOk.Click, AddressOf Me.HandleExportClick
+        AddHandler Me.btnPrint.Click, AddressOf Me.OnDeleteClick
+        AddHandler Me.btnCancel.Click, AddressOf Me.OnFormShown
+        AddHandler Me.btnReference.Click, AddressOf Me.OnOpenDialogClick
+        AddHandler Me.btnOperation.Click, AddressOf Me.OnRefreshClick
+        AddHandler Me.btnEditJournal.ButtonPressed, AddressOf Me.OnActionButtonPressed
 
     End Sub
 End Class

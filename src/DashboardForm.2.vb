@@ -31,6 +31,10 @@ Partial Public NotInheritable Class DashboardForm
         End Try
     End Sub
 
+    Private Sub PopulateTaskGrid()
+        Throw New NotSupportedException("DashboardForm.PopulateTaskGrid: the query of the pending progress payments is not part of the program's source.")
+    End Sub
+
 #End Region
 
     Private Sub HandleFormClosing(e As Object, o As FormClosingEventArgs)

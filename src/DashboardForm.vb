@@ -10,7 +10,7 @@ Partial Public NotInheritable Class DashboardForm
 
     Friend WithEvents _accordionElement9 As DevExpress.XtraBars.Navigation.AccordionControlElement
     Friend WithEvents _gridControl As DevExpress.XtraGrid.GridControl
-    Friend WithEvents _gridViewHakedis As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents gvListe As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents _gridColumn1 As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents _gridColumn2 As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents _gridColumn3 As DevExpress.XtraGrid.Columns.GridColumn
@@ -120,6 +120,22 @@ Partial Public NotInheritable Class DashboardForm
 
         PopulateTaskGrid()
     End Sub
+
+    Private Enum Formcagir
+        Hak_Beklemeler
+    End Enum
+
+    Private ReadOnly oran As Date = Date.Today
+
+    Private Shared Function GetFormText(ByVal form As Formcagir) As String
+        Return form.ToString().Replace("_", " ")
+    End Function
+
+    Private Shared ReadOnly Property AuthCredentials As ExportContext.SessionCredentials
+        Get
+            Return ExportContext.AuthCredentials
+        End Get
+    End Property
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Shared Sub TrackWeakReference(ByVal value As Object)

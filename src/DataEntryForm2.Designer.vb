@@ -50,6 +50,37 @@ Partial Public NotInheritable Class DataEntryForm2
             Me.GridColumn10 = New DevExpress.XtraGrid.Columns.GridColumn()
             Me.RepositoryItemMemoEdit1 = New DevExpress.XtraEditors.Repository.RepositoryItemMemoEdit()
             Me.GridColumn11 = New DevExpress.XtraGrid.Columns.GridColumn()
+            _groupControlAlt = GroupControl1
+            _deleteButton = SimpleButton1
+            _exitButton = SimpleButton2
+            _saveButton = SimpleButton3
+            btnExport = SimpleButton1
+            btnPrint = SimpleButton4
+            _dateEdit = DateEdit1
+            dtDocumentDate = DateEdit1
+            lkpOption = SearchLookUpEdit3
+            OptionsEditor = SearchLookUpEdit3
+            slkPrimary = SearchLookUpEdit2
+            FirstEditor = SearchLookUpEdit2
+            slkSecondary = SearchLookUpEdit1
+            SecondEditor = SearchLookUpEdit1
+            cmbCode = ComboBoxEdit2
+            rgSource = ComboBoxEdit1
+            ModeSelector = ComboBoxEdit1
+            chkOption = CheckEdit1
+            txtDescription = MemoEdit1
+            txtReference = SpinEdit1
+            SelectedValue = SpinEdit1
+            txtOwner = LabelControl5
+            txtNote = LabelControl6
+            MainView = MemoEdit2
+            MainGrid = GridControl1
+            AddHandler Load, AddressOf HandleFormLoad
+            AddHandler OptionsEditor.EditValueChanged, AddressOf HandleLoad
+            AddHandler btnExport.Click, AddressOf HandleExportClick
+            AddHandler _exitButton.Click, AddressOf HandleCloseClick
+            AddHandler btnPrint.Click, AddressOf HandlePrintClick
+            AddHandler ModeSelector.SelectedIndexChanged, AddressOf HandleModeChanged
             CType(Me.GroupControl1, System.ComponentModel.ISupportInitialize).BeginInit()
             Me.GroupControl1.SuspendLayout()
             CType(Me.GroupControl2, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -567,4 +598,34 @@ Partial Public NotInheritable Class DataEntryForm2
             Throw
         End Try
     End Sub
+
+    Friend WithEvents GroupControl1 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GroupControl2 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GroupControl3 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents SimpleButton1 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SimpleButton2 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SimpleButton3 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SimpleButton4 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents CheckEdit1 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents ComboBoxEdit1 As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents ComboBoxEdit2 As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents LabelControl1, LabelControl2, LabelControl3, LabelControl4, LabelControl5, LabelControl6, LabelControl7, LabelControl8, LabelControl9, LabelControl10, LabelControl11, LabelControl12 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents SearchLookUpEdit1, SearchLookUpEdit2, SearchLookUpEdit3 As DevExpress.XtraEditors.SearchLookUpEdit
+    Friend WithEvents SearchLookUpEdit1View, SearchLookUpEdit2View, SearchLookUpEdit3View, GridView1 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents GridColumn1, GridColumn2, GridColumn3, GridColumn4, GridColumn5, GridColumn6, GridColumn7, GridColumn8, GridColumn9, GridColumn10, GridColumn11 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents MemoEdit1 As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents MemoEdit2 As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents DateEdit1 As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents SpinEdit1 As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents GridControl1 As DevExpress.XtraGrid.GridControl
+    Friend WithEvents RepositoryItemMemoEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemMemoEdit
+    Friend WithEvents btnExport, btnPrint As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents dtDocumentDate As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents lkpOption, OptionsEditor, slkPrimary, FirstEditor, slkSecondary, SecondEditor As DevExpress.XtraEditors.SearchLookUpEdit
+    Friend WithEvents cmbCode, rgSource, ModeSelector As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents chkOption As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents txtDescription, MainView As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents txtReference, SelectedValue As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents txtOwner, txtNote As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents MainGrid As DevExpress.XtraGrid.GridControl
 End Class

@@ -31,7 +31,6 @@ Partial Public NotInheritable Class DataEntryForm2
     Friend WithEvents _idLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _label5 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _daySpinEdit As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents _groupControl3 As DevExpress.XtraEditors.GroupControl
     Friend WithEvents _commentGrid As DevExpress.XtraGrid.GridControl
     Friend WithEvents _commentGridView As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents _commentColumn1 As DevExpress.XtraGrid.Columns.GridColumn

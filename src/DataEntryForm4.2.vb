@@ -724,6 +724,33 @@ Partial Public NotInheritable Class DataEntryForm4
         InstanceHolder164.Invoke(Me.repoPictureMain)
         EnabledSetter.Invoke(Me.contextMenuMain, EmbeddedData.ReadInt32(94072) <> 0)
         SharedHolder09.Invoke(Me, EmbeddedData.ReadInt32(94076) <> 0)
+        Me.ListComboBox = Me.cboFilter
+        Me.CaseTypeLookUp = Me.cboFilter
+        Me.PeriodComboBox = Me.cboType
+        Me.PeriodSpinEdit = Me.cboType
+        Me.DetailCheckEdit = Me.chkOption
+        Me.ResetProgressButton = Me.btnReset
+        Me.GridViewImalatlar = Me.gridViewAttachments
+        Me.DocumentGridView = Me.gridViewAttachments
+        Me.MainGrid = Me.gridDetails
+        Me.MainGridView = Me.gridViewDetails
+        Me.SummaryGrid = Me.gridMain
+        Me.SummaryGridView = Me.gridViewMain
+        Me.RowPopupMenu = Me.contextMenuMain
+        Me.PopupButton1 = Me.menuItem1
+        Me.PopupButton2 = Me.menuItem2
+        AddHandler Me.Load, AddressOf Me.HandleLoad
+        AddHandler Me.Load, AddressOf Me.HandleFormLoad
+        AddHandler Me.Load, AddressOf Me.ValidateAccess
+        AddHandler Me.Shown, AddressOf Me.HandleShown
+        AddHandler Me.btnApply.Click, AddressOf Me.OnRefreshClick
+        AddHandler Me.btnReset.Click, AddressOf Me.ConfirmAndRefresh
+        AddHandler Me.menuItem1.Click, AddressOf Me.OpenDetail
+        AddHandler Me.menuItem2.Click, AddressOf Me.ShowEntryDialog
+        AddHandler Me.gridViewDetails.PopupMenuShowing, AddressOf Me.OnGridPopupMenuShowing
+        AddHandler Me.gridViewDetails.DoubleClick, AddressOf Me.ShowSummaryForm
+        AddHandler Me.gridViewAttachments.DoubleClick, AddressOf Me.ShowPreview
+        AddHandler Me.gridViewMain.CellValueChanged, AddressOf Me.OnCellValueChanged
     End Sub
 
     ''' <summary>
@@ -796,4 +823,10 @@ Partial Public NotInheritable Class DataEntryForm4
     Friend WithEvents contextMenuMain As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents menuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents menuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Private CaseTypeLookUp, PeriodSpinEdit As DevExpress.XtraEditors.ComboBoxEdit
+    Private DetailCheckEdit As DevExpress.XtraEditors.CheckEdit
+    Private DocumentGridView, SummaryGridView As DevExpress.XtraGrid.Views.Grid.GridView
+    Private SummaryGrid As DevExpress.XtraGrid.GridControl
+    Private RowPopupMenu As System.Windows.Forms.ContextMenuStrip
+    Private PopupButton1, PopupButton2 As System.Windows.Forms.ToolStripMenuItem
 End Class

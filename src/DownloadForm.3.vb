@@ -68,8 +68,8 @@ Partial Public NotInheritable Class DownloadForm
             ' download state while the transfer runs.
             ControlEnabler.SetEnabled(DownloadButton, EmbeddedData.ReadInt32(18544) <> 0)
             ControlEnabler.SetEnabled(OptionsPanel, EmbeddedData.ReadInt32(18548) <> 0)
-            ProtectedHolder125.SetState(ProgressLabel, EmbeddedData.ReadInt32(18552) <> 0)
-            InstanceHolder332.SetText(ProgressLabel, StringTable.GetString(97953))
+            ProtectedHolder125.SetState(DownloadStatusLabel, EmbeddedData.ReadInt32(18552) <> 0)
+            InstanceHolder332.SetText(DownloadStatusLabel, StringTable.GetString(97953))
 
             ProtectedHolder125.SetState(DownloadProgress, EmbeddedData.ReadInt32(18556) <> 0)
             ProtectedHolder149.StartDownload(_webClient, downloadUri, _downloadedFile)
@@ -86,7 +86,7 @@ Partial Public NotInheritable Class DownloadForm
 
     ''' <summary>
     ''' Writes a message containing e and _appName into the downloaded file, then exports. The
-    ''' success and catch paths have no Return, so both give the default False.
+    ''' success path returns the export's result; the catch path gives the default False.
     ''' </summary>
     Private Function ReportDownloadResult(ByVal e As String) As Boolean
         Try
@@ -119,7 +119,7 @@ Partial Public NotInheritable Class DownloadForm
                 ' Written before ExportData(e), so the export runs only after the file holds this
                 ' text.
                 AccessFlags.WriteText(_downloadedFile, mesaj)
-                ExportData(e)
+                Return ExportData(e)
 
             Else
                 MessageBoxHelper.Show(StringTable.GetString(98997), CType(EmbeddedData.ReadInt32(18632), MsgBoxStyle), SessionSettings.Value)
@@ -131,7 +131,7 @@ Partial Public NotInheritable Class DownloadForm
             InstanceHolder252.SetError(ex)
             Dim s = MessageBoxHelper.Show(NickelHolder.Concat(StringTable.GetString(99078), InstanceHolder403.GetMessage(ex)), CType(EmbeddedData.ReadInt32(18640), MsgBoxStyle), StringTable.GetString(99131))
 
-            InstanceHolder332.SetText(ResultLabel, InstanceHolder02.GetText(EmbeddedData.ReadInt32(18644)))
+            InstanceHolder332.SetText(ProgressLabel, InstanceHolder02.GetText(EmbeddedData.ReadInt32(18644)))
             SharedInstanceHolder121.ClearError()
         End Try
     End Function

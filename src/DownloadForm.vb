@@ -52,4 +52,11 @@ Partial Public NotInheritable Class DownloadForm
     Friend WithEvents ContentPanel As DevExpress.XtraEditors.PanelControl
 
     Friend WithEvents NoteLabel As DevExpress.XtraEditors.LabelControl
+
+    Public Sub New()
+        InitializeComponent()
+        _webClient = New Net.WebClient()
+        AddHandler _webClient.DownloadProgressChanged, AddressOf OnDownloadProgressChanged
+        AddHandler _webClient.DownloadFileCompleted, AddressOf OnDownloadCompleted
+    End Sub
 End Class

@@ -586,6 +586,14 @@ Partial Public NotInheritable Class GridForm2
             InstanceHolder164.Apply(SingletonHolder07.Apply(Me.CheckEdit1))
             EnabledSetter.Apply(Me.ContextMenuStrip1, EmbeddedData.ReadInt32(71248) <> 0)
             SharedHolder09.Apply(Me, EmbeddedData.ReadInt32(71252) <> 0)
+            AddHandler Me.SimpleButton1.Click, AddressOf Me.OnRefreshClick
+            AddHandler Me.CheckEdit1.CheckedChanged, AddressOf Me.OnStatusCheckClick
+            AddHandler Me.GridView1.CellValueChanged, AddressOf Me.OnCellValueChanged
+            AddHandler Me.GridView1.PopupMenuShowing, AddressOf Me.OnGridPopupMenuShowing
+            AddHandler Me.GridView1.DoubleClick, AddressOf Me.SaveProgressRecord
+            AddHandler Me.ToolStripMenuItem1.Click, AddressOf Me.OpenEditDialog
+            AddHandler Me.FormClosing, AddressOf Me.OnFormClosing
+            AddHandler Me.Shown, AddressOf Me.OnFormShown
         Catch ex As Exception
             ExceptionReporter.Report(ex, Me, ruleExpression1, ruleExpression2, ruleExpression3, ruleExpression4, formatRule1, formatRule2, formatRule3, formatRule4, resources)
             Throw

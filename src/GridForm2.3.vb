@@ -26,7 +26,7 @@ Partial Public NotInheritable Class GridForm2
 
     Private Sub OnStatusCheckClick(sender As Object, e As EventArgs)
 
-        If SecimleFiltreleToolStripMenuItem.CheckState = EmbeddedData.ReadInt32(71304) Then
+        If CheckEdit1.CheckState = EmbeddedData.ReadInt32(71304) Then
             GridView1.ActiveFilterString = StringTable.GetString(354886)
         Else
             GridView1.ActiveFilter.Clear()
@@ -70,13 +70,13 @@ Partial Public NotInheritable Class GridForm2
 
     Private Sub OpenEditDialog(sender As Object, e As EventArgs)
 
-        Dim frm = New EditDialog(GridView1, GridView1.GetFocusedDataRow(), "")
+        Dim frm = New EditDialog(GridView1, GridView1.FocusedColumn, "")
 
         Dim dr As DialogResult = frm.ShowDialog()
 
     End Sub
 
-    Private Sub OpenNewDialog(sender As Object, e As EventArgs) Handles TabloÖzellikleriToolStripMenuItem.Click
+    Private Sub OpenNewDialog(sender As Object, e As EventArgs) Handles ToolStripMenuItem2.Click
 
         Dim frm = New EditDialog(GridView1, Nothing, "")
 

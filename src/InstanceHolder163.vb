@@ -1,5 +1,5 @@
 Friend NotInheritable Class InstanceHolder163
-    Public Shared Sub Execute(properties As DevExpress.XtraEditors.Repository.RepositoryItemLookUpEditBase, member As String)
+    Public Shared Sub Execute(properties As DevExpress.XtraEditors.Repository.RepositoryItemCheckedComboBoxEdit, member As String)
         properties.ValueMember = member
     End Sub
 End Class

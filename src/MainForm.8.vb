@@ -124,8 +124,8 @@ Partial Public NotInheritable Class MainForm
             For i As Integer = EmbeddedData.ReadInt32(3056) To PhotoHolder104.Invoke(PhotoHolder086.Invoke(LayoutControl2)) - EmbeddedData.ReadInt32(3060) Step EmbeddedData.ReadInt32(3088)
                 If PhotoHolder073.Call(SharedHolder792.Call(
                         SharedHolder048.Call(SharedInstanceHolder040.Invoke(Xenon.Invoke(SharedInstanceHolder133.Invoke(PhotoHolder086.Invoke(LayoutControl2), i))), control, EmbeddedData.ReadInt32(3064) <> 0) = EmbeddedData.ReadInt32(3068),
-                        SharedHolder051.Map(trueondeger, SlotHolder011.Call(LayoutHost.Invoke(SharedInstanceHolder133.Invoke(PhotoHolder086.Invoke(LayoutControl2), i)), TextFormatter.Call(ResourceStrings2.GetString2(21525), value, ResourceStrings2.GetString2(21525)), CType(EmbeddedData.ReadInt32(3072), CompareMethod))),
-                        SharedHolder048.Call(LayoutHost.Invoke(SharedInstanceHolder133.Invoke(PhotoHolder086.Invoke(LayoutControl2), i)), value, EmbeddedData.ReadInt32(3076) <> 0) = EmbeddedData.ReadInt32(3080))) Then
+                        SharedHolder051.Map(trueondeger, SlotHolder011.Call(LayoutHost.Invoke(SharedInstanceHolder133.Invoke(PhotoHolder086.Invoke(LayoutControl2), i)), TextFormatter.Call(ResourceStrings2.GetString2(21525), value, ResourceStrings2.GetString2(21525)), CType(EmbeddedData.ReadInt32(3072), CompareMethod)),
+                        SharedHolder048.Call(LayoutHost.Invoke(SharedInstanceHolder133.Invoke(PhotoHolder086.Invoke(LayoutControl2), i)), value, EmbeddedData.ReadInt32(3076) <> 0) = EmbeddedData.ReadInt32(3080)))) Then
 
                     ' Only the first matching item is removed. Exit Try also leaves the loop, so
                     ' later matches are kept.

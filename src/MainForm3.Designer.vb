@@ -74,7 +74,7 @@ Partial NotInheritable Class MainForm3
             If (shouldDispose And &HFF) <> 0 Then
                 TypeHolder16.Invoke(Components)
             End If
-            SingletonHolder24.Execute(Me, disposing)
+            MyBase.Dispose(disposing)
         Catch ex As Exception
             ExceptionReporter.HandleFormError(ex, Me, disposing)
             Throw

@@ -41,6 +41,7 @@ Partial Public NotInheritable Class PageScraper
                     Dim i As Integer
                     Dim seviye1, seviye2, seviye3, seviye4, seviye5, seviye6 As Single
                     For Each kayir In emirTalimat
+                        seviye1 = 0 : seviye2 = 0 : seviye3 = 0 : seviye4 = 0 : seviye5 = 0 : seviye6 = 0
                         i += EmbeddedData.ReadInt32(205864)
                         If yuzde = EmbeddedData.ReadSingle(205868) Then
                             Dim seviye As Single = kayir.Seviyeonay

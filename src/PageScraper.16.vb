@@ -43,7 +43,7 @@ Partial Public NotInheritable Class PageScraper
             ' start marker removed. endPos is searched from startPos, so the end marker must
             ' come after the start marker.
             expectedCount = InstanceHolder402.Invoke(TypeHolder78.Call(RowValueConverter.Call(SharedHolder151.Call(html), startPos, endPos - startPos), ResourceStrings2.GetString2(784783), ""))
-            rows = ProtectedHolder83.Call(headerNodes, ResourceStrings2.GetString2(478941))
+            rows = ProtectedHolder83.Call(headerNodes, ResourceStrings2.GetString2(478941)).ToList()
             If rows.Count() > EmbeddedData.ReadInt32(208612) Then
                 If form.Navigator.Mode = EmbeddedData.ReadInt32(208616) Then
                     If SharedHolder1472.Invoke(_lastRefresh, Vortex.Invoke(ResourceStrings2.GetString2(796000))) > EmbeddedData.ReadInt32(208620) Then

@@ -26,6 +26,7 @@ Partial Public NotInheritable Class PageScraper
             If (If(InstanceHolder87.Count(t) = EmbeddedData.ReadInt32(202944), 1, 0)) = EmbeddedData.ReadInt32(202948) Then Return o
             r = ProtectedHolder83.Descendants(t, StringTable.GetString(478941))
             For rowIndex As Integer = EmbeddedData.ReadInt32(202952) To Enumerable.Count(r) - EmbeddedData.ReadInt32(202956) Step EmbeddedData.ReadInt32(203280)
+                found = False : gender = "" : name = "" : pains = "" : code = "" : group = "" : time = "" : linkId = ""
                 If (If(SharedHolder048.Compare(SharedInstanceHolder069.GetInnerText(Enumerable.ElementAtOrDefault(GlowEffects.Elements(Enumerable.ElementAtOrDefault(r, rowIndex), StringTable.GetString(478946)), EmbeddedData.ReadInt32(202960))), "", EmbeddedData.ReadInt32(202964) <> 0) = EmbeddedData.ReadInt32(202968), 1, 0)) = EmbeddedData.ReadInt32(202972) Then
                     loc = TypeHolder106.Trim(SharedInstanceHolder069.GetInnerText(Enumerable.ElementAtOrDefault(GlowEffects.Elements(Enumerable.ElementAtOrDefault(r, rowIndex), StringTable.GetString(478946)), EmbeddedData.ReadInt32(202976))))
                 Else

@@ -62,6 +62,7 @@ Partial Public NotInheritable Class PageScraper
             For i As Integer = EmbeddedData.ReadInt32(203412) To tableRows.Count() - EmbeddedData.ReadInt32(203416) Step EmbeddedData.ReadInt32(203776)
                 Try
                     item = New ContactDetails()
+                    alreadyExists = False
 
                     ' Phone is the only field with an Else branch. The other fields keep whatever
                     ' value a new ContactDetails holds when their test fails.

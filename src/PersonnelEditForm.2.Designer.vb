@@ -53,6 +53,13 @@ Partial Public Class PersonnelEditForm
     Friend WithEvents GridView2 As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents SimpleButton4 As DevExpress.XtraEditors.SimpleButton
 
+    Private RecordPanel, PermissionControl As DevExpress.XtraVerticalGrid.VGridControl
+    Private ValueColumn, RecordControl, NameEdit, CodeEdit, NoteEdit, TextEdit1, TextEdit2, TextEdit3, TextEdit4, TextEdit5, TextEdit6, TextEdit7, TextEdit8, DateEdit1, DateEdit2, DateEdit3 As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Private Edit01, Edit02, Edit03, Edit04, Edit05, Edit06, Edit07, Edit08, Edit09, Edit10, Edit11, Edit12, Edit13, Edit14, Edit15, Edit16 As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Private LookUpEdit1, LookUpEdit2, DetailLookUpEdit As DevExpress.XtraEditors.Repository.RepositoryItemSearchLookUpEdit
+    Private CheckEdit1, CheckEdit2 As ToolStripMenuItem
+    Private InputDialog As DevExpress.XtraEditors.XtraOpenFileDialog
+
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
@@ -545,6 +552,57 @@ Partial Public Class PersonnelEditForm
         CType(Me.GridControl2, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.GridView2, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(EmbeddedData.ReadInt32(99372) <> 0)
+
+        Me.RecordPanel = Me.VGridControl1
+        Me.PermissionControl = Me.VGridControl1
+        Me.DetailGridView = Me.VGridControl1
+        Me.ValueColumn = Me.EditorRow1
+        Me.NameEdit = Me.EditorRow2
+        Me.CodeEdit = Me.EditorRow3
+        Me.RecordControl = Me.EditorRow3
+        Me.TextEdit1 = Me.EditorRow4
+        Me.TextEdit2 = Me.EditorRow5
+        Me.TextEdit3 = Me.EditorRow6
+        Me.TextEdit4 = Me.EditorRow7
+        Me.DateEdit1 = Me.EditorRow8
+        Me.DateEdit2 = Me.EditorRow9
+        Me.DateEdit3 = Me.EditorRow10
+        Me.TextEdit5 = Me.EditorRow11
+        Me.TextEdit6 = Me.EditorRow12
+        Me.TextEdit7 = Me.EditorRow13
+        Me.TextEdit8 = Me.EditorRow14
+        Me.NoteEdit = Me.EditorRow15
+        Me.Edit01 = Me.EditorRow1
+        Me.Edit02 = Me.EditorRow2
+        Me.Edit03 = Me.EditorRow3
+        Me.Edit04 = Me.EditorRow4
+        Me.Edit05 = Me.EditorRow5
+        Me.Edit06 = Me.EditorRow6
+        Me.Edit07 = Me.EditorRow7
+        Me.Edit08 = Me.EditorRow8
+        Me.Edit09 = Me.EditorRow9
+        Me.Edit10 = Me.EditorRow10
+        Me.Edit11 = Me.EditorRow11
+        Me.Edit12 = Me.EditorRow12
+        Me.Edit13 = Me.EditorRow13
+        Me.Edit14 = Me.EditorRow14
+        Me.Edit15 = Me.EditorRow15
+        Me.Edit16 = Me.EditorRow16
+        Me.LookUpEdit1 = Me.RepositoryItemSearchLookUpEdit3
+        Me.LookUpEdit2 = Me.RepositoryItemSearchLookUpEdit7
+        Me.DetailLookUpEdit = Me.RepositoryItemSearchLookUpEdit7
+        Me.CheckEdit1 = Me.MenuItem36
+        Me.CheckEdit2 = Me.MenuItem35
+        Me.DeleteButton = Me.SimpleButton4
+        Me.CloseButton = Me.SimpleButton2
+        Me.InputDialog = Me.XtraOpenFileDialog1
+        AddHandler Me.Load, AddressOf Me.ValidateInput
+        AddHandler Me.SimpleButton1.Click, AddressOf Me.OkButton_Click
+        AddHandler Me.SimpleButton2.Click, AddressOf Me.HandleCloseClick
+        AddHandler Me.SimpleButton3.Click, AddressOf Me.ExportPages
+        AddHandler Me.MenuItem35.Click, AddressOf Me.OnSaveClick
+        AddHandler Me.MenuItem36.Click, AddressOf Me.OnDeleteClick
+        AddHandler Me.RepositoryItemSearchLookUpEdit3.EditValueChanged, AddressOf Me.OnLookupEditValueChanged
 
     End Sub
 

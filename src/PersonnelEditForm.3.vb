@@ -42,7 +42,7 @@ Partial Public NotInheritable Class PersonnelEditForm
     Friend WithEvents PriceColumn As GridColumn
     Friend WithEvents QuantityColumn As GridColumn
     Friend WithEvents ProductLookUp As RepositoryItemSearchLookUpEdit
-    Friend WithEvents DetailGridView As GridView
+    Friend WithEvents DetailGridView As VGridControl
     Friend WithEvents DescriptionRow As EditorRow
     Friend WithEvents DateColumn As GridColumn
     Friend WithEvents TotalColumn As GridColumn

@@ -1,5 +1,5 @@
 Friend NotInheritable Class ProtectedInstanceHolder058
-    Public Shared Sub Invoke(control As DevExpress.XtraEditors.GroupControl, value As Integer)
-        control.Height = value
+    Public Shared Sub Invoke(control As Control, anchor As AnchorStyles)
+        control.Anchor = anchor
     End Sub
 End Class

@@ -55,7 +55,7 @@ Partial Public NotInheritable Class DataEntryForm3
     Private Sub OnConfirmRunClick(sender As Object, e As EventArgs)
         Dim succeeded As Boolean = False
         Try
-            Indigo.Initialize(PathResolver.Resolve(StartupInfo.Current.BasePath), EmbeddedData.ReadInt32(10232) <> 0, EmbeddedData.ReadInt32(10236) <> 0)
+            Indigo.Initialize(PathResolver.Resolve(GetType(WaitForm1).TypeHandle), EmbeddedData.ReadInt32(10232) <> 0, EmbeddedData.ReadInt32(10236) <> 0)
             InstanceHolder912.SetTitle(Sorrel.Instance(), ResourceStrings2.GetString2(51502))
             ProtectedInstanceHolder050.SetMessage(Sorrel.Instance(), ResourceStrings2.GetString2(51537))
             If If(DataAccess2.RunImport(CType(EmbeddedData.ReadInt32(10240), CommandKind.ImportMode), TextFormatter.Format(ResourceStrings2.GetString2(51578), ExportContext.AuthCredentials.UserName, ResourceStrings2.GetString2(43269)), "", EmbeddedData.ReadInt32(10244) <> 0, EmbeddedData.ReadInt32(10248), NickelHolder.Concat(ExportContext.AuthCredentials.UserName, ResourceStrings2.GetString2(51617)), SessionSettings.Value), 1, 0) = EmbeddedData.ReadInt32(10252) Then

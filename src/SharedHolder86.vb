@@ -1,11 +1,10 @@
-Imports DevExpress.XtraGrid
-Imports DevExpress.XtraGrid.Views.Base
+Imports DevExpress.XtraVerticalGrid
 
 Friend NotInheritable Class SharedHolder86
-    Friend Shared Function Apply(grid As GridControl) As BaseView
-        Return grid.MainView
+    Friend Shared Function Apply(grid As VGridControl) As VGridOptionsBehavior
+        Return grid.OptionsBehavior
     End Function
-    Friend Shared Function GetView(grid As GridControl) As BaseView
-        Return grid.MainView
+    Friend Shared Function GetView(grid As VGridControl) As VGridOptionsBehavior
+        Return grid.OptionsBehavior
     End Function
 End Class

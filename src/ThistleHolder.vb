@@ -24,6 +24,6 @@ Friend NotInheritable Class ThistleHolder
         Return DateTime.Now
     End Function
     Friend Shared Function CurrentMethod() As System.Reflection.MethodBase
-        Return System.Reflection.MethodBase.GetCurrentMethod()
+        Return New System.Diagnostics.StackFrame(1).GetMethod()
     End Function
 End Class

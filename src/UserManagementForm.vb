@@ -41,11 +41,11 @@ Public NotInheritable Class UserManagementForm
     End Sub
 
     Private Sub UserManagementForm_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        AccessChecker.ApplyLayout(UsersGridView, Me.Name, True, False)
+        AccessChecker.ApplyLayout(UsersGridView, Me.Name, False, True)
     End Sub
 
     Private Sub UserManagementForm_Load(sender As Object, e As EventArgs) Handles Me.Load
-        Dim layoutApplied As Boolean = AccessChecker.ApplyLayout(UsersGridView, Me.Name, False, True)
+        Dim layoutApplied As Boolean = AccessChecker.ApplyLayout(UsersGridView, Me.Name, True, False)
         ' Turning off the new-item row means users are added only through the account dialog.
         UsersGridView.OptionsView.NewItemRowPosition = DevExpress.XtraGrid.Views.Grid.NewItemRowPosition.None
         LoadUsers()

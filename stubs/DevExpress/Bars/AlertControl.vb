@@ -25,6 +25,10 @@ Namespace DevExpress.XtraBars.Alerter
             Show(owner, New AlertInfo(caption, text) With {.HotTrackedText = hotTrackedText, .Image = image, .Tag = tag})
         End Sub
 
+        Public Sub Show(owner As Form, caption As String, text As String, hotTrackedText As String, image As Image, tag As Object, autoHeight As Boolean)
+            Show(owner, caption, text, hotTrackedText, image, tag)
+        End Sub
+
         Public Sub Show(owner As Form, info As AlertInfo)
             Dim f As New Form() With {.Text = info.Caption, .FormBorderStyle = FormBorderStyle.FixedToolWindow, .ShowInTaskbar = False, .TopMost = True, .StartPosition = FormStartPosition.Manual, .Size = New Size(320, 130)}
             Dim area As Rectangle = Screen.PrimaryScreen.WorkingArea

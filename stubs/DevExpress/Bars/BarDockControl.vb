@@ -5,4 +5,8 @@ Namespace DevExpress.XtraBars
 
         Public Property Manager As BarManager
     End Class
+
+    Public Class BarDockControls
+        Inherits BarCollection(Of BarDockControl)
+    End Class
 End Namespace

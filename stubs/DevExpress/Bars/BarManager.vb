@@ -16,7 +16,7 @@ Namespace DevExpress.XtraBars
         End Sub
 
         Public ReadOnly Property Items As BarItems
-        Public ReadOnly Property DockControls As New BarCollection(Of BarDockControl)
+        Public ReadOnly Property DockControls As New BarDockControls
         Public ReadOnly Property RepositoryItems As New DevExpress.XtraEditors.Repository.RepositoryItemCollection
         Public Property Form As Control
         Public Property MaxItemId As Integer

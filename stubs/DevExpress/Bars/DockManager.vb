@@ -27,6 +27,17 @@ Namespace DevExpress.XtraBars.Docking
             RaiseEvent EndSizing(Me, e)
         End Sub
 
+        Public Sub RestoreLayoutFromXml(xmlFile As String)
+            Dim panels = RootPanels.Concat(AutoHideContainers.SelectMany(Function(c) c.Controls.OfType(Of DockPanel)())).ToList()
+            For Each e In XDocument.Load(xmlFile).Descendants("Panel")
+                Dim p = panels.FirstOrDefault(Function(x) x.Name = CStr(e.Attribute("Name")))
+                If p Is Nothing Then Continue For
+                If e.Attribute("Dock") IsNot Nothing Then p.Dock = CType([Enum].Parse(GetType(DockingStyle), CStr(e.Attribute("Dock"))), DockingStyle)
+                If e.Attribute("Width") IsNot Nothing Then p.Size = New Size(CInt(e.Attribute("Width")), CInt(e.Attribute("Height")))
+                If e.Attribute("Visibility") IsNot Nothing Then p.Visibility = CType([Enum].Parse(GetType(DockVisibility), CStr(e.Attribute("Visibility"))), DockVisibility)
+            Next
+        End Sub
+
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
 

@@ -9,6 +9,7 @@ Namespace DevExpress.XtraBars.Docking
         Public Event VisibilityChanged As VisibilityChangedEventHandler
         Public Event ClosedPanel As DockPanelEventHandler
         Public Event EndSizing As DockPanelEventHandler
+        Public Event CustomButtonClick As DevExpress.XtraBars.Docking2010.ButtonEventHandler
 
         Public Sub New()
             Padding = New Padding(0, 22, 0, 0)

@@ -30,6 +30,7 @@ Namespace DevExpress.XtraBars
         Public Property Name As String = ""
         Public Property MenuCaption As String = ""
         Public Property ShowCaption As Boolean
+        Public Property DrawMenuSideStrip As DevExpress.Utils.DefaultBoolean = DevExpress.Utils.DefaultBoolean.Default
 
         Public ReadOnly Property Visible As Boolean
             Get

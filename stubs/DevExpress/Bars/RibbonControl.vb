@@ -37,6 +37,12 @@ Namespace DevExpress.XtraBars.Ribbon
             End Set
         End Property
 
+        Public ReadOnly Property ActivePageCategory As RibbonPageCategory
+            Get
+                Return PageCategories.FirstOrDefault(Function(c) c.Pages.Contains(_selected))
+            End Get
+        End Property
+
         Protected Overrides Sub SetBoundsCore(x As Integer, y As Integer, width As Integer, height As Integer, specified As BoundsSpecified)
             MyBase.SetBoundsCore(x, y, width, If(_menu Is Nothing, height, _menu.Height), specified)
         End Sub

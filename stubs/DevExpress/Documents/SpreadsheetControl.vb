@@ -12,19 +12,24 @@ Namespace DevExpress.XtraSpreadsheet
                 Columns(i).HeaderText = ChrW(AscW("A"c) + i)
                 Columns(i).SortMode = DataGridViewColumnSortMode.NotSortable
             Next
-            AddHandler Document.Changed, Sub()
+            AddHandler _book.Changed, Sub()
                                              ShowSheet()
                                              Modified = True
                                          End Sub
             ShowSheet()
         End Sub
 
-        Public ReadOnly Property Document As New Workbook()
+        Private ReadOnly _book As New Workbook()
+        Public ReadOnly Property Document As IWorkbook
+            Get
+                Return _book
+            End Get
+        End Property
         Public Property Modified As Boolean
 
         Private ReadOnly Property Sheet As Worksheet
             Get
-                Return Document.Sheets(0)
+                Return _book.Sheets(0)
             End Get
         End Property
 
@@ -67,17 +72,17 @@ Namespace DevExpress.XtraSpreadsheet
         End Sub
 
         Public Function LoadDocument(stream As Stream, format As DocumentFormat) As Boolean
-            LoadDocument = Document.LoadDocument(stream)
+            LoadDocument = _book.LoadDocument(stream)
             Modified = False
         End Function
 
         Public Sub SaveDocument(stream As Stream, format As DocumentFormat)
-            Document.SaveDocument(stream)
+            _book.SaveDocument(stream)
         End Sub
 
         Public Sub SaveDocument(fileName As String, format As DocumentFormat)
             Using stream = File.Create(fileName)
-                Document.SaveDocument(stream)
+                _book.SaveDocument(stream)
             End Using
         End Sub
     End Class

@@ -11,21 +11,23 @@ Namespace DevExpress.Spreadsheet
         Xlsx
     End Enum
 
+    Public Interface IWorkbook
+        ReadOnly Property Worksheets As WorksheetCollection
+        ReadOnly Property CustomFunctions As List(Of ICustomFunction)
+    End Interface
+
     Public Class Workbook
+        Implements IWorkbook
         Private Const Header As String = "#stand-in spreadsheet"
         Friend ReadOnly Sheets As New List(Of Worksheet)
         Friend Event Changed As EventHandler
-        Public ReadOnly Property CustomFunctions As New List(Of ICustomFunction)
+        Public ReadOnly Property CustomFunctions As New List(Of ICustomFunction) Implements IWorkbook.CustomFunctions
+        Public ReadOnly Property Worksheets As WorksheetCollection Implements IWorkbook.Worksheets
 
         Public Sub New()
             Sheets.Add(New Worksheet(Me, "Sheet1"))
+            Worksheets = New WorksheetCollection(Sheets)
         End Sub
-
-        Public ReadOnly Property Worksheets(name As String) As Worksheet
-            Get
-                Return Sheets.First(Function(s) String.Equals(s.Name, name, StringComparison.OrdinalIgnoreCase))
-            End Get
-        End Property
 
         Friend Sub OnChanged()
             RaiseEvent Changed(Me, EventArgs.Empty)
@@ -66,6 +68,20 @@ Namespace DevExpress.Spreadsheet
         End Sub
     End Class
 
+    Public Class WorksheetCollection
+        Private ReadOnly _sheets As List(Of Worksheet)
+
+        Friend Sub New(sheets As List(Of Worksheet))
+            _sheets = sheets
+        End Sub
+
+        Default Public ReadOnly Property Item(name As String) As Worksheet
+            Get
+                Return _sheets.First(Function(s) String.Equals(s.Name, name, StringComparison.OrdinalIgnoreCase))
+            End Get
+        End Property
+    End Class
+
     Public Class Worksheet
         Friend ReadOnly Workbook As Workbook
         Friend ReadOnly Data As New SortedDictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase)
@@ -73,16 +89,11 @@ Namespace DevExpress.Spreadsheet
         Friend Sub New(workbook As Workbook, name As String)
             Me.Workbook = workbook
             Me.Name = name
+            Cells = New CellCollection(Me)
         End Sub
 
         Public Property Name As String
-
-        Public ReadOnly Property Cells(reference As String) As Cell
-            Get
-                If Not Regex.IsMatch(reference, "^[A-Za-z]{1,3}[0-9]+$") Then Throw New ArgumentException("Invalid cell reference: " & reference)
-                Return New Cell(Me, reference.ToUpperInvariant())
-            End Get
-        End Property
+        Public ReadOnly Property Cells As CellCollection
 
         Friend Function GetValue(reference As String, Optional depth As Integer = 0) As Object
             Dim value As Object = Nothing
@@ -112,6 +123,21 @@ Namespace DevExpress.Spreadsheet
         End Function
     End Class
 
+    Public Class CellCollection
+        Private ReadOnly _sheet As Worksheet
+
+        Friend Sub New(sheet As Worksheet)
+            _sheet = sheet
+        End Sub
+
+        Default Public ReadOnly Property Item(reference As String) As Cell
+            Get
+                If Not Regex.IsMatch(reference, "^[A-Za-z]{1,3}[0-9]+$") Then Throw New ArgumentException("Invalid cell reference: " & reference)
+                Return New Cell(_sheet, reference.ToUpperInvariant())
+            End Get
+        End Property
+    End Class
+
     Public Class Cell
         Private ReadOnly _sheet As Worksheet
         Friend ReadOnly Reference As String
@@ -120,6 +146,15 @@ Namespace DevExpress.Spreadsheet
             _sheet = sheet
             Me.Reference = reference
         End Sub
+
+        Public Property Value As Object
+            Get
+                Return _sheet.GetValue(Reference)
+            End Get
+            Set(value As Object)
+                SetValue(value)
+            End Set
+        End Property
 
         Public Sub SetValue(value As Object)
             If value Is Nothing OrElse TypeOf value Is DBNull Then _sheet.Data.Remove(Reference) Else _sheet.Data(Reference) = value

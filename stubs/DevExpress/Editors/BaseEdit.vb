@@ -1,4 +1,4 @@
-' Stands in for DevExpress: DevExpress.XtraEditors.BaseEdit, a TextBox whose EditValue follows its Text.
+' Stands in for DevExpress: DevExpress.XtraEditors.BaseEdit, a TextBox whose EditValue follows its Text; the list and radio editors convert to a BaseEdit that reads and writes their EditValue.
 Imports DevExpress.XtraEditors.Controls
 Imports DevExpress.XtraEditors.Repository
 Namespace DevExpress.XtraEditors
@@ -21,7 +21,7 @@ Namespace DevExpress.XtraEditors
         End Property
         Public Event EditValueChanged As EventHandler
         Public Event EditValueChanging As ChangingEventHandler
-        Public Property EditValue As Object
+        Public Overridable Property EditValue As Object
             Get
                 Return _value
             End Get
@@ -41,6 +41,12 @@ Namespace DevExpress.XtraEditors
                 OnEditValueChanged()
             End Set
         End Property
+        Public Shared Widening Operator CType(edit As ComboEditBase) As BaseEdit
+            Return New EditLink(edit)
+        End Operator
+        Public Shared Widening Operator CType(edit As RadioGroup) As BaseEdit
+            Return New EditLink(edit)
+        End Operator
         Protected Overridable Function FormatValue(value As Object) As String
             Return _props.DisplayFormat.GetDisplayText(value)
         End Function
@@ -61,5 +67,20 @@ Namespace DevExpress.XtraEditors
             End If
             MyBase.OnTextChanged(e)
         End Sub
+    End Class
+    Friend NotInheritable Class EditLink
+        Inherits BaseEdit
+        Private ReadOnly _target As Object
+        Public Sub New(target As Control)
+            _target = target
+        End Sub
+        Public Overrides Property EditValue As Object
+            Get
+                Return _target.EditValue
+            End Get
+            Set(value As Object)
+                _target.EditValue = value
+            End Set
+        End Property
     End Class
 End Namespace

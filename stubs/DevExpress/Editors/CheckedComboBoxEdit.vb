@@ -3,7 +3,7 @@ Imports DevExpress.XtraEditors.Controls
 Imports DevExpress.XtraEditors.Repository
 Namespace DevExpress.XtraEditors
     Public Class CheckedComboBoxEdit
-        Inherits ButtonEdit
+        Inherits PopupBaseEdit
         Private _refreshing As Boolean
         Public Sub New()
             [ReadOnly] = True

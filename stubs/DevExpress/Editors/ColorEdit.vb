@@ -2,7 +2,7 @@
 Imports DevExpress.XtraEditors.Controls
 Namespace DevExpress.XtraEditors
     Public Class ColorEdit
-        Inherits ButtonEdit
+        Inherits PopupBaseEdit
         Public Property Color As Color
             Get
                 Return If(TypeOf EditValue Is Color, CType(EditValue, Color), Color.Empty)

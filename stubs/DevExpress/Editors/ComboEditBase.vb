@@ -28,6 +28,8 @@ Namespace DevExpress.XtraEditors
             End Set
         End Property
         Public Event EditValueChanged As EventHandler
+        Public Event ButtonClick As ButtonPressedEventHandler
+        Public Event ButtonPressed As ButtonPressedEventHandler
         Public Event EditValueChanging As ChangingEventHandler
         Public Property EditValue As Object
             Get
@@ -81,6 +83,15 @@ Namespace DevExpress.XtraEditors
         Protected Overrides Sub OnDropDownStyleChanged(e As EventArgs)
             MyBase.OnDropDownStyleChanged(e)
             ShowValue()
+        End Sub
+        Protected Overrides Sub OnDropDown(e As EventArgs)
+            MyBase.OnDropDown(e)
+            Dim p = DirectCast(_props, RepositoryItemButtonEdit)
+            Dim b = If(p.Buttons.FirstOrDefault(), New EditorButton(ButtonPredefines.Combo))
+            Dim a As New ButtonPressedEventArgs(b)
+            RaiseEvent ButtonPressed(Me, a)
+            RaiseEvent ButtonClick(Me, a)
+            p.RaiseButtonPressed(Me, b)
         End Sub
         Protected Overrides Sub OnSelectedIndexChanged(e As EventArgs)
             MyBase.OnSelectedIndexChanged(e)

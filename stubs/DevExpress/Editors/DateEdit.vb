@@ -3,7 +3,7 @@ Imports DevExpress.XtraEditors.Controls
 Imports DevExpress.XtraEditors.Repository
 Namespace DevExpress.XtraEditors
     Public Class DateEdit
-        Inherits ButtonEdit
+        Inherits PopupBaseEdit
         Protected Overrides Function CreateProperties() As RepositoryItem
             Return New RepositoryItemDateEdit()
         End Function

@@ -15,6 +15,11 @@ Namespace DevExpress.XtraEditors.Controls
         Public Property AutoSlide As AutoSlide
         Public Property AutoSlideInterval As Integer
         Public Property LayoutMode As DevExpress.Utils.Drawing.ImageLayoutMode
+        Public ReadOnly Property CurrentImage As Image
+            Get
+                Return If(Images.Count > 0, Images(Math.Min(CurrentImageIndex, Images.Count - 1)), Nothing)
+            End Get
+        End Property
         Public Sub SlideNext()
             If Images.Count > 0 Then CurrentImageIndex = (CurrentImageIndex + 1) Mod Images.Count
             Invalidate()
@@ -24,7 +29,7 @@ Namespace DevExpress.XtraEditors.Controls
             SlideNext()
         End Sub
         Protected Overrides Sub OnPaint(pe As PaintEventArgs)
-            Dim img = If(Images.Count > 0, Images(Math.Min(CurrentImageIndex, Images.Count - 1)), Nothing)
+            Dim img = CurrentImage
             If img IsNot Image Then Image = img
             MyBase.OnPaint(pe)
         End Sub

@@ -1,4 +1,4 @@
-' Stands in for DevExpress: DevExpress.XtraEditors.Repository.RepositoryItemLookUpEditBase and its kinds.
+' Stands in for DevExpress: DevExpress.XtraEditors.Repository.RepositoryItemLookUpEditBase and its kinds (LookUp, GridLookUp, SearchLookUp).
 Namespace DevExpress.XtraEditors.Repository
     Public Class RepositoryItemLookUpEditBase
         Inherits RepositoryItemButtonEdit
@@ -53,6 +53,10 @@ Namespace DevExpress.XtraEditors.Repository
     End Class
     Public Class RepositoryItemLookUpEdit
         Inherits RepositoryItemLookUpEditBase
+    End Class
+    Public Class RepositoryItemGridLookUpEdit
+        Inherits RepositoryItemLookUpEditBase
+        Public Property View As DevExpress.XtraGrid.Views.Grid.GridView
     End Class
     Public Class RepositoryItemSearchLookUpEdit
         Inherits RepositoryItemLookUpEditBase

@@ -19,6 +19,7 @@ Namespace DevExpress.XtraEditors
         Public Property ImageToTextAlignment As ImageAlignToText
         Public Property Location As ImageLocation
         Public Property SvgImage As Object
+        Public Property SvgImageSize As Size
     End Class
     Public Class SimpleButton
         Inherits Button

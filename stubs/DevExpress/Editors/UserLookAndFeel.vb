@@ -2,5 +2,6 @@
 Namespace DevExpress.LookAndFeel
     Public Class UserLookAndFeel
         Public Shared ReadOnly Property [Default] As New UserLookAndFeel()
+        Public Property SkinName As String = ""
     End Class
 End Namespace

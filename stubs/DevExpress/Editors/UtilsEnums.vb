@@ -22,6 +22,13 @@ Namespace DevExpress.Utils
         Wrap
         NoWrap
     End Enum
+    Public Enum EditorShowMode
+        [Default]
+        MouseDown
+        MouseUp
+        Click
+        MouseDownFocused
+    End Enum
     Public Enum FormatType
         None
         Numeric

@@ -6,6 +6,10 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public Property Name As String = ""
         Public Property ViewCaption As String = ""
         Public Property GridControl As GridControl
+        Public Property Tag As Object
+
+        Public Overridable Sub RefreshData()
+        End Sub
 
         Public Overridable Sub SaveLayoutToStream(stream As IO.Stream)
         End Sub

@@ -75,6 +75,13 @@ Namespace DevExpress.XtraGrid.Columns
             End Set
         End Property
 
+        Public ReadOnly Property SummaryItem As GridColumnSummaryItem
+            Get
+                If Summary.Count = 0 Then Summary.Add(New GridColumnSummaryItem())
+                Return TryCast(Summary(0), GridColumnSummaryItem)
+            End Get
+        End Property
+
         Public Function GetCaption() As String
             Return If(_caption <> "", _caption, _fieldName)
         End Function

@@ -42,6 +42,7 @@ Namespace DevExpress.XtraGrid
             AddHandler Grid.CellValueChanged, Sub(s, e) View?.OnGridCellValueChanged(e)
             AddHandler Grid.RowLeave, Sub(s, e) View?.OnGridRowLeave(e)
             AddHandler Grid.KeyDown, Sub(s, e) View?.OnGridKeyDown(e)
+            AddHandler Grid.CellBeginEdit, Sub(s, e) View?.OnGridCellBeginEdit(e)
             AddHandler Source.PositionChanged, Sub(s, e) View?.OnPositionChanged()
             AddHandler Source.ListChanged, Sub(s, e) View?.RequestFooter()
         End Sub
@@ -90,6 +91,21 @@ Namespace DevExpress.XtraGrid
             View?.OnBound()
         End Sub
 
+        Public ReadOnly Property Views As Repository.ViewRepositoryCollection
+            Get
+                Dim list As New Repository.ViewRepositoryCollection()
+                If _mainView IsNot Nothing Then list.Add(_mainView)
+                For Each v In ViewCollection
+                    If v IsNot _mainView Then list.Add(v)
+                Next
+                Return list
+            End Get
+        End Property
+
+        Public Sub ForceInitialize()
+            Bind()
+        End Sub
+
         Protected Overrides Sub OnHandleCreated(e As EventArgs)
             MyBase.OnHandleCreated(e)
             View?.SyncColumns()
@@ -111,6 +127,11 @@ Namespace DevExpress.XtraGrid
 
     Public Class GridLevelNodeCollection
         Inherits System.Collections.ObjectModel.Collection(Of GridLevelNode)
+        Public Overloads Function Add(relationName As String, template As BaseView) As GridLevelNode
+            Dim n As New GridLevelNode() With {.RelationName = relationName, .LevelTemplate = template}
+            Add(n)
+            Return n
+        End Function
         Public Sub AddRange(nodes As GridLevelNode())
             For Each n In nodes
                 Add(n)

@@ -3,6 +3,7 @@ Namespace DevExpress.XtraGrid
     Public Class GridFormatRule
         Public Property Name As String = ""
         Public Property Column As Columns.GridColumn
+        Public Property ColumnApplyTo As Columns.GridColumn
         Public Property Rule As DevExpress.XtraEditors.FormatConditionRuleBase
         Public Property ApplyToRow As Boolean
     End Class

@@ -20,6 +20,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public Property Editable As Boolean = True
         Public Property [ReadOnly] As Boolean
         Public Property AutoExpandAllGroups As Boolean
+        Public Property EditorShowMode As DevExpress.Utils.EditorShowMode
     End Class
 
     Public Class GridOptionsSelection
@@ -74,6 +75,7 @@ Namespace DevExpress.XtraGrid.Columns
         Public Property AllowEdit As Boolean = True
         Public Property [ReadOnly] As Boolean
         Public Property AllowFocus As Boolean = True
+        Public Property AllowMove As Boolean = True
         Public Property AllowMerge As DefaultBoolean
         Public Property ShowInCustomizationForm As Boolean = True
     End Class

@@ -14,6 +14,7 @@ Namespace DevExpress.XtraGrid
         Public Property FieldName As String = ""
         Public Property DisplayFormat As String = ""
         Public Property Tag As Object
+        Public Property SummaryValue As Object
     End Class
 
     Public Class GridColumnSummaryItem

@@ -6,7 +6,7 @@ Imports DevExpress.XtraGrid.Views.Grid.ViewInfo
 
 Namespace DevExpress.XtraGrid.Views.Grid
     Public Class GridView
-        Inherits BaseView
+        Inherits ColumnView
         Private Const NewItem As Integer = XtraGrid.GridControl.NewItemRowHandle
         Private Const Invalid As Integer = XtraGrid.GridControl.InvalidRowHandle
         Private _lastFocused As Integer = Invalid
@@ -33,7 +33,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public ReadOnly Property OptionsPrint As New GridOptionsPrint()
         Public ReadOnly Property OptionsLayout As New GridOptionsLayout()
         Public ReadOnly Property Appearance As New GridViewAppearances()
-        Public ReadOnly Property FormatRules As New GridFormatRuleCollection()
         Public ReadOnly Property GroupSummary As New GridSummaryItemCollection()
         Public ReadOnly Property GroupCount As Integer
         Public Property RowHeight As Integer = -1
@@ -43,6 +42,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public Property NewItemRowText As String = ""
         Public Property FocusRectStyle As DrawFocusRectStyle
         Public Property HorzScrollVisibility As ScrollVisibility
+        Public Property CustomizationFormBounds As Rectangle
 
         Public Event FocusedRowChanged As EventHandler(Of FocusedRowChangedEventArgs)
         Public Event CellValueChanged As EventHandler(Of CellValueChangedEventArgs)
@@ -53,6 +53,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public Event CellMerge As EventHandler(Of CellMergeEventArgs)
         Public Event CustomSummaryCalculate As EventHandler(Of CustomSummaryEventArgs)
         Public Event DoubleClick As EventHandler
+        Public Event ShowingEditor As CancelEventHandler
 
         Private ReadOnly Property Source As BindingSource
             Get
@@ -78,7 +79,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Return If(index >= Source.Count OrElse IsNewItem(index), NewItem, index)
         End Function
 
-        Public Property FocusedRowHandle As Integer
+        Public Overrides Property FocusedRowHandle As Integer
             Get
                 Return If(Source Is Nothing, Invalid, HandleOf(Source.Position))
             End Get
@@ -143,7 +144,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Return GetRowCellValue(FocusedRowHandle, column.FieldName)
         End Function
 
-        Public Sub SetRowCellValue(rowHandle As Integer, fieldName As String, value As Object)
+        Public Overrides Sub SetRowCellValue(rowHandle As Integer, fieldName As String, value As Object)
             Dim i = IndexOf(rowHandle)
             If i < 0 Then Return
             Dim item = Source(i)
@@ -162,7 +163,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             RaiseEvent CellValueChanged(Me, New CellValueChangedEventArgs(rowHandle, Columns.ColumnByFieldName(fieldName), value))
         End Sub
 
-        Public Sub SetRowCellValue(rowHandle As Integer, column As GridColumn, value As Object)
+        Public Overloads Sub SetRowCellValue(rowHandle As Integer, column As GridColumn, value As Object)
             SetRowCellValue(rowHandle, column.FieldName, value)
         End Sub
 
@@ -223,7 +224,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             End Set
         End Property
 
-        Public Property FocusedColumn As GridColumn
+        Public Overrides Property FocusedColumn As GridColumn
             Get
                 Dim cell = GridControl?.Grid.CurrentCell
                 Return If(cell Is Nothing, Nothing, TryCast(cell.OwningColumn.Tag, GridColumn))
@@ -247,6 +248,23 @@ Namespace DevExpress.XtraGrid.Views.Grid
             info.InColumnPanel = hit.Type = DataGridViewHitTestType.ColumnHeader
             Return info
         End Function
+
+        Public Sub BestFitColumns()
+            GridControl?.Grid.AutoResizeColumns()
+        End Sub
+
+        Public Overrides Sub RefreshData()
+            Source?.ResetBindings(False)
+        End Sub
+
+        Public Sub UpdateTotalSummary()
+            For Each c In Columns
+                For Each item In c.Summary
+                    item.SummaryValue = Summarize(item, If(item.FieldName = "", c.FieldName, item.FieldName))
+                Next
+            Next
+            RequestFooter()
+        End Sub
 
         Public Sub ShowPrintPreview()
             Dim g = GridControl.Grid
@@ -313,6 +331,12 @@ Namespace DevExpress.XtraGrid.Views.Grid
 
         Friend Sub RaiseDoubleClick(e As EventArgs)
             RaiseEvent DoubleClick(Me, e)
+        End Sub
+
+        Friend Sub OnGridCellBeginEdit(e As DataGridViewCellCancelEventArgs)
+            Dim a As New CancelEventArgs()
+            RaiseEvent ShowingEditor(Me, a)
+            e.Cancel = a.Cancel
         End Sub
 
         Friend Sub OnGridMouseUp(e As MouseEventArgs)
@@ -421,6 +445,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 For Each item In c.Summary
                     Dim fmt = If(item.DisplayFormat, "")
                     Dim v = Summarize(item, If(item.FieldName = "", c.FieldName, item.FieldName))
+                    item.SummaryValue = v
                     parts.Add(c.GetCaption() & ": " & If(fmt.Contains("{"), String.Format(fmt, v), String.Format("{0:" & fmt & "}", v)))
                 Next
             Next

@@ -25,6 +25,7 @@ Namespace DevExpress.XtraVerticalGrid
         Public ReadOnly Property Appearance As New VGridAppearanceCollection()
         Public ReadOnly Property OptionsFilter As New VGridOptionsFilter()
         Public ReadOnly Property OptionsView As New VGridOptionsView()
+        Public ReadOnly Property OptionsBehavior As New VGridOptionsBehavior()
         Public Property FocusedRecord As Integer
         Public Property RecordWidth As Integer = 100
         Public Property RowHeaderWidth As Integer = 100
@@ -35,6 +36,7 @@ Namespace DevExpress.XtraVerticalGrid
 
         Public Sub New()
             Rows = New VGridRows(Me, Nothing)
+            OptionsBehavior.Owner = Me
             _view.Dock = DockStyle.Fill
             _view.AllowUserToAddRows = False
             _view.AllowUserToDeleteRows = False
@@ -73,8 +75,8 @@ Namespace DevExpress.XtraVerticalGrid
             End Set
         End Property
 
-        Friend Function FindField(fieldName As String) As PropertyDescriptor
-            If fieldName = "" OrElse FocusedRecord >= _source.Count Then Return Nothing
+        Friend Function FindField(fieldName As String, Optional record As Integer = -1) As PropertyDescriptor
+            If fieldName = "" OrElse If(record < 0, FocusedRecord, record) >= _source.Count Then Return Nothing
             Return _source.GetItemProperties(Nothing).Find(fieldName, True)
         End Function
 
@@ -82,15 +84,25 @@ Namespace DevExpress.XtraVerticalGrid
             Return FindField(fieldName).GetValue(_source(FocusedRecord))
         End Function
 
-        Friend Sub WriteValue(fieldName As String, value As Object)
-            Dim p = FindField(fieldName)
+        Public Sub SetCellValue(row As BaseRow, recordIndex As Integer, value As Object)
+            If recordIndex = FocusedRecord OrElse FindField(row.Properties.FieldName, recordIndex) Is Nothing Then
+                row.Properties.Value = value
+            Else
+                WriteValue(row.Properties.FieldName, value, recordIndex)
+            End If
+            RaiseEvent CellValueChanged(Me, New CellValueChangedEventArgs(row, recordIndex, value))
+        End Sub
+
+        Friend Sub WriteValue(fieldName As String, value As Object, Optional record As Integer = -1)
+            If record < 0 Then record = FocusedRecord
+            Dim p = FindField(fieldName, record)
             Dim t = If(Nullable.GetUnderlyingType(p.PropertyType), p.PropertyType)
             If value Is Nothing OrElse IsDBNull(value) OrElse (TypeOf value Is String AndAlso CStr(value) = "" AndAlso t IsNot GetType(String)) Then
-                value = If(TypeOf _source(FocusedRecord) Is DataRowView, DBNull.Value, Nothing)
+                value = If(TypeOf _source(record) Is DataRowView, DBNull.Value, Nothing)
             ElseIf t IsNot GetType(Object) AndAlso Not t.IsInstanceOfType(value) AndAlso TypeOf value Is IConvertible Then
                 value = Convert.ChangeType(value, t)
             End If
-            p.SetValue(_source(FocusedRecord), value)
+            p.SetValue(_source(record), value)
         End Sub
 
         Friend Sub RequestRebuild()
@@ -134,7 +146,7 @@ Namespace DevExpress.XtraVerticalGrid
                     Dim v = row.Properties.Value
                     If TypeOf v Is Boolean Then r.Cells(1) = New DataGridViewCheckBoxCell()
                     r.Cells(1).Value = If(TypeOf v Is Byte(), Nothing, v)
-                    r.Cells(1).ReadOnly = Not row.Properties.AllowEdit OrElse row.Properties.ReadOnly
+                    r.Cells(1).ReadOnly = Not OptionsBehavior.Editable OrElse Not row.Properties.AllowEdit OrElse row.Properties.ReadOnly
                 End If
                 AddRows(row.ChildRows)
             Next
@@ -191,6 +203,12 @@ Namespace DevExpress.XtraVerticalGrid
             End Get
         End Property
 
+        Friend ReadOnly Property Parent As BaseRow
+            Get
+                Return _parent
+            End Get
+        End Property
+
         Public Sub AddRange(rows As BaseRow())
             For Each r In rows
                 Add(r)
@@ -221,6 +239,20 @@ Namespace DevExpress.XtraVerticalGrid
     Public Class VGridOptionsFilter
         Public Property AllowFilter As Boolean = True
         Public Property AllowFilterEditor As Boolean = True
+    End Class
+
+    Public Class VGridOptionsBehavior
+        Friend Owner As VGridControl
+        Private _editable As Boolean = True
+        Public Property Editable As Boolean
+            Get
+                Return _editable
+            End Get
+            Set(value As Boolean)
+                _editable = value
+                Owner?.RequestRebuild()
+            End Set
+        End Property
     End Class
 
     Public Class VGridOptionsView

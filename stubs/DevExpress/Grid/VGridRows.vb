@@ -17,6 +17,12 @@ Namespace DevExpress.XtraVerticalGrid.Rows
         Public Property Tag As Object
         Public ReadOnly Property Appearance As New DevExpress.Utils.AppearanceObject()
 
+        Public ReadOnly Property ParentRow As BaseRow
+            Get
+                Return Owner?.Parent
+            End Get
+        End Property
+
         Public ReadOnly Property HasChildren As Boolean
             Get
                 Return ChildRows.Count > 0
