@@ -9,8 +9,8 @@ Partial Public NotInheritable Class DataEntryForm3
     Friend WithEvents PARMAKPASIF As DevExpress.XtraTab.XtraTabControl
     Friend WithEvents _transferTabPage As DevExpress.XtraTab.XtraTabPage
     Friend WithEvents _titleLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _mainGrid As DevExpress.XtraGrid.GridControl
-    Friend WithEvents _mainGridView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents MainGrid As DevExpress.XtraGrid.GridControl
+    Friend WithEvents MainView As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents _mainGridColumn1 As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents _mainGridColumn2 As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents _cancelButton As DevExpress.XtraEditors.SimpleButton
@@ -153,12 +153,12 @@ Partial Public NotInheritable Class DataEntryForm3
     Friend WithEvents ActionButton1, ActionButton2, ActionButton3 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents CloseOptions, ReportPanel, UserPanel1, UserPanel2, UserPanel3 As DevExpress.XtraEditors.PanelControl
     Friend WithEvents BandedGridView1 As DevExpress.XtraGrid.Views.BandedGrid.BandedGridView
-    Friend WithEvents CellGridView, DetailGridView, FirstGridView, SecondGridView, UserGridView, GridViewRecords, MainView, SelectionView As DevExpress.XtraGrid.Views.Grid.GridView
-    Friend WithEvents MainGrid, DetailGridControl, ListGridControl, LookupGridControl, PendingGridControl, CompletedGridControl, CellGrid, BandedGrid, FirstGrid, SecondGrid, UserGrid, RecordsGrid, SelectionGrid As DevExpress.XtraGrid.GridControl
+    Friend WithEvents CellGridView, DetailGridView, FirstGridView, SecondGridView, UserGridView, GridViewRecords, SelectionView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents DetailGridControl, ListGridControl, LookupGridControl, PendingGridControl, CompletedGridControl, CellGrid, BandedGrid, FirstGrid, SecondGrid, UserGrid, RecordsGrid, SelectionGrid As DevExpress.XtraGrid.GridControl
     Friend WithEvents CheckEditOption1, CheckEditOption2, CheckEditOption3, CheckEditOption4, CheckEditOption5, NumberField1, NumberField2, NumberField3, NumberField4, NumberField5, PARMAKDRKODU, PARSFLLTLS, barStaticItem1 As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents CheckedList1, CheckedListBoxSelection As DevExpress.XtraEditors.CheckedListBoxControl
-    Friend WithEvents DateEditStart, DateEditEnd, DateEditRecord, FirstDateEdit, SecondDateEdit As DevExpress.XtraEditors.DateEdit
-    Friend WithEvents DateField1, DateField2, DateField3, DateField4, SummaryLabel, StatusLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents DateEditStart, DateEditEnd, DateEditRecord, FirstDateEdit, SecondDateEdit, DateField1, DateField2, DateField3, DateField4 As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents SummaryLabel, StatusLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents KeyEditor, MainSplitContainer, PARDGEN, RadioGroupMode As DevExpress.XtraEditors.RadioGroup
     Friend WithEvents TextEditCode, TextEditCompany, TextEditDescription, TextEditKey, txtFirmaAdi, TextField1, TextField2, TextField3, RoleField, UserField1, UserField2 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents LookupEdit As DevExpress.XtraEditors.Repository.RepositoryItemCheckedComboBoxEdit
@@ -260,10 +260,10 @@ Partial Public NotInheritable Class DataEntryForm3
         DateEditRecord = New DevExpress.XtraEditors.DateEdit()
         FirstDateEdit = New DevExpress.XtraEditors.DateEdit()
         SecondDateEdit = New DevExpress.XtraEditors.DateEdit()
-        DateField1 = New DevExpress.XtraEditors.LabelControl()
-        DateField2 = New DevExpress.XtraEditors.LabelControl()
-        DateField3 = New DevExpress.XtraEditors.LabelControl()
-        DateField4 = New DevExpress.XtraEditors.LabelControl()
+        DateField1 = New DevExpress.XtraEditors.DateEdit()
+        DateField2 = New DevExpress.XtraEditors.DateEdit()
+        DateField3 = New DevExpress.XtraEditors.DateEdit()
+        DateField4 = New DevExpress.XtraEditors.DateEdit()
         SummaryLabel = New DevExpress.XtraEditors.LabelControl()
         StatusLabel = New DevExpress.XtraEditors.LabelControl()
         KeyEditor = New DevExpress.XtraEditors.RadioGroup()

@@ -53,7 +53,7 @@ Partial Public NotInheritable Class ImportForm2
             Orchid.SetImage(NotifierContext.Current, AppResources.Pasif)
             ' The note is a slice of one field from a returned row, placed between two fixed
             ' texts.
-            ProtectedInstanceHolder063.Write(NotifierContext.Current, TextFormatter.Combine(StringTable.GetString2(457541), FieldReader.Read(PhotoHolder080.Extract(SingletonHolder32.GetItem(ColumnAccessor.GetRow(SharedInstanceHolder062.GetRows(ziyaretDT), EmbeddedData.ReadInt32(126192)), StringTable.GetString2(457584)), EmbeddedData.ReadInt32(126196), EmbeddedData.ReadInt32(126200))), StringTable.GetString2(457611)))
+            ProtectedInstanceHolder063.Write(NotifierContext.Current, TextFormatter.Combine(StringTable.GetString2(457541), FieldReader.Read(PhotoHolder080.Extract(SingletonHolder32.GetItem(ColumnAccessor.GetRow(SharedInstanceHolder062.GetRows(ziyaretDT), EmbeddedData.ReadInt32(126192)), StringTable.GetString2(457584))), EmbeddedData.ReadInt32(126196), EmbeddedData.ReadInt32(126200)), StringTable.GetString2(457611)))
             Return PhotoHolder046.GetValue()
 
         Catch ex As Exception

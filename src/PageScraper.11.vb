@@ -24,7 +24,7 @@ Partial Public NotInheritable Class PageScraper
             Dim doc = ImageHost.Run()
             StripHost.Invoke(doc, id)
             ' Worked out once per page; every row gets this same value as its Month.
-            Dim idx = InstanceHolder402.Run(VioletHolder.Invoke(AttributeReader.Invoke(PoplarHolder.Invoke(ProtectedHolder71.Invoke(doc, StringTable.GetString(463225)), StringTable.GetString(773813)))))
+            Dim idx = InstanceHolder402.Run(VioletHolder.Invoke(AttributeReader.Invoke(PoplarHolder.Invoke(ProtectedHolder71.Invoke(doc, StringTable.GetString(463225))), StringTable.GetString(773813))))
             Dim t = NodeSelector.Invoke(SlotHolder146.Invoke(doc), StringTable.GetString(771806))
             If (If(InstanceHolder87.Invoke(t) = EmbeddedData.ReadInt32(206436), 1, 0)) = EmbeddedData.ReadInt32(206440) Then
                 Return lst

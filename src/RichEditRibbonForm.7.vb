@@ -43,7 +43,7 @@ Partial Public NotInheritable Class RichEditRibbonForm
                                 If documentTable.Rows.Count > 0 Then
                                     If Not IsNothing(CStr(documentTable.Rows(0)(columnName))) Then
                                         If formatText <> "" And CStr(documentTable.Rows(0)(columnName)) <> "" Then
-                                            value = String.Format(documentTable.Rows(0)(columnName), formatText)
+                                            value = String.Format(StringTable.GetString(299811) & formatText & StringTable.GetString(299818), documentTable.Rows(0)(columnName))
                                         Else
                                             value = CStr(documentTable.Rows(0)(columnName))
                                         End If

@@ -37,7 +37,7 @@ Partial Public NotInheritable Class RichEditRibbonForm
         Me._components = New System.ComponentModel.Container()
         Me.EditorControl = New DevExpress.XtraRichEdit.RichEditControl() With {.Dock = DockStyle.Fill}
         Me.Ribbon = New DevExpress.XtraBars.Ribbon.RibbonControl()
-        Me.HomePage = New DevExpress.XtraRichEdit.UI.HomeRibbonPage() With {.Text = "Belge"}
+        Me.HomePage = New DevExpress.XtraRichEdit.UI.HomeRibbonPage() With {.Text = "HomePage"}
         Me.HomePageGroup = New DevExpress.XtraBars.Ribbon.RibbonPageGroup()
         Me.BarButtonItem1 = New DevExpress.XtraBars.BarButtonItem() With {.Caption = "BarButtonItem1"}
         Me.BarButtonItem2 = New DevExpress.XtraBars.BarButtonItem() With {.Caption = "BarButtonItem2"}

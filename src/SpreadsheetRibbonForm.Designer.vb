@@ -43,7 +43,7 @@ Partial Public NotInheritable Class SpreadsheetRibbonForm
     Private Sub InitializeComponent()
         Me._components = New System.ComponentModel.Container()
         Me.Ribbon = New DevExpress.XtraBars.Ribbon.RibbonControl()
-        Me.RibbonPageMain = New DevExpress.XtraBars.Ribbon.RibbonPage("Şablon")
+        Me.RibbonPageMain = New DevExpress.XtraBars.Ribbon.RibbonPage("RibbonPageMain")
         Me.RibbonGroupMain = New DevExpress.XtraBars.Ribbon.RibbonPageGroup()
         Me.RibbonGroupSecondary = New DevExpress.XtraBars.Ribbon.RibbonPageGroup()
         Me.RibbonGroupTertiary = New DevExpress.XtraBars.Ribbon.RibbonPageGroup()
