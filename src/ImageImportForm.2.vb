@@ -62,6 +62,51 @@ Partial Class ImageImportForm
         Me.GridColumn3 = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.GridColumn4 = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.GridColumn5 = New DevExpress.XtraGrid.Columns.GridColumn()
+        _projectLookUp = SearchLookUpEdit1
+        NameEdit = SearchLookUpEdit1
+        H02dLngCariKodu = SearchLookUpEdit1
+        ctrlridNhomKho = SearchLookUpEdit1
+        TaskListEdit = ComboBoxEdit1
+        DetailEdit1 = ComboBoxEdit1
+        ctrlPhieuChuyenKho = ComboBoxEdit1
+        DetailEdit2 = MemoEdit1
+        referenceEdit = MemoEdit1
+        AmountEdit = SpinEdit1
+        CodeEdit = DateEdit1
+        DateTarih = DateEdit1
+        ctrlrdogridKho = DateEdit1
+        ActiveCheck = CheckEdit1
+        costGroupEdit = CheckEdit1
+        _createTaskCheck = CheckEdit1
+        dtKiemSoChungTu = CheckEdit2
+        Kapsayici = ImageSlider1
+        PhotoList = ImageSlider1
+        PreviewEdit = ImageSlider1
+        detailView = ImageSlider1
+        DefaultPhotoEdit = PictureEdit1
+        PictureEditor = PictureEdit1
+        PicResim = PictureEdit1
+        _deletePhotoButton = SimpleButton1
+        PhotoDeleteButton = SimpleButton1
+        ImageActionButton = SimpleButton1
+        _addPhotoButton = SimpleButton2
+        PhotoAddButton = SimpleButton2
+        _deleteButton = SimpleButton3
+        _showTaskButton = SimpleButton6
+        Gb_Senetli = GroupControl1
+        Gb_Nakit = GroupControl2
+        TxtKullanici = LabelControl6
+        OpenFileDialog = XtraOpenFileDialog1
+        AddHandler Load, AddressOf OnFormLoad
+        AddHandler Load, AddressOf LoadRecordData
+        AddHandler TaskListEdit.ButtonPressed, AddressOf OnDateButtonPressed
+        AddHandler PhotoAddButton.Click, AddressOf OnChooseFileClick
+        AddHandler SimpleButton4.Click, AddressOf OnCancelClick
+        AddHandler _deleteButton.Click, AddressOf OnSaveClick
+        AddHandler SimpleButton5.Click, AddressOf HandleOkClick
+        AddHandler _showTaskButton.Click, AddressOf ShowSearchDialog
+        AddHandler Kapsayici.Click, AddressOf ImportImage
+        AddHandler DateTarih.EditValueChanged, AddressOf BuildReportTable
         ' Every BeginInit here is paired with an EndInit near the end of the method. Property
         ' values set in between are held and applied together, so the order of the property
         ' assignments does not trigger premature validation or redraws.
@@ -489,4 +534,36 @@ Partial Class ImageImportForm
         ' configured, instead of waiting for the first show or resize.
         Me.PerformLayout()
     End Sub
+
+    Friend WithEvents SearchLookUpEdit1 As DevExpress.XtraEditors.SearchLookUpEdit
+    Friend WithEvents SearchLookUpEdit1View As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents LabelControl1, LabelControl2, LabelControl3, LabelControl4, LabelControl5, LabelControl6 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ComboBoxEdit1 As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents MemoEdit1 As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents SpinEdit1 As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents GroupControl1, GroupControl2 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents PictureEdit1 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents SimpleButton1, SimpleButton2, SimpleButton3, SimpleButton4, SimpleButton5, SimpleButton6 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents ImageSlider1 As DevExpress.XtraEditors.Controls.ImageSlider
+    Friend WithEvents DateEdit1 As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents XtraOpenFileDialog1 As DevExpress.XtraEditors.XtraOpenFileDialog
+    Friend WithEvents CheckEdit1, CheckEdit2 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents GridColumn1, GridColumn2, GridColumn3, GridColumn4, GridColumn5 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents NameEdit, H02dLngCariKodu, ctrlridNhomKho As DevExpress.XtraEditors.SearchLookUpEdit
+    Friend WithEvents TaskListEdit, DetailEdit1, ctrlPhieuChuyenKho As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents DetailEdit2, referenceEdit As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents AmountEdit As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents CodeEdit, DateTarih, ctrlrdogridKho As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents ActiveCheck, costGroupEdit, dtKiemSoChungTu As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents Kapsayici, PhotoList, PreviewEdit, detailView As DevExpress.XtraEditors.Controls.ImageSlider
+    Friend WithEvents DefaultPhotoEdit, PicResim As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents PhotoDeleteButton, ImageActionButton, PhotoAddButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents Gb_Senetli, Gb_Nakit As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents TxtKullanici As DevExpress.XtraEditors.LabelControl
+
+    Private ReadOnly Property KUL_ADI As String
+        Get
+            Return ExportContext.AuthCredentials.UserName
+        End Get
+    End Property
 End Class

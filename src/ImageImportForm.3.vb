@@ -7,13 +7,9 @@ Imports DevExpress.XtraEditors.Controls
 Partial Public NotInheritable Class ImageImportForm
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Friend WithEvents SaveButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents DateEditor As DevExpress.XtraEditors.DateEdit
     Friend WithEvents Label6 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents OpenFileDialog As DevExpress.XtraEditors.XtraOpenFileDialog
-    Friend WithEvents CreateTaskCheck As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents ShowTaskButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents MonthEndCheck As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents PictureEditor As DevExpress.XtraEditors.PictureEdit
 
     Private Sub LoadTaskRows()

@@ -17,7 +17,7 @@ Partial Public NotInheritable Class ImageImportForm
     ''' Modes below this value disable both photo buttons in the constructor, whatever the user's
     ''' rights.
     ''' </summary>
-    Dim _defaultValue As Integer = 89516
+    Dim _defaultValue As Integer = EmbeddedData.ReadInt32(89516)
     Dim _photoPath As String
 
 
@@ -106,7 +106,6 @@ Partial Public NotInheritable Class ImageImportForm
     Friend WithEvents _saveButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _dateEdit As DevExpress.XtraEditors.DateEdit
     Friend WithEvents _dateLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _openFileDialog As DevExpress.XtraEditors.XtraOpenFileDialog
     Friend WithEvents _createTaskCheck As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents _showTaskButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _monthEndCheck As DevExpress.XtraEditors.CheckEdit

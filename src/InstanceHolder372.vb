@@ -1,6 +1,6 @@
 Friend NotInheritable Class InstanceHolder372
-    Public Shared Sub CloseDocument(menu As ContextMenuStrip, control As Control, position As Point)
-        menu.Show(control, position)
+    Public Shared Sub CloseDocument(host As Control, tabs As DevExpress.XtraTab.XtraTabControl, page As DevExpress.XtraTab.XtraTabPage)
+        tabs.TabPages.Remove(page)
     End Sub
     Public Shared Sub ShowMenu(menu As DevExpress.XtraBars.PopupMenu, control As Control, position As Point)
         menu.ShowPopup(control.PointToScreen(position))

@@ -38,4 +38,7 @@ Friend NotInheritable Class PhotoHolder080
     Public Shared Function Resolve(value As Object) As String
         Return CStr(value)
     End Function
+    Public Shared Function Extract(value As Object) As String
+        Return CStr(value)
+    End Function
 End Class
