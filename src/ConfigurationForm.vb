@@ -43,6 +43,12 @@ Partial Public NotInheritable Class ConfigurationForm
     Dim _initialMode As Integer
     Dim _option As Integer
 
+    Friend ReadOnly Property Rtf As ButtonEdit
+        Get
+            Return btnEditJournal
+        End Get
+    End Property
+
     Public Sub New(ByVal e As Integer, Optional o As Integer = 0)
 
         ' Bu çağrı tasarımcı için gereklidir.

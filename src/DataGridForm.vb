@@ -50,7 +50,6 @@ Partial Public NotInheritable Class DataGridForm
     Friend WithEvents _remainingAreaColumn As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents _departureDateColumn As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents _authorGridView As DevExpress.XtraGrid.Views.Grid.GridView
-    Friend WithEvents _idColumn As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents _gridColumn17 As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents _gridColumn18 As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents _gridColumn19 As DevExpress.XtraGrid.Columns.GridColumn
@@ -66,7 +65,6 @@ Partial Public NotInheritable Class DataGridForm
     Friend WithEvents _gridColumn23 As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents _gridColumn24 As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents _summaryGridControl As DevExpress.XtraGrid.GridControl
-    Friend WithEvents _summaryGridView As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents _gridColumn14 As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents _departedGridView As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents _authorHistoryGridView As DevExpress.XtraGrid.Views.Grid.GridView

@@ -97,6 +97,8 @@ Public Class ExportContext
         Public Accounts As New Dictionary(Of String, String)
         Public Databases As New Dictionary(Of String, String)
         Public Entries As New Dictionary(Of String, String)
+        Public ReadOnly Property GetFirmalar As New Dictionary(Of String, String)
+        Public SicilNo As String
     End Class
 
     Public Shared AuthCredentials As New SessionCredentials

@@ -22,16 +22,24 @@ Partial Public NotInheritable Class ImportForm2
 
     Private components As System.ComponentModel.IContainer
     Private recordUpdated As Boolean
-    Public Parameters As String
+    Public ReadOnly Property Parameters As DevExpress.XtraGrid.Views.Grid.GridView
+        Get
+            Return GridView3
+        End Get
+    End Property
     Public ReadOnly Property Reports As New List(Of PageScraper.Report)
     Public ReadOnly Property ContactList As New List(Of PageScraper.ContactDetails)
     Public ReadOnly Property PendingActions As New List(Of PageScraper.ActionItem)
 
     Public Sub New(ByVal status As PageScraper.CellStatus, ByVal document As PageScraper.Document, ByVal notify As Boolean)
-        InitializeComponent()
+        Me.New()
         [Step] = status
         Navigator = document
         ShowNotifications = notify
+    End Sub
+
+    Public Sub New()
+        InitializeComponent()
         AddHandler Load, AddressOf OnFormLoad
         AddHandler Shown, AddressOf OnShown
         AddHandler Resize, AddressOf OnResize

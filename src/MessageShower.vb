@@ -32,7 +32,7 @@ Public NotInheritable Class MessageShower
         Return Crypt(text, key, False)
     End Function
 
-    Public Shared Function BuildText(text As String, Optional key As String = "") As String
+    Public Shared Function BuildText(text As String, key As String) As String
         Return Crypt(text, key, False)
     End Function
 

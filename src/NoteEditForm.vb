@@ -15,6 +15,18 @@ Public NotInheritable Class NoteEditForm
         CreateTaskCheck.Visible = ExportContext.IsAllowed(CType(EmbeddedData.ReadInt32(77460), ExportContext.ButtonKind), CType(EmbeddedData.ReadInt32(77464), ExportContext.IconKind))
     End Sub
 
+    Public ReadOnly Property ResultText As DevExpress.XtraEditors.MemoEdit
+        Get
+            Return DescriptionMemo
+        End Get
+    End Property
+
+    Public ReadOnly Property ResultValue As DevExpress.XtraEditors.DateEdit
+        Get
+            Return DueDateEdit
+        End Get
+    End Property
+
     Private Sub NoteEditForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim noteTable As DataTable
         Dim taskTable As DataTable

@@ -82,7 +82,7 @@ Partial Public NotInheritable Class PersonnelEditForm
                 AccessChecker.AddColumn(GridView1, StringTable.GetString2(16747), "", CBool(EmbeddedData.ReadInt32(100628)), CBool(EmbeddedData.ReadInt32(100632)), CType(EmbeddedData.ReadInt32(100636), DevExpress.Data.SummaryItemType), CType(EmbeddedData.ReadInt32(100640), UnboundColumnType), CBool(EmbeddedData.ReadInt32(100644)), CBool(EmbeddedData.ReadInt32(100648)), CType(EmbeddedData.ReadInt32(100652), DevExpress.Utils.FormatType), "", CBool(EmbeddedData.ReadInt32(100656)), StringTable.GetString2(404908))
 
                 z = If(SharedHolder048.Call(PhotoHolder080.Invoke(SingletonHolder32.Invoke(ColumnAccessor.Invoke(SharedInstanceHolder062.Invoke(dtb), EmbeddedData.ReadInt32(100660)), StringTable.GetString2(100811))), "", CBool(EmbeddedData.ReadInt32(100664))) = EmbeddedData.ReadInt32(100668), 1, 0) = EmbeddedData.ReadInt32(100672)
-                If z Then ProtectedHolder14.Invoke(SharedHolder014.Invoke(Edit08), MessageShower.BuildText(DefaultHolder55.Call(SingletonHolder32.Invoke(ColumnAccessor.Invoke(SharedInstanceHolder062.Invoke(dtb), EmbeddedData.ReadInt32(100676)), StringTable.GetString2(100811)), StringTable.GetString2(401942))))
+                If z Then ProtectedHolder14.Invoke(SharedHolder014.Invoke(Edit08), MessageShower.BuildText(DefaultHolder55.Call(SingletonHolder32.Invoke(ColumnAccessor.Invoke(SharedInstanceHolder062.Invoke(dtb), EmbeddedData.ReadInt32(100676)), StringTable.GetString2(100811))), StringTable.GetString2(401942)))
             End If
 
         Else

@@ -56,6 +56,9 @@ Partial Public Class ServisYapDenMobil
         <System.Runtime.Serialization.OptionalFieldAttribute()>  _
         Private ShowMesajField As Boolean
         
+        <System.Runtime.Serialization.OptionalFieldAttribute()>  _
+        Private HataBilgisiField As String
+        
         ''' <summary>
         ''' Not a DataMember itself; the serializer fills and reads it to carry members this
         ''' contract does not declare.
@@ -168,6 +171,19 @@ Partial Public Class ServisYapDenMobil
                 If (Me.ShowMesajField.Equals(value) <> true) Then
                     Me.ShowMesajField = value
                     Me.OnPropertyChanged("ShowMesaj")
+                End If
+            End Set
+        End Property
+        
+        <System.Runtime.Serialization.DataMemberAttribute()>  _
+        Public Property HataBilgisi() As String
+            Get
+                Return Me.HataBilgisiField
+            End Get
+            Set
+                If (Object.ReferenceEquals(Me.HataBilgisiField, value) <> true) Then
+                    Me.HataBilgisiField = value
+                    Me.OnPropertyChanged("HataBilgisi")
                 End If
             End Set
         End Property

@@ -9,6 +9,10 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property NullValuePromptShowForEmptyValue As Boolean
         Public Property AllowNullInput As DevExpress.Utils.DefaultBoolean = DevExpress.Utils.DefaultBoolean.Default
         Public ReadOnly Property Mask As New MaskProperties()
+        Public Event BeforeShowMenu As DevExpress.XtraEditors.Controls.BeforeShowMenuEventHandler
+        Friend Sub RaiseBeforeShowMenu(sender As Object, e As DevExpress.XtraEditors.Controls.BeforeShowMenuEventArgs)
+            RaiseEvent BeforeShowMenu(sender, e)
+        End Sub
         Public Property MaxLength As Integer
             Get
                 Return _maxLength
