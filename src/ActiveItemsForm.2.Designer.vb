@@ -5,9 +5,9 @@ Partial Public NotInheritable Class ActiveItemsForm
     Friend WithEvents ActiveCheck As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents GridControl1 As DevExpress.XtraGrid.GridControl
     Friend WithEvents GridView1, dgv1 As DevExpress.XtraGrid.Views.Grid.GridView
-    Friend WithEvents TextEdit1, Ma_CT As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents TextEdit2, Ten_CT As DevExpress.XtraEditors.MemoEdit
-    Friend WithEvents CheckEdit1, CheckEdit2, CheckEdit3, CheckEdit4, rieng, chk_kieu, chk_loai, chk_nhom As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents TextEdit1, Ma_CT, c83609e5d37c327619814d2d6e8dfb21f As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TextEdit2, Ten_CT, c5175a9e87408ad15d433d330b39101b5 As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents CheckEdit1, CheckEdit2, CheckEdit3, CheckEdit4, rieng, chk_kieu, chk_loai, chk_nhom, c163332e91b0888602c025bb695d3e7e8 As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents SourceEdit1 As DevExpress.XtraEditors.ListBoxControl
     Friend WithEvents ActionButton1, ActionButton2 As DevExpress.XtraEditors.SimpleButton
 
@@ -33,10 +33,13 @@ Partial Public NotInheritable Class ActiveItemsForm
         dgv1 = GridYetkiler
         TextEdit1 = TxtRolAdi
         Ma_CT = TxtRolAdi
+        c83609e5d37c327619814d2d6e8dfb21f = TxtRolAdi
         TextEdit2 = TxtAciklama
         Ten_CT = TxtAciklama
+        c5175a9e87408ad15d433d330b39101b5 = TxtAciklama
         CheckEdit1 = CheckAktif
         chk_nhom = CheckAktif
+        c163332e91b0888602c025bb695d3e7e8 = CheckAktif
         CheckEdit2 = CheckYonetici
         rieng = CheckYonetici
         CheckEdit3 = CheckRaporSihirbazi

@@ -26,7 +26,7 @@ Public NotInheritable Class PrintOptions
         End Set
     End Property
 
-    Public Property Caption As String
+    Public Property Key As String
         Get
             Return _caption
         End Get
@@ -35,7 +35,7 @@ Public NotInheritable Class PrintOptions
         End Set
     End Property
 
-    Public Property Description As String
+    Public Property TypeName As String
         Get
             Return _description
         End Get
@@ -44,7 +44,7 @@ Public NotInheritable Class PrintOptions
         End Set
     End Property
 
-    Public Property Note As String
+    Public Property Detail As String
         Get
             Return _note
         End Get

@@ -1,4 +1,4 @@
-' Stands in for DevExpress.XtraGrid.Views.Grid.GridView: reads and writes the bound rows by row handle and raises the view's events.
+' Stands in for DevExpress.XtraGrid.Views.Grid.GridView: reads and writes the bound rows by row handle, raises the view's events and exports the rows in the spreadsheet stand-in's file form.
 Imports DevExpress.Data
 Imports DevExpress.XtraGrid.Columns
 Imports DevExpress.XtraGrid.Views.Base
@@ -264,6 +264,22 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 Next
             Next
             RequestFooter()
+        End Sub
+
+        Public Sub ExportToXlsx(filePath As String)
+            Dim book As New DevExpress.Spreadsheet.Workbook()
+            Dim sheet = book.Worksheets("Sheet1")
+            Dim cols = Columns.Where(Function(c) c.Visible).OrderBy(Function(c) c.VisibleIndex).ToList()
+            For i = 0 To cols.Count - 1
+                Dim letter = If(i < 26, "", ChrW(64 + i \ 26).ToString()) & ChrW(65 + i Mod 26)
+                sheet.Cells(letter & "1").SetValue(cols(i).GetCaption())
+                For r = 0 To RowCount - 1
+                    sheet.Cells(letter & (r + 2)).SetValue(GetRowCellValue(r, cols(i).FieldName))
+                Next
+            Next
+            Using fs = IO.File.Create(filePath)
+                book.SaveDocument(fs)
+            End Using
         End Sub
 
         Public Sub ShowPrintPreview()
