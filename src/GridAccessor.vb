@@ -1,5 +1,5 @@
 Friend NotInheritable Class GridAccessor
-    Public Shared Function Invoke(view As DevExpress.XtraGrid.Views.Base.BaseView) As DevExpress.XtraGrid.GridControl
-        Return view.GridControl
+    Public Shared Function Invoke(grid As DevExpress.XtraGrid.GridControl) As DevExpress.XtraGrid.Views.Base.BaseView
+        Return grid.MainView
     End Function
 End Class

@@ -1,5 +1,3 @@
-Imports DevExpress.XtraGrid.Views.Base
-
 Friend NotInheritable Class SharedHolder67
     Friend Shared Sub Invoke(dialog As Object, filter As String)
         dialog.Filter = filter
@@ -7,7 +5,7 @@ Friend NotInheritable Class SharedHolder67
     Friend Shared Sub SetFilter(dialog As Object, filter As String)
         dialog.Filter = filter
     End Sub
-    Friend Shared Sub SetCaption(view As BaseView, caption As String)
-        view.ViewCaption = caption
+    Friend Shared Sub SetCaption(dialog As DevExpress.XtraEditors.XtraFileDialogBase, caption As String)
+        dialog.Title = caption
     End Sub
 End Class
