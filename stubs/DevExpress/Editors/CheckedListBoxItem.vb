@@ -43,6 +43,10 @@ Namespace DevExpress.XtraEditors.Controls
             MyBase.Add(item)
             Return Count - 1
         End Function
+        Public Overloads Function Add(item As CheckedListBoxItem) As Integer
+            MyBase.Add(item)
+            Return Count - 1
+        End Function
         Public Sub AddRange(items As CheckedListBoxItem())
             For Each i In items
                 MyBase.Add(i)

@@ -3,6 +3,10 @@ Namespace DevExpress.XtraEditors.Controls
     Public Class ComboBoxItemCollection
         Inherits System.Collections.ObjectModel.Collection(Of Object)
         Friend Target As IList
+        Public Overloads Function Add(item As Object) As Integer
+            MyBase.Add(item)
+            Return Count - 1
+        End Function
         Public Sub AddRange(items As Object())
             For Each i In items
                 Add(i)

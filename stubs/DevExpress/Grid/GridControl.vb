@@ -106,10 +106,6 @@ Namespace DevExpress.XtraGrid
             Bind()
         End Sub
 
-        Public Sub RefreshDataSource()
-            Source.ResetBindings(False)
-        End Sub
-
         Protected Overrides Sub OnHandleCreated(e As EventArgs)
             MyBase.OnHandleCreated(e)
             View?.SyncColumns()

@@ -34,7 +34,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public ReadOnly Property OptionsLayout As New GridOptionsLayout()
         Public ReadOnly Property Appearance As New GridViewAppearances()
         Public ReadOnly Property GroupSummary As New GridSummaryItemCollection()
-        Public ReadOnly Property GroupCount As Integer
+        Public Property GroupCount As Integer
         Public Property RowHeight As Integer = -1
         Public Property ColumnPanelRowHeight As Integer = -1
         Public Property ViewCaptionHeight As Integer = -1
