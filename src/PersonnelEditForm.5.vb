@@ -11,12 +11,12 @@ Partial Public NotInheritable Class PersonnelEditForm
             Dim parts As String()
             If If(_isDirty, 1, 0) = EmbeddedData.ReadInt32(99508) Then
                 If If(SharedHolder048.Invoke(PhotoHolder080.InvokeInstance(InstanceHolder63.InvokeInstance(SharedHolder014.InvokeInstance(DateEdit1))), "", EmbeddedData.ReadInt32(99512) <> 0) = EmbeddedData.ReadInt32(99516), 1, 0) = EmbeddedData.ReadInt32(99520) Then
-                    date1 = TextFormatter.Invoke(StringTable.GetString(401377), AccessFlags.FormatValue(Vortex.Invoke(PhotoHolder080.InvokeInstance(InstanceHolder63.InvokeInstance(SharedHolder014.InvokeInstance(DateEdit1))), StringTable.GetString(19945))), StringTable.GetString(35428))
+                    date1 = TextFormatter.Invoke(StringTable.GetString(401377), AccessFlags.FormatValue(Vortex.Invoke(PhotoHolder080.InvokeInstance(InstanceHolder63.InvokeInstance(SharedHolder014.InvokeInstance(DateEdit1)))), StringTable.GetString(19945)), StringTable.GetString(35428))
                 Else
                     date1 = StringTable.GetString(401408)
                 End If
                 If If(SharedHolder048.Invoke(PhotoHolder080.InvokeInstance(InstanceHolder63.InvokeInstance(SharedHolder014.InvokeInstance(DateEdit2))), "", EmbeddedData.ReadInt32(99524) <> 0) = EmbeddedData.ReadInt32(99528), 1, 0) = EmbeddedData.ReadInt32(99532) Then
-                    date2 = TextFormatter.Invoke(StringTable.GetString(401445), AccessFlags.FormatValue(Vortex.Invoke(PhotoHolder080.InvokeInstance(InstanceHolder63.InvokeInstance(SharedHolder014.InvokeInstance(DateEdit2))), StringTable.GetString(19945))), StringTable.GetString(35428))
+                    date2 = TextFormatter.Invoke(StringTable.GetString(401445), AccessFlags.FormatValue(Vortex.Invoke(PhotoHolder080.InvokeInstance(InstanceHolder63.InvokeInstance(SharedHolder014.InvokeInstance(DateEdit2)))), StringTable.GetString(19945)), StringTable.GetString(35428))
                 Else
                     date2 = StringTable.GetString(401482)
                 End If
@@ -41,7 +41,7 @@ Partial Public NotInheritable Class PersonnelEditForm
                     text4 = StringTable.GetString(401684)
                 End If
                 If If(SharedHolder048.Invoke(PhotoHolder080.InvokeInstance(InstanceHolder63.InvokeInstance(SharedHolder014.InvokeInstance(DateEdit3))), "", EmbeddedData.ReadInt32(99584) <> 0) = EmbeddedData.ReadInt32(99588), 1, 0) = EmbeddedData.ReadInt32(99592) Then
-                    date3 = TextFormatter.Invoke(StringTable.GetString(401713), AccessFlags.FormatValue(Vortex.Invoke(PhotoHolder080.InvokeInstance(InstanceHolder63.InvokeInstance(SharedHolder014.InvokeInstance(DateEdit3))), StringTable.GetString(19945))), StringTable.GetString(35428))
+                    date3 = TextFormatter.Invoke(StringTable.GetString(401713), AccessFlags.FormatValue(Vortex.Invoke(PhotoHolder080.InvokeInstance(InstanceHolder63.InvokeInstance(SharedHolder014.InvokeInstance(DateEdit3)))), StringTable.GetString(19945)), StringTable.GetString(35428))
                 Else
                     date3 = StringTable.GetString(401738)
                 End If
@@ -161,12 +161,12 @@ Partial Public NotInheritable Class PersonnelEditForm
                     Exit Sub
                 End If
                 If (If(InstanceHolder63.InvokeInstance(SharedHolder014.InvokeInstance(DateEdit1)) Is DBNull.Value, 1, 0) = EmbeddedData.ReadInt32(99972)) And (If(QuartzHolder.Invoke(ObjectIdentityProvider.Invoke(InstanceHolder63.InvokeInstance(SharedHolder014.InvokeInstance(DateEdit1)))), 1, 0) = EmbeddedData.ReadInt32(99976)) Then
-                    date1 = TextFormatter.Invoke(StringTable.GetString(35428), AccessFlags.FormatValue(Vortex.Invoke(PhotoHolder080.InvokeInstance(InstanceHolder63.InvokeInstance(SharedHolder014.InvokeInstance(DateEdit1))), StringTable.GetString(19945))), StringTable.GetString(35428))
+                    date1 = TextFormatter.Invoke(StringTable.GetString(35428), AccessFlags.FormatValue(Vortex.Invoke(PhotoHolder080.InvokeInstance(InstanceHolder63.InvokeInstance(SharedHolder014.InvokeInstance(DateEdit1)))), StringTable.GetString(19945)), StringTable.GetString(35428))
                 Else
                     date1 = StringTable.GetString(35431)
                 End If
                 If (If(InstanceHolder63.InvokeInstance(SharedHolder014.InvokeInstance(DateEdit2)) Is DBNull.Value, 1, 0) = EmbeddedData.ReadInt32(99980)) And (If(QuartzHolder.Invoke(ObjectIdentityProvider.Invoke(InstanceHolder63.InvokeInstance(SharedHolder014.InvokeInstance(DateEdit2)))), 1, 0) = EmbeddedData.ReadInt32(99984)) Then
-                    date2 = TextFormatter.Invoke(StringTable.GetString(35428), AccessFlags.FormatValue(Vortex.Invoke(PhotoHolder080.InvokeInstance(InstanceHolder63.InvokeInstance(SharedHolder014.InvokeInstance(DateEdit2))), StringTable.GetString(19945))), StringTable.GetString(35428))
+                    date2 = TextFormatter.Invoke(StringTable.GetString(35428), AccessFlags.FormatValue(Vortex.Invoke(PhotoHolder080.InvokeInstance(InstanceHolder63.InvokeInstance(SharedHolder014.InvokeInstance(DateEdit2)))), StringTable.GetString(19945)), StringTable.GetString(35428))
                 Else
                     date2 = StringTable.GetString(35431)
                 End If

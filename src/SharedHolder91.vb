@@ -1,5 +1,5 @@
 Friend NotInheritable Class SharedHolder91
-    Friend Shared Function Invoke() As Date
-        Return DateTime.Now
+    Friend Shared Function Invoke() As Imaging.ImageFormat
+        Return Imaging.ImageFormat.Jpeg
     End Function
 End Class

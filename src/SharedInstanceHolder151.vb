@@ -5,6 +5,9 @@ Friend NotInheritable Class SharedInstanceHolder151
     Friend Shared Function Read(panel As DockPanel) As DockVisibility
         Return panel.Visibility
     End Function
+    Friend Shared Function Execute(panel As DockPanel) As DockVisibility
+        Return panel.Visibility
+    End Function
     Friend Shared Function Execute(edit As BaseEdit) As Object
         Return edit.EditValue
     End Function

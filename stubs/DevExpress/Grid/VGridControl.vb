@@ -146,7 +146,7 @@ Namespace DevExpress.XtraVerticalGrid
                     Dim v = row.Properties.Value
                     If TypeOf v Is Boolean Then r.Cells(1) = New DataGridViewCheckBoxCell()
                     r.Cells(1).Value = If(TypeOf v Is Byte(), Nothing, v)
-                    r.Cells(1).ReadOnly = Not OptionsBehavior.Editable OrElse Not row.Properties.AllowEdit OrElse row.Properties.ReadOnly
+                    r.Cells(1).ReadOnly = Not OptionsBehavior.Editable OrElse Not row.Enabled OrElse Not row.Properties.AllowEdit OrElse row.Properties.ReadOnly
                 End If
                 AddRows(row.ChildRows)
             Next

@@ -13,6 +13,7 @@ Namespace DevExpress.XtraVerticalGrid.Rows
         Public ReadOnly Property Properties As RowProperties
         Public Property Name As String = ""
         Public Property Visible As Boolean = True
+        Public Property Enabled As Boolean = True
         Public Property Height As Integer = -1
         Public Property Tag As Object
         Public ReadOnly Property Appearance As New DevExpress.Utils.AppearanceObject()
