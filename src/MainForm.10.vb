@@ -122,6 +122,36 @@ Partial Public NotInheritable Class MainForm
         davaGir.Activate()
     End Sub
 
+    Private Sub OpenSiteControlsItemClick(sender As Object, e As ItemClickEventArgs)
+        Dim f As New ReportForm3()
+        ZoomLevels.Launch(f, Me)
+        SharedHolder107.Activate(f)
+    End Sub
+
+    Private Sub OpenProductionListItemClick(sender As Object, e As ItemClickEventArgs)
+        Dim f As New ProductionReportForm()
+        ZoomLevels.Launch(f, Me)
+        SharedHolder107.Activate(f)
+    End Sub
+
+    Private Sub OpenRoleListItemClick(sender As Object, e As ItemClickEventArgs)
+        Dim f As New RoleManagementForm()
+        ZoomLevels.Launch(f, Me)
+        SharedHolder107.Activate(f)
+    End Sub
+
+    Private Sub OpenUserListItemClick(sender As Object, e As ItemClickEventArgs)
+        Dim f As New UserManagementForm()
+        ZoomLevels.Launch(f, Me)
+        SharedHolder107.Activate(f)
+    End Sub
+
+    Private Sub OpenMonthlyReportItemClick(sender As Object, e As ItemClickEventArgs)
+        Dim f As New PersonnelSignatureForm()
+        ZoomLevels.Launch(f, Me)
+        SharedHolder107.Activate(f)
+    End Sub
+
 End Class
 
 Friend NotInheritable Class ErrorDetailsEventArgs
