@@ -2,6 +2,13 @@
 Namespace DevExpress.XtraBars
     Public Class PopupMenu
         Inherits Component
+        Implements ISupportInitialize
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
 
         Private _strip As ContextMenuStrip
 
