@@ -365,8 +365,9 @@ Public NotInheritable Class AppStartup
         Dim typeName As String
         Dim database As String
         Try
-            ' A database name equal to QuarryHolder.Text is replaced by the 500301 fallback.
-            database = DefaultHolder55.Invoke(SharedHolder051.Map(DocumentFormatEnum.AuthCredentials.Database = QuarryHolder.Text, StringTable.GetString2(500301), DocumentFormatEnum.AuthCredentials.Database))
+            ' Is compares references, not text. A string equal to QuarryHolder.Text but held
+            ' in a different instance is not replaced by the 500301 fallback.
+            database = DefaultHolder55.Invoke(SharedHolder051.Map(DocumentFormatEnum.AuthCredentials.Database Is QuarryHolder.Text, StringTable.GetString2(500301), DocumentFormatEnum.AuthCredentials.Database))
             typeName = ""
             If SharedHolder048.Invoke(connectionString, "", EmbeddedData.ReadInt32(145412) <> 0) = EmbeddedData.ReadInt32(145416) Then connectionString = DocumentFormatEnum.ConnectionString
             ' The default commandType of 0 is replaced by an embedded value when it matches.
@@ -403,7 +404,7 @@ Public NotInheritable Class AppStartup
         Dim typeName As String
         Dim database As String
         Try
-            database = DefaultHolder55.Invoke(SharedHolder051.Map(DocumentFormatEnum.AuthCredentials.Database = QuarryHolder.Text, StringTable.GetString2(500301), DocumentFormatEnum.AuthCredentials.Database))
+            database = DefaultHolder55.Invoke(SharedHolder051.Map(DocumentFormatEnum.AuthCredentials.Database Is QuarryHolder.Text, StringTable.GetString2(500301), DocumentFormatEnum.AuthCredentials.Database))
             typeName = ""
             If SharedHolder048.Invoke(connectionString, "", EmbeddedData.ReadInt32(145476) <> 0) = EmbeddedData.ReadInt32(145480) Then
                 connectionString = DocumentFormatEnum.ConnectionString

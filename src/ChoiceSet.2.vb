@@ -154,8 +154,7 @@ Partial Public NotInheritable Class ChoiceSet
     End Function
 
     Private Shared Function CheckSchema(ByVal withEntries As Boolean) As Boolean
-        CheckSchema = TryLoadTable()
-        If CheckSchema AndAlso withEntries Then RegisterEntries()
+        Throw New NotSupportedException("ChoiceSet.CheckSchema: the schema check that decides whether the startup updates run is not part of the program's source.")
     End Function
 
 #End Region

@@ -58,7 +58,7 @@ Partial Public NotInheritable Class ChoiceSet
                 ' the two calls must stay on either side of RunUpdate.
                 ProtectedInstanceHolder050.Prepare(Sorrel.GetConnection(), ResourceStrings2.GetString2(532930))
                 InstanceHolder912.Run(Sorrel.GetConnection(), ResourceStrings2.GetString2(532985))
-                w = DataAccess2.RunUpdate(CType(EmbeddedData.ReadInt32(151712), CommandKind.ImportMode), NickelHolder.Join(ResourceStrings2.GetString2(533038), InstanceHolder02.Format(_processedRows)), "", EmbeddedData.ReadInt32(151716) <> 0, EmbeddedData.ReadInt32(151720), SharedHolder432.Join(ResourceStrings2.GetString2(533075), InstanceHolder02.Format(_processedRows), ResourceStrings2.GetString2(533126), InstanceHolder02.Format(_totalRows)), My.Settings)
+                w = DataAccess2.RunUpdate(CType(EmbeddedData.ReadInt32(151712), CommandKind.ImportMode), NickelHolder.Join(ResourceStrings2.GetString2(533038), InstanceHolder02.Format(_processedRows)), "", EmbeddedData.ReadInt32(151716) <> 0, EmbeddedData.ReadInt32(151720), SharedHolder432.Join(ResourceStrings2.GetString2(533075), InstanceHolder02.Format(_processedRows), ResourceStrings2.GetString2(533126), InstanceHolder02.Format(_totalRows)), UpdateContext.Settings.Current)
                 If If(w, 1, 0) = EmbeddedData.ReadInt32(151724) Then
                     MessageBoxHelper.ShowMessage(ResourceStrings2.GetString2(533131), CType(EmbeddedData.ReadInt32(151728), MsgBoxStyle), SessionSettings.Value)
                     DialogHost.EndSession()

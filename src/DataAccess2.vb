@@ -50,21 +50,20 @@ Public NotInheritable Class DataAccess2
     End Function
 
     Public Shared Function Validate(mode As CommandKind.ImportMode, fileName As String, Optional recordId As Integer = 0) As Boolean
-        Return Run("RESTORE VERIFYONLY FROM DISK = @file", 0, "@file", fileName)
+        Return Run("USE master; RESTORE DATABASE @database FROM DISK = @file WITH REPLACE", 0, "@database", New SqlConnectionStringBuilder(ExportContext.ConnectionString).InitialCatalog, "@file", fileName)
     End Function
 
-    Public Shared Function RunUpdate(mode As CommandKind.ImportMode, sql As String, Optional connectionString As String = "", Optional showErrors As Boolean = False, Optional timeout As Integer = 0, Optional message As String = "", Optional settings As Object = Nothing) As Boolean
-        Try
-            CommandKind.ExecuteNonQuery(sql, If(connectionString = "", ExportContext.ConnectionString, connectionString), timeout)
-            Return True
-        Catch ex As Exception
-            If showErrors Then MsgBox(message & Environment.NewLine & ex.Message, MsgBoxStyle.Critical, SessionSettings.Value)
-            Return False
-        End Try
+    Public Shared Function RunUpdate(mode As CommandKind.ImportMode, database As String, fileName As String, Optional init As Boolean = False, Optional timeout As Integer = 0, Optional name As String = "", Optional description As String = "") As Boolean
+        Return RunImport(mode, database, fileName, init, timeout, name, description)
     End Function
 
     Public Shared Function Execute(mode As CommandKind.ImportMode, setting As Object) As Boolean
-        Return RunUpdate(mode, Convert.ToString(setting))
+        Try
+            CommandKind.ExecuteNonQuery(Convert.ToString(setting), ExportContext.ConnectionString, 0)
+            Return True
+        Catch ex As Exception
+            Return False
+        End Try
     End Function
 
     Private Shared Function Run(sql As String, timeout As Integer, ParamArray values As String()) As Boolean

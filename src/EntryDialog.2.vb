@@ -27,7 +27,7 @@ Partial Public NotInheritable Class EntryDialog
     Friend WithEvents SimpleButton3 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents SimpleButton4 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents txtName As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents spnQuantity As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents spnQuantity As DevExpress.XtraEditors.DateEdit
     Friend WithEvents lookupCustomer As DevExpress.XtraEditors.SearchLookUpEdit
     Friend WithEvents lookupItems As DevExpress.XtraEditors.SearchLookUpEdit
     Friend WithEvents lookupGroup As DevExpress.XtraEditors.SearchLookUpEdit

@@ -19,7 +19,7 @@ Partial Public NotInheritable Class EntryDialog
                 ' or _itemCount keeps its previous value.
                 If (If(dt.Rows(EmbeddedData.ReadInt32(59672)).Item(ResourceStrings2.GetString2(16747)) Is DBNull.Value, 1, 0)) = EmbeddedData.ReadInt32(59676) Then _itemCount = CInt(dt.Rows(EmbeddedData.ReadInt32(59680)).Item(ResourceStrings2.GetString2(16747)))
                 txtName.Text = dt.Rows(EmbeddedData.ReadInt32(59684)).Item(ResourceStrings2.GetString2(20632)).ToString()
-                spnQuantity.Value = CDec(dt.Rows(EmbeddedData.ReadInt32(59688)).Item(ResourceStrings2.GetString2(20593)))
+                spnQuantity.EditValue = CDate(dt.Rows(EmbeddedData.ReadInt32(59688)).Item(ResourceStrings2.GetString2(20593)))
                 If (If(dt.Rows(EmbeddedData.ReadInt32(59692)).Item(ResourceStrings2.GetString2(322542)) Is DBNull.Value, 1, 0)) = EmbeddedData.ReadInt32(59696) Then lookupCustomer.EditValue = dt.Rows(EmbeddedData.ReadInt32(59700)).Item(ResourceStrings2.GetString2(322542))
                 If (If(dt.Rows(EmbeddedData.ReadInt32(59704)).Item(ResourceStrings2.GetString2(322557)) Is DBNull.Value, 1, 0)) = EmbeddedData.ReadInt32(59708) Then lookupItems.EditValue = dt.Rows(EmbeddedData.ReadInt32(59712)).Item(ResourceStrings2.GetString2(322557))
                 ' This writes lookupItems.EditValue too. When both columns hold values, this later

@@ -1,4 +1,4 @@
-' Message loop of the notifier mode (AppStartup.Main): a tray icon, shared as Current, that opens the status form and ends the session.
+' Message loop of the notifier mode (AppStartup.Main): a tray icon, shared as Current, beside the status form that AppStartup prepares; the loop shows that form and ends when it closes.
 Public NotInheritable Class NotifierContext
     Inherits ApplicationContext
 
@@ -20,21 +20,9 @@ Public NotInheritable Class NotifierContext
         Current = New NotifyIcon()
         Current.Icon = AppResources.Pasif
         Current.Text = Strings.Left(record.Title, 63)
-        Current.ContextMenuStrip = New ContextMenuStrip()
-        Current.ContextMenuStrip.Items.Add("Durum", Nothing, AddressOf OnOpen)
-        Current.ContextMenuStrip.Items.Add("Çıkış", Nothing, AddressOf OnExit)
-        AddHandler Current.DoubleClick, AddressOf OnOpen
         My.Forms.StatusForm.Text = record.Title
         Current.Visible = True
-    End Sub
-
-    Private Sub OnOpen(ByVal sender As Object, ByVal e As EventArgs)
-        My.Forms.StatusForm.Show()
-        My.Forms.StatusForm.Activate()
-    End Sub
-
-    Private Sub OnExit(ByVal sender As Object, ByVal e As EventArgs)
-        ExitThread()
+        MainForm = My.Forms.StatusForm
     End Sub
 
     Protected Overrides Sub ExitThreadCore()

@@ -134,26 +134,7 @@ Partial Public NotInheritable Class RecordImporter
     End Function
 
     Public Shared Function ImportRows3(ByVal report As PageScraper.Report, ByVal source As String, ByVal context As String, ByVal table As DataTable, ByVal tag As String) As Boolean
-        Dim commands As String() = StringArrayFactory.CreateArray(EmbeddedData.ReadInt32(187272))
-        Try
-            Dim cleanText As String = TypeHolder78.Replace(AccessFlags.ExtractText(source, StringTable.GetString(751649), "", EmbeddedData.ReadInt32(187292), EmbeddedData.ReadInt32(187296) <> 0, "", EmbeddedData.ReadInt32(187300) <> 0), StringTable.GetString(35428), "")
-            commands(EmbeddedData.ReadInt32(187360)) = SharedHolder432.Concat(StringTable.GetString(108629), cleanText, StringTable.GetString(108742), InstanceHolder02.AsText(report.Number))
-            _resultCode = AppStartup.ExecuteCommand("", CType(EmbeddedData.ReadInt32(187364), AccessFlags.DbConnection), "", EmbeddedData.ReadInt32(187368), "", Nothing, StringTable.GetString(455341), commands)
-            If _resultCode < EmbeddedData.ReadInt32(187372) Then
-                Return EmbeddedData.ReadInt32(187376) <> 0
-            End If
-        Catch ex As Exception
-            InstanceHolder252.LogError(ex)
-            AccessFlags.ReportFailure(NickelHolder.Concat(StringTable.GetString(751467), report.Subject), source, DocumentFormatEnum.AuthCredentials.Primary, DocumentFormatEnum.AuthCredentials.Fallback, Nothing, ErrorHolder.Error)
-            If PhotoHolder046.IsQuiet() Then
-                InstanceHolder12.Notify()
-            Else
-                MessageBoxHelper.ShowMessage(StringTable.GetString(751807), CType(EmbeddedData.ReadInt32(187380), MsgBoxStyle), SessionSettings.Value)
-            End If
-            SharedInstanceHolder121.Reset()
-            Return EmbeddedData.ReadInt32(187384) <> 0
-        End Try
-        Return EmbeddedData.ReadInt32(187388) <> 0
+        Throw New NotSupportedException("RecordImporter.ImportRows3: the SQL that imports this part of the report is not part of the program's source.")
     End Function
 
 End Class

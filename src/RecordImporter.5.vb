@@ -1,24 +1,7 @@
 Partial Public NotInheritable Class RecordImporter
 
     Public Shared Function ImportDocuments(Dosya As PageScraper.Report, BELGE_TURU As String, SIRADAKI_DOSYA_NO As String, TABLO As DataTable, TABLO_ALANI As String) As Boolean
-        Dim Dizi As String() = StringArrayFactory.CreateArray(EmbeddedData.ReadInt32(188984))
-        Try
-            Dim ikinciDeger As String = TypeHolder78.Apply(TypeHolder106.Apply(CommandKind.Extract(BELGE_TURU, ResourceStrings2.GetString2(753298), ResourceStrings2.GetString2(384121), EmbeddedData.ReadInt32(189020), EmbeddedData.ReadInt32(189024) <> 0, "", EmbeddedData.ReadInt32(189028) <> 0)), ResourceStrings2.GetString2(35428), "")
-            Dizi(EmbeddedData.ReadInt32(189112)) = SharedHolder432.Invoke(ResourceStrings2.GetString2(108629), ikinciDeger, ResourceStrings2.GetString2(108742), InstanceHolder02.Invoke(Dosya.Number))
-            _resultCode = AppStartup.ExecuteCommand("", CType(EmbeddedData.ReadInt32(189144), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(189148), "", Nothing, ResourceStrings2.GetString2(754370), Dizi)
-            If _resultCode < EmbeddedData.ReadInt32(189152) Then
-                Return EmbeddedData.ReadInt32(189156) <> 0
-            End If
-        Catch ex As Exception
-            CommandKind.RunGuarded(NickelHolder.Invoke(ResourceStrings2.GetString2(751467), Dosya.Subject), BELGE_TURU, ExportContext.AuthCredentials.Saved, ExportContext.AuthCredentials.Current, Nothing, ErrorHolder.Error)
-            If PhotoHolder046.Invoke() Then
-                InstanceHolder12.Invoke()
-            Else
-                MessageBoxHelper.ShowMessage(ResourceStrings2.GetString2(756283), CType(EmbeddedData.ReadInt32(189160), MsgBoxStyle), SessionSettings.Value)
-            End If
-            Return EmbeddedData.ReadInt32(189164) <> 0
-        End Try
-        Return EmbeddedData.ReadInt32(189168) <> 0
+        Throw New NotSupportedException("RecordImporter.ImportDocuments: the SQL that imports this part of the report is not part of the program's source.")
     End Function
 
     Public Shared Function ExportTable2(Dosya As PageScraper.Report, BELGE_TURU As String, SIRADAKI_DOSYA_NO As String, TABLO As DataTable, TABLO_ALANI As String) As Boolean

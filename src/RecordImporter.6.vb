@@ -66,24 +66,7 @@ Partial Public NotInheritable Class RecordImporter
     End Function
 
     Public Shared Function ImportAttachments(pn As PageScraper.Report, pKayitTipi As String, pFiles As String, pTumDetaylarTable As DataTable, pSablon As String) As Boolean
-        Dim lCommands() As String = StringArrayFactory.CreateArray(EmbeddedData.ReadInt32(189592))
-        Try
-            Dim lBody As String = TypeHolder78.ReplaceText(AccessFlags.ExtractText(pKayitTipi, StringTable.GetString(754682), StringTable.GetString(384121), EmbeddedData.ReadInt32(189664), EmbeddedData.ReadInt32(189668) <> 0, "", EmbeddedData.ReadInt32(189672) <> 0), StringTable.GetString(35428), "")
-            lCommands(EmbeddedData.ReadInt32(189736)) = SharedHolder432.Join(StringTable.GetString(108629), lBody, StringTable.GetString(108742), InstanceHolder02.ToText(pn.Number))
-            _resultCode = AppStartup.ExecuteCommand("", CType(EmbeddedData.ReadInt32(189740), AccessFlags.DbConnection), "", EmbeddedData.ReadInt32(189744), "", Nothing, StringTable.GetString(756601), lCommands)
-            If _resultCode < EmbeddedData.ReadInt32(189748) Then
-                Return EmbeddedData.ReadInt32(189752) <> 0
-            End If
-        Catch ex As Exception
-            AccessFlags.ReportError(NickelHolder.Combine(StringTable.GetString(751467), pn.Subject), pKayitTipi, DocumentFormatEnum.AuthCredentials.DefaultMode, DocumentFormatEnum.AuthCredentials.DefaultLevel, CType(Nothing, String()), ErrorHolder.Error)
-            If PhotoHolder046.IsSilent() Then
-                InstanceHolder12.Notify()
-            Else
-                MessageBoxHelper.ShowMessage(StringTable.GetString(757006), CType(EmbeddedData.ReadInt32(189804), MsgBoxStyle), SessionSettings.Value)
-            End If
-            Return EmbeddedData.ReadInt32(189808) <> 0
-        End Try
-        Return EmbeddedData.ReadInt32(189812) <> 0
+        Throw New NotSupportedException("RecordImporter.ImportAttachments: the SQL that imports this part of the report is not part of the program's source.")
     End Function
 
 End Class

@@ -40,7 +40,6 @@ Partial Public NotInheritable Class EntryDialog
             Me.SearchLookUpEdit3 = New DevExpress.XtraEditors.SearchLookUpEdit()
             Me.SimpleButton3 = New DevExpress.XtraEditors.SimpleButton()
             Me.SimpleButton4 = New DevExpress.XtraEditors.SimpleButton()
-            Me.spnQuantity = New DevExpress.XtraEditors.SpinEdit()
             CType(Me.SearchLookUpEdit1.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
             CType(Me.SearchLookUpEdit1View, System.ComponentModel.ISupportInitialize).BeginInit()
             CType(Me.DateEdit1.Properties.CalendarTimeProperties, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -420,11 +419,9 @@ Partial Public NotInheritable Class EntryDialog
             Me.lookupItems = Me.SearchLookUpEdit2
             Me.lookupGroup = Me.SearchLookUpEdit3
             Me.radioSource = Me.ComboBoxEdit1
-            Me.txtValue = Me.TextEdit1
+            Me.txtValue = Me.TextEdit2
             Me.txtName = Me.TextEdit3
-            Me.spnQuantity.Name = "spnQuantity"
-            Me.spnQuantity.Location = New System.Drawing.Point(Me.TextEdit2.Left, Me.TextEdit2.Bottom + 6)
-            Me.Controls.Add(Me.spnQuantity)
+            Me.spnQuantity = Me.DateEdit1
             AddHandler Me.Load, AddressOf HandleFormLoad
             AddHandler Me.Load, AddressOf LoadOrderDetails
             AddHandler Me.radioSource.SelectedIndexChanged, AddressOf LoadGridData
