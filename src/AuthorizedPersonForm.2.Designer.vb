@@ -375,6 +375,37 @@ Partial Public NotInheritable Class AuthorizedPersonForm
             Me.GroupControl3.PerformLayout()
             CType(Me.TextEdit17.Properties, System.ComponentModel.ISupportInitialize).EndInit()
             Me.ResumeLayout(EmbeddedData.ReadInt32(73608) <> 0)
+            Me.FieldEdit01 = Me.TextEdit1
+            Me.FieldEdit02 = Me.TextEdit2
+            Me.FieldEdit03 = Me.TextEdit3
+            Me.FieldEdit04 = Me.TextEdit4
+            Me.FieldEdit05 = Me.TextEdit5
+            Me.FieldEdit06 = Me.TextEdit6
+            Me.FieldEdit07 = Me.TextEdit9
+            Me.FieldEdit08 = Me.TextEdit10
+            Me.FieldEdit09 = Me.TextEdit7
+            Me.FieldEdit10 = Me.TextEdit8
+            Me.FieldEdit11 = Me.TextEdit11
+            Me.FieldEdit12 = Me.DateEdit1
+            Me.FieldEdit13 = Me.TextEdit12
+            Me.FieldEdit14 = Me.TextEdit13
+            Me.FieldEdit15 = Me.TextEdit14
+            Me.FieldEdit16 = Me.TextEdit15
+            Me.FieldEdit17 = Me.TextEdit16
+            Me.FieldEdit18 = Me.TextEdit17
+            Me.AuthorizedNameEdit = Me.TextEdit13
+            Me.TitleEdit = Me.TextEdit14
+            Me.NationalIdEdit = Me.TextEdit15
+            Me.MobileEdit = Me.TextEdit16
+            Me.Label13 = Me.LabelControl14
+            Me.Label14 = Me.LabelControl15
+            Me.Label15 = Me.LabelControl16
+            Me.Label16 = Me.LabelControl17
+            Me.GroupBox3 = Me.GroupControl3
+            Me.VisaDateEdit = Me.DateEdit1
+            Me.Label17 = Me.LabelControl13
+            Me.Label18 = Me.LabelControl18
+            Me.IbanEdit = Me.TextEdit17
             AddHandler Me.Load, AddressOf Me.LoadRecordData
             AddHandler Me.SimpleButton1.Click, AddressOf Me.HandleFormLoad
             AddHandler Me.SimpleButton2.Click, AddressOf Me.OnSaveClick

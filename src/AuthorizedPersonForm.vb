@@ -3,6 +3,20 @@ Imports DevExpress.XtraEditors.Mask
 Partial Public NotInheritable Class AuthorizedPersonForm
     Inherits DevExpress.XtraEditors.XtraForm
 
+    Friend WithEvents TitleEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents NationalIdEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents MobileEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Label13 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Label14 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Label15 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Label16 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GroupBox3 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents VisaDateEdit As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents Label17 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Label18 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents IbanEdit As DevExpress.XtraEditors.TextEdit
+    Friend AuthorizedNameEdit As DevExpress.XtraEditors.TextEdit
+
     Private Sub HandleFormLoad(sender As Object, e As EventArgs)
         Me.Close()
     End Sub
@@ -11,28 +25,28 @@ Partial Public NotInheritable Class AuthorizedPersonForm
 
         Dim SORGUSTR As String = ResourceStrings2.GetString2(357168)
 
-        If TextEdit13.Text <> "" Then
-            SORGUSTR = SORGUSTR & ResourceStrings2.GetString2(357219) & Replace(TextEdit13.Text, ResourceStrings2.GetString2(35428), "") & ResourceStrings2.GetString2(35428)
+        If AuthorizedNameEdit.Text <> "" Then
+            SORGUSTR = SORGUSTR & ResourceStrings2.GetString2(357219) & Replace(AuthorizedNameEdit.Text, ResourceStrings2.GetString2(35428), "") & ResourceStrings2.GetString2(35428)
         Else
             SORGUSTR = SORGUSTR & ResourceStrings2.GetString2(357238)
         End If
-        If TextEdit14.Text <> "" Then
-            SORGUSTR = SORGUSTR & ResourceStrings2.GetString2(357263) & Replace(TextEdit14.Text, ResourceStrings2.GetString2(35428), "") & ResourceStrings2.GetString2(35428)
+        If TitleEdit.Text <> "" Then
+            SORGUSTR = SORGUSTR & ResourceStrings2.GetString2(357263) & Replace(TitleEdit.Text, ResourceStrings2.GetString2(35428), "") & ResourceStrings2.GetString2(35428)
         Else
             SORGUSTR = SORGUSTR & ResourceStrings2.GetString2(357294)
         End If
-        If TextEdit15.Text <> "" Then
-            SORGUSTR = SORGUSTR & ResourceStrings2.GetString2(357331) & Replace(TextEdit15.Text, ResourceStrings2.GetString2(35428), "") & ResourceStrings2.GetString2(35428)
+        If NationalIdEdit.Text <> "" Then
+            SORGUSTR = SORGUSTR & ResourceStrings2.GetString2(357331) & Replace(NationalIdEdit.Text, ResourceStrings2.GetString2(35428), "") & ResourceStrings2.GetString2(35428)
         Else
             SORGUSTR = SORGUSTR & ResourceStrings2.GetString2(357356)
         End If
-        If TextEdit16.Text <> "" Then
-            SORGUSTR = SORGUSTR & ResourceStrings2.GetString2(357387) & Replace(Replace(TextEdit16.Text, ResourceStrings2.GetString2(96991), ""), ResourceStrings2.GetString2(35428), "") & ResourceStrings2.GetString2(35428)
+        If MobileEdit.Text <> "" Then
+            SORGUSTR = SORGUSTR & ResourceStrings2.GetString2(357387) & Replace(Replace(MobileEdit.Text, ResourceStrings2.GetString2(96991), ""), ResourceStrings2.GetString2(35428), "") & ResourceStrings2.GetString2(35428)
         Else
             SORGUSTR = SORGUSTR & ResourceStrings2.GetString2(357406)
         End If
-        If TextEdit17.Text <> "" Then
-            SORGUSTR = SORGUSTR & ResourceStrings2.GetString2(357431) & Replace(Replace(TextEdit17.Text, ResourceStrings2.GetString2(96991), ""), ResourceStrings2.GetString2(35428), "") & ResourceStrings2.GetString2(35428)
+        If IbanEdit.Text <> "" Then
+            SORGUSTR = SORGUSTR & ResourceStrings2.GetString2(357431) & Replace(Replace(IbanEdit.Text, ResourceStrings2.GetString2(96991), ""), ResourceStrings2.GetString2(35428), "") & ResourceStrings2.GetString2(35428)
         Else
             SORGUSTR = SORGUSTR & ResourceStrings2.GetString2(357446)
         End If

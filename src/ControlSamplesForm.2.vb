@@ -1,11 +1,17 @@
 Partial Public NotInheritable Class ControlSamplesForm
     Inherits DevExpress.XtraEditors.XtraForm
 
+    Friend WithEvents DeleteRecordMenuItem As ToolStripMenuItem
+    Friend NameTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend NumberTextBox As DevExpress.XtraEditors.TextEdit
+    Friend SelectionEdit As DevExpress.XtraEditors.RadioGroup
+    Friend ValueEdit As DevExpress.XtraEditors.DateEdit
+    Friend DetailGridView As DevExpress.XtraGrid.Views.Grid.GridView
     Private _currentIndex As Integer
     Private _recordTitle As String
 
     Private Sub OnSaveClick(sender As Object, e As EventArgs)
-        TypeHolder132.Invoke(WinterBreakStartDateEdit, ThistleHolder.Apply())
+        TypeHolder132.Invoke(ValueEdit, ThistleHolder.Apply())
     End Sub
 
     Private Sub OnCancelClick(sender As Object, e As EventArgs)
@@ -20,23 +26,23 @@ Partial Public NotInheritable Class ControlSamplesForm
         Dim commands As String()
         Dim cellText As String
         Dim parts As String()
-        Dim enteredText As String = TypeHolder78.Invoke(ReaderHost.Invoke(NameTextEdit), ResourceStrings2.GetString2(35428), "")
-        Dim selectedValue As String = DefaultHolder55.Apply(StreamPoolHost.Invoke(HolidayLessonsRadioGroup))
+        Dim enteredText As String = TypeHolder78.Invoke(ReaderHost.Invoke(NumberTextBox), ResourceStrings2.GetString2(35428), "")
+        Dim selectedValue As String = DefaultHolder55.Apply(StreamPoolHost.Invoke(SelectionEdit))
         If SharedHolder048.Apply(enteredText, "", EmbeddedData.ReadInt32(12228) <> 0) = EmbeddedData.ReadInt32(12232) Then
             MessageBoxHelper.ShowMessage(ResourceStrings2.GetString2(57464), CType(EmbeddedData.ReadInt32(12236), MsgBoxStyle), SessionSettings.Value)
-            FjordHolder.Invoke(NameTextEdit)
+            FjordHolder.Invoke(NumberTextBox)
         ElseIf SharedHolder048.Apply(selectedValue, "", EmbeddedData.ReadInt32(12240) <> 0) = EmbeddedData.ReadInt32(12244) Then
             MessageBoxHelper.ShowMessage(ResourceStrings2.GetString2(53985), CType(EmbeddedData.ReadInt32(12248), MsgBoxStyle), SessionSettings.Value)
-            FjordHolder.Invoke(HolidayLessonsRadioGroup)
+            FjordHolder.Invoke(SelectionEdit)
         Else
             table = AppStartup.QueryTable(DefaultHolder55.Apply(InstanceHolder162.Apply(NickelHolder.Apply(NickelHolder.Apply(NickelHolder.Apply(NickelHolder.Apply(ResourceStrings2.GetString2(57519), enteredText), ResourceStrings2.GetString2(57622)), _recordTitle), ResourceStrings2.GetString2(35428)), SharedHolder051.Map(If(_currentIndex < EmbeddedData.ReadInt32(12252), 1, 0) = EmbeddedData.ReadInt32(12256), NickelHolder.Apply(ResourceStrings2.GetString2(57655), InstanceHolder02.Apply(_currentIndex)), ""))), CType(EmbeddedData.ReadInt32(12260), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(12264))
-            If SharedHolder048.Apply(selectedValue, ResourceStrings2.GetString2(56953), EmbeddedData.ReadInt32(12268) <> 0) = EmbeddedData.ReadInt32(12272) And RowCounter.Invoke(ExamSettingsGridView) < EmbeddedData.ReadInt32(12276) Then
+            If SharedHolder048.Apply(selectedValue, ResourceStrings2.GetString2(56953), EmbeddedData.ReadInt32(12268) <> 0) = EmbeddedData.ReadInt32(12272) And RowCounter.Invoke(DetailGridView) < EmbeddedData.ReadInt32(12276) Then
                 MessageBoxHelper.ShowMessage(ResourceStrings2.GetString2(57684), CType(EmbeddedData.ReadInt32(12280), MsgBoxStyle), SessionSettings.Value)
             ElseIf PhotoHolder117.Invoke(SharedInstanceHolder062.Invoke(table)) > EmbeddedData.ReadInt32(12284) Then
-                MessageBoxHelper.ShowMessage(NickelHolder.Apply(ReaderHost.Invoke(NameTextEdit), ResourceStrings2.GetString2(57769)), CType(EmbeddedData.ReadInt32(12288), MsgBoxStyle), SessionSettings.Value)
+                MessageBoxHelper.ShowMessage(NickelHolder.Apply(ReaderHost.Invoke(NumberTextBox), ResourceStrings2.GetString2(57769)), CType(EmbeddedData.ReadInt32(12288), MsgBoxStyle), SessionSettings.Value)
             Else
                 If If(_currentIndex < EmbeddedData.ReadInt32(12292), 1, 0) = EmbeddedData.ReadInt32(12296) Then
-                    affectedRows = AppStartup.ExecuteCommand(SharedHolder432.Apply(ResourceStrings2.GetString2(57822), TypeHolder78.Invoke(ReaderHost.Invoke(NameTextEdit), ResourceStrings2.GetString2(35428), ""), ResourceStrings2.GetString2(40374), InstanceHolder02.Apply(_currentIndex)), CType(EmbeddedData.ReadInt32(12300), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(12304), "", Nothing, "", DefaultOptions.Value)
+                    affectedRows = AppStartup.ExecuteCommand(SharedHolder432.Apply(ResourceStrings2.GetString2(57822), TypeHolder78.Invoke(ReaderHost.Invoke(NumberTextBox), ResourceStrings2.GetString2(35428), ""), ResourceStrings2.GetString2(40374), InstanceHolder02.Apply(_currentIndex)), CType(EmbeddedData.ReadInt32(12300), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(12304), "", Nothing, "", DefaultOptions.Value)
                 Else
                     table = AppStartup.QueryTable(ResourceStrings2.GetString2(57907), CType(EmbeddedData.ReadInt32(12308), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(12312))
                     If PhotoHolder117.Invoke(SharedInstanceHolder062.Invoke(table)) > EmbeddedData.ReadInt32(12316) Then
@@ -68,9 +74,9 @@ Partial Public NotInheritable Class ControlSamplesForm
                     MessageBoxHelper.ShowMessage(ResourceStrings2.GetString2(40251), CType(EmbeddedData.ReadInt32(12408), MsgBoxStyle), SessionSettings.Value)
                 Else
                     If SharedHolder048.Apply(selectedValue, ResourceStrings2.GetString2(56953), EmbeddedData.ReadInt32(12412) <> 0) = EmbeddedData.ReadInt32(12416) And _currentIndex < EmbeddedData.ReadInt32(12420) Then
-                        commands = StringArrayFactory.CreateArray(RowCounter.Invoke(ExamSettingsGridView) + EmbeddedData.ReadInt32(12424) + EmbeddedData.ReadInt32(12428))
-                        For rowIndex As Integer = EmbeddedData.ReadInt32(12432) To RowCounter.Invoke(ExamSettingsGridView) - EmbeddedData.ReadInt32(12436) Step EmbeddedData.ReadInt32(12480)
-                            cellText = TypeHolder78.Invoke(PhotoHolder080.Invoke(NettleHolder.Invoke(ExamSettingsGridView, rowIndex, ResourceStrings2.GetString2(20632))), ResourceStrings2.GetString2(35428), "")
+                        commands = StringArrayFactory.CreateArray(RowCounter.Invoke(DetailGridView) + EmbeddedData.ReadInt32(12424) + EmbeddedData.ReadInt32(12428))
+                        For rowIndex As Integer = EmbeddedData.ReadInt32(12432) To RowCounter.Invoke(DetailGridView) - EmbeddedData.ReadInt32(12436) Step EmbeddedData.ReadInt32(12480)
+                            cellText = TypeHolder78.Invoke(PhotoHolder080.Invoke(NettleHolder.Invoke(DetailGridView, rowIndex, ResourceStrings2.GetString2(20632))), ResourceStrings2.GetString2(35428), "")
                             parts = StringArrayFactory.CreateArray(EmbeddedData.ReadInt32(12440))
                             parts(EmbeddedData.ReadInt32(12444)) = ResourceStrings2.GetString2(58350)
                             parts(EmbeddedData.ReadInt32(12448)) = InstanceHolder02.Apply(firstValue)

@@ -5,38 +5,44 @@ Imports DevExpress.XtraGrid.Views.Grid.ViewInfo
 Partial Public NotInheritable Class ControlSamplesForm
     Inherits XtraForm
 
+    Friend mainGridView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend dataGrid As DevExpress.XtraGrid.GridControl
+    Friend gridPopupMenu As System.Windows.Forms.ContextMenuStrip
+    Friend selectorEdit As DevExpress.XtraEditors.RadioGroup
+    Friend sectionItem1, sectionItem2, sectionItem3, sectionItem4, sectionItem5, sectionItem6 As System.Windows.Forms.Control
+
     Private Sub OnFormLoad(sender As Object, e As EventArgs)
         Dim table As DataTable = Nothing
         Try
-            ProtectedHolder125.SetAllowClose(WinterBreakStartDateEdit, EmbeddedData.ReadInt32(12548) <> 0)
-            ProtectedHolder125.SetAllowClose(HolidaysComboBoxEdit, EmbeddedData.ReadInt32(12552) <> 0)
-            ProtectedHolder125.SetAllowClose(HolidayCheckEdit, EmbeddedData.ReadInt32(12556) <> 0)
-            ProtectedHolder125.SetAllowClose(PhoneNumberTextEdit, EmbeddedData.ReadInt32(12560) <> 0)
-            ProtectedHolder125.SetAllowClose(OtherTextEdit, EmbeddedData.ReadInt32(12564) <> 0)
-            ProtectedHolder125.SetAllowClose(TermDefinitionsGroupControl, EmbeddedData.ReadInt32(12568) <> 0)
-            Dim selection As String = PhotoHolder080.ToText(StreamPoolHost.GetValue(HolidayLessonsRadioGroup))
+            ProtectedHolder125.SetAllowClose(sectionItem1, EmbeddedData.ReadInt32(12548) <> 0)
+            ProtectedHolder125.SetAllowClose(sectionItem2, EmbeddedData.ReadInt32(12552) <> 0)
+            ProtectedHolder125.SetAllowClose(sectionItem3, EmbeddedData.ReadInt32(12556) <> 0)
+            ProtectedHolder125.SetAllowClose(sectionItem4, EmbeddedData.ReadInt32(12560) <> 0)
+            ProtectedHolder125.SetAllowClose(sectionItem5, EmbeddedData.ReadInt32(12564) <> 0)
+            ProtectedHolder125.SetAllowClose(sectionItem6, EmbeddedData.ReadInt32(12568) <> 0)
+            Dim selection As String = PhotoHolder080.ToText(StreamPoolHost.GetValue(selectorEdit))
             Dim matched As Boolean = SharedHolder048.Compare(selection, StringTable.GetString(55472), EmbeddedData.ReadInt32(12572) <> 0) = EmbeddedData.ReadInt32(12576)
             If matched Then
-                ProtectedHolder125.SetAllowClose(WinterBreakStartDateEdit, EmbeddedData.ReadInt32(12580) <> 0)
+                ProtectedHolder125.SetAllowClose(sectionItem1, EmbeddedData.ReadInt32(12580) <> 0)
             Else
                 matched = SharedHolder048.Compare(selection, StringTable.GetString(56891), EmbeddedData.ReadInt32(12584) <> 0) = EmbeddedData.ReadInt32(12588)
                 If matched Then
-                    ProtectedHolder125.SetAllowClose(HolidaysComboBoxEdit, EmbeddedData.ReadInt32(12592) <> 0)
+                    ProtectedHolder125.SetAllowClose(sectionItem2, EmbeddedData.ReadInt32(12592) <> 0)
                 Else
                     matched = SharedHolder048.Compare(selection, StringTable.GetString(56953), EmbeddedData.ReadInt32(12596) <> 0) = EmbeddedData.ReadInt32(12600)
                     If matched Then
-                        ProtectedHolder125.SetAllowClose(PhoneNumberTextEdit, EmbeddedData.ReadInt32(12604) <> 0)
+                        ProtectedHolder125.SetAllowClose(sectionItem4, EmbeddedData.ReadInt32(12604) <> 0)
                         table = AppStartup.QueryTable(NickelHolder.Concat(StringTable.GetString(58670), InstanceHolder02.ToText(_currentIndex)), CType(EmbeddedData.ReadInt32(12608), AccessFlags.Mode), "", EmbeddedData.ReadInt32(12612))
-                        InstanceHolder013.Bind(ExamSettingsGridControl, table)
-                        ProtectedHolder125.SetAllowClose(TermDefinitionsGroupControl, EmbeddedData.ReadInt32(12616) <> 0)
+                        InstanceHolder013.Bind(dataGrid, table)
+                        ProtectedHolder125.SetAllowClose(sectionItem6, EmbeddedData.ReadInt32(12616) <> 0)
                     Else
                         matched = SharedHolder048.Compare(selection, StringTable.GetString(56921), EmbeddedData.ReadInt32(12620) <> 0) = EmbeddedData.ReadInt32(12624)
                         If matched Then
-                            ProtectedHolder125.SetAllowClose(HolidayCheckEdit, EmbeddedData.ReadInt32(12628) <> 0)
+                            ProtectedHolder125.SetAllowClose(sectionItem3, EmbeddedData.ReadInt32(12628) <> 0)
                         Else
                             matched = SharedHolder048.Compare(selection, StringTable.GetString(56985), EmbeddedData.ReadInt32(12632) <> 0) = EmbeddedData.ReadInt32(12636)
                             If matched Then
-                                ProtectedHolder125.SetAllowClose(OtherTextEdit, EmbeddedData.ReadInt32(12640) <> 0)
+                                ProtectedHolder125.SetAllowClose(sectionItem5, EmbeddedData.ReadInt32(12640) <> 0)
                             End If
                         End If
                     End If
@@ -56,7 +62,7 @@ Partial Public NotInheritable Class ControlSamplesForm
             hitInfo = SharedHolder31.Calculate(view, SlotHolder052.Read(e))
             If HitInfoTest.Test(hitInfo) Then
                 SlotHolder031.Apply(view, SharedInstanceHolder094.Read(hitInfo))
-                InstanceHolder372.Show(ListsContextMenu, BorderPens.GetOwner(view), SlotHolder052.Read(e))
+                InstanceHolder372.Show(gridPopupMenu, BorderPens.GetOwner(view), SlotHolder052.Read(e))
             End If
         Catch ex As Exception
             ExceptionReporter.ReportException4(ex, Me, sender, e, hitInfo, view)
@@ -69,13 +75,13 @@ Partial Public NotInheritable Class ControlSamplesForm
         Dim stockCode As String = Nothing
         Dim affected As Integer = 0
         Try
-            stockCode = TypeHolder78.Replace(PhotoHolder080.ToText(NettleHolder.GetCell(ExamSettingsGridView, InstanceHolder772.GetRowHandle(e), StringTable.GetString(20632))), StringTable.GetString(35428), "")
+            stockCode = TypeHolder78.Replace(PhotoHolder080.ToText(NettleHolder.GetCell(mainGridView, InstanceHolder772.GetRowHandle(e), StringTable.GetString(20632))), StringTable.GetString(35428), "")
             Dim parts As String()
             Dim condition As Boolean = InstanceHolder772.GetRowHandle(e) = EmbeddedData.ReadInt32(12644)
             If condition Then
                 quantity = EmbeddedData.ReadInt32(12648)
             Else
-                quantity = InstanceHolder70.Convert2(NettleHolder.GetCell(ExamSettingsGridView, InstanceHolder772.GetRowHandle(e), StringTable.GetString(20649)))
+                quantity = InstanceHolder70.Convert2(NettleHolder.GetCell(mainGridView, InstanceHolder772.GetRowHandle(e), StringTable.GetString(20649)))
             End If
             condition = If(_currentIndex < EmbeddedData.ReadInt32(12652), 1, 0) = EmbeddedData.ReadInt32(12656)
             If condition Then
@@ -95,10 +101,10 @@ Partial Public NotInheritable Class ControlSamplesForm
                     parts(EmbeddedData.ReadInt32(12712)) = StringTable.GetString(18070)
                     affected = AppStartup.ExecuteCommand(Cobalt.Concat(parts), CType(EmbeddedData.ReadInt32(12716), AccessFlags.Mode), "", EmbeddedData.ReadInt32(12720), "", Nothing, "", DefaultOptions.Value)
                     check = affected > EmbeddedData.ReadInt32(12724)
-                    If check Then LapisHolder.SetCell(ExamSettingsGridView, StringTable.GetString(20649), affected)
+                    If check Then LapisHolder.SetCell(mainGridView, StringTable.GetString(20649), affected)
                 End If
             Else
-                LapisHolder.SetCell(ExamSettingsGridView, StringTable.GetString(20649), StringTable.GetString(58858))
+                LapisHolder.SetCell(mainGridView, StringTable.GetString(20649), StringTable.GetString(58858))
             End If
         Catch ex As Exception
             ExceptionReporter.ReportException5(ex, Me, sender, e, quantity, stockCode, affected)
@@ -113,8 +119,8 @@ Partial Public NotInheritable Class ControlSamplesForm
         Try
             Try
                 Try
-                    rowId = InstanceHolder70.Convert2(ProtectedInstanceHolder026.Read(ExamSettingsGridView, StringTable.GetString(20649)))
-                    stockCode = DefaultHolder55.ToText(ProtectedInstanceHolder026.Read(ExamSettingsGridView, StringTable.GetString(20632)))
+                    rowId = InstanceHolder70.Convert2(ProtectedInstanceHolder026.Read(mainGridView, StringTable.GetString(20649)))
+                    stockCode = DefaultHolder55.ToText(ProtectedInstanceHolder026.Read(mainGridView, StringTable.GetString(20632)))
                 Catch readError
                 End Try
                 Dim condition As Boolean = CInt(MessageBoxHelper.ShowMessage(NickelHolder.Concat(stockCode, StringTable.GetString(55481)), CType(EmbeddedData.ReadInt32(12728), MsgBoxStyle), SessionSettings.Value)) = EmbeddedData.ReadInt32(12732)
@@ -129,9 +135,9 @@ Partial Public NotInheritable Class ControlSamplesForm
                         MessageBoxHelper.ShowMessage(StringTable.GetString(56033), CType(EmbeddedData.ReadInt32(12756), MsgBoxStyle), SessionSettings.Value)
                         Exit Sub
                     End If
-                    InstanceHolder183.Apply(ExamSettingsGridView, RowHandleHolder.Read(ExamSettingsGridView))
+                    InstanceHolder183.Apply(mainGridView, RowHandleHolder.Read(mainGridView))
                 Else
-                    InstanceHolder183.Apply(ExamSettingsGridView, RowHandleHolder.Read(ExamSettingsGridView))
+                    InstanceHolder183.Apply(mainGridView, RowHandleHolder.Read(mainGridView))
                 End If
             Catch deleteError
             End Try

@@ -6,7 +6,7 @@ Partial Public NotInheritable Class ControlSamplesForm
     ''' "PanelControl1"). Any lookup by name string must use those Name values.
     ''' </summary>
     Friend WithEvents InfoGroupControl As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents NameTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents IpNameTextEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents IpNameLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents ExamSettingsGroupControl As DevExpress.XtraEditors.GroupControl
     Friend WithEvents TermDefinitionsGroupControl As DevExpress.XtraEditors.GroupControl
@@ -57,7 +57,7 @@ Partial Public NotInheritable Class ControlSamplesForm
             Me._components = New System.ComponentModel.Container()
             resources = New System.ComponentModel.ComponentResourceManager(GetType(ControlSamplesForm))
             Me.InfoGroupControl = New DevExpress.XtraEditors.GroupControl()
-            Me.NameTextEdit = New DevExpress.XtraEditors.TextEdit()
+            Me.IpNameTextEdit = New DevExpress.XtraEditors.TextEdit()
             Me.IpNameLabel = New DevExpress.XtraEditors.LabelControl()
             Me.ExamSettingsGroupControl = New DevExpress.XtraEditors.GroupControl()
             Me.TermDefinitionsGroupControl = New DevExpress.XtraEditors.GroupControl()
@@ -83,7 +83,7 @@ Partial Public NotInheritable Class ControlSamplesForm
             Me.CloseToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
             CType(Me.InfoGroupControl, System.ComponentModel.ISupportInitialize).BeginInit()
             Me.InfoGroupControl.SuspendLayout()
-            CType(Me.NameTextEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+            CType(Me.IpNameTextEdit.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
             CType(Me.ExamSettingsGroupControl, System.ComponentModel.ISupportInitialize).BeginInit()
             Me.ExamSettingsGroupControl.SuspendLayout()
             CType(Me.TermDefinitionsGroupControl, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -109,7 +109,7 @@ Partial Public NotInheritable Class ControlSamplesForm
             Me.InfoGroupControl.Appearance.Options.UseFont = EmbeddedData.ReadInt32(11416) <> 0
             Me.InfoGroupControl.AppearanceCaption.Font = New System.Drawing.Font(StringTable.GetString2(25292), EmbeddedData.ReadSingle(11420), CType(EmbeddedData.ReadInt32(11424), System.Drawing.FontStyle))
             Me.InfoGroupControl.AppearanceCaption.Options.UseFont = EmbeddedData.ReadInt32(11428) <> 0
-            Me.InfoGroupControl.Controls.Add(Me.NameTextEdit)
+            Me.InfoGroupControl.Controls.Add(Me.IpNameTextEdit)
             Me.InfoGroupControl.Controls.Add(Me.IpNameLabel)
             Me.InfoGroupControl.Location = New System.Drawing.Point(396, 85)
             Me.InfoGroupControl.Name = "PanelControl1"
@@ -119,11 +119,11 @@ Partial Public NotInheritable Class ControlSamplesForm
             '
             'TextEdit5
             '
-            Me.NameTextEdit.Location = New System.Drawing.Point(114, 34)
-            Me.NameTextEdit.Name = "TextEdit5"
-            Me.NameTextEdit.Properties.MaxLength = EmbeddedData.ReadInt32(11460)
-            Me.NameTextEdit.Size = New System.Drawing.Size(1, 20)
-            Me.NameTextEdit.TabIndex = 83
+            Me.IpNameTextEdit.Location = New System.Drawing.Point(114, 34)
+            Me.IpNameTextEdit.Name = "TextEdit5"
+            Me.IpNameTextEdit.Properties.MaxLength = EmbeddedData.ReadInt32(11460)
+            Me.IpNameTextEdit.Size = New System.Drawing.Size(1, 20)
+            Me.IpNameTextEdit.TabIndex = 83
             '
             'LabelControl37
             '
@@ -377,7 +377,7 @@ Partial Public NotInheritable Class ControlSamplesForm
             CType(Me.InfoGroupControl, System.ComponentModel.ISupportInitialize).EndInit()
             Me.InfoGroupControl.ResumeLayout(False)
             Me.InfoGroupControl.PerformLayout()
-            CType(Me.NameTextEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+            CType(Me.IpNameTextEdit.Properties, System.ComponentModel.ISupportInitialize).EndInit()
             CType(Me.ExamSettingsGroupControl, System.ComponentModel.ISupportInitialize).EndInit()
             Me.ExamSettingsGroupControl.ResumeLayout(False)
             CType(Me.TermDefinitionsGroupControl, System.ComponentModel.ISupportInitialize).EndInit()
@@ -396,12 +396,33 @@ Partial Public NotInheritable Class ControlSamplesForm
             Me.SchoolSystemGroupControl.ResumeLayout(False)
             Me.ListsContextMenu.ResumeLayout(False)
             Me.ResumeLayout(False)
+            Me.DeleteRecordMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+            Me.DeleteRecordMenuItem.Name = "DeleteRecordMenuItem"
+            Me.DeleteRecordMenuItem.Text = "Sil"
+            Me.ListsContextMenu.Items.Add(Me.DeleteRecordMenuItem)
+            Me.IpNameTextEdit.SetBounds(114, 5, 200, 20)
+            Me.NameTextEdit = Me.IpNameTextEdit
+            Me.NumberTextBox = Me.IpNameTextEdit
+            Me.SelectionEdit = Me.HolidayLessonsRadioGroup
+            Me.selectorEdit = Me.HolidayLessonsRadioGroup
+            Me.ValueEdit = Me.WinterBreakStartDateEdit
+            Me.DetailGridView = Me.ExamSettingsGridView
+            Me.mainGridView = Me.ExamSettingsGridView
+            Me.dataGrid = Me.ExamSettingsGridControl
+            Me.gridPopupMenu = Me.ListsContextMenu
+            Me.sectionItem1 = Me.WinterBreakStartDateEdit
+            Me.sectionItem2 = Me.HolidaysComboBoxEdit
+            Me.sectionItem3 = Me.HolidayCheckEdit
+            Me.sectionItem4 = Me.PhoneNumberTextEdit
+            Me.sectionItem5 = Me.OtherTextEdit
+            Me.sectionItem6 = Me.TermDefinitionsGroupControl
             AddHandler Me.Load, AddressOf Me.OnFormLoad
             AddHandler Me.GeneralSettingsButton.Click, AddressOf Me.OnOkClick
-            AddHandler Me.RefreshButton.Click, AddressOf Me.OnCancelClick
+            AddHandler Me.RefreshButton.Click, AddressOf Me.OnSaveClick
             AddHandler Me.ExamSettingsGridView.PopupMenuShowing, AddressOf Me.OnPopupMenuShowing
             AddHandler Me.ExamSettingsGridView.ValidateRow, AddressOf Me.OnValidateRow
-            AddHandler Me.CloseToolStripMenuItem.Click, AddressOf Me.OnDeleteClick
+            AddHandler Me.CloseToolStripMenuItem.Click, AddressOf Me.OnCancelClick
+            AddHandler Me.DeleteRecordMenuItem.Click, AddressOf Me.OnDeleteClick
 
         Catch ex As Exception
             ExceptionReporter.HandleFormError(ex, Me, resources)

@@ -464,6 +464,36 @@ Partial Class DesignedReport
             CType(Me.xrTbOdemeKalemler, System.ComponentModel.ISupportInitialize).EndInit()
             CType(Me.DataSetFoto1, System.ComponentModel.ISupportInitialize).EndInit()
             CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
+            Me._detailBand = Me.DetailBand1
+            Me._topMarginBand = Me.TopMargin
+            Me._bottomMarginBand = Me.BottomMargin
+            Me._detailTable = Me.XrTable2
+            Me._detailTableRow = Me.XrTableRow2
+            Me._detailCell10 = Me.XrTableCell7
+            Me._detailCell11 = Me.XrTableCell3
+            Me._detailCell12 = Me.XrTableCell6
+            Me._photoPictureBox = Me.XrPictureBox5
+            Me._detailCell14 = Me.XrTableCell8
+            Me._sqlDataSource = Me.SqlDataSource1
+            Me._reportHeaderBand = Me.ReportHeader
+            Me._titleLabel = Me.XrLabel1
+            Me._groupHeaderBand = Me.GroupHeader1
+            Me._groupTable = Me.XrTable1
+            Me._groupTableRow = Me.XrTableRow1
+            Me._groupCell1 = Me.XrTableCell2
+            Me._groupCell2 = Me.XrTableCell4
+            Me._secondGroupHeaderBand = Me.GroupHeader2
+            Me._panel = Me.xrMyOdemeSummary
+            Me._panelTable = Me.xrTbOdemeKalemler
+            Me._panelTableRow = Me.XrTableRow3
+            Me._panelCell3 = Me.XrTableCell9
+            Me._panelCell4 = Me.XrTableCell10
+            Me._panelCell5 = Me.XrTableCell11
+            Me._panelCell7 = Me.XrTableCell12
+            Me._groupFooterBand = Me.GroupFooter1
+            Me._footerLabel = Me.xrLbOdemeToplam
+            Me._fotoDataSet = Me.DataSetFoto1
+            Me._fotoTableAdapter = Me.ViewPhotoTableAdapter1
 
         Catch ex As Exception
 

@@ -11,6 +11,25 @@ Imports System.Drawing.Drawing2D
 Partial Public NotInheritable Class ReportForm
     Inherits DevExpress.XtraEditors.XtraForm
 
+    Friend WithEvents OpenMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExitMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents KeyColumn As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents CategoryComboBox As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents StatusLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents TitleColumn As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents DateColumn As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents RecordGridView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents AmountColumn2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents CodeColumn As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents NotesColumn As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents NotesEditor As DevExpress.XtraEditors.Repository.RepositoryItemMemoEdit
+    Friend WithEvents ActiveCheckBox As DevExpress.XtraEditors.CheckEdit
+    Friend GroupColumn As DevExpress.XtraEditors.DateEdit
+    Friend ValueColumn As DevExpress.XtraEditors.DateEdit
+    Friend MainGrid As DevExpress.XtraGrid.GridControl
+    Friend Session As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend OpenRecordMenuItem As System.Windows.Forms.ToolStripMenuItem
+
     Private Sub LoadData()
         Dim dsDocNgoai As DataSet = Nothing
         Dim phieuBH As DataTable = Nothing
@@ -23,17 +42,17 @@ Partial Public NotInheritable Class ReportForm
         Try
             ' Only category indexes 0 to 2 set data_method. Any other index leaves it as Nothing
             ' when TenPhieu is built.
-            Select Case LightHost.Invoke(Me.StatusComboBoxEdit)
+            Select Case LightHost.Invoke(Me.CategoryComboBox)
                 Case 0
-                    data_method = TextFormatter.Map(ResourceStrings2.GetString2(19842), CommandKind.BuildClause(ResourceStrings2.GetString2(19845), PhotoHolder128.Invoke(Me.StartDateEdit), PhotoHolder128.Invoke(Me.EndDateEdit), EmbeddedData.ReadInt32(95456) <> 0, ResourceStrings2.GetString2(19945)), ResourceStrings2.GetString2(43269))
+                    data_method = TextFormatter.Map(ResourceStrings2.GetString2(19842), CommandKind.BuildClause(ResourceStrings2.GetString2(19845), PhotoHolder128.Invoke(Me.GroupColumn), PhotoHolder128.Invoke(Me.ValueColumn), EmbeddedData.ReadInt32(95456) <> 0, ResourceStrings2.GetString2(19945)), ResourceStrings2.GetString2(43269))
                 Case 1
-                    data_method = TextFormatter.Map(ResourceStrings2.GetString2(19842), CommandKind.BuildClause(ResourceStrings2.GetString2(19845), Vortex.Map(ResourceStrings2.GetString2(19924)), PhotoHolder128.Invoke(Me.EndDateEdit), EmbeddedData.ReadInt32(95460) <> 0, ResourceStrings2.GetString2(19945)), ResourceStrings2.GetString2(19966))
+                    data_method = TextFormatter.Map(ResourceStrings2.GetString2(19842), CommandKind.BuildClause(ResourceStrings2.GetString2(19845), Vortex.Map(ResourceStrings2.GetString2(19924)), PhotoHolder128.Invoke(Me.ValueColumn), EmbeddedData.ReadInt32(95460) <> 0, ResourceStrings2.GetString2(19945)), ResourceStrings2.GetString2(19966))
                 Case 2
-                    data_method = TextFormatter.Map(ResourceStrings2.GetString2(19842), CommandKind.BuildClause(ResourceStrings2.GetString2(19845), PhotoHolder128.Invoke(Me.StartDateEdit), PhotoHolder128.Invoke(Me.EndDateEdit), EmbeddedData.ReadInt32(95464) <> 0, ResourceStrings2.GetString2(19945)), ResourceStrings2.GetString2(393847))
+                    data_method = TextFormatter.Map(ResourceStrings2.GetString2(19842), CommandKind.BuildClause(ResourceStrings2.GetString2(19845), PhotoHolder128.Invoke(Me.GroupColumn), PhotoHolder128.Invoke(Me.ValueColumn), EmbeddedData.ReadInt32(95464) <> 0, ResourceStrings2.GetString2(19945)), ResourceStrings2.GetString2(393847))
             End Select
             ' The database name is inserted twice and the schema once. The active-only option adds
             ' its own clause, or an empty string when it isn't set.
-            So_Hieu = DefaultHolder55.Map(InstanceHolder162.Map(InstanceHolder162.Map(NickelHolder.Map(NickelHolder.Map(NickelHolder.Map(NickelHolder.Map(NickelHolder.Map(ResourceStrings2.GetString2(393892), InstanceHolder02.Map(ExportContext.AuthCredentials.Current.Database)), ResourceStrings2.GetString2(393925)), InstanceHolder02.Map(ExportContext.AuthCredentials.Current.Database)), ResourceStrings2.GetString2(20058)), InstanceHolder02.Map(ExportContext.AuthCredentials.Current.Schema)), SharedHolder051.Map(SharedHolder97.Invoke(Me.FilterCheckEdit), ResourceStrings2.GetString2(393948), "")), ResourceStrings2.GetString2(43269)))
+            So_Hieu = DefaultHolder55.Map(InstanceHolder162.Map(InstanceHolder162.Map(NickelHolder.Map(NickelHolder.Map(NickelHolder.Map(NickelHolder.Map(NickelHolder.Map(ResourceStrings2.GetString2(393892), InstanceHolder02.Map(ExportContext.AuthCredentials.Current.Database)), ResourceStrings2.GetString2(393925)), InstanceHolder02.Map(ExportContext.AuthCredentials.Current.Database)), ResourceStrings2.GetString2(20058)), InstanceHolder02.Map(ExportContext.AuthCredentials.Current.Schema)), SharedHolder051.Map(SharedHolder97.Invoke(Me.ActiveCheckBox), ResourceStrings2.GetString2(393948), "")), ResourceStrings2.GetString2(43269)))
             TenPhieu = SharedHolder432.Map(ResourceStrings2.GetString2(19842), data_method, So_Hieu, ResourceStrings2.GetString2(393969))
             dsDocNgoai = DataSetHolder.Map()
             ' The header and detail queries share one condition, TenPhieu. This keeps the detail
@@ -55,11 +74,11 @@ Partial Public NotInheritable Class ReportForm
             Dim Rel_BBP As DataRelation = ProtectedInstanceHolder051.Invoke(InstanceSharedHolder112.Invoke(dsDocNgoai), ResourceStrings2.GetString2(396062), T_BBP, T_BB)
             ' The grid is bound to the first table, and the second table is reached only through
             ' the relation.
-            InstanceHolder013.Invoke(Me.MainGridControl, InstanceHolder05.Invoke(InstanceSharedHolder118.Invoke(dsDocNgoai), ResourceStrings2.GetString2(131827)))
-            TypeHolder144.Invoke(Me.MainGridControl)
+            InstanceHolder013.Invoke(Me.MainGrid, InstanceHolder05.Invoke(InstanceSharedHolder118.Invoke(dsDocNgoai), ResourceStrings2.GetString2(131827)))
+            TypeHolder144.Invoke(Me.MainGrid)
             ' The level name is the same resource string as the relation name. The grid shows the
             ' detail view only when the two names match.
-            LevelHolder.Invoke(SlotHolder118.Invoke(ProtectedHolder86.Invoke(Me.MainGridControl)), ResourceStrings2.GetString2(396062), Me.DetailGridView)
+            LevelHolder.Invoke(SlotHolder118.Invoke(ProtectedHolder86.Invoke(Me.MainGrid)), ResourceStrings2.GetString2(396062), Me.RecordGridView)
         Catch ex As Exception
             ' The partly built locals go to the error handler first, and then the exception is
             ' rethrown to the caller.
@@ -71,7 +90,7 @@ Partial Public NotInheritable Class ReportForm
     Private Sub OnFormClosing(sender As Object, e As FormClosingEventArgs)
         Try
             ' Closing uses a different pair of flags from the check at load.
-            AccessChecker.ApplyPermissions(Me.MainGridView, SharedInstanceHolder040.Invoke(Me), EmbeddedData.ReadInt32(95484) <> 0, EmbeddedData.ReadInt32(95488) <> 0)
+            AccessChecker.ApplyPermissions(Me.Session, SharedInstanceHolder040.Invoke(Me), EmbeddedData.ReadInt32(95484) <> 0, EmbeddedData.ReadInt32(95488) <> 0)
         Catch ex As Exception
             ' The exception is logged with the event arguments and then rethrown, so closing does
             ' not carry on silently.
@@ -82,7 +101,7 @@ Partial Public NotInheritable Class ReportForm
 
     Private Sub OnFormLoad(sender As Object, e As EventArgs)
         Try
-            Dim bReturn As Boolean = AccessChecker.ApplyPermissions(Me.MainGridView, SharedInstanceHolder040.Invoke(Me), EmbeddedData.ReadInt32(95492) <> 0, EmbeddedData.ReadInt32(95496) <> 0)
+            Dim bReturn As Boolean = AccessChecker.ApplyPermissions(Me.Session, SharedInstanceHolder040.Invoke(Me), EmbeddedData.ReadInt32(95492) <> 0, EmbeddedData.ReadInt32(95496) <> 0)
         Catch ex As Exception
             ErrorReporter.LogClosingException(ex, Me, sender, e)
             Throw
@@ -92,17 +111,17 @@ Partial Public NotInheritable Class ReportForm
     Private Sub OnFormShown(sender As Object, e As EventArgs)
         Try
             ' Registration happens on Shown, after the permission check that runs at load.
-            Dim bReturn As Boolean = AccessChecker.RegisterForm(Me.MainGridView, "")
+            Dim bReturn As Boolean = AccessChecker.RegisterForm(Me.Session, "")
         Catch ex As Exception
             ErrorReporter.LogClosingException(ex, Me, sender, e)
             Throw
         End Try
     End Sub
 
-    Private Sub OnOpenMenuClick(sender As Object, e As EventArgs) Handles ContextMenuItem3.Click
+    Private Sub OnOpenMenuClick(sender As Object, e As EventArgs) Handles OpenMenuItem.Click
         Dim objTimeFromTo As EditDialog = Nothing
         Try
-            objTimeFromTo = New EditDialog(Me.MainGridView, PhotoHolder102.Invoke(Me.MainGridView), "")
+            objTimeFromTo = New EditDialog(Me.Session, PhotoHolder102.Invoke(Me.Session), "")
             Dim ref As DialogResult = Falcon.Invoke(objTimeFromTo)
         Catch ex As Exception
             ErrorReporter.HandleItemClickError(ex, Me, sender, e, objTimeFromTo)

@@ -38,7 +38,7 @@ Partial Public NotInheritable Class ReportForm
             Try
                 ' A null link maps to 1 and a filled one to 0; the item is enabled only when
                 ' that flag equals the stored value.
-                ContextMenuItem2.Enabled = If(SelectedRow(ResourceStrings2.GetString2(16747)) Is DBNull.Value, 1, 0) = EmbeddedData.ReadInt32(95516)
+                OpenRecordMenuItem.Enabled = If(SelectedRow(ResourceStrings2.GetString2(16747)) Is DBNull.Value, 1, 0) = EmbeddedData.ReadInt32(95516)
             Catch ex As Exception
 
             End Try

@@ -458,6 +458,24 @@ Partial Public NotInheritable Class ReportForm
             InstanceHolder164.Invoke(InstanceHolder105.Invoke(EndDateEdit))
             EnabledSetter.Invoke(GridContextMenu, EmbeddedData.ReadInt32(95384) <> 0)
             SharedHolder09.Invoke(Me, EmbeddedData.ReadInt32(95388) <> 0)
+            Me.OpenMenuItem = Me.ContextMenuItem3
+            Me.ExitMenuItem = Me.ContextMenuItem4
+            Me.KeyColumn = Me.MainColumn11
+            Me.CategoryComboBox = Me.StatusComboBoxEdit
+            Me.StatusLabel = Me.EndDateLabel
+            Me.TitleColumn = Me.MainColumn12
+            Me.DateColumn = Me.MainColumn13
+            Me.RecordGridView = Me.DetailGridView
+            Me.AmountColumn2 = Me.DetailColumn1
+            Me.CodeColumn = Me.DetailColumn2
+            Me.NotesColumn = Me.DetailColumn3
+            Me.NotesEditor = Me.DetailColumn3Editor
+            Me.ActiveCheckBox = Me.FilterCheckEdit
+            Me.GroupColumn = Me.StartDateEdit
+            Me.ValueColumn = Me.EndDateEdit
+            Me.MainGrid = Me.MainGridControl
+            Me.Session = Me.MainGridView
+            Me.OpenRecordMenuItem = Me.ContextMenuItem2
             AddHandler ContextMenuItem1.Click, AddressOf OnSaveClick
             AddHandler ContextMenuItem2.Click, AddressOf OnOpenRecordClick
             AddHandler ContextMenuItem4.Click, AddressOf OnEditClick
