@@ -360,7 +360,7 @@ Public NotInheritable Class AppStartup
     ''' This returns Nothing on any failure. The error is always logged and shown only when
     ''' ShowErrors is true. An empty connectionString falls back to the shared one.
     ''' </summary>
-    Public Shared Function QueryTable(ByVal sql As String, Optional ByVal commandType As AccessFlags.DbConnection = CType(0, AccessFlags.DbConnection), Optional ByVal connectionString As String = "", Optional ByVal timeout As Integer = 60) As DataTable
+    Public Shared Function QueryTable(ByVal sql As String, Optional ByVal commandType As AccessFlags.DbConnection = CType(0, AccessFlags.DbConnection), Optional ByVal connectionString As String = "", Optional ByVal timeout As Integer = 60, Optional ByVal parameters() As Object = Nothing) As DataTable
         Dim result As DataTable = Nothing
         Dim typeName As String
         Dim database As String
@@ -374,7 +374,7 @@ Public NotInheritable Class AppStartup
             typeName = InstanceHolder128.Apply(commandType)
             ' When typeName is non-empty, it is set as the 200947 entry of the connection
             ' string; otherwise the string is used unchanged.
-            result = AccessFlags.GetDataTable(sql, DefaultHolder55.Invoke(SharedHolder051.Map(If(SharedHolder048.Invoke(typeName, "", EmbeddedData.ReadInt32(145428) <> 0) = EmbeddedData.ReadInt32(145432), 1, 0) = EmbeddedData.ReadInt32(145436), TypeHolder78.Apply(connectionString, StringTable.GetString2(200947), typeName), connectionString)), StringTable.GetString2(200960), timeout, CType(EmbeddedData.ReadInt32(145440), AccessFlags.ImportMode), database, "")
+            result = AccessFlags.GetDataTable(sql, DefaultHolder55.Invoke(SharedHolder051.Map(If(SharedHolder048.Invoke(typeName, "", EmbeddedData.ReadInt32(145428) <> 0) = EmbeddedData.ReadInt32(145432), 1, 0) = EmbeddedData.ReadInt32(145436), TypeHolder78.Apply(connectionString, StringTable.GetString2(200947), typeName), connectionString)), StringTable.GetString2(200960), timeout, CType(EmbeddedData.ReadInt32(145440), AccessFlags.ImportMode), database, "", parameters)
         Catch ex As Exception
             If AccessFlags.ShowErrors() Then
                 ' Each embedded index must fall inside the array created here, or building the
@@ -398,7 +398,7 @@ Public NotInheritable Class AppStartup
     ''' This returns 0 on failure, because result is never assigned in that path. Unlike
     ''' QueryTable, a failure here is not written to the log.
     ''' </summary>
-    Public Shared Function ExecuteCommand(ByVal sql As String, Optional ByVal commandType As AccessFlags.DbConnection = CType(20, AccessFlags.DbConnection), Optional ByVal connectionString As String = "", Optional ByVal timeout As Integer = 60, Optional ByVal blobName As String = "", Optional ByVal blobData() As Byte = Nothing, Optional ByVal extraText As String = "", Optional ByVal extraValues() As String = Nothing) As Integer
+    Public Shared Function ExecuteCommand(ByVal sql As String, Optional ByVal commandType As AccessFlags.DbConnection = CType(20, AccessFlags.DbConnection), Optional ByVal connectionString As String = "", Optional ByVal timeout As Integer = 60, Optional ByVal blobName As String = "", Optional ByVal blobData() As Byte = Nothing, Optional ByVal extraText As String = "", Optional ByVal extraValues() As String = Nothing, Optional ByVal parameters() As Object = Nothing) As Integer
         Dim result As Integer
         Dim typeName As String
         Dim database As String
@@ -416,7 +416,7 @@ Public NotInheritable Class AppStartup
             End If
             ' The timeout passes through InstanceHolder02 before use, and the blob and extra
             ' arguments go through unchanged.
-            result = AccessFlags.ExecuteNonQuery(sql, DefaultHolder55.Invoke(SharedHolder051.Map(If(SharedHolder048.Invoke(typeName, "", EmbeddedData.ReadInt32(145488) <> 0) = EmbeddedData.ReadInt32(145492), 1, 0) = EmbeddedData.ReadInt32(145496), TypeHolder78.Apply(connectionString, StringTable.GetString2(200947), typeName), connectionString)), InstanceHolder02.Invoke(timeout), blobName, blobData, CType(EmbeddedData.ReadInt32(145500), AccessFlags.ImportMode), database, "", extraText, extraValues)
+            result = AccessFlags.ExecuteNonQuery(sql, DefaultHolder55.Invoke(SharedHolder051.Map(If(SharedHolder048.Invoke(typeName, "", EmbeddedData.ReadInt32(145488) <> 0) = EmbeddedData.ReadInt32(145492), 1, 0) = EmbeddedData.ReadInt32(145496), TypeHolder78.Apply(connectionString, StringTable.GetString2(200947), typeName), connectionString)), InstanceHolder02.Invoke(timeout), blobName, blobData, CType(EmbeddedData.ReadInt32(145500), AccessFlags.ImportMode), database, "", extraText, extraValues, parameters)
         Catch ex As Exception
             If AccessFlags.ShowErrors() Then
                 Dim parts As String() = StringArrayFactory.CreateArray(EmbeddedData.ReadInt32(145504))

@@ -40,16 +40,17 @@ Public Class CommandKind
     Public Shared ErrorDisplay As Boolean = True
     Public Shared LogFile As String = Path.Combine(Application.StartupPath, "ErrorLog.txt")
 
-    Public Shared Function GetDataTable(sql As String, connectionString As String, Optional tableName As String = "", Optional timeout As Integer = 60, Optional mode As ImportMode = ImportMode.Normal, Optional database As String = "", Optional extra As String = "") As DataTable
+    Public Shared Function GetDataTable(sql As String, connectionString As String, Optional tableName As String = "", Optional timeout As Integer = 60, Optional mode As ImportMode = ImportMode.Normal, Optional database As String = "", Optional extra As String = "", Optional parameters As Object() = Nothing) As DataTable
         Dim table As New DataTable(tableName)
         Using connection As New SqlConnection(connectionString), command As New SqlCommand(sql, connection), adapter As New SqlDataAdapter(command)
             command.CommandTimeout = timeout
+            AddParameters(command, parameters)
             adapter.Fill(table)
         End Using
         Return table
     End Function
 
-    Public Shared Function ExecuteNonQuery(sql As String, connectionString As String, Optional timeout As Integer = 60, Optional blobName As String = "", Optional blobData As Byte() = Nothing, Optional mode As ImportMode = ImportMode.Normal, Optional database As String = "", Optional extra As String = "", Optional batchName As String = "", Optional batch As String() = Nothing) As Integer
+    Public Shared Function ExecuteNonQuery(sql As String, connectionString As String, Optional timeout As Integer = 60, Optional blobName As String = "", Optional blobData As Byte() = Nothing, Optional mode As ImportMode = ImportMode.Normal, Optional database As String = "", Optional extra As String = "", Optional batchName As String = "", Optional batch As String() = Nothing, Optional parameters As Object() = Nothing) As Integer
         Dim affected As Integer
         Using connection As New SqlConnection(connectionString)
             connection.Open()
@@ -57,6 +58,7 @@ Public Class CommandKind
                 Using command As New SqlCommand(sql, connection)
                     command.CommandTimeout = timeout
                     If blobName <> "" Then command.Parameters.Add(blobName, SqlDbType.VarBinary, -1).Value = If(blobData Is Nothing, CObj(DBNull.Value), blobData)
+                    AddParameters(command, parameters)
                     affected += command.ExecuteNonQuery()
                 End Using
             End If
@@ -75,6 +77,14 @@ Public Class CommandKind
         End Using
         Return affected
     End Function
+
+    ''' <summary>Adds parameters, given as name and value pairs (name, value, name, value, ...), to command.</summary>
+    Private Shared Sub AddParameters(command As SqlCommand, parameters As Object())
+        If parameters Is Nothing Then Exit Sub
+        For i As Integer = 0 To parameters.Length - 2 Step 2
+            command.Parameters.AddWithValue(CStr(parameters(i)), If(parameters(i + 1), DBNull.Value))
+        Next
+    End Sub
 
     Public Shared Function EnsureDbObject(connectionString As String, mode As ImportMode, name As String, script As String, Optional kind As String = "", Optional recreate As Boolean = False, Optional quiet As Boolean = False) As Boolean
         Try

@@ -86,7 +86,7 @@ Partial Public NotInheritable Class DownloadForm
 
     ''' <summary>
     ''' Writes a message containing e and _appName into the downloaded file, then exports. The
-    ''' success path returns the export's result; the catch path gives the default False.
+    ''' success and catch paths have no Return, so both give the default False.
     ''' </summary>
     Private Function ReportDownloadResult(ByVal e As String) As Boolean
         Try
@@ -119,7 +119,7 @@ Partial Public NotInheritable Class DownloadForm
                 ' Written before ExportData(e), so the export runs only after the file holds this
                 ' text.
                 AccessFlags.WriteText(_downloadedFile, mesaj)
-                Return ExportData(e)
+                ExportData(e)
 
             Else
                 MessageBoxHelper.Show(StringTable.GetString(98997), CType(EmbeddedData.ReadInt32(18632), MsgBoxStyle), SessionSettings.Value)

@@ -38,13 +38,37 @@ Partial Public NotInheritable Class DownloadForm
             Me.PanelControl4 = New DevExpress.XtraEditors.PanelControl()
             Me.LabelControl14 = New DevExpress.XtraEditors.LabelControl()
             Me.LabelControl15 = New DevExpress.XtraEditors.LabelControl()
-            Me.DownloadButton = New DevExpress.XtraEditors.SimpleButton() With {.Name = "DownloadButton", .Text = "İndir", .Location = New System.Drawing.Point(8, 8)}
+            Me.DownloadButton = New DevExpress.XtraEditors.SimpleButton()
+            Me.DownloadButton.Location = New System.Drawing.Point(8, 8)
+            Me.DownloadButton.Name = "DownloadButton"
+            Me.DownloadButton.Text = "İndir"
             Me.PanelControl2.Controls.Add(Me.DownloadButton)
-            ActionButton = SimpleButton2 : OpenButton = SimpleButton2 : SecondaryButton = SimpleButton1 : CaptionButton = SimpleButton3 : ExitButton = SimpleButton3
-            StepPanel1 = PanelControl1 : StepPanel2 = PanelControl2 : StepPanel3 = PanelControl3 : StepPanel4 = PanelControl4 : OptionsPanel = GroupControl1
-            VersionSelector = ComboBoxEdit1 : OptionControl2 = ComboBoxEdit1 : ModeSelector = RadioGroup1 : DownloadProgressBar = ProgressBarControl1 : DownloadProgress = ProgressBarControl1
-            PathEdit = TextEdit1 : txtSearch = TextEdit1 : InputEdit = TextEdit2 : cboField = TextEdit2
-            OptionControl1 = LabelControl2 : InputLabel = LabelControl3 : ProgressLabel = LabelControl6 : prgStatus = LabelControl6 : DownloadStatusLabel = LabelControl7 : ResultLabel = LabelControl9 : StatusLabel = LabelControl10
+            ActionButton = SimpleButton2
+            OpenButton = SimpleButton2
+            SecondaryButton = SimpleButton1
+            CaptionButton = SimpleButton3
+            ExitButton = SimpleButton3
+            StepPanel1 = PanelControl1
+            StepPanel2 = PanelControl2
+            StepPanel3 = PanelControl3
+            StepPanel4 = PanelControl4
+            OptionsPanel = GroupControl1
+            VersionSelector = ComboBoxEdit1
+            OptionControl2 = ComboBoxEdit1
+            ModeSelector = RadioGroup1
+            DownloadProgressBar = ProgressBarControl1
+            DownloadProgress = ProgressBarControl1
+            PathEdit = TextEdit1
+            txtSearch = TextEdit1
+            InputEdit = TextEdit2
+            cboField = TextEdit2
+            OptionControl1 = LabelControl2
+            InputLabel = LabelControl3
+            ProgressLabel = LabelControl6
+            prgStatus = LabelControl6
+            DownloadStatusLabel = LabelControl7
+            ResultLabel = LabelControl9
+            StatusLabel = LabelControl10
             AddHandler Me.SimpleButton2.Click, AddressOf UpdateProgressLabel
             AddHandler Me.LabelControl6.TextChanged, AddressOf ApplyControlStates
             AddHandler Me.RadioGroup1.SelectedIndexChanged, AddressOf RefreshButtonStates
@@ -461,22 +485,59 @@ Partial Public NotInheritable Class DownloadForm
         End Try
     End Sub
 
-    Friend WithEvents SimpleButton1, SimpleButton2, SimpleButton3, DownloadButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SimpleButton1 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SimpleButton2 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SimpleButton3 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents DownloadButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents PictureEdit1 As DevExpress.XtraEditors.PictureEdit
-    Friend WithEvents PanelControl1, PanelControl2, PanelControl3, PanelControl4 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents PanelControl1 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents PanelControl2 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents PanelControl3 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents PanelControl4 As DevExpress.XtraEditors.PanelControl
     Friend WithEvents GroupControl1 As DevExpress.XtraEditors.GroupControl
     Friend WithEvents ComboBoxEdit1 As DevExpress.XtraEditors.ComboBoxEdit
-    Friend WithEvents TextEdit1, TextEdit2 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents LabelControl1, LabelControl2, LabelControl3, LabelControl4, LabelControl5, LabelControl6, LabelControl7, LabelControl8 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents LabelControl9, LabelControl10, LabelControl11, LabelControl12, LabelControl13, LabelControl14, LabelControl15 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents TextEdit1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TextEdit2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl3 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl4 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl5 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl6 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl7 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl8 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl9 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl10 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl11 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl12 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl13 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl14 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl15 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents RadioGroup1 As DevExpress.XtraEditors.RadioGroup
     Friend WithEvents ProgressBarControl1 As DevExpress.XtraEditors.ProgressBarControl
-    Private ActionButton, OpenButton, SecondaryButton, CaptionButton, ExitButton As DevExpress.XtraEditors.SimpleButton
-    Private StepPanel1, StepPanel2, StepPanel3, StepPanel4 As DevExpress.XtraEditors.PanelControl
+    Private ActionButton As DevExpress.XtraEditors.SimpleButton
+    Private OpenButton As DevExpress.XtraEditors.SimpleButton
+    Private SecondaryButton As DevExpress.XtraEditors.SimpleButton
+    Private CaptionButton As DevExpress.XtraEditors.SimpleButton
+    Private ExitButton As DevExpress.XtraEditors.SimpleButton
+    Private StepPanel1 As DevExpress.XtraEditors.PanelControl
+    Private StepPanel2 As DevExpress.XtraEditors.PanelControl
+    Private StepPanel3 As DevExpress.XtraEditors.PanelControl
+    Private StepPanel4 As DevExpress.XtraEditors.PanelControl
     Private OptionsPanel As DevExpress.XtraEditors.GroupControl
-    Private VersionSelector, OptionControl2 As DevExpress.XtraEditors.ComboBoxEdit
+    Private VersionSelector As DevExpress.XtraEditors.ComboBoxEdit
+    Private OptionControl2 As DevExpress.XtraEditors.ComboBoxEdit
     Private ModeSelector As DevExpress.XtraEditors.RadioGroup
-    Private DownloadProgressBar, DownloadProgress As DevExpress.XtraEditors.ProgressBarControl
-    Private PathEdit, txtSearch, InputEdit, cboField As DevExpress.XtraEditors.TextEdit
-    Private OptionControl1, InputLabel, ProgressLabel, prgStatus, DownloadStatusLabel, ResultLabel As DevExpress.XtraEditors.LabelControl
+    Private DownloadProgressBar As DevExpress.XtraEditors.ProgressBarControl
+    Private DownloadProgress As DevExpress.XtraEditors.ProgressBarControl
+    Private PathEdit As DevExpress.XtraEditors.TextEdit
+    Private txtSearch As DevExpress.XtraEditors.TextEdit
+    Private InputEdit As DevExpress.XtraEditors.TextEdit
+    Private cboField As DevExpress.XtraEditors.TextEdit
+    Private OptionControl1 As DevExpress.XtraEditors.LabelControl
+    Private InputLabel As DevExpress.XtraEditors.LabelControl
+    Private ProgressLabel As DevExpress.XtraEditors.LabelControl
+    Private prgStatus As DevExpress.XtraEditors.LabelControl
+    Private DownloadStatusLabel As DevExpress.XtraEditors.LabelControl
+    Private ResultLabel As DevExpress.XtraEditors.LabelControl
 End Class

@@ -289,8 +289,16 @@ Partial Public NotInheritable Class PageScraper
         ''' This array is Nothing until assigned, so check for that before reading its Length.
         ''' </summary>
         Dim FileNames() As String
-        Dim Mode As Integer
-        Dim Total As Integer
+        ReadOnly Property Mode As CellStatus
+            Get
+                Return Owner
+            End Get
+        End Property
+        ReadOnly Property Total As String
+            Get
+                Return Path
+            End Get
+        End Property
         Dim CurrentState As NavigatorState
     End Structure
 

@@ -58,7 +58,7 @@ Partial Public NotInheritable Class PageScraper
     End Function
 
     Public Shared Function ScrapePage(ByVal dialog As FilterDialog, ByVal page As String) As String
-        Return ScrapePage(page)
+        Throw NotInSource("ScrapePage(FilterDialog, String)")
     End Function
 
     Private Shared Sub kytTakipBaslat(ByVal message As String)

@@ -24,7 +24,7 @@ Public NotInheritable Class WebPageForm
         End Try
     End Sub
 
-    Private Sub WebBrowser1_Validated(sender As Object, e As EventArgs) Handles Browser.Validated
+    Private Sub WebBrowser1_Validated(sender As Object, e As EventArgs)
         Try
         Catch ex As Exception
             Throw

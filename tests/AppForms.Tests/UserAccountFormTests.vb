@@ -7,6 +7,7 @@ Public Class UserAccountFormTests
     <Fact>
     Public Sub SavingWithoutAUserNameKeepsTheDialogOpen()
         Using form As New UserAccountForm("")
+            form.Show()
             form.UserNameText.Text = "   "
             form.FullNameText.Text = "Ayşe Yılmaz"
             form.SaveButton.PerformClick()
