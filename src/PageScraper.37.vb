@@ -109,6 +109,9 @@ Partial Public NotInheritable Class PageScraper
         Group92 = 92
         Group93 = 93
         Group94 = 94
+        ' Goruntu to Yazdirma are the names Classify (PageScraper.19.vb) returns. The first commit's
+        ' enum lacks them and the source does not say which members above they stand for, so they
+        ' hold placeholder values that no member has.
         Goruntu = 100
         Telefon = 101
         DigerEkipmanlar = 102
@@ -210,6 +213,8 @@ Partial Public NotInheritable Class PageScraper
     Enum ResponseKind As Integer
         Primary = 1
         Secondary = 2
+        ' ProductionPlaceForm tests Yaslandirma, which the first commit's enum lacks; the source does
+        ' not say whether it is Primary or Secondary, so it holds a placeholder no caller passes.
         Yaslandirma = 3
     End Enum
 
@@ -302,6 +307,10 @@ Partial Public NotInheritable Class PageScraper
         Dim CurrentState As NavigatorState
     End Structure
 
+    ''' <summary>
+    ''' ScanDocumentElements compares Document.CurrentState with Checking; neither is in the first
+    ''' commit, the source does not say which CellStatus Checking is, and nothing sets CurrentState.
+    ''' </summary>
     Enum NavigatorState As Integer
         Checking = 1
     End Enum
@@ -364,6 +373,9 @@ Partial Public NotInheritable Class PageScraper
         JeolojiMuhendisi = 40
         JeoFizikMuhendisi = 41
         Diger = 99
+        ' Kameralar to UpsDosyasi are the names Classify (PageScraper.19.vb) tests. The first
+        ' commit's enum lacks them and the source does not say which members above they stand for,
+        ' so they hold placeholder values that no member has and the other Classify never returns.
         Kameralar = 100
         Ekranlar = 101
         Bariyerler = 102

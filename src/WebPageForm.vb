@@ -16,6 +16,8 @@ Public NotInheritable Class WebPageForm
         End Try
     End Sub
 
+    ' Unwired, as in the source: no Navigating event passes HtmlElementEventArgs, and cancelling
+    ' every navigation would also stop the about:blank load that setting DocumentText starts.
     Private Sub WebBrowser1_Navigating(sender As Object, e As HtmlElementEventArgs)
         Try
             e.ReturnValue = False
