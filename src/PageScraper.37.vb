@@ -110,8 +110,8 @@ Partial Public NotInheritable Class PageScraper
         Group93 = 93
         Group94 = 94
         ' Goruntu to Yazdirma are the names Classify (PageScraper.19.vb) returns. The first commit's
-        ' enum lacks them and the source does not say which members above they stand for, so they
-        ' hold placeholder values that no member has.
+        ' enum lacks them, and the source gives neither their values nor the members above they may
+        ' stand for, so they hold placeholder values that no member has.
         Goruntu = 100
         Telefon = 101
         DigerEkipmanlar = 102
@@ -374,8 +374,8 @@ Partial Public NotInheritable Class PageScraper
         JeoFizikMuhendisi = 41
         Diger = 99
         ' Kameralar to UpsDosyasi are the names Classify (PageScraper.19.vb) tests. The first
-        ' commit's enum lacks them and the source does not say which members above they stand for,
-        ' so they hold placeholder values that no member has and the other Classify never returns.
+        ' commit's enum lacks them, and the source gives neither their values nor the members above
+        ' they may stand for, so they hold placeholder values that no member has.
         Kameralar = 100
         Ekranlar = 101
         Bariyerler = 102
