@@ -109,6 +109,9 @@ Partial Public NotInheritable Class PageScraper
         Group92 = 92
         Group93 = 93
         Group94 = 94
+        ' Goruntu to Yazdirma are the names Classify (PageScraper.19.vb) returns. The first commit's
+        ' enum lacks them, and the source gives neither their values nor the members above they may
+        ' stand for, so they hold placeholder values that no member has.
         Goruntu = 100
         Telefon = 101
         DigerEkipmanlar = 102
@@ -210,6 +213,8 @@ Partial Public NotInheritable Class PageScraper
     Enum ResponseKind As Integer
         Primary = 1
         Secondary = 2
+        ' ProductionPlaceForm tests Yaslandirma, which the first commit's enum lacks; the source does
+        ' not say whether it is Primary or Secondary, so it holds a placeholder no caller passes.
         Yaslandirma = 3
     End Enum
 
@@ -289,11 +294,23 @@ Partial Public NotInheritable Class PageScraper
         ''' This array is Nothing until assigned, so check for that before reading its Length.
         ''' </summary>
         Dim FileNames() As String
-        Dim Mode As Integer
-        Dim Total As Integer
+        ReadOnly Property Mode As CellStatus
+            Get
+                Return Owner
+            End Get
+        End Property
+        ReadOnly Property Total As String
+            Get
+                Return Path
+            End Get
+        End Property
         Dim CurrentState As NavigatorState
     End Structure
 
+    ''' <summary>
+    ''' ScanDocumentElements compares Document.CurrentState with Checking; neither is in the first
+    ''' commit, the source does not say which CellStatus Checking is, and nothing sets CurrentState.
+    ''' </summary>
     Enum NavigatorState As Integer
         Checking = 1
     End Enum
@@ -356,6 +373,9 @@ Partial Public NotInheritable Class PageScraper
         JeolojiMuhendisi = 40
         JeoFizikMuhendisi = 41
         Diger = 99
+        ' Kameralar to UpsDosyasi are the names Classify (PageScraper.19.vb) tests. The first
+        ' commit's enum lacks them, and the source gives neither their values nor the members above
+        ' they may stand for, so they hold placeholder values that no member has.
         Kameralar = 100
         Ekranlar = 101
         Bariyerler = 102

@@ -16,6 +16,8 @@ Public NotInheritable Class WebPageForm
         End Try
     End Sub
 
+    ' Unwired, as in the source: no Navigating event passes HtmlElementEventArgs, and cancelling
+    ' every navigation would also stop the about:blank load that setting DocumentText starts.
     Private Sub WebBrowser1_Navigating(sender As Object, e As HtmlElementEventArgs)
         Try
             e.ReturnValue = False
@@ -24,7 +26,7 @@ Public NotInheritable Class WebPageForm
         End Try
     End Sub
 
-    Private Sub WebBrowser1_Validated(sender As Object, e As EventArgs) Handles Browser.Validated
+    Private Sub WebBrowser1_Validated(sender As Object, e As EventArgs)
         Try
         Catch ex As Exception
             Throw
