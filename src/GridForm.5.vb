@@ -18,7 +18,7 @@ Partial Public NotInheritable Class GridForm
             ' row act on the clicked row.
             SlotHolder031.SetRow(view, SharedInstanceHolder094.GetRowHandle(hitInfo))
 
-            InstanceHolder372.ShowMenu(ContextMenuStrip1, BorderPens.GetControl(view), SlotHolder052.GetPoint(e))
+            InstanceHolder372.ShowMenu(GridPopupMenu, BorderPens.GetControl(view), SlotHolder052.GetPoint(e))
         End If
     End Sub
 
@@ -26,11 +26,11 @@ Partial Public NotInheritable Class GridForm
         Dim detailForm As MainForm4
         Dim itemId As Integer
         Try
-            Dim cellText As String = PhotoHolder080.ToText(ProtectedInstanceHolder026.GetCellValue(Me.StockGridView, StringTable.GetString(60493)))
+            Dim cellText As String = PhotoHolder080.ToText(ProtectedInstanceHolder026.GetCellValue(Me.MainGridView, StringTable.GetString(60493)))
             ' The id is read and the window opened only when this text comparison passes, so other
             ' rows open nothing.
             If SharedHolder048.Compare(cellText, StringTable.GetString(123029), EmbeddedData.ReadInt32(24768) <> 0) <> EmbeddedData.ReadInt32(24772) Then
-                itemId = InstanceHolder70.Convert2(ProtectedInstanceHolder026.GetCellValue(Me.StockGridView, StringTable.GetString(20649)))
+                itemId = InstanceHolder70.Convert2(ProtectedInstanceHolder026.GetCellValue(Me.MainGridView, StringTable.GetString(20649)))
 
                 detailForm = New MainForm4(itemId)
                 ZoomLevels.Launch(detailForm, TypeHolder53.GetOwner(Me))
@@ -44,8 +44,8 @@ Partial Public NotInheritable Class GridForm
         Dim editForm As GridEditForm
         ' The same column builds the access key and, below, the form's id, so the check and the
         ' opened record refer to the same row.
-        If Not AccessChecker.HasAccess(SessionContext.Current.CurrentUser.UserId, DefaultHolder55.AsText(InstanceHolder162.Concat(ProtectedInstanceHolder026.GetCellValue(Me.StockGridView, StringTable.GetString(16747)), StringTable.GetString(21956))), StringTable.GetString(22003), EmbeddedData.ReadInt32(24776) <> 0) Then
-            editForm = New GridEditForm(InstanceHolder70.Convert2(ProtectedInstanceHolder026.GetCellValue(Me.StockGridView, StringTable.GetString(16747))))
+        If Not AccessChecker.HasAccess(SessionContext.Current.CurrentUser.UserId, DefaultHolder55.AsText(InstanceHolder162.Concat(ProtectedInstanceHolder026.GetCellValue(Me.MainGridView, StringTable.GetString(16747)), StringTable.GetString(21956))), StringTable.GetString(22003), EmbeddedData.ReadInt32(24776) <> 0) Then
+            editForm = New GridEditForm(InstanceHolder70.Convert2(ProtectedInstanceHolder026.GetCellValue(Me.MainGridView, StringTable.GetString(16747))))
             ZoomLevels.Launch(editForm, TypeHolder53.GetOwner(Me))
             SharedHolder107.Activate(editForm)
         End If
@@ -66,43 +66,43 @@ Partial Public NotInheritable Class GridForm
     End Sub
 
     Private Sub ApplyDisplaySettings(ByVal sender As Object, ByVal e As EventArgs)
-        LapisHolder.Apply(Me.StockGridView, StringTable.GetString(123073), EmbeddedData.ReadInt32(24796))
-        LapisHolder.Apply(Me.StockGridView, StringTable.GetString(109327), EmbeddedData.ReadInt32(24800))
-        LapisHolder.Apply(Me.StockGridView, StringTable.GetString(113145), EmbeddedData.ReadInt32(24804))
+        LapisHolder.Apply(Me.MainGridView, StringTable.GetString(123073), EmbeddedData.ReadInt32(24796))
+        LapisHolder.Apply(Me.MainGridView, StringTable.GetString(109327), EmbeddedData.ReadInt32(24800))
+        LapisHolder.Apply(Me.MainGridView, StringTable.GetString(113145), EmbeddedData.ReadInt32(24804))
 
-        LapisHolder.Apply(Me.StockGridView, StringTable.GetString(113130), EmbeddedData.ReadInt32(24808))
+        LapisHolder.Apply(Me.MainGridView, StringTable.GetString(113130), EmbeddedData.ReadInt32(24808))
 
         ' These entries take the session setting at the time of the call, so running this again
         ' picks up its current value.
-        LapisHolder.Apply(Me.StockGridView, StringTable.GetString(113209), SessionSettings.Value)
-        LapisHolder.Apply(Me.StockGridView, StringTable.GetString(113236), "")
-        LapisHolder.Apply(Me.StockGridView, StringTable.GetString(113292), SessionSettings.Value)
+        LapisHolder.Apply(Me.MainGridView, StringTable.GetString(113209), SessionSettings.Value)
+        LapisHolder.Apply(Me.MainGridView, StringTable.GetString(113236), "")
+        LapisHolder.Apply(Me.MainGridView, StringTable.GetString(113292), SessionSettings.Value)
 
-        LapisHolder.Apply(Me.StockGridView, StringTable.GetString(112915), SessionSettings.Value)
+        LapisHolder.Apply(Me.MainGridView, StringTable.GetString(112915), SessionSettings.Value)
 
-        LapisHolder.Apply(Me.StockGridView, StringTable.GetString(113455), "")
+        LapisHolder.Apply(Me.MainGridView, StringTable.GetString(113455), "")
 
-        LapisHolder.Apply(Me.StockGridView, StringTable.GetString(109572), EmbeddedData.ReadInt32(24812))
-        LapisHolder.Apply(Me.StockGridView, StringTable.GetString(113074), "")
+        LapisHolder.Apply(Me.MainGridView, StringTable.GetString(109572), EmbeddedData.ReadInt32(24812))
+        LapisHolder.Apply(Me.MainGridView, StringTable.GetString(113074), "")
 
-        LapisHolder.Apply(Me.StockGridView, StringTable.GetString(113393), EmbeddedData.ReadInt32(24816))
-        LapisHolder.Apply(Me.StockGridView, StringTable.GetString(112819), SessionSettings.Value)
+        LapisHolder.Apply(Me.MainGridView, StringTable.GetString(113393), EmbeddedData.ReadInt32(24816))
+        LapisHolder.Apply(Me.MainGridView, StringTable.GetString(112819), SessionSettings.Value)
 
-        LapisHolder.Apply(Me.StockGridView, StringTable.GetString(85152), SessionSettings.Value)
+        LapisHolder.Apply(Me.MainGridView, StringTable.GetString(85152), SessionSettings.Value)
 
-        LapisHolder.Apply(Me.StockGridView, StringTable.GetString(113499), SessionSettings.Value)
+        LapisHolder.Apply(Me.MainGridView, StringTable.GetString(113499), SessionSettings.Value)
 
-        LapisHolder.Apply(Me.StockGridView, StringTable.GetString(113549), SessionSettings.Value)
+        LapisHolder.Apply(Me.MainGridView, StringTable.GetString(113549), SessionSettings.Value)
 
-        LapisHolder.Apply(Me.StockGridView, StringTable.GetString(112971), SessionSettings.Value)
+        LapisHolder.Apply(Me.MainGridView, StringTable.GetString(112971), SessionSettings.Value)
     End Sub
 
     Private Sub RefreshAllRows(ByVal sender As Object, ByVal e As EventArgs)
         Dim i As Integer
-        For i = EmbeddedData.ReadInt32(24820) To RowCounter.Count(Me.StockGridView) - EmbeddedData.ReadInt32(24824) Step EmbeddedData.ReadInt32(24836)
+        For i = EmbeddedData.ReadInt32(24820) To RowCounter.Count(Me.MainGridView) - EmbeddedData.ReadInt32(24824) Step EmbeddedData.ReadInt32(24836)
             ' The fill value is read from the editor and mapped on every pass, and the same column
             ' is written for each row handle in the range.
-            SessionTokens.SetCellValue(Me.StockGridView, i, StringTable.GetString(112392), ObjectIdentityProvider.GetValue(SharedHolder051.Map(SharedHolder97.GetEditValue(Me.CheckEdit1), EmbeddedData.ReadInt32(24828), EmbeddedData.ReadInt32(24832))))
+            SessionTokens.SetCellValue(Me.MainGridView, i, StringTable.GetString(112392), ObjectIdentityProvider.GetValue(SharedHolder051.Map(SharedHolder97.GetEditValue(Me.FillValueEdit), EmbeddedData.ReadInt32(24828), EmbeddedData.ReadInt32(24832))))
         Next
     End Sub
 
