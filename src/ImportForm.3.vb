@@ -107,7 +107,7 @@ Partial Public NotInheritable Class ImportForm
                     updateLinkLabel.Visible = EmbeddedData.ReadInt32(29664) <> 0
                 End If
             ElseIf currentStep = sourceRadioGroup.Text Then
-                If sourceRadioGroup.EditValue = StringTable.GetString2(130095) Then
+                If sourceRadioGroup.Tag = StringTable.GetString2(130095) Then
                     table = AppStartup.QueryTable(StringTable.GetString2(137377), CType(EmbeddedData.ReadInt32(29680), AccessFlags.DbConnection), "", EmbeddedData.ReadInt32(29684))
                     detailTable = AppStartup.QueryTable(StringTable.GetString2(138601), CType(EmbeddedData.ReadInt32(29688), AccessFlags.DbConnection), "", EmbeddedData.ReadInt32(29692))
                 Else

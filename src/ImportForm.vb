@@ -121,10 +121,10 @@ Partial Public NotInheritable Class ImportForm
     Friend WithEvents selectButton As DevExpress.XtraEditors.SimpleButton
 
     Friend WithEvents fileListBox As DevExpress.XtraEditors.ListBoxControl
-    Friend WithEvents sourceRadioGroup As DevExpress.XtraEditors.RadioGroup
-    Friend WithEvents codeEdit As DevExpress.XtraEditors.ComboBoxEdit
-    Friend WithEvents overwriteCheckEdit As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents progressPanel As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents sourceRadioGroup As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents codeEdit As DevExpress.XtraEditors.ListBoxControl
+    Friend WithEvents overwriteCheckEdit As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents progressPanel As DevExpress.XtraEditors.ProgressBarControl
     Friend WithEvents lblStep9Status As DevExpress.XtraEditors.LabelControl
 
     ''' <summary>
@@ -207,6 +207,7 @@ Partial Public NotInheritable Class ImportForm
         updateLinkLabel.Visible = False
         statusPictureEdit = AddPicture(grp_stok_aciklamasi, 8, 176)
         statusLabelControl = AddLabel(grp_stok_aciklamasi, "Yedek klasörü: ", 32, 176)
+        operationLabel = AddLabel(grp_stok_aciklamasi, "", 32, 200)
         optionsStepGroup = AddLabel(grp_miktar, grp_miktar.Text, 8, 28)
         optionsCheckedListBox = New DevExpress.XtraEditors.CheckedListBoxControl() With {.Location = New Point(8, 52), .Size = New Size(560, 300)}
         grp_miktar.Controls.Add(optionsCheckedListBox)
@@ -218,16 +219,19 @@ Partial Public NotInheritable Class ImportForm
         selectButton = AddButton(grp_satir_kdv_tutari, "Tümünü Seç", 8, 330)
         confirmButton = AddButton(grp_satir_kdv_tutari, "Sil", 120, 330)
         fileStepGroup = AddLabel(grp_kdv_orani, grp_kdv_orani.Text, 8, 28)
-        sourceRadioGroup = New DevExpress.XtraEditors.RadioGroup() With {.Location = New Point(8, 52), .Size = New Size(270, 30)}
-        siteListBox = New DevExpress.XtraEditors.ListBoxControl() With {.Location = New Point(8, 88), .Size = New Size(270, 120)}
-        fileListBox = New DevExpress.XtraEditors.ListBoxControl() With {.Location = New Point(290, 88), .Size = New Size(278, 120)}
-        detailGridControl = New DevExpress.XtraGrid.GridControl() With {.Location = New Point(8, 214), .Size = New Size(560, 110)}
+        fileStepGroup.Tag = StringTable.GetString2(130095)
+        siteListBox = New DevExpress.XtraEditors.ListBoxControl() With {.Location = New Point(8, 52), .Size = New Size(270, 270)}
+        detailGridControl = New DevExpress.XtraGrid.GridControl() With {.Location = New Point(290, 52), .Size = New Size(278, 270)}
         detailGridView = New DevExpress.XtraGrid.Views.Grid.GridView()
         detailGridControl.MainView = detailGridView
-        codeEdit = New DevExpress.XtraEditors.ComboBoxEdit() With {.Location = New Point(8, 332), .Size = New Size(150, 20)}
-        overwriteCheckEdit = New DevExpress.XtraEditors.CheckEdit() With {.Location = New Point(290, 332), .Text = "Üzerine yaz"}
-        grp_kdv_orani.Controls.AddRange(New Control() {sourceRadioGroup, siteListBox, fileListBox, detailGridControl, codeEdit, overwriteCheckEdit})
-        transferButton = AddButton(grp_kdv_orani, "Aktar", 170, 330)
+        grp_kdv_orani.Controls.AddRange(New Control() {siteListBox, detailGridControl})
+        transferButton = AddButton(grp_kdv_orani, "Aktar", 8, 330)
+        ' The file step's label carries the transfer mode in its Tag, and its one list serves the
+        ' site, file and code reads; the transfer button is what the step enables.
+        sourceRadioGroup = fileStepGroup
+        fileListBox = siteListBox
+        codeEdit = siteListBox
+        overwriteCheckEdit = transferButton
         confirmStepLabel = AddLabel(grp_birim, grp_birim.Text, 8, 28)
         importStepLabel = AddLabel(grp_birim, "İçe Aktarım", 300, 28)
         confirmTitleLabel = AddLabel(grp_birim, "Aktarılacaklar", 8, 44)
@@ -247,11 +251,9 @@ Partial Public NotInheritable Class ImportForm
         lblStep16 = labels(15) : lblStep17 = labels(16) : lblStep18 = labels(17) : lblStep19 = labels(18)
         lblStep8Status = AddLabel(grp_birim, "", 150, 218)
         lblStep9Status = AddLabel(grp_birim, "", 150, 240)
-        progressPanel = New DevExpress.XtraEditors.PanelControl() With {.Location = New Point(8, 290), .Size = New Size(560, 60), .Visible = False}
-        progressBar = New DevExpress.XtraEditors.ProgressBarControl() With {.Location = New Point(4, 4), .Size = New Size(550, 20)}
-        operationLabel = New DevExpress.XtraEditors.LabelControl() With {.Location = New Point(4, 32), .Text = ""}
-        progressPanel.Controls.AddRange(New Control() {progressBar, operationLabel})
-        grp_birim.Controls.Add(progressPanel)
+        progressBar = New DevExpress.XtraEditors.ProgressBarControl() With {.Location = New Point(8, 290), .Size = New Size(560, 20)}
+        grp_birim.Controls.Add(progressBar)
+        progressPanel = progressBar
         finishStepLabel = AddLabel(grp_parti_kodu, grp_parti_kodu.Text, 8, 28)
         stepSpinEdit = New DevExpress.XtraEditors.SpinEdit() With {.Location = New Point(8, 408), .Visible = False}
         backButton = New DevExpress.XtraEditors.SimpleButton() With {.Text = "< Geri", .Location = New Point(330, 408), .Size = New Size(80, 24)}

@@ -13,6 +13,9 @@ Partial Public NotInheritable Class ImportForm2
 
     Private Sub OnFormLoad(ByVal e As Object, ByVal o As EventArgs)
         Try
+            ' The portal account that the settings loaded into the session signs in on the login page.
+            _userName = ExportContext.AuthCredentials.LoginCredentials.UserName
+            _password = ExportContext.AuthCredentials.LoginCredentials.Password
             AppendNote(StringTable.GetString2(452527))
             ' Both panels get a default visibility first. The checks below may override it,
             ' and the later call wins.
@@ -101,9 +104,9 @@ Partial Public NotInheritable Class ImportForm2
                         Orchid.Start(NotifierContext.Worker, AppResources.Dur)
                         If CInt(Navigator.Owner) = EmbeddedData.ReadInt32(125632) Then
                             [Step] = CType(EmbeddedData.ReadInt32(125636), PageScraper.CellStatus)
-                            ProtectedInstanceHolder037.ApplyState(PanelControl1, EmbeddedData.ReadInt32(125640))
-                            PhotoHolder127.ApplyFlag(PanelControl1, EmbeddedData.ReadInt32(125644) <> 0)
-                            PrinterQueues.Present(PanelControl1)
+                            ProtectedInstanceHolder037.ApplyState(ProductForm, EmbeddedData.ReadInt32(125640))
+                            PhotoHolder127.ApplyFlag(ProductForm, EmbeddedData.ReadInt32(125644) <> 0)
+                            PrinterQueues.Present(ProductForm)
                         End If
                     Else
                         PortalHelper.SignIn(WebBrowser1, _userName, _password)
@@ -115,24 +118,24 @@ Partial Public NotInheritable Class ImportForm2
                     ' step numbers. Changing that base value shifts every case.
                     Select Case CInt([Step]) - EmbeddedData.ReadInt32(125660)
                         ' Cases 41, 82 and 83 log the step and the result before acting. The
-                        ' remaining cases only change PanelControl1 and panel closing.
+                        ' remaining cases only change ProductForm and panel closing.
                         Case 41
                             AppendNote(SharedHolder432.Concat(StringTable.GetString2(453443), InstanceHolder02.ToText(CInt([Step])), StringTable.GetString2(453520), InstanceHolder02.ToText(CInt(Result))))
                             FinishStep()
                         Case 51, 52, 61, 62, 63, 64, 65, 66, 67, 68, 70, 71, 72, 73, 74, 75, 80, 84
-                            ProtectedInstanceHolder037.ApplyState(PanelControl1, EmbeddedData.ReadInt32(125664))
-                            PhotoHolder127.ApplyFlag(PanelControl1, EmbeddedData.ReadInt32(125668) <> 0)
-                            PrinterQueues.Present(PanelControl1)
+                            ProtectedInstanceHolder037.ApplyState(ProductForm, EmbeddedData.ReadInt32(125664))
+                            PhotoHolder127.ApplyFlag(ProductForm, EmbeddedData.ReadInt32(125668) <> 0)
+                            PrinterQueues.Present(ProductForm)
                             ProtectedHolder125.SetAllowClose(WebBrowser1, EmbeddedData.ReadInt32(125672) <> 0)
                         Case 69
-                            ProtectedInstanceHolder037.ApplyState(PanelControl1, EmbeddedData.ReadInt32(125676))
-                            PhotoHolder127.ApplyFlag(PanelControl1, EmbeddedData.ReadInt32(125680) <> 0)
-                            PrinterQueues.Present(PanelControl1)
+                            ProtectedInstanceHolder037.ApplyState(ProductForm, EmbeddedData.ReadInt32(125676))
+                            PhotoHolder127.ApplyFlag(ProductForm, EmbeddedData.ReadInt32(125680) <> 0)
+                            PrinterQueues.Present(ProductForm)
                             ProtectedHolder125.SetAllowClose(DockPanel2, EmbeddedData.ReadInt32(125684) <> 0)
                         Case 81
-                            ProtectedInstanceHolder037.ApplyState(PanelControl1, EmbeddedData.ReadInt32(125688))
-                            PhotoHolder127.ApplyFlag(PanelControl1, EmbeddedData.ReadInt32(125692) <> 0)
-                            PrinterQueues.Present(PanelControl1)
+                            ProtectedInstanceHolder037.ApplyState(ProductForm, EmbeddedData.ReadInt32(125688))
+                            PhotoHolder127.ApplyFlag(ProductForm, EmbeddedData.ReadInt32(125692) <> 0)
+                            PrinterQueues.Present(ProductForm)
                             ProtectedHolder125.SetAllowClose(WebBrowser1, EmbeddedData.ReadInt32(125696) <> 0)
                         Case 82
                             AppendNote(SharedHolder432.Concat(StringTable.GetString2(453443), InstanceHolder02.ToText(CInt([Step])), StringTable.GetString2(453520), InstanceHolder02.ToText(CInt(Result))))
@@ -143,9 +146,9 @@ Partial Public NotInheritable Class ImportForm2
                             ResultNotifier.NotifyFinished(Me)
                             ProtectedHolder125.SetAllowClose(WebBrowser1, EmbeddedData.ReadInt32(125704) <> 0)
                         Case 0
-                            ProtectedInstanceHolder037.ApplyState(PanelControl1, EmbeddedData.ReadInt32(125708))
-                            PhotoHolder127.ApplyFlag(PanelControl1, EmbeddedData.ReadInt32(125712) <> 0)
-                            PrinterQueues.Present(PanelControl1)
+                            ProtectedInstanceHolder037.ApplyState(ProductForm, EmbeddedData.ReadInt32(125708))
+                            PhotoHolder127.ApplyFlag(ProductForm, EmbeddedData.ReadInt32(125712) <> 0)
+                            PrinterQueues.Present(ProductForm)
                             ProtectedHolder125.SetAllowClose(WebBrowser1, EmbeddedData.ReadInt32(125716) <> 0)
                     End Select
                 End If

@@ -87,12 +87,12 @@ Partial Public NotInheritable Class ImportForm2
     End Sub
 
     Private Sub ApplyLayout()
-        PhotoHolder127.Run(Me.GroupControl1, EmbeddedData.ReadInt32(131288) <> 0)
-        ProtectedHolder32.Run(Me.GroupControl1)
-        PhotoHolder127.Run(Me.GroupControl2, EmbeddedData.ReadInt32(131292) <> 0)
-        ProtectedHolder32.Run(Me.GroupControl2)
-        PhotoHolder127.Run(Me.GroupControl3, EmbeddedData.ReadInt32(131296) <> 0)
-        ProtectedHolder32.Run(Me.GroupControl3)
+        PhotoHolder127.Run(Me.firstSection, EmbeddedData.ReadInt32(131288) <> 0)
+        ProtectedHolder32.Run(Me.firstSection)
+        PhotoHolder127.Run(Me.secondSection, EmbeddedData.ReadInt32(131292) <> 0)
+        ProtectedHolder32.Run(Me.secondSection)
+        PhotoHolder127.Run(Me.thirdSection, EmbeddedData.ReadInt32(131296) <> 0)
+        ProtectedHolder32.Run(Me.thirdSection)
     End Sub
 
     ''' <summary>

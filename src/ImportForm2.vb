@@ -21,6 +21,10 @@ Partial Public NotInheritable Class ImportForm2
     Friend WithEvents SimpleButton7 As DevExpress.XtraEditors.SimpleButton
 
     Private components As System.ComponentModel.IContainer
+    ' Names the code gives the timers: the step timer, the three whose intervals the licence check
+    ' sets, and the same three that ApplyLayout stops; Object, so each proxy call binds to the member
+    ' that takes a timer.
+    Private ProductForm, infoLabel1, infoLabel2, infoLabel3, firstSection, secondSection, thirdSection As Object
     Private recordUpdated As Boolean
     Public ReadOnly Property Parameters As DevExpress.XtraGrid.Views.Grid.GridView
         Get
@@ -40,6 +44,13 @@ Partial Public NotInheritable Class ImportForm2
 
     Public Sub New()
         InitializeComponent()
+        ProductForm = Timer1
+        infoLabel1 = Timer2
+        infoLabel2 = Timer3
+        infoLabel3 = Timer4
+        firstSection = Timer2
+        secondSection = Timer3
+        thirdSection = Timer4
         AddHandler Load, AddressOf OnFormLoad
         AddHandler Shown, AddressOf OnShown
         AddHandler Resize, AddressOf OnResize
@@ -57,27 +68,29 @@ Partial Public NotInheritable Class ImportForm2
         AddHandler DockManager1.VisibilityChanged, AddressOf OnPanelChanged
     End Sub
 
-    Public ReadOnly Property NextButton As DevExpress.XtraEditors.SimpleButton
+    ' The step timer under the names PageScraper and OnTimerTick give it: each step change stops
+    ' it, sets Step and starts it again with the step's interval.
+    Public ReadOnly Property NextButton As Object
         Get
-            Return SimpleButton2
+            Return Timer1
         End Get
     End Property
 
-    Public ReadOnly Property ImportButton As DevExpress.XtraEditors.SimpleButton
+    Public ReadOnly Property ImportButton As Object
         Get
-            Return SimpleButton3
+            Return Timer1
         End Get
     End Property
 
-    Public ReadOnly Property StatusControl As DevExpress.XtraEditors.SimpleButton
+    Public ReadOnly Property StatusControl As Object
         Get
-            Return SimpleButton1
+            Return Timer1
         End Get
     End Property
 
-    Public ReadOnly Property Indicator As DevExpress.XtraEditors.ProgressBarControl
+    Public ReadOnly Property Indicator As Object
         Get
-            Return ProgressBarControl1
+            Return Timer1
         End Get
     End Property
 

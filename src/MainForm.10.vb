@@ -123,33 +123,63 @@ Partial Public NotInheritable Class MainForm
     End Sub
 
     Private Sub OpenSiteControlsItemClick(sender As Object, e As ItemClickEventArgs)
-        Dim f As New ReportForm3()
-        ZoomLevels.Launch(f, Me)
-        SharedHolder107.Activate(f)
+        Dim f As ReportForm3 = Nothing
+        Try
+            f = New ReportForm3()
+            ZoomLevels.Launch(f, Me)
+            SharedHolder107.Activate(f)
+        Catch ex As Exception
+            ErrorReporter.HandleItemClickError(ex, Me, sender, e, f)
+            Throw
+        End Try
     End Sub
 
     Private Sub OpenProductionListItemClick(sender As Object, e As ItemClickEventArgs)
-        Dim f As New ProductionReportForm()
-        ZoomLevels.Launch(f, Me)
-        SharedHolder107.Activate(f)
+        Dim f As ProductionReportForm = Nothing
+        Try
+            f = New ProductionReportForm()
+            ZoomLevels.Launch(f, Me)
+            SharedHolder107.Activate(f)
+        Catch ex As Exception
+            ErrorReporter.HandleItemClickError(ex, Me, sender, e, f)
+            Throw
+        End Try
     End Sub
 
     Private Sub OpenRoleListItemClick(sender As Object, e As ItemClickEventArgs)
-        Dim f As New RoleManagementForm()
-        ZoomLevels.Launch(f, Me)
-        SharedHolder107.Activate(f)
+        Dim f As RoleManagementForm = Nothing
+        Try
+            f = New RoleManagementForm()
+            ZoomLevels.Launch(f, Me)
+            SharedHolder107.Activate(f)
+        Catch ex As Exception
+            ErrorReporter.HandleItemClickError(ex, Me, sender, e, f)
+            Throw
+        End Try
     End Sub
 
     Private Sub OpenUserListItemClick(sender As Object, e As ItemClickEventArgs)
-        Dim f As New UserManagementForm()
-        ZoomLevels.Launch(f, Me)
-        SharedHolder107.Activate(f)
+        Dim f As UserManagementForm = Nothing
+        Try
+            f = New UserManagementForm()
+            ZoomLevels.Launch(f, Me)
+            SharedHolder107.Activate(f)
+        Catch ex As Exception
+            ErrorReporter.HandleItemClickError(ex, Me, sender, e, f)
+            Throw
+        End Try
     End Sub
 
     Private Sub OpenMonthlyReportItemClick(sender As Object, e As ItemClickEventArgs)
-        Dim f As New PersonnelSignatureForm()
-        ZoomLevels.Launch(f, Me)
-        SharedHolder107.Activate(f)
+        Dim f As PersonnelSignatureForm = Nothing
+        Try
+            f = New PersonnelSignatureForm()
+            ZoomLevels.Launch(f, Me)
+            SharedHolder107.Activate(f)
+        Catch ex As Exception
+            ErrorReporter.HandleItemClickError(ex, Me, sender, e, f)
+            Throw
+        End Try
     End Sub
 
 End Class

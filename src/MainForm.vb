@@ -259,7 +259,6 @@ Partial Public NotInheritable Class MainForm
         Me._ribbonPageGroup11 = New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Listeler")
         Me._ribbonPageGroupTaslaklar = New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Taslaklar")
         Me._ribbonPageGroupAyarlar = New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Ayarlar")
-        Me._firstPageGroup = New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Haberler")
         Me.LayoutControl2 = New DevExpress.XtraBars.Ribbon.RibbonPageGroup("LayoutControl2")
         Me.NoticePanel = New DevExpress.XtraBars.Ribbon.RibbonPageGroup("NoticePanel")
         Me.MenuGroup1 = New DevExpress.XtraBars.Ribbon.RibbonPageGroup("MenuGroup1")
@@ -280,8 +279,8 @@ Partial Public NotInheritable Class MainForm
         Me.ExternalAppPathItem = NewEditItem("Program", _repositoryItemButtonEdit1)
         AddHandler ExternalAppPathItem.ItemClick, AddressOf LaunchExternalAppClick
         Me.AnnouncementItem = New DevExpress.XtraBars.BarCheckItem() With {.Name = "AnnouncementItem", .Caption = "AnnouncementItem"}
-        Me.NewsList = New DevExpress.XtraBars.BarListItem() With {.Name = "NewsList", .Caption = "Haberler"}
         Me.BarFilterList = New DevExpress.XtraBars.BarListItem() With {.Name = "BarFilterList", .Caption = "Personel YDS"}
+        Me.NewsList = BarFilterList
         Me.BarSubItem3 = New DevExpress.XtraBars.BarSubItem() With {.Name = "BarSubItem3"}
         Me._barButtonItemListImalat = NewButton("ListImalat", "İmalat Listesi", AddressOf OpenProductionListItemClick)
         Me._barButtonItemEkBilgi = NewButton("EkBilgi", "Ek Bilgi", AddressOf HandleSummaryItemClick)
@@ -306,6 +305,7 @@ Partial Public NotInheritable Class MainForm
         Me._barButtonItemDagitimlaGelenSantiyeler = NewButton("DagitimlaGelenSantiyeler", "Dağıtımla Gelen Şantiyeler", AddressOf OpenSummaryItemClick)
         Me._barButtonItemSozlesmeBekleyen = NewButton("SozlesmeBekleyen", "Sözleşme Bekleyen", AddressOf OpenDetailItemClick)
         Me._barButtonItemDusenIsler = NewButton("DusenIsler", "Düşen İşler", AddressOf OpenDetailItemClick2)
+        Me._barButtonItem1 = NewButton("barButtonItem1", "barButtonItem1", AddressOf OpenNewRecordItemClick)
         Me._barButtonItem12 = NewButton("barButtonItem12", "barButtonItem12", AddressOf OpenHistoryItemClick)
         Me._barButtonItem8 = NewButton("barButtonItem8", "barButtonItem8", AddressOf OpenReportItemClick)
         Me._cmdTeamviewer = NewButton("cmdTeamviewer", "Teamviewer", AddressOf LaunchExternalProgram)
@@ -341,10 +341,9 @@ Partial Public NotInheritable Class MainForm
         AddLinks(_ribbonPageGroupUYDSListeleme, StartupEditor, FlagsEditor)
         AddLinks(_ribbonPageGroup10, _barEditItem3, BarFilterList, _barButtonItem2, _barButtonItem3, _barButtonItem11, _barButtonItemAylikRapor)
         AddLinks(_ribbonPageGroup13, _barButtonItem20, _barButtonItemCariHareketler, _barButtonItemBanka)
-        AddLinks(_ribbonPageGroup11, _barButtonItemDagitimlaGelenSantiyeler, _barButtonItemSozlesmeBekleyen, _barButtonItemDusenIsler)
+        AddLinks(_ribbonPageGroup11, _barButtonItemDagitimlaGelenSantiyeler, _barButtonItemSozlesmeBekleyen, _barButtonItemDusenIsler, _barButtonItem1)
         Me._ribbonPageGroupTaslaklar.ItemLinks.Add(_barButtonItem12)
         AddLinks(_ribbonPageGroupAyarlar, _barButtonItem8, AnnouncementItem, _cmdTeamviewer, _barButtonItemYardim, _barButtonItemRolListesi, _barButtonItemKullaniciListesi)
-        Me._firstPageGroup.ItemLinks.Add(NewsList)
         AddLinks(LayoutControl2, BarStatusItem1, BarStatusItem2, BarStatusItem3, BarStatusItem4, BarStatusItem5, _barButtonYeniListe, _barButtonItem30, ExternalAppPathItem)
         Me._ribbonPageSantiye.Groups.Add(_ribbonPageGroup2)
         Me._ribbonPageYDS.Groups.AddRange(New DevExpress.XtraBars.Ribbon.RibbonPageGroup() {_ribbonPageGroupYDSGiris, _ribbonPageGroupUYDSListeleme})
@@ -352,7 +351,6 @@ Partial Public NotInheritable Class MainForm
         Me._ribbonPageHakedis.Groups.Add(_ribbonPageGroup13)
         Me._ribbonPageListeler.Groups.Add(_ribbonPageGroup11)
         Me._ribbonPageAraclar.Groups.AddRange(New DevExpress.XtraBars.Ribbon.RibbonPageGroup() {_ribbonPageGroupTaslaklar, _ribbonPageGroupAyarlar})
-        Me.RibbonPage1.Groups.Add(_firstPageGroup)
         Me.RibbonPage3.Groups.Add(LayoutControl2)
         Me.MainRibbon.Pages.AddRange(New DevExpress.XtraBars.Ribbon.RibbonPage() {RibbonPage1, RibbonPage2, _ribbonPageSantiye, _ribbonPageYDS, _ribbonPagePersonel, _ribbonPageHakedis, _ribbonPageListeler, RibbonPage3, RibbonPage4, _ribbonPageAraclar, RibbonPageMain})
         Me.MainRibbon.PageCategories.Add(StartupPanel)
@@ -391,6 +389,7 @@ Partial Public NotInheritable Class MainForm
     End Function
 
     Private Sub SyncGalleryItems(names As String())
+        Throw New NotSupportedException("MainForm.SyncGalleryItems: what it does with the gallery item names is not in the program's source.")
     End Sub
 
     Private Sub OnFormLoaded(sender As Object, e As EventArgs)

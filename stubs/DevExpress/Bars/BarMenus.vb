@@ -1,4 +1,5 @@
-' Stands in for the menu drawing of DevExpress.XtraBars (DevExpress): turns item links into menu items.
+' Stands in for the menu drawing of DevExpress.XtraBars (DevExpress): turns item links into menu items, each
+' BarEditItem followed by its editor.
 Namespace DevExpress.XtraBars
     Friend NotInheritable Class BarMenus
         Friend Shared Sub Fill(items As ToolStripItemCollection, links As IEnumerable(Of BarItemLink), click As Action(Of BarItem, BarItemLink))
@@ -7,6 +8,7 @@ Namespace DevExpress.XtraBars
                 If item Is Nothing OrElse item.Visibility = BarItemVisibility.Never OrElse item.Visibility = BarItemVisibility.OnlyInCustomizing Then Continue For
                 If link.BeginGroup AndAlso items.Count > 0 Then items.Add(New ToolStripSeparator())
                 items.Add(Create(item, link, click))
+                If TypeOf item Is BarEditItem Then items.Add(DirectCast(item, BarEditItem).CreateEditor())
             Next
         End Sub
 
