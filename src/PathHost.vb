@@ -3,7 +3,7 @@ Imports System.ServiceModel
 
 Public NotInheritable Class PathHost
     Public Shared Function CreateBinding() As BasicHttpBinding
-        Return New BasicHttpBinding() With {.MaxReceivedMessageSize = Integer.MaxValue}
+        Return New BasicHttpBinding() With {.MaxReceivedMessageSize = Integer.MaxValue, .MaxBufferSize = Integer.MaxValue}
     End Function
 
     Public Shared Function Invoke() As BasicHttpBinding

@@ -37,7 +37,7 @@ Partial Public NotInheritable Class SiteNoteSync
                 parts(4) = StringTable.GetString(43269)
                 InstanceHolder912.SetDescription(splash, Cobalt.Concat(parts))
 
-                Dim Val = New SelroTor.ServisValneLixMobil.SantiyeNot
+                Dim Val = New SelroTor.ServisYapDenMobil.SantiyeNot
                 Val.KullaniciAdi = ExportContext.AuthCredentials.LoginCredentials.UserName
                 Val.Sifre = ExportContext.AuthCredentials.LoginCredentials.Password
                 ' The note text is passed through Cut with start 1 and length 500 before it is
@@ -65,7 +65,7 @@ Partial Public NotInheritable Class SiteNoteSync
                 ' Id 0 means the server has no record yet, so the note is added. Any other id
                 ' updates that record.
                 If Val.Id = 0 Then
-                    Dim Siz = New SelroTor.ServisValneLixMobil.SonucOflong
+                    Dim Siz = New SelroTor.ServisYapDenMobil.SonucOflong
                     Siz = client.SantiyeNotKaydet(Val)
                     If Siz.Basarili Then
                         ' The new server id from Siz.Deger is written back to the local row, so
@@ -92,7 +92,7 @@ Partial Public NotInheritable Class SiteNoteSync
                         End If
                     End If
                 Else
-                    Dim Siz = New SelroTor.ServisValneLixMobil.Sonuc
+                    Dim Siz = New SelroTor.ServisYapDenMobil.Sonuc
                     Siz = client.SantiyeNotGuncelle(Val)
                     If Siz.Basarili Then
                         Dim SonId = AppStartup.ExecuteCommand(DefaultHolder55.AsText(InstanceHolder162.Append(StringTable.GetString(516609), SingletonHolder32.Field(ColumnAccessor.Row(SharedInstanceHolder062.Rows(table), index), StringTable.GetString(20649)))), CommandKind.DbConnection.Local, "", 0, "", Nothing, "", DefaultOptions.Value)

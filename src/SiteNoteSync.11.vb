@@ -13,11 +13,11 @@ Partial Public NotInheritable Class SiteNoteSync
         Dim query As String
         Dim client As ServerServiceClient
         Dim localId As Integer
-        Dim payment As SelroTor.ServisValneLixMobil.Hakedis
+        Dim payment As SelroTor.ServisYapDenMobil.Hakedis
         Dim index As Integer
-        Dim insertResult As SelroTor.ServisValneLixMobil.SonucOflong
+        Dim insertResult As SelroTor.ServisYapDenMobil.SonucOflong
         Dim insertMessage As String
-        Dim updateResult As SelroTor.ServisValneLixMobil.Sonuc
+        Dim updateResult As SelroTor.ServisYapDenMobil.Sonuc
         Dim updateMessage As String
         Dim captionParts As String()
         Try
@@ -59,7 +59,7 @@ Partial Public NotInheritable Class SiteNoteSync
                 ' A fresh object for each row keeps values from the previous row from carrying
                 ' over. Columns that fail their null test leave the object's own defaults in
                 ' place.
-                payment = New SelroTor.ServisValneLixMobil.Hakedis
+                payment = New SelroTor.ServisYapDenMobil.Hakedis
                 payment.KullaniciAdi = ExportContext.AuthCredentials.LoginCredentials.UserName
                 payment.Sifre = ExportContext.AuthCredentials.LoginCredentials.Password
 
@@ -87,7 +87,7 @@ Partial Public NotInheritable Class SiteNoteSync
                 ' skipped keeps the object's default Id, and this comparison then sends it to
                 ' insert or update.
                 If payment.Id = EmbeddedData.ReadInt32(148680) Then
-                    insertResult = New SelroTor.ServisValneLixMobil.SonucOflong
+                    insertResult = New SelroTor.ServisYapDenMobil.SonucOflong
                     ' The service result replaces the placeholder object created on the line
                     ' above.
                     insertResult = client.HakedisKaydet(payment)
@@ -116,7 +116,7 @@ Partial Public NotInheritable Class SiteNoteSync
                     End If
 
                 Else
-                    updateResult = New SelroTor.ServisValneLixMobil.Sonuc
+                    updateResult = New SelroTor.ServisYapDenMobil.Sonuc
                     ' The Id is re-read from the same column before the update call and overwrites
                     ' any value set earlier in this iteration.
                     payment.Id = DefaultHolder57.ToInt64(SingletonHolder32.GetItem(ColumnAccessor.GetRow(SharedInstanceHolder062.Rows(table), index), ResourceStrings2.GetString2(89925)))

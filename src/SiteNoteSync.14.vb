@@ -1,4 +1,4 @@
-Imports SelroTor.ServisValneLixMobil
+Imports SelroTor.ServisYapDenMobil
 
 Partial Public NotInheritable Class SiteNoteSync
     Public Shared Function SyncUnfinishedManufacturing(Optional SantiyeId As Long = 0) As Boolean

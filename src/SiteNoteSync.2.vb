@@ -1,6 +1,6 @@
 Imports System.ServiceModel
 Imports System.ServiceModel.Description
-Imports SelroTor.ServisValneLixMobil
+Imports SelroTor.ServisYapDenMobil
 Imports DevExpress.XtraEditors
 
 Partial Public NotInheritable Class SiteNoteSync

@@ -1,6 +1,6 @@
 Imports DevExpress.XtraSplashScreen
 Imports System.ServiceModel
-Imports SelroTor.ServisValneLixMobil
+Imports SelroTor.ServisYapDenMobil
 
 Partial Public NotInheritable Class SiteNoteSync
 

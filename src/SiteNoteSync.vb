@@ -1,5 +1,5 @@
 Imports System.ServiceModel
-Imports SelroTor.ServisValneLixMobil
+Imports SelroTor.ServisYapDenMobil
 
 Partial Public NotInheritable Class SiteNoteSync
     Shared EndpointUrl As String = ResourceStrings2.GetString2(527005)

@@ -125,14 +125,14 @@ Public NotInheritable Class ViewPhotoTableAdapter
         Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping()
         tableMapping.SourceTable = "Table"
         tableMapping.DataSetTable = "ViewYdsDataFoto"
-        tableMapping.ColumnMappings.Add("Id", "Id")
-        tableMapping.ColumnMappings.Add("ImalatId", "ImalatId")
-        tableMapping.ColumnMappings.Add("DosyaAdi", "DosyaAdi")
-        tableMapping.ColumnMappings.Add("Foto", "Foto")
-        tableMapping.ColumnMappings.Add("Uzanti", "Uzanti")
-        tableMapping.ColumnMappings.Add("Tip", "Tip")
-        tableMapping.ColumnMappings.Add("Db", "Db")
-        tableMapping.ColumnMappings.Add("MobilId", "MobilId")
+        tableMapping.ColumnMappings.Add("id_data_foto", "id_data_foto")
+        tableMapping.ColumnMappings.Add("no_regis", "no_regis")
+        tableMapping.ColumnMappings.Add("foto", "foto")
+        tableMapping.ColumnMappings.Add("scan", "scan")
+        tableMapping.ColumnMappings.Add("nama_pemohon", "nama_pemohon")
+        tableMapping.ColumnMappings.Add("no_ktp", "no_ktp")
+        tableMapping.ColumnMappings.Add("noreg_domisili", "noreg_domisili")
+        tableMapping.ColumnMappings.Add("alamat_pemohon", "alamat_pemohon")
         Me._adapter.TableMappings.Add(tableMapping)
     End Sub
     

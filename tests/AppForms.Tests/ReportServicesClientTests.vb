@@ -41,4 +41,11 @@ Public Class ReportServicesClientTests
             host.Close()
         End Try
     End Sub
+
+    <Fact>
+    Public Sub TheReportClientsBindingBuffersAsMuchAsItReceives()
+        Dim client As New ReportServicesClient(PathHost.CreateBinding(), New EndpointAddress("http://127.0.0.1/rapor"))
+        Dim binding = Assert.IsType(Of BasicHttpBinding)(client.Endpoint.Binding)
+        Assert.Equal(binding.MaxReceivedMessageSize, CLng(binding.MaxBufferSize))
+    End Sub
 End Class

@@ -1,6 +1,5 @@
 Imports System.Net
 Imports System.Net.Sockets
-Imports System.Runtime.Serialization
 Imports System.ServiceModel
 Imports SelroTor
 Imports Xunit
@@ -44,18 +43,5 @@ Public Class ServerServiceClientTests
         Finally
             host.Close()
         End Try
-    End Sub
-
-    <Fact>
-    Public Sub NotesOfEitherNamespaceTravelAsOneContract()
-        Dim note As New ServisValneLixMobil.SantiyeNot With {.Id = 5, .SantiyeId = 9, .Aciklama = "not", .KullaniciAdi = "k"}
-        Dim serializer As New DataContractSerializer(GetType(ServisYapDenMobil.BaseEntity))
-        Dim stream As New IO.MemoryStream()
-        serializer.WriteObject(stream, note)
-        stream.Position = 0
-        Dim back = Assert.IsType(Of ServisYapDenMobil.SantiyeNot)(serializer.ReadObject(stream))
-        Assert.Equal(9L, back.SantiyeId)
-        Assert.Equal("not", back.Aciklama)
-        Assert.Equal("k", back.KullaniciAdi)
     End Sub
 End Class

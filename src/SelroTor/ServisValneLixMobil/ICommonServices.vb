@@ -3,9 +3,7 @@ Option Explicit On
 
 
 Imports App.Forms
-Namespace Global.SelroTor
-Public Class ServisValneLixMobil
-    Inherits ServisYapDenMobil
+Namespace Global.SelroTor.ServisValneLixMobil
     
     ''' <summary>
     ''' The client endpoint in config must name this contract as
@@ -16,14 +14,14 @@ Public Class ServisValneLixMobil
     Public Interface ICommonServices
         
         <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/ICommonServices/ServerTime", ReplyAction:="http://tempuri.org/ICommonServices/ServerTimeResponse")>  _
-        Function ServerTime() As SonucOfdateTime
+        Function ServerTime() As ServisYapDenMobil.SonucOfdateTime
         
         ''' <summary>
         ''' Task-based form of ServerTime. WCF pairs the two by their shared Action, so both
         ''' attributes must stay identical.
         ''' </summary>
         <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/ICommonServices/ServerTime", ReplyAction:="http://tempuri.org/ICommonServices/ServerTimeResponse")>  _
-        Function ServerTimeAsync() As System.Threading.Tasks.Task(Of SonucOfdateTime)
+        Function ServerTimeAsync() As System.Threading.Tasks.Task(Of ServisYapDenMobil.SonucOfdateTime)
         
         <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/ICommonServices/PingService", ReplyAction:="http://tempuri.org/ICommonServices/PingServiceResponse")>  _
         Function PingService() As Boolean
@@ -34,5 +32,4 @@ Public Class ServisValneLixMobil
         <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/ICommonServices/PingService", ReplyAction:="http://tempuri.org/ICommonServices/PingServiceResponse")>  _
         Function PingServiceAsync() As System.Threading.Tasks.Task(Of Boolean)
     End Interface
-End Class
 End Namespace

@@ -3,8 +3,7 @@ Option Explicit On
 
 
 Imports App.Forms
-Namespace Global.SelroTor
-Partial Public Class ServisYapDenMobil
+Namespace Global.SelroTor.ServisYapDenMobil
     
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "4.0.0.0"),  _
@@ -75,16 +74,16 @@ Partial Public Class ServisYapDenMobil
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "4.0.0.0"),  _
      System.Runtime.Serialization.DataContractAttribute(Name:="BaseSecurityEntity", [Namespace]:="http://schemas.datacontract.org/2004/07/Entity"),  _
-     System.Runtime.Serialization.KnownTypeAttribute(GetType(SelroTor.ServisValneLixMobil.SantiyeNot)),  _
-     System.Runtime.Serialization.KnownTypeAttribute(GetType(SelroTor.ServisValneLixMobil.Laboratuvar)),  _
-     System.Runtime.Serialization.KnownTypeAttribute(GetType(SelroTor.ServisValneLixMobil.BetonFirma)),  _
-     System.Runtime.Serialization.KnownTypeAttribute(GetType(SelroTor.ServisValneLixMobil.Imalat)),  _
-     System.Runtime.Serialization.KnownTypeAttribute(GetType(SelroTor.ServisValneLixMobil.SantiyeRehber)),  _
-     System.Runtime.Serialization.KnownTypeAttribute(GetType(SelroTor.ServisValneLixMobil.FirmaKullanici)),  _
-     System.Runtime.Serialization.KnownTypeAttribute(GetType(SelroTor.ServisValneLixMobil.SantiyeTarih)),  _
-     System.Runtime.Serialization.KnownTypeAttribute(GetType(SelroTor.ServisValneLixMobil.ImalatFoto)),  _
-     System.Runtime.Serialization.KnownTypeAttribute(GetType(SelroTor.ServisValneLixMobil.Hakedis)),  _
-     System.Runtime.Serialization.KnownTypeAttribute(GetType(SelroTor.ServisValneLixMobil.Santiye)),  _
+     System.Runtime.Serialization.KnownTypeAttribute(GetType(SelroTor.ServisYapDenMobil.SantiyeNot)),  _
+     System.Runtime.Serialization.KnownTypeAttribute(GetType(SelroTor.ServisYapDenMobil.Laboratuvar)),  _
+     System.Runtime.Serialization.KnownTypeAttribute(GetType(SelroTor.ServisYapDenMobil.BetonFirma)),  _
+     System.Runtime.Serialization.KnownTypeAttribute(GetType(SelroTor.ServisYapDenMobil.Imalat)),  _
+     System.Runtime.Serialization.KnownTypeAttribute(GetType(SelroTor.ServisYapDenMobil.SantiyeRehber)),  _
+     System.Runtime.Serialization.KnownTypeAttribute(GetType(SelroTor.ServisYapDenMobil.FirmaKullanici)),  _
+     System.Runtime.Serialization.KnownTypeAttribute(GetType(SelroTor.ServisYapDenMobil.SantiyeTarih)),  _
+     System.Runtime.Serialization.KnownTypeAttribute(GetType(SelroTor.ServisYapDenMobil.ImalatFoto)),  _
+     System.Runtime.Serialization.KnownTypeAttribute(GetType(SelroTor.ServisYapDenMobil.Hakedis)),  _
+     System.Runtime.Serialization.KnownTypeAttribute(GetType(SelroTor.ServisYapDenMobil.Santiye)),  _
      System.SerializableAttribute()>  _
     Public Class BaseSecurityEntity
         Inherits BaseEntity
@@ -124,5 +123,4 @@ Partial Public Class ServisYapDenMobil
             End Set
         End Property
     End Class
-End Class
 End Namespace

@@ -3,8 +3,7 @@ Option Explicit On
 
 
 Imports App.Forms
-Namespace Global.SelroTor
-Partial Public Class ServisYapDenMobil
+Namespace Global.SelroTor.ServisYapDenMobil
     
     ''' <summary>
     ''' The service matches on the contract name and namespace, not the VB class name, so changing
@@ -314,5 +313,4 @@ Partial Public Class ServisYapDenMobil
         End Property
     End Class
     
-End Class
 End Namespace

@@ -1,6 +1,5 @@
 Imports App.Forms
-Namespace Global.SelroTor
-Partial Public Class ServisYapDenMobil
+Namespace Global.SelroTor.ServisYapDenMobil
 
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "4.0.0.0"),  _
      System.SerializableAttribute(),  _
@@ -113,5 +112,4 @@ Partial Public Class ServisYapDenMobil
             End Set
         End Property
     End Class
-End Class
 End Namespace

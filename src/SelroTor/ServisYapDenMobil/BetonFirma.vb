@@ -1,16 +1,46 @@
 ' Data contract BetonFirma of the mobile service (wire name Entity/BetonFirma), written from its callers.
-Namespace Global.SelroTor
-Partial Public Class ServisYapDenMobil
+Option Strict On
+Option Explicit On
 
-    <System.Runtime.Serialization.DataContractAttribute([Namespace]:="http://schemas.datacontract.org/2004/07/Entity", Name:="BetonFirma")>
+
+Namespace Global.SelroTor.ServisYapDenMobil
+    
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.Runtime.Serialization.DataContractAttribute(Name:="BetonFirma", [Namespace]:="http://schemas.datacontract.org/2004/07/Entity"),  _
+     System.SerializableAttribute()>  _
     Public Class BetonFirma
         Inherits BaseSecurityEntity
-
-        <System.Runtime.Serialization.DataMemberAttribute()>
-        Public Property Adi As String
-
-        <System.Runtime.Serialization.DataMemberAttribute()>
-        Public Property IlId As Long
+        
+        <System.Runtime.Serialization.OptionalFieldAttribute()>  _
+        Private AdiField As String
+        
+        <System.Runtime.Serialization.OptionalFieldAttribute()>  _
+        Private IlIdField As Long
+        
+        <System.Runtime.Serialization.DataMemberAttribute()>  _
+        Public Property Adi() As String
+            Get
+                Return Me.AdiField
+            End Get
+            Set
+                If (Object.ReferenceEquals(Me.AdiField, value) <> true) Then
+                    Me.AdiField = value
+                    Me.OnPropertyChanged("Adi")
+                End If
+            End Set
+        End Property
+        
+        <System.Runtime.Serialization.DataMemberAttribute()>  _
+        Public Property IlId() As Long
+            Get
+                Return Me.IlIdField
+            End Get
+            Set
+                If (Me.IlIdField.Equals(value) <> true) Then
+                    Me.IlIdField = value
+                    Me.OnPropertyChanged("IlId")
+                End If
+            End Set
+        End Property
     End Class
-End Class
 End Namespace

@@ -1,6 +1,5 @@
 Imports App.Forms
-Namespace Global.SelroTor
-Partial Public Class ServisYapDenMobil
+Namespace Global.SelroTor.ServisYapDenMobil
     
     ''' <summary>
     ''' The contract name and namespace must match the peer's Hakedis type, or its members will not
@@ -239,5 +238,4 @@ Partial Public Class ServisYapDenMobil
             End Set
         End Property
     End Class
-End Class
 End Namespace

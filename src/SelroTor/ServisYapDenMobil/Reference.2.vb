@@ -3,8 +3,7 @@ Option Explicit On
 
 
 Imports App.Forms
-Namespace Global.SelroTor
-Partial Public Class ServisYapDenMobil
+Namespace Global.SelroTor.ServisYapDenMobil
     
     ''' <summary>
     ''' The Name and Namespace in DataContractAttribute must match what the service sends; changing
@@ -116,5 +115,4 @@ Partial Public Class ServisYapDenMobil
         End Property
     End Class
     
-End Class
 End Namespace

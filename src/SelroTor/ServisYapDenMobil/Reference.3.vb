@@ -3,8 +3,7 @@ Option Explicit On
 
 
 Imports App.Forms
-Namespace Global.SelroTor
-Partial Public Class ServisYapDenMobil
+Namespace Global.SelroTor.ServisYapDenMobil
     
     ''' <summary>
     ''' Key dates of a site. Each date is optional, and every setter notifies through
@@ -283,5 +282,4 @@ Partial Public Class ServisYapDenMobil
         End Property
     End Class
     
-End Class
 End Namespace

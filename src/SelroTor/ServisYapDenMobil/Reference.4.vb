@@ -1,6 +1,5 @@
 Imports App.Forms
-Namespace Global.SelroTor
-Partial Public Class ServisYapDenMobil
+Namespace Global.SelroTor.ServisYapDenMobil
     
     ''' <summary>
     ''' ConfigurationName is the key used to find this contract's endpoint in the client
@@ -319,7 +318,6 @@ Partial Public Class ServisYapDenMobil
         <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/IServerService/LaboratuvarList", ReplyAction:="http://tempuri.org/IServerService/LaboratuvarListResponse")>  _
         Function LaboratuvarListAsync(ByVal kullaniciAdi As String, ByVal sifre As String, ByVal ilId As Long) As System.Threading.Tasks.Task(Of SonucOfArrayOfLaboratuvarOF0CRfDP)
     End Interface
-End Class
 End Namespace
 
 Namespace Global.SelroTor.Servis_brirador

@@ -2,8 +2,7 @@ Option Strict On
 Option Explicit On
 
 Imports App.Forms
-Namespace Global.SelroTor
-Partial Public Class ServisYapDenMobil
+Namespace Global.SelroTor.ServisYapDenMobil
     
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "4.0.0.0"),  _
@@ -261,5 +260,4 @@ Partial Public Class ServisYapDenMobil
             End Set
         End Property
     End Class
-End Class
 End Namespace

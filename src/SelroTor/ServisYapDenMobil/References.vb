@@ -4,8 +4,7 @@ Option Strict On
 Imports App.Forms
 Imports System.Runtime.Serialization
 
-Namespace Global.SelroTor
-Partial Public Class ServisYapDenMobil
+Namespace Global.SelroTor.ServisYapDenMobil
 
     ''' <summary>
     ''' Name and namespace form the wire contract and must match the service's. Changing either
@@ -197,5 +196,4 @@ Partial Public Class ServisYapDenMobil
 
     End Class
 
-End Class
 End Namespace

@@ -3,8 +3,7 @@ Option Explicit On
 
 
 Imports App.Forms
-Namespace Global.SelroTor
-Partial Public Class ServisYapDenMobil
+Namespace Global.SelroTor.ServisYapDenMobil
     
     <System.Runtime.Serialization.DataContractAttribute(Name:="Santiye", [Namespace]:="http://schemas.datacontract.org/2004/07/Entity"),  _
      System.SerializableAttribute(),  _
@@ -270,5 +269,4 @@ Partial Public Class ServisYapDenMobil
         End Property
     End Class
     
-End Class
 End Namespace
