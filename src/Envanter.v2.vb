@@ -30,7 +30,7 @@ Partial Public NotInheritable Class MainForm2
                 Session.LoggedIn = CBool(EmbeddedData.ReadInt32(134708))
                 CurrentMode = CType(EmbeddedData.ReadInt32(134712), ExportContext.Mode)
 
-                PortalHelper.SignIn(WebBrowser1, ExportContext.AuthCredentials.UserName, ExportContext.AuthCredentials.Password)
+                WebLogin.SignIn(WebBrowser1, ExportContext.AuthCredentials.UserName, ExportContext.AuthCredentials.Password)
 
                 Exit Sub
 
@@ -59,7 +59,7 @@ Partial Public NotInheritable Class MainForm2
 
     Private Sub OnFormLoad(e As Object, o As EventArgs)
 
-        PortalHelper.SignIn(WebBrowser1, ExportContext.AuthCredentials.UserName, ExportContext.AuthCredentials.Password)
+        WebLogin.SignIn(WebBrowser1, ExportContext.AuthCredentials.UserName, ExportContext.AuthCredentials.Password)
 
     End Sub
 

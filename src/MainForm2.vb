@@ -55,12 +55,11 @@ Partial Public NotInheritable Class MainForm2
     End Sub
 
     Friend Sub PopulateEditor()
-        WebBrowser1.Navigate(ExportContext.EditorSettings)
+        Throw New NotSupportedException("MainForm2.PopulateEditor: its body is not part of the program's source, which shows only its callers.")
     End Sub
 
     Friend Sub HandleLookupChange(recordId As Integer, data As String)
-        AppendLogEntry(recordId & " " & data)
-        PopulateEditor()
+        Throw New NotSupportedException("MainForm2.HandleLookupChange: its body is not part of the program's source, which shows only its callers (BrowserBridge's tab events).")
     End Sub
 
     Private Sub ApplyDockingState()

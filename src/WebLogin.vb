@@ -1,0 +1,6 @@
+' MainForm2's sign-in on the portal: called when the form loads and again when the portal's login page has loaded.
+Friend NotInheritable Class WebLogin
+    Friend Shared Sub SignIn(ByVal browser As WebBrowser, ByVal userName As String, ByVal password As String)
+        Throw New NotSupportedException("WebLogin.SignIn: the portal's address and its login page are not part of the program's source.")
+    End Sub
+End Class
