@@ -28,7 +28,7 @@ Partial Public NotInheritable Class BuildingReportSender
         Try
 
             ' Becomes True once any report's analysis command returns below 1, so a single
-            ' failed report makes the whole call fail.
+            ' accepted report makes the whole call succeed.
             Dim _baglantiyapilabildimi As Boolean = False
 
             Dim kullanici As New YapDenRaporKullanici
@@ -96,7 +96,7 @@ Partial Public NotInheritable Class BuildingReportSender
 
                     Dim sonuc = AppStartup.ExecuteCommand("", CommandKind.DbConnection.Text, "", 1, "", Nothing, StringTable.GetString2(140730), satirBirlestir)
 
-                    ' Results below 1 count as failed, and only those reports are logged
+                    ' Only results below 1 count as accepted, and only those reports are logged
                     ' with their lines.
                     If sonuc < 1 Then
                         _baglantiyapilabildimi = True
@@ -109,7 +109,7 @@ Partial Public NotInheritable Class BuildingReportSender
             End Try
 
 
-            Return Not _baglantiyapilabildimi
+            Return _baglantiyapilabildimi
 
         Catch ex As Exception
             ' After logging, the function falls through and returns False.

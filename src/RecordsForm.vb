@@ -127,7 +127,7 @@ Public NotInheritable Class RecordsForm
             ' warning, and the loop goes on.
             ExecResult = AppStartup.ExecuteCommand("", CType(EmbeddedData.ReadInt32(132328), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(132332), "", Nothing, ResourceStrings2.GetString2(105674) & RowIndex, DataColumns)
             If ExecResult < EmbeddedData.ReadInt32(132336) Then
-                MsgBox(ResourceStrings2.GetString2(471869) & ResourceStrings2.GetString2(20604) & (RowIndex + EmbeddedData.ReadDouble(132340)), CType(EmbeddedData.ReadInt32(132348), MsgBoxStyle), SessionSettings.Value)
+                MsgBox(ResourceStrings2.GetString2(471869) & (CDbl(ResourceStrings2.GetString2(20604)) + EmbeddedData.ReadDouble(132340)), CType(EmbeddedData.ReadInt32(132348), MsgBoxStyle), SessionSettings.Value)
             End If
             ' The flag is written back after every row, whether the command failed or not.
             GridView.SetRowCellValue(RowIndex, ResourceStrings2.GetString2(471180), EmbeddedData.ReadInt32(132352) <> 0)

@@ -44,7 +44,7 @@ Public NotInheritable Class SampleReportForm
             Try
                 Dim tbl11 As DataTable = AppStartup.QueryTable(StringTable.GetString2(378272) & recordId, CType(EmbeddedData.ReadInt32(86948), AccessFlags.DbConnection), "", EmbeddedData.ReadInt32(86952))
                 If tbl11.Rows.Count = EmbeddedData.ReadInt32(86956) Then
-                    taskId = CInt(tbl11.Rows(EmbeddedData.ReadInt32(86960))(StringTable.GetString2(20649)).ToString())
+                    taskId = CInt(tbl1.Rows(EmbeddedData.ReadInt32(86960))(StringTable.GetString2(20649)).ToString())
                     ShowTaskButton.Enabled = DocumentFormatEnum.IsAllowed(CType(EmbeddedData.ReadInt32(86964), DocumentFormatEnum.ButtonKind), CType(EmbeddedData.ReadInt32(86968), DocumentFormatEnum.IconKind))
                     CreateTaskCheckEdit.Enabled = EmbeddedData.ReadInt32(86972) <> 0
                 End If
