@@ -356,11 +356,15 @@ Public NotInheritable Class AppStartup
         ReportException(ex)
     End Sub
 
+    ''' <summary>Tests answer QueryTable here in place of the database; the program leaves it Nothing.</summary>
+    Friend Shared QueryOverride As Func(Of String, SqlClient.SqlParameter(), DataTable)
+
     ''' <summary>
     ''' This returns Nothing on any failure. The error is always logged and shown only when
     ''' ShowErrors is true. An empty connectionString falls back to the shared one.
     ''' </summary>
-    Public Shared Function QueryTable(ByVal sql As String, Optional ByVal commandType As AccessFlags.DbConnection = CType(0, AccessFlags.DbConnection), Optional ByVal connectionString As String = "", Optional ByVal timeout As Integer = 60) As DataTable
+    Public Shared Function QueryTable(ByVal sql As String, Optional ByVal commandType As AccessFlags.DbConnection = CType(0, AccessFlags.DbConnection), Optional ByVal connectionString As String = "", Optional ByVal timeout As Integer = 60, Optional ByVal parameters As SqlClient.SqlParameter() = Nothing) As DataTable
+        If QueryOverride IsNot Nothing Then Return QueryOverride(sql, parameters)
         Dim result As DataTable = Nothing
         Dim typeName As String
         Dim database As String
@@ -374,7 +378,7 @@ Public NotInheritable Class AppStartup
             typeName = InstanceHolder128.Apply(commandType)
             ' When typeName is non-empty, it is set as the 200947 entry of the connection
             ' string; otherwise the string is used unchanged.
-            result = AccessFlags.GetDataTable(sql, DefaultHolder55.Invoke(SharedHolder051.Map(If(SharedHolder048.Invoke(typeName, "", EmbeddedData.ReadInt32(145428) <> 0) = EmbeddedData.ReadInt32(145432), 1, 0) = EmbeddedData.ReadInt32(145436), TypeHolder78.Apply(connectionString, StringTable.GetString2(200947), typeName), connectionString)), StringTable.GetString2(200960), timeout, CType(EmbeddedData.ReadInt32(145440), AccessFlags.ImportMode), database, "")
+            result = AccessFlags.GetDataTable(sql, DefaultHolder55.Invoke(SharedHolder051.Map(If(SharedHolder048.Invoke(typeName, "", EmbeddedData.ReadInt32(145428) <> 0) = EmbeddedData.ReadInt32(145432), 1, 0) = EmbeddedData.ReadInt32(145436), TypeHolder78.Apply(connectionString, StringTable.GetString2(200947), typeName), connectionString)), StringTable.GetString2(200960), timeout, CType(EmbeddedData.ReadInt32(145440), AccessFlags.ImportMode), database, "", parameters)
         Catch ex As Exception
             If AccessFlags.ShowErrors() Then
                 ' Each embedded index must fall inside the array created here, or building the

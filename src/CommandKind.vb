@@ -40,10 +40,11 @@ Public Class CommandKind
     Public Shared ErrorDisplay As Boolean = True
     Public Shared LogFile As String = Path.Combine(Application.StartupPath, "ErrorLog.txt")
 
-    Public Shared Function GetDataTable(sql As String, connectionString As String, Optional tableName As String = "", Optional timeout As Integer = 60, Optional mode As ImportMode = ImportMode.Normal, Optional database As String = "", Optional extra As String = "") As DataTable
+    Public Shared Function GetDataTable(sql As String, connectionString As String, Optional tableName As String = "", Optional timeout As Integer = 60, Optional mode As ImportMode = ImportMode.Normal, Optional database As String = "", Optional extra As String = "", Optional parameters As SqlParameter() = Nothing) As DataTable
         Dim table As New DataTable(tableName)
         Using connection As New SqlConnection(connectionString), command As New SqlCommand(sql, connection), adapter As New SqlDataAdapter(command)
             command.CommandTimeout = timeout
+            If parameters IsNot Nothing Then command.Parameters.AddRange(parameters)
             adapter.Fill(table)
         End Using
         Return table

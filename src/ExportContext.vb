@@ -71,11 +71,84 @@ Public Class ExportContext
     End Class
 
     Public Class LoginInfo
-        Public UserName, Password, KullaniciAdi, Sifre, Kullanici, k01Kullanici, k02Sifre, KullaniciKodu, FullName As String
-        Public CompanyCode, CompanyKey, CompanyPassword, FirmaKodu, SubeKodu, AccountCode, Kod, Token, Mode As String
-        Public Server, Sunucu, ServerAddress, DatabaseName, ErrorMessage, ScreenLayout, AktifYil, AktifAy As String
+        Public UserName, Password, KullaniciKodu, FullName As String
+        Public CompanyCode, CompanyKey, CompanyPassword, SubeKodu, AccountCode, Kod, Token, Mode As String
+        Public Server, Sunucu, ServerAddress, ScreenLayout, AktifYil, AktifAy As String
         Public Port, IdleMinutes, RoleId, DepartmentId, BranchId As Integer
         Public EnableSsl, UseCredentials, EkBilgiZorunlu, Aktif As Boolean
+
+        ' The sync code reads the stored user and password under these names too; ImportForm's save (.12) stores them as ErrorMessage and DatabaseName.
+        Public Property KullaniciAdi As String
+            Get
+                Return UserName
+            End Get
+            Set(value As String)
+                UserName = value
+            End Set
+        End Property
+
+        Public Property Kullanici As String
+            Get
+                Return UserName
+            End Get
+            Set(value As String)
+                UserName = value
+            End Set
+        End Property
+
+        Public Property k01Kullanici As String
+            Get
+                Return UserName
+            End Get
+            Set(value As String)
+                UserName = value
+            End Set
+        End Property
+
+        Public Property ErrorMessage As String
+            Get
+                Return UserName
+            End Get
+            Set(value As String)
+                UserName = value
+            End Set
+        End Property
+
+        Public Property Sifre As String
+            Get
+                Return Password
+            End Get
+            Set(value As String)
+                Password = value
+            End Set
+        End Property
+
+        Public Property k02Sifre As String
+            Get
+                Return Password
+            End Get
+            Set(value As String)
+                Password = value
+            End Set
+        End Property
+
+        Public Property DatabaseName As String
+            Get
+                Return Password
+            End Get
+            Set(value As String)
+                Password = value
+            End Set
+        End Property
+
+        Public Property FirmaKodu As String
+            Get
+                Return CompanyCode
+            End Get
+            Set(value As String)
+                CompanyCode = value
+            End Set
+        End Property
     End Class
 
     Public Class SessionCredentials
@@ -86,11 +159,11 @@ Public Class ExportContext
         Public Current As Object = New SessionUser
         Public Connection As CommandKind.DbConnection
         Public Permissions As String = ""
-        Public UserName, Password, Database, FolderPath, WorkFolder, BasePath, DefaultFolder, DefaultDatabase, DefaultKey, CurrentKey As String
+        Public UserName, Password, Database, WorkFolder, BasePath, DefaultFolder, DefaultDatabase, DefaultKey, CurrentKey As String
         Public FirmName, OrganizationName, LoginUser, LoginCode, HostName, ServerName, Code, DisplayText, Notice, Prefix As String
         Public ConfigValue, SettingValue, ConfirmText, SelectedAccount, CheckedList, ReportAccess, RecordId As String
         Public Kayit, Bilgi, Mail, Warning, Modul, Tumu, Primary, Secondary, Fallback, Saved, District, Detail, Area, [Error], DefaultMode, DefaultLevel As String
-        Public UserId, KullaniciId, AccountId, AccessLevel, Firma, FirmaId, Durum, Status, TestMode, MainHttpService, CurrentId As Integer
+        Public AccountId, AccessLevel, Durum, Status, TestMode, MainHttpService, CurrentId As Integer
         Public IsActive, ServiceOn, moduserdate As Boolean
         Public ExpiryDate, ReferenceValue As Date
         Public LogoImage As Image
@@ -99,6 +172,54 @@ Public Class ExportContext
         Public Entries As New Dictionary(Of String, String)
         Public ReadOnly Property GetFirmalar As New Dictionary(Of String, String)
         Public SicilNo As String
+
+        ' PageScraper.ImportRecords (.17) sets the work folder; ReplaceFileInteractive and BuildFileStatus (.33) read it as FolderPath.
+        Public Property FolderPath As String
+            Get
+                Return WorkFolder
+            End Get
+            Set(value As String)
+                WorkFolder = value
+            End Set
+        End Property
+
+        ' The signed-in user's id (LoginForm copies it) under its other names.
+        Public Property UserId As Integer
+            Get
+                Return CType(Current, SessionUser).UserId
+            End Get
+            Set(value As Integer)
+                CType(Current, SessionUser).UserId = value
+            End Set
+        End Property
+
+        Public Property KullaniciId As Integer
+            Get
+                Return UserId
+            End Get
+            Set(value As Integer)
+                UserId = value
+            End Set
+        End Property
+
+        ' The firm's id under its other names.
+        Public Property FirmaId As Integer
+            Get
+                Return Firm.Id
+            End Get
+            Set(value As Integer)
+                Firm.Id = value
+            End Set
+        End Property
+
+        Public Property Firma As Integer
+            Get
+                Return Firm.Id
+            End Get
+            Set(value As Integer)
+                Firm.Id = value
+            End Set
+        End Property
     End Class
 
     Public Shared AuthCredentials As New SessionCredentials

@@ -1,4 +1,4 @@
-' Sign-in dialog that MainForm shows at start: firm, user and code; MainForm reads the three boxes after it closes.
+' Sign-in dialog that MainForm shows at start: firm, user and code; OK signs the user in, and MainForm reads the three boxes after it closes.
 Public NotInheritable Class LoginForm
     Inherits DevExpress.XtraEditors.XtraForm
 
@@ -32,5 +32,17 @@ Public NotInheritable Class LoginForm
         StartPosition = FormStartPosition.CenterScreen
         Name = "LoginForm"
         Text = "Giriş"
+    End Sub
+
+    ' The user and code are checked against Kullanicilar as UserManagementForm lists it; a wrong or empty one keeps the dialog open.
+    Private Sub OkButton_Click(sender As Object, e As EventArgs) Handles OkButton.Click
+        Dim table As DataTable = Nothing
+        If UserBox.Text.Trim() <> "" Then table = AppStartup.QueryTable("SELECT KullaniciID, RolID FROM Kullanicilar WHERE KullaniciAdi = @KullaniciAdi AND Sifre = @Sifre AND Silindi = 0", CommandKind.DbConnection.Main, "", 0, {New SqlClient.SqlParameter("@KullaniciAdi", UserBox.Text.Trim()), New SqlClient.SqlParameter("@Sifre", CodeBox.Text)})
+        If table Is Nothing OrElse table.Rows.Count <> 1 Then
+            DialogResult = DialogResult.None
+            Return
+        End If
+        SessionContext.Current.CurrentUser.UserId = CInt(table.Rows(0)("KullaniciID"))
+        ExportContext.AuthCredentials.LoginCredentials.RoleId = CInt(table.Rows(0)("RolID"))
     End Sub
 End Class

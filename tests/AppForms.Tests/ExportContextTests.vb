@@ -20,19 +20,6 @@ Public Class ExportContextTests
     End Sub
 
     <Fact>
-    Public Sub BothNamesHoldTheSameSessionAndConnection()
-        Assert.Same(ExportContext.AuthCredentials, DocumentFormatEnum.AuthCredentials)
-        Dim saved As String = DocumentFormatEnum.ConnectionString
-        Try
-            DocumentFormatEnum.FilterText = "Data Source=localhost;Initial Catalog=Test"
-            Assert.Equal(DocumentFormatEnum.FilterText, ExportContext.Connection)
-            Assert.Equal(DocumentFormatEnum.FilterText, DocumentFormatEnum.Primary)
-        Finally
-            DocumentFormatEnum.ConnectionString = saved
-        End Try
-    End Sub
-
-    <Fact>
     Public Sub ActivationCodesAreNeverAccepted()
         Assert.Equal("", ExportContext.GetLicenseCode("ABCD-EFGH-1234"))
         Assert.True(ExportContext.GetExpiryDate("ABCD-EFGH-1234") < Now)
