@@ -34,10 +34,10 @@ Public NotInheritable Class LoginForm
         Text = "Giriş"
     End Sub
 
-    ' The user and code are checked against Kullanicilar as UserManagementForm lists it; a wrong or empty one keeps the dialog open.
+    ' The user and code are checked against Kullanicilar as UserManagementForm lists it; an empty, wrong, deleted or inactive one keeps the dialog open, and a good one leaves its id and role in the session.
     Private Sub OkButton_Click(sender As Object, e As EventArgs) Handles OkButton.Click
         Dim table As DataTable = Nothing
-        If UserBox.Text.Trim() <> "" Then table = AppStartup.QueryTable("SELECT KullaniciID, RolID FROM Kullanicilar WHERE KullaniciAdi = @KullaniciAdi AND Sifre = @Sifre AND Silindi = 0", CommandKind.DbConnection.Main, "", 0, {New SqlClient.SqlParameter("@KullaniciAdi", UserBox.Text.Trim()), New SqlClient.SqlParameter("@Sifre", CodeBox.Text)})
+        If UserBox.Text.Trim() <> "" Then table = AppStartup.QueryTable("SELECT KullaniciID, RolID FROM Kullanicilar WHERE KullaniciAdi = @KullaniciAdi AND Sifre = @Sifre AND Silindi = 0 AND Aktif = 1", CommandKind.DbConnection.Main, "", 0, {New SqlClient.SqlParameter("@KullaniciAdi", UserBox.Text.Trim()), New SqlClient.SqlParameter("@Sifre", CodeBox.Text)})
         If table Is Nothing OrElse table.Rows.Count <> 1 Then
             DialogResult = DialogResult.None
             Return
