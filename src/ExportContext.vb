@@ -141,6 +141,7 @@ Public Class ExportContext
             End Set
         End Property
 
+        ' The company code that the sync service's firm calls take (SiteNoteSync.vb:182, .15:62) under its other name.
         Public Property FirmaKodu As String
             Get
                 Return CompanyCode
