@@ -356,11 +356,15 @@ Public NotInheritable Class AppStartup
         ReportException(ex)
     End Sub
 
+    ''' <summary>Tests answer QueryTable here in place of the database; the program leaves it Nothing.</summary>
+    Friend Shared QueryOverride As Func(Of String, Object(), DataTable)
+
     ''' <summary>
     ''' This returns Nothing on any failure. The error is always logged and shown only when
     ''' ShowErrors is true. An empty connectionString falls back to the shared one.
     ''' </summary>
     Public Shared Function QueryTable(ByVal sql As String, Optional ByVal commandType As AccessFlags.DbConnection = CType(0, AccessFlags.DbConnection), Optional ByVal connectionString As String = "", Optional ByVal timeout As Integer = 60, Optional ByVal parameters() As Object = Nothing) As DataTable
+        If QueryOverride IsNot Nothing Then Return QueryOverride(sql, parameters)
         Dim result As DataTable = Nothing
         Dim typeName As String
         Dim database As String
