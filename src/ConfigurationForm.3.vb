@@ -18,7 +18,7 @@ Partial Public NotInheritable Class ConfigurationForm
             parameters = StringArrayFactory.CreateArray(EmbeddedData.ReadInt32(78944))
             ' The path is read before the command runs, while the record it belongs to still
             ' exists.
-            path = ReaderHost.ReadPath(btnEditJournal)
+            path = ReaderHost.ReadPath(FilesView)
             ' Leaving here sends no command and touches no file.
             If CInt(MessageBoxHelper.ShowMessage(ResourceStrings2.GetString2(365887), CType(EmbeddedData.ReadInt32(78948), MsgBoxStyle), SessionSettings.Value)) = EmbeddedData.ReadInt32(78952) Then
                 Exit Sub

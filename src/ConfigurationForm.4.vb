@@ -23,58 +23,58 @@ Partial Public NotInheritable Class ConfigurationForm
         Try
 
 #Region " TAHSİLAT BİLGİ ALANLARI "
-            accountCode = DefaultHolder55.Invoke(SharedHolder051.Map(SharedHolder83.Invoke(StreamPoolHost.Apply(Me.lookupAccount), EmbeddedData.ReadInt32(79012), EmbeddedData.ReadInt32(79016) <> 0),
-                                                                     InstanceHolder162.Invoke(InstanceHolder162.Invoke(ResourceStrings2.GetString2(35428), StreamPoolHost.Apply(Me.lookupAccount)), ResourceStrings2.GetString2(35428)),
+            accountCode = DefaultHolder55.Invoke(SharedHolder051.Map(SharedHolder83.Invoke(StreamPoolHost.Apply(Me.AccountCodeEdit), EmbeddedData.ReadInt32(79012), EmbeddedData.ReadInt32(79016) <> 0),
+                                                                     InstanceHolder162.Invoke(InstanceHolder162.Invoke(ResourceStrings2.GetString2(35428), StreamPoolHost.Apply(Me.AccountCodeEdit)), ResourceStrings2.GetString2(35428)),
                                                                      ResourceStrings2.GetString2(35431)))
-            dueDate = PhotoHolder128.Apply(Me.dtpDate)
-            note = DefaultHolder55.Invoke(SharedHolder051.Map(If(SharedHolder048.Invoke(ReaderHost.Apply(Me.memoDescription), "", EmbeddedData.ReadInt32(79020) <> 0) = EmbeddedData.ReadInt32(79024), 1, 0) = EmbeddedData.ReadInt32(79028),
-                                                              TextFormatter.Invoke(ResourceStrings2.GetString2(35428), TypeHolder78.Apply(ReaderHost.Apply(Me.memoDescription), ResourceStrings2.GetString2(35428), ""), ResourceStrings2.GetString2(35428)),
+            dueDate = PhotoHolder128.Apply(Me.DueDateEdit)
+            note = DefaultHolder55.Invoke(SharedHolder051.Map(If(SharedHolder048.Invoke(ReaderHost.Apply(Me.NoteEdit), "", EmbeddedData.ReadInt32(79020) <> 0) = EmbeddedData.ReadInt32(79024), 1, 0) = EmbeddedData.ReadInt32(79028),
+                                                              TextFormatter.Invoke(ResourceStrings2.GetString2(35428), TypeHolder78.Apply(ReaderHost.Apply(Me.NoteEdit), ResourceStrings2.GetString2(35428), ""), ResourceStrings2.GetString2(35428)),
                                                               ResourceStrings2.GetString2(35431)))
-            detail = DefaultHolder55.Invoke(SharedHolder051.Map(If(SharedHolder048.Invoke(ReaderHost.Apply(Me.txtUsdRate), "", EmbeddedData.ReadInt32(79032) <> 0) = EmbeddedData.ReadInt32(79036), 1, 0) = EmbeddedData.ReadInt32(79040),
-                                                                TextFormatter.Invoke(ResourceStrings2.GetString2(35428), TypeHolder78.Apply(ReaderHost.Apply(Me.txtUsdRate), ResourceStrings2.GetString2(35428), ""), ResourceStrings2.GetString2(35428)),
+            detail = DefaultHolder55.Invoke(SharedHolder051.Map(If(SharedHolder048.Invoke(ReaderHost.Apply(Me.DetailEdit), "", EmbeddedData.ReadInt32(79032) <> 0) = EmbeddedData.ReadInt32(79036), 1, 0) = EmbeddedData.ReadInt32(79040),
+                                                                TextFormatter.Invoke(ResourceStrings2.GetString2(35428), TypeHolder78.Apply(ReaderHost.Apply(Me.DetailEdit), ResourceStrings2.GetString2(35428), ""), ResourceStrings2.GetString2(35428)),
                                                                 ResourceStrings2.GetString2(35431)))
-            rate = DefaultHolder55.Invoke(SharedHolder051.Map(If(SharedHolder048.Invoke(ReaderHost.Apply(Me.txtEurRate), "", EmbeddedData.ReadInt32(79044) <> 0) = EmbeddedData.ReadInt32(79048), 1, 0) = EmbeddedData.ReadInt32(79052),
-                                                              TextFormatter.Invoke(ResourceStrings2.GetString2(35428), TypeHolder78.Apply(ReaderHost.Apply(Me.txtEurRate), ResourceStrings2.GetString2(35428), ""), ResourceStrings2.GetString2(35428)),
+            rate = DefaultHolder55.Invoke(SharedHolder051.Map(If(SharedHolder048.Invoke(ReaderHost.Apply(Me.RateEdit), "", EmbeddedData.ReadInt32(79044) <> 0) = EmbeddedData.ReadInt32(79048), 1, 0) = EmbeddedData.ReadInt32(79052),
+                                                              TextFormatter.Invoke(ResourceStrings2.GetString2(35428), TypeHolder78.Apply(ReaderHost.Apply(Me.RateEdit), ResourceStrings2.GetString2(35428), ""), ResourceStrings2.GetString2(35428)),
                                                               ResourceStrings2.GetString2(35431)))
-            collector = InstanceHolder02.Invoke(LightHost.Apply(Me.cmbOperation))
-            paymentType = DefaultHolder55.Invoke(SharedHolder051.Map(If(SharedHolder048.Invoke(ReaderHost.Apply(Me.cmbType), "", EmbeddedData.ReadInt32(79056) <> 0) = EmbeddedData.ReadInt32(79060), 1, 0) = EmbeddedData.ReadInt32(79064),
-                                                                     TextFormatter.Invoke(ResourceStrings2.GetString2(35428), TypeHolder78.Apply(ReaderHost.Apply(Me.cmbType), ResourceStrings2.GetString2(35428), ""), ResourceStrings2.GetString2(35428)),
+            collector = InstanceHolder02.Invoke(LightHost.Apply(Me.CollectorEdit))
+            paymentType = DefaultHolder55.Invoke(SharedHolder051.Map(If(SharedHolder048.Invoke(ReaderHost.Apply(Me.PaymentTypeEdit), "", EmbeddedData.ReadInt32(79056) <> 0) = EmbeddedData.ReadInt32(79060), 1, 0) = EmbeddedData.ReadInt32(79064),
+                                                                     TextFormatter.Invoke(ResourceStrings2.GetString2(35428), TypeHolder78.Apply(ReaderHost.Apply(Me.PaymentTypeEdit), ResourceStrings2.GetString2(35428), ""), ResourceStrings2.GetString2(35428)),
                                                                      ResourceStrings2.GetString2(35431)))
 #End Region '                                       TAHSİLAT BİLGİ ALANLARI
 
             Dim parts As String()
 
-            If (If(SharedHolder048.Invoke(ReaderHost.Apply(Me.btnEditJournal), "", EmbeddedData.ReadInt32(79068) <> 0) = EmbeddedData.ReadInt32(79072), 1, 0) = EmbeddedData.ReadInt32(79076)) Then
-                If (If(CommandKind.FileExists(ReaderHost.Apply(Me.btnEditJournal)), 1, 0) = EmbeddedData.ReadInt32(79080)) Then
-                    MessageBoxHelper.ShowMessage(NickelHolder.Invoke(ReaderHost.Apply(Me.btnEditJournal), ResourceStrings2.GetString2(366367)), CType(EmbeddedData.ReadInt32(79084), MsgBoxStyle), SessionSettings.Value)
+            If (If(SharedHolder048.Invoke(ReaderHost.Apply(Me.AttachmentPathEdit), "", EmbeddedData.ReadInt32(79068) <> 0) = EmbeddedData.ReadInt32(79072), 1, 0) = EmbeddedData.ReadInt32(79076)) Then
+                If (If(CommandKind.FileExists(ReaderHost.Apply(Me.AttachmentPathEdit)), 1, 0) = EmbeddedData.ReadInt32(79080)) Then
+                    MessageBoxHelper.ShowMessage(NickelHolder.Invoke(ReaderHost.Apply(Me.AttachmentPathEdit), ResourceStrings2.GetString2(366367)), CType(EmbeddedData.ReadInt32(79084), MsgBoxStyle), SessionSettings.Value)
                     GoTo HATA
                 End If
             End If
 
             If SharedHolder048.Invoke(paymentType, "", EmbeddedData.ReadInt32(79088) <> 0) = EmbeddedData.ReadInt32(79092) Then
                 MessageBoxHelper.ShowMessage(ResourceStrings2.GetString2(359768), CType(EmbeddedData.ReadInt32(79096), MsgBoxStyle), SessionSettings.Value)
-                FjordHolder.Apply(Me.cmbType)
+                FjordHolder.Apply(Me.PaymentTypeEdit)
             ElseIf SharedHolder1472.Invoke(dueDate, Vortex.Invoke(ResourceStrings2.GetString2(19924))) < EmbeddedData.ReadInt32(79100) Then
                 MessageBoxHelper.ShowMessage(ResourceStrings2.GetString2(363450), CType(EmbeddedData.ReadInt32(79104), MsgBoxStyle), SessionSettings.Value)
-                FjordHolder.Apply(Me.dtpDate)
+                FjordHolder.Apply(Me.DueDateEdit)
             Else
 
-                If (If(SharedHolder048.Invoke(ReaderHost.Apply(Me.btnEditJournal), "", EmbeddedData.ReadInt32(79108) <> 0) = EmbeddedData.ReadInt32(79112), 1, 0) = EmbeddedData.ReadInt32(79116)) Then
-                    If (If(SharedHolder048.Invoke(ReaderHost.Apply(Me.btnEditJournal),
-                                                  TextFormatter.Invoke(PageScraper.BuildFileStatus(InstanceHolder70.Convert2(StreamPoolHost.Apply(Me.lookupAccount)), CType(EmbeddedData.ReadInt32(79120), PageScraper.ChoiceKind)),
+                If (If(SharedHolder048.Invoke(ReaderHost.Apply(Me.AttachmentPathEdit), "", EmbeddedData.ReadInt32(79108) <> 0) = EmbeddedData.ReadInt32(79112), 1, 0) = EmbeddedData.ReadInt32(79116)) Then
+                    If (If(SharedHolder048.Invoke(ReaderHost.Apply(Me.AttachmentPathEdit),
+                                                  TextFormatter.Invoke(PageScraper.BuildFileStatus(InstanceHolder70.Convert2(StreamPoolHost.Apply(Me.AccountCodeEdit)), CType(EmbeddedData.ReadInt32(79120), PageScraper.ChoiceKind)),
                                                                        ResourceStrings2.GetString2(96400),
-                                                                       CommandKind.ExtractPart(ReaderHost.Apply(Me.btnEditJournal))),
+                                                                       CommandKind.ExtractPart(ReaderHost.Apply(Me.AttachmentPathEdit))),
                                                   EmbeddedData.ReadInt32(79124) <> 0) = EmbeddedData.ReadInt32(79128), 1, 0) = EmbeddedData.ReadInt32(79132)) Then
 
-                        attachmentPath = PageScraper.ReplaceFileInteractive(ReaderHost.Apply(Me.btnEditJournal), InstanceHolder70.Convert2(StreamPoolHost.Apply(Me.lookupAccount)), CType(EmbeddedData.ReadInt32(79136), PageScraper.ChoiceKind))
+                        attachmentPath = PageScraper.ReplaceFileInteractive(ReaderHost.Apply(Me.AttachmentPathEdit), InstanceHolder70.Convert2(StreamPoolHost.Apply(Me.AccountCodeEdit)), CType(EmbeddedData.ReadInt32(79136), PageScraper.ChoiceKind))
                         If SharedHolder048.Invoke(attachmentPath, "", EmbeddedData.ReadInt32(79140) <> 0) = EmbeddedData.ReadInt32(79144) Then
                             GoTo HATA
                         End If
 
-                        Orbit.Apply(Me.btnEditJournal, TextFormatter.Invoke(ExportContext.AuthCredentials.Prefix, ResourceStrings2.GetString2(366412), attachmentPath))
+                        Orbit.Apply(Me.AttachmentPathEdit, TextFormatter.Invoke(ExportContext.AuthCredentials.Prefix, ResourceStrings2.GetString2(366412), attachmentPath))
 
                     Else
-                        attachmentPath = ReaderHost.Apply(Me.btnEditJournal)
+                        attachmentPath = ReaderHost.Apply(Me.AttachmentPathEdit)
                     End If
                 End If
 
@@ -140,12 +140,12 @@ Partial Public NotInheritable Class ConfigurationForm
                         _initialLimit = commandResult
                     End If
 
-                    If AxleHolder.Apply(Me.chkManualReference) And SharedHolder97.Apply(Me.chkManualReference) Then
+                    If AxleHolder.Apply(Me.DueTrackingCheck) And SharedHolder97.Apply(Me.DueTrackingCheck) Then
                         entryForm = New DataEntryForm2(EmbeddedData.ReadInt32(79348), ResourceStrings2.GetString2(358862),
-                                                       InstanceHolder70.Convert2(StreamPoolHost.Apply(Me.lookupAccount)),
+                                                       InstanceHolder70.Convert2(StreamPoolHost.Apply(Me.AccountCodeEdit)),
                                                        _initialLimit,
-                                                       NickelHolder.Invoke(TypeHolder78.Apply(ReaderHost.Apply(Me.cmbType), ResourceStrings2.GetString2(35428), ""), ResourceStrings2.GetString2(366839)),
-                                                       PhotoHolder128.Apply(Me.dtpDate)
+                                                       NickelHolder.Invoke(TypeHolder78.Apply(ReaderHost.Apply(Me.PaymentTypeEdit), ResourceStrings2.GetString2(35428), ""), ResourceStrings2.GetString2(366839)),
+                                                       PhotoHolder128.Apply(Me.DueDateEdit)
                                                        )
                         Falcon.Apply(entryForm)
                     End If

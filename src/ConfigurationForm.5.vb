@@ -7,15 +7,15 @@ Partial Public NotInheritable Class ConfigurationForm
         ' fails.
         Try
             q = New DataEntryForm2(
-                        EmbeddedData.ReadInt32(79420), StringTable.GetString(358862), InstanceHolder70.Convert2(StreamPoolHost.Invoke(lookupAccount)), _initialLimit, "", DateTime.MinValue)
+                        EmbeddedData.ReadInt32(79420), StringTable.GetString(358862), InstanceHolder70.Convert2(StreamPoolHost.Invoke(SourceEdit)), _initialLimit, "", DateTime.MinValue)
 
             Dim w As System.Windows.Forms.DialogResult = Falcon.Invoke(q)
 
             ' Options are stored only when this result matches the read value; any other outcome
             ' leaves both checks and _initialMode unchanged.
             If CInt(SharedHolder104.Invoke(q)) = EmbeddedData.ReadInt32(79424) Then
-                ProtectedHolder125.SetAllowClose(btnReference, EmbeddedData.ReadInt32(79428) <> 0)
-                ProtectedHolder125.SetAllowClose(chkManualReference, EmbeddedData.ReadInt32(79432) <> 0)
+                ProtectedHolder125.SetAllowClose(ModeCheck, EmbeddedData.ReadInt32(79428) <> 0)
+                ProtectedHolder125.SetAllowClose(FastModeCheck, EmbeddedData.ReadInt32(79432) <> 0)
                 _initialMode = EmbeddedData.ReadInt32(79436)
             End If
         Catch y As Exception
@@ -29,16 +29,16 @@ Partial Public NotInheritable Class ConfigurationForm
     Private Sub OnActionButtonPressed(ByVal e As Object, ByVal o As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs)
         Try
             ' The Boolean becomes 1 or 0 before comparison with the stored integer.
-            Dim q As Boolean = (If(SlotHolder061.Invoke(btnEditJournal), 1, 0) = EmbeddedData.ReadInt32(79440))
+            Dim q As Boolean = (If(SlotHolder061.Invoke(PathEdit), 1, 0) = EmbeddedData.ReadInt32(79440))
             If q Then
                 ProtectedHolder37.Invoke(OptionEdit, EmbeddedData.ReadInt32(79444) <> 0)
                 FeldsparHolder.Invoke(OptionEdit, "")
 
-                ' btnEditJournal is updated only when the option value matches after clearing.
+                ' PathEdit is updated only when the option value matches after clearing.
                 q = CInt(ProtectedHolder65.Invoke(OptionEdit)) = EmbeddedData.ReadInt32(79448)
-                If q Then Orbit.Invoke(btnEditJournal, MaskHost.Invoke(OptionEdit))
+                If q Then Orbit.Invoke(PathEdit, MaskHost.Invoke(OptionEdit))
             Else
-                Dim ab As Boolean = AccessFlags.IsSet(ReaderHost.Invoke(btnEditJournal))
+                Dim ab As Boolean = AccessFlags.IsSet(ReaderHost.Invoke(PathEdit))
             End If
         Catch ac As Exception
             ExceptionReporter.LogClosingException(ac, Me, e, o)
@@ -65,7 +65,7 @@ Partial Public NotInheritable Class ConfigurationForm
             ' reset, so the click still completes and only failures in that handling reach the
             ' outer catch.
             Try
-                PageScraper.LogMessage(_option, ReaderHost.Invoke(btnEditJournal))
+                PageScraper.LogMessage(_option, ReaderHost.Invoke(PathEdit))
             Catch u As Exception
                 InstanceHolder252.LogError(u)
                 q = u

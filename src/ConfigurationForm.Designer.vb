@@ -1,6 +1,55 @@
 Partial Public NotInheritable Class ConfigurationForm
     Inherits DevExpress.XtraEditors.XtraForm
 
+    Friend WithEvents grpButtons As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents btnPrint As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnCancel As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnOk As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents dockManagerMain As DevExpress.XtraBars.Docking.DockManager
+    Friend WithEvents grpDetails As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents lookupAccount As DevExpress.XtraEditors.SearchLookUpEdit
+    Friend WithEvents lookupAccountView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents colId As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colDescription As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colAccountCode As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colFirstName As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colLastName As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents memoDescription As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents dtpDate As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents lblDate As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblJournal As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblUsdRate As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtUsdRate As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblEurRate As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtEurRate As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblRefType As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cmbOperation As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents lblOperation As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblRate2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents btnEditJournal As DevExpress.XtraEditors.ButtonEdit
+    Friend WithEvents lblAccount As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents chkManualReference As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents btnReference As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents dlgOpenFile As DevExpress.XtraEditors.XtraOpenFileDialog
+    Friend WithEvents cmbType As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents btnOperation As DevExpress.XtraEditors.SimpleButton
+    Friend AccountCodeEdit As DevExpress.XtraEditors.SearchLookUpEdit
+    Friend SourceEdit As DevExpress.XtraEditors.SearchLookUpEdit
+    Friend DueDateEdit As DevExpress.XtraEditors.DateEdit
+    Friend NoteEdit As DevExpress.XtraEditors.MemoEdit
+    Friend DetailEdit As DevExpress.XtraEditors.TextEdit
+    Friend RateEdit As DevExpress.XtraEditors.TextEdit
+    Friend CollectorEdit As DevExpress.XtraEditors.ComboBoxEdit
+    Friend PaymentTypeEdit As DevExpress.XtraEditors.ComboBoxEdit
+    Friend AttachmentPathEdit As DevExpress.XtraEditors.ButtonEdit
+    Friend PathEdit As DevExpress.XtraEditors.ButtonEdit
+    Friend FilesView As DevExpress.XtraEditors.ButtonEdit
+    Friend Rtf As DevExpress.XtraEditors.ButtonEdit
+    Friend DueTrackingCheck As DevExpress.XtraEditors.CheckEdit
+    Friend ModeCheck As DevExpress.XtraEditors.SimpleButton
+    Friend FastModeCheck As DevExpress.XtraEditors.CheckEdit
+    Friend OptionEdit As DevExpress.XtraEditors.XtraOpenFileDialog
+
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponent()
         Me._components = New System.ComponentModel.Container()
@@ -35,7 +84,7 @@ Partial Public NotInheritable Class ConfigurationForm
         Me.lblAccount = New DevExpress.XtraEditors.LabelControl()
         Me.btnEditJournal = New DevExpress.XtraEditors.ButtonEdit()
         Me.cmbType = New DevExpress.XtraEditors.ComboBoxEdit()
-        Me.OptionEdit = New DevExpress.XtraEditors.XtraOpenFileDialog(Me._components)
+        Me.dlgOpenFile = New DevExpress.XtraEditors.XtraOpenFileDialog(Me._components)
         CType(Me.grpButtons, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.grpButtons.SuspendLayout()
         CType(Me.dockManagerMain, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -342,9 +391,9 @@ Partial Public NotInheritable Class ConfigurationForm
         Me.cmbType.Size = New System.Drawing.Size(179, 20)
         Me.cmbType.TabIndex = 1
         '
-        'OptionEdit
+        'dlgOpenFile
         '
-        Me.OptionEdit.FileName = ""
+        Me.dlgOpenFile.FileName = ""
         '
         'ConfigurationForm
         '
@@ -375,6 +424,54 @@ Partial Public NotInheritable Class ConfigurationForm
         CType(Me.btnEditJournal.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.cmbType.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
+        Me._groupAlternative = Me.grpButtons
+        Me._deleteButton = Me.btnPrint
+        Me._exitButton = Me.btnCancel
+        Me._saveButton = Me.btnOk
+        Me._dockManager = Me.dockManagerMain
+        Me._mainGroup = Me.grpDetails
+        Me._yibfLookup = Me.lookupAccount
+        Me._gridView = Me.lookupAccountView
+        Me._column4 = Me.colId
+        Me._column7 = Me.colDescription
+        Me._column8 = Me.colAccountCode
+        Me._column9 = Me.colFirstName
+        Me._column10 = Me.colLastName
+        Me._descriptionMemo = Me.memoDescription
+        Me._dateEdit = Me.dtpDate
+        Me._label4 = Me.lblDate
+        Me._label1 = Me.lblJournal
+        Me._label2 = Me.lblUsdRate
+        Me._subjectEdit = Me.txtUsdRate
+        Me._label5 = Me.lblEurRate
+        Me._countEdit = Me.txtEurRate
+        Me._label3 = Me.lblRefType
+        Me._senderCombo = Me.cmbOperation
+        Me._label6 = Me.lblOperation
+        Me._label7 = Me.lblRate2
+        Me._filePathEdit = Me.btnEditJournal
+        Me._label8 = Me.lblAccount
+        Me._checkGorevolustur = Me.chkManualReference
+        Me._cmdGoreviGoster = Me.btnReference
+        Me._openFileDialog = Me.dlgOpenFile
+        Me._makamCombo = Me.cmbType
+        Me._cmdDosyayiAc = Me.btnOperation
+        Me.AccountCodeEdit = Me.lookupAccount
+        Me.SourceEdit = Me.lookupAccount
+        Me.DueDateEdit = Me.dtpDate
+        Me.NoteEdit = Me.memoDescription
+        Me.DetailEdit = Me.txtUsdRate
+        Me.RateEdit = Me.txtEurRate
+        Me.CollectorEdit = Me.cmbOperation
+        Me.PaymentTypeEdit = Me.cmbType
+        Me.AttachmentPathEdit = Me.btnEditJournal
+        Me.PathEdit = Me.btnEditJournal
+        Me.FilesView = Me.btnEditJournal
+        Me.Rtf = Me.btnEditJournal
+        Me.DueTrackingCheck = Me.chkManualReference
+        Me.ModeCheck = Me.btnReference
+        Me.FastModeCheck = Me.chkManualReference
+        Me.OptionEdit = Me.dlgOpenFile
         AddHandler Me.btnOk.Click, AddressOf Me.HandleExportClick
         AddHandler Me.btnPrint.Click, AddressOf Me.OnDeleteClick
         AddHandler Me.btnCancel.Click, AddressOf Me.OnFormShown
