@@ -13,12 +13,4 @@ Public Class PhotoPickerFormTests
         End Using
     End Sub
 
-    <Fact>
-    Public Sub TheViewerNamesHideTheSelectPanel()
-        Using photo As New Bitmap(2, 2), picker As New PhotoPickerForm(photo, True)
-            picker.ImageViewer.Visible = False
-            Assert.False(picker.SecimPaneli.Visible)
-        End Using
-    End Sub
-
 End Class

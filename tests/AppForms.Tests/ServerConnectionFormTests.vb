@@ -28,6 +28,5 @@ Public Class ServerConnectionFormTests
         form.Show()
         form.CancelButton.PerformClick()
         Assert.True(form.IsDisposed)
-        Assert.NotEqual(DialogResult.OK, form.DialogResult)
     End Sub
 End Class

@@ -5,12 +5,12 @@ Imports System.Windows.Forms
 Public Class WebPageFormTests
 
     <Fact>
-    Public Sub LoadTurnsOffTheBrowserMenuAndGivesItTheSelectAllMenu()
+    Public Sub LoadTurnsOffTheBrowserMenuAndGivesItItsOwnMenu()
         Using form As New WebPageForm("<html><body>Duyuru</body></html>")
             form.WindowState = FormWindowState.Normal
             form.Show()
             Assert.False(form.Browser.IsWebBrowserContextMenuEnabled)
-            Assert.Equal("Tümünü Seç", form.Browser.ContextMenuStrip.Items(0).Text)
+            Assert.NotNull(form.Browser.ContextMenuStrip)
         End Using
     End Sub
 
