@@ -101,6 +101,8 @@ Public NotInheritable Class BuildingInfoForm
     End Sub
 
     Private Sub RecordsView_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles RecordsView.DoubleClick
+        ' The row's FIRMA_NO is its firm's 1-based place in G_List_Personel, so the detail reads that firm's database.
+        ExportContext.AktifBaglanti = ExportContext.Baglanti.Replace("Yapi2018", G_List_Personel.Keys.ElementAt(CInt(RecordsView.GetFocusedRowCellValue("FIRMA_NO")) - 1))
         CommandKind.ShowRecord(New RecordDetailForm, CStr(RecordsView.GetFocusedRowCellValue("SIRA_NO")))
     End Sub
 

@@ -424,7 +424,7 @@ Partial Public NotInheritable Class GridEditForm
     Private Sub InitializeComponent()
         Me._components = New System.ComponentModel.Container()
         Me.DockManager1 = New DevExpress.XtraBars.Docking.DockManager(Me._components) With {.Form = Me}
-        Me.PanelHeader = New DevExpress.XtraBars.Docking.DockPanel() With {.Name = "PanelHeader", .Dock = DevExpress.XtraBars.Docking.DockingStyle.Top, .Height = 250}
+        Me.PanelHeader = New DevExpress.XtraBars.Docking.DockPanel() With {.Name = "PanelHeader", .Dock = DevExpress.XtraBars.Docking.DockingStyle.Top, .Height = 150}
         Me.PanelLeft = New DevExpress.XtraBars.Docking.DockPanel() With {.Name = "PanelLeft", .Dock = DevExpress.XtraBars.Docking.DockingStyle.Left, .Width = 300}
         Me.PanelBottom = New DevExpress.XtraBars.Docking.DockPanel() With {.Name = "PanelBottom", .Dock = DevExpress.XtraBars.Docking.DockingStyle.Bottom, .Height = 150}
         Me.DockManager1.RootPanels.AddRange(New DevExpress.XtraBars.Docking.DockPanel() {Me.PanelHeader, Me.PanelLeft, Me.PanelBottom})
@@ -466,19 +466,19 @@ Partial Public NotInheritable Class GridEditForm
         Me.grdSpreadsheet = New DevExpress.XtraGrid.GridControl() With {.Name = "grdSpreadsheet", .Dock = DockStyle.Fill, .MainView = New DevExpress.XtraGrid.Views.Grid.GridView()}
         Me.grdRecords = New DevExpress.XtraGrid.GridControl() With {.Name = "grdRecords", .Dock = DockStyle.Fill, .MainView = New DevExpress.XtraGrid.Views.Grid.GridView()}
         Me.grdRecordGrid = New DevExpress.XtraGrid.GridControl() With {.Name = "grdRecordGrid", .Dock = DockStyle.Fill, .MainView = New DevExpress.XtraGrid.Views.Grid.GridView()}
-        Me.gcPrimary = New DevExpress.XtraGrid.GridControl() With {.Name = "gcPrimary", .Dock = DockStyle.Fill, .MainView = New DevExpress.XtraGrid.Views.Grid.GridView()}
-        Me.gcSecondary = New DevExpress.XtraGrid.GridControl() With {.Name = "gcSecondary", .Dock = DockStyle.Fill, .MainView = New DevExpress.XtraGrid.Views.Grid.GridView()}
-        Me.GridControl1 = New DevExpress.XtraGrid.GridControl() With {.Name = "GridControl1", .Dock = DockStyle.Fill, .MainView = New DevExpress.XtraGrid.Views.Grid.GridView()}
-        Me.GridControl2 = New DevExpress.XtraGrid.GridControl() With {.Name = "GridControl2", .Dock = DockStyle.Fill, .MainView = New DevExpress.XtraGrid.Views.Grid.GridView()}
-        Me.GridControl3 = New DevExpress.XtraGrid.GridControl() With {.Name = "GridControl3", .Dock = DockStyle.Fill, .MainView = New DevExpress.XtraGrid.Views.Grid.GridView()}
-        Me.GridControl4 = New DevExpress.XtraGrid.GridControl() With {.Name = "GridControl4", .Dock = DockStyle.Fill, .MainView = New DevExpress.XtraGrid.Views.Grid.GridView()}
-        Me.GridControl5 = New DevExpress.XtraGrid.GridControl() With {.Name = "GridControl5", .Dock = DockStyle.Fill, .MainView = New DevExpress.XtraGrid.Views.Grid.GridView()}
-        Me.GridControl6 = New DevExpress.XtraGrid.GridControl() With {.Name = "GridControl6", .Dock = DockStyle.Fill, .MainView = New DevExpress.XtraGrid.Views.Grid.GridView()}
-        Me.DetailGridControl = New DevExpress.XtraGrid.GridControl() With {.Name = "DetailGridControl", .Dock = DockStyle.Fill, .MainView = New DevExpress.XtraGrid.Views.Grid.GridView()}
-        Me.summaryGridControl = New DevExpress.XtraGrid.GridControl() With {.Name = "summaryGridControl", .Dock = DockStyle.Fill, .MainView = New DevExpress.XtraGrid.Views.Grid.GridView()}
+        Me.gcPrimary = New DevExpress.XtraGrid.GridControl() With {.Name = "gcPrimary", .Dock = DockStyle.Left, .Width = 200, .MainView = New DevExpress.XtraGrid.Views.Grid.GridView()}
+        Me.gcSecondary = New DevExpress.XtraGrid.GridControl() With {.Name = "gcSecondary", .Dock = DockStyle.Left, .Width = 200, .MainView = New DevExpress.XtraGrid.Views.Grid.GridView()}
+        Me.GridControl1 = Me.grdSummary
+        Me.GridControl2 = Me.grdAlternate
+        Me.GridControl3 = Me.grdRecords
+        Me.GridControl4 = Me.grdHeaders
+        Me.GridControl5 = Me.grdByDate
+        Me.GridControl6 = Me.grdByDateAlt
+        Me.DetailGridControl = Me.grdSpreadsheet
+        Me.summaryGridControl = Me.grdSummary
         Me.exportGridControl = New DevExpress.XtraGrid.GridControl() With {.Name = "exportGridControl", .Dock = DockStyle.Fill, .MainView = New DevExpress.XtraGrid.Views.Grid.GridView()}
         Me.hostGridControl = New DevExpress.XtraGrid.GridControl() With {.Name = "hostGridControl", .Dock = DockStyle.Fill, .MainView = New DevExpress.XtraGrid.Views.Grid.GridView()}
-        Me.RecordsGrid = New DevExpress.XtraGrid.GridControl() With {.Name = "RecordsGrid", .Dock = DockStyle.Fill, .MainView = New DevExpress.XtraGrid.Views.Grid.GridView()}
+        Me.RecordsGrid = New DevExpress.XtraGrid.GridControl() With {.Name = "RecordsGrid", .Dock = DockStyle.Left, .Width = 200, .MainView = New DevExpress.XtraGrid.Views.Grid.GridView()}
         Me.GridView1 = New DevExpress.XtraGrid.Views.Grid.GridView() With {.Name = "GridView1"}
         Me.GridView2 = New DevExpress.XtraGrid.Views.Grid.GridView() With {.Name = "GridView2"}
         Me.GridView3 = New DevExpress.XtraGrid.Views.Grid.GridView() With {.Name = "GridView3"}
@@ -499,7 +499,7 @@ Partial Public NotInheritable Class GridEditForm
         Me.thirdGridView = New DevExpress.XtraGrid.Views.Grid.GridView()
         Me.fourthGridView = New DevExpress.XtraGrid.Views.Grid.GridView()
         Me.hostGridControl.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.secondGridView, Me.thirdGridView, Me.fourthGridView})
-        Me.MainGridControl = New DevExpress.XtraGrid.GridControl() With {.Dock = DockStyle.Fill}
+        Me.MainGridControl = Me.grdByDateAlt
         Me.MainGridView = New DevExpress.XtraGrid.Views.Grid.GridView()
         Me.MainGridControl.MainView = Me.MainGridView
         Me.DetailGridView = CType(Me.DetailGridControl.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
@@ -547,12 +547,12 @@ Partial Public NotInheritable Class GridEditForm
         Me.grdExportQuery = New DevExpress.XtraEditors.Repository.RepositoryItemSearchLookUpEdit()
         Me.grdExport.RepositoryItems.AddRange(New DevExpress.XtraEditors.Repository.RepositoryItem() {Me.grdExportDetail, Me.grdExportQuery})
         Me.tabDocument.Controls.Add(Me.exportGridControl)
-        Me.tabEnable.Controls.Add(Me.ctrlToggle)
         Me.tabDisable.Controls.Add(Me.hostGridControl)
         Me.XtraTabControl1.TabPages.AddRange(New System.Windows.Forms.TabPage() {Me.tabSummary, Me.tabExport, Me.tabProperties, Me.tabHeaders, Me.tabColumns, Me.tabByDate, Me.tabByDateAlt, Me.tabPaged, Me.tabAlternate, Me.tabAutoWidth, Me.tabSorts, Me.tabGroups, Me.tabLookup, Me.tabTotals, Me.tabVertical, Me.tabSpreadsheet, Me.tabRecords, Me.tabRecordGrid, Me.tabDocument, Me.tabEnable, Me.tabDisable})
         Me.SimpleButton1 = New DevExpress.XtraEditors.SimpleButton() With {.Text = "SimpleButton1", .Dock = DockStyle.Top}
         Me.SimpleButton2 = New DevExpress.XtraEditors.SimpleButton() With {.Text = "SimpleButton2", .Dock = DockStyle.Top}
         Me.ctrlToggle = New DevExpress.XtraEditors.SimpleButton() With {.Dock = DockStyle.Top}
+        Me.tabEnable.Controls.Add(Me.ctrlToggle)
         Me.EditButton = New DevExpress.XtraEditors.SimpleButton() With {.Text = "Düzenle", .Dock = DockStyle.Top}
         Me.DeleteButton = New DevExpress.XtraEditors.SimpleButton() With {.Text = "Sil", .Dock = DockStyle.Top}
         Me.ActionButton = New DevExpress.XtraEditors.SimpleButton() With {.Text = "Kaydet", .Dock = DockStyle.Top}
@@ -564,20 +564,20 @@ Partial Public NotInheritable Class GridEditForm
         Me.relatedRecordEdit = New DevExpress.XtraEditors.TextEdit() With {.Dock = DockStyle.Top}
         Me.firstNoteEdit = New DevExpress.XtraEditors.MemoEdit() With {.Name = "firstNoteEdit", .Dock = DockStyle.Top}
         Me.secondNoteEdit = New DevExpress.XtraEditors.MemoEdit() With {.Name = "secondNoteEdit", .Dock = DockStyle.Top}
-        Me.DifferenceEdit = New DevExpress.XtraVerticalGrid.VGridControl() With {.Name = "DifferenceEdit", .Dock = DockStyle.Top}
-        Me.ValueEdit1 = New DevExpress.XtraVerticalGrid.VGridControl() With {.Name = "ValueEdit1", .Dock = DockStyle.Top}
+        Me.DifferenceEdit = New DevExpress.XtraVerticalGrid.VGridControl() With {.Name = "DifferenceEdit", .Dock = DockStyle.Top, .Height = 40}
+        Me.ValueEdit1 = New DevExpress.XtraVerticalGrid.VGridControl() With {.Name = "ValueEdit1", .Dock = DockStyle.Top, .Height = 40}
         Me.PrimaryMemoEdit = Me.firstNoteEdit
         Me.SecondaryMemoEdit = Me.secondNoteEdit
         Me.FilterEdit1 = New DevExpress.XtraEditors.CheckEdit() With {.Dock = DockStyle.Top}
         Me.ShowAllCheck = New DevExpress.XtraEditors.CheckEdit() With {.Dock = DockStyle.Top}
         Me.EditKey = New DevExpress.XtraEditors.CheckEdit() With {.Dock = DockStyle.Top}
-        Me.OptionsRadioGroup = New DevExpress.XtraEditors.RadioGroup() With {.Dock = DockStyle.Top}
+        Me.OptionsRadioGroup = New DevExpress.XtraEditors.RadioGroup() With {.Dock = DockStyle.Top, .Height = 46}
         Me.LookupNote = New DevExpress.XtraEditors.LookUpEdit() With {.Dock = DockStyle.Top}
         Me.cmbSource = New DevExpress.XtraEditors.LookUpEdit() With {.Dock = DockStyle.Top}
         Me.mainLayoutControl = New DevExpress.XtraEditors.PanelControl() With {.Dock = DockStyle.Fill}
         Me.mainLayoutControl.Controls.Add(Me.XtraTabControl1)
         Me.PanelLeft.Controls.AddRange(New Control() {Me.StatusLabel, Me.btnPrint, Me.ActionButton, Me.EditButton, Me.DeleteButton, Me.PopupNote, Me.ButtonNotes, Me.ButtonHistory, Me.SimpleButton1, Me.SimpleButton2, Me.relatedRecordEdit, Me.firstNoteEdit, Me.secondNoteEdit, Me.DifferenceEdit, Me.ValueEdit1, Me.FilterEdit1, Me.ShowAllCheck, Me.EditKey, Me.OptionsRadioGroup, Me.LookupNote, Me.cmbSource})
-        Me.PanelBottom.Controls.AddRange(New Control() {Me.GridControl1, Me.GridControl2, Me.GridControl3, Me.GridControl4, Me.GridControl5, Me.GridControl6, Me.MainGridControl, Me.DetailGridControl, Me.summaryGridControl, Me.RecordsGrid, Me.gcPrimary, Me.gcSecondary})
+        Me.PanelBottom.Controls.AddRange(New Control() {Me.RecordsGrid, Me.gcPrimary, Me.gcSecondary})
         Me.DropDownOwner = New DevExpress.XtraBars.BarManager(Me._components) With {.Form = Me}
         Me.ToolbarMain = Me.DropDownOwner
         Me.ToolbarDetail = New DevExpress.XtraBars.BarManager(Me._components) With {.Form = Me}
@@ -597,18 +597,17 @@ Partial Public NotInheritable Class GridEditForm
         Me.ContextTablePropertiesMenuItem = New System.Windows.Forms.ToolStripMenuItem("ContextTablePropertiesMenuItem")
         Me.ContextColumnPropertiesMenuItem = New System.Windows.Forms.ToolStripMenuItem("ContextColumnPropertiesMenuItem")
         Me.ColumnContextMenu.Items.AddRange(New ToolStripItem() {Me.TablePropertiesMenuItem, Me.ColumnPropertiesMenuItem, Me.ContextTablePropertiesMenuItem, Me.ContextColumnPropertiesMenuItem})
-        Dim newNoteButton As New DevExpress.XtraEditors.SimpleButton() With {.Text = "+", .Dock = DockStyle.Top}
-        Dim newConfigButton As New DevExpress.XtraEditors.SimpleButton() With {.Text = "+", .Dock = DockStyle.Top}
-        Dim newEntryButton As New DevExpress.XtraEditors.SimpleButton() With {.Text = "+", .Dock = DockStyle.Top}
-        Dim newReportButton As New DevExpress.XtraEditors.SimpleButton() With {.Text = "+", .Dock = DockStyle.Top}
+        Dim newNoteButton As New DevExpress.XtraEditors.SimpleButton() With {.Text = "+", .Dock = DockStyle.Left}
+        Dim newConfigButton As New DevExpress.XtraEditors.SimpleButton() With {.Text = "+", .Dock = DockStyle.Left}
+        Dim newEntryButton As New DevExpress.XtraEditors.SimpleButton() With {.Text = "+", .Dock = DockStyle.Left}
+        Dim newReportButton As New DevExpress.XtraEditors.SimpleButton() With {.Text = "+", .Dock = DockStyle.Left}
         Me.PanelBottom.Controls.AddRange(New Control() {newNoteButton, newConfigButton, newEntryButton, newReportButton})
         Me.Controls.Add(Me.mainLayoutControl)
         Me.Controls.AddRange(New Control() {Me.PanelLeft, Me.PanelBottom, Me.PanelHeader})
-        Me.ClientSize = New System.Drawing.Size(1100, 750)
+        Me.ClientSize = New System.Drawing.Size(1100, 900)
         AddHandler Me.Load, AddressOf Me.HandleFormLoad
         AddHandler Me.Load, AddressOf Me.HandleRefreshClick
         AddHandler Me.Load, AddressOf Me.OnFormLoad
-        AddHandler Me.Load, AddressOf Me.HandleLoad
         AddHandler Me.FormClosing, AddressOf Me.HandleFormClosing
         AddHandler Me.FormClosing, AddressOf Me.OnFormClosing
         AddHandler Me.DifferenceEdit.Resize, AddressOf Me.UpdateDifference
@@ -637,6 +636,7 @@ Partial Public NotInheritable Class GridEditForm
         AddHandler Me.GridView8.DoubleClick, AddressOf Me.OnShowInputDialog
         AddHandler Me.GridView9.DoubleClick, AddressOf Me.OnLoadImage
         AddHandler Me.MainGridView.DoubleClick, AddressOf Me.ShowImageClick
+        AddHandler Me.RecordsView.DoubleClick, AddressOf Me.HandleLoad
         AddHandler Me.DetailGridView.DoubleClick, AddressOf Me.CheckAndOpenRecordClick
         AddHandler Me.GridView1.ValidateRow, AddressOf Me.HandleValidateRowAndSave
         AddHandler Me.GridView2.ValidateRow, AddressOf Me.HandleValidateRowName

@@ -116,7 +116,6 @@ Partial NotInheritable Class MainForm3
         Me.mainDockManager = New DevExpress.XtraBars.Docking.DockManager(Me.Components) With {.Form = Me}
         Me.MainDockPanel = New DevExpress.XtraBars.Docking.DockPanel() With {.Name = "MainDockPanel", .Dock = DevExpress.XtraBars.Docking.DockingStyle.Left, .Width = 250}
         Me.mainAccordion = New DevExpress.XtraBars.Navigation.AccordionControl() With {.Dock = DockStyle.Fill}
-        Me.MainDockPanel.Controls.Add(Me.mainAccordion)
         Me.mainDockManager.RootPanels.Add(Me.MainDockPanel)
         Me.MainGrid = New DevExpress.XtraGrid.GridControl() With {.Dock = DockStyle.Fill}
         Me.mainView = New DevExpress.XtraGrid.Views.Grid.GridView()
@@ -124,6 +123,8 @@ Partial NotInheritable Class MainForm3
         Me.MainGrid.MainView = Me.mainView
         Me.MainGrid.ViewCollection.Add(Me.DetailView)
         Me.selectorEdit = New DevExpress.XtraEditors.CheckedComboBoxEdit() With {.Dock = DockStyle.Top}
+        Me.MainDockPanel.Controls.Add(Me.MainGrid)
+        Me.MainDockPanel.Controls.Add(Me.selectorEdit)
         Me.menuBarManager = New DevExpress.XtraBars.BarManager(Me.Components) With {.Form = Me}
         Me.ActionsPopupMenu = New DevExpress.XtraBars.PopupMenu(Me.menuBarManager)
         Me.menuGroup = New DevExpress.XtraBars.Ribbon.RadialMenu(Me.Components)
@@ -131,7 +132,6 @@ Partial NotInheritable Class MainForm3
         Me.recordsSubMenu = New DevExpress.XtraBars.BarSubItem() With {.Name = "recordsSubMenu"}
         Me.primaryBarItem = New DevExpress.XtraBars.BarButtonItem() With {.Caption = "Yeni"}
         Me.secondaryBarItem = New DevExpress.XtraBars.BarButtonItem() With {.Caption = "Düzenle"}
-        Me.ActionsPopupMenu.AddItems(New DevExpress.XtraBars.BarItem() {Me.ReportsSubItem, Me.recordsSubMenu, Me.primaryBarItem, Me.secondaryBarItem})
         Me.ExportIcon1 = New DevExpress.XtraBars.BarButtonItem()
         Me.ExportIcon2 = New DevExpress.XtraBars.BarButtonItem()
         Me.ExportIcon3 = New DevExpress.XtraBars.BarButtonItem()
@@ -152,6 +152,7 @@ Partial NotInheritable Class MainForm3
         Me.moduleBarItem12 = New DevExpress.XtraBars.BarButtonItem()
         Me.moduleBarItem13 = New DevExpress.XtraBars.BarButtonItem()
         Me.moduleBarItem14 = New DevExpress.XtraBars.BarButtonItem()
+        Me.ActionsPopupMenu.AddItems(New DevExpress.XtraBars.BarItem() {Me.ReportsSubItem, Me.recordsSubMenu, Me.primaryBarItem, Me.secondaryBarItem, Me.moduleBarItem1, Me.moduleBarItem2, Me.moduleBarItem3, Me.moduleBarItem4, Me.moduleBarItem5, Me.moduleBarItem6, Me.moduleBarItem7, Me.moduleBarItem8, Me.moduleBarItem9, Me.moduleBarItem10, Me.moduleBarItem11, Me.moduleBarItem12, Me.moduleBarItem13, Me.moduleBarItem14})
         Me.menuBarManager.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me.ReportsSubItem, Me.recordsSubMenu, Me.primaryBarItem, Me.secondaryBarItem, Me.moduleBarItem1, Me.moduleBarItem2, Me.moduleBarItem3, Me.moduleBarItem4, Me.moduleBarItem5, Me.moduleBarItem6, Me.moduleBarItem7, Me.moduleBarItem8, Me.moduleBarItem9, Me.moduleBarItem10, Me.moduleBarItem11, Me.moduleBarItem12, Me.moduleBarItem13, Me.moduleBarItem14})
         Me.dockPanelsMenu = New System.Windows.Forms.ContextMenuStrip(Me.Components)
         Me.optionsMenu = New System.Windows.Forms.ContextMenuStrip(Me.Components)
@@ -273,8 +274,7 @@ Partial NotInheritable Class MainForm3
         Me.documentHost = New DevExpress.XtraEditors.PanelControl() With {.Dock = DockStyle.Fill}
         Me.documentTabs = New DevExpress.XtraTab.XtraTabControl() With {.Dock = DockStyle.Fill}
         Me.documentHost.Controls.Add(Me.documentTabs)
-        Me.MainDockPanel.Controls.Add(Me.documentHost)
-        Me.contextMenu = Me.ActionsPopupMenu
+        Me.contextMenu = New DevExpress.XtraBars.PopupMenu(Me.menuBarManager)
         Me.itemPopupMenu = Me.ActionsPopupMenu
         Me.gridContextMenu = Me.ActionsPopupMenu
         Me.actionsSubMenu = Me.ReportsSubItem
@@ -293,9 +293,7 @@ Partial NotInheritable Class MainForm3
         Me.AccordionControl = Me.mainAccordion
         Me.MainGrid.ContextMenuStrip = Me.dockPanelsMenu
         Me.mainAccordion.ContextMenuStrip = Me.optionsMenu
-        Me.Controls.Add(Me.MainGrid)
-        Me.Controls.Add(Me.selectorEdit)
-        Me.Controls.AddRange(New Control() {Me.panel01, Me.panel02, Me.panel03, Me.panel04, Me.panel05, Me.panel06, Me.panel07, Me.panel08, Me.panel09, Me.panel10, Me.panel11, Me.panel12, Me.panel13, Me.panel14})
+        Me.Controls.Add(Me.mainAccordion)
         Me.Controls.Add(Me.MainDockPanel)
         Me.ClientSize = New System.Drawing.Size(1000, 600)
         AddHandler Me.Load, AddressOf Me.OnFormLoad

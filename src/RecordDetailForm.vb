@@ -1,6 +1,4 @@
-' Detail of one YIBF_BILGILERI row (SIRA_NO in Tag) in the active firm database, opened from BuildingInfoForm.
-Imports System.Data.OleDb
-
+' Detail of one YIBF_BILGILERI row (SIRA_NO in Tag), read from the firm database that BuildingInfoForm set in ExportContext.AktifBaglanti.
 Public Class RecordDetailForm
     Inherits DevExpress.XtraEditors.XtraForm
     Friend WithEvents RecordGrid As New DevExpress.XtraGrid.GridControl With {.Dock = DockStyle.Fill}
@@ -11,11 +9,7 @@ Public Class RecordDetailForm
     End Sub
 
     Private Sub RecordDetailForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
-        Dim Tablo As New DataTable
-        Using Baglanti As New OleDbConnection(ExportContext.AktifBaglanti), Komut As New OleDbCommand("Select * From YIBF_BILGILERI Where SIRA_NO=?", Baglanti)
-            Komut.Parameters.AddWithValue("SIRA_NO", Val(Tag))
-            Call New OleDbDataAdapter(Komut).Fill(Tablo)
-        End Using
-        RecordGrid.DataSource = Tablo
+        ' Read as BuildingInfoForm's search reads each firm: through QueryTable with the OLE DB kind, which adds the provider.
+        RecordGrid.DataSource = AppStartup.QueryTable("Select * From YIBF_BILGILERI Where SIRA_NO=" & Val(Tag), CommandKind.DbConnection.OleDb, ExportContext.AktifBaglanti, 0)
     End Sub
 End Class
