@@ -126,8 +126,8 @@ Partial NotInheritable Class MainForm3
         Me.MainDockPanel.Controls.Add(Me.MainGrid)
         Me.MainDockPanel.Controls.Add(Me.selectorEdit)
         Me.menuBarManager = New DevExpress.XtraBars.BarManager(Me.Components) With {.Form = Me}
-        Me.ActionsPopupMenu = New DevExpress.XtraBars.PopupMenu(Me.menuBarManager)
-        Me.menuGroup = New DevExpress.XtraBars.Ribbon.RadialMenu(Me.Components)
+        Me.menuGroup = New DevExpress.XtraBars.Ribbon.RadialMenu(Me.Components) With {.Manager = Me.menuBarManager}
+        Me.ActionsPopupMenu = Me.menuGroup
         Me.ReportsSubItem = New DevExpress.XtraBars.BarSubItem() With {.Name = "ReportsSubItem", .Caption = "Raporlar"}
         Me.recordsSubMenu = New DevExpress.XtraBars.BarSubItem() With {.Name = "recordsSubMenu"}
         Me.primaryBarItem = New DevExpress.XtraBars.BarButtonItem() With {.Caption = "Yeni"}
