@@ -25,6 +25,11 @@ Namespace Global
             Try
                 Dim file As String = Path.Combine(LayoutFolder, key & "." & CStr(view.Name) & ".xml")
                 Dim done As Boolean
+                ' The layout the view has before a restore is its default, which Grid_DefaultLayoutYukle brings back.
+                If restore Then
+                    Directory.CreateDirectory(LayoutFolder)
+                    view.SaveLayoutToXml(Path.ChangeExtension(file, ".default.xml"))
+                End If
                 If restore AndAlso IO.File.Exists(file) Then
                     view.RestoreLayoutFromXml(file)
                     done = True
@@ -61,7 +66,14 @@ Namespace Global
         End Function
 
         Public Shared Function Grid_DefaultLayoutYukle(view As Object, key As String, Optional restore As Boolean = True, Optional save As Boolean = False, Optional kind As LayoutKind = LayoutKind.Xml) As Boolean
-            Return ApplyLayout(view, key, restore, save, kind)
+            Try
+                Dim file As String = Path.Combine(LayoutFolder, key & "." & CStr(view.Name) & ".default.xml")
+                If Not (restore AndAlso IO.File.Exists(file)) Then Return False
+                view.RestoreLayoutFromXml(file)
+                Return True
+            Catch ex As Exception
+                Return False
+            End Try
         End Function
 
         Public Shared Function ApplyBars(view As Object, key As String, Optional restore As Boolean = True, Optional save As Boolean = False, Optional kind As LayoutKind = LayoutKind.Xml) As Boolean
@@ -84,8 +96,8 @@ Namespace Global
             Return ApplyLayout(view, key, restore, save, kind)
         End Function
 
-        Public Shared Function Validate(view As Object, key As String, Optional restore As Boolean = True, Optional save As Boolean = False, Optional kind As LayoutKind = LayoutKind.Xml) As Boolean
-            Return ApplyLayout(view, key, restore, save, kind)
+        Public Shared Function Validate(view As Object, Optional title As String = "") As Boolean
+            Return PrintGrid(view, title)
         End Function
 
         Public Shared Function CheckInput(view As Object, key As String, Optional restore As Boolean = True, Optional save As Boolean = False, Optional kind As LayoutKind = LayoutKind.Xml) As Boolean

@@ -26,7 +26,7 @@ Public Class CommandKind
         fisBaslik
         GirenVeri
         YPDS3
-        YPDS7
+        YPDS7 = Integer.MaxValue
     End Enum
 
     Public Enum ImportMode
@@ -263,7 +263,7 @@ Public Class CommandKind
     End Function
 
     Public Shared Function FormatDate(field As String, startDate As Date, endDate As Date, Optional wholeDays As Boolean = True, Optional pattern As String = "") As String
-        Return DateFilter(field, startDate, endDate, wholeDays, pattern)
+        Return AdjustDate(field, startDate, endDate, wholeDays, pattern)
     End Function
 
     Public Shared Function FormatValue(value As Object) As String
@@ -298,7 +298,12 @@ Public Class CommandKind
         Return FormatDate(value, pattern)
     End Function
 
-    Public Shared Function DateFilter(field As String, startDate As Date, endDate As Date, Optional wholeDays As Boolean = True, Optional pattern As String = "") As String
+    Public Shared Function DateFilter(field As String, startDate As Date, endDate As Date, Optional wholeDays As Boolean = True, Optional leadIn As String = "") As String
+        Dim filter As String = AdjustDate(field, startDate, endDate, wholeDays, "")
+        Return If(filter = "", "", leadIn & filter)
+    End Function
+
+    Public Shared Function AdjustDate(field As String, startDate As Date, endDate As Date, Optional wholeDays As Boolean = True, Optional pattern As String = "") As String
         If pattern = "" Then pattern = "yyyyMMdd HH:mm:ss"
         Dim parts As New List(Of String)
         If startDate <> Date.MinValue Then parts.Add(field & " >= '" & FormatDate(If(wholeDays, startDate.Date, startDate), pattern) & "'")
@@ -306,44 +311,40 @@ Public Class CommandKind
         Return String.Join(" AND ", parts)
     End Function
 
-    Public Shared Function AdjustDate(field As String, startDate As Date, endDate As Date, Optional wholeDays As Boolean = True, Optional pattern As String = "") As String
-        Return DateFilter(field, startDate, endDate, wholeDays, pattern)
-    End Function
-
     Public Shared Function BuildPeriodFilter(field As String, startDate As Date, endDate As Date, Optional wholeDays As Boolean = True, Optional pattern As String = "") As String
-        Return DateFilter(field, startDate, endDate, wholeDays, pattern)
+        Return AdjustDate(field, startDate, endDate, wholeDays, pattern)
     End Function
 
     Public Shared Function BuildDateRange(field As String, startDate As Date, endDate As Date, Optional wholeDays As Boolean = True, Optional pattern As String = "") As String
-        Return DateFilter(field, startDate, endDate, wholeDays, pattern)
+        Return AdjustDate(field, startDate, endDate, wholeDays, pattern)
     End Function
 
     Public Shared Function DateRangeCondition(field As String, startDate As Date, endDate As Date, Optional wholeDays As Boolean = True, Optional pattern As String = "") As String
-        Return DateFilter(field, startDate, endDate, wholeDays, pattern)
+        Return AdjustDate(field, startDate, endDate, wholeDays, pattern)
     End Function
 
     Public Shared Function BuildClause(field As String, startDate As Date, endDate As Date, Optional wholeDays As Boolean = True, Optional pattern As String = "") As String
-        Return DateFilter(field, startDate, endDate, wholeDays, pattern)
+        Return AdjustDate(field, startDate, endDate, wholeDays, pattern)
     End Function
 
     Public Shared Function BuildFilter(field As String, startDate As Date, endDate As Date, Optional wholeDays As Boolean = True, Optional pattern As String = "") As String
-        Return DateFilter(field, startDate, endDate, wholeDays, pattern)
+        Return AdjustDate(field, startDate, endDate, wholeDays, pattern)
     End Function
 
     Public Shared Function FormatRange(field As String, startDate As Date, endDate As Date, Optional wholeDays As Boolean = True, Optional pattern As String = "") As String
-        Return DateFilter(field, startDate, endDate, wholeDays, pattern)
+        Return AdjustDate(field, startDate, endDate, wholeDays, pattern)
     End Function
 
     Public Shared Function BuildDateFilter(field As String, startDate As Date, endDate As Date, Optional wholeDays As Boolean = True, Optional pattern As String = "") As String
-        Return DateFilter(field, startDate, endDate, wholeDays, pattern)
+        Return AdjustDate(field, startDate, endDate, wholeDays, pattern)
     End Function
 
     Public Shared Function BuildRange(field As String, startDate As Date, endDate As Date, Optional wholeDays As Boolean = True, Optional pattern As String = "") As String
-        Return DateFilter(field, startDate, endDate, wholeDays, pattern)
+        Return AdjustDate(field, startDate, endDate, wholeDays, pattern)
     End Function
 
     Public Shared Function DateRangeFilter(field As String, startDate As Date, endDate As Date, Optional wholeDays As Boolean = True, Optional pattern As String = "") As String
-        Return DateFilter(field, startDate, endDate, wholeDays, pattern)
+        Return AdjustDate(field, startDate, endDate, wholeDays, pattern)
     End Function
 
     Public Shared Function CleanText(value As String) As String

@@ -1,5 +1,5 @@
 Friend NotInheritable Class InstanceHolder108
     Public Shared Sub Invoke(edit As Object, value As Object)
-        edit.EditValue = value
+        edit.DisplayMember = value
     End Sub
 End Class

@@ -2,7 +2,13 @@ Friend NotInheritable Class ProtectedHolder32
     Public Shared Sub [Call](control As Control)
         control.BringToFront()
     End Sub
+    Public Shared Sub [Call](timer As Timer)
+        timer.Stop()
+    End Sub
     Public Shared Sub Run(control As Control)
         control.BringToFront()
+    End Sub
+    Public Shared Sub Run(timer As Timer)
+        timer.Stop()
     End Sub
 End Class

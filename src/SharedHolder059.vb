@@ -1,5 +1,5 @@
 Friend NotInheritable Class SharedHolder059
     Friend Shared Sub Invoke(images As Object, image As Image)
-        images.Add(image)
+        images.Remove(image)
     End Sub
 End Class

@@ -1,10 +1,10 @@
 Imports DevExpress.XtraBars
 
 Friend NotInheritable Class Talon
-    Friend Shared Sub Apply(item As BarItem, hint As String)
-        item.Hint = hint
+    Friend Shared Sub Apply(item As BarItem, tag As String)
+        item.Tag = tag
     End Sub
-    Friend Shared Sub SetHint(item As BarItem, hint As String)
-        item.Hint = hint
+    Friend Shared Sub SetHint(item As BarItem, tag As String)
+        item.Tag = tag
     End Sub
 End Class

@@ -1,5 +1,5 @@
 Friend NotInheritable Class ValueSetter
-    Friend Shared Sub Run(target As Control, text As String)
-        target.Text = text
+    Friend Shared Sub Run(target As Object, text As String)
+        target.Tag = text
     End Sub
 End Class

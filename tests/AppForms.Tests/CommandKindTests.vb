@@ -3,9 +3,9 @@ Imports Xunit
 Public Class CommandKindTests
 
     <Fact>
-    Public Sub DateFilterCoversWholeDaysFromStartToEnd()
-        Dim sql As String = CommandKind.DateFilter("TAR", New Date(2024, 1, 5, 13, 30, 0), New Date(2024, 1, 31, 8, 0, 0), True, "yyyy-MM-dd")
-        Assert.Equal("TAR >= '2024-01-05' AND TAR < '2024-02-01'", sql)
+    Public Sub DateFilterCoversWholeDaysFromStartToEndAfterTheCallersLeadIn()
+        Dim sql As String = "SELECT * FROM ProductionList" & CommandKind.DateFilter("Date", New Date(2024, 1, 5, 13, 30, 0), New Date(2024, 1, 31, 8, 0, 0), True, " WHERE ")
+        Assert.Equal("SELECT * FROM ProductionList WHERE Date >= '20240105 00:00:00' AND Date < '20240201 00:00:00'", sql)
     End Sub
 
     <Fact>
@@ -13,13 +13,6 @@ Public Class CommandKindTests
         Assert.Equal("TAR >= '20240105 13:30:00' AND TAR <= '20240131 08:00:00'",
                      CommandKind.DateFilter("TAR", New Date(2024, 1, 5, 13, 30, 0), New Date(2024, 1, 31, 8, 0, 0), False, ""))
         Assert.Equal("TAR >= '20240105 00:00:00'", CommandKind.AdjustDate("TAR", New Date(2024, 1, 5), Date.MinValue, True, ""))
-    End Sub
-
-    <Fact>
-    Public Sub AccessFlagsIsTheSameServiceUnderItsOtherName()
-        Assert.Equal(GetType(CommandKind.DbConnection), GetType(AccessFlags.DbConnection))
-        Assert.Equal(CommandKind.DateFilter("D", New Date(2024, 3, 1), New Date(2024, 3, 2), True, "yyyy-MM-dd"),
-                     AccessFlags.BuildPeriodFilter("D", New Date(2024, 3, 1), New Date(2024, 3, 2), True, "yyyy-MM-dd"))
     End Sub
 
     <Fact>

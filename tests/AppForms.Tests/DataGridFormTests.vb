@@ -27,7 +27,7 @@ Public Class DataGridFormTests
             Using form As New DataGridForm("Pasif")
                 Dim column = form.gridView1.Columns.AddVisible("AdiSoyadi", "Adı Soyadı")
                 column.Width = 120
-                AccessChecker.ApplyLayout(form.gridView1, form.Name & "Pasif", False, True)
+                AccessChecker.ApplyLayout(form.gridView1, form.Name & "Pasif", True, False)
                 column.Width = 40
                 Using OnDialog(Sub(dialog)
                                    dialog.CmdDefaultYukle.PerformClick()
