@@ -147,8 +147,8 @@ Partial Public NotInheritable Class ImportForm2
     End Sub
 
     ''' <summary>
-    ''' When the status text already equals the stored string, the control is shown and
-    ''' refreshed. Otherwise the text is set, so a later change can take the first branch.
+    ''' When the status timer's tag already equals the stored string, the timer is enabled and
+    ''' started. Otherwise the tag is set, so a later change can take the first branch.
     ''' </summary>
     Private Sub OnPanelChanged(sender As Object, e As EventArgs)
         Sable.Invoke(ResourceStrings2.GetString2(470885))

@@ -22,9 +22,8 @@ Partial Public NotInheritable Class ImportForm2
 
     Private components As System.ComponentModel.IContainer
     ' Names the code gives the timers: the step timer, the three whose intervals the licence check
-    ' sets, and the same three that ApplyLayout stops; Object, so each proxy call binds to the member
-    ' that takes a timer.
-    Private ProductForm, infoLabel1, infoLabel2, infoLabel3, firstSection, secondSection, thirdSection As Object
+    ' sets, and the same three that ApplyLayout stops.
+    Private ProductForm, infoLabel1, infoLabel2, infoLabel3, firstSection, secondSection, thirdSection As System.Windows.Forms.Timer
     Private recordUpdated As Boolean
     Public ReadOnly Property Parameters As DevExpress.XtraGrid.Views.Grid.GridView
         Get
@@ -70,25 +69,25 @@ Partial Public NotInheritable Class ImportForm2
 
     ' The step timer under the names PageScraper and OnTimerTick give it: each step change stops
     ' it, sets Step and starts it again with the step's interval.
-    Public ReadOnly Property NextButton As Object
+    Public ReadOnly Property NextButton As System.Windows.Forms.Timer
         Get
             Return Timer1
         End Get
     End Property
 
-    Public ReadOnly Property ImportButton As Object
+    Public ReadOnly Property ImportButton As System.Windows.Forms.Timer
         Get
             Return Timer1
         End Get
     End Property
 
-    Public ReadOnly Property StatusControl As Object
+    Public ReadOnly Property StatusControl As System.Windows.Forms.Timer
         Get
             Return Timer1
         End Get
     End Property
 
-    Public ReadOnly Property Indicator As Object
+    Public ReadOnly Property Indicator As System.Windows.Forms.Timer
         Get
             Return Timer1
         End Get

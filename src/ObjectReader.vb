@@ -11,7 +11,7 @@ Friend NotInheritable Class ObjectReader
     Public Shared Function Resolve(control As Control) As Object
         Return control.Tag
     End Function
-    Public Shared Function ReadValue(edit As Object) As Object
-        Return edit.EditValue
+    Public Shared Function ReadValue(control As Control) As Object
+        Return control.Tag
     End Function
 End Class

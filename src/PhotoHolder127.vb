@@ -1,12 +1,6 @@
 Friend NotInheritable Class PhotoHolder127
-    Public Shared Sub [Call](control As Control, value As Boolean)
-        control.Visible = value
-    End Sub
     Public Shared Sub [Call](timer As Timer, value As Boolean)
         timer.Enabled = value
-    End Sub
-    Public Shared Sub Run(control As Control, value As Boolean)
-        control.Visible = value
     End Sub
     Public Shared Sub Run(timer As Timer, value As Boolean)
         timer.Enabled = value
@@ -14,23 +8,11 @@ Friend NotInheritable Class PhotoHolder127
     Public Shared Sub SetEnabled(timer As Timer, value As Boolean)
         timer.Enabled = value
     End Sub
-    Public Shared Sub SetEnabled(control As Control, value As Boolean)
-        control.Visible = value
-    End Sub
-    Public Shared Sub SetVisible(control As Control, value As Boolean)
-        control.Visible = value
-    End Sub
     Public Shared Sub SetVisible(timer As Timer, value As Boolean)
         timer.Enabled = value
     End Sub
-    Public Shared Sub ApplyFlag(control As Control, value As Boolean)
-        control.Visible = value
-    End Sub
     Public Shared Sub ApplyFlag(timer As Timer, value As Boolean)
         timer.Enabled = value
-    End Sub
-    Public Shared Sub Apply(control As Control, value As Boolean)
-        control.Visible = value
     End Sub
     Public Shared Sub Apply(timer As Timer, value As Boolean)
         timer.Enabled = value

@@ -1,12 +1,6 @@
 Friend NotInheritable Class PrinterQueues
-    Public Shared Sub [Call](control As Control)
-        control.Refresh()
-    End Sub
     Public Shared Sub [Call](timer As Timer)
         timer.Start()
-    End Sub
-    Public Shared Sub Run(control As Control)
-        control.Refresh()
     End Sub
     Public Shared Sub Run(timer As Timer)
         timer.Start()
@@ -14,20 +8,11 @@ Friend NotInheritable Class PrinterQueues
     Public Shared Sub Start(timer As Timer)
         timer.Start()
     End Sub
-    Public Shared Sub Refresh(control As Control)
-        control.Refresh()
-    End Sub
     Public Shared Sub Refresh(timer As Timer)
         timer.Start()
     End Sub
-    Public Shared Sub Present(control As Control)
-        control.Refresh()
-    End Sub
     Public Shared Sub Present(timer As Timer)
         timer.Start()
-    End Sub
-    Public Shared Sub Apply(control As Control)
-        control.Refresh()
     End Sub
     Public Shared Sub Apply(timer As Timer)
         timer.Start()

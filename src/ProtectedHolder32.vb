@@ -1,12 +1,6 @@
 Friend NotInheritable Class ProtectedHolder32
-    Public Shared Sub [Call](control As Control)
-        control.BringToFront()
-    End Sub
     Public Shared Sub [Call](timer As Timer)
         timer.Stop()
-    End Sub
-    Public Shared Sub Run(control As Control)
-        control.BringToFront()
     End Sub
     Public Shared Sub Run(timer As Timer)
         timer.Stop()

@@ -2,35 +2,17 @@ Friend NotInheritable Class ProtectedInstanceHolder037
     Public Shared Sub SetPosition(bar As DevExpress.XtraEditors.ProgressBarControl, position As Integer)
         bar.Position = position
     End Sub
-    Public Shared Sub SetPosition(timer As Timer, interval As Integer)
-        timer.Interval = interval
-    End Sub
-    Public Shared Sub [Call](control As Control, value As Integer)
-        control.Top = value
-    End Sub
     Public Shared Sub [Call](timer As Timer, interval As Integer)
         timer.Interval = interval
     End Sub
     Public Shared Sub SetInterval(timer As Timer, interval As Integer)
         timer.Interval = interval
     End Sub
-    Public Shared Sub SetValue(bar As DevExpress.XtraEditors.ProgressBarControl, position As Integer)
-        bar.Position = position
-    End Sub
-    Public Shared Sub SetValue(control As Control, value As Integer)
-        control.Top = value
-    End Sub
     Public Shared Sub SetValue(timer As Timer, interval As Integer)
         timer.Interval = interval
     End Sub
-    Public Shared Sub ApplyState(control As Control, value As Integer)
-        control.Top = value
-    End Sub
     Public Shared Sub ApplyState(timer As Timer, interval As Integer)
         timer.Interval = interval
-    End Sub
-    Public Shared Sub Apply(control As Control, value As Integer)
-        control.Top = value
     End Sub
     Public Shared Sub Apply(timer As Timer, interval As Integer)
         timer.Interval = interval
