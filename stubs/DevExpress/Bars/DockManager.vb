@@ -27,6 +27,12 @@ Namespace DevExpress.XtraBars.Docking
             RaiseEvent EndSizing(Me, e)
         End Sub
 
+        Public Sub SaveLayoutToXml(xmlFile As String)
+            Dim panels = RootPanels.Concat(AutoHideContainers.SelectMany(Function(c) c.Controls.OfType(Of DockPanel)()))
+            Dim root As New XElement("Panels", panels.Select(Function(p) New XElement("Panel", New XAttribute("Name", p.Name), New XAttribute("Dock", p.Dock.ToString()), New XAttribute("Width", p.Width), New XAttribute("Height", p.Height), New XAttribute("Visibility", p.Visibility.ToString()))))
+            root.Save(xmlFile)
+        End Sub
+
         Public Sub RestoreLayoutFromXml(xmlFile As String)
             Dim panels = RootPanels.Concat(AutoHideContainers.SelectMany(Function(c) c.Controls.OfType(Of DockPanel)())).ToList()
             For Each e In XDocument.Load(xmlFile).Descendants("Panel")
