@@ -29,7 +29,8 @@ Partial Public NotInheritable Class ComponentHostForm
     Friend WithEvents BarEditItem1 As DevExpress.XtraBars.BarEditItem
     Friend WithEvents RepositoryItemGridLookUpEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemGridLookUpEdit
     Friend WithEvents RepositoryItemEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
-    Friend WithEvents PopupMenu1, PopupMenu2 As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents PopupMenu1 As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents PopupMenu2 As DevExpress.XtraBars.Ribbon.RadialMenu
     Friend WithEvents BarItem_Kaydet, BarItem_Düzenle, BarItem_Sil, BarItem_Birleştir, BarItem_Yazdırma_Listesi, BarItem_Fiş_Bas, BarItem_Kapat, BarItem_Tablolar_Arası_Aktar, BarItem_Temizle, BarItem_Yedekleri_Listele, BarItem_Kategori_Toplu_Güncelle, BarItem_Üretici_Toplu_Güncelle, BarItem_DövizliBirim_Toplu_Güncelle, BarItem_PazaryeriSatisTuru_Toplu_Güncelle As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents RibbonControl1 As DevExpress.XtraBars.Ribbon.RibbonControl
     Private PeriodEdit As Control
@@ -40,26 +41,21 @@ Partial Public NotInheritable Class ComponentHostForm
     Private Sec_gridView1, AccountGroupView, FormContext As DevExpress.XtraGrid.Views.Grid.GridView
 
     Private Sub JoinControls()
-        Me.QuickRadialMenu = New DevExpress.XtraBars.Ribbon.RadialMenu(Me._components)
         Me.RibbonControl1 = New DevExpress.XtraBars.Ribbon.RibbonControl()
-        Me.BarItem_Kaydet = New DevExpress.XtraBars.BarButtonItem() With {.Caption = "Kaydet"}
-        Me.BarItem_Düzenle = New DevExpress.XtraBars.BarButtonItem() With {.Caption = "Düzenle"}
-        Me.BarItem_Sil = New DevExpress.XtraBars.BarButtonItem() With {.Caption = "Sil"}
-        Me.BarItem_Birleştir = New DevExpress.XtraBars.BarButtonItem() With {.Caption = "Birleştir"}
-        Me.BarItem_Yazdırma_Listesi = New DevExpress.XtraBars.BarButtonItem() With {.Caption = "Yazdırma Listesi"}
-        Me.BarItem_Fiş_Bas = New DevExpress.XtraBars.BarButtonItem() With {.Caption = "Fiş Bas"}
-        Me.BarItem_Kapat = New DevExpress.XtraBars.BarButtonItem() With {.Caption = "Kapat"}
-        Me.BarItem_Tablolar_Arası_Aktar = New DevExpress.XtraBars.BarButtonItem() With {.Caption = "Tablolar Arası Aktar"}
-        Me.BarItem_Temizle = New DevExpress.XtraBars.BarButtonItem() With {.Caption = "Temizle"}
-        Me.BarItem_Yedekleri_Listele = New DevExpress.XtraBars.BarButtonItem() With {.Caption = "Yedekleri Listele"}
-        Me.BarItem_Kategori_Toplu_Güncelle = New DevExpress.XtraBars.BarButtonItem() With {.Caption = "Kategori Toplu Güncelle"}
-        Me.BarItem_Üretici_Toplu_Güncelle = New DevExpress.XtraBars.BarButtonItem() With {.Caption = "Üretici Toplu Güncelle"}
-        Me.BarItem_DövizliBirim_Toplu_Güncelle = New DevExpress.XtraBars.BarButtonItem() With {.Caption = "DövizliBirim Toplu Güncelle"}
-        Me.BarItem_PazaryeriSatisTuru_Toplu_Güncelle = New DevExpress.XtraBars.BarButtonItem() With {.Caption = "PazaryeriSatisTuru Toplu Güncelle"}
-        For Each item As DevExpress.XtraBars.BarButtonItem In New DevExpress.XtraBars.BarButtonItem() {BarItem_Kaydet, BarItem_Düzenle, BarItem_Sil, BarItem_Birleştir, BarItem_Yazdırma_Listesi, BarItem_Fiş_Bas, BarItem_Kapat, BarItem_Tablolar_Arası_Aktar, BarItem_Temizle, BarItem_Yedekleri_Listele, BarItem_Kategori_Toplu_Güncelle, BarItem_Üretici_Toplu_Güncelle, BarItem_DövizliBirim_Toplu_Güncelle, BarItem_PazaryeriSatisTuru_Toplu_Güncelle}
-            Me.BarManager1.Items.Add(item)
-            Me.PopupMenu1.AddItem(item)
-        Next
+        Me.BarItem_Kaydet = New DevExpress.XtraBars.BarButtonItem()
+        Me.BarItem_Düzenle = New DevExpress.XtraBars.BarButtonItem()
+        Me.BarItem_Sil = New DevExpress.XtraBars.BarButtonItem()
+        Me.BarItem_Birleştir = New DevExpress.XtraBars.BarButtonItem()
+        Me.BarItem_Yazdırma_Listesi = New DevExpress.XtraBars.BarButtonItem()
+        Me.BarItem_Fiş_Bas = New DevExpress.XtraBars.BarButtonItem()
+        Me.BarItem_Kapat = New DevExpress.XtraBars.BarButtonItem()
+        Me.BarItem_Tablolar_Arası_Aktar = New DevExpress.XtraBars.BarButtonItem()
+        Me.BarItem_Temizle = New DevExpress.XtraBars.BarButtonItem()
+        Me.BarItem_Yedekleri_Listele = New DevExpress.XtraBars.BarButtonItem()
+        Me.BarItem_Kategori_Toplu_Güncelle = New DevExpress.XtraBars.BarButtonItem()
+        Me.BarItem_Üretici_Toplu_Güncelle = New DevExpress.XtraBars.BarButtonItem()
+        Me.BarItem_DövizliBirim_Toplu_Güncelle = New DevExpress.XtraBars.BarButtonItem()
+        Me.BarItem_PazaryeriSatisTuru_Toplu_Güncelle = New DevExpress.XtraBars.BarButtonItem()
         Me.StartDateEdit = Me.DateEdit1
         Me.EndDateEdit = Me.DateEdit2
         Me.FilterGroup = Me.GroupControl1
@@ -67,10 +63,11 @@ Partial Public NotInheritable Class ComponentHostForm
         Me.PeriodLabel = Me.LabelControl1
         Me.TitleLabel = Me.GroupControl2
         Me.ContextMenu = Me.PopupMenu1
+        Me.QuickRadialMenu = Me.PopupMenu2
         Me.ExportPopupMenu = Me.PopupMenu1
-        Me.HostComponent = Me.PopupMenu1
-        Me.SplashScreenManager1 = Me.PopupMenu1
-        Me.GridPopupMenu = Me.PopupMenu1
+        Me.HostComponent = Me.PopupMenu2
+        Me.SplashScreenManager1 = Me.PopupMenu2
+        Me.GridPopupMenu = Me.PopupMenu2
         Me.btn_ekle_menu = Me.BarSubItem1
         Me.btn_ekle_sube = Me.BarSubItem2
         Me.ExportSubItem = Me.BarSubItem3
@@ -95,7 +92,7 @@ Partial Public NotInheritable Class ComponentHostForm
     End Sub
 
     Private Sub LoadGridData()
-        InstanceHolder013.Invoke(GridControl1, AppStartup.QueryTable(_dataSourceName))
+        Throw New NotSupportedException("ComponentHostForm.LoadGridData: the query that loads the grid from _dataSourceName between StartDateEdit and EndDateEdit is not part of the source.")
     End Sub
 
     Private Sub YDU_LAYOUT_SAVE(key As String, ribbon As Boolean, xml As Boolean)

@@ -1,5 +1,5 @@
 Friend NotInheritable Class InstanceHolder142
-    Public Shared Function Create(container As System.ComponentModel.IContainer) As DevExpress.XtraBars.PopupMenu
-        Return New DevExpress.XtraBars.PopupMenu(container)
+    Public Shared Function Create(container As System.ComponentModel.IContainer) As DevExpress.XtraBars.Ribbon.RadialMenu
+        Return New DevExpress.XtraBars.Ribbon.RadialMenu(container)
     End Function
 End Class

@@ -1,51 +1,55 @@
-' The program's own encryption of the keys and passwords it stores: AES with a key derived from the key text (Base64 text).
+' The program's own encryption of the keys and passwords it stores. Each name runs the same keyed reflection of
+' letters and digits, which is its own inverse: PageScraper.17 reads with Transform the column that ActivationForm
+' writes with Encrypt, and PersonnelEditForm saves with Transform the column that it reads back with BuildText.
 Imports System.Security.Cryptography
 Imports System.Text
 
 Public NotInheritable Class MessageShower
 
     Public Shared Function Encrypt(text As String, key As String) As String
-        Return Crypt(text, key, True)
+        Return Crypt(text, key)
     End Function
 
     Public Shared Function Encode(text As String, key As String) As String
-        Return Crypt(text, key, True)
+        Return Crypt(text, key)
     End Function
 
     Public Shared Function ReplaceText(text As String, key As String) As String
-        Return Crypt(text, key, True)
+        Return Crypt(text, key)
     End Function
 
     Public Shared Function Combine(text As String, key As String) As String
-        Return Crypt(text, key, True)
+        Return Crypt(text, key)
     End Function
 
     Public Shared Function Apply(text As String, key As String) As String
-        Return Crypt(text, key, True)
+        Return Crypt(text, key)
     End Function
 
     Public Shared Function Decrypt(text As String, key As String) As String
-        Return Crypt(text, key, False)
+        Return Crypt(text, key)
     End Function
 
     Public Shared Function Transform(text As String, key As String) As String
-        Return Crypt(text, key, False)
+        Return Crypt(text, key)
     End Function
 
     Public Shared Function BuildText(text As String, key As String) As String
-        Return Crypt(text, key, False)
+        Return Crypt(text, key)
     End Function
 
-    Private Shared Function Crypt(text As String, key As String, forward As Boolean) As String
+    Private Const Letters As String = "ABCDEFGHIJKLMNOPQRSTUVWXYZabcdefghijklmnopqrstuvwxyz0123456789"
+
+    Private Shared Function Crypt(text As String, key As String) As String
         If String.IsNullOrEmpty(text) Then Return ""
-        Using cipher As Aes = Aes.Create(), derived As New Rfc2898DeriveBytes(key, Encoding.UTF8.GetBytes("MessageShower"), 1000)
-            cipher.Key = derived.GetBytes(32)
-            cipher.IV = derived.GetBytes(16)
-            Using worker As ICryptoTransform = If(forward, cipher.CreateEncryptor(), cipher.CreateDecryptor())
-                Dim data As Byte() = If(forward, Encoding.UTF8.GetBytes(text), Convert.FromBase64String(text))
-                Dim result As Byte() = worker.TransformFinalBlock(data, 0, data.Length)
-                Return If(forward, Convert.ToBase64String(result), Encoding.UTF8.GetString(result))
-            End Using
+        Using derived As New Rfc2898DeriveBytes(key, Encoding.UTF8.GetBytes("MessageShower"), 1000)
+            Dim stream As Byte() = derived.GetBytes(text.Length)
+            Dim result As Char() = text.ToCharArray()
+            For i As Integer = 0 To result.Length - 1
+                Dim p As Integer = Letters.IndexOf(result(i))
+                If p >= 0 Then result(i) = Letters((stream(i) - p + Letters.Length) Mod Letters.Length)
+            Next
+            Return New String(result)
         End Using
     End Function
 End Class

@@ -579,7 +579,7 @@ Partial Public Class PersonnelEditForm
         Me.Edit05 = Me.EditorRow5
         Me.Edit06 = Me.EditorRow6
         Me.Edit07 = Me.EditorRow7
-        Me.Edit08 = Me.EditorRow8
+        Me.Edit08 = Me.EditorRow15
         Me.Edit09 = Me.EditorRow9
         Me.Edit10 = Me.EditorRow10
         Me.Edit11 = Me.EditorRow11
@@ -593,7 +593,7 @@ Partial Public Class PersonnelEditForm
         Me.DetailLookUpEdit = Me.RepositoryItemSearchLookUpEdit7
         Me.CheckEdit1 = Me.MenuItem36
         Me.CheckEdit2 = Me.MenuItem35
-        Me.DeleteButton = Me.SimpleButton4
+        Me.DeleteButton = Me.MenuItem36
         Me.CloseButton = Me.SimpleButton2
         Me.InputDialog = Me.XtraOpenFileDialog1
         AddHandler Me.Load, AddressOf Me.ValidateInput

@@ -22,6 +22,6 @@ Partial Class PersonnelEditForm
     Friend WithEvents PrintButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents DateRepositoryEdit As DevExpress.XtraEditors.Repository.RepositoryItemDateEdit
     Friend WithEvents IdentityRepositoryEdit As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
-    Friend WithEvents DeleteButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents DeleteButton As System.Windows.Forms.ToolStripMenuItem
 
 End Class

@@ -8,6 +8,7 @@ Public Class MessageShowerTests
         Assert.NotEqual("gizli-Şifre 123", stored)
         Assert.Equal("gizli-Şifre 123", MessageShower.Decrypt(stored, "anahtar"))
         Assert.Equal("gizli-Şifre 123", MessageShower.Transform(MessageShower.Encode("gizli-Şifre 123", "k2"), "k2"))
+        Assert.Equal("gizli-Şifre 123", MessageShower.BuildText(MessageShower.Transform("gizli-Şifre 123", "k3"), "k3"))
         Assert.Equal("", MessageShower.Decrypt("", "anahtar"))
     End Sub
 
