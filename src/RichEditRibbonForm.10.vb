@@ -84,10 +84,10 @@ Partial Class RichEditRibbonForm
         End If
     End Sub
     Private Function FindFieldNames(text As String) As String()
-        Return text.Split(New Char() {" "c, ControlChars.Tab, ControlChars.Cr, ControlChars.Lf}, StringSplitOptions.RemoveEmptyEntries).Distinct().ToArray()
+        Return System.Text.RegularExpressions.Regex.Matches(text, "\[[^\[\]]+\]").Cast(Of System.Text.RegularExpressions.Match)().Select(Function(m) m.Value).Distinct().ToArray()
     End Function
     Private Sub UpdateDocumentInfo(document As DevExpress.XtraRichEdit.API.Native.Document)
-        InfoStaticItem.Caption = CStr(document.Range.Length)
+        Throw New NotSupportedException("RichEditRibbonForm.UpdateDocumentInfo: what the form shows of the loaded document is not part of the source.")
     End Sub
     Private Sub FormLoadHandler(sender As Object, e As EventArgs)
         BuildReport()

@@ -116,7 +116,7 @@ Partial Public NotInheritable Class RichEditRibbonForm
         sourceName = StringTable.GetString(275372)
         Try
             ' An empty title stops the save, and the function returns its default False.
-            If txtTitle.Text = "" Then
+            If txtTitle.EditValue = "" Then
                 MsgBox(StringTable.GetString(300403), CType(EmbeddedData.ReadInt32(54136), MsgBoxStyle), SessionSettings.Value)
                 Exit Function
             End If
@@ -125,15 +125,15 @@ Partial Public NotInheritable Class RichEditRibbonForm
             content = stream.ToArray()
             ' The current record index and the quoted title are both part of the duplicate
             ' check.
-            dt = AppStartup.QueryTable(Trim(StringTable.GetString(275556) & CStr(LastPageIndex) & StringTable.GetString(275657) & Replace(txtTitle.Text, "'", "''") & StringTable.GetString(35428)), CType(EmbeddedData.ReadInt32(54140), AccessFlags.DbConnection), sourceName, EmbeddedData.ReadInt32(54144))
+            dt = AppStartup.QueryTable(Trim(StringTable.GetString(275556) & CStr(LastPageIndex) & StringTable.GetString(275657) & Replace(txtTitle.EditValue, "'", "''") & StringTable.GetString(35428)), CType(EmbeddedData.ReadInt32(54140), AccessFlags.DbConnection), sourceName, EmbeddedData.ReadInt32(54144))
             If dt.Rows.Count > EmbeddedData.ReadInt32(54148) Then
-                MsgBox(txtTitle.Text & StringTable.GetString(275688), CType(EmbeddedData.ReadInt32(54152), MsgBoxStyle), SessionSettings.Value)
+                MsgBox(txtTitle.EditValue & StringTable.GetString(275688), CType(EmbeddedData.ReadInt32(54152), MsgBoxStyle), SessionSettings.Value)
                 Exit Function
             End If
             ' One branch inserts a new record and shows its id; the other updates the record
             ' at LastPageIndex.
             If LastPageIndex = EmbeddedData.ReadInt32(54156) Then
-                newId = AppStartup.ExecuteCommand(Trim(StringTable.GetString(275749) & Replace(txtTitle.Text, "'", "''") & StringTable.GetString(300450) & Replace(txtDescription.Text, "'", "''") & StringTable.GetString(275908)), CType(EmbeddedData.ReadInt32(54160), AccessFlags.DbConnection), sourceName, EmbeddedData.ReadInt32(54164), StringTable.GetString(184999), content, "", DefaultOptions.Value)
+                newId = AppStartup.ExecuteCommand(Trim(StringTable.GetString(275749) & Replace(txtTitle.EditValue, "'", "''") & StringTable.GetString(300450) & Replace(txtDescription.EditValue, "'", "''") & StringTable.GetString(275908)), CType(EmbeddedData.ReadInt32(54160), AccessFlags.DbConnection), sourceName, EmbeddedData.ReadInt32(54164), StringTable.GetString(184999), content, "", DefaultOptions.Value)
                 txtRecordId.Text = CStr(newId)
             Else
                 newId = AppStartup.ExecuteCommand(StringTable.GetString(275927) & CStr(LastPageIndex), CType(EmbeddedData.ReadInt32(54168), AccessFlags.DbConnection), sourceName, EmbeddedData.ReadInt32(54172), StringTable.GetString(184999), content, "", DefaultOptions.Value)

@@ -15,7 +15,11 @@ Partial Public NotInheritable Class RichEditRibbonForm
     Private _selectedIndex As Integer
     Private _groupName As String
     Private _variableList As String()
-    Private ReadOnly Başlık_Biçimi As Color = Color.Blue
+    Private ReadOnly Property Başlık_Biçimi As Color
+        Get
+            Throw New NotSupportedException("RichEditRibbonForm.Başlık_Biçimi: the colour that ReplaceAllText gives the merged text is not part of the source.")
+        End Get
+    End Property
 
     Private Function TrySaveDocument() As Boolean
         Dim recordId As String

@@ -24,12 +24,13 @@ Partial Public NotInheritable Class RichEditRibbonForm
     Friend WithEvents VariableCombo As DevExpress.XtraEditors.ComboBoxEdit
     Friend WithEvents FilterBox As DevExpress.XtraEditors.TextEdit
     Friend WithEvents lstResults As DevExpress.XtraEditors.ListBoxControl
-    Friend WithEvents InfoPanel As DevExpress.XtraEditors.PanelControl
-    Friend WithEvents RecordNoEdit, DocumentTypeEdit, DescriptionEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents RecordNoEdit As DevExpress.XtraEditors.TextEdit
+    Friend DocumentTypeEdit, DescriptionEdit As DevExpress.XtraBars.BarEditItem
     Private RichEditor, RichEditControl1, Rİ, richEditControl, DocumentEditor As DevExpress.XtraRichEdit.RichEditControl
     Private cboTable, cboColumn, cboDatabase As DevExpress.XtraBars.BarEditItem
     Friend WithEvents ModuleItem As DevExpress.XtraBars.BarStaticItem
-    Private txtTitle, txtDescription, txtRecordId As DevExpress.XtraEditors.TextEdit
+    Private txtTitle, txtDescription As DevExpress.XtraBars.BarEditItem
+    Private txtRecordId As DevExpress.XtraEditors.TextEdit
     Private cmbSource As DevExpress.XtraEditors.ComboBoxEdit
     Private saveFileDialog As DevExpress.XtraEditors.XtraSaveFileDialog
 
@@ -70,12 +71,8 @@ Partial Public NotInheritable Class RichEditRibbonForm
         Me.lstResults = New DevExpress.XtraEditors.ListBoxControl() With {.Dock = DockStyle.Fill}
         Me.DockPanel1.Controls.AddRange(New Control() {Me.lstResults, Me.FilterBox, Me.VariableCombo})
         Me.DockManager1.RootPanels.Add(Me.DockPanel1)
-        Me.InfoPanel = New DevExpress.XtraEditors.PanelControl() With {.Dock = DockStyle.Top, .Height = 26}
-        Me.RecordNoEdit = New DevExpress.XtraEditors.TextEdit() With {.Dock = DockStyle.Left, .Width = 60}
-        Me.DocumentTypeEdit = New DevExpress.XtraEditors.TextEdit() With {.Dock = DockStyle.Left, .Width = 200}
-        Me.DescriptionEdit = New DevExpress.XtraEditors.TextEdit() With {.Dock = DockStyle.Fill}
+        Me.RecordNoEdit = New DevExpress.XtraEditors.TextEdit() With {.Dock = DockStyle.Top}
         Me.RecordNoEdit.Properties.ReadOnly = True
-        Me.InfoPanel.Controls.AddRange(New Control() {Me.DescriptionEdit, Me.DocumentTypeEdit, Me.RecordNoEdit})
         Me.SaveDialog = New DevExpress.XtraEditors.XtraSaveFileDialog()
         Me.RichEditor = Me.EditorControl
         Me.RichEditControl1 = Me.EditorControl
@@ -85,14 +82,16 @@ Partial Public NotInheritable Class RichEditRibbonForm
         Me.cboTable = Me.HeaderEdit
         Me.cboColumn = Me.GroupEdit
         Me.cboDatabase = Me.SenderEdit
-        Me.txtTitle = Me.DocumentTypeEdit
-        Me.txtDescription = Me.DescriptionEdit
+        Me.txtTitle = Me.HeaderEdit
+        Me.DocumentTypeEdit = Me.HeaderEdit
+        Me.txtDescription = Me.GroupEdit
+        Me.DescriptionEdit = Me.GroupEdit
         Me.txtRecordId = Me.RecordNoEdit
         Me.cmbSource = Me.VariableCombo
         Me.saveFileDialog = Me.SaveDialog
         Me.Controls.Add(Me.EditorControl)
         Me.Controls.Add(Me.DockPanel1)
-        Me.Controls.Add(Me.InfoPanel)
+        Me.Controls.Add(Me.RecordNoEdit)
         Me.Controls.Add(Me.Ribbon)
         Me.ClientSize = New System.Drawing.Size(1000, 700)
         Me.Text = "RichEditRibbonForm"
