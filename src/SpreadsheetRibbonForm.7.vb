@@ -38,7 +38,7 @@ Partial Public NotInheritable Class SpreadsheetRibbonForm
             document = st.ToArray()
 
             tblData = AppStartup.QueryTable(CStr(ResourceStrings2.GetString2(275556) & CStr(DefaultSheetCount) & ResourceStrings2.GetString2(275657) &
-                                                 Replace(CStr(titleEdit.EditValue), "'", "''") & ResourceStrings2.GetString2(35428)),
+                                                 titleEdit.EditValue & ResourceStrings2.GetString2(35428)),
                                             CType(EmbeddedData.ReadInt32(47496), CommandKind.DbConnection), refName, EmbeddedData.ReadInt32(47500))
 
             If tblData.Rows.Count > 0 Then
@@ -47,7 +47,7 @@ Partial Public NotInheritable Class SpreadsheetRibbonForm
             End If
 
             If DefaultSheetCount = EmbeddedData.ReadInt32(47512) Then
-                iRs = AppStartup.ExecuteCommand(CStr(ResourceStrings2.GetString2(275749) & Replace(CStr(titleEdit.EditValue), "'", "''") & ResourceStrings2.GetString2(275889) &
+                iRs = AppStartup.ExecuteCommand(CStr(ResourceStrings2.GetString2(275749) & titleEdit.EditValue & ResourceStrings2.GetString2(275889) &
                                                      codeEdit.EditValue & ResourceStrings2.GetString2(275908)),
                                                 CType(EmbeddedData.ReadInt32(47516), CommandKind.DbConnection), refName, EmbeddedData.ReadInt32(47520),
                                                 ResourceStrings2.GetString2(184999), document, "", DefaultOptions.Value)

@@ -116,7 +116,7 @@ Partial Public NotInheritable Class SpreadsheetRibbonForm
     End Sub
 
     Private Sub BuildReport(recordId As Integer)
-        SpreadsheetControl1.Refresh()
+        Throw New NotSupportedException("SpreadsheetRibbonForm.BuildReport: what it builds in the sheet for the record is not part of the source.")
     End Sub
 
     Private Sub ResetExportView()

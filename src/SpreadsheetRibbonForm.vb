@@ -39,6 +39,7 @@ Partial Public NotInheritable Class SpreadsheetRibbonForm
         DefaultSheetCount = id
         _exportMode = mode
         _selectedIndex = index
+        _GlobalData.ProgramName.EditValue = index
         _includeHeader = includeHeader
         _fileName = fileName
 
