@@ -10,6 +10,9 @@ Namespace DevExpress.XtraBars.Ribbon
             MyBase.New(container)
         End Sub
 
+        Public Property Image As System.Drawing.Image
+        Public Property BackColor As System.Drawing.Color
+
         Public Sub BeginUpdate()
         End Sub
 
