@@ -311,6 +311,50 @@ Partial Class ActiveItemsForm
         CType(Me.chk_DEFAULTHSBMI.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()
+        Me.LabelControl1 = Me.lbl_hesapAdı
+        Me.TxtRolAdi = Me.txt_hesapAdi
+        Me.TextEdit1 = Me.txt_hesapAdi
+        Me.Ma_CT = Me.txt_hesapAdi
+        Me.c83609e5d37c327619814d2d6e8dfb21f = Me.txt_hesapAdi
+        Me.LabelControl2 = Me.lbl_Aciklama
+        Me.TxtAciklama = Me.mmo_Aciklama
+        Me.TextEdit2 = Me.mmo_Aciklama
+        Me.Ten_CT = Me.mmo_Aciklama
+        Me.c5175a9e87408ad15d433d330b39101b5 = Me.mmo_Aciklama
+        Me.CmdKaydet = Me.btnTamam
+        Me.ActionButton2 = Me.btnTamam
+        Me.SimpleButton2 = Me.btnIptaL
+        Me.CmdRolSil = Me.btnTamamtümü
+        Me.ActionButton1 = Me.btnTamamtümü
+        Me.ListRolleYetkiliKullanicilar = Me.TreeListGrubu
+        Me.SourceEdit1 = Me.TreeListGrubu
+        Me.LabelControl4 = Me.lbl_etiketler
+        Me.ContextMenuStrip1 = Me.cmbsilgrup
+        Me.BelgeTipiEkleToolStripMenuItem = Me.silgrup
+        Me.BelgeTipiSilToolStripMenuItem = Me.silgrupm
+        Me.GridControlYetkiler = Me.GridControl1
+        Me.GridYetkiler = Me.GridView1
+        Me.dgv1 = Me.GridView1
+        Me.GridColumn3 = Me.DevExpress_XtraGrid_Columns_GridColumn1
+        Me.GridColumn5 = Me.BandedGridColumn1
+        Me.GridColumn6 = Me.BandedGridColumn2
+        Me.GridColumn7 = Me.BandedGridColumn3
+        Me.GridColumn8 = Me.BandedGridColumn4
+        Me.CheckYonetici = Me.chk_KENDIHESABIMIZ
+        Me.CheckEdit2 = Me.chk_KENDIHESABIMIZ
+        Me.rieng = Me.chk_KENDIHESABIMIZ
+        Me.LabelControl3 = Me.lbl_bankaHesabi
+        Me.CheckRaporSihirbazi = Me.chk_BAKIYESIS
+        Me.CheckEdit3 = Me.chk_BAKIYESIS
+        Me.chk_kieu = Me.chk_BAKIYESIS
+        Me.CheckUYDS = Me.chk_DOVIZHESABI
+        Me.CheckEdit4 = Me.chk_DOVIZHESABI
+        Me.chk_loai = Me.chk_DOVIZHESABI
+        Me.CheckAktif = Me.chk_DEFAULTHSBMI
+        Me.CheckEdit1 = Me.chk_DEFAULTHSBMI
+        Me.chk_nhom = Me.chk_DEFAULTHSBMI
+        Me.c163332e91b0888602c025bb695d3e7e8 = Me.chk_DEFAULTHSBMI
+        AddHandler Me.btnTamam.Click, AddressOf Me.ValidateAndImport
 
     End Sub
 End Class

@@ -684,6 +684,134 @@ Partial Public NotInheritable Class DataGridForm
         CType(Me.GridControl_Kontrol_Main, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.GridView2, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
+        Me._authorHistoryGridView = Me.GridView1
+        Me.gridView4 = Me.GridView1
+        Me.SummaryGridView = Me.GridView2
+        ' GridView1 and GridView2 above name the dock grid's third view and the detail grid's view; the
+        ' code's gridView1 and gridView2, the same names to Visual Basic, are the list's view and the
+        ' dock grid's first view, so they are joined after those two are taken.
+        Me._gridControlPersonnel = Me.GridControl_Kontrol
+        Me.MainGrid = Me.GridControl_Kontrol
+        Me.ResultGrid = Me.GridControl_Kontrol
+        Me.ListPanel = Me.GridControl_Kontrol
+        Me._gridViewPersonnel = Me.GridView_Kontrol_TakipEdilen
+        Me.MainGridView2 = Me.GridView_Kontrol_TakipEdilen
+        Me.gridView1 = Me.GridView_Kontrol_TakipEdilen
+        Me.ResultView = Me.GridView_Kontrol_TakipEdilen
+        Me.MainGridView = Me.GridView_Kontrol_TakipEdilen
+        Me.LookupGridView = Me.GridView_Kontrol_TakipEdilen
+        Me.NameTextBox = Me.GridView_Kontrol_TakipEdilen
+        Me._printButton = Me.SimpleButton_Query
+        Me.ActionButton = Me.SimpleButton_Query
+        Me.OptionsPanel = Me.SimpleButton_Query
+        Me._contextMenuStrip = Me.ContextMenuStrip1
+        Me.GridContextMenu = Me.ContextMenuStrip1
+        Me._columnPropertiesMenuItem = Me.ToolStripMenuItem_Fark
+        Me.MenuItemEdit = Me.ToolStripMenuItem_Fark
+        Me._tablePropertiesMenuItem = Me.ToolStripMenuItem_Excel
+        Me.MenuItemDelete = Me.ToolStripMenuItem_Excel
+        Me._dockManager = Me.DockManager1
+        Me.DockingManager = Me.DockManager1
+        Me._dockPanel = Me.dockPanel1
+        Me.MainDockPanel = Me.dockPanel1
+        Me.HeaderPanel = Me.dockPanel1
+        Me._dockPanelContainer = Me.DockPanel1_Container
+        Me.DockContainer = Me.DockPanel1_Container
+        Me.sidePanel = Me.DockPanel1_Container
+        Me._gridControlSecondary = Me.GridControl_Plaka
+        Me.SecondaryGrid = Me.GridControl_Plaka
+        Me.gridControl1 = Me.GridControl_Plaka
+        Me._gridViewSecondary = Me.GridView_Arama
+        Me.SecondaryGridView = Me.GridView_Arama
+        Me.gridView2 = Me.GridView_Arama
+        Me._printSecondaryButton = Me.SimpleButton_Watch
+        Me.SecondaryButton = Me.SimpleButton_Watch
+        Me._gridColumn1 = Me.GridColumn_Arama_Etiket_No
+        Me.FirstColumn = Me.GridColumn_Arama_Etiket_No
+        Me._gridColumn2 = Me.GridColumn_Arama_Plaka
+        Me.SecondColumn = Me.GridColumn_Arama_Plaka
+        Me._gridColumn3 = Me.GridColumn_Arama_Cerceve_No
+        Me.ThirdColumn = Me.GridColumn_Arama_Cerceve_No
+        Me._gridColumn4 = Me.GridColumn_Arama_Motor_No
+        Me.FourthColumn = Me.GridColumn_Arama_Motor_No
+        Me._gridColumn5 = Me.GridColumn_Arama_Abone_No
+        Me.FifthColumn = Me.GridColumn_Arama_Abone_No
+        Me._gridColumn6 = Me.GridColumn_Arama_EtiketBasimTarihi
+        Me.SixthColumn = Me.GridColumn_Arama_EtiketBasimTarihi
+        Me._uydsMenuItem = Me.ToolStripMenuItem_Pdf
+        Me.MenuItemRefresh = Me.ToolStripMenuItem_Pdf
+        Me._openPersonnelListMenuItem = Me.ToolStripMenuItem_Yazdir
+        Me._openUydsPersonnelMenuItem = Me.ToolStripMenuItem_Kapat
+        Me._firstSeparator = Me.ToolStripSeparator1
+        Me._refreshButton = Me.SimpleButton_Yenile
+        Me.commandItem3 = Me.SimpleButton_Yenile
+        Me._groupControl = Me.GroupControl_Main
+        Me.mainPanel = Me.GroupControl_Main
+        Me.DetailPanel = Me.GroupControl_Main
+        Me._secondSeparator = Me.ToolStripSeparator2
+        Me._personnelDetailMenuItem = Me.ToolStripMenuItem_Detay
+        Me.EditMenuItem = Me.ToolStripMenuItem_Detay
+        Me._thirdSeparator = Me.ToolStripSeparator3
+        Me._gridColumn7 = Me.GridColumn_ID
+        Me._gridColumn8 = Me.GridColumn_Ikon
+        Me._pictureEditor = Me.RepositoryItemPictureEdit_Kontrol_ImageEdit
+        Me._gridColumn9 = Me.GridColumn_Kontrol_Kodu
+        Me._gridColumn10 = Me.GridColumn_Kontrol_UyeAdiSoyadi
+        Me._gridColumn11 = Me.GridColumn_Kontrol_Kontrolor
+        Me._gridColumn12 = Me.GridColumn_RaporAdi
+        Me._gridColumn13 = Me.GridColumn_Aciklama
+        Me._gridColumn15 = Me.GridColumn_RaporTarihi
+        Me._responsibilityAreaColumn = Me.GridColumn_GecerlilikBaslangici
+        Me._validResponsibilityAreaColumn = Me.GridColumn_SonKontrolTarihi
+        Me._remainingAreaColumn = Me.GridColumn_GecerlilikBitisi
+        Me._departureDateColumn = Me.GridColumn_Durum
+        Me._authorGridView = Me.GridView_Kontrol
+        Me.SummaryResultView = Me.GridView_Kontrol
+        Me.IdColumn = Me.GridColumn_Kontrol_ID
+        Me._gridColumn17 = Me.GridColumn_Kodu
+        Me._gridColumn18 = Me.GridColumn3
+        Me._gridColumn19 = Me.GridColumn4
+        Me._gridColumn16 = Me.GridColumn_Kontrol_Yetkili
+        Me._gridColumn20 = Me.GridColumn_Kontrol_Tarih
+        Me._gridColumn21 = Me.GridColumn_Kontrol_Saat
+        Me._emailEditor = Me.RepositoryItemTextEdit_Kontrol_TarihSaat
+        Me.TitleEditor = Me.RepositoryItemTextEdit_Kontrol_TarihSaat
+        Me._mobileEditor = Me.RepositoryItemTextEdit_Kontrol_Saat
+        Me._gridColumn22 = Me.GridColumn_Kontrol_Saati
+        Me._textAreaEditor = Me.RepositoryItemTextEdit_Tarih
+        Me._openUydsListButton = Me.SimpleButton_Yetkili
+        Me.commandItem1 = Me.SimpleButton_Yetkili
+        Me._addNewPersonnelButton = Me.SimpleButton_Fark
+        Me.commandItem2 = Me.SimpleButton_Fark
+        Me._gridColumn23 = Me.GridColumn_UyeID
+        Me._gridColumn24 = Me.GridColumn_RaporID
+        Me._summaryGridControl = Me.GridControl_Kontrol_Main
+        Me.DetailLookUp = Me.GridControl_Kontrol_Main
+        Me._gridColumn14 = Me.GridColumn_Not
+        Me._departedGridView = Me.GridView_Detay
+        Me.gridView3 = Me.GridView_Detay
+        AddHandler Me.Load, AddressOf Me.HandleFormLoad
+        AddHandler Me.FormClosing, AddressOf Me.HandleFormClosing
+        AddHandler Me.Resize, AddressOf Me.AdjustLayout
+        AddHandler Me.Resize, AddressOf Me.OnResizePanelHeight
+        AddHandler Me.dockPanel1.EndSizing, AddressOf Me.OnDockPanelResized
+        AddHandler Me.dockPanel1.ClosedPanel, AddressOf Me.OnDockPanelHeightChanged
+        AddHandler Me.GridView_Kontrol_TakipEdilen.PopupMenuShowing, AddressOf Me.OnPopupMenuShowing
+        AddHandler Me.GridView_Kontrol_TakipEdilen.FocusedRowChanged, AddressOf Me.OnFocusedRowChanged
+        AddHandler Me.GridView_Kontrol_TakipEdilen.FocusedRowChanged, AddressOf Me.LoadData
+        AddHandler Me.GridView_Kontrol_TakipEdilen.ValidateRow, AddressOf Me.OnValidateRow
+        AddHandler Me.GridView_Kontrol_TakipEdilen.DoubleClick, AddressOf Me.LoadGridData
+        AddHandler Me.GridView_Arama.DoubleClick, AddressOf Me.OnGridRefresh
+        AddHandler Me.ToolStripMenuItem_Detay.Click, AddressOf Me.OnOpenDetailsView
+        AddHandler Me.ToolStripMenuItem_Fark.Click, AddressOf Me.OpenDialog
+        AddHandler Me.ToolStripMenuItem_Excel.Click, AddressOf Me.OpenNewDialog
+        AddHandler Me.ToolStripMenuItem_Pdf.Click, AddressOf Me.OnRefreshClicked
+        AddHandler Me.ToolStripMenuItem_Kapat.Click, AddressOf Me.OnShowMessageBox
+        AddHandler Me.SimpleButton_Yetkili.Click, AddressOf Me.OnShowStatusMessage
+        AddHandler Me.SimpleButton_Fark.Click, AddressOf Me.OnConfirmRefresh
+        AddHandler Me.SimpleButton_Yenile.Click, AddressOf Me.HandleRefresh
+        AddHandler Me.SimpleButton_Query.Click, AddressOf Me.ValidateInput
+        AddHandler Me.SimpleButton_Watch.Click, AddressOf Me.OnNameChanged
 
     End Sub
 

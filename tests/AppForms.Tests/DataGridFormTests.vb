@@ -52,8 +52,8 @@ Public Class DataGridFormTests
         Using form As New DataGridForm()
             form.gridView1.Columns.AddVisible("Kod", "Kod")
             Dim column = form.gridView1.Columns.AddVisible("AdiSoyadi", "Adı Soyadı")
-            form.gridControl1.DataSource = table
-            Dim handle = form.gridControl1.Handle
+            form.ResultGrid.DataSource = table
+            Dim handle = form.ResultGrid.Handle
             Application.DoEvents()
             form.gridView1.FocusedColumn = column
             Using OnDialog(Sub(dialog)
