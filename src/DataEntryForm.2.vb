@@ -10,7 +10,7 @@ Partial Public NotInheritable Class DataEntryForm
     Public Sub New(recordId As Integer, Optional columnIndex As Integer = -1)
         InitializeComponent()
         _columnIndex = columnIndex
-        TypeHolder132.Apply(DocumentDateEdit, ThistleHolder.Run())
+        TypeHolder132.Apply(editorPanel, ThistleHolder.Run())
         _currentRecordId = recordId
         Dim gridSettings As Object = PageScraper.ApplyGridSettings(recordLookUpEdit, columnIndex)
         Dim firstLookUp As Object = PageScraper.ConfigureLookUpEdit(firstSearchLookUpEdit, CType(EmbeddedData.ReadInt32(86008), SiteNoteSync.Severity))
@@ -38,14 +38,14 @@ Partial Public NotInheritable Class DataEntryForm
             ProtectedHolder125.SetAllowClose(barItem2, ExportContext.IsAllowed(CType(EmbeddedData.ReadInt32(86068), ExportContext.ButtonKind), CType(EmbeddedData.ReadInt32(86072), ExportContext.IconKind)))
             ' The permission is turned into 1 or 0 and compared with a stored value, so either
             ' outcome can mean enabled.
-            PhotoHolder034.Apply(SlotHolder054.Apply(EntryGridView), If(ExportContext.IsAllowed(CType(EmbeddedData.ReadInt32(86076), ExportContext.ButtonKind), CType(EmbeddedData.ReadInt32(86080), ExportContext.IconKind)), 1, 0) = EmbeddedData.ReadInt32(86084))
+            PhotoHolder034.Apply(SlotHolder054.Apply(detailControl), If(ExportContext.IsAllowed(CType(EmbeddedData.ReadInt32(86076), ExportContext.ButtonKind), CType(EmbeddedData.ReadInt32(86080), ExportContext.IconKind)), 1, 0) = EmbeddedData.ReadInt32(86084))
 
             Dim viewSetup As Object = PageScraper.SetupView(viewControl, EmbeddedData.ReadInt32(86088) <> 0)
 
             ' dockPanel2's visibility is one of two stored values, chosen by the permission check.
             SharedHolder057.Apply(dockPanel2, CType(InstanceHolder70.Convert2(SharedHolder051.Map(ExportContext.IsAllowed(CType(EmbeddedData.ReadInt32(86092), ExportContext.ButtonKind), CType(EmbeddedData.ReadInt32(86096), ExportContext.IconKind)), CType(EmbeddedData.ReadInt32(86100), DevExpress.XtraBars.Docking.DockVisibility), CType(EmbeddedData.ReadInt32(86104), DevExpress.XtraBars.Docking.DockVisibility))), DevExpress.XtraBars.Docking.DockVisibility))
 
-            GridColumnBinder.Apply(SharedHolder86.Apply(PropertyGrid), ExportContext.IsAllowed(CType(EmbeddedData.ReadInt32(86108), ExportContext.ButtonKind), CType(EmbeddedData.ReadInt32(86112), ExportContext.IconKind)))
+            GridColumnBinder.Apply(SharedHolder86.Apply(columnControl), ExportContext.IsAllowed(CType(EmbeddedData.ReadInt32(86108), ExportContext.ButtonKind), CType(EmbeddedData.ReadInt32(86112), ExportContext.IconKind)))
         End If
         ' These two run in both branches, after the branch-specific settings.
         ControlEnabler.Apply(barItem5, ExportContext.IsAllowed(CType(EmbeddedData.ReadInt32(86116), ExportContext.ButtonKind), CType(EmbeddedData.ReadInt32(86120), ExportContext.IconKind)))

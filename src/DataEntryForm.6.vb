@@ -31,7 +31,7 @@ Partial Public NotInheritable Class DataEntryForm
                 recordTable = AppStartup.QueryTable(NickelHolder.Concat(ResourceStrings2.GetString2(375577), InstanceHolder02.ToText(_currentRecordId)), CType(EmbeddedData.ReadInt32(84696), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(84700))
                 ' These first four reads have no DBNull test, unlike the optional fields below, so
                 ' a null here goes straight to the converter.
-                TypeHolder56.SetValue(recordLookUpEdit, ValueConverter.Convert(SingletonHolder32.GetItem(ColumnAccessor.GetRow(SharedInstanceHolder062.GetRows(recordTable), EmbeddedData.ReadInt32(84704)), ResourceStrings2.GetString2(16747))))
+                TypeHolder56.SetValue(ValueEdit1, ValueConverter.Convert(SingletonHolder32.GetItem(ColumnAccessor.GetRow(SharedInstanceHolder062.GetRows(recordTable), EmbeddedData.ReadInt32(84704)), ResourceStrings2.GetString2(16747))))
                 Orbit.SetValue(TextField1, DefaultHolder55.ToText(SingletonHolder32.GetItem(ColumnAccessor.GetRow(SharedInstanceHolder062.GetRows(recordTable), EmbeddedData.ReadInt32(84708)), ResourceStrings2.GetString2(375668))))
                 TypeHolder132.SetValue(DocumentDateEdit, SharedHolder021.ToDate(SingletonHolder32.GetItem(ColumnAccessor.GetRow(SharedInstanceHolder062.GetRows(recordTable), EmbeddedData.ReadInt32(84712)), ResourceStrings2.GetString2(20593))))
                 ' The same column is written to DocumentDateEdit a second time through another
@@ -48,7 +48,7 @@ Partial Public NotInheritable Class DataEntryForm
                     TypeHolder132.SetValue(EndDateEdit, SharedHolder021.ToDate(SingletonHolder32.GetItem(ColumnAccessor.GetRow(SharedInstanceHolder062.GetRows(recordTable), EmbeddedData.ReadInt32(84740)), ResourceStrings2.GetString2(375694))))
                 End If
                 If If(SingletonHolder32.GetItem(ColumnAccessor.GetRow(SharedInstanceHolder062.GetRows(recordTable), EmbeddedData.ReadInt32(84744)), ResourceStrings2.GetString2(375713)) Is DBNull.Value, 1, 0) = EmbeddedData.ReadInt32(84748) Then
-                    TypeHolder56.SetValue(firstSearchLookUpEdit, ValueConverter.Convert(SingletonHolder32.GetItem(ColumnAccessor.GetRow(SharedInstanceHolder062.GetRows(recordTable), EmbeddedData.ReadInt32(84752)), ResourceStrings2.GetString2(375713))))
+                    TypeHolder56.SetValue(ValueEdit2, ValueConverter.Convert(SingletonHolder32.GetItem(ColumnAccessor.GetRow(SharedInstanceHolder062.GetRows(recordTable), EmbeddedData.ReadInt32(84752)), ResourceStrings2.GetString2(375713))))
                 End If
                 If If(SingletonHolder32.GetItem(ColumnAccessor.GetRow(SharedInstanceHolder062.GetRows(recordTable), EmbeddedData.ReadInt32(84756)), ResourceStrings2.GetString2(375738)) Is DBNull.Value, 1, 0) = EmbeddedData.ReadInt32(84760) Then
                     Orbit.SetValue(TextField2, DefaultHolder55.ToText(SingletonHolder32.GetItem(ColumnAccessor.GetRow(SharedInstanceHolder062.GetRows(recordTable), EmbeddedData.ReadInt32(84764)), ResourceStrings2.GetString2(375738))))
@@ -69,7 +69,7 @@ Partial Public NotInheritable Class DataEntryForm
                     ProtectedInstanceHolder059.SetValue(MemoField2, DefaultHolder55.ToText(SingletonHolder32.GetItem(ColumnAccessor.GetRow(SharedInstanceHolder062.GetRows(recordTable), EmbeddedData.ReadInt32(84824)), ResourceStrings2.GetString2(375829))))
                 End If
                 If If(SingletonHolder32.GetItem(ColumnAccessor.GetRow(SharedInstanceHolder062.GetRows(recordTable), EmbeddedData.ReadInt32(84828)), ResourceStrings2.GetString2(375840)) Is DBNull.Value, 1, 0) = EmbeddedData.ReadInt32(84832) Then
-                    TypeHolder56.SetValue(secondSearchLookUpEdit, ValueConverter.Convert(SingletonHolder32.GetItem(ColumnAccessor.GetRow(SharedInstanceHolder062.GetRows(recordTable), EmbeddedData.ReadInt32(84836)), ResourceStrings2.GetString2(375840))))
+                    TypeHolder56.SetValue(ValueEdit3, ValueConverter.Convert(SingletonHolder32.GetItem(ColumnAccessor.GetRow(SharedInstanceHolder062.GetRows(recordTable), EmbeddedData.ReadInt32(84836)), ResourceStrings2.GetString2(375840))))
                 End If
                 If If(SingletonHolder32.GetItem(ColumnAccessor.GetRow(SharedInstanceHolder062.GetRows(recordTable), EmbeddedData.ReadInt32(84840)), ResourceStrings2.GetString2(375851)) Is DBNull.Value, 1, 0) = EmbeddedData.ReadInt32(84844) Then
                     SplitterRatios.SetValue(NumericEdit1, InstanceHolder70.Convert2(SingletonHolder32.GetItem(ColumnAccessor.GetRow(SharedInstanceHolder062.GetRows(recordTable), EmbeddedData.ReadInt32(84848)), ResourceStrings2.GetString2(375851))))
@@ -78,7 +78,7 @@ Partial Public NotInheritable Class DataEntryForm
                     ProtectedInstanceHolder059.SetValue(MemoField3, DefaultHolder55.ToText(SingletonHolder32.GetItem(ColumnAccessor.GetRow(SharedInstanceHolder062.GetRows(recordTable), EmbeddedData.ReadInt32(84860)), ResourceStrings2.GetString2(375870))))
                 End If
                 If If(SingletonHolder32.GetItem(ColumnAccessor.GetRow(SharedInstanceHolder062.GetRows(recordTable), EmbeddedData.ReadInt32(84864)), ResourceStrings2.GetString2(20632)) Is DBNull.Value, 1, 0) = EmbeddedData.ReadInt32(84868) Then
-                    Orbit.SetValue(CategoryComboEdit, DefaultHolder55.ToText(SingletonHolder32.GetItem(ColumnAccessor.GetRow(SharedInstanceHolder062.GetRows(recordTable), EmbeddedData.ReadInt32(84872)), ResourceStrings2.GetString2(20632))))
+                    Orbit.SetValue(TextField6, DefaultHolder55.ToText(SingletonHolder32.GetItem(ColumnAccessor.GetRow(SharedInstanceHolder062.GetRows(recordTable), EmbeddedData.ReadInt32(84872)), ResourceStrings2.GetString2(20632))))
                 End If
                 If If(SingletonHolder32.GetItem(ColumnAccessor.GetRow(SharedInstanceHolder062.GetRows(recordTable), EmbeddedData.ReadInt32(84876)), ResourceStrings2.GetString2(85543)) Is DBNull.Value, 1, 0) = EmbeddedData.ReadInt32(84880) Then
                     SlotHolder028.SetValue(ActiveCheckEdit, PhotoHolder073.ToBoolean(SingletonHolder32.GetItem(ColumnAccessor.GetRow(SharedInstanceHolder062.GetRows(recordTable), EmbeddedData.ReadInt32(84884)), ResourceStrings2.GetString2(85543))))
@@ -101,7 +101,7 @@ Partial Public NotInheritable Class DataEntryForm
                         If PopoverHost.AreEqual(NettleHolder.GetCellValue(DetailGridView, rowIndex, ResourceStrings2.GetString2(367678)), SingletonHolder32.GetItem(ColumnAccessor.GetRow(SharedInstanceHolder062.GetRows(recordTable), EmbeddedData.ReadInt32(84928)), ResourceStrings2.GetString2(367678)), EmbeddedData.ReadInt32(84932) <> 0) Then
                             SlotHolder031.SetFocusedRow(DetailGridView, rowIndex)
                             ' Runs only for the matched row, after it has been focused.
-                            FjordHolder.Invoke(dockPanel1)
+                            FjordHolder.Invoke(DetailPanel)
                             Exit For
                         End If
                     Next
@@ -113,7 +113,7 @@ Partial Public NotInheritable Class DataEntryForm
                     ' The grid is loaded before the row count test on the next line. It is loaded
                     ' again after both updates so it shows the written dates.
                     Dim gridResult As Object = PageScraper.LoadGrid(MainGridControl, _columnIndex, _currentRecordId)
-                    If If(RowCounter.GetCount(EntryGridView) = EmbeddedData.ReadInt32(84948), 1, 0) = EmbeddedData.ReadInt32(84952) Then
+                    If If(RowCounter.GetCount(MainGridView) = EmbeddedData.ReadInt32(84948), 1, 0) = EmbeddedData.ReadInt32(84952) Then
                         ' The command is built from fixed text, the record id twice, the column
                         ' index and a date. The date is DocumentDateEdit shifted by a stored
                         ' interval and formatted with a stored pattern.
@@ -169,12 +169,12 @@ Partial Public NotInheritable Class DataEntryForm
                         ' _lastMessage with the stored result. If the record had no message, the
                         ' comparison is against an empty string.
                         SharedHolder064.DrawCaption(stampImage, InstanceHolder162.Concat(InstanceHolder162.Concat(InstanceHolder162.Concat(InstanceHolder162.Concat(NickelHolder.Concat(PhotoHolder080.ToText(SingletonHolder32.GetItem(ColumnAccessor.GetRow(SharedInstanceHolder062.GetRows(imageTable), imageIndex), ResourceStrings2.GetString2(20649))), ResourceStrings2.GetString2(19826)), SingletonHolder32.GetItem(ColumnAccessor.GetRow(SharedInstanceHolder062.GetRows(imageTable), imageIndex), ResourceStrings2.GetString2(318065))), ResourceStrings2.GetString2(19826)), SingletonHolder32.GetItem(ColumnAccessor.GetRow(SharedInstanceHolder062.GetRows(imageTable), imageIndex), ResourceStrings2.GetString2(318048))), SharedHolder051.Map(SharedHolder048.Compare(PhotoHolder080.ToText(SingletonHolder32.GetItem(ColumnAccessor.GetRow(SharedInstanceHolder062.GetRows(imageTable), imageIndex), ResourceStrings2.GetString2(20649))), _lastMessage, EmbeddedData.ReadInt32(85104) <> 0) = EmbeddedData.ReadInt32(85108), ResourceStrings2.GetString2(374794), "")))
-                        FulcrumHolder.Add(DuneHolder.GetImages(PhotoSlider), stampImage)
+                        FulcrumHolder.Add(DuneHolder.GetImages(ImageGallery), stampImage)
                         ' The loop does not stop on a match. When several tags contain the text,
                         ' the last matching image is the one left in PhotoEdit.
                         If PhotoHolder073.ToBoolean(SharedHolder26.Find(SlotHolder063.GetTag(stampImage), ResourceStrings2.GetString2(371795), CType(EmbeddedData.ReadInt32(85112), CompareMethod))) Then
-                            SharedHolder36.SetImage(PhotoPicture, stampImage)
-                            ProtectedHolder125.SetAllowClose(PhotoPicture, EmbeddedData.ReadInt32(85116) <> 0)
+                            SharedHolder36.SetImage(PhotoEdit, stampImage)
+                            ProtectedHolder125.SetAllowClose(PhotoEdit, EmbeddedData.ReadInt32(85116) <> 0)
                         End If
                     Next
                 End If

@@ -6,7 +6,7 @@ Partial Public NotInheritable Class DataEntryForm
 
     Private Sub LoadRecords()
         Try
-            _layoutLimit = InstanceHolder70.Convert2(ProtectedInstanceHolder026.Invoke(DetailGridView, ResourceStrings2.GetString2(367678)))
+            _layoutLimit = InstanceHolder70.Convert2(ProtectedInstanceHolder026.Invoke(SettingsView, ResourceStrings2.GetString2(367678)))
         Catch ex As Exception
         End Try
     End Sub

@@ -37,8 +37,8 @@ Partial Public NotInheritable Class DataEntryForm
                         ' The photo is updated before it is handed to PreviewPhotoEdit, so the
                         ' preview shows the cleaned result.
                         SharedHolder064.Invoke(photo, InstanceHolder162.Run(SlotHolder063.Invoke(photo), StringTable.GetString(374794)))
-                        SharedHolder36.Invoke(Me.PhotoPicture, photo)
-                        ProtectedHolder125.SetAllowClose(Me.PhotoPicture, EmbeddedData.ReadInt32(85472) <> 0)
+                        SharedHolder36.Invoke(Me.PreviewPhotoEdit, photo)
+                        ProtectedHolder125.SetAllowClose(Me.PreviewPhotoEdit, EmbeddedData.ReadInt32(85472) <> 0)
                     End If
                 End If
             Catch innerEx As System.Exception
@@ -64,17 +64,17 @@ Partial Public NotInheritable Class DataEntryForm
             Dim sqlParts As String()
             Dim lastRow As Integer
             ' When this check fails, nothing runs: no query, no total, no date shift.
-            If Not (SharedHolder1472.Run(PhotoHolder128.Invoke(Me.DocumentDateEdit), Vortex.Run(StringTable.GetString(376995))) < EmbeddedData.ReadInt32(85476)) Then
+            If Not (SharedHolder1472.Run(PhotoHolder128.Invoke(Me.ScheduleDateEdit), Vortex.Run(StringTable.GetString(376995))) < EmbeddedData.ReadInt32(85476)) Then
                 startRow = EmbeddedData.ReadInt32(85480)
                 sqlParts = StringArrayFactory.CreateArray(EmbeddedData.ReadInt32(85484))
                 sqlParts(EmbeddedData.ReadInt32(85488)) = StringTable.GetString(377016)
                 sqlParts(EmbeddedData.ReadInt32(85492)) = InstanceHolder02.Run(_currentRecordId)
                 sqlParts(EmbeddedData.ReadInt32(85496)) = StringTable.GetString(377290)
-                sqlParts(EmbeddedData.ReadInt32(85500)) = AccessFlags.FormatDate(StringTable.GetString(377301), Vortex.Run(StringTable.GetString(321979)), PhotoHolder128.Invoke(Me.DocumentDateEdit), EmbeddedData.ReadInt32(85504) <> 0, StringTable.GetString(359923))
+                sqlParts(EmbeddedData.ReadInt32(85500)) = AccessFlags.FormatDate(StringTable.GetString(377301), Vortex.Run(StringTable.GetString(321979)), PhotoHolder128.Invoke(Me.ScheduleDateEdit), EmbeddedData.ReadInt32(85504) <> 0, StringTable.GetString(359923))
                 sqlParts(EmbeddedData.ReadInt32(85508)) = StringTable.GetString(377318)
                 sqlParts(EmbeddedData.ReadInt32(85512)) = InstanceHolder02.Run(_columnIndex)
                 sqlParts(EmbeddedData.ReadInt32(85516)) = StringTable.GetString(377349)
-                sqlParts(EmbeddedData.ReadInt32(85520)) = AccessFlags.FormatDate(StringTable.GetString(377521), Vortex.Run(StringTable.GetString(321979)), PhotoHolder128.Invoke(Me.DocumentDateEdit), EmbeddedData.ReadInt32(85524) <> 0, StringTable.GetString(359923))
+                sqlParts(EmbeddedData.ReadInt32(85520)) = AccessFlags.FormatDate(StringTable.GetString(377521), Vortex.Run(StringTable.GetString(321979)), PhotoHolder128.Invoke(Me.ScheduleDateEdit), EmbeddedData.ReadInt32(85524) <> 0, StringTable.GetString(359923))
                 sqlParts(EmbeddedData.ReadInt32(85528)) = StringTable.GetString(377538)
                 sqlParts(EmbeddedData.ReadInt32(85532)) = InstanceHolder02.Run(_columnIndex)
                 sqlParts(EmbeddedData.ReadInt32(85536)) = StringTable.GetString(377569)
@@ -85,18 +85,18 @@ Partial Public NotInheritable Class DataEntryForm
                     _totalAmount = SharedHolder812.Run(PrintSettings.Invoke(ColumnAccessor.Invoke(SharedInstanceHolder062.Invoke(table), EmbeddedData.ReadInt32(85552)), EmbeddedData.ReadInt32(85556)))
                 End If
                 If _currentRecordId < EmbeddedData.ReadInt32(85560) Then
-                    TypeHolder132.Invoke(Me.StartDateEdit, SharedInstanceHolder072.Run(CType(EmbeddedData.ReadInt32(85564), DateInterval), EmbeddedData.ReadDouble(85568), PhotoHolder128.Invoke(Me.DocumentDateEdit)))
-                    TypeHolder132.Invoke(Me.EndDateEdit, SharedInstanceHolder072.Run(CType(EmbeddedData.ReadInt32(85576), DateInterval), EmbeddedData.ReadDouble(85580), PhotoHolder128.Invoke(Me.DocumentDateEdit)))
+                    TypeHolder132.Invoke(Me.FromDateEdit, SharedInstanceHolder072.Run(CType(EmbeddedData.ReadInt32(85564), DateInterval), EmbeddedData.ReadDouble(85568), PhotoHolder128.Invoke(Me.ScheduleDateEdit)))
+                    TypeHolder132.Invoke(Me.ToDateEdit, SharedInstanceHolder072.Run(CType(EmbeddedData.ReadInt32(85576), DateInterval), EmbeddedData.ReadDouble(85580), PhotoHolder128.Invoke(Me.ScheduleDateEdit)))
                     Dim firstRow As Integer = EmbeddedData.ReadInt32(85588)
                     ' The loop bound includes lastRow, so the subtraction decides whether the
                     ' final grid row is shifted.
-                    lastRow = RowCounter.Invoke(Me.EntryGridView) - EmbeddedData.ReadInt32(85592)
+                    lastRow = RowCounter.Invoke(Me.ScheduleGridView) - EmbeddedData.ReadInt32(85592)
                     rowIndex = firstRow
                     Do While rowIndex <= lastRow
                         ' Each row's target cell is recomputed from another column of the same
                         ' row, relative to the schedule date. Rerunning shifts from the current
                         ' grid values.
-                        SessionTokens.Invoke(Me.EntryGridView, rowIndex, StringTable.GetString(20593), SharedInstanceHolder072.Run(CType(EmbeddedData.ReadInt32(85596), DateInterval), PhotoHolder060.Run(NettleHolder.Invoke(Me.EntryGridView, rowIndex, StringTable.GetString(371050))), PhotoHolder128.Invoke(Me.DocumentDateEdit)))
+                        SessionTokens.Invoke(Me.ScheduleGridView, rowIndex, StringTable.GetString(20593), SharedInstanceHolder072.Run(CType(EmbeddedData.ReadInt32(85596), DateInterval), PhotoHolder060.Run(NettleHolder.Invoke(Me.ScheduleGridView, rowIndex, StringTable.GetString(371050))), PhotoHolder128.Invoke(Me.ScheduleDateEdit)))
                         rowIndex = rowIndex + EmbeddedData.ReadInt32(85600)
                     Loop
                 End If

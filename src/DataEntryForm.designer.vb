@@ -29,6 +29,20 @@ Partial Class DataEntryForm
     Friend WithEvents MemoField3 As DevExpress.XtraEditors.MemoEdit
     Friend WithEvents AmountTextEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents EditorsPanel As FlowLayoutPanel
+    Friend WithEvents dockPanel1, dockPanel2, dockPanel3, DetailPanel As DevExpress.XtraBars.Docking.DockPanel
+    Friend WithEvents barItem1, barItem2, barItem3, barItem4, barItem5, PhotoInfoControl As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents viewControl, MainGridControl As DevExpress.XtraGrid.GridControl
+    Friend WithEvents DocumentGridView, EntryGridView, detailControl, MainGridView, ScheduleGridView, SettingsView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents recordLookUpEdit, firstSearchLookUpEdit, secondSearchLookUpEdit, ValueEdit1, ValueEdit2, ValueEdit3 As DevExpress.XtraEditors.SearchLookUpEdit
+    Friend WithEvents MemoField1 As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents TextField4, TextField5, BracketTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents NumericEdit1, TextField1, CategoryComboEdit, TextField6 As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents PhotoSlider As DevExpress.XtraEditors.Controls.ImageSlider
+    Friend WithEvents TextField2, TextField3, TotalEdit As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents ActiveCheckEdit As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents DocumentDateEdit, editorPanel, ScheduleDateEdit, FromDateEdit, ToDateEdit As DevExpress.XtraEditors.DateEdit
+    Friend PhotoPicture, PhotoEdit, PreviewPhotoEdit As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents PropertyGrid, columnControl As DevExpress.XtraVerticalGrid.VGridControl
 
     Private Function RunImport(showAll As Boolean) As Boolean
         Dim viewSetup As Object = PageScraper.SetupView(viewControl, showAll)
@@ -112,6 +126,51 @@ Partial Class DataEntryForm
         Controls.Add(EditorsPanel)
         Controls.AddRange(New Control() {dockPanel3, dockPanel2, dockPanel1})
         ClientSize = New Size(1000, 650)
+        Me._dockPanel = dockPanel1
+        Me.DetailPanel = dockPanel1
+        Me._documentCreatePanel = dockPanel3
+        Me._extraInfoPanel = dockPanel2
+        Me._simpleButton1 = barItem3
+        Me._deleteButton = barItem2
+        Me._filesGridControl = viewControl
+        Me._filesGridView = DocumentGridView
+        Me._yibfLookUp = recordLookUpEdit
+        Me.ValueEdit1 = recordLookUpEdit
+        Me._additiveText = TextField4
+        Me._weatherText = TextField5
+        Me._sampleQuantityText = BracketTextEdit
+        Me._sampleTypeCombo = NumericEdit1
+        Me._concreteClassCombo = TextField1
+        Me._manufactureplaceCombo = CategoryComboEdit
+        Me.TextField6 = CategoryComboEdit
+        Me._imageSlider = PhotoSlider
+        Me.ImageGallery = PhotoSlider
+        Me._labGridControl = MainGridControl
+        Me._labGridView = EntryGridView
+        Me.detailControl = EntryGridView
+        Me.MainGridView = EntryGridView
+        Me.ScheduleGridView = EntryGridView
+        Me._labLookUp = firstSearchLookUpEdit
+        Me.ValueEdit2 = firstSearchLookUpEdit
+        Me._concreteCompanyLookUp = secondSearchLookUpEdit
+        Me.ValueEdit3 = secondSearchLookUpEdit
+        Me._temperatureSpin = TextField3
+        Me._slumpSpin = TextField2
+        Me._reportTaskCheck = ActiveCheckEdit
+        Me._deletePhotoButton = PhotoInfoControl
+        Me._addPhotoButton = barItem4
+        Me._manufactureDateEdit = DocumentDateEdit
+        Me.editorPanel = DocumentDateEdit
+        Me.ScheduleDateEdit = DocumentDateEdit
+        Me.FromDateEdit = StartDateEdit
+        Me.ToDateEdit = EndDateEdit
+        Me._photoPicture = PhotoPicture
+        Me.PhotoEdit = PhotoPicture
+        Me.PreviewPhotoEdit = PhotoPicture
+        Me._levelSpin = TotalEdit
+        Me._extraInfoVGrid = PropertyGrid
+        Me.columnControl = PropertyGrid
+        Me.SettingsView = DetailGridView
         AddHandler Load, AddressOf HandleExportClick
         AddHandler Load, AddressOf OnFormLoad
         AddHandler FormClosing, AddressOf OnFormClosing

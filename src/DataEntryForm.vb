@@ -12,7 +12,7 @@ Partial Public NotInheritable Class DataEntryForm
     ''' panels declared below, separately from ordinary form docking.
     ''' </summary>
     Friend WithEvents _dockManager As DevExpress.XtraBars.Docking.DockManager
-    Friend WithEvents dockPanel1 As DevExpress.XtraBars.Docking.DockPanel
+    Friend WithEvents _dockPanel As DevExpress.XtraBars.Docking.DockPanel
     ''' <summary>
     ''' A DockPanel hosts its child controls through a ControlContainer rather than directly, so a
     ''' control placed in a panel is parented to that container object.
@@ -61,47 +61,45 @@ Partial Public NotInheritable Class DataEntryForm
     Friend WithEvents _labelControl15 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _labelControl16 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _panelContainer1 As DevExpress.XtraBars.Docking.DockPanel
-    Friend WithEvents dockPanel3 As DevExpress.XtraBars.Docking.DockPanel
+    Friend WithEvents _documentCreatePanel As DevExpress.XtraBars.Docking.DockPanel
     Friend WithEvents _dockPanel3Container As DevExpress.XtraBars.Docking.ControlContainer
-    Friend WithEvents dockPanel2 As DevExpress.XtraBars.Docking.DockPanel
+    Friend WithEvents _extraInfoPanel As DevExpress.XtraBars.Docking.DockPanel
     Friend WithEvents _dockPanel4Container As DevExpress.XtraBars.Docking.ControlContainer
-    Friend WithEvents barItem3 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents _simpleButton1 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _groupControl3 As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents barItem2 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents barItem5 As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents viewControl As DevExpress.XtraGrid.GridControl
-    Friend WithEvents DocumentGridView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents _deleteButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents _filesGridControl As DevExpress.XtraGrid.GridControl
+    Friend WithEvents _filesGridView As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents _filesColumn49 As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents _filesColumn50 As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents _filesColumn51 As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents recordLookUpEdit As DevExpress.XtraEditors.SearchLookUpEdit
+    Friend WithEvents _yibfLookUp As DevExpress.XtraEditors.SearchLookUpEdit
     Friend WithEvents _gridView2 As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents _gridColumn4 As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents _gridColumn7 As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents _gridColumn8 As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents _gridColumn9 As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents _gridColumn10 As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents MemoField1 As DevExpress.XtraEditors.MemoEdit
-    Friend WithEvents TextField4 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents TextField5 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents BracketTextEdit As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents NumericEdit1 As DevExpress.XtraEditors.ComboBoxEdit
-    Friend WithEvents TextField1 As DevExpress.XtraEditors.ComboBoxEdit
-    Friend WithEvents CategoryComboEdit As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents _additiveText As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _weatherText As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _sampleQuantityText As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _sampleTypeCombo As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents _concreteClassCombo As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents _manufactureplaceCombo As DevExpress.XtraEditors.ComboBoxEdit
     Friend WithEvents _castCheckDate As DevExpress.XtraEditors.DateEdit
     Friend WithEvents _moldCheckDate As DevExpress.XtraEditors.DateEdit
-    Friend WithEvents PhotoSlider As DevExpress.XtraEditors.Controls.ImageSlider
+    Friend WithEvents _imageSlider As DevExpress.XtraEditors.Controls.ImageSlider
     Friend WithEvents _sampleNumberSpin As DevExpress.XtraEditors.SpinEdit
     Friend WithEvents _labResultGroup As DevExpress.XtraEditors.GroupControl
-    Friend WithEvents MainGridControl As DevExpress.XtraGrid.GridControl
-    Friend WithEvents EntryGridView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents _labGridControl As DevExpress.XtraGrid.GridControl
+    Friend WithEvents _labGridView As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents _labColumn58 As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents _labColumn59 As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents _labColumn60 As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents _labColumn61 As DevExpress.XtraGrid.Columns.GridColumn
-    Friend WithEvents firstSearchLookUpEdit As DevExpress.XtraEditors.SearchLookUpEdit
+    Friend WithEvents _labLookUp As DevExpress.XtraEditors.SearchLookUpEdit
     Friend WithEvents _gridView3 As DevExpress.XtraGrid.Views.Grid.GridView
-    Friend WithEvents secondSearchLookUpEdit As DevExpress.XtraEditors.SearchLookUpEdit
+    Friend WithEvents _concreteCompanyLookUp As DevExpress.XtraEditors.SearchLookUpEdit
     Friend WithEvents _gridView1 As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents _gridColumn16 As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents _gridColumn3 As DevExpress.XtraGrid.Columns.GridColumn
@@ -109,28 +107,27 @@ Partial Public NotInheritable Class DataEntryForm
     Friend WithEvents _gridColumn1 As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents _gridColumn2 As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents _openFileDialog As DevExpress.XtraEditors.XtraOpenFileDialog
-    Friend WithEvents TextField3 As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents _temperatureSpin As DevExpress.XtraEditors.SpinEdit
     Friend WithEvents _labelControl3 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents TextField2 As DevExpress.XtraEditors.SpinEdit
-    Friend WithEvents ActiveCheckEdit As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents PhotoInfoControl As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents barItem4 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents _slumpSpin As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents _reportTaskCheck As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents _deletePhotoButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents _addPhotoButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _textEditRepository1 As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
-    Friend WithEvents DocumentDateEdit As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents _manufactureDateEdit As DevExpress.XtraEditors.DateEdit
     Friend WithEvents _monthEndCheck As DevExpress.XtraEditors.CheckEdit
-    Friend WithEvents PhotoPicture As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents _photoPicture As DevExpress.XtraEditors.PictureEdit
     Friend WithEvents _labelControl17 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents TotalEdit As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents _levelSpin As DevExpress.XtraEditors.SpinEdit
     ''' <summary>
     ''' A VGridControl shows fields as rows and records as columns, the transpose of a GridView.
     ''' </summary>
-    Friend WithEvents PropertyGrid As DevExpress.XtraVerticalGrid.VGridControl
+    Friend WithEvents _extraInfoVGrid As DevExpress.XtraVerticalGrid.VGridControl
     Friend WithEvents _nameEditRepository As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
     Friend WithEvents _categoryRepository As DevExpress.XtraEditors.Repository.RepositoryItemComboBox
     Friend WithEvents _dateRepository As DevExpress.XtraEditors.Repository.RepositoryItemDateEdit
     Friend WithEvents _activeRepository As DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit
     Friend WithEvents _noteRepository As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
-    Friend WithEvents barItem1 As DevExpress.XtraEditors.SimpleButton
 
     ''' <summary>
     ''' Integer fields start at 0 until assigned, so an unset value here cannot be told apart from a

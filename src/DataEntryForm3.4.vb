@@ -53,7 +53,7 @@ Partial Public NotInheritable Class DataEntryForm3
         If hitInfo.InRow Then
             view.FocusedRowHandle = hitInfo.RowHandle
             Dim viewName As String = view.Name
-            If viewName = RecordView.Name Then
+            If viewName = OtherGridView.Name Then
                 OtherMenu.Tag = view.Name
                 OtherMenu.Show(view.GridControl, e.Point)
             Else

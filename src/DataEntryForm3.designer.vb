@@ -153,7 +153,7 @@ Partial Public NotInheritable Class DataEntryForm3
     Friend WithEvents ActionButton1, ActionButton2, ActionButton3 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents CloseOptions, ReportPanel, UserPanel1, UserPanel2, UserPanel3 As DevExpress.XtraEditors.PanelControl
     Friend WithEvents BandedGridView1 As DevExpress.XtraGrid.Views.BandedGrid.BandedGridView
-    Friend WithEvents CellGridView, DetailGridView, FirstGridView, SecondGridView, UserGridView, GridViewRecords, SelectionView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents CellGridView, DetailGridView, FirstGridView, SecondGridView, UserGridView, GridViewRecords, SelectionView, OtherGridView As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents DetailGridControl, ListGridControl, LookupGridControl, PendingGridControl, CompletedGridControl, CellGrid, BandedGrid, FirstGrid, SecondGrid, UserGrid, RecordsGrid, SelectionGrid As DevExpress.XtraGrid.GridControl
     Friend WithEvents CheckEditOption1, CheckEditOption2, CheckEditOption3, CheckEditOption4, CheckEditOption5, NumberField1, NumberField2, NumberField3, NumberField4, NumberField5, PARMAKDRKODU, PARSFLLTLS, barStaticItem1 As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents CheckedList1, CheckedListBoxSelection As DevExpress.XtraEditors.CheckedListBoxControl
@@ -222,6 +222,7 @@ Partial Public NotInheritable Class DataEntryForm3
         MainView = New DevExpress.XtraGrid.Views.Grid.GridView()
         SelectionView = New DevExpress.XtraGrid.Views.Grid.GridView()
         RecordView = New DevExpress.XtraGrid.Views.Grid.GridView()
+        OtherGridView = RecordView
         grdView1 = New DevExpress.XtraGrid.Views.Grid.GridView()
         MainGrid = NewGrid(MainView)
         DetailGridControl = NewGrid(DetailGridView)
