@@ -116,6 +116,12 @@ Partial Class DataEntryForm
         dockPanel3.Controls.Add(_dockPanel3Container)
         dockPanel3.Dock = DevExpress.XtraBars.Docking.DockingStyle.Bottom
         MainGridControl.MainView = EntryGridView
+        TextField1.Properties.Buttons.Add(New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo))
+        TextField1.Properties.Buttons.Add(New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Ellipsis))
+        NumericEdit1.Properties.Buttons.Add(New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo))
+        NumericEdit1.Properties.Buttons.Add(New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Ellipsis))
+        CategoryComboEdit.Properties.Buttons.Add(New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo))
+        CategoryComboEdit.Properties.Buttons.Add(New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Glyph) With {.Caption = ResourceStrings2.GetString2(369734)})
         MainGridControl.Size = New Size(400, 150)
         PhotoSlider.Size = New Size(300, 200)
         PhotoPicture.Size = New Size(150, 150)
@@ -171,6 +177,7 @@ Partial Class DataEntryForm
         Me._extraInfoVGrid = PropertyGrid
         Me.columnControl = PropertyGrid
         Me.SettingsView = DetailGridView
+        Me._structureGridView = DetailGridView
         AddHandler Load, AddressOf HandleExportClick
         AddHandler Load, AddressOf OnFormLoad
         AddHandler FormClosing, AddressOf OnFormClosing

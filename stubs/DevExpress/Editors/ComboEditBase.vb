@@ -1,4 +1,5 @@
 ' Stands in for DevExpress: the common part of the drop-down editors (ComboBoxEdit, LookUpEdit, ...), a ComboBox with an EditValue.
+' The first editor button is the drop-down arrow; the others are shown as buttons at the right, left of the arrow.
 Imports DevExpress.XtraEditors.Controls
 Imports DevExpress.XtraEditors.Repository
 Namespace DevExpress.XtraEditors
@@ -10,6 +11,33 @@ Namespace DevExpress.XtraEditors
         Public Sub New()
             _props = CreateProperties()
             _props.OwnerEdit = Me
+            If TypeOf _props Is RepositoryItemButtonEdit Then AddHandler DirectCast(_props, RepositoryItemButtonEdit).Buttons.Changed, AddressOf ShowButtons
+        End Sub
+        Private Sub ShowButtons(sender As Object, e As EventArgs)
+            Controls.Clear()
+            Dim buttons = DirectCast(_props, RepositoryItemButtonEdit).Buttons
+            For i = 1 To buttons.Count - 1
+                Dim eb = buttons(i)
+                Dim c As New Button() With {.Text = If(eb.Caption <> "", eb.Caption, "..."), .Visible = eb.Visible, .Enabled = eb.Enabled, .Cursor = Cursors.Default}
+                AddHandler c.Click, Sub() PerformClick(eb)
+                Controls.Add(c)
+            Next
+            PlaceButtons()
+        End Sub
+        Private Sub PlaceButtons()
+            For i = 0 To Controls.Count - 1
+                Controls(i).SetBounds(ClientSize.Width - SystemInformation.VerticalScrollBarWidth - 20 * (i + 1), 0, 20, ClientSize.Height)
+            Next
+        End Sub
+        Protected Overrides Sub OnSizeChanged(e As EventArgs)
+            MyBase.OnSizeChanged(e)
+            PlaceButtons()
+        End Sub
+        Public Sub PerformClick(button As EditorButton)
+            Dim a As New ButtonPressedEventArgs(button)
+            RaiseEvent ButtonPressed(Me, a)
+            RaiseEvent ButtonClick(Me, a)
+            DirectCast(_props, RepositoryItemButtonEdit).RaiseButtonPressed(Me, button)
         End Sub
         Protected Overridable Function CreateProperties() As RepositoryItem
             Return New RepositoryItemComboBox()
@@ -89,9 +117,9 @@ Namespace DevExpress.XtraEditors
             Dim p = DirectCast(_props, RepositoryItemButtonEdit)
             Dim b = If(p.Buttons.FirstOrDefault(), New EditorButton(ButtonPredefines.Combo))
             Dim a As New ButtonPressedEventArgs(b)
+            ' As in DevExpress, the button that opens the drop-down raises ButtonPressed but not ButtonClick.
             RaiseEvent ButtonPressed(Me, a)
-            RaiseEvent ButtonClick(Me, a)
-            p.RaiseButtonPressed(Me, b)
+            p.RaiseButtonPressed(Me, b, False)
         End Sub
         Protected Overrides Sub OnSelectedIndexChanged(e As EventArgs)
             MyBase.OnSelectedIndexChanged(e)

@@ -17,10 +17,10 @@ Namespace DevExpress.XtraEditors.Repository
                 If TypeOf OwnerEdit Is ComboBox Then DirectCast(OwnerEdit, ComboBox).DropDownStyle = If(value = TextEditStyles.Standard, ComboBoxStyle.DropDown, ComboBoxStyle.DropDownList)
             End Set
         End Property
-        Friend Sub RaiseButtonPressed(sender As Object, button As EditorButton)
+        Friend Sub RaiseButtonPressed(sender As Object, button As EditorButton, Optional click As Boolean = True)
             Dim e As New ButtonPressedEventArgs(button)
             RaiseEvent ButtonPressed(sender, e)
-            RaiseEvent ButtonClick(sender, e)
+            If click Then RaiseEvent ButtonClick(sender, e)
         End Sub
     End Class
 End Namespace
