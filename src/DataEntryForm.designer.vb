@@ -45,8 +45,7 @@ Partial Class DataEntryForm
     Friend WithEvents PropertyGrid, columnControl As DevExpress.XtraVerticalGrid.VGridControl
 
     Private Function RunImport(showAll As Boolean) As Boolean
-        Dim viewSetup As Object = PageScraper.SetupView(viewControl, showAll)
-        Return RowCounter.Invoke(DocumentGridView) > 0
+        Throw New NotSupportedException("DataEntryForm.RunImport: the check that OnEditClick and OnFilterChanged run before the document editor is not part of the program's source.")
     End Function
 
     Private Sub InitializeComponent()

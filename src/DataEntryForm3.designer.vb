@@ -162,7 +162,6 @@ Partial Public NotInheritable Class DataEntryForm3
     Friend WithEvents KeyEditor, MainSplitContainer, PARDGEN, RadioGroupMode As DevExpress.XtraEditors.RadioGroup
     Friend WithEvents TextEditCode, TextEditCompany, TextEditDescription, TextEditKey, txtFirmaAdi, TextField1, TextField2, TextField3, RoleField, UserField1, UserField2 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents LookupEdit As DevExpress.XtraEditors.Repository.RepositoryItemCheckedComboBoxEdit
-    Friend WithEvents SettingsPanel As FlowLayoutPanel
 
     Private Sub AddToPage(page As DevExpress.XtraTab.XtraTabPage, ParamArray items As Control())
         Dim panel As New FlowLayoutPanel With {.Dock = DockStyle.Fill, .AutoScroll = True}

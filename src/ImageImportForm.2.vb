@@ -77,8 +77,8 @@ Partial Class ImageImportForm
         ctrlrdogridKho = DateEdit1
         ActiveCheck = CheckEdit1
         costGroupEdit = CheckEdit1
-        _createTaskCheck = CheckEdit1
         dtKiemSoChungTu = CheckEdit2
+        _createTaskCheck = CheckEdit2
         Kapsayici = ImageSlider1
         PhotoList = ImageSlider1
         PreviewEdit = ImageSlider1
@@ -95,7 +95,9 @@ Partial Class ImageImportForm
         _showTaskButton = SimpleButton6
         Gb_Senetli = GroupControl1
         Gb_Nakit = GroupControl2
-        TxtKullanici = LabelControl6
+        TxtKullanici = New DevExpress.XtraEditors.LabelControl()
+        TxtKullanici.Dock = DockStyle.Bottom
+        Controls.Add(TxtKullanici)
         OpenFileDialog = XtraOpenFileDialog1
         AddHandler Load, AddressOf OnFormLoad
         AddHandler Load, AddressOf LoadRecordData
