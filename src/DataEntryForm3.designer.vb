@@ -212,34 +212,34 @@ Partial Public NotInheritable Class DataEntryForm3
         UserPanel2 = New DevExpress.XtraEditors.PanelControl()
         UserPanel3 = New DevExpress.XtraEditors.PanelControl()
         BandedGridView1 = New DevExpress.XtraGrid.Views.BandedGrid.BandedGridView()
-        CellGridView = New DevExpress.XtraGrid.Views.Grid.GridView()
         DetailGridView = New DevExpress.XtraGrid.Views.Grid.GridView()
         FirstGridView = New DevExpress.XtraGrid.Views.Grid.GridView()
         SecondGridView = New DevExpress.XtraGrid.Views.Grid.GridView()
         UserGridView = New DevExpress.XtraGrid.Views.Grid.GridView()
-        GridViewRecords = New DevExpress.XtraGrid.Views.Grid.GridView()
         MainView = New DevExpress.XtraGrid.Views.Grid.GridView()
+        GridViewRecords = MainView
+        CellGridView = MainView
         SelectionView = New DevExpress.XtraGrid.Views.Grid.GridView()
         RecordView = New DevExpress.XtraGrid.Views.Grid.GridView()
         OtherGridView = RecordView
         grdView1 = New DevExpress.XtraGrid.Views.Grid.GridView()
         MainGrid = NewGrid(MainView)
         DetailGridControl = NewGrid(DetailGridView)
-        CellGrid = NewGrid(CellGridView)
+        CellGrid = MainGrid
         BandedGrid = NewGrid(BandedGridView1)
-        FirstGrid = NewGrid(FirstGridView)
         SecondGrid = NewGrid(SecondGridView)
         UserGrid = NewGrid(UserGridView)
-        RecordsGrid = NewGrid(GridViewRecords)
-        SelectionGrid = NewGrid(SelectionView)
+        RecordsGrid = MainGrid
         ReportGrid = NewGrid(RecordView)
         grdIsyeri = NewGrid(grdView1)
-        ListGridControl = NewGrid(New DevExpress.XtraGrid.Views.Grid.GridView())
-        LookupGridControl = NewGrid(New DevExpress.XtraGrid.Views.Grid.GridView())
-        PendingGridControl = NewGrid(New DevExpress.XtraGrid.Views.Grid.GridView())
-        CompletedGridControl = NewGrid(New DevExpress.XtraGrid.Views.Grid.GridView())
+        ListGridControl = NewGrid(FirstGridView)
+        FirstGrid = ListGridControl
+        LookupGridControl = NewGrid(SelectionView)
+        SelectionGrid = LookupGridControl
         GridControl1 = NewGrid(New DevExpress.XtraGrid.Views.Grid.GridView())
         GridControl2 = NewGrid(New DevExpress.XtraGrid.Views.Grid.GridView())
+        PendingGridControl = GridControl1
+        CompletedGridControl = GridControl2
         CheckEditOption1 = New DevExpress.XtraEditors.CheckEdit()
         CheckEditOption2 = New DevExpress.XtraEditors.CheckEdit()
         CheckEditOption3 = New DevExpress.XtraEditors.CheckEdit()
@@ -254,7 +254,7 @@ Partial Public NotInheritable Class DataEntryForm3
         PARSFLLTLS = New DevExpress.XtraEditors.CheckEdit()
         barStaticItem1 = New DevExpress.XtraEditors.CheckEdit()
         CheckedList1 = New DevExpress.XtraEditors.CheckedListBoxControl()
-        CheckedListBoxSelection = New DevExpress.XtraEditors.CheckedListBoxControl()
+        CheckedListBoxSelection = CheckedList1
         DateEditStart = New DevExpress.XtraEditors.DateEdit()
         DateEditEnd = New DevExpress.XtraEditors.DateEdit()
         DateEditRecord = New DevExpress.XtraEditors.DateEdit()
@@ -287,6 +287,7 @@ Partial Public NotInheritable Class DataEntryForm3
         FilePathEdit = New DevExpress.XtraEditors.ButtonEdit()
         lueIsyeri = New DevExpress.XtraEditors.CheckedComboBoxEdit()
         LookupEdit = New DevExpress.XtraEditors.Repository.RepositoryItemCheckedComboBoxEdit()
+        LookupGridControl.RepositoryItems.Add(LookupEdit)
         MainGridView = New DevExpress.XtraEditors.XtraOpenFileDialog()
         DeleteMenu = New ContextMenuStrip(_components)
         OtherMenu = New ContextMenuStrip(_components)
@@ -300,12 +301,12 @@ Partial Public NotInheritable Class DataEntryForm3
         RecordView.Name = "RecordView"
         PARMAKPASIF.Dock = DockStyle.Fill
         PARMAKPASIF.TabPages.AddRange(New DevExpress.XtraTab.XtraTabPage() {PARMAKTIF, PARPASIF, GeneralTabPage, ListTabPage, StatusTabPage, LookupTabPage, ReportTabPage, _mobileTabPage})
-        AddToPage(PARMAKTIF, TextEditCompany, TextEditKey, TextEditCode, TextEditDescription, DateEditRecord, DateEditStart, DateEditEnd, RadioGroupMode, CheckEditOption1, CheckEditOption2, CheckEditOption3, CheckEditOption4, CheckEditOption5, CheckedListBoxSelection, RecordsGrid, _saveButton, _cancelButton)
+        AddToPage(PARMAKTIF, TextEditCompany, TextEditKey, TextEditCode, TextEditDescription, DateEditRecord, DateEditStart, DateEditEnd, RadioGroupMode, CheckEditOption1, CheckEditOption2, CheckEditOption3, CheckEditOption4, CheckEditOption5, _saveButton, _cancelButton)
         AddToPage(PARPASIF, TextField1, TextField2, TextField3, NumberField1, NumberField2, NumberField3, NumberField4, NumberField5, CheckedList1, PARMAKDRKODU, PARSFLLTLS, barStaticItem1, PARDGEN, MainSplitContainer, UserPanel1, UserPanel2, UserPanel3, UserField1, UserField2, RoleField, CloseOptions, ActionButton1, ActionButton2, ActionButton3, MainGrid, FilePathEdit, _sharedFolderButton, _ydsActivationButton, _multiCompanyShortcutButton, _updateDataButton, DateField1, DateField2, DateField3, DateField4)
-        AddToPage(GeneralTabPage, KeyEditor, DetailGridControl, CellGrid, BandedGrid)
-        AddToPage(ListTabPage, ListGridControl, FirstGrid, SecondGrid, _addNewListButton)
-        AddToPage(StatusTabPage, PendingGridControl, CompletedGridControl, GridControl1, _updateMobileLabButton, GridControl2, _updateMobileConcreteButton)
-        AddToPage(LookupTabPage, LookupGridControl, SelectionGrid)
+        AddToPage(GeneralTabPage, KeyEditor, DetailGridControl, BandedGrid)
+        AddToPage(ListTabPage, ListGridControl, SecondGrid, _addNewListButton)
+        AddToPage(StatusTabPage, GridControl1, _updateMobileLabButton, GridControl2, _updateMobileConcreteButton)
+        AddToPage(LookupTabPage, LookupGridControl)
         AddToPage(ReportTabPage, SummaryLabel, StatusLabel, FirstDateEdit, SecondDateEdit, ReportPanel, ReportGrid, _createBackupButton, _sqlMaintenanceButton, _restoreBackupButton, _simpleButton4)
         AddToPage(_mobileTabPage, CompanyPasswordEdit, _changeMobilePasswordButton, txtFirmaKodu, txtFirmaAdi, _deleteMobileInfoButton, txtCariKodu, lueIsyeri, _addMobileUserButton, grdIsyeri, UserGrid, _updateMobileButton, _getMobileUsersButton)
         Controls.Add(PARMAKPASIF)
@@ -315,6 +316,7 @@ Partial Public NotInheritable Class DataEntryForm3
         AddHandler Shown, AddressOf OnFormShown
         AddHandler _saveButton.Click, AddressOf ExportCheckedRecords
         AddHandler _cancelButton.Click, AddressOf ResetState
+        _cancelButton.DialogResult = DialogResult.Cancel
         AddHandler _deleteRecordMenuItem.Click, AddressOf ConfirmAndApplyChanges
         AddHandler _restoreBackupMenuItem.Click, AddressOf OnValidateClick
         AddHandler FirstGridView.PopupMenuShowing, AddressOf OnGridPopupMenuShowing
@@ -337,7 +339,7 @@ Partial Public NotInheritable Class DataEntryForm3
         AddHandler PARMAKPASIF.SelectedPageChanging, AddressOf OnTabPageChanging
         AddHandler KeyEditor.SelectedIndexChanged, AddressOf LoadDetailRows
         AddHandler DetailGridView.ValidateRow, AddressOf OnValidateRow
-        AddHandler CellGridView.CellValueChanged, AddressOf OnCellValueChanged
+        AddHandler MainView.CellValueChanged, AddressOf OnCellValueChanged
         AddHandler SelectionView.DoubleClick, AddressOf OnOptionsClick
         AddHandler _addNewListButton.Click, AddressOf OnShowDialogClick
         AddHandler _createBackupButton.Click, AddressOf OnConfirmRunClick
