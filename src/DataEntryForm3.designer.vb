@@ -215,7 +215,6 @@ Partial Public NotInheritable Class DataEntryForm3
         DetailGridView = New DevExpress.XtraGrid.Views.Grid.GridView()
         FirstGridView = New DevExpress.XtraGrid.Views.Grid.GridView()
         SecondGridView = New DevExpress.XtraGrid.Views.Grid.GridView()
-        UserGridView = New DevExpress.XtraGrid.Views.Grid.GridView()
         MainView = New DevExpress.XtraGrid.Views.Grid.GridView()
         GridViewRecords = MainView
         CellGridView = MainView
@@ -223,15 +222,16 @@ Partial Public NotInheritable Class DataEntryForm3
         RecordView = New DevExpress.XtraGrid.Views.Grid.GridView()
         OtherGridView = RecordView
         grdView1 = New DevExpress.XtraGrid.Views.Grid.GridView()
+        UserGridView = grdView1
         MainGrid = NewGrid(MainView)
         DetailGridControl = NewGrid(DetailGridView)
         CellGrid = MainGrid
         BandedGrid = NewGrid(BandedGridView1)
         SecondGrid = NewGrid(SecondGridView)
-        UserGrid = NewGrid(UserGridView)
         RecordsGrid = MainGrid
         ReportGrid = NewGrid(RecordView)
         grdIsyeri = NewGrid(grdView1)
+        UserGrid = grdIsyeri
         ListGridControl = NewGrid(FirstGridView)
         FirstGrid = ListGridControl
         LookupGridControl = NewGrid(SelectionView)
@@ -308,7 +308,7 @@ Partial Public NotInheritable Class DataEntryForm3
         AddToPage(StatusTabPage, GridControl1, _updateMobileLabButton, GridControl2, _updateMobileConcreteButton)
         AddToPage(LookupTabPage, LookupGridControl)
         AddToPage(ReportTabPage, SummaryLabel, StatusLabel, FirstDateEdit, SecondDateEdit, ReportPanel, ReportGrid, _createBackupButton, _sqlMaintenanceButton, _restoreBackupButton, _simpleButton4)
-        AddToPage(_mobileTabPage, CompanyPasswordEdit, _changeMobilePasswordButton, txtFirmaKodu, txtFirmaAdi, _deleteMobileInfoButton, txtCariKodu, lueIsyeri, _addMobileUserButton, grdIsyeri, UserGrid, _updateMobileButton, _getMobileUsersButton)
+        AddToPage(_mobileTabPage, CompanyPasswordEdit, _changeMobilePasswordButton, txtFirmaKodu, txtFirmaAdi, _deleteMobileInfoButton, txtCariKodu, lueIsyeri, _addMobileUserButton, grdIsyeri, _updateMobileButton, _getMobileUsersButton)
         Controls.Add(PARMAKPASIF)
         ClientSize = New Size(1000, 650)
         AddHandler Load, AddressOf OnFormLoad
