@@ -232,8 +232,8 @@ Partial Public NotInheritable Class DataEntryForm3
         ReportGrid = NewGrid(RecordView)
         grdIsyeri = NewGrid(grdView1)
         UserGrid = grdIsyeri
-        ListGridControl = NewGrid(FirstGridView)
-        FirstGrid = ListGridControl
+        FirstGrid = NewGrid(FirstGridView)
+        ListGridControl = NewGrid(New DevExpress.XtraGrid.Views.Grid.GridView())
         LookupGridControl = NewGrid(SelectionView)
         SelectionGrid = LookupGridControl
         GridControl1 = NewGrid(New DevExpress.XtraGrid.Views.Grid.GridView())
@@ -304,9 +304,9 @@ Partial Public NotInheritable Class DataEntryForm3
         AddToPage(PARMAKTIF, TextEditCompany, TextEditKey, TextEditCode, TextEditDescription, DateEditRecord, DateEditStart, DateEditEnd, RadioGroupMode, CheckEditOption1, CheckEditOption2, CheckEditOption3, CheckEditOption4, CheckEditOption5, _saveButton, _cancelButton)
         AddToPage(PARPASIF, TextField1, TextField2, TextField3, NumberField1, NumberField2, NumberField3, NumberField4, NumberField5, CheckedList1, PARMAKDRKODU, PARSFLLTLS, barStaticItem1, PARDGEN, MainSplitContainer, UserPanel1, UserPanel2, UserPanel3, UserField1, UserField2, RoleField, CloseOptions, ActionButton1, ActionButton2, ActionButton3, MainGrid, FilePathEdit, _sharedFolderButton, _ydsActivationButton, _multiCompanyShortcutButton, _updateDataButton, DateField1, DateField2, DateField3, DateField4)
         AddToPage(GeneralTabPage, KeyEditor, DetailGridControl, BandedGrid)
-        AddToPage(ListTabPage, ListGridControl, SecondGrid, _addNewListButton)
+        AddToPage(ListTabPage, ListGridControl, FirstGrid, SecondGrid)
         AddToPage(StatusTabPage, GridControl1, _updateMobileLabButton, GridControl2, _updateMobileConcreteButton)
-        AddToPage(LookupTabPage, LookupGridControl)
+        AddToPage(LookupTabPage, LookupGridControl, _addNewListButton)
         AddToPage(ReportTabPage, SummaryLabel, StatusLabel, FirstDateEdit, SecondDateEdit, ReportPanel, ReportGrid, _createBackupButton, _sqlMaintenanceButton, _restoreBackupButton, _simpleButton4)
         AddToPage(_mobileTabPage, CompanyPasswordEdit, _changeMobilePasswordButton, txtFirmaKodu, txtFirmaAdi, _deleteMobileInfoButton, txtCariKodu, lueIsyeri, _addMobileUserButton, grdIsyeri, _updateMobileButton, _getMobileUsersButton)
         Controls.Add(PARMAKPASIF)
