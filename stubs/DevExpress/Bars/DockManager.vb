@@ -27,14 +27,18 @@ Namespace DevExpress.XtraBars.Docking
             RaiseEvent EndSizing(Me, e)
         End Sub
 
+        ' The docked panels and those hidden in auto-hide containers, which the layout file lists by name.
+        Private Function AllPanels() As List(Of DockPanel)
+            Return RootPanels.Concat(AutoHideContainers.SelectMany(Function(c) c.Controls.OfType(Of DockPanel)())).ToList()
+        End Function
+
         Public Sub SaveLayoutToXml(xmlFile As String)
-            Dim panels = RootPanels.Concat(AutoHideContainers.SelectMany(Function(c) c.Controls.OfType(Of DockPanel)()))
-            Dim root As New XElement("Panels", panels.Select(Function(p) New XElement("Panel", New XAttribute("Name", p.Name), New XAttribute("Dock", p.Dock.ToString()), New XAttribute("Width", p.Width), New XAttribute("Height", p.Height), New XAttribute("Visibility", p.Visibility.ToString()))))
+            Dim root As New XElement("Panels", AllPanels().Select(Function(p) New XElement("Panel", New XAttribute("Name", p.Name), New XAttribute("Dock", p.Dock.ToString()), New XAttribute("Width", p.Width), New XAttribute("Height", p.Height), New XAttribute("Visibility", p.Visibility.ToString()))))
             root.Save(xmlFile)
         End Sub
 
         Public Sub RestoreLayoutFromXml(xmlFile As String)
-            Dim panels = RootPanels.Concat(AutoHideContainers.SelectMany(Function(c) c.Controls.OfType(Of DockPanel)())).ToList()
+            Dim panels = AllPanels()
             For Each e In XDocument.Load(xmlFile).Descendants("Panel")
                 Dim p = panels.FirstOrDefault(Function(x) x.Name = CStr(e.Attribute("Name")))
                 If p Is Nothing Then Continue For
