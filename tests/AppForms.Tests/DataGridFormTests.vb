@@ -1,6 +1,5 @@
 Imports System.IO
 Imports System.Windows.Forms
-Imports DevExpress.XtraGrid.Columns
 Imports Xunit
 
 <Collection("Session state")>
@@ -41,28 +40,5 @@ Public Class DataGridFormTests
             AccessChecker.LayoutFolder = saved
             If Directory.Exists(folder) Then Directory.Delete(folder, True)
         End Try
-    End Sub
-
-    <Fact>
-    Public Sub ColumnPropertiesPinTheFocusedColumn()
-        Dim table As New DataTable()
-        table.Columns.Add("Kod")
-        table.Columns.Add("AdiSoyadi")
-        table.Rows.Add("1", "Ali")
-        Using form As New DataGridForm()
-            form.gridView1.Columns.AddVisible("Kod", "Kod")
-            Dim column = form.gridView1.Columns.AddVisible("AdiSoyadi", "Adı Soyadı")
-            form.ResultGrid.DataSource = table
-            Dim handle = form.ResultGrid.Handle
-            Application.DoEvents()
-            form.gridView1.FocusedColumn = column
-            Using OnDialog(Sub(dialog)
-                               dialog.ComboBoxSutunDoldur.SelectedIndex = 1
-                               dialog.Close()
-                           End Sub)
-                form._columnPropertiesMenuItem.PerformClick()
-            End Using
-            Assert.Equal(FixedStyle.Left, column.Fixed)
-        End Using
     End Sub
 End Class

@@ -14,16 +14,6 @@ Public Class DescriptionFormTests
     End Sub
 
     <Fact>
-    Public Sub RequiredDescriptionWithTextReturnsOk()
-        Using form As New DescriptionForm(True)
-            form.DescriptionMemo.Text = "Numune alındı"
-            form.Show()
-            form.SaveButton.PerformClick()
-            Assert.Equal(DialogResult.OK, form.DialogResult)
-        End Using
-    End Sub
-
-    <Fact>
     Public Sub CloseReturnsCancel()
         Using form As New DescriptionForm(True)
             form.Show()

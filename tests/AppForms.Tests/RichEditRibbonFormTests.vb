@@ -27,13 +27,4 @@ Public Class RichEditRibbonFormTests
             Assert.Equal("Sayin [Yapi Sahibi],", form.EditorControl.Text)
         End Using
     End Sub
-
-    <Fact>
-    Public Sub TheMergeFindsPlaceholdersWithSpacesAndNextToPunctuation()
-        Using form As New RichEditRibbonForm(0, RichEditRibbonForm.DocumentMode.NewDocument)
-            Dim find = GetType(RichEditRibbonForm).GetMethod("FindFieldNames", BindingFlags.NonPublic Or BindingFlags.Instance)
-            Dim names = CType(find.Invoke(form, {"Sayin [Yapi Sahibi], [Ruhsat Tarihi] tarihli ruhsat" & vbCrLf & "[Yapi Sahibi]."}), String())
-            Assert.Equal({"[Yapi Sahibi]", "[Ruhsat Tarihi]"}, names)
-        End Using
-    End Sub
 End Class

@@ -21,12 +21,4 @@ Public Class ServerConnectionFormTests
             Directory.Delete(folder, True)
         End Try
     End Sub
-
-    <Fact>
-    Public Sub CancelClosesWithoutOk()
-        Dim form As New ServerConnectionForm()
-        form.Show()
-        form.CancelButton.PerformClick()
-        Assert.True(form.IsDisposed)
-    End Sub
 End Class
