@@ -104,16 +104,24 @@ Namespace Global
             Return ApplyLayout(view, key, restore, save, kind)
         End Function
 
-        Public Shared Function Check(view As Object, key As String, Optional restore As Boolean = True, Optional save As Boolean = False, Optional kind As LayoutKind = LayoutKind.Xml) As Boolean
+        Public Shared Function Check(view As Object, key As String, restore As Boolean, save As Boolean, Optional kind As LayoutKind = LayoutKind.Xml) As Boolean
             Return ApplyLayout(view, key, restore, save, kind)
         End Function
 
-        Public Shared Function CheckAccess(view As Object, key As String, Optional restore As Boolean = True, Optional save As Boolean = False, Optional kind As LayoutKind = LayoutKind.Xml) As Boolean
+        Public Shared Function Check(view As Object, fileName As String) As Boolean
+            Return ExportGridToExcel(view, fileName)
+        End Function
+
+        Public Shared Function CheckAccess(view As Object, key As String, restore As Boolean, save As Boolean, Optional kind As LayoutKind = LayoutKind.Xml) As Boolean
             Return ApplyLayout(view, key, restore, save, kind)
         End Function
 
-        Public Shared Function Apply(view As Object, key As String) As Boolean
-            Return ApplyLayout(view, key)
+        Public Shared Function CheckAccess(view As Object, fileName As String) As Boolean
+            Return ExportGridToExcel(view, fileName)
+        End Function
+
+        Public Shared Function Apply(view As Object, fileName As String) As Boolean
+            Return ExportGridToExcel(view, fileName)
         End Function
 
         Public Shared Function HasAccess(owner As Object, key As String, Optional category As String = "", Optional notify As Boolean = False) As Boolean

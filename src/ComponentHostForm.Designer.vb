@@ -77,7 +77,7 @@ Partial Public NotInheritable Class ComponentHostForm
         Me.FormContext = Me.GridView1
         Me.ResultGrid = Me.GridView1
         Me.CellEditor = Me.RepositoryItemEdit1
-        AddHandler Me.Load, AddressOf Me.OnRefreshClick
+        AddHandler Me.btnExport.Click, AddressOf Me.OnRefreshClick
         AddHandler Me.Shown, AddressOf Me.HandleFormShown
         AddHandler Me.FormClosing, AddressOf Me.HandleFormClosing
         AddHandler Me.btnRefresh.Click, AddressOf Me.OnCloseClick
@@ -100,7 +100,7 @@ Partial Public NotInheritable Class ComponentHostForm
     End Sub
 
     Private Sub YDU_LAYOUT_LOAD(key As String, ribbon As Boolean, xml As Boolean)
-        AccessChecker.Check(GridView1, key)
+        AccessChecker.Check(GridView1, key, True, False)
     End Sub
 
 End Class

@@ -55,31 +55,31 @@ Partial Public NotInheritable Class GridForm
                             End If
                             flag = If(SharedHolder048.Run(PhotoHolder080.Apply(NettleHolder.Apply(StockGridView, rowIndex, StringTable.GetString(85152))), "", EmbeddedData.ReadInt32(24380) <> 0) = EmbeddedData.ReadInt32(24384), 1, 0) = EmbeddedData.ReadInt32(24388)
                             If flag Then
-                                textValue2 = TextFormatter.Run(StringTable.GetString(35428), AccessFlags.Transform(SharedHolder021.Run(NettleHolder.Apply(StockGridView, rowIndex, StringTable.GetString(85152))), StringTable.GetString(19945)), StringTable.GetString(35428))
+                                textValue2 = TextFormatter.Run(StringTable.GetString(35428), AccessFlags.Transform(SharedHolder021.Run(NettleHolder.Apply(StockGridView, rowIndex, StringTable.GetString(85152)), StringTable.GetString(19945))), StringTable.GetString(35428))
                             Else
                                 textValue2 = StringTable.GetString(35431)
                             End If
                             flag = If(SharedHolder048.Run(PhotoHolder080.Apply(NettleHolder.Apply(StockGridView, rowIndex, StringTable.GetString(113499))), "", EmbeddedData.ReadInt32(24392) <> 0) = EmbeddedData.ReadInt32(24396), 1, 0) = EmbeddedData.ReadInt32(24400)
                             If flag Then
-                                textValue3 = TextFormatter.Run(StringTable.GetString(35428), AccessFlags.Transform(SharedHolder021.Run(NettleHolder.Apply(StockGridView, rowIndex, StringTable.GetString(113499))), StringTable.GetString(19945)), StringTable.GetString(35428))
+                                textValue3 = TextFormatter.Run(StringTable.GetString(35428), AccessFlags.Transform(SharedHolder021.Run(NettleHolder.Apply(StockGridView, rowIndex, StringTable.GetString(113499)), StringTable.GetString(19945))), StringTable.GetString(35428))
                             Else
                                 textValue3 = StringTable.GetString(35431)
                             End If
                             flag = If(SharedHolder048.Run(PhotoHolder080.Apply(NettleHolder.Apply(StockGridView, rowIndex, StringTable.GetString(113209))), "", EmbeddedData.ReadInt32(24404) <> 0) = EmbeddedData.ReadInt32(24408), 1, 0) = EmbeddedData.ReadInt32(24412)
                             If flag Then
-                                textValue4 = TextFormatter.Run(StringTable.GetString(35428), AccessFlags.Transform(SharedHolder021.Run(NettleHolder.Apply(StockGridView, rowIndex, StringTable.GetString(113209))), StringTable.GetString(19945)), StringTable.GetString(35428))
+                                textValue4 = TextFormatter.Run(StringTable.GetString(35428), AccessFlags.Transform(SharedHolder021.Run(NettleHolder.Apply(StockGridView, rowIndex, StringTable.GetString(113209)), StringTable.GetString(19945))), StringTable.GetString(35428))
                             Else
                                 textValue4 = StringTable.GetString(35431)
                             End If
                             flag = If(SharedHolder048.Run(PhotoHolder080.Apply(NettleHolder.Apply(StockGridView, rowIndex, StringTable.GetString(113292))), "", EmbeddedData.ReadInt32(24416) <> 0) = EmbeddedData.ReadInt32(24420), 1, 0) = EmbeddedData.ReadInt32(24424)
                             If flag Then
-                                textValue5 = TextFormatter.Run(StringTable.GetString(35428), AccessFlags.Transform(SharedHolder021.Run(NettleHolder.Apply(StockGridView, rowIndex, StringTable.GetString(113292))), StringTable.GetString(19945)), StringTable.GetString(35428))
+                                textValue5 = TextFormatter.Run(StringTable.GetString(35428), AccessFlags.Transform(SharedHolder021.Run(NettleHolder.Apply(StockGridView, rowIndex, StringTable.GetString(113292)), StringTable.GetString(19945))), StringTable.GetString(35428))
                             Else
                                 textValue5 = StringTable.GetString(35431)
                             End If
                             flag = If(SharedHolder048.Run(PhotoHolder080.Apply(NettleHolder.Apply(StockGridView, rowIndex, StringTable.GetString(113549))), "", EmbeddedData.ReadInt32(24428) <> 0) = EmbeddedData.ReadInt32(24432), 1, 0) = EmbeddedData.ReadInt32(24436)
                             If flag Then
-                                textValue6 = TextFormatter.Run(StringTable.GetString(35428), AccessFlags.Transform(SharedHolder021.Run(NettleHolder.Apply(StockGridView, rowIndex, StringTable.GetString(113549))), StringTable.GetString(19945)), StringTable.GetString(35428))
+                                textValue6 = TextFormatter.Run(StringTable.GetString(35428), AccessFlags.Transform(SharedHolder021.Run(NettleHolder.Apply(StockGridView, rowIndex, StringTable.GetString(113549)), StringTable.GetString(19945))), StringTable.GetString(35428))
                             Else
                                 textValue6 = StringTable.GetString(35431)
                             End If

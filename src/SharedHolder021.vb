@@ -13,6 +13,9 @@ Friend NotInheritable Class SharedHolder021
     Friend Shared Function Run(value As Object) As Date
         Return Conversions.ToDate(value)
     End Function
+    Friend Shared Function Run(value As Object, pattern As String) As String
+        Return Strings.Format(value, pattern)
+    End Function
     Friend Shared Function ToDate(value As Object) As Date
         Return Conversions.ToDate(value)
     End Function

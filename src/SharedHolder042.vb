@@ -18,6 +18,6 @@ Friend NotInheritable Class SharedHolder042
         form.Close()
     End Sub
     Friend Shared Sub ShowForm(form As Form)
-        form.Show()
+        form.Close()
     End Sub
 End Class
