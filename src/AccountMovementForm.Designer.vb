@@ -114,6 +114,7 @@ Partial Public NotInheritable Class AccountMovementForm
         Me.HeaderGroup.Controls.Add(Me.DateTimeFilterEdit)
         Me.HeaderGroup.Controls.Add(Me.DateFilterEdit)
         Me.HeaderGroup.Controls.Add(Me.TitleLabel)
+        Me.HeaderGroup.Controls.Add(Me.AddMemberButton)
         Me.HeaderGroup.Dock = System.Windows.Forms.DockStyle.Top
         Me.HeaderGroup.Location = New System.Drawing.Point(0, 0)
         Me.HeaderGroup.Name = "HeaderGroup"
@@ -240,7 +241,7 @@ Partial Public NotInheritable Class AccountMovementForm
         '
         'ListDockPanelContainer
         '
-        Me.ListDockPanelContainer.Controls.Add(Me.HeaderGroup)
+        Me.ListDockPanelContainer.Controls.Add(Me.MainGrid)
         Me.ListDockPanelContainer.Location = New System.Drawing.Point(0, 24)
         Me.ListDockPanelContainer.Name = "ListDockPanelContainer"
         Me.ListDockPanelContainer.Size = New System.Drawing.Size(765, 251)
@@ -522,7 +523,7 @@ Partial Public NotInheritable Class AccountMovementForm
         'AddMemberButton
         '
         Me.AddMemberButton.ImageOptions.Image = Global.App.Forms.My.Resources.Resources.additem_16x16
-        Me.AddMemberButton.Location = New System.Drawing.Point(3, 371)
+        Me.AddMemberButton.Location = New System.Drawing.Point(572, 29)
         Me.AddMemberButton.Name = "AddMemberButton"
         Me.AddMemberButton.Size = New System.Drawing.Size(108, 22)
         Me.AddMemberButton.TabIndex = 2
@@ -543,9 +544,8 @@ Partial Public NotInheritable Class AccountMovementForm
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Dpi
         Me.ClientSize = New System.Drawing.Size(765, 339)
         Me.Controls.Add(Me.EditButton)
-        Me.Controls.Add(Me.AddMemberButton)
-        Me.Controls.Add(Me.MainGrid)
         Me.Controls.Add(Me.ListDockPanel)
+        Me.Controls.Add(Me.HeaderGroup)
         Me.Name = "AccountMovementForm"
         Me.Text = "ابنیه و اراضی"
         CType(Me.HeaderGroup, System.ComponentModel.ISupportInitialize).EndInit()
