@@ -184,7 +184,6 @@ Partial Public NotInheritable Class ConfigurationForm
         Me.btnOperation.Size = New System.Drawing.Size(39, 22)
         Me.btnOperation.TabIndex = 15
         Me.btnOperation.Text = "Yeni"
-        Me.btnOperation.Visible = False
         '
         'btnReference
         '
@@ -376,7 +375,7 @@ Partial Public NotInheritable Class ConfigurationForm
         '
         'btnEditJournal
         '
-        Me.btnEditJournal.Location = New System.Drawing.Point(114, 228)
+        Me.btnEditJournal.Location = New System.Drawing.Point(299, 228)
         Me.btnEditJournal.Name = "btnEditJournal"
         Me.btnEditJournal.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
         Me.btnEditJournal.Size = New System.Drawing.Size(179, 20)
@@ -384,7 +383,7 @@ Partial Public NotInheritable Class ConfigurationForm
         '
         'cmbType
         '
-        Me.cmbType.Location = New System.Drawing.Point(114, 364)
+        Me.cmbType.Location = New System.Drawing.Point(299, 364)
         Me.cmbType.Name = "cmbType"
         Me.cmbType.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
         Me.cmbType.Properties.MaxLength = 20
