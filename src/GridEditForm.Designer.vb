@@ -424,7 +424,7 @@ Partial Public NotInheritable Class GridEditForm
     Private Sub InitializeComponent()
         Me._components = New System.ComponentModel.Container()
         Me.DockManager1 = New DevExpress.XtraBars.Docking.DockManager(Me._components) With {.Form = Me}
-        Me.PanelHeader = New DevExpress.XtraBars.Docking.DockPanel() With {.Name = "PanelHeader", .Dock = DevExpress.XtraBars.Docking.DockingStyle.Top, .Height = 150}
+        Me.PanelHeader = New DevExpress.XtraBars.Docking.DockPanel() With {.Name = "PanelHeader", .Dock = DevExpress.XtraBars.Docking.DockingStyle.Right, .Width = 300}
         Me.PanelLeft = New DevExpress.XtraBars.Docking.DockPanel() With {.Name = "PanelLeft", .Dock = DevExpress.XtraBars.Docking.DockingStyle.Left, .Width = 300}
         Me.PanelBottom = New DevExpress.XtraBars.Docking.DockPanel() With {.Name = "PanelBottom", .Dock = DevExpress.XtraBars.Docking.DockingStyle.Bottom, .Height = 150}
         Me.DockManager1.RootPanels.AddRange(New DevExpress.XtraBars.Docking.DockPanel() {Me.PanelHeader, Me.PanelLeft, Me.PanelBottom})
@@ -603,7 +603,7 @@ Partial Public NotInheritable Class GridEditForm
         Dim newReportButton As New DevExpress.XtraEditors.SimpleButton() With {.Text = "+", .Dock = DockStyle.Left}
         Me.PanelBottom.Controls.AddRange(New Control() {newNoteButton, newConfigButton, newEntryButton, newReportButton})
         Me.Controls.Add(Me.mainLayoutControl)
-        Me.Controls.AddRange(New Control() {Me.PanelLeft, Me.PanelBottom, Me.PanelHeader})
+        Me.Controls.AddRange(New Control() {Me.PanelLeft, Me.PanelHeader, Me.PanelBottom})
         Me.ClientSize = New System.Drawing.Size(1100, 900)
         AddHandler Me.Load, AddressOf Me.HandleFormLoad
         AddHandler Me.Load, AddressOf Me.HandleRefreshClick
