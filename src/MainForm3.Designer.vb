@@ -296,7 +296,6 @@ Partial NotInheritable Class MainForm3
         Me.Controls.Add(Me.mainAccordion)
         Me.Controls.Add(Me.MainDockPanel)
         Me.ClientSize = New System.Drawing.Size(1000, 600)
-        AddHandler Me.Load, AddressOf Me.OnFormLoad
         AddHandler Me.Load, AddressOf Me.OnDockVisibilityMenuClick
         AddHandler Me.Load, AddressOf Me.RunSelectedAction
         AddHandler Me.FormClosing, AddressOf Me.SaveReportOnClose
