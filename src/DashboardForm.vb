@@ -10,7 +10,7 @@ Partial Public NotInheritable Class DashboardForm
 
     Friend WithEvents _accordionElement9 As DevExpress.XtraBars.Navigation.AccordionControlElement
     Friend WithEvents _gridControl As DevExpress.XtraGrid.GridControl
-    Friend WithEvents gvListe As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents _gridViewHakedis As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents _gridColumn1 As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents _gridColumn2 As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents _gridColumn3 As DevExpress.XtraGrid.Columns.GridColumn
@@ -125,10 +125,14 @@ Partial Public NotInheritable Class DashboardForm
         Hak_Beklemeler
     End Enum
 
-    Private ReadOnly oran As Date = Date.Today
+    Private Shared ReadOnly Property oran As Date
+        Get
+            Throw New NotSupportedException("DashboardForm.oran: the date the list's range is counted from is not part of the program's source.")
+        End Get
+    End Property
 
     Private Shared Function GetFormText(ByVal form As Formcagir) As String
-        Return form.ToString().Replace("_", " ")
+        Throw New NotSupportedException("DashboardForm.GetFormText: the title of each screen is not part of the program's source.")
     End Function
 
     Private Shared ReadOnly Property AuthCredentials As ExportContext.SessionCredentials

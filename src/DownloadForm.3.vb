@@ -131,7 +131,7 @@ Partial Public NotInheritable Class DownloadForm
             InstanceHolder252.SetError(ex)
             Dim s = MessageBoxHelper.Show(NickelHolder.Concat(StringTable.GetString(99078), InstanceHolder403.GetMessage(ex)), CType(EmbeddedData.ReadInt32(18640), MsgBoxStyle), StringTable.GetString(99131))
 
-            InstanceHolder332.SetText(ProgressLabel, InstanceHolder02.GetText(EmbeddedData.ReadInt32(18644)))
+            InstanceHolder332.SetText(ResultLabel, InstanceHolder02.GetText(EmbeddedData.ReadInt32(18644)))
             SharedInstanceHolder121.ClearError()
         End Try
     End Function
