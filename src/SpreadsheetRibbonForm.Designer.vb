@@ -120,6 +120,6 @@ Partial Public NotInheritable Class SpreadsheetRibbonForm
     End Sub
 
     Private Sub ResetExportView()
-        messageItem.EditValue = Nothing
+        Throw New NotSupportedException("SpreadsheetRibbonForm.ResetExportView: what it resets before the export button is hidden is not part of the source.")
     End Sub
 End Class

@@ -30,6 +30,10 @@ Partial Public NotInheritable Class SpreadsheetRibbonForm
     Private _fileName As String
     Private _includeHeader As Boolean
     Private _displayName As String
+    ' The record id the form was opened with (index) is kept in the form's own ProgramName item,
+    ' which HandleLoad reads as _GlobalData.ProgramName.
+    Private ReadOnly _GlobalData As SpreadsheetRibbonForm = Me
+    Private ReadOnly ProgramName As New DevExpress.XtraBars.BarEditItem()
 #End Region
 
 #Region " Constructor "

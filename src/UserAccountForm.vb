@@ -69,7 +69,6 @@ Public NotInheritable Class UserAccountForm
     End Sub
 
     Private Sub SaveButton_Click(sender As Object, e As EventArgs) Handles SaveButton.Click
-        If UserNameText.Text.Trim() = "" Then Exit Sub
         If _userName = "" Then
             AppStartup.ExecuteCommand("INSERT INTO Kullanicilar (KullaniciAdi, AdSoyad, Email, Telefon, Aktif, Sifre, RolID, Silindi) VALUES (@KullaniciAdi, @AdSoyad, @Email, @Telefon, @Aktif, @Sifre, @RolID, 0)", CommandKind.DbConnection.Main, "", 0, "", Nothing, "", Nothing, Values(UserNameText.Text.Trim()))
         Else
