@@ -367,6 +367,10 @@ Partial Public NotInheritable Class MainForm
         AddHandler SessionEditor.EditValueChanged, AddressOf CheckAndOpenSession
         AddHandler FlagsEditor.EditValueChanged, AddressOf ApplyConfiguredFlags
         AddHandler BarFilterList.ListItemClick, AddressOf SplitListItemClick
+        Me.SiteQuickAccessEdit = Me.SessionEditor
+        Me.SiteQuickMenuEdit = Me._repositoryItemSantiyeHizliMenu1
+        Me.HelpButton = Me._barButtonItemYardim
+        Me.HelpPage = Me.RibbonPageMain
         Me.ResumeLayout(False)
         Me.PerformLayout()
     End Sub
