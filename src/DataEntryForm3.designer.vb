@@ -154,7 +154,7 @@ Partial Public NotInheritable Class DataEntryForm3
     Friend WithEvents CloseOptions, ReportPanel, UserPanel1, UserPanel2, UserPanel3 As DevExpress.XtraEditors.PanelControl
     Friend WithEvents BandedGridView1 As DevExpress.XtraGrid.Views.BandedGrid.BandedGridView
     Friend WithEvents CellGridView, DetailGridView, FirstGridView, SecondGridView, UserGridView, GridViewRecords, SelectionView, OtherGridView As DevExpress.XtraGrid.Views.Grid.GridView
-    Friend WithEvents DetailGridControl, ListGridControl, LookupGridControl, PendingGridControl, CompletedGridControl, CellGrid, BandedGrid, FirstGrid, SecondGrid, UserGrid, RecordsGrid, SelectionGrid As DevExpress.XtraGrid.GridControl
+    Friend WithEvents DetailGridControl, ListGridControl, LookupGridControl, PendingGridControl, CompletedGridControl As DevExpress.XtraGrid.GridControl
     Friend WithEvents CheckEditOption1, CheckEditOption2, CheckEditOption3, CheckEditOption4, CheckEditOption5, NumberField1, NumberField2, NumberField3, NumberField4, NumberField5, PARMAKDRKODU, PARSFLLTLS, barStaticItem1 As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents CheckedList1, CheckedListBoxSelection As DevExpress.XtraEditors.CheckedListBoxControl
     Friend WithEvents DateEditStart, DateEditEnd, DateEditRecord, FirstDateEdit, SecondDateEdit, DateField1, DateField2, DateField3, DateField4 As DevExpress.XtraEditors.DateEdit
@@ -225,19 +225,12 @@ Partial Public NotInheritable Class DataEntryForm3
         UserGridView = grdView1
         MainGrid = NewGrid(MainView)
         DetailGridControl = NewGrid(DetailGridView)
-        CellGrid = MainGrid
-        BandedGrid = NewGrid(BandedGridView1)
-        SecondGrid = NewGrid(SecondGridView)
-        RecordsGrid = MainGrid
         ReportGrid = NewGrid(RecordView)
         grdIsyeri = NewGrid(grdView1)
-        UserGrid = grdIsyeri
-        FirstGrid = NewGrid(FirstGridView)
-        ListGridControl = NewGrid(New DevExpress.XtraGrid.Views.Grid.GridView())
+        ListGridControl = NewGrid(BandedGridView1)
         LookupGridControl = NewGrid(SelectionView)
-        SelectionGrid = LookupGridControl
-        GridControl1 = NewGrid(New DevExpress.XtraGrid.Views.Grid.GridView())
-        GridControl2 = NewGrid(New DevExpress.XtraGrid.Views.Grid.GridView())
+        GridControl1 = NewGrid(FirstGridView)
+        GridControl2 = NewGrid(SecondGridView)
         PendingGridControl = GridControl1
         CompletedGridControl = GridControl2
         CheckEditOption1 = New DevExpress.XtraEditors.CheckEdit()
@@ -303,8 +296,8 @@ Partial Public NotInheritable Class DataEntryForm3
         PARMAKPASIF.TabPages.AddRange(New DevExpress.XtraTab.XtraTabPage() {PARMAKTIF, PARPASIF, GeneralTabPage, ListTabPage, StatusTabPage, LookupTabPage, ReportTabPage, _mobileTabPage})
         AddToPage(PARMAKTIF, TextEditCompany, TextEditKey, TextEditCode, TextEditDescription, DateEditRecord, DateEditStart, DateEditEnd, RadioGroupMode, CheckEditOption1, CheckEditOption2, CheckEditOption3, CheckEditOption4, CheckEditOption5, _saveButton, _cancelButton)
         AddToPage(PARPASIF, TextField1, TextField2, TextField3, NumberField1, NumberField2, NumberField3, NumberField4, NumberField5, CheckedList1, PARMAKDRKODU, PARSFLLTLS, barStaticItem1, PARDGEN, MainSplitContainer, UserPanel1, UserPanel2, UserPanel3, UserField1, UserField2, RoleField, CloseOptions, ActionButton1, ActionButton2, ActionButton3, MainGrid, FilePathEdit, _sharedFolderButton, _ydsActivationButton, _multiCompanyShortcutButton, _updateDataButton, DateField1, DateField2, DateField3, DateField4)
-        AddToPage(GeneralTabPage, KeyEditor, DetailGridControl, BandedGrid)
-        AddToPage(ListTabPage, ListGridControl, FirstGrid, SecondGrid)
+        AddToPage(GeneralTabPage, KeyEditor, DetailGridControl)
+        AddToPage(ListTabPage, ListGridControl)
         AddToPage(StatusTabPage, GridControl1, _updateMobileLabButton, GridControl2, _updateMobileConcreteButton)
         AddToPage(LookupTabPage, LookupGridControl, _addNewListButton)
         AddToPage(ReportTabPage, SummaryLabel, StatusLabel, FirstDateEdit, SecondDateEdit, ReportPanel, ReportGrid, _createBackupButton, _sqlMaintenanceButton, _restoreBackupButton, _simpleButton4)
