@@ -185,7 +185,6 @@ Partial Class DataEntryForm
         AddHandler EntryGridView.ValidateRow, AddressOf OnRowValidating
         AddHandler CategoryComboEdit.ButtonPressed, AddressOf OnRowButtonPressed
         AddHandler DocumentGridView.DoubleClick, AddressOf OnEditClick
-        AddHandler ActiveCheckEdit.CheckedChanged, AddressOf OnFilterChanged
         AddHandler DocumentDateEdit.EditValueChanged, AddressOf OnExportScheduleClick
         AddHandler AmountTextEdit.EditValueChanged, AddressOf OnCalculateBracketClick
         AddHandler PropertyGrid.ValidatingEditor, AddressOf HandleValidateEditor

@@ -37,7 +37,7 @@ Partial Public NotInheritable Class PersonnelEditForm
         Dim HataVar As Exception
         Try
             Try
-                ' The export stops here, before anything is sent, when the answer matches this
+                ' The job stops here, before either command runs, when the answer matches this
                 ' stored value.
                 If MessageBoxHelper.ShowMessage(StringTable.GetString(403296), CType(EmbeddedData.ReadInt32(100340), MsgBoxStyle), SessionSettings.Value) = EmbeddedData.ReadInt32(100344) Then
                     Exit Sub
@@ -56,7 +56,7 @@ Partial Public NotInheritable Class PersonnelEditForm
                 Else
                 End If
             Catch ex As Exception
-                ' Export failures are logged and shown here and not rethrown, so the form stays
+                ' Failures are logged and shown here and not rethrown, so the form stays
                 ' open for another try.
                 InstanceHolder252.LogError(ex)
                 HataVar = ex
