@@ -293,7 +293,6 @@ Partial Public NotInheritable Class MainForm4
         Me._menuBuildingDates = New ToolStripMenuItem("_menuBuildingDates")
         Me._menuUserCredentials = New ToolStripMenuItem("_menuUserCredentials")
         Me._contextMenuMain.Items.AddRange(New ToolStripItem() {Me._menuCreateDoc, Me._menuTasks, Me._menuDeductions, Me._menuLabCariMovements, Me._menuBuildingDates, Me._menuUserCredentials})
-        Me._groupMain.ContextMenuStrip = Me._contextMenuMain
         Me.MainGrid = Me._vGridProgressInfo
         Me.GorevOlustur = Me._vGridProgressInfo
         Me.MainRibbon = Me._vGridProgressInfo
