@@ -22,7 +22,7 @@ Partial Public NotInheritable Class MainForm2
             ' CurrentRecord is empty after a failed read.
             CurrentRecord = ReadFileRecord(e)
             check = QuartzHolder.IsEmpty(CurrentRecord)
-            If check Then ProcessPendingRows(EmbeddedData.ReadInt32(134232) <> 0) : Exit Sub
+            If check Then ProcessPendingRows(EmbeddedData.ReadInt32(134232) <> 0)
 
             check = CurrentRecord.ayarlar_infomasg > EmbeddedData.ReadInt32(134236) Or CurrentRecord.KullanildiMi
             If check Then
