@@ -95,7 +95,7 @@ Inherits DevExpress.XtraEditors.XtraForm
             Me.GridControl1.MainView = Me.GridView1
             Me.GridControl1.Name = "GridControl1"
             Me.GridControl1.RepositoryItems.AddRange(New DevExpress.XtraEditors.Repository.RepositoryItem() {Me.RepositoryItemPictureEdit2})
-            Me.GridControl1.Size = New System.Drawing.Size(277, 278)
+            Me.GridControl1.Size = New System.Drawing.Size(277, 149)
             Me.GridControl1.TabIndex = 6
             Me.GridControl1.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GridView1})
             '
