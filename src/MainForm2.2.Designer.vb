@@ -466,8 +466,6 @@ Inherits DevExpress.XtraEditors.XtraForm
             AddHandler Me.btnInternet2KeyPart.Click, AddressOf Me.ImportButtonClick
             AddHandler Me.btnInternet2Part.Click, AddressOf Me.ResetButtonClick
             AddHandler Me.SimpleButton2.Click, AddressOf Me.OnShowInfo
-            AddHandler Me.ContextBaslikYeniSatir_DB.Click, AddressOf Me.ExportButtonClick
-            AddHandler Me.ContextBaslikYeniSatir_AK.Click, AddressOf Me.OnDownloadRequested
             AddHandler Me.GridView1.PopupMenuShowing, AddressOf Me.OnGridPopupMenuShowing
             AddHandler Me.ButtonEdit1.ButtonClick, AddressOf Me.OnButtonPressed
             AddHandler Me.wbInternet.Navigated, AddressOf Me.OnNavigated
