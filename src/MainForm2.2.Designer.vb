@@ -455,6 +455,7 @@ Inherits DevExpress.XtraEditors.XtraForm
             Me.SelectionButton = Me.btnInternet2KeyPart
             Me.DetailGroupGrid = Me.btnInternet2KeyPart
             Me.CountdownLabel = Me.lblProsses1
+            Me._logMemo = Me.Parts_InternetBasliklar
             Me.ProgressPanel = Me.SplashScreenManager1
             Me.GridContextMenu = Me.ContextBaslikYeniSatir
             Me.wbInternet.ObjectForScripting = New BrowserBridge(Me, Me.wbInternet, DocumentFormatEnum.DownloadOptions.None)

@@ -51,7 +51,7 @@ Partial Public NotInheritable Class MainForm2
     End Sub
 
     Friend Sub AppendLogEntry(text As String)
-        Parts_InternetBasliklar.Text &= Date.Now & " " & text & vbCrLf
+        _logMemo.Text &= text & vbCrLf
     End Sub
 
     Friend Sub PopulateEditor()
