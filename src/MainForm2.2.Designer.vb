@@ -95,7 +95,7 @@ Inherits DevExpress.XtraEditors.XtraForm
             Me.GridControl1.MainView = Me.GridView1
             Me.GridControl1.Name = "GridControl1"
             Me.GridControl1.RepositoryItems.AddRange(New DevExpress.XtraEditors.Repository.RepositoryItem() {Me.RepositoryItemPictureEdit2})
-            Me.GridControl1.Size = New System.Drawing.Size(277, 278)
+            Me.GridControl1.Size = New System.Drawing.Size(277, 149)
             Me.GridControl1.TabIndex = 6
             Me.GridControl1.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GridView1})
             '
@@ -455,6 +455,7 @@ Inherits DevExpress.XtraEditors.XtraForm
             Me.SelectionButton = Me.btnInternet2KeyPart
             Me.DetailGroupGrid = Me.btnInternet2KeyPart
             Me.CountdownLabel = Me.lblProsses1
+            Me._logMemo = Me.Parts_InternetBasliklar
             Me.ProgressPanel = Me.SplashScreenManager1
             Me.GridContextMenu = Me.ContextBaslikYeniSatir
             Me.wbInternet.ObjectForScripting = New BrowserBridge(Me, Me.wbInternet, DocumentFormatEnum.DownloadOptions.None)
@@ -466,8 +467,6 @@ Inherits DevExpress.XtraEditors.XtraForm
             AddHandler Me.btnInternet2KeyPart.Click, AddressOf Me.ImportButtonClick
             AddHandler Me.btnInternet2Part.Click, AddressOf Me.ResetButtonClick
             AddHandler Me.SimpleButton2.Click, AddressOf Me.OnShowInfo
-            AddHandler Me.ContextBaslikYeniSatir_DB.Click, AddressOf Me.ExportButtonClick
-            AddHandler Me.ContextBaslikYeniSatir_AK.Click, AddressOf Me.OnDownloadRequested
             AddHandler Me.GridView1.PopupMenuShowing, AddressOf Me.OnGridPopupMenuShowing
             AddHandler Me.ButtonEdit1.ButtonClick, AddressOf Me.OnButtonPressed
             AddHandler Me.wbInternet.Navigated, AddressOf Me.OnNavigated
