@@ -67,6 +67,6 @@ Public NotInheritable Class FilterDialog
     End Sub
 
     Public Sub Resimvarmi()
-        Veritabanicagir = If(Bekleyenler.Items.Count > 0, CStr(Bekleyenler.Items(0)), "")
+        Throw New NotSupportedException("FilterDialog.Resimvarmi: what it does after a permit page is saved (its name asks whether there is an image) is not part of the program's source.")
     End Sub
 End Class

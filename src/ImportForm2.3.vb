@@ -13,9 +13,10 @@ Partial Public NotInheritable Class ImportForm2
 
     Private Sub OnFormLoad(ByVal e As Object, ByVal o As EventArgs)
         Try
-            ' The portal account that the settings loaded into the session signs in on the login page.
-            _userName = ExportContext.AuthCredentials.LoginCredentials.UserName
-            _password = ExportContext.AuthCredentials.LoginCredentials.Password
+            ' The portal account: MainForm2, the program's other client of the same portal, signs in
+            ' with this pair on the login page.
+            _userName = ExportContext.AuthCredentials.UserName
+            _password = ExportContext.AuthCredentials.Password
             AppendNote(StringTable.GetString2(452527))
             ' Both panels get a default visibility first. The checks below may override it,
             ' and the later call wins.

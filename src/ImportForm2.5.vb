@@ -91,7 +91,7 @@ Partial Public NotInheritable Class ImportForm2
     End Sub
 
     ''' <summary>
-    ''' TrySave's result picks the step-indicator position and decides whether the follow-up command
+    ''' TrySave's result picks the step timer's interval and decides whether the follow-up command
     ''' runs.
     ''' </summary>
     Private Sub ProcessRecords()
@@ -100,12 +100,12 @@ Partial Public NotInheritable Class ImportForm2
 
         If If(kontrol, 1, 0) = EmbeddedData.ReadInt32(126240) Then
 
-            ProtectedInstanceHolder037.SetPosition(ProgressBarControl1, EmbeddedData.ReadInt32(126244))
+            ProtectedInstanceHolder037.SetPosition(stepIndicator, EmbeddedData.ReadInt32(126244))
         Else
 
-            ' The position depends on IsEnabled first, then on whether the named file exists in
+            ' The interval depends on IsEnabled first, then on whether the named file exists in
             ' the directory.
-            ProtectedInstanceHolder037.SetPosition(ProgressBarControl1, InstanceHolder70.Convert2(SharedHolder051.Map(AccessFlags.IsEnabled(), EmbeddedData.ReadInt32(126248), ObjectIdentityProvider.Unwrap(SharedHolder051.Map(AccessFlags.FileExists(NickelHolder.Join(InstanceHolder0432.GetDirectory(), StringTable.GetString2(453620))), EmbeddedData.ReadInt32(126252), EmbeddedData.ReadInt32(126256))))))
+            ProtectedInstanceHolder037.SetPosition(stepIndicator, InstanceHolder70.Convert2(SharedHolder051.Map(AccessFlags.IsEnabled(), EmbeddedData.ReadInt32(126248), ObjectIdentityProvider.Unwrap(SharedHolder051.Map(AccessFlags.FileExists(NickelHolder.Join(InstanceHolder0432.GetDirectory(), StringTable.GetString2(453620))), EmbeddedData.ReadInt32(126252), EmbeddedData.ReadInt32(126256))))))
 
             Dim notePath = NickelHolder.Join(_fileName, StringTable.GetString2(457835))
             ' Step is changed before the command runs, so it stays changed if the command throws.

@@ -185,7 +185,7 @@ Partial Public NotInheritable Class ImportForm2
                 Else
                     cond = SharedHolder048.CompareText(subject, ResourceStrings2.GetString2(101912), EmbeddedData.ReadInt32(129192) <> 0) = EmbeddedData.ReadInt32(129196)
                     If cond Then
-                        Throw New NotSupportedException("RecordImporter.ImportRows2, the importer ProcessRecord calls for this subject, is not in the program's source.")
+                        flag = (If(RecordImporter.ImportRows2(o, notes, message, table, detail), 1, 0) = EmbeddedData.ReadInt32(129200))
                         If flag Then
                             CommandKind.WriteLog(NickelHolder.Concat(ResourceStrings2.GetString2(106493), o.Subject), NickelHolder.Concat(ResourceStrings2.GetString2(106057), notes), ExportContext.AuthCredentials.UserName, ExportContext.AuthCredentials.Password, commands, ErrorHolder.Error)
                             PageScraper.ShowBalloonTip(ResourceStrings2.GetString2(106070), NickelHolder.Concat(ResourceStrings2.GetString2(106659), InstanceHolder02.ToText(o.Number)), CType(EmbeddedData.ReadInt32(129204), ToolTipIcon), EmbeddedData.ReadInt32(129208), Nothing, ErrorNotificationHolder.ErrorNotification)
@@ -215,7 +215,7 @@ Partial Public NotInheritable Class ImportForm2
                         End If
                         cond = SharedHolder048.CompareText(subject, ResourceStrings2.GetString2(102190), EmbeddedData.ReadInt32(129276) <> 0) = EmbeddedData.ReadInt32(129280)
                         If cond Then
-                            Throw New NotSupportedException("RecordImporter.ImportRecords2, the importer ProcessRecord calls for this subject, is not in the program's source.")
+                            flag = (If(RecordImporter.ImportRecords2(o, notes, message, table, detail), 1, 0) = EmbeddedData.ReadInt32(129284))
                             If flag Then
                                 CommandKind.WriteLog(NickelHolder.Concat(ResourceStrings2.GetString2(106493), o.Subject), NickelHolder.Concat(ResourceStrings2.GetString2(106057), notes), ExportContext.AuthCredentials.UserName, ExportContext.AuthCredentials.Password, commands, ErrorHolder.Error)
                                 PageScraper.ShowBalloonTip(ResourceStrings2.GetString2(106070), NickelHolder.Concat(ResourceStrings2.GetString2(106738), InstanceHolder02.ToText(o.Number)), CType(EmbeddedData.ReadInt32(129288), ToolTipIcon), EmbeddedData.ReadInt32(129292), Nothing, ErrorNotificationHolder.ErrorNotification)
@@ -225,7 +225,7 @@ Partial Public NotInheritable Class ImportForm2
                         End If
                         cond = SharedHolder048.CompareText(subject, ResourceStrings2.GetString2(102237), EmbeddedData.ReadInt32(129304) <> 0) = EmbeddedData.ReadInt32(129308)
                         If cond Then
-                            Throw New NotSupportedException("RecordImporter.ImportRecords3, the importer ProcessRecord calls for this subject, is not in the program's source.")
+                            flag = (If(RecordImporter.ImportRecords3(o, notes, message, table, detail), 1, 0) = EmbeddedData.ReadInt32(129312))
                             If flag Then
                                 CommandKind.WriteLog(NickelHolder.Concat(ResourceStrings2.GetString2(106493), o.Subject), NickelHolder.Concat(ResourceStrings2.GetString2(106057), notes), ExportContext.AuthCredentials.UserName, ExportContext.AuthCredentials.Password, commands, ErrorHolder.Error)
                                 PageScraper.ShowBalloonTip(ResourceStrings2.GetString2(106070), NickelHolder.Concat(ResourceStrings2.GetString2(106831), InstanceHolder02.ToText(o.Number)), CType(EmbeddedData.ReadInt32(129316), ToolTipIcon), EmbeddedData.ReadInt32(129320), Nothing, ErrorNotificationHolder.ErrorNotification)

@@ -21,9 +21,9 @@ Partial Public NotInheritable Class ImportForm2
     Friend WithEvents SimpleButton7 As DevExpress.XtraEditors.SimpleButton
 
     Private components As System.ComponentModel.IContainer
-    ' Names the code gives the timers: the step timer, the three whose intervals the licence check
-    ' sets, and the same three that ApplyLayout stops.
-    Private ProductForm, infoLabel1, infoLabel2, infoLabel3, firstSection, secondSection, thirdSection As System.Windows.Forms.Timer
+    ' Names the code gives the timers: the step timer (ProductForm, stepIndicator), the three whose
+    ' intervals the licence check sets, and the same three that ApplyLayout stops.
+    Private ProductForm, stepIndicator, infoLabel1, infoLabel2, infoLabel3, firstSection, secondSection, thirdSection As System.Windows.Forms.Timer
     Private recordUpdated As Boolean
     Public ReadOnly Property Parameters As DevExpress.XtraGrid.Views.Grid.GridView
         Get
@@ -44,6 +44,7 @@ Partial Public NotInheritable Class ImportForm2
     Public Sub New()
         InitializeComponent()
         ProductForm = Timer1
+        stepIndicator = Timer1
         infoLabel1 = Timer2
         infoLabel2 = Timer3
         infoLabel3 = Timer4
@@ -61,9 +62,7 @@ Partial Public NotInheritable Class ImportForm2
         AddHandler Timer1.Tick, AddressOf OnTimerTick
         AddHandler ButtonEdit1.EditValueChanged, AddressOf HandleStatusToggle
         AddHandler ButtonEdit1.ButtonPressed, AddressOf OnButtonPressed
-        AddHandler SimpleButton17.Click, AddressOf OnRefreshRequested
         AddHandler GridView3.FocusedRowChanged, AddressOf OnSelectionChanged
-        AddHandler GridControl2.VisibleChanged, AddressOf OnValidateInput
         AddHandler DockManager1.VisibilityChanged, AddressOf OnPanelChanged
     End Sub
 
@@ -97,7 +96,7 @@ Partial Public NotInheritable Class ImportForm2
         Close()
     End Sub
 
-    Private Sub UpdateView(ByVal position As Integer)
-        ProtectedInstanceHolder037.SetPosition(ProgressBarControl1, position)
+    Private Sub UpdateView(ByVal value As Integer)
+        Throw New NotSupportedException("ImportForm2.UpdateView: what the status change updates with this value is not part of the program's source.")
     End Sub
 End Class

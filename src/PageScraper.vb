@@ -62,7 +62,7 @@ Partial Public NotInheritable Class PageScraper
     End Function
 
     Private Shared Sub kytTakipBaslat(ByVal message As String)
-        Sable.Trace(message)
+        Throw New NotSupportedException("PageScraper.kytTakipBaslat: the record tracking that ScrapeContent starts here is not part of the program's source.")
     End Sub
 
     Public Shared Function ParsePermit(ByVal html As String, Optional ByVal form As ImportForm2 = Nothing) As BuildingPermit

@@ -1,6 +1,6 @@
 Friend NotInheritable Class ProtectedInstanceHolder037
-    Public Shared Sub SetPosition(bar As DevExpress.XtraEditors.ProgressBarControl, position As Integer)
-        bar.Position = position
+    Public Shared Sub SetPosition(timer As Timer, interval As Integer)
+        timer.Interval = interval
     End Sub
     Public Shared Sub [Call](timer As Timer, interval As Integer)
         timer.Interval = interval

@@ -137,4 +137,23 @@ Partial Public NotInheritable Class RecordImporter
         Throw New NotSupportedException("RecordImporter.ImportRows3: the SQL that imports this part of the report is not part of the program's source.")
     End Function
 
+    ' ImportForm2.ProcessRecord calls these three for three more report subjects. Nothing in the code
+    ' says which of the uncalled importers of the same signature (ImportRecord, ImportRecordFromPath,
+    ' ExportTable) each would be, so they stay apart.
+    Public Shared Function ImportRows2(ByVal report As PageScraper.Report, ByVal source As String, ByVal context As String, ByVal table As DataTable, ByVal tag As String) As Boolean
+        Throw MissingImporter("ImportRows2")
+    End Function
+
+    Public Shared Function ImportRecords2(ByVal report As PageScraper.Report, ByVal source As String, ByVal context As String, ByVal table As DataTable, ByVal tag As String) As Boolean
+        Throw MissingImporter("ImportRecords2")
+    End Function
+
+    Public Shared Function ImportRecords3(ByVal report As PageScraper.Report, ByVal source As String, ByVal context As String, ByVal table As DataTable, ByVal tag As String) As Boolean
+        Throw MissingImporter("ImportRecords3")
+    End Function
+
+    Private Shared Function MissingImporter(ByVal member As String) As NotSupportedException
+        Return New NotSupportedException("RecordImporter." & member & ": the importer ProcessRecord calls for this report subject is not part of the program's source.")
+    End Function
+
 End Class
