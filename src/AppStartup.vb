@@ -379,7 +379,8 @@ Public NotInheritable Class AppStartup
             typeName = InstanceHolder128.Apply(commandType)
             ' When typeName is non-empty, it is set as the 200947 entry of the connection
             ' string; otherwise the string is used unchanged.
-            result = AccessFlags.GetDataTable(sql, DefaultHolder55.Invoke(SharedHolder051.Map(If(SharedHolder048.Invoke(typeName, "", EmbeddedData.ReadInt32(145428) <> 0) = EmbeddedData.ReadInt32(145432), 1, 0) = EmbeddedData.ReadInt32(145436), TypeHolder78.Apply(connectionString, StringTable.GetString2(200947), typeName), connectionString)), StringTable.GetString2(200960), timeout, CType(EmbeddedData.ReadInt32(145440), AccessFlags.ImportMode), database, "", parameters)
+            ' The kind itself goes on to GetDataTable, where it picks the provider.
+            result = AccessFlags.GetDataTable(sql, DefaultHolder55.Invoke(SharedHolder051.Map(If(SharedHolder048.Invoke(typeName, "", EmbeddedData.ReadInt32(145428) <> 0) = EmbeddedData.ReadInt32(145432), 1, 0) = EmbeddedData.ReadInt32(145436), TypeHolder78.Apply(connectionString, StringTable.GetString2(200947), typeName), connectionString)), StringTable.GetString2(200960), timeout, CType(EmbeddedData.ReadInt32(145440), AccessFlags.ImportMode), database, "", parameters, commandType)
         Catch ex As Exception
             If AccessFlags.ShowErrors() Then
                 ' Each embedded index must fall inside the array created here, or building the

@@ -1,4 +1,5 @@
 ' Shared services (AccessFlags is its second name): database calls, log, text, date, file and image helpers.
+Imports System.Data.Common
 Imports System.Data.SqlClient
 Imports System.Globalization
 Imports System.IO
@@ -40,11 +41,16 @@ Public Class CommandKind
     Public Shared ErrorDisplay As Boolean = True
     Public Shared LogFile As String = Path.Combine(Application.StartupPath, "ErrorLog.txt")
 
-    Public Shared Function GetDataTable(sql As String, connectionString As String, Optional tableName As String = "", Optional timeout As Integer = 60, Optional mode As ImportMode = ImportMode.Normal, Optional database As String = "", Optional extra As String = "", Optional parameters As Object() = Nothing) As DataTable
+    ''' <summary>The OLE DB kind reads through the System.Data.OleDb provider (Mono has none: GetFactory throws InvalidOperationException), every other kind through SqlClient.</summary>
+    Public Shared Function GetDataTable(sql As String, connectionString As String, Optional tableName As String = "", Optional timeout As Integer = 60, Optional mode As ImportMode = ImportMode.Normal, Optional database As String = "", Optional extra As String = "", Optional parameters As Object() = Nothing, Optional kind As DbConnection = DbConnection.Main) As DataTable
         Dim table As New DataTable(tableName)
-        Using connection As New SqlConnection(connectionString), command As New SqlCommand(sql, connection), adapter As New SqlDataAdapter(command)
+        Dim factory As DbProviderFactory = If(kind = DbConnection.OleDb, DbProviderFactories.GetFactory("System.Data.OleDb"), SqlClientFactory.Instance)
+        Using connection = factory.CreateConnection(), command = connection.CreateCommand(), adapter = factory.CreateDataAdapter()
+            connection.ConnectionString = connectionString
+            command.CommandText = sql
             command.CommandTimeout = timeout
             AddParameters(command, parameters)
+            adapter.SelectCommand = command
             adapter.Fill(table)
         End Using
         Return table
@@ -52,6 +58,7 @@ Public Class CommandKind
 
     Public Shared Function ExecuteNonQuery(sql As String, connectionString As String, Optional timeout As Integer = 60, Optional blobName As String = "", Optional blobData As Byte() = Nothing, Optional mode As ImportMode = ImportMode.Normal, Optional database As String = "", Optional extra As String = "", Optional batchName As String = "", Optional batch As String() = Nothing, Optional parameters As Object() = Nothing) As Integer
         Dim affected As Integer
+        Dim selected As Object = Nothing
         Using connection As New SqlConnection(connectionString)
             connection.Open()
             If sql <> "" Then
@@ -59,7 +66,12 @@ Public Class CommandKind
                     command.CommandTimeout = timeout
                     If blobName <> "" Then command.Parameters.Add(blobName, SqlDbType.VarBinary, -1).Value = If(blobData Is Nothing, CObj(DBNull.Value), blobData)
                     AddParameters(command, parameters)
-                    affected += command.ExecuteNonQuery()
+                    ' A statement that selects a value (an INSERT with OUTPUT Inserted.id, or SELECT SCOPE_IDENTITY()) gives that value, the new record's id; others give the rows affected.
+                    Using reader As SqlDataReader = command.ExecuteReader()
+                        If reader.Read() Then selected = reader(0)
+                        reader.Close()
+                        affected += reader.RecordsAffected
+                    End Using
                 End Using
             End If
             If batch IsNot Nothing AndAlso batch.Length > 0 Then
@@ -75,14 +87,17 @@ Public Class CommandKind
                 End Using
             End If
         End Using
-        Return affected
+        Return If(selected Is Nothing, affected, CInt(selected))
     End Function
 
     ''' <summary>Adds parameters, given as name and value pairs (name, value, name, value, ...), to command.</summary>
-    Private Shared Sub AddParameters(command As SqlCommand, parameters As Object())
+    Private Shared Sub AddParameters(command As DbCommand, parameters As Object())
         If parameters Is Nothing Then Exit Sub
         For i As Integer = 0 To parameters.Length - 2 Step 2
-            command.Parameters.AddWithValue(CStr(parameters(i)), If(parameters(i + 1), DBNull.Value))
+            Dim parameter As DbParameter = command.CreateParameter()
+            parameter.ParameterName = CStr(parameters(i))
+            parameter.Value = If(parameters(i + 1), DBNull.Value)
+            command.Parameters.Add(parameter)
         Next
     End Sub
 

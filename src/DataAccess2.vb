@@ -41,16 +41,18 @@ Public NotInheritable Class DataAccess2
     End Function
 
     Public Shared Function RunImport(mode As CommandKind.ImportMode, database As String, fileName As String, Optional init As Boolean = False, Optional timeout As Integer = 0, Optional name As String = "", Optional description As String = "") As Boolean
-        Return Run("BACKUP DATABASE @database TO DISK = @file WITH NAME = @name, DESCRIPTION = @description" & If(init, ", INIT", ""), timeout,
+        Return Run(ExportContext.ConnectionString, "BACKUP DATABASE @database TO DISK = @file WITH NAME = @name, DESCRIPTION = @description" & If(init, ", INIT", ""), timeout,
                    "@database", database, "@file", If(fileName = "", database & ".bak", fileName), "@name", name, "@description", description)
     End Function
 
-    Public Shared Function Transfer(database As String, folder As String, fileName As String, userKey As String, passwordKey As String, connectionString As String, Optional mode As CommandKind.ImportMode = CommandKind.ImportMode.Normal) As Boolean
-        Return Run("RESTORE DATABASE @database FROM DISK = @file WITH REPLACE", 0, "@database", database, "@file", IO.Path.Combine(folder, fileName))
+    ''' <summary>Restores database from the backup file on server, the instance ImportForm's ServerConnectionForm confirmed, through the caller's connection string signed in as userKey/passwordKey.</summary>
+    Public Shared Function Transfer(database As String, server As String, fileName As String, userKey As String, passwordKey As String, connectionString As String, Optional mode As CommandKind.ImportMode = CommandKind.ImportMode.Normal) As Boolean
+        Dim target As New SqlConnectionStringBuilder(connectionString) With {.DataSource = server, .InitialCatalog = "master", .IntegratedSecurity = False, .UserID = userKey, .Password = passwordKey}
+        Return Run(target.ConnectionString, "RESTORE DATABASE @database FROM DISK = @file WITH REPLACE", 0, "@database", database, "@file", fileName)
     End Function
 
     Public Shared Function Validate(mode As CommandKind.ImportMode, fileName As String, Optional recordId As Integer = 0) As Boolean
-        Return Run("USE master; RESTORE DATABASE @database FROM DISK = @file WITH REPLACE", 0, "@database", New SqlConnectionStringBuilder(ExportContext.ConnectionString).InitialCatalog, "@file", fileName)
+        Return Run(ExportContext.ConnectionString, "USE master; RESTORE DATABASE @database FROM DISK = @file WITH REPLACE", 0, "@database", New SqlConnectionStringBuilder(ExportContext.ConnectionString).InitialCatalog, "@file", fileName)
     End Function
 
     Public Shared Function RunUpdate(mode As CommandKind.ImportMode, database As String, fileName As String, Optional init As Boolean = False, Optional timeout As Integer = 0, Optional name As String = "", Optional description As String = "") As Boolean
@@ -66,9 +68,9 @@ Public NotInheritable Class DataAccess2
         End Try
     End Function
 
-    Private Shared Function Run(sql As String, timeout As Integer, ParamArray values As String()) As Boolean
+    Private Shared Function Run(connectionString As String, sql As String, timeout As Integer, ParamArray values As String()) As Boolean
         Try
-            Using connection As New SqlConnection(ExportContext.ConnectionString), command As New SqlCommand(sql, connection)
+            Using connection As New SqlConnection(connectionString), command As New SqlCommand(sql, connection)
                 command.CommandTimeout = timeout
                 For i As Integer = 0 To values.Length - 2 Step 2
                     command.Parameters.AddWithValue(values(i), If(values(i + 1), ""))

@@ -50,7 +50,7 @@ Public NotInheritable Class ProductionPlaceForm
             ' not count as a duplicate.
             For I = 0 To GridView.RowCount - 1
                 If DegerKontrol = CStr(GridView.GetRowCellValue(I, ResourceStrings2.GetString2(20632))) And
-                    I <> e.RowHandle Then
+                    GridView.GetVisibleRowHandle(I) <> e.RowHandle Then
                     e.Valid = False
                     e.ErrorText = DegerKontrol & ResourceStrings2.GetString2(364883)
                     Exit Sub

@@ -9,7 +9,7 @@ Public Class RecordDetailForm
     End Sub
 
     Private Sub RecordDetailForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
-        ' Read as BuildingInfoForm's search reads each firm: through QueryTable with the OLE DB kind, which adds the provider.
-        RecordGrid.DataSource = AppStartup.QueryTable("Select * From YIBF_BILGILERI Where SIRA_NO=" & Val(Tag), CommandKind.DbConnection.OleDb, ExportContext.AktifBaglanti, 0)
+        ' Read as BuildingInfoForm's search reads each firm: through QueryTable with the OLE DB kind, which reads through the OLE DB provider (its parameters are positional: ?).
+        RecordGrid.DataSource = AppStartup.QueryTable("Select * From YIBF_BILGILERI Where SIRA_NO=?", CommandKind.DbConnection.OleDb, ExportContext.AktifBaglanti, 0, {"@SIRA_NO", Val(Tag)})
     End Sub
 End Class

@@ -332,6 +332,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         End Function
 
         Friend Sub OnBound()
+            AddAutoColumns()
             ActiveFilterString = _filter
             SyncColumns()
             OnPositionChanged()
@@ -401,6 +402,14 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Return True
         End Function
 
+        ''' <summary>A view with no columns gets one per field of its data source as soon as it is bound, as the control does.</summary>
+        Private Sub AddAutoColumns()
+            If Columns.Count > 0 OrElse GridControl.DataSource Is Nothing Then Return
+            For Each p As PropertyDescriptor In GridControl.Source.GetItemProperties(Nothing)
+                Columns.AddVisible(p.Name, "")
+            Next
+        End Sub
+
         Friend Sub SyncColumns()
             Dim gc = GridControl
             If _syncPending OrElse gc Is Nothing OrElse gc.MainView IsNot Me OrElse Not gc.IsHandleCreated Then Return
@@ -413,11 +422,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             If gc Is Nothing OrElse gc.MainView IsNot Me Then Return
             Dim g = gc.Grid
             Dim props = gc.Source.GetItemProperties(Nothing)
-            If Columns.Count = 0 AndAlso gc.DataSource IsNot Nothing Then
-                For Each p As PropertyDescriptor In props
-                    Columns.AddVisible(p.Name, "")
-                Next
-            End If
+            AddAutoColumns()
             g.ReadOnly = False
             g.Columns.Clear()
             For Each c In Columns.Where(Function(x) x.Visible).OrderBy(Function(x) x.VisibleIndex)
