@@ -1,0 +1,33 @@
+Imports Xunit
+Imports System.Data
+
+<Collection("Session state")>
+Public Class UserManagementFormTests
+
+    ' Kullanicilar with the columns the user list reads.
+    Private Shared Function Users(sql As String, parameters As Object()) As DataTable
+        Dim table As New DataTable()
+        For Each name As String In {"KullaniciID", "KullaniciAdi", "Sifre", "AdSoyad", "RolID", "Rol", "Email", "Aktif", "Telefon", "KayitTarihi", "Silindi"}
+            table.Columns.Add(name)
+        Next
+        If sql.StartsWith("SELECT * FROM Kullanicilar WHERE Silindi = 0") Then table.Rows.Add(7, "ayse", "1234", "Ayşe", 3, "Admin", "", True, "", "", 0)
+        Return table
+    End Function
+
+    <Fact>
+    Public Sub LoadListsTheUsersAndHidesTheirIdsAndPasswords()
+        AppStartup.QueryOverride = AddressOf Users
+        Try
+            Using form As New UserManagementForm()
+                form.Show()
+                Assert.Equal(1, form.UsersGridView.RowCount)
+                Assert.Equal("ayse", form.UsersGridView.GetRowCellValue(0, "KullaniciAdi"))
+                Assert.False(form.UsersGridView.Columns("Sifre").Visible)
+                Assert.False(form.UsersGridView.Columns("KullaniciID").Visible)
+                Assert.True(form.UsersGridView.Columns("AdSoyad").Visible)
+            End Using
+        Finally
+            AppStartup.QueryOverride = Nothing
+        End Try
+    End Sub
+End Class
