@@ -168,7 +168,7 @@ Public NotInheritable Class DocumentDefinitionForm
         Try
             If Not ExportContext.IsAllowed(ExportContext.ButtonKind.Add, ExportContext.IconKind.Document) Then Exit Sub
             sourceNo = CInt(DocumentGridView.GetFocusedRowCellValue("KayitNo"))
-            newNo = CInt(AppStartup.QueryTable("Insert into OpgmCari_YankiBelgeler ([Belge Türü],[Açıklama],[Tanıtım Kodu],Zorunlu,Tip,Onayla) Output Inserted.KayitNo Select [Belge Türü],[Açıklama],[Tanıtım Kodu],Zorunlu,Tip,Onayla from OpgmCari_YankiBelgeler Where KayitNo=" & CStr(sourceNo), CommandKind.DbConnection.Main, "", 0).Rows(0)(0))
+            newNo = AppStartup.ExecuteCommand("Insert into OpgmCari_YankiBelgeler ([Belge Türü],[Açıklama],[Tanıtım Kodu],Zorunlu,Tip,Onayla) Output Inserted.KayitNo Select [Belge Türü],[Açıklama],[Tanıtım Kodu],Zorunlu,Tip,Onayla from OpgmCari_YankiBelgeler Where KayitNo=" & CStr(sourceNo), CommandKind.DbConnection.Main, "", 0, "", Nothing, "", Nothing)
             If newNo > 0 Then
                 editor = New RichEditRibbonForm(newNo, RichEditRibbonForm.DocumentMode.Edit, 0, "", 0, False, "", False, Nothing)
                 editor.ShowDialog()
