@@ -452,8 +452,6 @@ Inherits DevExpress.XtraEditors.XtraForm
             Me.WebBrowser1 = Me.wbInternet
             Me.DocumentEditor = Me.wbInternet
             Me.Browser = Me.wbInternet
-            Me.SelectionButton = Me.btnInternet2KeyPart
-            Me.DetailGroupGrid = Me.btnInternet2KeyPart
             Me.CountdownLabel = Me.lblProsses1
             Me._logMemo = Me.Parts_InternetBasliklar
             Me.ProgressPanel = Me.SplashScreenManager1
@@ -462,11 +460,6 @@ Inherits DevExpress.XtraEditors.XtraForm
             AddHandler Me.Load, AddressOf Me.OnFormLoad
             AddHandler Me.Shown, AddressOf Me.OnStartupTick
             AddHandler Me.FormClosing, AddressOf Me.OnShutdownRequested
-            AddHandler Me.SimpleButton1.Click, AddressOf Me.OnStartupTick
-            AddHandler Me.btnAktar.Click, AddressOf Me.OnFormLoad2
-            AddHandler Me.btnInternet2KeyPart.Click, AddressOf Me.ImportButtonClick
-            AddHandler Me.btnInternet2Part.Click, AddressOf Me.ResetButtonClick
-            AddHandler Me.SimpleButton2.Click, AddressOf Me.OnShowInfo
             AddHandler Me.GridView1.PopupMenuShowing, AddressOf Me.OnGridPopupMenuShowing
             AddHandler Me.ButtonEdit1.ButtonClick, AddressOf Me.OnButtonPressed
             AddHandler Me.wbInternet.Navigated, AddressOf Me.OnNavigated

@@ -63,7 +63,7 @@ Partial Public NotInheritable Class MainForm2
     End Sub
 
     Private Sub ApplyDockingState()
-        DockPanel1.Visibility = DevExpress.XtraBars.Docking.DockVisibility.Hidden
+        Throw New NotSupportedException("MainForm2.ApplyDockingState: its body is not part of the program's source, which shows only its caller (the form's closing) and not which docking state it applies.")
     End Sub
 
 End Class

@@ -4,23 +4,8 @@ Friend NotInheritable Class PortalHelper
         Return CBool(Interaction.GetSetting(appName, section, key, defaultValue))
     End Function
 
+    ' ImportForm2's sign-in when the portal's login page has loaded; the same job as MainForm2's WebLogin.SignIn.
     Public Shared Sub SignIn(ByVal browser As WebBrowser, ByVal userName As String, ByVal password As String)
-        If browser.Document Is Nothing Then Return
-        Dim user As HtmlElement = Nothing
-        For Each input As HtmlElement In browser.Document.GetElementsByTagName("input")
-            Select Case input.GetAttribute("type").ToLowerInvariant()
-                Case "", "text", "email"
-                    user = input
-                Case "password"
-                    If user IsNot Nothing Then user.SetAttribute("value", userName)
-                    input.SetAttribute("value", password)
-                    Dim form As HtmlElement = input.Parent
-                    Do Until form Is Nothing OrElse form.TagName.Equals("form", StringComparison.OrdinalIgnoreCase)
-                        form = form.Parent
-                    Loop
-                    If form IsNot Nothing Then form.InvokeMember("submit")
-                    Return
-            End Select
-        Next
+        Throw New NotSupportedException("PortalHelper.SignIn: the portal's login page (which of its fields take the user name and password, and how it is sent) is not part of the program's source.")
     End Sub
 End Class
