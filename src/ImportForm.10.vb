@@ -41,14 +41,14 @@ Partial Public NotInheritable Class ImportForm
 
             ' The progress maximum comes from the work-record count, so the bar tracks the loop
             ' below.
-            SharedHolder118.Invoke(TimerHost.Invoke(progressBar), PhotoHolder117.Invoke(SharedInstanceHolder062.Invoke(dt)) - EmbeddedData.ReadInt32(31636))
+            SharedHolder118.Invoke(TimerHost.Invoke(importProgress), PhotoHolder117.Invoke(SharedInstanceHolder062.Invoke(dt)) - EmbeddedData.ReadInt32(31636))
 
             For ix = EmbeddedData.ReadInt32(31640) To PhotoHolder117.Invoke(SharedInstanceHolder062.Invoke(dt)) - EmbeddedData.ReadInt32(31644) Step EmbeddedData.ReadInt32(31788)
 
-                ProtectedInstanceHolder072.Invoke(progressBar, ix + EmbeddedData.ReadInt32(31648))
-                SlotHolder008.Invoke(Me, TextFormatter.Invoke(InstanceHolder02.Invoke(ix), ResourceStrings2.GetString2(187037), InstanceHolder02.Invoke(SharedHolder22.Invoke(TimerHost.Invoke(progressBar)))))
+                ProtectedInstanceHolder072.Invoke(importProgress, ix + EmbeddedData.ReadInt32(31648))
+                SlotHolder008.Invoke(Me, TextFormatter.Invoke(InstanceHolder02.Invoke(ix), ResourceStrings2.GetString2(187037), InstanceHolder02.Invoke(SharedHolder22.Invoke(TimerHost.Invoke(importProgress)))))
 
-                ProtectedHolder125.SetAllowClose(progressBar, EmbeddedData.ReadInt32(31652) <> 0)
+                ProtectedHolder125.SetAllowClose(importProgress, EmbeddedData.ReadInt32(31652) <> 0)
                 ' A second lookup, with the flag changed, runs only depending on the result of
                 ' this first existence check.
                 _Sutunadi = DefaultHolder55.Invoke(ExportContext.FindFilePath(DefaultHolder55.Invoke(SingletonHolder32.Invoke(ColumnAccessor.Invoke(SharedInstanceHolder062.Invoke(dt), ix), ResourceStrings2.GetString2(44087))), DefaultHolder55.Invoke(SingletonHolder32.Invoke(ColumnAccessor.Invoke(SharedInstanceHolder062.Invoke(dt), ix), ResourceStrings2.GetString2(85717))), EmbeddedData.ReadInt32(31656) <> 0, klasor))
@@ -123,7 +123,7 @@ Partial Public NotInheritable Class ImportForm
 
         ' This runs only after an exception. Every other path returns earlier, so a normal finish
         ' never reaches it. The function then ends without a Return and yields False.
-        ProtectedHolder125.SetAllowClose(progressBar, EmbeddedData.ReadInt32(31796) <> 0)
+        ProtectedHolder125.SetAllowClose(importProgress, EmbeddedData.ReadInt32(31796) <> 0)
 
     End Function
 

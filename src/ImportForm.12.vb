@@ -38,7 +38,7 @@ Partial Public NotInheritable Class ImportForm
             Return EmbeddedData.ReadInt32(32304) <> 0
         Catch ex As Exception
         End Try
-        ProtectedHolder125.SetAllowClose(nextButton, EmbeddedData.ReadInt32(32308) <> 0)
+        ProtectedHolder125.SetAllowClose(submitButton, EmbeddedData.ReadInt32(32308) <> 0)
     End Function
     Private Sub ImportRecords(e As Object, o As EventArgs)
         Dim tik_Var As Boolean

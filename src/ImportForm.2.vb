@@ -190,7 +190,7 @@ Partial Public NotInheritable Class ImportForm
                 Dim secondAnswer As MsgBoxResult = MessageBoxHelper.ShowMessage(StringTable.GetString(134645), CType(EmbeddedData.ReadInt32(29344), MsgBoxStyle), SessionSettings.Value)
             End If
             ' The counter starts at one each time the panels are set up.
-            GasketHolder.Invoke(stepSpinEdit, Decimal.One)
+            GasketHolder.Invoke(counterEdit, Decimal.One)
         Catch ex As Exception
             ExceptionReporter.ReportEvent(ex, Me, sender, e, flag)
             Throw

@@ -52,14 +52,14 @@ Partial Public NotInheritable Class ImportForm
                     ProcessSelectedItems(sender, e)
                 End If
                 selectionGridControl.DataSource = table
-                AccessChecker.ConfigureGridView(GridView1, EmbeddedData.ReadInt32(29460) <> 0, EmbeddedData.ReadInt32(29464) <> 0, EmbeddedData.ReadInt32(29468) <> 0, EmbeddedData.ReadInt32(29472) <> 0, EmbeddedData.ReadInt32(29476) <> 0, StringTable.GetString2(136650), CType(EmbeddedData.ReadInt32(29480), ScrollVisibility))
+                AccessChecker.ConfigureGridView(selectionGridView, EmbeddedData.ReadInt32(29460) <> 0, EmbeddedData.ReadInt32(29464) <> 0, EmbeddedData.ReadInt32(29468) <> 0, EmbeddedData.ReadInt32(29472) <> 0, EmbeddedData.ReadInt32(29476) <> 0, StringTable.GetString2(136650), CType(EmbeddedData.ReadInt32(29480), ScrollVisibility))
                 ' Only the column with the matched field name gets a different AllowEdit value
                 ' from the rest.
-                For columnIndex As Integer = EmbeddedData.ReadInt32(29484) To GridView1.Columns.Count - EmbeddedData.ReadInt32(29488) Step EmbeddedData.ReadInt32(29508)
-                    If GridView1.Columns(columnIndex).FieldName = StringTable.GetString2(112392) Then
-                        GridView1.Columns(columnIndex).OptionsColumn.AllowEdit = EmbeddedData.ReadInt32(29500) <> 0
+                For columnIndex As Integer = EmbeddedData.ReadInt32(29484) To selectionGridView.Columns.Count - EmbeddedData.ReadInt32(29488) Step EmbeddedData.ReadInt32(29508)
+                    If selectionGridView.Columns(columnIndex).FieldName = StringTable.GetString2(112392) Then
+                        selectionGridView.Columns(columnIndex).OptionsColumn.AllowEdit = EmbeddedData.ReadInt32(29500) <> 0
                     Else
-                        GridView1.Columns(columnIndex).OptionsColumn.AllowEdit = EmbeddedData.ReadInt32(29504) <> 0
+                        selectionGridView.Columns(columnIndex).OptionsColumn.AllowEdit = EmbeddedData.ReadInt32(29504) <> 0
                     End If
                 Next
             ElseIf currentStep = checkStepLabel.Text Then
@@ -162,7 +162,7 @@ Partial Public NotInheritable Class ImportForm
                     cancelButton.Visible = EmbeddedData.ReadInt32(29832) <> 0
                 End If
             ElseIf currentStep = importStepLabel.Text Then
-                nextButton.Enabled = EmbeddedData.ReadInt32(29844) <> 0
+                startButton.Enabled = EmbeddedData.ReadInt32(29844) <> 0
             ElseIf currentStep = finishStepLabel.Text Then
                 backButton.Visible = EmbeddedData.ReadInt32(29856) <> 0
                 nextButton.Text = StringTable.GetString2(96252)

@@ -61,7 +61,7 @@ Partial Public NotInheritable Class ImportForm
                             End If
                             If Not Directory.Exists(ExportContext.AuthCredentials.BasePath & ResourceStrings2.GetString2(141100)) Then
                                 Directory.CreateDirectory(ExportContext.AuthCredentials.BasePath & ResourceStrings2.GetString2(141100))
-                                If Not Directory.Exists(ExportContext.AuthCredentials.BasePath & ResourceStrings2.GetString2(141100)) Then
+                                If Not Directory.Exists(ExportContext.AuthCredentials.BasePath) Then
                                     MsgBox(ResourceStrings2.GetString2(141006) & ExportContext.AuthCredentials.BasePath & ResourceStrings2.GetString2(141065), MsgBoxStyle.Exclamation, SessionSettings.Value)
                                     Exit Sub
                                 End If

@@ -13,7 +13,7 @@ Partial Public NotInheritable Class ImportForm
         If If(enabled, 1, 0) = EmbeddedData.ReadInt32(30180) Then
             InstanceHolder332.SetText(label, NickelHolder.Concat(PhotoHolder085.GetText(label), message))
         End If
-        ControlEnabler.SetEnabled(nextButton, enabled)
+        ControlEnabler.SetEnabled(saveButton, enabled)
         SharedHolder36.SetImage(picture, ImageCaster.Cast(SharedHolder051.Map(If(enabled, 1, 0) = EmbeddedData.ReadInt32(30184), AppResources.close_16x16, AppResources.checkbox_16x16)))
         ProtectedHolder125.SetAllowClose(picture, EmbeddedData.ReadInt32(30188) <> 0)
         SharedHolder64.RefreshForm(Me)
@@ -26,7 +26,7 @@ Partial Public NotInheritable Class ImportForm
         Dim kodu As String = ""
         Dim recordId As Integer
         Dim parts() As String
-        If PopoverHost.Matches(ObjectReader.ReadValue(sourceRadioGroup), StringTable.GetString2(130095), EmbeddedData.ReadInt32(30192) <> 0) Then
+        If PopoverHost.Matches(ObjectReader.ReadValue(modeRadioGroup), StringTable.GetString2(130095), EmbeddedData.ReadInt32(30192) <> 0) Then
             msg = StringTable.GetString2(141473)
         Else
             msg = StringTable.GetString2(140730)
@@ -36,10 +36,10 @@ Partial Public NotInheritable Class ImportForm
             MessageBoxHelper.ShowMessage(StringTable.GetString2(141480), CType(EmbeddedData.ReadInt32(30204), MsgBoxStyle), SessionSettings.Value)
         Else
             Try
-                kodu = DefaultHolder55.ToSafeString(ProtectedInstanceHolder026.GetFocusedValue(detailGridView, StringTable.GetString2(21345)))
-                recordId = InstanceHolder70.Convert2(ProtectedInstanceHolder026.GetFocusedValue(detailGridView, StringTable.GetString2(141565)))
-                If CInt(MessageBoxHelper.ShowMessage(InstanceHolder162.Concat(InstanceHolder162.Concat(InstanceHolder162.Concat(InstanceHolder162.Concat(InstanceHolder162.Concat(InstanceHolder162.Concat(StringTable.GetString2(141582), ObjectReader.ReadValue(sourceRadioGroup)), StringTable.GetString2(141655)), selectedCode), StringTable.GetString2(141704)), kodu), StringTable.GetString2(141777)), CType(EmbeddedData.ReadInt32(30208), MsgBoxStyle), SessionSettings.Value)) = EmbeddedData.ReadInt32(30212) Then Exit Sub
-                If PopoverHost.Matches(ObjectReader.ReadValue(sourceRadioGroup), StringTable.GetString2(130095), EmbeddedData.ReadInt32(30216) <> 0) Then
+                kodu = DefaultHolder55.ToSafeString(ProtectedInstanceHolder026.GetFocusedValue(recordGridView, StringTable.GetString2(21345)))
+                recordId = InstanceHolder70.Convert2(ProtectedInstanceHolder026.GetFocusedValue(recordGridView, StringTable.GetString2(141565)))
+                If CInt(MessageBoxHelper.ShowMessage(InstanceHolder162.Concat(InstanceHolder162.Concat(InstanceHolder162.Concat(InstanceHolder162.Concat(InstanceHolder162.Concat(InstanceHolder162.Concat(StringTable.GetString2(141582), ObjectReader.ReadValue(modeRadioGroup)), StringTable.GetString2(141655)), selectedCode), StringTable.GetString2(141704)), kodu), StringTable.GetString2(141777)), CType(EmbeddedData.ReadInt32(30208), MsgBoxStyle), SessionSettings.Value)) = EmbeddedData.ReadInt32(30212) Then Exit Sub
+                If PopoverHost.Matches(ObjectReader.ReadValue(modeRadioGroup), StringTable.GetString2(130095), EmbeddedData.ReadInt32(30216) <> 0) Then
                     parts = StringArrayFactory.CreateArray(EmbeddedData.ReadInt32(30220))
                     parts(EmbeddedData.ReadInt32(30224)) = StringTable.GetString2(141866)
                     parts(EmbeddedData.ReadInt32(30228)) = InstanceHolder02.ToText(recordId)

@@ -13,8 +13,8 @@ Partial Public NotInheritable Class ImportForm
         Try
             ' Both buttons are set before any check runs. No return path in this method sets them
             ' again, so they keep this state whatever the outcome.
-            nextButton.Enabled = EmbeddedData.ReadInt32(30536) <> 0
-            cancelButton.Enabled = EmbeddedData.ReadInt32(30540) <> 0
+            startButton.Enabled = EmbeddedData.ReadInt32(30536) <> 0
+            closeButton.Enabled = EmbeddedData.ReadInt32(30540) <> 0
 
             ' Option Compare Text makes every Like test here case-insensitive. The blocks are not
             ' exclusive: each one whose pattern matches _summaryText runs in file order, so this
@@ -96,7 +96,7 @@ Partial Public NotInheritable Class ImportForm
             End If
 
             If _summaryText Like StringTable.GetString2(143843) Then
-                lblStep9.Font = New Font(lblStep9.Font, CType(EmbeddedData.ReadInt32(30676), FontStyle))
+                lblStep8.Font = New Font(lblStep8.Font, CType(EmbeddedData.ReadInt32(30676), FontStyle))
                 o = TestConnection()
                 SetStatusIndicator(picStep9, lblStep9Status, o, StringTable.GetString2(143880))
                 If If(o, 1, 0) = EmbeddedData.ReadInt32(30680) Then
@@ -208,7 +208,7 @@ Partial Public NotInheritable Class ImportForm
             If q < EmbeddedData.ReadInt32(30868) Then
                 ' The message box is modal, so the user must close the warning before this method
                 ' returns its result.
-                MsgBox(StringTable.GetString2(144765), MsgBoxStyle.Exclamation, SessionSettings.Value)
+                MsgBox(StringTable.GetString2(144765), StringTable.GetString2(20604), SessionSettings.Value)
                 Return EmbeddedData.ReadInt32(30872) <> 0
             End If
             ' Reached only when no matched check stopped the chain and the count met the

@@ -61,11 +61,11 @@ Partial Public NotInheritable Class ImportForm
             End If
 
             dtData = AppStartup.QueryTable(ResourceStrings2.GetString2(183915), CType(EmbeddedData.ReadInt32(31352), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(31356))
-            progressBar.Properties.Maximum = dtData.Rows.Count
+            loadProgressBar.Properties.Maximum = dtData.Rows.Count
 
             For i = 0 To dtData.Rows.Count - 1
-                progressBar.EditValue = i + 1
-                progressBar.Visible = True
+                loadProgressBar.EditValue = i + 1
+                loadProgressBar.Visible = True
 
                 filePath = CStr(ExportContext.BuildImagePath(CStr(dtData.Rows(i)(ResourceStrings2.GetString2(44087))), CStr(dtData.Rows(i)(ResourceStrings2.GetString2(85717))), EmbeddedData.ReadInt32(31376) <> 0, folderPath))
                 If CommandKind.FileExists(filePath) = (EmbeddedData.ReadInt32(31380) <> 0) Then
@@ -113,7 +113,7 @@ Partial Public NotInheritable Class ImportForm
             Return EmbeddedData.ReadInt32(31512) <> 0
         Catch ex As Exception
         End Try
-        progressBar.Visible = EmbeddedData.ReadInt32(31516) <> 0
+        loadProgressBar.Visible = EmbeddedData.ReadInt32(31516) <> 0
     End Function
 
 End Class

@@ -22,9 +22,9 @@ Partial Public NotInheritable Class ImportForm
     ''' new control to one of these fields moves its handlers to that control. These fields are
     ''' Nothing until InitializeComponent creates the controls.
     ''' </summary>
-    Friend WithEvents grp_stok_kodu As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents _groupStart As DevExpress.XtraEditors.GroupControl
     Friend WithEvents _labelStep4 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents checkStepLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _labelStep3 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _labelStep11 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _labelStep10 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _labelStep9 As DevExpress.XtraEditors.LabelControl
@@ -33,6 +33,94 @@ Partial Public NotInheritable Class ImportForm
     Friend WithEvents _labelStep6 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _labelStep5 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _labelStep12 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _labelStep2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _buttonNext As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents _buttonBack As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents _buttonCancel As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents _countSpin As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents _groupBackup As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents _labelBackupData As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _pictureStep1 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents _labelSiteCheck As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _labelMobileCheck As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _pictureStep2 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents _pictureStep3 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents _labelStep1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _labelProceed1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _groupViewCreation As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents _pictureV10 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents _pictureV9 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents _pictureV8 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents _pictureV7 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents _pictureV6 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents _pictureV5 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents _pictureV3 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents _pictureV4 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents _pictureV2 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents _pictureV1 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents _labelDataPreparation As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _labelTransferMobile As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _labelTransferExtraInfo As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _labelProceed2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _labelTransferTask As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _labelTransferNotes As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _labelTransferPhoto As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _labelTransferProgressPayment As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _labelTransferConstruction As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _labelTransferManufacturing As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _labelTransferCoordinates As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _pictureV12 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents _pictureV11 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents _pictureV13 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents _labelTransferStructureDef As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _labelTransferDate As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _labelTransferContacts As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _pictureV15 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents _pictureV14 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents _labelTransferUserPermissions As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _labelTransferWord As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _pictureV16 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents _labelTransferCorrespondence As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _pictureV17 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents _labelTransferReport As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _groupInfoCorrection As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents _buttonMatch As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents _listBoxBuilding2000 As DevExpress.XtraEditors.ListBoxControl
+    Friend WithEvents _labelStep13 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _labelStep38 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _labelStep16 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _labelStep14 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _labelNext As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _gridBuilding As DevExpress.XtraGrid.GridControl
+    Friend WithEvents _gridViewBuilding As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents _groupUnmatchedSites As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents _gridUnmatchedSites As DevExpress.XtraGrid.GridControl
+    Friend WithEvents _gridViewUnmatchedSites As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents _labelStep17 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _labelStep18 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _labelStep22 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _pictureV18 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents _labelTransferSiteCheck As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _pictureV19 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents _labelTransferCorrespondenceFile As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _progressBar As DevExpress.XtraEditors.ProgressBarControl
+    Friend WithEvents _groupFinalStep As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents _labelStep20 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _labelStep33 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _labelStep19 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _groupTransferOptions As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents _headerLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _labelStep15 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _checkedListTransferOptions As DevExpress.XtraEditors.CheckedListBoxControl
+    Friend WithEvents _behaviorManager As DevExpress.Utils.Behaviors.BehaviorManager
+    Friend WithEvents _buttonSiteTransfer As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents _firstPicture As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents _accountLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _pictureV21 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents _bankLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _buttonSelectAll As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents grp_stok_kodu As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents checkStepLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents introStepLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents nextButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents backButton As DevExpress.XtraEditors.SimpleButton
@@ -87,37 +175,27 @@ Partial Public NotInheritable Class ImportForm
     Friend WithEvents confirmButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents siteListBox As DevExpress.XtraEditors.ListBoxControl
     Friend WithEvents fileStepGroup As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _labelStep38 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents importStepLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents confirmStepLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _labelNext As DevExpress.XtraEditors.LabelControl
     Friend WithEvents detailGridControl As DevExpress.XtraGrid.GridControl
     Friend WithEvents detailGridView As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents grp_satir_kdv_tutari As DevExpress.XtraEditors.GroupControl
     Friend WithEvents selectionGridControl As DevExpress.XtraGrid.GridControl
     Friend WithEvents GridView1 As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents selectStepLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _labelStep18 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _labelStep22 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents picStep18 As DevExpress.XtraEditors.PictureEdit
     Friend WithEvents lblStep18 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents picStep19 As DevExpress.XtraEditors.PictureEdit
     Friend WithEvents lblStep19 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents progressBar As DevExpress.XtraEditors.ProgressBarControl
+    Friend progressBar As DevExpress.XtraEditors.ProgressBarControl
     Friend WithEvents grp_parti_kodu As DevExpress.XtraEditors.GroupControl
     Friend WithEvents finishStepLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _labelStep33 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _labelStep19 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents grp_miktar As DevExpress.XtraEditors.GroupControl
     Friend WithEvents optionsStepGroup As DevExpress.XtraEditors.LabelControl
     Friend WithEvents confirmTitleLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents optionsCheckedListBox As DevExpress.XtraEditors.CheckedListBoxControl
-    Friend WithEvents _behaviorManager As DevExpress.Utils.Behaviors.BehaviorManager
     Friend WithEvents transferButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents statusPictureEdit As DevExpress.XtraEditors.PictureEdit
-    Friend WithEvents _accountLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents _pictureV21 As DevExpress.XtraEditors.PictureEdit
-    Friend WithEvents _bankLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents selectButton As DevExpress.XtraEditors.SimpleButton
 
     Friend WithEvents fileListBox As DevExpress.XtraEditors.ListBoxControl
@@ -126,6 +204,16 @@ Partial Public NotInheritable Class ImportForm
     Friend WithEvents overwriteCheckEdit As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents progressPanel As DevExpress.XtraEditors.ProgressBarControl
     Friend WithEvents lblStep9Status As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents submitButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents startButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents saveButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents closeButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents counterEdit As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents modeRadioGroup As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents recordGridView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents selectionGridView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents loadProgressBar As DevExpress.XtraEditors.ProgressBarControl
+    Friend WithEvents importProgress As DevExpress.XtraEditors.ProgressBarControl
 
     ''' <summary>
     ''' Declared without New, so this stays Nothing until it is assigned. Any lookup before that
@@ -166,9 +254,9 @@ Partial Public NotInheritable Class ImportForm
         ' these labels. Above that call they would throw NullReferenceException, because the
         ' labels do not exist yet. What each index shows depends on the image collection bound to
         ' the label.
-        lblStep6.ImageOptions.ImageIndex = EmbeddedData.ReadInt32(32448)
+        _labelTransferPhoto.ImageOptions.ImageIndex = EmbeddedData.ReadInt32(32448)
 
-        lblStep15.ImageOptions.ImageIndex = EmbeddedData.ReadInt32(32452)
+        _labelTransferWord.ImageOptions.ImageIndex = EmbeddedData.ReadInt32(32452)
 
     End Sub
 
@@ -283,6 +371,95 @@ Partial Public NotInheritable Class ImportForm
         backButton = New DevExpress.XtraEditors.SimpleButton() With {.Text = "< Geri", .Location = New Point(330, 408), .Size = New Size(80, 24)}
         nextButton = New DevExpress.XtraEditors.SimpleButton() With {.Text = "İleri >", .Location = New Point(416, 408), .Size = New Size(80, 24)}
         cancelButton = New DevExpress.XtraEditors.SimpleButton() With {.Text = "İptal", .Location = New Point(502, 408), .Size = New Size(80, 24)}
+        ' The first commit's names for these controls, and the other names the code uses.
+        _groupStart = grp_stok_kodu
+        _labelStep3 = checkStepLabel
+        _labelStep2 = introStepLabel
+        _buttonNext = nextButton
+        _buttonBack = backButton
+        _buttonCancel = cancelButton
+        _countSpin = stepSpinEdit
+        _groupBackup = grp_stok_aciklamasi
+        _labelBackupData = checkTitleLabel
+        _pictureStep1 = connectionStatusPicture
+        _labelSiteCheck = connectionStatusLabel
+        _labelMobileCheck = updateStatusLabel
+        _pictureStep2 = versionStatusPicture
+        _pictureStep3 = updateStatusPicture
+        _labelStep1 = statusLabelControl
+        _labelProceed1 = updateLinkLabel
+        _groupViewCreation = grp_birim
+        _pictureV10 = picStep10
+        _pictureV9 = picStep9
+        _pictureV8 = picStep8
+        _pictureV7 = picStep7
+        _pictureV6 = picStep6
+        _pictureV5 = picStep5
+        _pictureV3 = picStep3
+        _pictureV4 = picStep4
+        _pictureV2 = picStep2
+        _pictureV1 = picStep1
+        _labelDataPreparation = lblStep1
+        _labelTransferMobile = lblStep2
+        _labelTransferExtraInfo = lblStep3
+        _labelProceed2 = lblStep8Status
+        _labelTransferTask = lblStep4
+        _labelTransferNotes = lblStep5
+        _labelTransferPhoto = lblStep6
+        _labelTransferProgressPayment = lblStep7
+        _labelTransferConstruction = lblStep8
+        _labelTransferManufacturing = lblStep9
+        _labelTransferCoordinates = lblStep10
+        _pictureV12 = picStep12
+        _pictureV11 = picStep11
+        _pictureV13 = picStep13
+        _labelTransferStructureDef = lblStep11
+        _labelTransferDate = lblStep12
+        _labelTransferContacts = lblStep13
+        _pictureV15 = picStep15
+        _pictureV14 = picStep14
+        _labelTransferUserPermissions = lblStep14
+        _labelTransferWord = lblStep15
+        _pictureV16 = picStep16
+        _labelTransferCorrespondence = lblStep16
+        _pictureV17 = picStep17
+        _labelTransferReport = lblStep17
+        _groupInfoCorrection = grp_kdv_orani
+        _buttonMatch = confirmButton
+        _listBoxBuilding2000 = siteListBox
+        _labelStep13 = fileStepGroup
+        _labelStep16 = importStepLabel
+        _labelStep14 = confirmStepLabel
+        _gridBuilding = detailGridControl
+        _gridViewBuilding = detailGridView
+        _groupUnmatchedSites = grp_satir_kdv_tutari
+        _gridUnmatchedSites = selectionGridControl
+        _gridViewUnmatchedSites = GridView1
+        _labelStep17 = selectStepLabel
+        _pictureV18 = picStep18
+        _labelTransferSiteCheck = lblStep18
+        _pictureV19 = picStep19
+        _labelTransferCorrespondenceFile = lblStep19
+        _progressBar = progressBar
+        _groupFinalStep = grp_parti_kodu
+        _labelStep20 = finishStepLabel
+        _groupTransferOptions = grp_miktar
+        _headerLabel = optionsStepGroup
+        _labelStep15 = confirmTitleLabel
+        _checkedListTransferOptions = optionsCheckedListBox
+        _buttonSiteTransfer = transferButton
+        _firstPicture = statusPictureEdit
+        _buttonSelectAll = selectButton
+        submitButton = nextButton
+        startButton = nextButton
+        saveButton = nextButton
+        closeButton = cancelButton
+        counterEdit = stepSpinEdit
+        modeRadioGroup = sourceRadioGroup
+        recordGridView = detailGridView
+        selectionGridView = GridView1
+        loadProgressBar = progressBar
+        importProgress = progressBar
         Me.SuspendLayout()
         Me.Controls.AddRange(New Control() {grp_stok_kodu, grp_stok_aciklamasi, grp_miktar, grp_satir_kdv_tutari, grp_kdv_orani, grp_birim, grp_parti_kodu, stepSpinEdit, backButton, nextButton, cancelButton})
         Me.ClientSize = New Size(594, 442)
