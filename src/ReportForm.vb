@@ -476,6 +476,41 @@ Partial Public NotInheritable Class ReportForm
             Me.MainGrid = Me.MainGridControl
             Me.Session = Me.MainGridView
             Me.OpenRecordMenuItem = Me.ContextMenuItem2
+            Me._groupControl = Me.FilterGroupControl
+            Me._printButton = Me.ExportExcelButton
+            Me._newTaskButton = Me.AddButton
+            Me._endDateEdit = Me.EndDateEdit
+            Me._listButton = Me.RefreshButton
+            Me._filterLabel = Me.StartDateLabel
+            Me._startDateEdit = Me.StartDateEdit
+            Me._taskGrid = Me.MainGridControl
+            Me._taskGridView = Me.MainGridView
+            Me._gridColumn2 = Me.MainColumn2
+            Me._gridColumn3 = Me.MainColumn3
+            Me._gridColumn4 = Me.MainColumn4
+            Me._gridColumn5 = Me.MainColumn5
+            Me._gridColumn10 = Me.MainColumn6
+            Me._gridColumn6 = Me.MainColumn7
+            Me._gridColumn8 = Me.MainColumn8
+            Me._gridColumn9 = Me.MainColumn9
+            Me._gridColumn11 = Me.MainColumn10
+            Me._contextMenu = Me.GridContextMenu
+            Me._openTaskMenuItem = Me.ContextMenuItem1
+            Me._openSiteMenuItem = Me.ContextMenuItem2
+            Me._menuSeparator = Me.ContextMenuSeparator
+            Me._columnSettingsMenuItem = Me.ContextMenuItem3
+            Me._tableSettingsMenuItem = Me.ContextMenuItem4
+            Me._completedColumn = Me.MainColumn11
+            Me._taskTypeCombo = Me.StatusComboBoxEdit
+            Me._label2 = Me.EndDateLabel
+            Me._statusColumn = Me.MainColumn12
+            Me._gridColumn1 = Me.MainColumn13
+            Me._gridView2 = Me.DetailGridView
+            Me._gridColumn7 = Me.DetailColumn1
+            Me._gridColumn12 = Me.DetailColumn2
+            Me._gridColumn13 = Me.DetailColumn3
+            Me._memoEditRepository = Me.DetailColumn3Editor
+            Me._allStaffCheck = Me.FilterCheckEdit
             AddHandler ContextMenuItem1.Click, AddressOf OnSaveClick
             AddHandler ContextMenuItem2.Click, AddressOf OnOpenRecordClick
             AddHandler ContextMenuItem4.Click, AddressOf OnEditClick
