@@ -406,6 +406,43 @@ Partial Public NotInheritable Class AuthorizedPersonForm
             Me.Label17 = Me.LabelControl13
             Me.Label18 = Me.LabelControl18
             Me.IbanEdit = Me.TextEdit17
+            Me._titleLabel = Me.LabelControl1
+            Me._addressEdit = Me.TextEdit2
+            Me._addressLabel = Me.LabelControl2
+            Me._taxOfficeEdit = Me.TextEdit3
+            Me._taxOfficeLabel = Me.LabelControl3
+            Me._taxNumberEdit = Me.TextEdit4
+            Me._taxNumberLabel = Me.LabelControl4
+            Me._documentNumberEdit = Me.TextEdit5
+            Me._documentNumberLabel = Me.LabelControl5
+            Me._cityEdit = Me.TextEdit6
+            Me._cityLabel = Me.LabelControl6
+            Me._chamberEdit = Me.TextEdit7
+            Me._chamberLabel = Me.LabelControl7
+            Me._tradeRegistryEdit = Me.TextEdit8
+            Me._tradeRegistryLabel = Me.LabelControl8
+            Me._phoneEdit = Me.TextEdit9
+            Me._phoneLabel = Me.LabelControl9
+            Me._faxEdit = Me.TextEdit10
+            Me._faxLabel = Me.LabelControl10
+            Me._emailEdit = Me.TextEdit11
+            Me._contactGroup = Me.GroupControl1
+            Me._emailLabel = Me.LabelControl11
+            Me._webGroup = Me.GroupControl2
+            Me._webAddressLabel = Me.LabelControl12
+            Me._webAddressEdit = Me.TextEdit12
+            Me._cancelButton = Me.SimpleButton1
+            Me._saveButton = Me.SimpleButton2
+            Me._authorizedPersonEdit = Me.TextEdit13
+            Me._authorizedTitleEdit = Me.TextEdit14
+            Me._authorizedIdEdit = Me.TextEdit15
+            Me._authorizedPersonLabel = Me.LabelControl14
+            Me._authorizedTitleLabel = Me.LabelControl15
+            Me._authorizedIdLabel = Me.LabelControl16
+            Me._labelControl16 = Me.LabelControl17
+            Me._groupControl3 = Me.GroupControl3
+            Me._labelControl17 = Me.LabelControl13
+            Me._ibanLabel = Me.LabelControl18
             AddHandler Me.Load, AddressOf Me.LoadRecordData
             AddHandler Me.SimpleButton1.Click, AddressOf Me.HandleFormLoad
             AddHandler Me.SimpleButton2.Click, AddressOf Me.OnSaveClick

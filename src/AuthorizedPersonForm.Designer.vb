@@ -23,6 +23,43 @@ Partial Public NotInheritable Class AuthorizedPersonForm
     'Required by the Windows Form Designer
     Private _components As System.ComponentModel.IContainer
 
+    Friend WithEvents _titleLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _addressEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _addressLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _taxOfficeEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _taxOfficeLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _taxNumberEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _taxNumberLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _documentNumberEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _documentNumberLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _cityEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _cityLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _chamberEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _chamberLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _tradeRegistryEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _tradeRegistryLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _phoneEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _phoneLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _faxEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _faxLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _emailEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _contactGroup As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents _emailLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _webGroup As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents _webAddressLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _webAddressEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _cancelButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents _saveButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents _authorizedPersonEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _authorizedTitleEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _authorizedIdEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _authorizedPersonLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _authorizedTitleLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _authorizedIdLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _labelControl16 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _groupControl3 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents _labelControl17 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _ibanLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents TextEdit1 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents TextEdit2 As DevExpress.XtraEditors.TextEdit
@@ -57,9 +94,9 @@ Partial Public NotInheritable Class AuthorizedPersonForm
     Friend WithEvents TextEdit16 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents LabelControl14 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents LabelControl15 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents LabelControl16 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents LabelControl17 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents GroupControl3 As DevExpress.XtraEditors.GroupControl
+    Friend LabelControl16 As DevExpress.XtraEditors.LabelControl
+    Friend LabelControl17 As DevExpress.XtraEditors.LabelControl
+    Friend GroupControl3 As DevExpress.XtraEditors.GroupControl
     Friend WithEvents DateEdit1 As DevExpress.XtraEditors.DateEdit
     Friend WithEvents LabelControl13 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents LabelControl18 As DevExpress.XtraEditors.LabelControl
