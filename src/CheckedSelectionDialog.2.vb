@@ -18,9 +18,9 @@ Partial NotInheritable Class CheckedSelectionDialog
         Dim caseTwoValue As String
         Dim caseThreeValue As String
 
-        If SharedHolder048.Invoke(TypeHolder78.Run(ReaderHost.Run(TextEdit1), StringTable.GetString(35428), ""), "", EmbeddedData.ReadInt32(13524) <> 0) = EmbeddedData.ReadInt32(13528) Then
+        If SharedHolder048.Invoke(TypeHolder78.Run(ReaderHost.Run(NameEdit), StringTable.GetString(35428), ""), "", EmbeddedData.ReadInt32(13524) <> 0) = EmbeddedData.ReadInt32(13528) Then
             MessageBoxHelper.ShowMessage(StringTable.GetString(60188), CType(EmbeddedData.ReadInt32(13532), MsgBoxStyle), SessionSettings.Value)
-        ElseIf LightHost.Run(cboloaihang) < EmbeddedData.ReadInt32(13536) Then
+        ElseIf LightHost.Run(KindComboBox) < EmbeddedData.ReadInt32(13536) Then
             MessageBoxHelper.ShowMessage(StringTable.GetString(60227), CType(EmbeddedData.ReadInt32(13540), MsgBoxStyle), SessionSettings.Value)
         ElseIf PopoverHost.Invoke(SharedHolder32.Run(GroupsCheckedCombo), "", EmbeddedData.ReadInt32(13544) <> 0) Then
             MessageBoxHelper.ShowMessage(StringTable.GetString(60272), CType(EmbeddedData.ReadInt32(13548), MsgBoxStyle), SessionSettings.Value)
@@ -28,17 +28,17 @@ Partial NotInheritable Class CheckedSelectionDialog
             If PhotoHolder073.Invoke(SingletonHolder50.Invoke(SharedHolder26.Invoke(SharedHolder32.Run(GroupsCheckedCombo), StringTable.GetString(60305), CType(EmbeddedData.ReadInt32(13552), CompareMethod)))) Then
                 ProtectedHolder3.Run(GroupsCheckedCombo, DecimalBoxer.Invoke(SharedHolder32.Run(GroupsCheckedCombo), StringTable.GetString(60322)))
             End If
-            If PopoverHost.Invoke(SharedHolder32.Run(CheckedComboBoxEdit1), "", EmbeddedData.ReadInt32(13556) <> 0) Then
+            If PopoverHost.Invoke(SharedHolder32.Run(ListEdit), "", EmbeddedData.ReadInt32(13556) <> 0) Then
                 If CInt(MessageBoxHelper.ShowMessage(StringTable.GetString(60337), CType(EmbeddedData.ReadInt32(13560), MsgBoxStyle), SessionSettings.Value)) = EmbeddedData.ReadInt32(13564) Then Exit Sub
             End If
 
-            nameText = TypeHolder78.Run(ReaderHost.Run(TextEdit1), StringTable.GetString(35428), "")
-            descriptionText = TypeHolder78.Run(ReaderHost.Run(ComboBoxEdit2), StringTable.GetString(35428), "")
-            kindIndex = LightHost.Run(cboloaihang)
-            listName = DefaultHolder55.Invoke(SharedHolder32.Run(CheckedComboBoxEdit1))
+            nameText = TypeHolder78.Run(ReaderHost.Run(NameEdit), StringTable.GetString(35428), "")
+            descriptionText = TypeHolder78.Run(ReaderHost.Run(DescriptionEdit), StringTable.GetString(35428), "")
+            kindIndex = LightHost.Run(KindComboBox)
+            listName = DefaultHolder55.Invoke(SharedHolder32.Run(ListEdit))
             groupNames = DefaultHolder55.Invoke(SharedHolder32.Run(GroupsCheckedCombo))
-            noteText = TypeHolder78.Run(ReaderHost.Run(txtDienGiai), StringTable.GetString(35428), "")
-            picture = Ivy.Run(PictureEdit1)
+            noteText = TypeHolder78.Run(ReaderHost.Run(NoteEdit), StringTable.GetString(35428), "")
+            picture = Ivy.Run(PictureEdit)
             itemsText = ""
             If (SharedHolder048.Invoke(listName, "", EmbeddedData.ReadInt32(13568) <> 0) = EmbeddedData.ReadInt32(13572)) And (If(SharedHolder048.Invoke(_currentListName, "", EmbeddedData.ReadInt32(13576) <> 0) = EmbeddedData.ReadInt32(13580), 1, 0) = EmbeddedData.ReadInt32(13584)) Then listName = _currentListName
             If (SharedHolder048.Invoke(groupNames, "", EmbeddedData.ReadInt32(13588) <> 0) = EmbeddedData.ReadInt32(13592)) And (If(SharedHolder048.Invoke(_currentGroupName, "", EmbeddedData.ReadInt32(13596) <> 0) = EmbeddedData.ReadInt32(13600), 1, 0) = EmbeddedData.ReadInt32(13604)) Then groupNames = _currentGroupName
@@ -46,7 +46,7 @@ Partial NotInheritable Class CheckedSelectionDialog
             Try
                 For index = EmbeddedData.ReadInt32(13608) To SharedInstanceHolder058.Run(SlotHolder082.Run(ProtectedInstanceHolder060.Run(GroupsCheckedCombo))) - EmbeddedData.ReadInt32(13612) Step EmbeddedData.ReadInt32(14000)
                     If CInt(RetentionRules.Run(InstanceHolder024.Run(SlotHolder082.Run(ProtectedInstanceHolder060.Run(GroupsCheckedCombo)), index))) = EmbeddedData.ReadInt32(13616) Then
-                        Select Case LightHost.Run(cboloaihang)
+                        Select Case LightHost.Run(KindComboBox)
                             Case 0
                                 itemsText = DefaultHolder55.Invoke(DecimalBoxer.Invoke(itemsText,
                                     InstanceHolder162.Invoke(InstanceHolder162.Invoke(InstanceHolder162.Invoke(InstanceHolder162.Invoke(
@@ -165,7 +165,7 @@ Partial NotInheritable Class CheckedSelectionDialog
                     End If
                 Next
 
-                Select Case LightHost.Run(cboloaihang)
+                Select Case LightHost.Run(KindComboBox)
                     Case 0
                         summaryText = TextFormatter.Invoke(StringTable.GetString(61072), itemsText, StringTable.GetString(61087))
                     Case 1
@@ -235,7 +235,7 @@ Partial NotInheritable Class CheckedSelectionDialog
                     MessageBoxHelper.ShowMessage(StringTable.GetString(40251), CType(EmbeddedData.ReadInt32(14068), MsgBoxStyle), SessionSettings.Value)
                     Exit Sub
                 End If
-                If _recordId < EmbeddedData.ReadInt32(14072) Then InstanceHolder332.Run(LabelControl7, InstanceHolder02.Invoke(result))
+                If _recordId < EmbeddedData.ReadInt32(14072) Then InstanceHolder332.Run(IdEdit, InstanceHolder02.Invoke(result))
                 SharedInstanceHolder053.Run(Me, CType(EmbeddedData.ReadInt32(14076), DialogResult))
                 SharedHolder042.Run(Me)
             Catch ex As Exception

@@ -45,7 +45,7 @@ Partial Public NotInheritable Class CheckedSelectionDialog
                     If matches Then
                         picture = DefaultHolder23.LoadImage(savedPath)
                         SharedHolder064.SetTag(picture, SharedHolder432.Concat4(ResourceStrings2.GetString2(93901), CommandKind.GetNamePart(savedPath), ResourceStrings2.GetString2(19826), CommandKind.GetExtensionPart(savedPath)))
-                        SharedHolder36.SetImage(PictureEdit1, picture)
+                        SharedHolder36.SetImage(PreviewPicture, picture)
                     End If
                 Finally
                     ' This runs even when loading or tagging throws, so the decision to dispose
@@ -64,8 +64,8 @@ Partial Public NotInheritable Class CheckedSelectionDialog
     End Sub
 
     ''' <summary>
-    ''' Runs three queries in order. The first fills ComboBoxEdit2's items row by row, the second
-    ''' becomes CheckedComboBoxEdit1's data source, and the third loads the current record by its id. Fields
+    ''' Runs three queries in order. The first fills GroupCombo's items row by row, the second
+    ''' becomes ListLookup's data source, and the third loads the current record by its id. Fields
     ''' are filled only when that record's row count passes the check.
     ''' </summary>
     Private Sub BuildReport(sender As Object, e As EventArgs)
@@ -82,18 +82,18 @@ Partial Public NotInheritable Class CheckedSelectionDialog
             ' The loop includes lastRow, so its range depends only on firstRow and the count-based
             ' bound above.
             Do While rowIndex <= lastRow
-                ListPopulator.AddItem(PhotoHolder015.GetItems(Gorse.GetProperties(ComboBoxEdit2)), ValueConverter.Convert(SingletonHolder32.GetValue(ColumnAccessor.GetRow(SharedInstanceHolder062.GetRows(table), rowIndex), ResourceStrings2.GetString2(21270))))
+                ListPopulator.AddItem(PhotoHolder015.GetItems(Gorse.GetProperties(GroupCombo)), ValueConverter.Convert(SingletonHolder32.GetValue(ColumnAccessor.GetRow(SharedInstanceHolder062.GetRows(table), rowIndex), ResourceStrings2.GetString2(21270))))
                 rowIndex = rowIndex + EmbeddedData.ReadInt32(16400)
             Loop
 
             table = AppStartup.QueryTable(ResourceStrings2.GetString2(94082), CType(EmbeddedData.ReadInt32(16404), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(16408))
-            Cedar.SetDataSource(ProtectedInstanceHolder060.GetProperties(CheckedComboBoxEdit1), table)
+            Cedar.SetDataSource(ProtectedInstanceHolder060.GetProperties(ListLookup), table)
             table = AppStartup.QueryTable(NickelHolder.Concat2(ResourceStrings2.GetString2(94201), InstanceHolder02.ToText(_recordId)), CType(EmbeddedData.ReadInt32(16412), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(16416))
             Dim found As Boolean = PhotoHolder117.GetCount(SharedInstanceHolder062.GetRows(table)) = EmbeddedData.ReadInt32(16420)
             If found Then
-                Orbit.SetText(TextEdit1, DefaultHolder55.ToText(SingletonHolder32.GetValue(ColumnAccessor.GetRow(SharedInstanceHolder062.GetRows(table), EmbeddedData.ReadInt32(16424)), ResourceStrings2.GetString2(21345))))
-                SplitterRatios.SetValue(cboloaihang, InstanceHolder70.Convert2(SingletonHolder32.GetValue(ColumnAccessor.GetRow(SharedInstanceHolder062.GetRows(table), EmbeddedData.ReadInt32(16428)), ResourceStrings2.GetString2(17442))))
-                Orbit.SetText(ComboBoxEdit2, DefaultHolder55.ToText(SingletonHolder32.GetValue(ColumnAccessor.GetRow(SharedInstanceHolder062.GetRows(table), EmbeddedData.ReadInt32(16432)), ResourceStrings2.GetString2(21270))))
+                Orbit.SetText(TitleEdit, DefaultHolder55.ToText(SingletonHolder32.GetValue(ColumnAccessor.GetRow(SharedInstanceHolder062.GetRows(table), EmbeddedData.ReadInt32(16424)), ResourceStrings2.GetString2(21345))))
+                SplitterRatios.SetValue(RatioEdit, InstanceHolder70.Convert2(SingletonHolder32.GetValue(ColumnAccessor.GetRow(SharedInstanceHolder062.GetRows(table), EmbeddedData.ReadInt32(16428)), ResourceStrings2.GetString2(17442))))
+                Orbit.SetText(GroupCombo, DefaultHolder55.ToText(SingletonHolder32.GetValue(ColumnAccessor.GetRow(SharedInstanceHolder062.GetRows(table), EmbeddedData.ReadInt32(16432)), ResourceStrings2.GetString2(21270))))
                 _currentListName = DefaultHolder55.ToText(SingletonHolder32.GetValue(ColumnAccessor.GetRow(SharedInstanceHolder062.GetRows(table), EmbeddedData.ReadInt32(16436)), ResourceStrings2.GetString2(27478)))
 
                 Dim source As Object = SingletonHolder32.GetValue(ColumnAccessor.GetRow(SharedInstanceHolder062.GetRows(table), EmbeddedData.ReadInt32(16440)), ResourceStrings2.GetString2(94286))
@@ -106,11 +106,11 @@ Partial Public NotInheritable Class CheckedSelectionDialog
                 ' here and goes to the handler below.
                 _currentGroupName = DefaultHolder55.ToText(InstanceHolder101.LateGet(source, Nothing, memberName, arguments, Nothing, Nothing, DefaultBinder.Value))
 
-                ListSetter.SetEditValue(CheckedComboBoxEdit1, ValueConverter.Convert(SingletonHolder32.GetValue(ColumnAccessor.GetRow(SharedInstanceHolder062.GetRows(table), EmbeddedData.ReadInt32(16456)), ResourceStrings2.GetString2(27478))))
+                ListSetter.SetEditValue(ListLookup, ValueConverter.Convert(SingletonHolder32.GetValue(ColumnAccessor.GetRow(SharedInstanceHolder062.GetRows(table), EmbeddedData.ReadInt32(16456)), ResourceStrings2.GetString2(27478))))
                 ' The full group text is assigned first. The split below then checks each item
                 ' whose value matches a part, and items that match no part keep their current
                 ' state.
-                ListSetter.SetEditValue(GroupsCheckedCombo, _currentGroupName)
+                ListSetter.SetEditValue(CheckedItemsEdit, _currentGroupName)
 
                 Dim groupText As String = _currentGroupName
                 Dim separators As Char() = CharArrayFactory.CreateChars(EmbeddedData.ReadInt32(16460))
@@ -122,28 +122,28 @@ Partial Public NotInheritable Class CheckedSelectionDialog
                     Dim firstItem As Integer = EmbeddedData.ReadInt32(16476)
                     ' The item count is read again for every part, so each part is compared
                     ' against every item, giving parts times items comparisons.
-                    Dim lastItem As Integer = SharedInstanceHolder058.GetCount(SlotHolder082.GetItems(ProtectedInstanceHolder060.GetProperties(GroupsCheckedCombo))) - EmbeddedData.ReadInt32(16480)
+                    Dim lastItem As Integer = SharedInstanceHolder058.GetCount(SlotHolder082.GetItems(ProtectedInstanceHolder060.GetProperties(CheckedItemsEdit))) - EmbeddedData.ReadInt32(16480)
                     itemIndex = firstItem
                     Do While itemIndex <= lastItem
-                        found = PopoverHost.ValueEquals(Heron.GetValue(InstanceHolder024.GetItem(SlotHolder082.GetItems(ProtectedInstanceHolder060.GetProperties(GroupsCheckedCombo)), itemIndex)), part, EmbeddedData.ReadInt32(16484) <> 0)
-                        If found Then PhotoHolder097.SetCheckState(InstanceHolder024.GetItem(SlotHolder082.GetItems(ProtectedInstanceHolder060.GetProperties(GroupsCheckedCombo)), itemIndex), CType(EmbeddedData.ReadInt32(16488), CheckState))
+                        found = PopoverHost.ValueEquals(Heron.GetValue(InstanceHolder024.GetItem(SlotHolder082.GetItems(ProtectedInstanceHolder060.GetProperties(CheckedItemsEdit)), itemIndex)), part, EmbeddedData.ReadInt32(16484) <> 0)
+                        If found Then PhotoHolder097.SetCheckState(InstanceHolder024.GetItem(SlotHolder082.GetItems(ProtectedInstanceHolder060.GetProperties(CheckedItemsEdit)), itemIndex), CType(EmbeddedData.ReadInt32(16488), CheckState))
                         itemIndex = itemIndex + EmbeddedData.ReadInt32(16492)
                     Loop
                     partIndex = partIndex + EmbeddedData.ReadInt32(16496)
                 Loop
 
                 found = (If(SingletonHolder32.GetValue(ColumnAccessor.GetRow(SharedInstanceHolder062.GetRows(table), EmbeddedData.ReadInt32(16500)), ResourceStrings2.GetString2(20632)) Is DBNull.Value, 1, 0) = EmbeddedData.ReadInt32(16504))
-                If found Then Orbit.SetText(txtDienGiai, DefaultHolder55.ToText(SingletonHolder32.GetValue(ColumnAccessor.GetRow(SharedInstanceHolder062.GetRows(table), EmbeddedData.ReadInt32(16508)), ResourceStrings2.GetString2(20632))))
+                If found Then Orbit.SetText(NoteEdit, DefaultHolder55.ToText(SingletonHolder32.GetValue(ColumnAccessor.GetRow(SharedInstanceHolder062.GetRows(table), EmbeddedData.ReadInt32(16508)), ResourceStrings2.GetString2(20632))))
                 ' The picture defaults to PictureHolder97.Picture and is replaced only when the
                 ' row's image column passes the DBNull test. The preview is set in both cases.
                 picture = PictureHolder97.Picture
                 found = (If(SingletonHolder32.GetValue(ColumnAccessor.GetRow(SharedInstanceHolder062.GetRows(table), EmbeddedData.ReadInt32(16512)), ResourceStrings2.GetString2(21246)) Is DBNull.Value, 1, 0) = EmbeddedData.ReadInt32(16516))
                 If found Then picture = ImageCaster.Cast(CommandKind.BytesToImage(ByteArrayCaster.Cast(SingletonHolder32.GetValue(ColumnAccessor.GetRow(SharedInstanceHolder062.GetRows(table), EmbeddedData.ReadInt32(16520)), ResourceStrings2.GetString2(21246)))))
-                SharedHolder36.SetImage(PictureEdit1, picture)
+                SharedHolder36.SetImage(PreviewPicture, picture)
             End If
-            ' SimpleButton1's close setting is changed only when the record id passes this check.
+            ' ConfirmButton's close setting is changed only when the record id passes this check.
             found = _recordId > EmbeddedData.ReadInt32(16524)
-            If found Then ProtectedHolder125.SetAllowClose(SimpleButton1, EmbeddedData.ReadInt32(16528) <> 0)
+            If found Then ProtectedHolder125.SetAllowClose(ConfirmButton, EmbeddedData.ReadInt32(16528) <> 0)
         Catch ex As Exception
             ' The handler receives the last table, positions and part so a failure can be traced
             ' to the exact row or item. The exception is then rethrown.

@@ -23,7 +23,7 @@ Partial Public NotInheritable Class CheckedSelectionDialog
         Me.LabelControl6 = New DevExpress.XtraEditors.LabelControl()
         Me.txtDienGiai = New DevExpress.XtraEditors.MemoEdit()
         Me.CheckedComboBoxEdit1 = New DevExpress.XtraEditors.CheckedComboBoxEdit()
-        Me.GroupsCheckedCombo = New DevExpress.XtraEditors.CheckedComboBoxEdit()
+        Me.CheckedComboBoxEdit2 = New DevExpress.XtraEditors.CheckedComboBoxEdit()
         Me.LabelControl7 = New DevExpress.XtraEditors.LabelControl()
         Me.GroupControl1 = New DevExpress.XtraEditors.GroupControl()
         Me.filterEdit = New DevExpress.DataAccess.UI.FilterEditorControl()
@@ -33,14 +33,14 @@ Partial Public NotInheritable Class CheckedSelectionDialog
         Me.SimpleButton4 = New DevExpress.XtraEditors.SimpleButton()
         Me.LabelControl8 = New DevExpress.XtraEditors.LabelControl()
         Me.LabelControl9 = New DevExpress.XtraEditors.LabelControl()
-        Me.ImageFileDialog = New DevExpress.XtraEditors.XtraOpenFileDialog(Me._components)
+        Me.XtraOpenFileDialog1 = New DevExpress.XtraEditors.XtraOpenFileDialog(Me._components)
         CType(Me.BindingSource1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.TextEdit1.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.cboloaihang.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ComboBoxEdit2.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.txtDienGiai.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.CheckedComboBoxEdit1.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.GroupsCheckedCombo.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.CheckedComboBoxEdit2.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.GroupControl1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.GroupControl1.SuspendLayout()
         CType(Me.grvList, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -183,18 +183,18 @@ Partial Public NotInheritable Class CheckedSelectionDialog
         Me.CheckedComboBoxEdit1.Size = New System.Drawing.Size(EmbeddedData.ReadInt32(13192), EmbeddedData.ReadInt32(13196))
         Me.CheckedComboBoxEdit1.TabIndex = EmbeddedData.ReadInt32(13200)
         '
-        'GroupsCheckedCombo
+        'CheckedComboBoxEdit2
         '
-        Me.GroupsCheckedCombo.EditValue = ""
-        Me.GroupsCheckedCombo.Location = New System.Drawing.Point(EmbeddedData.ReadInt32(13204), EmbeddedData.ReadInt32(13208))
-        Me.GroupsCheckedCombo.Name = StringTable.GetString(59859)
-        Me.GroupsCheckedCombo.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(CType(EmbeddedData.ReadInt32(13220), DevExpress.XtraEditors.Controls.ButtonPredefines))})
-        Me.GroupsCheckedCombo.Properties.DisplayMember = StringTable.GetString(20632)
-        Me.GroupsCheckedCombo.Properties.NullText = StringTable.GetString(59892)
-        Me.GroupsCheckedCombo.Properties.NullValuePromptShowForEmptyValue = EmbeddedData.ReadInt32(13224) <> 0
-        Me.GroupsCheckedCombo.Properties.ValueMember = StringTable.GetString(21345)
-        Me.GroupsCheckedCombo.Size = New System.Drawing.Size(EmbeddedData.ReadInt32(13228), EmbeddedData.ReadInt32(13232))
-        Me.GroupsCheckedCombo.TabIndex = EmbeddedData.ReadInt32(13236)
+        Me.CheckedComboBoxEdit2.EditValue = ""
+        Me.CheckedComboBoxEdit2.Location = New System.Drawing.Point(EmbeddedData.ReadInt32(13204), EmbeddedData.ReadInt32(13208))
+        Me.CheckedComboBoxEdit2.Name = StringTable.GetString(59859)
+        Me.CheckedComboBoxEdit2.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(CType(EmbeddedData.ReadInt32(13220), DevExpress.XtraEditors.Controls.ButtonPredefines))})
+        Me.CheckedComboBoxEdit2.Properties.DisplayMember = StringTable.GetString(20632)
+        Me.CheckedComboBoxEdit2.Properties.NullText = StringTable.GetString(59892)
+        Me.CheckedComboBoxEdit2.Properties.NullValuePromptShowForEmptyValue = EmbeddedData.ReadInt32(13224) <> 0
+        Me.CheckedComboBoxEdit2.Properties.ValueMember = StringTable.GetString(21345)
+        Me.CheckedComboBoxEdit2.Size = New System.Drawing.Size(EmbeddedData.ReadInt32(13228), EmbeddedData.ReadInt32(13232))
+        Me.CheckedComboBoxEdit2.TabIndex = EmbeddedData.ReadInt32(13236)
         '
         'LabelControl7
         '
@@ -213,7 +213,7 @@ Partial Public NotInheritable Class CheckedSelectionDialog
         Me.GroupControl1.Controls.Add(Me.LabelControl8)
         Me.GroupControl1.Controls.Add(Me.LabelControl1)
         Me.GroupControl1.Controls.Add(Me.LabelControl2)
-        Me.GroupControl1.Controls.Add(Me.GroupsCheckedCombo)
+        Me.GroupControl1.Controls.Add(Me.CheckedComboBoxEdit2)
         Me.GroupControl1.Controls.Add(Me.LabelControl4)
         Me.GroupControl1.Controls.Add(Me.CheckedComboBoxEdit1)
         Me.GroupControl1.Controls.Add(Me.LabelControl5)
@@ -296,9 +296,9 @@ Partial Public NotInheritable Class CheckedSelectionDialog
         Me.LabelControl9.Text = StringTable.GetString(60117)
         Me.LabelControl9.Visible = EmbeddedData.ReadInt32(13436) <> 0
         '
-        'ImageFileDialog
+        'XtraOpenFileDialog1
         '
-        Me.ImageFileDialog.FileName = StringTable.GetString(33541)
+        Me.XtraOpenFileDialog1.FileName = StringTable.GetString(33541)
         '
         'CheckedSelectionDialog
         '
@@ -320,7 +320,7 @@ Partial Public NotInheritable Class CheckedSelectionDialog
         CType(Me.ComboBoxEdit2.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.txtDienGiai.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.CheckedComboBoxEdit1.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.GroupsCheckedCombo.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.CheckedComboBoxEdit2.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.GroupControl1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.GroupControl1.ResumeLayout(EmbeddedData.ReadInt32(13468) <> 0)
         Me.GroupControl1.PerformLayout()
@@ -329,6 +329,47 @@ Partial Public NotInheritable Class CheckedSelectionDialog
         CType(Me.PictureEdit1.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(EmbeddedData.ReadInt32(13472) <> 0)
         Me.PerformLayout()
+        Me._nameLabel = Me.LabelControl1
+        Me._listNameEdit = Me.TextEdit1
+        Me._contentLabel = Me.LabelControl2
+        Me._groupLabel = Me.LabelControl3
+        Me._contentComboBox = Me.cboloaihang
+        Me._roleLabel = Me.LabelControl4
+        Me._groupNameComboBox = Me.ComboBoxEdit2
+        Me._columnsLabel = Me.LabelControl5
+        Me._deleteButton = Me.SimpleButton1
+        Me._saveButton = Me.SimpleButton2
+        Me._closeButton = Me.SimpleButton3
+        Me._descriptionLabel2 = Me.LabelControl6
+        Me._descriptionMemo = Me.txtDienGiai
+        Me._roleIdCheckedComboBox = Me.CheckedComboBoxEdit1
+        Me._columnsCheckedComboBox = Me.CheckedComboBoxEdit2
+        Me._idLabel = Me.LabelControl7
+        Me._groupControl = Me.GroupControl1
+        Me._simpleButton = Me.SimpleButton4
+        Me._iconLabel = Me.LabelControl8
+        Me._openFileDialog = Me.XtraOpenFileDialog1
+        Me._pictureEdit = Me.PictureEdit1
+        Me._gridControl = Me.grList
+        Me._gridView = Me.grvList
+        Me._descriptionLabel = Me.LabelControl9
+        Me._filterEditor = Me.filterEdit
+        Me.GroupsCheckedCombo = Me.CheckedComboBoxEdit2
+        Me.ImageFileDialog = Me.XtraOpenFileDialog1
+        Me.NameEdit = Me.TextEdit1
+        Me.KindComboBox = Me.cboloaihang
+        Me.ListEdit = Me.CheckedComboBoxEdit1
+        Me.DescriptionEdit = Me.ComboBoxEdit2
+        Me.NoteEdit = Me.txtDienGiai
+        Me.PictureEdit = Me.PictureEdit1
+        Me.IdEdit = Me.LabelControl7
+        Me.PreviewPicture = Me.PictureEdit1
+        Me.GroupCombo = Me.ComboBoxEdit2
+        Me.ListLookup = Me.CheckedComboBoxEdit1
+        Me.TitleEdit = Me.TextEdit1
+        Me.RatioEdit = Me.cboloaihang
+        Me.CheckedItemsEdit = Me.CheckedComboBoxEdit2
+        Me.ConfirmButton = Me.SimpleButton1
         AddHandler Me.SimpleButton1.Click, AddressOf Me.ConfirmClick
         AddHandler Me.SimpleButton2.Click, AddressOf Me.ConfirmButtonClick
         AddHandler Me.SimpleButton3.Click, AddressOf Me.HandleEventSafely

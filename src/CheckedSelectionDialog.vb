@@ -17,6 +17,31 @@ Partial Public NotInheritable Class CheckedSelectionDialog
     ''' to one of these fields moves those handlers to it.
     ''' </summary>
     Friend WithEvents _svgImageCollection As DevExpress.Utils.SvgImageCollection
+    Friend WithEvents _nameLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _listNameEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _contentLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _groupLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _contentComboBox As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents _roleLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _groupNameComboBox As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents _columnsLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _deleteButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents _saveButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents _closeButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents _descriptionLabel2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _descriptionMemo As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents _roleIdCheckedComboBox As DevExpress.XtraEditors.CheckedComboBoxEdit
+    Friend WithEvents _columnsCheckedComboBox As DevExpress.XtraEditors.CheckedComboBoxEdit
+    Friend WithEvents _idLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _groupControl As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents _simpleButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents _iconLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _openFileDialog As DevExpress.XtraEditors.XtraOpenFileDialog
+    Friend WithEvents _pictureEdit As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents _gridControl As DevExpress.XtraGrid.GridControl
+    Friend WithEvents _gridView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents _descriptionLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _filterEditor As DevExpress.DataAccess.UI.FilterEditorControl
     Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents TextEdit1 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents LabelControl2 As DevExpress.XtraEditors.LabelControl
@@ -31,18 +56,34 @@ Partial Public NotInheritable Class CheckedSelectionDialog
     Friend WithEvents LabelControl6 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents txtDienGiai As DevExpress.XtraEditors.MemoEdit
     Friend WithEvents CheckedComboBoxEdit1 As DevExpress.XtraEditors.CheckedComboBoxEdit
-    Friend WithEvents GroupsCheckedCombo As DevExpress.XtraEditors.CheckedComboBoxEdit
+    Friend WithEvents CheckedComboBoxEdit2 As DevExpress.XtraEditors.CheckedComboBoxEdit
     Friend WithEvents LabelControl7 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents GroupControl1 As DevExpress.XtraEditors.GroupControl
     Friend WithEvents SimpleButton4 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents LabelControl8 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents ImageFileDialog As DevExpress.XtraEditors.XtraOpenFileDialog
+    Friend WithEvents XtraOpenFileDialog1 As DevExpress.XtraEditors.XtraOpenFileDialog
     Friend WithEvents PictureEdit1 As DevExpress.XtraEditors.PictureEdit
     Friend WithEvents grList As DevExpress.XtraGrid.GridControl
     Friend WithEvents grvList As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents LabelControl9 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents filterEdit As DevExpress.DataAccess.UI.FilterEditorControl
     Friend WithEvents BindingSource1 As System.Windows.Forms.BindingSource
+    Friend GroupsCheckedCombo As DevExpress.XtraEditors.CheckedComboBoxEdit
+    Friend ImageFileDialog As DevExpress.XtraEditors.XtraOpenFileDialog
+    Friend NameEdit As DevExpress.XtraEditors.TextEdit
+    Friend KindComboBox As DevExpress.XtraEditors.ComboBoxEdit
+    Friend ListEdit As DevExpress.XtraEditors.CheckedComboBoxEdit
+    Friend DescriptionEdit As DevExpress.XtraEditors.ComboBoxEdit
+    Friend NoteEdit As DevExpress.XtraEditors.MemoEdit
+    Friend PictureEdit As DevExpress.XtraEditors.PictureEdit
+    Friend IdEdit As DevExpress.XtraEditors.LabelControl
+    Friend PreviewPicture As DevExpress.XtraEditors.PictureEdit
+    Friend GroupCombo As DevExpress.XtraEditors.ComboBoxEdit
+    Friend ListLookup As DevExpress.XtraEditors.CheckedComboBoxEdit
+    Friend TitleEdit As DevExpress.XtraEditors.TextEdit
+    Friend RatioEdit As DevExpress.XtraEditors.ComboBoxEdit
+    Friend CheckedItemsEdit As DevExpress.XtraEditors.CheckedComboBoxEdit
+    Friend ConfirmButton As DevExpress.XtraEditors.SimpleButton
 
     Dim _recordId As Integer
     Dim _fieldTitles As New Dictionary(Of String, String)
