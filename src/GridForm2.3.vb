@@ -26,7 +26,7 @@ Partial Public NotInheritable Class GridForm2
 
     Private Sub OnStatusCheckClick(sender As Object, e As EventArgs)
 
-        If CheckEdit1.CheckState = EmbeddedData.ReadInt32(71304) Then
+        If SecimleFiltreleToolStripMenuItem.CheckState = EmbeddedData.ReadInt32(71304) Then
             GridView1.ActiveFilterString = StringTable.GetString(354886)
         Else
             GridView1.ActiveFilter.Clear()
@@ -76,7 +76,7 @@ Partial Public NotInheritable Class GridForm2
 
     End Sub
 
-    Private Sub OpenNewDialog(sender As Object, e As EventArgs) Handles ToolStripMenuItem2.Click
+    Private Sub OpenNewDialog(sender As Object, e As EventArgs) Handles TabloÖzellikleriToolStripMenuItem.Click
 
         Dim frm = New EditDialog(GridView1, Nothing, "")
 
