@@ -54,9 +54,13 @@ Partial Public NotInheritable Class MainForm
     ''' </summary>
     Friend WithEvents _xtraTabbedMdiManager1 As DevExpress.XtraTabbedMdi.XtraTabbedMdiManager
     Friend WithEvents _statusStrip1 As System.Windows.Forms.StatusStrip
+    Friend WithEvents _statusKullanici As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents UserItem As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents _statusFirma As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents FirmItem As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents _statusSql As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents CodeItem As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents _ribbonControl1 As DevExpress.XtraBars.Ribbon.RibbonControl
     Friend WithEvents MainRibbon As DevExpress.XtraBars.Ribbon.RibbonControl
     Friend WithEvents _mnYapDenFoto As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents _mnYapDenYDS As DevExpress.XtraBars.BarButtonItem
@@ -72,10 +76,13 @@ Partial Public NotInheritable Class MainForm
     Friend WithEvents _barButtonItem4 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents _barButtonItem5 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents _ribbonPageGroupAyarlar As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents _mnPersonelYds As DevExpress.XtraBars.BarListItem
     Friend WithEvents BarFilterList As DevExpress.XtraBars.BarListItem
     Friend WithEvents _mnYDSIslemGecmisi As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents _lblBilgisayarAdi As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents UserNameItem As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents _barButtonItem9 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents _ribbonPageCategoryYazilim As DevExpress.XtraBars.Ribbon.RibbonPageCategory
     Friend WithEvents StartupPanel As DevExpress.XtraBars.Ribbon.RibbonPageCategory
     Friend WithEvents _ribbonPage6 As DevExpress.XtraBars.Ribbon.RibbonPage
     Friend WithEvents _ribbonPageGroup5 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
@@ -109,6 +116,7 @@ Partial Public NotInheritable Class MainForm
     Friend WithEvents _repositoryTxtSantiyeler As DevExpress.XtraEditors.Repository.RepositoryItemSearchLookUpEdit
     Friend WithEvents _repositoryItemSearchLookUpEditYibf As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents _barEditItem3 As DevExpress.XtraBars.BarEditItem
+    Friend WithEvents _repositoryItemSearchLookUpPersonelAc As DevExpress.XtraEditors.Repository.RepositoryItemSearchLookUpEdit
     Friend WithEvents UserLookup As DevExpress.XtraEditors.Repository.RepositoryItemSearchLookUpEdit
     Friend WithEvents _repositoryItemSearchLookUpEdit2View As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents _ribbonPageGroup4 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
@@ -120,9 +128,12 @@ Partial Public NotInheritable Class MainForm
     ''' <summary>
     ''' The chosen value is read through EditValue, which is Nothing until the user picks something.
     ''' </summary>
+    Friend WithEvents _txtYibf As DevExpress.XtraBars.BarEditItem
     Friend WithEvents StartupEditor As DevExpress.XtraBars.BarEditItem
+    Friend WithEvents _repositoryItemUydsYibfAc As DevExpress.XtraEditors.Repository.RepositoryItemSearchLookUpEdit
     Friend WithEvents IdentityLookup As DevExpress.XtraEditors.Repository.RepositoryItemSearchLookUpEdit
     Friend WithEvents _repositoryItemSearchLookUpEdit1View As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents _barEditItemHizliMenu As DevExpress.XtraBars.BarEditItem
     Friend WithEvents FlagsEditor As DevExpress.XtraBars.BarEditItem
     Friend WithEvents _repositoryItemHizliMenu As DevExpress.XtraEditors.Repository.RepositoryItemComboBox
     Friend WithEvents _barButtonItem14 As DevExpress.XtraBars.BarButtonItem
@@ -154,6 +165,7 @@ Partial Public NotInheritable Class MainForm
     ''' name ambiguous and stops the build. System.Windows.Forms.Timer raises Tick on the UI thread,
     ''' but the other two Timer types do not.
     ''' </summary>
+    Friend WithEvents _timerMobil As Timer
     Friend WithEvents IdleTimer As Timer
     Friend WithEvents _mnYapDen2000Aktarim As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents AlertControl1 As DevExpress.XtraBars.Alerter.AlertControl
@@ -169,6 +181,7 @@ Partial Public NotInheritable Class MainForm
     Friend WithEvents _ribbonPageYapDen2000 As DevExpress.XtraBars.Ribbon.RibbonPage
     Friend WithEvents _barButtonItem30 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents _barButtonYeniListe As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents _barEditItem1 As DevExpress.XtraBars.BarEditItem
     Friend WithEvents ExternalAppPathItem As DevExpress.XtraBars.BarEditItem
     Friend WithEvents _repositoryItemButtonEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit
     Friend WithEvents _barButtonItemVeriguncelleme As DevExpress.XtraBars.BarButtonItem
@@ -182,6 +195,7 @@ Partial Public NotInheritable Class MainForm
     Friend WithEvents _skinPaletteRibbonGalleryBarItem1 As DevExpress.XtraBars.SkinPaletteRibbonGalleryBarItem
     Friend WithEvents _skinRibbonGalleryBarItem1 As DevExpress.XtraBars.SkinRibbonGalleryBarItem
     Friend WithEvents _barButtonItemDevirSeviyeTespit As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents _barEditItemSantiyeHizliErisim As DevExpress.XtraBars.BarEditItem
     Friend WithEvents SessionEditor As DevExpress.XtraBars.BarEditItem
     Friend WithEvents _repositoryItemSantiyeHizliMenu1 As DevExpress.XtraEditors.Repository.RepositoryItemSearchLookUpEdit
     Friend WithEvents _gridView1 As DevExpress.XtraGrid.Views.Grid.GridView
@@ -371,6 +385,20 @@ Partial Public NotInheritable Class MainForm
         Me.SiteQuickMenuEdit = Me._repositoryItemSantiyeHizliMenu1
         Me.HelpButton = Me._barButtonItemYardim
         Me.HelpPage = Me.RibbonPageMain
+        Me._statusKullanici = Me.UserItem
+        Me._statusFirma = Me.FirmItem
+        Me._statusSql = Me.CodeItem
+        Me._ribbonControl1 = Me.MainRibbon
+        Me._mnPersonelYds = Me.BarFilterList
+        Me._lblBilgisayarAdi = Me.UserNameItem
+        Me._ribbonPageCategoryYazilim = Me.StartupPanel
+        Me._repositoryItemSearchLookUpPersonelAc = Me.UserLookup
+        Me._txtYibf = Me.StartupEditor
+        Me._repositoryItemUydsYibfAc = Me.IdentityLookup
+        Me._barEditItemHizliMenu = Me.FlagsEditor
+        Me._timerMobil = Me.IdleTimer
+        Me._barEditItem1 = Me.ExternalAppPathItem
+        Me._barEditItemSantiyeHizliErisim = Me.SessionEditor
         Me.ResumeLayout(False)
         Me.PerformLayout()
     End Sub
