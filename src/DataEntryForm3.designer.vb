@@ -6,6 +6,7 @@ Partial Public NotInheritable Class DataEntryForm3
     Private _components As System.ComponentModel.IContainer
 
     Friend WithEvents _saveButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents _mainTabControl As DevExpress.XtraTab.XtraTabControl
     Friend WithEvents PARMAKPASIF As DevExpress.XtraTab.XtraTabControl
     Friend WithEvents _transferTabPage As DevExpress.XtraTab.XtraTabPage
     Friend WithEvents _titleLabel As DevExpress.XtraEditors.LabelControl
@@ -33,6 +34,7 @@ Partial Public NotInheritable Class DataEntryForm3
     Friend WithEvents _itemColumn5 As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents _itemTextEdit As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
     Friend WithEvents _itemColumn6 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents _contextMenu As ContextMenuStrip
     Friend WithEvents DeleteMenu As ContextMenuStrip
     Friend WithEvents _deleteRecordMenuItem As ToolStripMenuItem
     Friend WithEvents _companyTabPage As DevExpress.XtraTab.XtraTabPage
@@ -49,12 +51,14 @@ Partial Public NotInheritable Class DataEntryForm3
     Friend WithEvents _firmDefinitionTabPage As DevExpress.XtraTab.XtraTabPage
     Friend WithEvents _updateMobileLabButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _group1 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents _mobileLabGrid As DevExpress.XtraGrid.GridControl
     Friend WithEvents GridControl1 As DevExpress.XtraGrid.GridControl
     Friend WithEvents _mobileLabGridView As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents _mobileLabColumn11 As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents _label12 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _label11 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _group2 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents _mobileConcreteGrid As DevExpress.XtraGrid.GridControl
     Friend WithEvents GridControl2 As DevExpress.XtraGrid.GridControl
     Friend WithEvents _mobileConcreteGridView As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents _mobileConcreteColumn12 As DevExpress.XtraGrid.Columns.GridColumn
@@ -69,13 +73,17 @@ Partial Public NotInheritable Class DataEntryForm3
     Friend WithEvents _group6 As DevExpress.XtraEditors.GroupControl
     Friend WithEvents _group4 As DevExpress.XtraEditors.GroupControl
     Friend WithEvents _group3 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents _mobilePasswordEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents CompanyPasswordEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _deleteMobileInfoButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _changeMobilePasswordButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _label2 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _label16 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _mobileUserNameEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents txtFirmaKodu As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents _mobileUsersGrid As DevExpress.XtraGrid.GridControl
     Friend WithEvents grdIsyeri As DevExpress.XtraGrid.GridControl
+    Friend WithEvents _mobileUsersGridView As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents grdView1 As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents _getMobileUsersButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents _updateMobileButton As DevExpress.XtraEditors.SimpleButton
@@ -94,11 +102,14 @@ Partial Public NotInheritable Class DataEntryForm3
     Friend WithEvents _permissionColumn As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents _mobilePermissionCombo As DevExpress.XtraEditors.Repository.RepositoryItemCheckedComboBoxEdit
     Friend WithEvents _addMobileUserButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents _mobileFirmPermissionCombo As DevExpress.XtraEditors.CheckedComboBoxEdit
     Friend WithEvents lueIsyeri As DevExpress.XtraEditors.CheckedComboBoxEdit
     Friend WithEvents _label20 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _label19 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _mobileFirmUserEdit As DevExpress.XtraEditors.TextEdit
     Friend WithEvents txtCariKodu As DevExpress.XtraEditors.TextEdit
     Friend WithEvents _checkTask As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents _sharedFolderEdit As DevExpress.XtraEditors.ButtonEdit
     Friend WithEvents FilePathEdit As DevExpress.XtraEditors.ButtonEdit
     Friend WithEvents _behaviorManager As DevExpress.Utils.Behaviors.BehaviorManager
     Friend WithEvents _userDefinedTabPage As DevExpress.XtraTab.XtraTabPage
@@ -126,9 +137,13 @@ Partial Public NotInheritable Class DataEntryForm3
     Friend WithEvents _label6 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _sqlFolderLabel As DevExpress.XtraEditors.LabelControl
     Friend WithEvents _sqlVersionLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents _openFileDialog As DevExpress.XtraEditors.XtraOpenFileDialog
     Friend WithEvents MainGridView As DevExpress.XtraEditors.XtraOpenFileDialog
+    Friend WithEvents _backupGridControl As DevExpress.XtraGrid.GridControl
     Friend WithEvents ReportGrid As DevExpress.XtraGrid.GridControl
+    Friend WithEvents _backupGridView As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents RecordView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents _backupContextMenu As ContextMenuStrip
     Friend WithEvents OtherMenu As ContextMenuStrip
     Friend WithEvents _restoreBackupMenuItem As ToolStripMenuItem
     Friend WithEvents _backupColumn26 As DevExpress.XtraGrid.Columns.GridColumn
@@ -337,5 +352,20 @@ Partial Public NotInheritable Class DataEntryForm3
         AddHandler _sqlMaintenanceButton.Click, AddressOf OnCheckStatusClick
         AddHandler _restoreBackupButton.Click, AddressOf OnExportClick
         AddHandler _simpleButton4.Click, AddressOf OnCheckAccessClick
+        _mainTabControl = PARMAKPASIF
+        _contextMenu = DeleteMenu
+        _mobileLabGrid = GridControl1
+        _mobileConcreteGrid = GridControl2
+        _mobilePasswordEdit = CompanyPasswordEdit
+        _mobileUserNameEdit = txtFirmaKodu
+        _mobileUsersGrid = grdIsyeri
+        _mobileUsersGridView = grdView1
+        _mobileFirmPermissionCombo = lueIsyeri
+        _mobileFirmUserEdit = txtCariKodu
+        _sharedFolderEdit = FilePathEdit
+        _openFileDialog = MainGridView
+        _backupGridControl = ReportGrid
+        _backupGridView = RecordView
+        _backupContextMenu = OtherMenu
     End Sub
 End Class
