@@ -63,8 +63,9 @@ Partial Public NotInheritable Class SiteNoteSync
                 payment.KullaniciAdi = ExportContext.AuthCredentials.LoginCredentials.UserName
                 payment.Sifre = ExportContext.AuthCredentials.LoginCredentials.Password
 
-                ' The local id comes from a different column, gated by that column's own null test.
-                If If(SingletonHolder32.GetItem(ColumnAccessor.GetRow(SharedInstanceHolder062.Rows(table), index), ResourceStrings2.GetString2(16747)) Is DBNull.Value, 1, 0) = EmbeddedData.ReadInt32(148616) Then localId = InstanceHolder70.Convert2(SingletonHolder32.GetItem(ColumnAccessor.GetRow(SharedInstanceHolder062.Rows(table), index), ResourceStrings2.GetString2(16747)))
+                ' The local id comes from a different column, but it is gated by the null test of
+                ' the column that feeds payment.Id.
+                If If(SingletonHolder32.GetItem(ColumnAccessor.GetRow(SharedInstanceHolder062.Rows(table), index), ResourceStrings2.GetString2(89925)) Is DBNull.Value, 1, 0) = EmbeddedData.ReadInt32(148616) Then localId = InstanceHolder70.Convert2(SingletonHolder32.GetItem(ColumnAccessor.GetRow(SharedInstanceHolder062.Rows(table), index), ResourceStrings2.GetString2(16747)))
                 If If(SingletonHolder32.GetItem(ColumnAccessor.GetRow(SharedInstanceHolder062.Rows(table), index), ResourceStrings2.GetString2(89925)) Is DBNull.Value, 1, 0) = EmbeddedData.ReadInt32(148620) Then payment.Id = DefaultHolder57.ToInt64(SingletonHolder32.GetItem(ColumnAccessor.GetRow(SharedInstanceHolder062.Rows(table), index), ResourceStrings2.GetString2(89925)))
                 ' Each field is copied only when its column passes the DBNull test, so a null
                 ' column is never converted.

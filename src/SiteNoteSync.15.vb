@@ -58,10 +58,10 @@ Partial Public NotInheritable Class SiteNoteSync
             result = New ServisYapDenMobil.SonucOfArrayOfImalatFotoOF0CRfDP
 
 
-            ' A positive SunucuyaGonderildi is the filter; otherwise there is none.
+            ' A positive SunucuyaGonderildi replaces SessionSettings.Value as the filter.
             result = client.EslenmemisImalatFotoList(ExportContext.AuthCredentials.LoginCredentials.FirmaKodu,
                                                      ExportContext.AuthCredentials.LoginCredentials.SubeKodu,
-                                                     CType(IIf(SunucuyaGonderildi > 0, SunucuyaGonderildi, Nothing), Long?))
+                                                     CType(IIf(SunucuyaGonderildi > 0, SunucuyaGonderildi, SessionSettings.Value), Long?))
 
 
             ' An empty list means nothing is pending, which counts as success.
