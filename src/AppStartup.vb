@@ -363,7 +363,12 @@ Public NotInheritable Class AppStartup
     ''' This returns Nothing on any failure. The error is always logged and shown only when
     ''' ShowErrors is true. An empty connectionString falls back to the shared one.
     ''' </summary>
-    Public Shared Function QueryTable(ByVal sql As String, Optional ByVal commandType As AccessFlags.DbConnection = CType(0, AccessFlags.DbConnection), Optional ByVal connectionString As String = "", Optional ByVal timeout As Integer = 60, Optional ByVal parameters() As Object = Nothing) As DataTable
+    Public Shared Function QueryTable(ByVal sql As String, Optional ByVal commandType As AccessFlags.DbConnection = CType(0, AccessFlags.DbConnection), Optional ByVal connectionString As String = "", Optional ByVal timeout As Integer = 60) As DataTable
+        Return QueryTable(sql, commandType, connectionString, timeout, Nothing)
+    End Function
+
+    ''' <summary>The same query with name/value parameters.</summary>
+    Public Shared Function QueryTable(ByVal sql As String, ByVal commandType As AccessFlags.DbConnection, ByVal connectionString As String, ByVal timeout As Integer, ByVal parameters() As Object) As DataTable
         If QueryOverride IsNot Nothing Then Return QueryOverride(sql, parameters)
         Dim result As DataTable = Nothing
         Dim typeName As String
@@ -404,7 +409,12 @@ Public NotInheritable Class AppStartup
     ''' This returns 0 on failure, because result is never assigned in that path. Unlike
     ''' QueryTable, a failure here is not written to the log.
     ''' </summary>
-    Public Shared Function ExecuteCommand(ByVal sql As String, Optional ByVal commandType As AccessFlags.DbConnection = CType(20, AccessFlags.DbConnection), Optional ByVal connectionString As String = "", Optional ByVal timeout As Integer = 60, Optional ByVal blobName As String = "", Optional ByVal blobData() As Byte = Nothing, Optional ByVal extraText As String = "", Optional ByVal extraValues() As String = Nothing, Optional ByVal parameters() As Object = Nothing) As Integer
+    Public Shared Function ExecuteCommand(ByVal sql As String, Optional ByVal commandType As AccessFlags.DbConnection = CType(20, AccessFlags.DbConnection), Optional ByVal connectionString As String = "", Optional ByVal timeout As Integer = 60, Optional ByVal blobName As String = "", Optional ByVal blobData() As Byte = Nothing, Optional ByVal extraText As String = "", Optional ByVal extraValues() As String = Nothing) As Integer
+        Return ExecuteCommand(sql, commandType, connectionString, timeout, blobName, blobData, extraText, extraValues, Nothing)
+    End Function
+
+    ''' <summary>The same command with name/value parameters.</summary>
+    Public Shared Function ExecuteCommand(ByVal sql As String, ByVal commandType As AccessFlags.DbConnection, ByVal connectionString As String, ByVal timeout As Integer, ByVal blobName As String, ByVal blobData() As Byte, ByVal extraText As String, ByVal extraValues() As String, ByVal parameters() As Object) As Integer
         Dim result As Integer
         Dim typeName As String
         Dim database As String
