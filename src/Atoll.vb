@@ -2,9 +2,6 @@ Friend NotInheritable Class Atoll
     Public Shared Function GetName(value As Date) As String
         Return CStr(value)
     End Function
-    Public Shared Function GetName(method As System.Reflection.MethodBase) As String
-        Return method.Name
-    End Function
     Public Shared Function ToText(value As Date) As String
         Return CStr(value)
     End Function

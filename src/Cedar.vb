@@ -8,7 +8,4 @@ Friend NotInheritable Class Cedar
     Public Shared Sub Execute(properties As DevExpress.XtraEditors.Repository.RepositoryItemCheckedComboBoxEdit, source As Object)
         properties.DataSource = source
     End Sub
-    Public Shared Sub Invoke(properties As DevExpress.XtraEditors.Repository.RepositoryItemLookUpEditBase, source As Object)
-        properties.DataSource = source
-    End Sub
 End Class

@@ -11,7 +11,4 @@ Friend NotInheritable Class ControlEnabler
     Public Shared Sub SetValue(control As Control, value As Boolean)
         control.Enabled = value
     End Sub
-    Public Shared Sub Apply(item As DevExpress.XtraBars.BarItem, value As Boolean)
-        item.Enabled = value
-    End Sub
 End Class

@@ -2,32 +2,17 @@ Friend NotInheritable Class InstanceHolder372
     Public Shared Sub CloseDocument(host As Control, tabs As DevExpress.XtraTab.XtraTabControl, page As DevExpress.XtraTab.XtraTabPage)
         tabs.TabPages.Remove(page)
     End Sub
-    Public Shared Sub ShowMenu(menu As DevExpress.XtraBars.PopupMenu, control As Control, position As Point)
-        menu.ShowPopup(control.PointToScreen(position))
-    End Sub
     Public Shared Sub ShowMenu(menu As ContextMenuStrip, control As Control, position As Point)
         menu.Show(control, position)
-    End Sub
-    Public Shared Sub ShowPopup(menu As DevExpress.XtraBars.PopupMenu, control As Control, position As Point)
-        menu.ShowPopup(control.PointToScreen(position))
     End Sub
     Public Shared Sub ShowPopup(menu As ContextMenuStrip, control As Control, position As Point)
         menu.Show(control, position)
     End Sub
-    Public Shared Sub Invoke(menu As DevExpress.XtraBars.PopupMenu, control As Control, position As Point)
-        menu.ShowPopup(control.PointToScreen(position))
-    End Sub
     Public Shared Sub Invoke(menu As ContextMenuStrip, control As Control, position As Point)
         menu.Show(control, position)
     End Sub
-    Public Shared Sub c10979748b38de911641157d6c7fb43f4(menu As DevExpress.XtraBars.PopupMenu, control As Control, position As Point)
-        menu.ShowPopup(control.PointToScreen(position))
-    End Sub
     Public Shared Sub c10979748b38de911641157d6c7fb43f4(menu As ContextMenuStrip, control As Control, position As Point)
         menu.Show(control, position)
-    End Sub
-    Public Shared Sub Show(menu As DevExpress.XtraBars.PopupMenu, control As Control, position As Point)
-        menu.ShowPopup(control.PointToScreen(position))
     End Sub
     Public Shared Sub Show(menu As ContextMenuStrip, control As Control, position As Point)
         menu.Show(control, position)

@@ -1,7 +1,4 @@
 Friend NotInheritable Class InstanceHolder792
-    Public Shared Sub Apply(control As Control, value As Boolean)
-        control.Visible = value
-    End Sub
     Public Shared Sub Apply(category As DevExpress.XtraBars.Ribbon.RibbonPageCategory, value As Boolean)
         category.Visible = value
     End Sub

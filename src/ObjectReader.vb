@@ -5,8 +5,8 @@ Friend NotInheritable Class ObjectReader
     Public Shared Function Read(control As Control) As Object
         Return control.Tag
     End Function
-    Public Shared Function Execute(edit As Object) As Object
-        Return edit.EditValue
+    Public Shared Function Execute(control As Control) As Object
+        Return control.Tag
     End Function
     Public Shared Function Resolve(control As Control) As Object
         Return control.Tag

@@ -2,12 +2,6 @@ Friend NotInheritable Class ProtectedInstanceHolder049
     Public Shared Sub Apply(form As Form, icon As Icon)
         form.Icon = icon
     End Sub
-    Public Shared Sub Apply(control As Control, cursor As Cursor)
-        control.Cursor = cursor
-    End Sub
-    Public Shared Sub Invoke(form As Form, icon As Icon)
-        form.Icon = icon
-    End Sub
     Public Shared Sub Invoke(control As Control, cursor As Cursor)
         control.Cursor = cursor
     End Sub

@@ -1,4 +1,3 @@
-Imports HtmlAgilityPack
 Imports Microsoft.VisualBasic.CompilerServices
 
 Friend NotInheritable Class SharedHolder151
@@ -47,7 +46,7 @@ Friend NotInheritable Class SharedHolder151
     Friend Shared Function Trim(value As Object) As String
         Return Conversions.ToString(value)
     End Function
-    Friend Shared Function GetInnerHtml(node As HtmlNode) As String
-        Return node.InnerHtml
+    Friend Shared Function GetInnerHtml(value As Object) As String
+        Return Conversions.ToString(value)
     End Function
 End Class

@@ -1,4 +1,3 @@
-Imports DevExpress.XtraGrid.Columns
 Imports DevExpress.XtraGrid.Views.Grid.ViewInfo
 
 Friend NotInheritable Class SharedInstanceHolder094
@@ -11,7 +10,7 @@ Friend NotInheritable Class SharedInstanceHolder094
     Friend Shared Function Read(hitInfo As GridHitInfo) As Integer
         Return hitInfo.RowHandle
     End Function
-    Friend Shared Function GetColumn(hitInfo As GridHitInfo) As GridColumn
-        Return hitInfo.Column
+    Friend Shared Function GetColumn(hitInfo As GridHitInfo) As Integer
+        Return hitInfo.RowHandle
     End Function
 End Class

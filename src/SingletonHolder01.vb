@@ -4,8 +4,8 @@ Friend NotInheritable Class SingletonHolder01
     Friend Shared Function Apply(node As HtmlNode) As String
         Return node.InnerHtml
     End Function
-    Friend Shared Function GetFirstChild(node As HtmlNode) As HtmlNode
-        Return node.FirstChild
+    Friend Shared Function GetFirstChild(node As HtmlNode) As String
+        Return node.InnerHtml
     End Function
     Friend Shared Function Invoke(node As HtmlNode) As String
         Return node.InnerHtml

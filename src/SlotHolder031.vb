@@ -1,4 +1,3 @@
-Imports DevExpress.XtraGrid.Columns
 Imports DevExpress.XtraGrid.Views.Base
 
 Friend NotInheritable Class SlotHolder031
@@ -20,7 +19,7 @@ Friend NotInheritable Class SlotHolder031
     Friend Shared Sub SetRow(view As ColumnView, rowHandle As Integer)
         view.FocusedRowHandle = rowHandle
     End Sub
-    Friend Shared Sub SetFocusedColumn(view As ColumnView, column As GridColumn)
-        view.FocusedColumn = column
+    Friend Shared Sub SetFocusedColumn(view As ColumnView, rowHandle As Integer)
+        view.FocusedRowHandle = rowHandle
     End Sub
 End Class

@@ -1,5 +1,3 @@
-Imports DevExpress.XtraBars
-
 Friend NotInheritable Class SlotHolder064
     Friend Shared Sub Apply(item As ToolStripItem, text As String)
         item.Text = text
@@ -9,14 +7,5 @@ Friend NotInheritable Class SlotHolder064
     End Sub
     Friend Shared Sub SetCaption(item As ToolStripItem, text As String)
         item.Text = text
-    End Sub
-    Friend Shared Sub Apply(item As BarItem, caption As String)
-        item.Caption = caption
-    End Sub
-    Friend Shared Sub Invoke(item As BarItem, caption As String)
-        item.Caption = caption
-    End Sub
-    Friend Shared Sub SetCaption(item As BarItem, caption As String)
-        item.Caption = caption
     End Sub
 End Class

@@ -1,12 +1,6 @@
 Imports DevExpress.XtraBars
 
 Friend NotInheritable Class TextSetter
-    Friend Shared Sub Apply(target As Control, text As String)
-        target.Text = text
-    End Sub
-    Friend Shared Sub SetText(target As Control, text As String)
-        target.Text = text
-    End Sub
     Friend Shared Sub Apply(item As BarEditItem, text As String)
         item.EditValue = text
     End Sub
