@@ -36,8 +36,8 @@ Partial Public NotInheritable Class MainForm3
                 ' Permissions come from the focused row and are applied before item visibility is
                 ' set, so the menu reflects the row under the pointer.
                 Me.ApplyPermissions(DefaultHolder55.ToText(ProtectedInstanceHolder026.GetValue(GV, ResourceStrings2.GetString2(60493))))
-                ' The column under the pointer gets focus so commands that read the focused cell
-                ' act on the clicked column.
+                ' The row under the pointer gets focus so commands that read the focused row
+                ' act on the clicked row.
                 SlotHolder031.SetFocusedColumn(GV, SharedInstanceHolder094.GetColumn(gridHInfo))
 
                 SlotHolder013.SetState(primaryBarItem, ExportContext.IsAllowed(CType(EmbeddedData.ReadInt32(123096), ExportContext.ButtonKind), CType(EmbeddedData.ReadInt32(123100), ExportContext.IconKind)))
