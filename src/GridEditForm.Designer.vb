@@ -413,7 +413,7 @@ Partial Public NotInheritable Class GridEditForm
     Friend WithEvents btnPrint As DevExpress.XtraEditors.DropDownButton
     Friend WithEvents EditButton, PopupNote, ButtonNotes, ButtonHistory, SimpleButton1, SimpleButton2, ctrlToggle As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents StatusLabel As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents mainLayoutControl As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents mainLayoutControl As DevExpress.XtraBars.BarManager
     Friend WithEvents exportPopupMenu As DevExpress.XtraBars.PopupMenu
     Friend WithEvents DropDownOwner, ToolbarMain, ToolbarDetail As DevExpress.XtraBars.BarManager
     Friend WithEvents ActionMenuItem, SecondaryActionMenuItem, ExtraMenuItem1, ExtraMenuItem2, ExtraMenuItem3 As System.Windows.Forms.ToolStripMenuItem
@@ -574,12 +574,11 @@ Partial Public NotInheritable Class GridEditForm
         Me.OptionsRadioGroup = New DevExpress.XtraEditors.RadioGroup() With {.Dock = DockStyle.Top, .Height = 46}
         Me.LookupNote = New DevExpress.XtraEditors.LookUpEdit() With {.Dock = DockStyle.Top}
         Me.cmbSource = New DevExpress.XtraEditors.LookUpEdit() With {.Dock = DockStyle.Top}
-        Me.mainLayoutControl = New DevExpress.XtraEditors.PanelControl() With {.Dock = DockStyle.Fill}
-        Me.mainLayoutControl.Controls.Add(Me.XtraTabControl1)
         Me.PanelLeft.Controls.AddRange(New Control() {Me.StatusLabel, Me.btnPrint, Me.ActionButton, Me.EditButton, Me.DeleteButton, Me.PopupNote, Me.ButtonNotes, Me.ButtonHistory, Me.SimpleButton1, Me.SimpleButton2, Me.relatedRecordEdit, Me.firstNoteEdit, Me.secondNoteEdit, Me.DifferenceEdit, Me.ValueEdit1, Me.FilterEdit1, Me.ShowAllCheck, Me.EditKey, Me.OptionsRadioGroup, Me.LookupNote, Me.cmbSource})
         Me.PanelBottom.Controls.AddRange(New Control() {Me.RecordsGrid, Me.gcPrimary, Me.gcSecondary})
         Me.DropDownOwner = New DevExpress.XtraBars.BarManager(Me._components) With {.Form = Me}
         Me.ToolbarMain = Me.DropDownOwner
+        Me.mainLayoutControl = Me.DropDownOwner
         Me.ToolbarDetail = New DevExpress.XtraBars.BarManager(Me._components) With {.Form = Me}
         Me.exportPopupMenu = New DevExpress.XtraBars.PopupMenu(Me.DropDownOwner)
         Me.btnPrint.DropDownControl = Me.exportPopupMenu
@@ -602,7 +601,7 @@ Partial Public NotInheritable Class GridEditForm
         Dim newEntryButton As New DevExpress.XtraEditors.SimpleButton() With {.Text = "+", .Dock = DockStyle.Left}
         Dim newReportButton As New DevExpress.XtraEditors.SimpleButton() With {.Text = "+", .Dock = DockStyle.Left}
         Me.PanelBottom.Controls.AddRange(New Control() {newNoteButton, newConfigButton, newEntryButton, newReportButton})
-        Me.Controls.Add(Me.mainLayoutControl)
+        Me.Controls.Add(Me.XtraTabControl1)
         Me.Controls.AddRange(New Control() {Me.PanelLeft, Me.PanelHeader, Me.PanelBottom})
         Me.ClientSize = New System.Drawing.Size(1100, 900)
         AddHandler Me.Load, AddressOf Me.HandleFormLoad
