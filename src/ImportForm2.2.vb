@@ -1,6 +1,29 @@
 Partial Public NotInheritable Class ImportForm2
     Inherits DevExpress.XtraEditors.XtraForm
 
+    Friend WithEvents RefreshButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents RightHideContainer As DevExpress.XtraBars.Docking.AutoHideContainer
+    Friend WithEvents MainGrid As DevExpress.XtraGrid.GridControl
+    Friend WithEvents MainGridView As DevExpress.XtraGrid.Views.Grid.GridView
+    Public WithEvents MemoText As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents DetailGroup As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents LeftHideContainer As DevExpress.XtraBars.Docking.AutoHideContainer
+    Friend WithEvents DetailDockPanel As DevExpress.XtraBars.Docking.DockPanel
+    Friend WithEvents DetailDockContainer As DevExpress.XtraBars.Docking.ControlContainer
+    Friend WithEvents ExitButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents HistoryGrid As DevExpress.XtraGrid.GridControl
+    Friend WithEvents HistoryGridView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents HistoryColumn1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents HistoryColumn2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents HistoryColumn3 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents HistoryColumn4 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents HistoryColumn5 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents DetailMemoEditor As DevExpress.XtraEditors.Repository.RepositoryItemMemoEdit
+    Friend WithEvents HistoryGroup As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents PrintHistoryButton As DevExpress.XtraEditors.SimpleButton
+    Public WithEvents WebBrowserTimer As Timer
+    Public WithEvents SplashManager As DevExpress.XtraSplashScreen.SplashScreenManager
+    ' The same controls under InitializeComponent's names (New joins the names above to them).
     Friend WithEvents SimpleButton8 As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents AutoHideContainer1 As DevExpress.XtraBars.Docking.AutoHideContainer
     Friend WithEvents GridControl1 As DevExpress.XtraGrid.GridControl

@@ -20,21 +20,21 @@ Partial Public NotInheritable Class ImportForm2
             AppendNote(StringTable.GetString2(452527))
             ' Both panels get a default visibility first. The checks below may override it,
             ' and the later call wins.
-            SharedHolder057.SetVisibility(DockPanel1, CType(EmbeddedData.ReadInt32(125508), DockVisibility))
-            SharedHolder057.SetVisibility(DockPanel2, CType(EmbeddedData.ReadInt32(125512), DockVisibility))
+            SharedHolder057.SetVisibility(YönetimDocumentManagerModu, CType(EmbeddedData.ReadInt32(125508), DockVisibility))
+            SharedHolder057.SetVisibility(DökümantasyonDocumentManagerModu, CType(EmbeddedData.ReadInt32(125512), DockVisibility))
             If AccessFlags.FileExists(StringTable.GetString2(452602)) Then
-                SharedHolder057.SetVisibility(DockPanel1, CType(EmbeddedData.ReadInt32(125516), DockVisibility))
+                SharedHolder057.SetVisibility(YönetimDocumentManagerModu, CType(EmbeddedData.ReadInt32(125516), DockVisibility))
             End If
             ' This block runs after the file check, so for an authorized user it decides the
             ' management panel's visibility, whatever the file check set.
             If AccessFlags.IsAuthorized() Then
-                SharedHolder057.SetVisibility(DockPanel2, CType(EmbeddedData.ReadInt32(125520), DockVisibility))
-                SharedHolder057.SetVisibility(DockPanel1, CType(EmbeddedData.ReadInt32(125524), DockVisibility))
-                ProtectedHolder125.SetAllowClose(DockPanel1, EmbeddedData.ReadInt32(125528) <> 0)
+                SharedHolder057.SetVisibility(DökümantasyonDocumentManagerModu, CType(EmbeddedData.ReadInt32(125520), DockVisibility))
+                SharedHolder057.SetVisibility(YönetimDocumentManagerModu, CType(EmbeddedData.ReadInt32(125524), DockVisibility))
+                ProtectedHolder125.SetAllowClose(BranchPanel, EmbeddedData.ReadInt32(125528) <> 0)
             End If
             ' The scripting bridge is attached before any navigation below, so scripts on the
             ' first loaded page can already reach this form.
-            ProtectedHolder44.SetScriptingObject(WebBrowser1, New ComBrowserBridge(Me, WebBrowser1))
+            ProtectedHolder44.SetScriptingObject(MainBrowser, New ComBrowserBridge(Me, MainBrowser))
             ' When the flag matches, the home page is not opened here. Depending on the owner,
             ' the session is ended with a message, or only a balloon tip is shown.
             If If(PortalHelper.ReadFlag(StringTable.GetString2(452625), DocumentFormatEnum.SettingsFile, StringTable.GetString2(15073), StringTable.GetString2(452734)), 1, 0) = EmbeddedData.ReadInt32(125532) Then
@@ -47,13 +47,13 @@ Partial Public NotInheritable Class ImportForm2
                     PageScraper.ShowBalloonTip(StringTable.GetString2(452751), StringTable.GetString2(452764), CType(EmbeddedData.ReadInt32(125564), ToolTipIcon), EmbeddedData.ReadInt32(125568), Nothing, ErrorNotificationHolder.ErrorNotification)
                 End If
             Else
-                SingletonHolder49.Navigate(WebBrowser1, DocumentFormatEnum.HomeUrl)
+                SingletonHolder49.Navigate(MainBrowser, DocumentFormatEnum.HomeUrl)
             End If
             If AccessFlags.IsAuthorized() Then
-                ProtectedHolder125.SetAllowClose(WebBrowser1, EmbeddedData.ReadInt32(125572) <> 0)
-                ProtectedHolder125.SetAllowClose(DockPanel2, EmbeddedData.ReadInt32(125576) <> 0)
+                ProtectedHolder125.SetAllowClose(MainBrowser, EmbeddedData.ReadInt32(125572) <> 0)
+                ProtectedHolder125.SetAllowClose(StackPanelDocuments, EmbeddedData.ReadInt32(125576) <> 0)
             Else
-                ProtectedHolder125.SetAllowClose(WebBrowser1, EmbeddedData.ReadInt32(125580) <> 0)
+                ProtectedHolder125.SetAllowClose(MainBrowser, EmbeddedData.ReadInt32(125580) <> 0)
             End If
             ' The worker is started only when its busy state matches the stored value. Its
             ' argument is a slice of the form text, and the slice length is either a stored
@@ -77,20 +77,20 @@ Partial Public NotInheritable Class ImportForm2
         ' as Nothing.
         Dim headElement As HtmlElement = Nothing, resultScript As HtmlElement = Nothing, functionsScript As HtmlElement = Nothing, generalScript As HtmlElement = Nothing, flagElement As HtmlElement = Nothing
         Try
-            AppendNote(SharedHolder432.Concat(StringTable.GetString2(453187), SlotHolder141.AsString(SharedInstanceHolder060.GetUrl(o)), StringTable.GetString2(453294), SlotHolder141.AsString(TypeHolder104.GetBrowserUrl(WebBrowser1))))
-            resultScript = ToolbarHost.CreateElement(ProtectedHolder72.GetDocument(WebBrowser1), StringTable.GetString2(453321))
-            functionsScript = ToolbarHost.CreateElement(ProtectedHolder72.GetDocument(WebBrowser1), StringTable.GetString2(453321))
-            generalScript = ToolbarHost.CreateElement(ProtectedHolder72.GetDocument(WebBrowser1), StringTable.GetString2(453321))
+            AppendNote(SharedHolder432.Concat(StringTable.GetString2(453187), SlotHolder141.AsString(SharedInstanceHolder060.GetUrl(o)), StringTable.GetString2(453294), SlotHolder141.AsString(TypeHolder104.GetBrowserUrl(MainBrowser))))
+            resultScript = ToolbarHost.CreateElement(ProtectedHolder72.GetDocument(MainBrowser), StringTable.GetString2(453321))
+            functionsScript = ToolbarHost.CreateElement(ProtectedHolder72.GetDocument(MainBrowser), StringTable.GetString2(453321))
+            generalScript = ToolbarHost.CreateElement(ProtectedHolder72.GetDocument(MainBrowser), StringTable.GetString2(453321))
             ' Each script's text is set before it is appended to the page.
             Nimbus.SetText(resultScript, TextFormatter.Format(AppResources.AjaxSonucYDS, SharedHolder24.GetToken(), AppResources.Durujs))
             Nimbus.SetText(functionsScript, AppResources.YDSFonksiyonlar)
             Nimbus.SetText(generalScript, AppResources.AjaxGenel)
-            headElement = Isthmus.ItemAt(InstanceHolder652.GetElementsByTagName(ProtectedHolder72.GetDocument(WebBrowser1), StringTable.GetString2(453334)), EmbeddedData.ReadInt32(125600))
+            headElement = Isthmus.ItemAt(InstanceHolder652.GetElementsByTagName(ProtectedHolder72.GetDocument(MainBrowser), StringTable.GetString2(453334)), EmbeddedData.ReadInt32(125600))
             ' The scripts are appended in this order and the flag element goes in last.
             SlotHolder125.AppendChild(headElement, resultScript)
             SlotHolder125.AppendChild(headElement, functionsScript)
             SlotHolder125.AppendChild(headElement, generalScript)
-            flagElement = ToolbarHost.CreateElement(ProtectedHolder72.GetDocument(WebBrowser1), StringTable.GetString2(453343))
+            flagElement = ToolbarHost.CreateElement(ProtectedHolder72.GetDocument(MainBrowser), StringTable.GetString2(453343))
             Nimbus.SetText(flagElement, StringTable.GetString2(453354))
             SlotHolder125.AppendChild(headElement, flagElement)
 
@@ -110,7 +110,7 @@ Partial Public NotInheritable Class ImportForm2
                             PrinterQueues.Present(ProductForm)
                         End If
                     Else
-                        PortalHelper.SignIn(WebBrowser1, _userName, _password)
+                        PortalHelper.SignIn(MainBrowser, _userName, _password)
                     End If
 
                 ElseIf SharedHolder048.CompareText(SlotHolder141.AsString(SharedInstanceHolder060.GetUrl(o)), DocumentFormatEnum.HomeUrl, EmbeddedData.ReadInt32(125648) <> 0) = EmbeddedData.ReadInt32(125652) Then
@@ -127,30 +127,30 @@ Partial Public NotInheritable Class ImportForm2
                             ProtectedInstanceHolder037.ApplyState(ProductForm, EmbeddedData.ReadInt32(125664))
                             PhotoHolder127.ApplyFlag(ProductForm, EmbeddedData.ReadInt32(125668) <> 0)
                             PrinterQueues.Present(ProductForm)
-                            ProtectedHolder125.SetAllowClose(WebBrowser1, EmbeddedData.ReadInt32(125672) <> 0)
+                            ProtectedHolder125.SetAllowClose(MainBrowser, EmbeddedData.ReadInt32(125672) <> 0)
                         Case 69
                             ProtectedInstanceHolder037.ApplyState(ProductForm, EmbeddedData.ReadInt32(125676))
                             PhotoHolder127.ApplyFlag(ProductForm, EmbeddedData.ReadInt32(125680) <> 0)
                             PrinterQueues.Present(ProductForm)
-                            ProtectedHolder125.SetAllowClose(DockPanel2, EmbeddedData.ReadInt32(125684) <> 0)
+                            ProtectedHolder125.SetAllowClose(DocumentsPanel, EmbeddedData.ReadInt32(125684) <> 0)
                         Case 81
                             ProtectedInstanceHolder037.ApplyState(ProductForm, EmbeddedData.ReadInt32(125688))
                             PhotoHolder127.ApplyFlag(ProductForm, EmbeddedData.ReadInt32(125692) <> 0)
                             PrinterQueues.Present(ProductForm)
-                            ProtectedHolder125.SetAllowClose(WebBrowser1, EmbeddedData.ReadInt32(125696) <> 0)
+                            ProtectedHolder125.SetAllowClose(MainBrowser, EmbeddedData.ReadInt32(125696) <> 0)
                         Case 82
                             AppendNote(SharedHolder432.Concat(StringTable.GetString2(453443), InstanceHolder02.ToText(CInt([Step])), StringTable.GetString2(453520), InstanceHolder02.ToText(CInt(Result))))
                             ResultNotifier.NotifyStarted(Me)
-                            ProtectedHolder125.SetAllowClose(WebBrowser1, EmbeddedData.ReadInt32(125700) <> 0)
+                            ProtectedHolder125.SetAllowClose(MainBrowser, EmbeddedData.ReadInt32(125700) <> 0)
                         Case 83
                             AppendNote(SharedHolder432.Concat(StringTable.GetString2(453443), InstanceHolder02.ToText(CInt([Step])), StringTable.GetString2(453520), InstanceHolder02.ToText(CInt(Result))))
                             ResultNotifier.NotifyFinished(Me)
-                            ProtectedHolder125.SetAllowClose(WebBrowser1, EmbeddedData.ReadInt32(125704) <> 0)
+                            ProtectedHolder125.SetAllowClose(MainBrowser, EmbeddedData.ReadInt32(125704) <> 0)
                         Case 0
                             ProtectedInstanceHolder037.ApplyState(ProductForm, EmbeddedData.ReadInt32(125708))
                             PhotoHolder127.ApplyFlag(ProductForm, EmbeddedData.ReadInt32(125712) <> 0)
                             PrinterQueues.Present(ProductForm)
-                            ProtectedHolder125.SetAllowClose(WebBrowser1, EmbeddedData.ReadInt32(125716) <> 0)
+                            ProtectedHolder125.SetAllowClose(MainBrowser, EmbeddedData.ReadInt32(125716) <> 0)
                     End Select
                 End If
             End If

@@ -20,7 +20,7 @@ Partial Public NotInheritable Class ImportForm2
     ''' </summary>
     Private Function TrySave() As Boolean
         AppendNote(StringTable.GetString2(456083))
-        InstanceHolder332.Assign(LabelControl1, "")
+        InstanceHolder332.Assign(noteLabel, "")
 
         Try
             Dim result = PhotoHolder046.GetValue()
@@ -71,8 +71,8 @@ Partial Public NotInheritable Class ImportForm2
             With Me
                 .AppendNote(StringTable.GetString2(457666))
 
-                If If(SharedHolder048.Compare(SlotHolder141.ToText(TypeHolder104.GetValue(ButtonEdit1)), DocumentFormatEnum.DefaultStatus, EmbeddedData.ReadInt32(126208) <> 0) = EmbeddedData.ReadInt32(126212), 1, 0) = EmbeddedData.ReadInt32(126216) Then
-                    SingletonHolder49.SetValue(ButtonEdit1, DocumentFormatEnum.DefaultStatus)
+                If If(SharedHolder048.Compare(SlotHolder141.ToText(TypeHolder104.GetValue(serviceStatusEdit)), DocumentFormatEnum.DefaultStatus, EmbeddedData.ReadInt32(126208) <> 0) = EmbeddedData.ReadInt32(126212), 1, 0) = EmbeddedData.ReadInt32(126216) Then
+                    SingletonHolder49.SetValue(serviceStatusEdit, DocumentFormatEnum.DefaultStatus)
                     Exit Sub
                 End If
 

@@ -15,15 +15,15 @@ Partial Public NotInheritable Class ImportForm2
                 NickelHolder.Invoke(ResourceStrings2.GetString2(470238),
                                     CommandKind.BuildFilter(
                                     ResourceStrings2.GetString2(20593),
-                                    PhotoHolder128.Run(.DateEdit1),
-                                    PhotoHolder128.Run(.DateEdit2),
+                                    PhotoHolder128.Run(.startEdit),
+                                    PhotoHolder128.Run(.endEdit),
                                     EmbeddedData.ReadInt32(131204) <> 0,
                                     ResourceStrings2.GetString2(19945))),
                 CType(EmbeddedData.ReadInt32(131208), CommandKind.DbConnection),
                 "",
                 EmbeddedData.ReadInt32(131212))
-            InstanceHolder013.Run(.GridControl3, table)
-            AccessChecker.ConfigureView(.GridView3,
+            InstanceHolder013.Run(.dataGrid, table)
+            AccessChecker.ConfigureView(.gridView,
                                         EmbeddedData.ReadInt32(131216) <> 0,
                                         EmbeddedData.ReadInt32(131220) <> 0,
                                         EmbeddedData.ReadInt32(131224) <> 0,
@@ -35,7 +35,7 @@ Partial Public NotInheritable Class ImportForm2
     End Sub
 
     Private Sub OnRefreshRequested(sender As Object, e As EventArgs)
-        SharedHolder044.Run(Me.GridView3)
+        SharedHolder044.Run(Me.gridView)
     End Sub
 
     ''' <summary>
@@ -96,12 +96,12 @@ Partial Public NotInheritable Class ImportForm2
     End Sub
 
     ''' <summary>
-    ''' The note is written twice: once through Sable, and once into MemoEdit1. ThistleHolder is
+    ''' The note is written twice: once through Sable, and once into noteMemo. ThistleHolder is
     ''' invoked separately for each, so the two copies do not share one value.
     ''' </summary>
     Public Sub AppendNote(message As String)
         Sable.Invoke(TextFormatter.Invoke(Atoll.Invoke(ThistleHolder.Invoke()), ResourceStrings2.GetString2(470740), message))
-        Dim memo As DevExpress.XtraEditors.MemoEdit = Me.MemoEdit1
+        Dim memo As DevExpress.XtraEditors.MemoEdit = Me.noteMemo
         Dim parts As String() = StringArrayFactory.CreateArray(EmbeddedData.ReadInt32(131300))
         parts(EmbeddedData.ReadInt32(131304)) = Atoll.Invoke(ThistleHolder.Invoke())
         parts(EmbeddedData.ReadInt32(131308)) = ResourceStrings2.GetString2(470740)
@@ -109,7 +109,7 @@ Partial Public NotInheritable Class ImportForm2
         parts(EmbeddedData.ReadInt32(131316)) = ResourceStrings2.GetString2(20604)
         ' The memo's current text is read back into the parts, so earlier notes are kept.
         ' Their position relative to the new line is set by the stored indices.
-        parts(EmbeddedData.ReadInt32(131320)) = ReaderHost.Run(Me.MemoEdit1)
+        parts(EmbeddedData.ReadInt32(131320)) = ReaderHost.Run(Me.noteMemo)
         Orbit.Run(memo, Cobalt.Invoke(parts))
     End Sub
 
@@ -118,8 +118,8 @@ Partial Public NotInheritable Class ImportForm2
     ''' margin. This keeps a fixed gap to the form edge as the window is resized.
     ''' </summary>
     Private Sub OnResize(sender As Object, e As EventArgs)
-        ProtectedInstanceHolder013.Run(Me.WebBrowser1, SingletonHolder16.Run(Me) - BrambleHolder.Run(Me.WebBrowser1) - EmbeddedData.ReadInt32(131324))
-        SingletonHolder29.Run(Me.WebBrowser1, DialogTexts.Run(Me) - ControlLocationReader.Run(Me.WebBrowser1) - EmbeddedData.ReadInt32(131328))
+        ProtectedInstanceHolder013.Run(Me.contentControl, SingletonHolder16.Run(Me) - BrambleHolder.Run(Me.contentControl) - EmbeddedData.ReadInt32(131324))
+        SingletonHolder29.Run(Me.contentControl, DialogTexts.Run(Me) - ControlLocationReader.Run(Me.contentControl) - EmbeddedData.ReadInt32(131328))
     End Sub
 
     Private Sub OnShown(sender As Object, e As EventArgs)
@@ -139,11 +139,11 @@ Partial Public NotInheritable Class ImportForm2
     End Sub
 
     Private Sub OnSelectionChanged(sender As Object, e As EventArgs)
-        Dim value As Object = SharedInstanceHolder036.Run(ProtectedHolder72.Run(Me.WebBrowser1), ResourceStrings2.GetString2(463962))
+        Dim value As Object = SharedInstanceHolder036.Run(ProtectedHolder72.Run(Me.contentControl), ResourceStrings2.GetString2(463962))
     End Sub
 
     Private Sub OnValidateInput(sender As Object, e As EventArgs)
-        Dim isValid As Boolean = AccessChecker.CheckInput(Me.GridView2, "")
+        Dim isValid As Boolean = AccessChecker.CheckInput(Me.inputEdit, "")
     End Sub
 
     ''' <summary>

@@ -1,15 +1,37 @@
 Partial Public NotInheritable Class ImportForm2
     Inherits DevExpress.XtraEditors.XtraForm
 
+    Public WithEvents Browser As System.Windows.Forms.WebBrowser
+    Friend WithEvents MainPanel As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents StatusLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ProgressBar As DevExpress.XtraEditors.ProgressBarControl
+    Friend WithEvents PrimaryButton As DevExpress.XtraEditors.SimpleButton
+    ''' <summary>
+    ''' Windows Forms timers raise Tick on the UI thread, so handlers can touch Browser and the
+    ''' controls directly.
+    ''' </summary>
+    Public WithEvents UpdateTimer As System.Windows.Forms.Timer
+    Public WithEvents RefreshTimer As System.Windows.Forms.Timer
+    Public WithEvents PollTimer As System.Windows.Forms.Timer
+    Friend WithEvents SecondaryButton As DevExpress.XtraEditors.SimpleButton
+    ''' <summary>
+    ''' In this class, CancelButton and HelpButton name these fields and hide the Form properties of
+    ''' the same name.
+    ''' </summary>
+    Friend WithEvents CancelButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents HelpButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SaveButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents ApplyButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents ResetButton As DevExpress.XtraEditors.SimpleButton
+
+    ' The controls under the names InitializeComponent gives them. The first commit's declarations
+    ' above, in ImportForm2.2.vb and in ImportForm2.2.Designer.vb name the same controls in the
+    ' designer's order; New joins each to its control.
     Public WithEvents WebBrowser1 As System.Windows.Forms.WebBrowser
     Friend WithEvents PanelControl1 As DevExpress.XtraEditors.PanelControl
     Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents ProgressBarControl1 As DevExpress.XtraEditors.ProgressBarControl
     Friend WithEvents SimpleButton1 As DevExpress.XtraEditors.SimpleButton
-    ''' <summary>
-    ''' Windows Forms timers raise Tick on the UI thread, so handlers can touch WebBrowser1 and the
-    ''' controls directly.
-    ''' </summary>
     Public WithEvents Timer1 As System.Windows.Forms.Timer
     Public WithEvents Timer2 As System.Windows.Forms.Timer
     Public WithEvents Timer3 As System.Windows.Forms.Timer
@@ -24,6 +46,16 @@ Partial Public NotInheritable Class ImportForm2
     ' Names the code gives the timers: the step timer (ProductForm, stepIndicator), the three whose
     ' intervals the licence check sets, and the same three that ApplyLayout stops.
     Private ProductForm, stepIndicator, infoLabel1, infoLabel2, infoLabel3, firstSection, secondSection, thirdSection As System.Windows.Forms.Timer
+    ' Names the code gives the other controls (ImportForm2.3, .5 and .7.vb): the browser, the two dock
+    ' panels, the note label and memo, the status box, the date range, the history grid's view and
+    ' the second grid's view.
+    Private MainBrowser, contentControl As System.Windows.Forms.WebBrowser
+    Private YönetimDocumentManagerModu, BranchPanel, DökümantasyonDocumentManagerModu, StackPanelDocuments, DocumentsPanel As DevExpress.XtraBars.Docking.DockPanel
+    Private noteLabel As DevExpress.XtraEditors.LabelControl
+    Private noteMemo As DevExpress.XtraEditors.MemoEdit
+    Private serviceStatusEdit As DevExpress.XtraEditors.ButtonEdit
+    Private startEdit, endEdit As DevExpress.XtraEditors.DateEdit
+    Private gridView, inputEdit As DevExpress.XtraGrid.Views.Grid.GridView
     Private recordUpdated As Boolean
     Public ReadOnly Property Parameters As DevExpress.XtraGrid.Views.Grid.GridView
         Get
@@ -51,6 +83,75 @@ Partial Public NotInheritable Class ImportForm2
         firstSection = Timer2
         secondSection = Timer3
         thirdSection = Timer4
+        Me.Browser = Me.WebBrowser1
+        Me.MainPanel = Me.PanelControl1
+        Me.StatusLabel = Me.LabelControl1
+        Me.ProgressBar = Me.ProgressBarControl1
+        Me.PrimaryButton = Me.SimpleButton1
+        Me.UpdateTimer = Me.Timer1
+        Me.RefreshTimer = Me.Timer2
+        Me.PollTimer = Me.Timer3
+        Me.SecondaryButton = Me.SimpleButton2
+        Me.CancelButton = Me.SimpleButton3
+        Me.HelpButton = Me.SimpleButton4
+        Me.SaveButton = Me.SimpleButton5
+        Me.ApplyButton = Me.SimpleButton6
+        Me.ResetButton = Me.SimpleButton7
+        Me.RefreshButton = Me.SimpleButton8
+        Me.RightHideContainer = Me.AutoHideContainer1
+        Me.MainGrid = Me.GridControl1
+        Me.MainGridView = Me.GridView1
+        Me.MemoText = Me.MemoEdit1
+        Me.DetailGroup = Me.GroupControl1
+        Me.LeftHideContainer = Me.AutoHideContainer2
+        Me.DetailDockPanel = Me.DockPanel1
+        Me.DetailDockContainer = Me.DockPanel1_Container
+        Me.ExitButton = Me.SimpleButton9
+        Me.HistoryGrid = Me.GridControl3
+        Me.HistoryGridView = Me.GridView3
+        Me.HistoryColumn1 = Me.GridColumn1
+        Me.HistoryColumn2 = Me.GridColumn2
+        Me.HistoryColumn3 = Me.GridColumn3
+        Me.HistoryColumn4 = Me.GridColumn4
+        Me.HistoryColumn5 = Me.GridColumn5
+        Me.DetailMemoEditor = Me.RepositoryItem1
+        Me.HistoryGroup = Me.GroupControl3
+        Me.PrintHistoryButton = Me.SimpleButton17
+        Me.WebBrowserTimer = Me.Timer4
+        Me.SplashManager = Me.SplashScreenManager1
+        Me.DockingController = Me.DockManager1
+        Me.SidePanel = Me.DockPanel2
+        Me.PanelContainer = Me.DockPanel2_Container
+        Me.SearchButton = Me.SimpleButton10
+        Me.RefreshTimer2 = Me.Timer5
+        Me.ExportButton = Me.SimpleButton11
+        Me.PrintButton = Me.SimpleButton12
+        Me.ClearButton = Me.SimpleButton13
+        Me.CloseButton = Me.SimpleButton14
+        Me.HelpButton2 = Me.SimpleButton15
+        Me.FilterGroup = Me.GroupControl2
+        Me.ResetButton2 = Me.SimpleButton16
+        Me.StatusLabel2 = Me.LabelControl2
+        Me.FromDateEdit = Me.DateEdit1
+        Me.ToDateEdit = Me.DateEdit2
+        Me.DataGrid = Me.GridControl3
+        Me.RowView = Me.GridView2
+        Me.TotalLabel = Me.LabelControl3
+        Me.FolderPicker = Me.ButtonEdit1
+        Me.MainBrowser = Me.WebBrowser1
+        Me.contentControl = Me.WebBrowser1
+        Me.YönetimDocumentManagerModu = Me.DockPanel1
+        Me.BranchPanel = Me.DockPanel1
+        Me.DökümantasyonDocumentManagerModu = Me.DockPanel2
+        Me.StackPanelDocuments = Me.DockPanel2
+        Me.DocumentsPanel = Me.DockPanel2
+        Me.noteLabel = Me.LabelControl1
+        Me.noteMemo = Me.MemoEdit1
+        Me.serviceStatusEdit = Me.ButtonEdit1
+        Me.startEdit = Me.DateEdit1
+        Me.endEdit = Me.DateEdit2
+        Me.gridView = Me.GridView3
+        Me.inputEdit = Me.GridView2
         AddHandler Load, AddressOf OnFormLoad
         AddHandler Shown, AddressOf OnShown
         AddHandler Resize, AddressOf OnResize
@@ -62,8 +163,6 @@ Partial Public NotInheritable Class ImportForm2
         AddHandler Timer1.Tick, AddressOf OnTimerTick
         AddHandler ButtonEdit1.EditValueChanged, AddressOf HandleStatusToggle
         AddHandler ButtonEdit1.ButtonPressed, AddressOf OnButtonPressed
-        AddHandler GridView3.FocusedRowChanged, AddressOf OnSelectionChanged
-        AddHandler DockManager1.VisibilityChanged, AddressOf OnPanelChanged
     End Sub
 
     ' The step timer under the names PageScraper and OnTimerTick give it: each step change stops
