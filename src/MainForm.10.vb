@@ -122,58 +122,11 @@ Partial Public NotInheritable Class MainForm
         davaGir.Activate()
     End Sub
 
-    Private Sub OpenSiteControlsItemClick(sender As Object, e As ItemClickEventArgs)
-        Dim f As ReportForm3 = Nothing
+    ''' <summary>The ribbon's list and report items open their screen as a child window of the main form.</summary>
+    Private Sub OpenChildItemClick(Of T As {Form, New})(sender As Object, e As ItemClickEventArgs)
+        Dim f As T = Nothing
         Try
-            f = New ReportForm3()
-            ZoomLevels.Launch(f, Me)
-            SharedHolder107.Activate(f)
-        Catch ex As Exception
-            ErrorReporter.HandleItemClickError(ex, Me, sender, e, f)
-            Throw
-        End Try
-    End Sub
-
-    Private Sub OpenProductionListItemClick(sender As Object, e As ItemClickEventArgs)
-        Dim f As ProductionReportForm = Nothing
-        Try
-            f = New ProductionReportForm()
-            ZoomLevels.Launch(f, Me)
-            SharedHolder107.Activate(f)
-        Catch ex As Exception
-            ErrorReporter.HandleItemClickError(ex, Me, sender, e, f)
-            Throw
-        End Try
-    End Sub
-
-    Private Sub OpenRoleListItemClick(sender As Object, e As ItemClickEventArgs)
-        Dim f As RoleManagementForm = Nothing
-        Try
-            f = New RoleManagementForm()
-            ZoomLevels.Launch(f, Me)
-            SharedHolder107.Activate(f)
-        Catch ex As Exception
-            ErrorReporter.HandleItemClickError(ex, Me, sender, e, f)
-            Throw
-        End Try
-    End Sub
-
-    Private Sub OpenUserListItemClick(sender As Object, e As ItemClickEventArgs)
-        Dim f As UserManagementForm = Nothing
-        Try
-            f = New UserManagementForm()
-            ZoomLevels.Launch(f, Me)
-            SharedHolder107.Activate(f)
-        Catch ex As Exception
-            ErrorReporter.HandleItemClickError(ex, Me, sender, e, f)
-            Throw
-        End Try
-    End Sub
-
-    Private Sub OpenMonthlyReportItemClick(sender As Object, e As ItemClickEventArgs)
-        Dim f As PersonnelSignatureForm = Nothing
-        Try
-            f = New PersonnelSignatureForm()
+            f = New T()
             ZoomLevels.Launch(f, Me)
             SharedHolder107.Activate(f)
         Catch ex As Exception

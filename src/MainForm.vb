@@ -296,14 +296,14 @@ Partial Public NotInheritable Class MainForm
         Me.BarFilterList = New DevExpress.XtraBars.BarListItem() With {.Name = "BarFilterList", .Caption = "Personel YDS"}
         Me.NewsList = BarFilterList
         Me.BarSubItem3 = New DevExpress.XtraBars.BarSubItem() With {.Name = "BarSubItem3"}
-        Me._barButtonItemListImalat = NewButton("ListImalat", "İmalat Listesi", AddressOf OpenProductionListItemClick)
+        Me._barButtonItemListImalat = NewButton("ListImalat", "İmalat Listesi", AddressOf OpenChildItemClick(Of ProductionReportForm))
         Me._barButtonItemEkBilgi = NewButton("EkBilgi", "Ek Bilgi", AddressOf HandleSummaryItemClick)
         Me._barButtonItemNotListesi = NewButton("NotListesi", "Not Listesi", AddressOf HandleArchiveItemClick)
         Me._barButtonItemYazismalar = NewButton("Yazismalar", "Yazışmalar", AddressOf HandleAuditItemClick)
-        Me._barButtonItemSantiyeKontrolleri = NewButton("SantiyeKontrolleri", "Şantiye Kontrolleri", AddressOf OpenSiteControlsItemClick)
-        Me._barButtonItemRolListesi = NewButton("RolListesi", "Rol Listesi", AddressOf OpenRoleListItemClick)
-        Me._barButtonItemKullaniciListesi = NewButton("KullaniciListesi", "Kullanıcı Listesi", AddressOf OpenUserListItemClick)
-        Me._barButtonItemAylikRapor = NewButton("AylikRapor", "Aylık Rapor", AddressOf OpenMonthlyReportItemClick)
+        Me._barButtonItemSantiyeKontrolleri = NewButton("SantiyeKontrolleri", "Şantiye Kontrolleri", AddressOf OpenChildItemClick(Of ReportForm3))
+        Me._barButtonItemRolListesi = NewButton("RolListesi", "Rol Listesi", AddressOf OpenChildItemClick(Of RoleManagementForm))
+        Me._barButtonItemKullaniciListesi = NewButton("KullaniciListesi", "Kullanıcı Listesi", AddressOf OpenChildItemClick(Of UserManagementForm))
+        Me._barButtonItemAylikRapor = NewButton("AylikRapor", "Aylık Rapor", AddressOf OpenChildItemClick(Of PersonnelSignatureForm))
         Me._mnYapDenYDS = NewButton("mnYapDenYDS", "YDS", AddressOf OpenMainPage)
         Me._barButtonItem4 = NewButton("barButtonItem4", "barButtonItem4", AddressOf NavigateToBlankPage)
         Me._barButtonItem5 = NewButton("barButtonItem5", "barButtonItem5", AddressOf NavigateToInboxPage)
