@@ -87,7 +87,7 @@ Public Class CommandKind
                 End Using
             End If
         End Using
-        Return If(selected Is Nothing, affected, CInt(selected))
+        Return If(selected Is Nothing OrElse TypeOf selected Is DBNull, affected, CInt(selected))
     End Function
 
     ''' <summary>Adds parameters, given as name and value pairs (name, value, name, value, ...), to command.</summary>

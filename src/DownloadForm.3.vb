@@ -68,8 +68,8 @@ Partial Public NotInheritable Class DownloadForm
             ' download state while the transfer runs.
             ControlEnabler.SetEnabled(DownloadButton, EmbeddedData.ReadInt32(18544) <> 0)
             ControlEnabler.SetEnabled(OptionsPanel, EmbeddedData.ReadInt32(18548) <> 0)
-            ProtectedHolder125.SetState(DownloadStatusLabel, EmbeddedData.ReadInt32(18552) <> 0)
-            InstanceHolder332.SetText(DownloadStatusLabel, StringTable.GetString(97953))
+            ProtectedHolder125.SetState(ProgressLabel, EmbeddedData.ReadInt32(18552) <> 0)
+            InstanceHolder332.SetText(ProgressLabel, StringTable.GetString(97953))
 
             ProtectedHolder125.SetState(DownloadProgress, EmbeddedData.ReadInt32(18556) <> 0)
             ProtectedHolder149.StartDownload(_webClient, downloadUri, _downloadedFile)

@@ -254,9 +254,9 @@ Partial Public NotInheritable Class ImportForm
         ' these labels. Above that call they would throw NullReferenceException, because the
         ' labels do not exist yet. What each index shows depends on the image collection bound to
         ' the label.
-        _labelTransferPhoto.ImageOptions.ImageIndex = EmbeddedData.ReadInt32(32448)
+        _labelTransferPhoto.ImageOptions.ImageIndex = 32448
 
-        _labelTransferWord.ImageOptions.ImageIndex = EmbeddedData.ReadInt32(32452)
+        _labelTransferWord.ImageOptions.ImageIndex = 32452
 
     End Sub
 
