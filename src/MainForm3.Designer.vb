@@ -125,6 +125,8 @@ Partial NotInheritable Class MainForm3
         Me.selectorEdit = New DevExpress.XtraEditors.CheckedComboBoxEdit() With {.Dock = DockStyle.Top}
         Me.MainDockPanel.Controls.Add(Me.MainGrid)
         Me.MainDockPanel.Controls.Add(Me.selectorEdit)
+        Me.CmdYazdir = New DevExpress.XtraEditors.SimpleButton() With {.Name = "CmdYazdir", .Dock = DockStyle.Bottom}
+        Me.MainDockPanel.Controls.Add(Me.CmdYazdir)
         Me.menuBarManager = New DevExpress.XtraBars.BarManager(Me.Components) With {.Form = Me}
         Me.menuGroup = New DevExpress.XtraBars.Ribbon.RadialMenu(Me.Components) With {.Manager = Me.menuBarManager}
         Me.ActionsPopupMenu = Me.menuGroup
@@ -308,6 +310,7 @@ Partial NotInheritable Class MainForm3
         AddHandler Me.mainDockManager.VisibilityChanged, AddressOf Me.OnDockPanelVisibilityChanged
         AddHandler Me.mainDockManager.EndSizing, AddressOf Me.OnDockPanelSizeChanged
         AddHandler Me.MainDockPanel.CustomButtonClick, AddressOf Me.OnDockButtonClick
+        AddHandler Me.CmdYazdir.Click, AddressOf Me.OnFormLoad
         AddHandler Me.mainView.PopupMenuShowing, AddressOf Me.OnPopupMenuShowing
         AddHandler Me.mainView.DoubleClick, AddressOf Me.OnRemoveClick
         AddHandler Me.DetailView.DoubleClick, AddressOf Me.OnPrintClick2
