@@ -84,7 +84,7 @@ Partial Public NotInheritable Class EditDialog
         Me.GroupControlGrid.Controls.Add(Me.CheckFooter)
         Me.GroupControlGrid.Controls.Add(Me.CheckGrupPaneli)
         Me.GroupControlGrid.Controls.Add(Me.CheckEditFilter)
-        Me.GroupControlGrid.Controls.Add(Me.LabelControl1)
+        Me.GroupControlGrid.Controls.Add(Me.LabelControl4)
         Me.GroupControlGrid.Controls.Add(Me.LabelControl3)
         Me.GroupControlGrid.Controls.Add(Me.LabelControl2)
         Me.GroupControlGrid.Controls.Add(Me.CmdDefaultYukle)
@@ -136,7 +136,7 @@ Partial Public NotInheritable Class EditDialog
         '
         'LabelControl3
         '
-        Me.LabelControl3.Location = New System.Drawing.Point(356, 163)
+        Me.LabelControl3.Location = New System.Drawing.Point(267, 163)
         Me.LabelControl3.Name = "LabelControl3"
         Me.LabelControl3.Size = New System.Drawing.Size(80, 19)
         Me.LabelControl3.TabIndex = 5
@@ -144,7 +144,7 @@ Partial Public NotInheritable Class EditDialog
         '
         'LabelControl2
         '
-        Me.LabelControl2.Location = New System.Drawing.Point(236, 163)
+        Me.LabelControl2.Location = New System.Drawing.Point(151, 163)
         Me.LabelControl2.Name = "LabelControl2"
         Me.LabelControl2.Size = New System.Drawing.Size(82, 19)
         Me.LabelControl2.TabIndex = 5
@@ -162,7 +162,7 @@ Partial Public NotInheritable Class EditDialog
         'TextEditSatirYukseklik
         '
         Me.TextEditSatirYukseklik.EditValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.TextEditSatirYukseklik.Location = New System.Drawing.Point(356, 187)
+        Me.TextEditSatirYukseklik.Location = New System.Drawing.Point(267, 187)
         Me.TextEditSatirYukseklik.Name = "TextEditSatirYukseklik"
         Me.TextEditSatirYukseklik.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
         Me.TextEditSatirYukseklik.Properties.EditValueChangedFiringMode = DevExpress.XtraEditors.Controls.EditValueChangedFiringMode.Buffered
@@ -175,7 +175,7 @@ Partial Public NotInheritable Class EditDialog
         'TextEditSutunBaslikYukseklik
         '
         Me.TextEditSutunBaslikYukseklik.EditValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.TextEditSutunBaslikYukseklik.Location = New System.Drawing.Point(236, 187)
+        Me.TextEditSutunBaslikYukseklik.Location = New System.Drawing.Point(151, 187)
         Me.TextEditSutunBaslikYukseklik.Name = "TextEditSutunBaslikYukseklik"
         Me.TextEditSutunBaslikYukseklik.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
         Me.TextEditSutunBaslikYukseklik.Properties.EditValueChangedFiringMode = DevExpress.XtraEditors.Controls.EditValueChangedFiringMode.Buffered
@@ -206,7 +206,7 @@ Partial Public NotInheritable Class EditDialog
         Me.GroupControlColumn.Controls.Add(Me.ComboBoxSutunDoldur)
         Me.GroupControlColumn.Controls.Add(Me.LabelControl6)
         Me.GroupControlColumn.Controls.Add(Me.LabelControl5)
-        Me.GroupControlColumn.Controls.Add(Me.LabelControl4)
+        Me.GroupControlColumn.Controls.Add(Me.LabelControl1)
         Me.GroupControlColumn.Location = New System.Drawing.Point(11, 189)
         Me.GroupControlColumn.Name = "GroupControlColumn"
         Me.GroupControlColumn.Size = New System.Drawing.Size(485, 411)
