@@ -596,11 +596,14 @@ Partial Public NotInheritable Class GridEditForm
         Me.ContextTablePropertiesMenuItem = New System.Windows.Forms.ToolStripMenuItem("ContextTablePropertiesMenuItem")
         Me.ContextColumnPropertiesMenuItem = New System.Windows.Forms.ToolStripMenuItem("ContextColumnPropertiesMenuItem")
         Me.ColumnContextMenu.Items.AddRange(New ToolStripItem() {Me.TablePropertiesMenuItem, Me.ColumnPropertiesMenuItem, Me.ContextTablePropertiesMenuItem, Me.ContextColumnPropertiesMenuItem})
-        Dim newNoteButton As New DevExpress.XtraEditors.SimpleButton() With {.Text = "+", .Dock = DockStyle.Left}
-        Dim newConfigButton As New DevExpress.XtraEditors.SimpleButton() With {.Text = "+", .Dock = DockStyle.Left}
-        Dim newEntryButton As New DevExpress.XtraEditors.SimpleButton() With {.Text = "+", .Dock = DockStyle.Left}
-        Dim newReportButton As New DevExpress.XtraEditors.SimpleButton() With {.Text = "+", .Dock = DockStyle.Left}
-        Me.PanelBottom.Controls.AddRange(New Control() {newNoteButton, newConfigButton, newEntryButton, newReportButton})
+        Me.CmdYeniNot = New DevExpress.XtraEditors.SimpleButton() With {.Name = "CmdYeniNot", .Dock = DockStyle.Top}
+        Me.CmdYeniYazisma = New DevExpress.XtraEditors.SimpleButton() With {.Name = "CmdYeniYazisma", .Dock = DockStyle.Top}
+        Me.CmdYeniGorev = New DevExpress.XtraEditors.SimpleButton() With {.Name = "CmdYeniGorev", .Dock = DockStyle.Top}
+        Me.CmdYeniRapor = New DevExpress.XtraEditors.SimpleButton() With {.Name = "CmdYeniRapor", .Dock = DockStyle.Top}
+        Me.tabAlternate.Controls.Add(Me.CmdYeniNot)
+        Me.tabRecords.Controls.Add(Me.CmdYeniYazisma)
+        Me.tabHeaders.Controls.Add(Me.CmdYeniGorev)
+        Me.tabSpreadsheet.Controls.Add(Me.CmdYeniRapor)
         Me.Controls.Add(Me.XtraTabControl1)
         Me.Controls.AddRange(New Control() {Me.PanelLeft, Me.PanelHeader, Me.PanelBottom})
         Me.ClientSize = New System.Drawing.Size(1100, 900)
@@ -626,10 +629,10 @@ Partial Public NotInheritable Class GridEditForm
         AddHandler Me.btnPrint.Click, AddressOf Me.PrintPages
         AddHandler Me.SimpleButton1.Click, AddressOf Me.OnOpenFile
         AddHandler Me.SimpleButton2.Click, AddressOf Me.OnOpenFile
-        AddHandler newNoteButton.Click, AddressOf Me.OnShowSelectDialog
-        AddHandler newConfigButton.Click, AddressOf Me.OnShowInfoDialog
-        AddHandler newEntryButton.Click, AddressOf Me.OnShowPromptDialog
-        AddHandler newReportButton.Click, AddressOf Me.OpenRecordClick
+        AddHandler Me.CmdYeniNot.Click, AddressOf Me.OnShowSelectDialog
+        AddHandler Me.CmdYeniYazisma.Click, AddressOf Me.OnShowInfoDialog
+        AddHandler Me.CmdYeniGorev.Click, AddressOf Me.OnShowPromptDialog
+        AddHandler Me.CmdYeniRapor.Click, AddressOf Me.OpenRecordClick
         AddHandler Me.GridView7.DoubleClick, AddressOf Me.OnProcessDialogResult
         AddHandler Me.GridView6.DoubleClick, AddressOf Me.OnConfirmDelete
         AddHandler Me.GridView8.DoubleClick, AddressOf Me.OnShowInputDialog
