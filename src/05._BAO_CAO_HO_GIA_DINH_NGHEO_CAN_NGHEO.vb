@@ -41,6 +41,8 @@ Partial Public NotInheritable Class DataEntryForm3
             sourceTable = AppStartup.QueryTable(ResourceStrings2.GetString2(48121) & filter & ResourceStrings2.GetString2(35428), connection, "", EmbeddedData.ReadInt32(9548))
 
             For i = 0 To sourceTable.Rows.Count - 1
+                value02 = "NULL" : value05 = "NULL" : value06 = "NULL" : value07 = "NULL" : value08 = "NULL" : value09 = "NULL" : value10 = "NULL" : value11 = "NULL"
+                value12 = "NULL" : value13 = "NULL" : value14 = "NULL" : value15 = "NULL" : value16 = "NULL" : value17 = "NULL" : value18 = "NULL" : value19 = "NULL" : value20 = "NULL"
 
                 value01 = ResourceStrings2.GetString2(35428) & CommandKind.CleanText(Format(sourceTable.Rows(i)(ResourceStrings2.GetString2(48184)), ResourceStrings2.GetString2(19945))) & ResourceStrings2.GetString2(35428)
                 value03 = ResourceStrings2.GetString2(35428) & CommandKind.CleanText(Format(sourceTable.Rows(i)(ResourceStrings2.GetString2(48197)), ResourceStrings2.GetString2(19945))) & ResourceStrings2.GetString2(35428)
@@ -109,7 +111,7 @@ Partial Public NotInheritable Class DataEntryForm3
                           ResourceStrings2.GetString2(49601) & value14 &
                           ResourceStrings2.GetString2(49620) & value15 &
                           ResourceStrings2.GetString2(49645) & value16 &
-                          ResourceStrings2.GetString2(49664) & extraValue &
+                          ResourceStrings2.GetString2(49664) & value20 &
                           ResourceStrings2.GetString2(49695) & value18 &
                           ResourceStrings2.GetString2(49712) & value19 &
                           ResourceStrings2.GetString2(49735) & reportId &
