@@ -110,12 +110,14 @@ Partial Public NotInheritable Class AccountMovementForm
         If CInt(SharedHolder104.GetDialogResult(bsf)) = EmbeddedData.ReadInt32(68268) Then
             LoadRecords()
         End If
+        bsf.Dispose()
     End Sub
 
     Private Sub OnEditSettingsClick(sender As Object, e As EventArgs)
         Dim ctf As DataEntryForm3
         ctf = New DataEntryForm3(CType(EmbeddedData.ReadInt32(68272), DataEntryForm3.ActionChoice))
         Dim Sonuc As DialogResult = Falcon.ShowModal(ctf)
+        ctf.Dispose()
         ' The records table is refetched whatever the settings dialog returned.
         _recordsTable = PageScraper.GetTable("")
         InstanceHolder453.Bind(GridControl2, _recordsTable)
@@ -140,6 +142,7 @@ Partial Public NotInheritable Class AccountMovementForm
 
         Catch ex As Exception
             Derleme = ex
+            MessageBoxHelper.ShowMessage(ex.Message, MsgBoxStyle.Critical, SessionSettings.Value)
         End Try
     End Sub
 
