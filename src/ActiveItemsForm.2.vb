@@ -65,7 +65,7 @@ Partial Public NotInheritable Class ActiveItemsForm
             Dim DevKategori As String
             Dim Deger As String
             ' Each record column is handled by its name, so column order in the result does not
-            ' matter. A name matched by no branch is looked up as a grid item.
+            ' matter. A name listed as a grid item below is looked up in the grid.
             For Each k As DataColumn In d.Columns
                 DevKategori = k.ColumnName
                 If DevKategori = StringTable.GetString2(21693) Then
@@ -88,18 +88,18 @@ Partial Public NotInheritable Class ActiveItemsForm
                 ElseIf DevKategori = StringTable.GetString2(20632) Then
                     Orbit.Invoke(TextEdit2, d.Rows(EmbeddedData.ReadInt32(142988)).Item(k).ToString)
                 ElseIf DevKategori = StringTable.GetString2(200748) OrElse DevKategori = StringTable.GetString2(200765) Then
-                ElseIf DevKategori <> StringTable.GetString2(131672) AndAlso
-                       DevKategori <> StringTable.GetString2(131790) AndAlso
-                       DevKategori <> StringTable.GetString2(200780) AndAlso
-                       DevKategori <> StringTable.GetString2(200789) AndAlso
-                       DevKategori <> StringTable.GetString2(130095) AndAlso
-                       DevKategori <> StringTable.GetString2(131812) AndAlso
-                       DevKategori <> StringTable.GetString2(132018) AndAlso
-                       DevKategori <> StringTable.GetString2(131827) AndAlso
-                       DevKategori <> StringTable.GetString2(131838) AndAlso
-                       DevKategori <> StringTable.GetString2(200800) AndAlso
-                       DevKategori <> StringTable.GetString2(200727) AndAlso
-                       DevKategori <> StringTable.GetString2(200694) Then
+                ElseIf DevKategori = StringTable.GetString2(131672) OrElse
+                       DevKategori = StringTable.GetString2(131790) OrElse
+                       DevKategori = StringTable.GetString2(200780) OrElse
+                       DevKategori = StringTable.GetString2(200789) OrElse
+                       DevKategori = StringTable.GetString2(130095) OrElse
+                       DevKategori = StringTable.GetString2(131812) OrElse
+                       DevKategori = StringTable.GetString2(132018) OrElse
+                       DevKategori = StringTable.GetString2(131827) OrElse
+                       DevKategori = StringTable.GetString2(131838) OrElse
+                       DevKategori = StringTable.GetString2(200800) OrElse
+                       DevKategori = StringTable.GetString2(200727) OrElse
+                       DevKategori = StringTable.GetString2(200694) Then
                     ' Finds the grid row whose name column equals the record column's name. The
                     ' text stored in the record then decides which flag columns change.
                     SatirNo = GridView1.LocateByValue(StringTable.GetString2(489164), k.ColumnName)
