@@ -406,8 +406,8 @@ Public NotInheritable Class AppStartup
     End Function
 
     ''' <summary>
-    ''' This returns 0 on failure, because result is never assigned in that path. Unlike
-    ''' QueryTable, a failure here is not written to the log.
+    ''' This returns 0 on failure, because result is never assigned in that path. As in
+    ''' QueryTable, a failure here is written to the log.
     ''' </summary>
     Public Shared Function ExecuteCommand(ByVal sql As String, Optional ByVal commandType As AccessFlags.DbConnection = CType(20, AccessFlags.DbConnection), Optional ByVal connectionString As String = "", Optional ByVal timeout As Integer = 60, Optional ByVal blobName As String = "", Optional ByVal blobData() As Byte = Nothing, Optional ByVal extraText As String = "", Optional ByVal extraValues() As String = Nothing) As Integer
         Return ExecuteCommand(sql, commandType, connectionString, timeout, blobName, blobData, extraText, extraValues, Nothing)
@@ -444,6 +444,8 @@ Public NotInheritable Class AppStartup
                 parts(EmbeddedData.ReadInt32(145528)) = connectionString
                 MessageBoxHelper.ShowMessage(Cobalt.Invoke(parts), CType(EmbeddedData.ReadInt32(145532), MsgBoxStyle), SessionSettings.Value)
             End If
+            ' The failure is logged whether or not it was shown.
+            AccessFlags.WriteLog(StringTable.GetString2(500357), sql, DocumentFormatEnum.AuthCredentials.Database, "", Nothing, ex)
         End Try
         Return result
     End Function
