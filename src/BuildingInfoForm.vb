@@ -12,7 +12,7 @@ Public NotInheritable Class BuildingInfoForm
         Me.AcceptButton = SearchButton
         Try
             If CommandKind.FileExists(DosyaAdi) Then
-                Dim oReader As New StreamReader(DosyaAdi)
+                Using oReader As New StreamReader(DosyaAdi)
                 Dim Baslik As String = oReader.ReadLine
                 If Baslik <> "[FIRMALAR]" Then
                     MsgBox("Firma listesi txt dosyası bulunamadı. Lütfen Programı Sıfırlayınız.", MsgBoxStyle.Critical + MsgBoxStyle.OkOnly)
@@ -36,6 +36,7 @@ Public NotInheritable Class BuildingInfoForm
                     End If
                     Sonraki = oReader.ReadLine
                 Loop
+                End Using
                 CompanyList.SelectedIndex = GecenSayi
             Else
                 MsgBox("Firma listesi txt dosyası bulunamadı. Lütfen Programı Sıfırlayınız.", MsgBoxStyle.Critical + MsgBoxStyle.OkOnly)
