@@ -10,7 +10,7 @@ Partial Public NotInheritable Class BuildingReportSender
         Dim WebServis As SonucOfArrayOfYapDenRaporLabsD3WTrpqc
         Dim TextFields As String()
         Dim Kullanici As YapDenRaporKullanici
-        Dim CreateXtraReport As ReportServicesClient
+        Dim CreateXtraReport As ReportServicesClient = Nothing
         Dim Durum As Integer
         Dim ReportDataDuzenlenenVeri As Integer
         Dim s As YapDenRaporLabs
@@ -35,6 +35,7 @@ Partial Public NotInheritable Class BuildingReportSender
                 Dim questionresult As MsgBoxResult
 
                 questionresult = MsgBox(StringTable.GetString2(501382) & WebServis.Aciklama, MsgBoxStyle.YesNo + MsgBoxStyle.Question + MsgBoxStyle.DefaultButton2, SessionSettings.Value)
+                If questionresult = MsgBoxResult.No Then Return False
             End If
 
             ReDim TextFields(WebServis.Deger.Count())
@@ -52,10 +53,14 @@ Partial Public NotInheritable Class BuildingReportSender
                     PageScraper.RunGuarded(StringTable.GetString2(763472), StringTable.GetString2(763861), TextFields, ErrorHolder.Error)
                 End If
             Catch ex As Exception
+                Dialog = True
+                PageScraper.RunGuarded(StringTable.GetString2(763472), "", Nothing, ex)
             End Try
-            Return WebServis.Basarili
+            Return WebServis.Basarili AndAlso Not Dialog
         Catch ex As Exception
             PageScraper.RunGuarded(StringTable.GetString2(763472), "", Nothing, ex)
+        Finally
+            CloseClient(CreateXtraReport)
         End Try
     End Function
 #Region "Müşteri"
@@ -66,7 +71,7 @@ Partial Public NotInheritable Class BuildingReportSender
         Dim WebServis As SonucOfArrayOfYapDenRaporMusteriD3WTrpqc
         Dim TextFields As String()
         Dim Kullanici As YapDenRaporKullanici
-        Dim CreateXtraReport As ReportServicesClient
+        Dim CreateXtraReport As ReportServicesClient = Nothing
         Dim Durum As Integer
         Dim ReportDataDuzenlenenVeri As Integer
         Dim s As YapDenRaporMusteri
@@ -89,6 +94,7 @@ Partial Public NotInheritable Class BuildingReportSender
                 PageScraper.RunGuarded(StringTable.GetString2(763880), StringTable.GetString2(763541) & WebServis.Aciklama, Nothing, ErrorHolder.Error)
                 Dim questionresult As MsgBoxResult
                 questionresult = MsgBox(StringTable.GetString2(501382) & WebServis.Aciklama, MsgBoxStyle.YesNo + MsgBoxStyle.Question + MsgBoxStyle.DefaultButton2, SessionSettings.Value)
+                If questionresult = MsgBoxResult.No Then Return False
             End If
 
             ReDim TextFields(WebServis.Deger.Count())
@@ -106,13 +112,26 @@ Partial Public NotInheritable Class BuildingReportSender
                     PageScraper.RunGuarded(StringTable.GetString2(763880), StringTable.GetString2(764350), TextFields, ErrorHolder.Error)
                 End If
             Catch ex As Exception
+                Dialog = True
+                PageScraper.RunGuarded(StringTable.GetString2(763880), "", Nothing, ex)
             End Try
             Return Dialog = False
         Catch ex As Exception
             PageScraper.RunGuarded(StringTable.GetString2(763880), "", Nothing, ex)
+        Finally
+            CloseClient(CreateXtraReport)
         End Try
 
     End Function
 #End Region
+
+    Private Shared Sub CloseClient(ByVal client As ReportServicesClient)
+        If client Is Nothing Then Return
+        Try
+            If client.State = CommunicationState.Faulted Then client.Abort() Else client.Close()
+        Catch
+            client.Abort()
+        End Try
+    End Sub
 
 End Class
