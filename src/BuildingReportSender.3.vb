@@ -12,7 +12,7 @@ Partial Public NotInheritable Class BuildingReportSender
         Dim address As EndpointAddress
         Dim response As Servis_brirador.SonucOfArrayOfYapDenRaporYapiD3WTrpqc
         Dim rows As String()
-        Dim client As ReportServicesClient
+        Dim client As ReportServicesClient = Nothing
         Dim reportUser As Servis_brirador.YapDenRaporKullanici
         Dim rowIndex As Integer
         Dim affected As Integer
@@ -46,10 +46,14 @@ Partial Public NotInheritable Class BuildingReportSender
                     PageScraper.RunGuarded("Cbofsec_Tip : Select2Combobox - ", StringTable.GetString(765090), rows, ErrorHolder.Error)
                 End If
             Catch ex As Exception
+                hasError = True
+                PageScraper.RunGuarded("Cbofsec_Tip : Select2Combobox - ", "", rows, ex)
             End Try
             result = If(hasError, 1, 0) = EmbeddedData.ReadInt32(193884)
         Catch ex As Exception
             PageScraper.RunGuarded("Cbofsec_Tip : Select2Combobox - ", "", Nothing, ex)
+        Finally
+            CloseClient(client)
         End Try
         Return result
     End Function
