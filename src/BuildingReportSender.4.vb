@@ -31,7 +31,15 @@ Partial Public NotInheritable Class BuildingReportSender
             Dim Servis As New ReportServicesClient(Baglanti, EndPoint)
             Dim SonucNumuneNo As New SelroTor.Servis_brirador.SonucOfArrayOfYapDenRaporNumunenoD3WTrpqc
 
-            SonucNumuneNo = Servis.NumuneNoListesi(YapDenkull)
+            Try
+                SonucNumuneNo = Servis.NumuneNoListesi(YapDenkull)
+            Finally
+                If Servis.State = CommunicationState.Faulted Then
+                    Servis.Abort()
+                Else
+                    Servis.Close()
+                End If
+            End Try
             ' This block only logs and shows the service's message. Execution continues into
             ' the sample list afterwards either way.
             If (If(SharedHolder048.Compare(SonucNumuneNo.Aciklama, "", EmbeddedData.ReadInt32(193956) <> 0) = EmbeddedData.ReadInt32(193960), 1, 0) = EmbeddedData.ReadInt32(193964)) And (If(SonucNumuneNo.Basarili, 1, 0) = EmbeddedData.ReadInt32(193968)) Then
@@ -122,7 +130,7 @@ Partial Public NotInheritable Class BuildingReportSender
                     Parcalar(EmbeddedData.ReadInt32(194216)) = ResourceStrings2.GetString2(18070)
                     ' Sayi indexes Cevap. Its start value and step must keep it below the
                     ' array length (Deger count plus the added amount). An out-of-range index
-                    ' ends the loop in the silent inner Catch.
+                    ' ends the loop in the inner Catch, which logs it.
                     Cevap(Sayi) = Cobalt.Combine(Parcalar)
                     Sayi = Sayi + EmbeddedData.ReadInt32(194220)
                 Next
@@ -134,11 +142,13 @@ Partial Public NotInheritable Class BuildingReportSender
                     PageScraper.RunGuarded(ResourceStrings2.GetString2(765111), ResourceStrings2.GetString2(765921), Cevap, ErrorHolder.Error)
                 End If
             Catch ex As Exception
+                Cevapyazildimi = EmbeddedData.ReadInt32(194240) <> 0
+                PageScraper.RunGuarded(ResourceStrings2.GetString2(765111), "", Nothing, ex)
             End Try
 
-            ' Cevapyazildimi is assigned only inside the Secim check. If that check fails, or
-            ' the inner Catch swallowed an exception from the loop or the command, it keeps
-            ' its default False.
+            ' Cevapyazildimi is assigned only inside the Secim check and in the inner Catch,
+            ' which logs an exception from the loop or the command and counts it as a failed
+            ' write. Otherwise it keeps its default False.
             Sonuc = If(Cevapyazildimi, 1, 0) = EmbeddedData.ReadInt32(194244)
         Catch ex As Exception
             ' Failures outside the inner block are logged here with an empty message and the
