@@ -22,7 +22,13 @@ Partial Public NotInheritable Class BuildingReportSender
             Dim servis As EndpointAddress = New EndpointAddress(_serviceAddress)
             Dim Cli As New ReportServicesClient(BasicHttpBinding, servis)
             Dim Sonuc = New SonucOfArrayOfYapDenRaporBetonD3WTrpqc
-            Sonuc = Cli.BetonListesi(kullanici)
+            Try
+                Sonuc = Cli.BetonListesi(kullanici)
+                Cli.Close()
+            Catch
+                Cli.Abort()
+                Throw
+            End Try
             If Sonuc.Aciklama <> "" And Sonuc.Basarili = True Then
                 PageScraper.RunGuarded(StringTable.GetString(765950), StringTable.GetString(763541) & Sonuc.Aciklama, Nothing, ErrorHolder.Error)
                 MsgBox(StringTable.GetString(501382) & Sonuc.Aciklama, MsgBoxStyle.Information, SessionSettings.Value)
@@ -53,6 +59,8 @@ Partial Public NotInheritable Class BuildingReportSender
                     End If
                 Next
             Catch ex As Exception
+                Bulun = True
+                PageScraper.RunGuarded(StringTable.GetString(765950), "", Nothing, ex)
             End Try
             ' True only if no sample failed to store.
             pas = (Bulun = False)
