@@ -50,7 +50,13 @@ Partial Public NotInheritable Class BuildingReportSender
             Dim istemciCelik As ReportServicesClient = New ReportServicesClient(myBinding1, endpoint1)
 
             Dim _celikSonuc As New SonucOfArrayOfYapDenRaporCelikD3WTrpqc
-            _celikSonuc = istemciCelik.CelikListesi(kullanici)
+            Try
+                _celikSonuc = istemciCelik.CelikListesi(kullanici)
+                istemciCelik.Close()
+            Catch
+                istemciCelik.Abort()
+                Throw
+            End Try
 
             ' The service note is logged and shown only when the call succeeded and the note is
             ' not empty.
@@ -106,6 +112,7 @@ Partial Public NotInheritable Class BuildingReportSender
                 Next
 
             Catch ex As Exception
+                PageScraper.RunGuarded(StringTable.GetString2(766448), "", Nothing, ex)
             End Try
 
 
