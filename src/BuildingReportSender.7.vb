@@ -10,7 +10,7 @@ Partial Public NotInheritable Class BuildingReportSender
         Dim m1 As BasicHttpBinding
         Dim w As EndpointAddress
         Dim cevap As SonucOfArrayOfYapDenRaporKarotD3WTrpqc
-        Dim yol As ReportServicesClient
+        Dim yol As ReportServicesClient = Nothing
         Dim kul As YapDenRaporKullanici
         Dim tamsayi As Integer
         Dim karot As YapDenRaporKarot
@@ -45,9 +45,10 @@ Partial Public NotInheritable Class BuildingReportSender
                         tamsayi += EmbeddedData.ReadInt32(195068)
                         k(tamsayi) = StringTable.GetString(767145) & nu.AnaNumuneNo & StringTable.GetString(40244) & karot.BetonSinifi & StringTable.GetString(40244) & Format(karot.KarotTarih, StringTable.GetString(359923)) & StringTable.GetString(40244) & Format(karot.DokumTarihi, StringTable.GetString(359923)) & StringTable.GetString(40244) & karot.Lab & StringTable.GetString(40244) & nu.KarotNo & StringTable.GetString(40244) & nu.Blok & StringTable.GetString(40244) & nu.Layer & StringTable.GetString(40244) & nu.Axis & StringTable.GetString(40244) & nu.Eleman & StringTable.GetString(40244) & nu.Cap & StringTable.GetString(40244) & nu.Height.ToString().Replace(StringTable.GetString(36914), StringTable.GetString(48356)) & StringTable.GetString(40244) & nu.Average.ToString().Replace(StringTable.GetString(36914), StringTable.GetString(48356)) & StringTable.GetString(18070)
                     Next
+                    tamsayi = EmbeddedData.ReadInt32(194980)
                     For Each nu As Tnumune In karot.TNumuneler
                         tamsayi += EmbeddedData.ReadInt32(195192)
-                        k(tamsayi) = StringTable.GetString(767411) & nu.AnaNumuneNo & StringTable.GetString(40244) & nu.Blok & StringTable.GetString(40244) & nu.Kat & StringTable.GetString(40244) & nu.Eleman & StringTable.GetString(40244) & nu.Yas & StringTable.GetString(40244) & nu.Aci & StringTable.GetString(40244) & nu.R & StringTable.GetString(40244) & nu.Wmin & StringTable.GetString(40244) & nu.Wort & StringTable.GetString(40244) & karot.Lab & StringTable.GetString(18070)
+                        namune(tamsayi) = StringTable.GetString(767411) & nu.AnaNumuneNo & StringTable.GetString(40244) & nu.Blok & StringTable.GetString(40244) & nu.Kat & StringTable.GetString(40244) & nu.Eleman & StringTable.GetString(40244) & nu.Yas & StringTable.GetString(40244) & nu.Aci & StringTable.GetString(40244) & nu.R & StringTable.GetString(40244) & nu.Wmin & StringTable.GetString(40244) & nu.Wort & StringTable.GetString(40244) & karot.Lab & StringTable.GetString(18070)
                     Next
                     kayit1 = AppStartup.ExecuteCommand("", CType(EmbeddedData.ReadInt32(195288), AccessFlags.DbConnection), "", EmbeddedData.ReadInt32(195292), "", Nothing, StringTable.GetString(767597), k)
                     If kayit1 < EmbeddedData.ReadInt32(195296) Then
@@ -61,10 +62,14 @@ Partial Public NotInheritable Class BuildingReportSender
                     End If
                 Next
             Catch ex As Exception
+                hataVar = EmbeddedData.ReadInt32(195300) <> 0
+                PageScraper.RunGuarded(StringTable.GetString(766883), "", Nothing, ex)
             End Try
             sonuc = (hataVar = CBool(EmbeddedData.ReadInt32(195324)))
         Catch ex As Exception
             PageScraper.RunGuarded(StringTable.GetString(766883), "", Nothing, ex)
+        Finally
+            CloseClient(yol)
         End Try
         Return sonuc
     End Function
