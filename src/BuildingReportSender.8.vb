@@ -18,7 +18,7 @@ Partial Public NotInheritable Class BuildingReportSender
         Dim insaatkayitEndP As ServiceModel.EndpointAddress
         Dim prdIZN As Servis_brirador.SonucOfArrayOfYapDenRaporRaporD3WTrpqc
         Dim raporekranlari As String()
-        Dim servis As ReportServicesClient
+        Dim servis As ReportServicesClient = Nothing
         Dim Kul As Servis_brirador.YapDenRaporKullanici
         Dim arrayno As Integer
         Dim ExportdetayID As Integer
@@ -54,12 +54,15 @@ Partial Public NotInheritable Class BuildingReportSender
                     PageScraper.RunGuarded(ResourceStrings2.GetString2(767690), ResourceStrings2.GetString2(765921), raporekranlari, ErrorHolder.Error)
                 End If
             Catch ex As Exception
-
+                hata = True
+                PageScraper.RunGuarded(ResourceStrings2.GetString2(767690), "", Nothing, ex)
             End Try
 
             ValidateReport_ = (hata = False)
         Catch ex As Exception
             PageScraper.RunGuarded(ResourceStrings2.GetString2(767690), "", Nothing, ex)
+        Finally
+            If servis IsNot Nothing Then servis.Abort()
         End Try
         Return ValidateReport_
     End Function
