@@ -161,9 +161,21 @@ Partial Public NotInheritable Class BuildingReportSender
             istemci = New ReportServicesClient(radyodinamik, gidilecekadres)
 
 
-            sonuc = New Servis_brirador.Sonuc
+            Try
+                sonuc = New Servis_brirador.Sonuc
 
-            sonuc = istemci.Giris(uye)
+                sonuc = istemci.Giris(uye)
+            Finally
+                If istemci.State = CommunicationState.Opened Then
+                    Try
+                        istemci.Close()
+                    Catch
+                        istemci.Abort()
+                    End Try
+                Else
+                    istemci.Abort()
+                End If
+            End Try
 
             ' The message box only informs the user. The result still comes from Basarili alone.
             If If(SharedHolder048.Compare(sonuc.Aciklama, "", EmbeddedData.ReadInt32(193164) <> 0) = EmbeddedData.ReadInt32(193168), 1, 0) = EmbeddedData.ReadInt32(193172) And If(sonuc.Basarili, 1, 0) = EmbeddedData.ReadInt32(193176) Then
