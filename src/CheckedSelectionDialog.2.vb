@@ -198,7 +198,7 @@ Partial NotInheritable Class CheckedSelectionDialog
                             StringTable.GetString(40244)),
                             TypeHolder78.Run(summaryText, StringTable.GetString(35428), StringTable.GetString(19826))),
                             StringTable.GetString(40244)),
-                            listName),
+                            TypeHolder78.Run(listName, StringTable.GetString(35428), StringTable.GetString(19826))),
                             StringTable.GetString(40244)),
                             noteText),
                             StringTable.GetString(40244)),
@@ -221,7 +221,7 @@ Partial NotInheritable Class CheckedSelectionDialog
                             StringTable.GetString(62961)),
                             TypeHolder78.Run(summaryText, StringTable.GetString(35428), StringTable.GetString(19826))),
                             StringTable.GetString(62980)),
-                            listName),
+                            TypeHolder78.Run(listName, StringTable.GetString(35428), StringTable.GetString(19826))),
                             StringTable.GetString(63003)),
                             noteText),
                             StringTable.GetString(63032)),
@@ -239,6 +239,7 @@ Partial NotInheritable Class CheckedSelectionDialog
                 SharedInstanceHolder053.Run(Me, CType(EmbeddedData.ReadInt32(14076), DialogResult))
                 SharedHolder042.Run(Me)
             Catch ex As Exception
+                MessageBoxHelper.ShowMessage(ex.Message, MsgBoxStyle.Critical, SessionSettings.Value)
             End Try
         End If
     End Sub
