@@ -119,6 +119,7 @@ Partial Public NotInheritable Class ChoiceSet
             End If
             Return EmbeddedData.ReadInt32(157984) <> 0
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, SessionSettings.Value)
         End Try
     End Function
 
