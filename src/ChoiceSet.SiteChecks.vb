@@ -280,10 +280,11 @@ Partial Public NotInheritable Class ChoiceSet
             ' so it too is set by stored data.
             _mIsOk = EmbeddedData.ReadInt32(155204) <> 0
         Catch ex As Exception
+            ErrorLog.Write(ex)
         End Try
-        ' An exception caught by the empty Catch also ends up here. Because the assignment
+        ' An exception caught by the Catch, which only logs it, also ends up here. Because the assignment
         ' above is the Try block's last statement, any exception, including one thrown while
-        ' reading that final slot, returns the default False without any message of its own.
+        ' reading that final slot, returns the default False without any message box of its own.
         Return _mIsOk
     End Function
 End Class
