@@ -18,6 +18,7 @@ Partial Public NotInheritable Class ChoiceSet
         Dim u As System.Data.DataTable
         Dim v As Int32
         Dim w As Boolean
+        Dim waitShown As Boolean
         Try
             v = EmbeddedData.ReadInt32(151580)
             _totalRows = EmbeddedData.ReadInt32(151584)
@@ -54,6 +55,7 @@ Partial Public NotInheritable Class ChoiceSet
             ' read at the start.
             If _processedRows < _totalRows Then
                 JuniperHolder.ShowWait(e, ColumnTypeCatalog.FromHandle(UsedTypeFourHandles.TypeHandleOfUsedTypeFour()), EmbeddedData.ReadInt32(151700) <> 0, EmbeddedData.ReadInt32(151704) <> 0, EmbeddedData.ReadInt32(151708) <> 0)
+                waitShown = True
                 ' The same resource 532930 is prepared here and run again after the update, so
                 ' the two calls must stay on either side of RunUpdate.
                 ProtectedInstanceHolder050.Prepare(Sorrel.GetConnection(), ResourceStrings2.GetString2(532930))
@@ -81,9 +83,13 @@ Partial Public NotInheritable Class ChoiceSet
                         DialogHost.EndSession()
                     End If
                 End If
+                waitShown = False
                 SharedHolder5.CloseWait(EmbeddedData.ReadInt32(151756) <> 0)
             End If
         Catch ex As Exception
+            If waitShown Then
+                SharedHolder5.CloseWait(EmbeddedData.ReadInt32(151756) <> 0)
+            End If
             MessageBoxHelper.ShowMessage(NickelHolder.Join(ResourceStrings2.GetString2(533542), InstanceHolder403.Describe(ex)), CType(EmbeddedData.ReadInt32(151760), MsgBoxStyle), SessionSettings.Value)
             Return EmbeddedData.ReadInt32(151764) <> 0
         End Try
