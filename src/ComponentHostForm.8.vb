@@ -99,8 +99,8 @@ Partial Public Class ComponentHostForm
         Dim OdemeEmirleriTakibiOrtak_Form_ As MainForm4
         Dim innerEx As Exception
         Try
-            ' Any failure while reading the id or opening the form stops at the inner Catch. The
-            ' outer handler is not reached for it.
+            ' Any failure while reading the id or opening the form is caught by the inner Catch and
+            ' passed on to the outer handler.
             Try
                 ' Steps 0, 1 and 4 open the form keyed by one grid field, and step 2 opens another
                 ' keyed by a different field. Step 3 and any other value open nothing.
@@ -123,6 +123,7 @@ Partial Public Class ComponentHostForm
                 End Select
 
             Catch innerEx
+                Throw
             End Try
         Catch ex As Exception
             ExceptionReporter.ReportStepActionError(ex, Me, sender, e, DizinIslemID, KazaOdemeEmirleriTakibiOrtak_Form_, OdemeDizinIslemID, OdemeEmirleriTakibiOrtak_Form_, innerEx)
@@ -145,6 +146,7 @@ Partial Public Class ComponentHostForm
                 ZoomLevels.Launch(KazaOdemeEmirleriTakibiOrtak_Form_, TypeHolder53.Invoke(Me))
                 SharedHolder107.Activate(KazaOdemeEmirleriTakibiOrtak_Form_)
             Catch innerEx
+                Throw
             End Try
         Catch ex As Exception
             ExceptionReporter.ReportSingleStepError(ex, Me, sender, e, DizinIslemID, KazaOdemeEmirleriTakibiOrtak_Form_, innerEx)
