@@ -79,7 +79,7 @@ Partial Public NotInheritable Class ConfigurationForm
                 End If
 
                 If (If(SharedHolder048.Invoke(attachmentPath, "", EmbeddedData.ReadInt32(79148) <> 0) = EmbeddedData.ReadInt32(79152), 1, 0) = EmbeddedData.ReadInt32(79156)) Then
-                    quotedPath = TextFormatter.Invoke(ResourceStrings2.GetString2(35428), attachmentPath, ResourceStrings2.GetString2(35428))
+                    quotedPath = TextFormatter.Invoke(ResourceStrings2.GetString2(35428), TypeHolder78.Apply(attachmentPath, ResourceStrings2.GetString2(35428), ResourceStrings2.GetString2(35428) & ResourceStrings2.GetString2(35428)), ResourceStrings2.GetString2(35428))
                 Else
                     quotedPath = ResourceStrings2.GetString2(35431)
                 End If
