@@ -22,6 +22,8 @@ Partial Public NotInheritable Class ConfigurationForm
             ExceptionReporter.HandleItemClickError(y, Me, e, o, q)
             ' Reported, then rethrown so the caller still sees the failure.
             Throw
+        Finally
+            If q IsNot Nothing Then q.Dispose()
         End Try
 
     End Sub
