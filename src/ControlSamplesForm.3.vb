@@ -140,6 +140,7 @@ Partial Public NotInheritable Class ControlSamplesForm
                     InstanceHolder183.Apply(mainGridView, RowHandleHolder.Read(mainGridView))
                 End If
             Catch deleteError
+                MessageBoxHelper.ShowMessage(deleteError.Message, MsgBoxStyle.Critical, SessionSettings.Value)
             End Try
         Catch ex As Exception
             ExceptionReporter.ReportException7(ex, Me, sender, e, stockCode, rowId, affected, readError, deleteError)
