@@ -255,7 +255,7 @@ Partial Public NotInheritable Class ControlSamplesForm
             Me.PhoneNumberTextEdit.Location = New System.Drawing.Point(147, 100)
             Me.PhoneNumberTextEdit.Name = "MemoEdit8"
             Me.PhoneNumberTextEdit.Properties.Mask.EditMask = "(999)000 0000"
-            Me.PhoneNumberTextEdit.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.RegEx
+            Me.PhoneNumberTextEdit.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Simple
             Me.PhoneNumberTextEdit.Size = New System.Drawing.Size(204, 20)
             Me.PhoneNumberTextEdit.TabIndex = 112
             Me.PhoneNumberTextEdit.Visible = EmbeddedData.ReadInt32(11848) <> 0
@@ -300,7 +300,7 @@ Partial Public NotInheritable Class ControlSamplesForm
             Me.SchoolSystemGroupControl.Controls.Add(Me.KysLabel)
             Me.SchoolSystemGroupControl.Controls.Add(Me.WebServiceLabel)
             Me.SchoolSystemGroupControl.Controls.Add(Me.HolidayCountLabel)
-            Me.SchoolSystemGroupControl.Dock = System.Windows.Forms.DockStyle.Top
+            Me.SchoolSystemGroupControl.Dock = System.Windows.Forms.DockStyle.None
             Me.SchoolSystemGroupControl.Location = New System.Drawing.Point(396, 488)
             Me.SchoolSystemGroupControl.Name = "GroupControl8"
             Me.SchoolSystemGroupControl.Size = New System.Drawing.Size(645, 97)
