@@ -14,7 +14,7 @@ Partial Public NotInheritable Class DashboardForm
 
     ''' <summary>
     ''' Opens the detail screen for the focused row unless its status cell matches the excluded
-    ''' value. Any exception is swallowed, so a bad cell leaves the screen as it was.
+    ''' value. Any exception is shown to the user, and a bad cell leaves the screen as it was.
     ''' </summary>
     Private Sub CheckLicense()
         Try
@@ -28,6 +28,7 @@ Partial Public NotInheritable Class DashboardForm
             ZoomLevels.Launch(fDetay, TypeHolder53.GetOwner(Me))
             SharedHolder107.Activate(fDetay)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -56,6 +57,7 @@ Partial Public NotInheritable Class DashboardForm
             If CInt(SharedHolder104.GetResult(mSor)) = EmbeddedData.ReadInt32(70192) Then
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
     Private Sub HandleExportRequest(e As Object, o As EventArgs)
