@@ -151,6 +151,9 @@ Partial Public NotInheritable Class DataEntryForm
                         commandText = Cobalt.Concat(parts)
                         ' Runs only after the first update passed its count check.
                         secondUpdateCount = AppStartup.ExecuteCommand(commandText, CType(EmbeddedData.ReadInt32(85076), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(85080), "", Nothing, "", DefaultOptions.Value)
+                        If secondUpdateCount < EmbeddedData.ReadInt32(85016) Then
+                            MessageBoxHelper.ShowMessage(ResourceStrings2.GetString2(373533), CType(EmbeddedData.ReadInt32(85020), MsgBoxStyle), SessionSettings.Value)
+                        End If
                         Dim reloadResult As Object = PageScraper.LoadGrid(MainGridControl, _columnIndex, _currentRecordId)
                     End If
                 End If
