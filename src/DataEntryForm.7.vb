@@ -12,7 +12,7 @@ Partial Public NotInheritable Class DataEntryForm
     End Sub
 
     Private Sub OnPhotoBrowseClick(sender As Object, e As EventArgs)
-        Dim picker As PhotoPickerForm
+        Dim picker As PhotoPickerForm = Nothing
         Dim photo As Image
         Dim photoPart As String
         Dim result As Integer
@@ -29,9 +29,10 @@ Partial Public NotInheritable Class DataEntryForm
                 separators(EmbeddedData.ReadInt32(85260)) = ChrW(EmbeddedData.ReadInt32(85264))
                 photoPart = InstanceHolder773.Invoke(photoName, separators)(EmbeddedData.ReadInt32(85268))
                 If If(SharedHolder048.Invoke(photoPart, ResourceStrings2.GetString2(9196), EmbeddedData.ReadInt32(85272) <> 0) = EmbeddedData.ReadInt32(85276), 1, 0) = EmbeddedData.ReadInt32(85280) Then
-                    result = AppStartup.ExecuteCommand(SharedHolder432.Invoke(ResourceStrings2.GetString2(376573), photoPart, ResourceStrings2.GetString2(376640), InstanceHolder02.Invoke(_currentRecordId)), ExportContext.AuthCredentials.Connection, "", EmbeddedData.ReadInt32(85284), "", Nothing, "", DefaultOptions.Value)
+                    result = AppStartup.ExecuteCommand(SharedHolder432.Invoke(ResourceStrings2.GetString2(376573), photoPart.Replace("'", "''"), ResourceStrings2.GetString2(376640), InstanceHolder02.Invoke(_currentRecordId)), ExportContext.AuthCredentials.Connection, "", EmbeddedData.ReadInt32(85284), "", Nothing, "", DefaultOptions.Value)
                     If result < EmbeddedData.ReadInt32(85288) Then
                         Dim answer As MsgBoxResult = MessageBoxHelper.ShowMessage(ResourceStrings2.GetString2(376693), CType(EmbeddedData.ReadInt32(85292), MsgBoxStyle), SessionSettings.Value)
+                        SharedHolder075.Invoke(PhotoSlider)
                         Exit Sub
                     End If
                 End If
@@ -51,10 +52,14 @@ Partial Public NotInheritable Class DataEntryForm
                 End If
                 MessageBoxHelper.ShowMessage(ResourceStrings2.GetString2(376738), CType(EmbeddedData.ReadInt32(85328), MsgBoxStyle), SessionSettings.Value)
                 SharedHolder075.Invoke(PhotoSlider)
+            Else
+                SharedHolder075.Invoke(PhotoSlider)
             End If
         Catch ex As Exception
             Dim answer As MsgBoxResult = MessageBoxHelper.ShowMessage(NickelHolder.Invoke(ResourceStrings2.GetString2(376791), InstanceHolder403.Invoke(ex)), CType(EmbeddedData.ReadInt32(85332), MsgBoxStyle), SessionSettings.Value)
             SharedHolder075.Invoke(PhotoSlider)
+        Finally
+            If picker IsNot Nothing Then picker.Dispose()
         End Try
     End Sub
 
@@ -89,6 +94,7 @@ Partial Public NotInheritable Class DataEntryForm
                 Dim answer As MsgBoxResult = MessageBoxHelper.ShowMessage(ResourceStrings2.GetString2(40251), CType(EmbeddedData.ReadInt32(85404), MsgBoxStyle), SessionSettings.Value)
             End If
         Catch ex As Exception
+            Dim answer As MsgBoxResult = MessageBoxHelper.ShowMessage(ResourceStrings2.GetString2(40251), CType(EmbeddedData.ReadInt32(85404), MsgBoxStyle), SessionSettings.Value)
         End Try
     End Sub
 
