@@ -48,6 +48,8 @@ Partial Public NotInheritable Class DataEntryForm
                 InstanceHolder252.LogError(innerEx)
                 lastError = innerEx
                 SharedInstanceHolder121.Reset()
+            Finally
+                If picker IsNot Nothing Then picker.Dispose()
             End Try
         Catch ex As System.Exception
             ' picker, photo and item are still Nothing if the failure came before they were
