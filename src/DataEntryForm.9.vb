@@ -35,6 +35,7 @@ Partial NotInheritable Class DataEntryForm
                 MsgBox(ResourceStrings2.GetString2(40251), CType(EmbeddedData.ReadInt32(85992), MsgBoxStyle), SessionSettings.Value)
             End If
         Catch _Exception As System.Exception
+            MsgBox(_Exception.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -46,6 +47,7 @@ Partial NotInheritable Class DataEntryForm
         _SettingsDialog.ListControl.Enabled = False
 
         Dim _Result As System.Windows.Forms.DialogResult = _SettingsDialog.ShowDialog()
+        _SettingsDialog.Dispose()
     End Sub
     Private Sub HandleShowSimpleDialog(ByVal e As System.Object, ByVal o As System.EventArgs)
         Dim _SettingsDialog As New SettingsDialog
@@ -54,6 +56,7 @@ Partial NotInheritable Class DataEntryForm
         _SettingsDialog.ListControl.Enabled = False
 
         _SettingsDialog.ShowDialog()
+        _SettingsDialog.Dispose()
     End Sub
 
     Private Sub HandleRefreshRequested(ByVal e As System.Object, ByVal o As System.EventArgs)
