@@ -68,7 +68,7 @@ Partial Public NotInheritable Class DataEntryForm2
             Next
         Else
             ControlEnabler.Invoke(cmbCode, EmbeddedData.ReadInt32(75396) <> 0)
-            dtRecord = AppStartup.QueryTable(SharedHolder432.Run(ResourceStrings2.GetString2(359420), _filterText, ResourceStrings2.GetString2(359513), InstanceHolder02.Run(_mode)), CType(EmbeddedData.ReadInt32(75400), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(75404))
+            dtRecord = AppStartup.QueryTable(SharedHolder432.Run(ResourceStrings2.GetString2(359420), If(_filterText, "").Replace("'", "''"), ResourceStrings2.GetString2(359513), InstanceHolder02.Run(_mode)), CType(EmbeddedData.ReadInt32(75400), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(75404))
             ' _ownerName changes only when the row count matches. Otherwise the next line
             ' shows its earlier value.
             If PhotoHolder117.Invoke(SharedInstanceHolder062.Invoke(dtRecord)) = EmbeddedData.ReadInt32(75408) Then _ownerName = PhotoHolder080.Invoke(SingletonHolder32.Invoke(ColumnAccessor.Invoke(SharedInstanceHolder062.Invoke(dtRecord), EmbeddedData.ReadInt32(75412)), ResourceStrings2.GetString2(20632)))
