@@ -85,7 +85,7 @@ Partial Public NotInheritable Class DataEntryForm2
                 DstrAktrm(EmbeddedData.ReadInt32(76220)) = StringTable.GetString2(362723)
                 DstrAktrm(EmbeddedData.ReadInt32(76224)) = InstanceHolder02.ToText(ExportContext.AuthCredentials.Current.UserCode)
                 DstrAktrm(EmbeddedData.ReadInt32(76228)) = StringTable.GetString2(42852)
-                DstrAktrm(EmbeddedData.ReadInt32(76232)) = TypeHolder78.GetText(ReaderHost.GetCurrent(MainView), StringTable.GetString2(35428), "")
+                DstrAktrm(EmbeddedData.ReadInt32(76232)) = CStr(TypeHolder78.GetText(ReaderHost.GetCurrent(MainView), StringTable.GetString2(35428), "")).Replace("'", "''")
                 DstrAktrm(EmbeddedData.ReadInt32(76236)) = StringTable.GetString2(18070)
 
                 itm = AppStartup.ExecuteCommand(Cobalt.Combine(DstrAktrm), CType(EmbeddedData.ReadInt32(76240), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(76244), "", Nothing, "", DefaultOptions.Value)
