@@ -135,6 +135,7 @@ Partial Public NotInheritable Class DataEntryForm3
             ' an exception.
             ProtectedHolder125.SetAllowClose(Me.CloseOptions, CommandKind.AllowClose())
         Catch ex As Exception
+            MessageBoxHelper.ShowMessage(ex.Message, MsgBoxStyle.Critical, SessionSettings.Value)
         End Try
     End Sub
 End Class
