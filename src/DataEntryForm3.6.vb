@@ -105,6 +105,7 @@ Partial Public NotInheritable Class DataEntryForm3
                 End If
             Next
         Catch ex As Exception
+            Throw
         End Try
     End Function
 
