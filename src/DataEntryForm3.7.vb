@@ -4,8 +4,7 @@ Partial Public NotInheritable Class DataEntryForm3
     Inherits XtraForm
 
     ''' <summary>
-    ''' An exception is swallowed; with no Return reached, the function yields False, the Boolean
-    ''' default.
+    ''' An exception is shown to the user and the function returns False.
     ''' </summary>
     Private Function ValidateInputs() As Boolean
         Try
@@ -22,6 +21,8 @@ Partial Public NotInheritable Class DataEntryForm3
             End If
             Return EmbeddedData.ReadInt32(9528) <> 0
         Catch ex As Exception
+            MessageBoxHelper.ShowMessage(ex.Message, MsgBoxStyle.Critical, SessionSettings.Value)
+            Return False
         End Try
     End Function
 
