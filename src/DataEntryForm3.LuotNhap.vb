@@ -107,7 +107,7 @@ Partial Public NotInheritable Class DataEntryForm3
     Private Sub LoadDetailRows(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim tbl As DataTable, Query As String
         Try
-            Query = TextFormatter.Map(ResourceStrings2.GetString2(39852), InstanceHolder02.Map(LightHost.Invoke(KeyEditor)), ResourceStrings2.GetString2(39986))
+            Query = TextFormatter.Map(ResourceStrings2.GetString2(39852), Replace(InstanceHolder02.Map(LightHost.Invoke(KeyEditor)), "'", "''"), ResourceStrings2.GetString2(39986))
             tbl = AppStartup.QueryTable(Query, CType(EmbeddedData.ReadInt32(8712), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(8716))
             InstanceHolder013.Invoke(DetailGridControl, tbl)
         Catch ex As Exception
@@ -132,9 +132,9 @@ Partial Public NotInheritable Class DataEntryForm3
             If InstanceHolder772.Invoke(e) = EmbeddedData.ReadInt32(8764) Then
                 Dim parts As String() = StringArrayFactory.CreateArray(EmbeddedData.ReadInt32(8768))
                 parts(EmbeddedData.ReadInt32(8772)) = ResourceStrings2.GetString2(40112)
-                parts(EmbeddedData.ReadInt32(8776)) = MaSanPham
+                parts(EmbeddedData.ReadInt32(8776)) = Replace(MaSanPham, "'", "''")
                 parts(EmbeddedData.ReadInt32(8780)) = ResourceStrings2.GetString2(40244)
-                parts(EmbeddedData.ReadInt32(8784)) = InstanceHolder02.Map(LightHost.Invoke(KeyEditor))
+                parts(EmbeddedData.ReadInt32(8784)) = Replace(InstanceHolder02.Map(LightHost.Invoke(KeyEditor)), "'", "''")
                 parts(EmbeddedData.ReadInt32(8788)) = ResourceStrings2.GetString2(18070)
                 result = AppStartup.ExecuteCommand(Cobalt.Map(parts), CType(EmbeddedData.ReadInt32(8792), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(8796), "", Nothing, "", DefaultOptions.Value)
                 If result < EmbeddedData.ReadInt32(8800) Then
@@ -152,9 +152,9 @@ Partial Public NotInheritable Class DataEntryForm3
                                     InstanceHolder162.Map(
                                         InstanceHolder162.Map(ResourceStrings2.GetString2(40282), SharedHolder051.Map(PopoverHost.Map(ProtectedInstanceHolder026.Invoke(DetailGridView, ResourceStrings2.GetString2(21693)), EmbeddedData.ReadInt32(8820) <> 0, EmbeddedData.ReadInt32(8824) <> 0), EmbeddedData.ReadInt32(8828), EmbeddedData.ReadInt32(8832))),
                                         ResourceStrings2.GetString2(40351)),
-                                    PhotoHolder080.Invoke(ProtectedInstanceHolder026.Invoke(DetailGridView, ResourceStrings2.GetString2(20632)))),
+                                    Replace(PhotoHolder080.Invoke(ProtectedInstanceHolder026.Invoke(DetailGridView, ResourceStrings2.GetString2(20632))), "'", "''")),
                                 ResourceStrings2.GetString2(40374)),
-                            PhotoHolder080.Invoke(ProtectedInstanceHolder026.Invoke(DetailGridView, ResourceStrings2.GetString2(20649))))),
+                            Replace(PhotoHolder080.Invoke(ProtectedInstanceHolder026.Invoke(DetailGridView, ResourceStrings2.GetString2(20649))), "'", "''"))),
                         CType(EmbeddedData.ReadInt32(8836), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(8840), "", Nothing, "", DefaultOptions.Value)
                     If result < EmbeddedData.ReadInt32(8844) Then
                         MessageBoxHelper.ShowMessage(ResourceStrings2.GetString2(40251), CType(EmbeddedData.ReadInt32(8848), MsgBoxStyle), SessionSettings.Value)
