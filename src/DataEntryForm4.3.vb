@@ -79,6 +79,7 @@ Partial Public NotInheritable Class DataEntryForm4
 
             Catch ex As Exception
                 hata = ex
+                MessageBoxHelper.ShowMessage(ex.Message, MsgBoxStyle.Critical, SessionSettings.Value)
             End Try
         Catch ex As Exception
             ExceptionReporter.ReportError(ex, Me, e, o, donenSatir, gelenSatir, hata)
@@ -96,6 +97,7 @@ Partial Public NotInheritable Class DataEntryForm4
 
             Catch ex As Exception
                 hata = ex
+                MessageBoxHelper.ShowMessage(ex.Message, MsgBoxStyle.Critical, SessionSettings.Value)
             End Try
         Catch ex As Exception
             ExceptionReporter.ReportFailure(ex, Me, e, o, gelenSatir, hata)
@@ -150,6 +152,7 @@ Partial Public NotInheritable Class DataEntryForm4
 
             Catch ex As Exception
                 hata = ex
+                MessageBoxHelper.ShowMessage(ex.Message, MsgBoxStyle.Critical, SessionSettings.Value)
             End Try
         Catch ex As Exception
             Dim degerler As Object() = ObjectArrayFactory.CreateObjectArray(EmbeddedData.ReadInt32(94364))
