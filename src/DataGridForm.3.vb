@@ -64,13 +64,14 @@ Partial Public NotInheritable Class DataGridForm
             End If
             filter = _filterValue
             If SharedHolder048.Compare(filter, ResourceStrings2.GetString2(21693), EmbeddedData.ReadInt32(102324) <> 0) = EmbeddedData.ReadInt32(102328) Then
-                query = TextFormatter.Combine(ResourceStrings2.GetString2(410594), firstValue, ResourceStrings2.GetString2(35428))
+                query = TextFormatter.Combine(ResourceStrings2.GetString2(410594), firstValue.Replace("'", "''"), ResourceStrings2.GetString2(35428))
             ElseIf SharedHolder048.Compare(filter, ResourceStrings2.GetString2(21704), EmbeddedData.ReadInt32(102332) <> 0) = EmbeddedData.ReadInt32(102336) Then
-                query = TextFormatter.Combine(ResourceStrings2.GetString2(410916), secondValue, ResourceStrings2.GetString2(411088))
+                query = TextFormatter.Combine(ResourceStrings2.GetString2(410916), If(secondValue, "").Replace("'", "''"), ResourceStrings2.GetString2(411088))
             End If
             If If(SharedHolder048.Compare(query, "", EmbeddedData.ReadInt32(102340) <> 0) = EmbeddedData.ReadInt32(102344), 1, 0) = EmbeddedData.ReadInt32(102348) Then table = AppStartup.QueryTable(query, CType(EmbeddedData.ReadInt32(102352), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(102356))
             InstanceHolder013.Apply(gridControl1, table)
         Catch ex As Exception
+            MessageBoxHelper.ShowMessage(ex.Message, MsgBoxStyle.Exclamation, SessionSettings.Value)
         End Try
     End Sub
 
@@ -88,11 +89,13 @@ Partial Public NotInheritable Class DataGridForm
     Private Sub OpenDialog(ByVal sender As Object, ByVal e As EventArgs)
         Dim dialog As EditDialog = New EditDialog(gridView1, PhotoHolder102.Read(gridView1), "")
         Dim result As DialogResult = Falcon.Show(dialog)
+        dialog.Dispose()
     End Sub
 
     Private Sub OpenNewDialog(ByVal sender As Object, ByVal e As EventArgs)
         Dim dialog As EditDialog = New EditDialog(gridView1, Nothing, NickelHolder.Combine(SharedInstanceHolder040.Read(Me), _filterValue))
         Dim result As DialogResult = Falcon.Show(dialog)
+        dialog.Dispose()
     End Sub
 
 End Class
