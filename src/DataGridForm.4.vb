@@ -56,6 +56,7 @@ Partial Public NotInheritable Class DataGridForm
             PageScraper.ShowErrorDialog(CInt(MainGridView.GetFocusedRowCellValue(ResourceStrings2.GetString2(20649)).ToString()), isChecked)
             ProcessStartupMode()
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -89,11 +90,13 @@ Partial Public NotInheritable Class DataGridForm
         thirdValue = ResourceStrings2.GetString2(35431)
         Try
             If view.GetFocusedRowCellValue(ResourceStrings2.GetString2(263342)) IsNot DBNull.Value Then
-                firstValue = ResourceStrings2.GetString2(35428) & view.GetFocusedRowCellValue(ResourceStrings2.GetString2(263342)).ToString().Replace(ResourceStrings2.GetString2(35428), "") & ResourceStrings2.GetString2(35428)
+                firstValue = ResourceStrings2.GetString2(35428) & view.GetFocusedRowCellValue(ResourceStrings2.GetString2(263342)).ToString().Replace(ResourceStrings2.GetString2(35428), ResourceStrings2.GetString2(35428) & ResourceStrings2.GetString2(35428)) & ResourceStrings2.GetString2(35428)
             End If
-            If view.GetFocusedRowCellValue(ResourceStrings2.GetString2(30106)) IsNot DBNull.Value Then secondValue = ResourceStrings2.GetString2(35428) & view.GetFocusedRowCellValue(ResourceStrings2.GetString2(30106)).ToString().Replace(ResourceStrings2.GetString2(35428), "") & ResourceStrings2.GetString2(35428)
-            If view.GetFocusedRowCellValue(ResourceStrings2.GetString2(405295)) IsNot DBNull.Value Then thirdValue = ResourceStrings2.GetString2(35428) & view.GetFocusedRowCellValue(ResourceStrings2.GetString2(405295)).ToString().Replace(ResourceStrings2.GetString2(35428), "") & ResourceStrings2.GetString2(35428)
+            If view.GetFocusedRowCellValue(ResourceStrings2.GetString2(30106)) IsNot DBNull.Value Then secondValue = ResourceStrings2.GetString2(35428) & view.GetFocusedRowCellValue(ResourceStrings2.GetString2(30106)).ToString().Replace(ResourceStrings2.GetString2(35428), ResourceStrings2.GetString2(35428) & ResourceStrings2.GetString2(35428)) & ResourceStrings2.GetString2(35428)
+            If view.GetFocusedRowCellValue(ResourceStrings2.GetString2(405295)) IsNot DBNull.Value Then thirdValue = ResourceStrings2.GetString2(35428) & view.GetFocusedRowCellValue(ResourceStrings2.GetString2(405295)).ToString().Replace(ResourceStrings2.GetString2(35428), ResourceStrings2.GetString2(35428) & ResourceStrings2.GetString2(35428)) & ResourceStrings2.GetString2(35428)
         Catch ex As Exception
+            e.Valid = False
+            e.ErrorText = ex.Message
         End Try
 
         If Not e.Valid Then
@@ -118,5 +121,6 @@ Partial Public NotInheritable Class DataGridForm
         If editForm.DialogResult = CType(EmbeddedData.ReadInt32(102572), DialogResult) Then
             ProcessStartupMode()
         End If
+        editForm.Dispose()
     End Sub
 End Class
