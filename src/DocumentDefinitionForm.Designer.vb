@@ -183,7 +183,7 @@ Partial Class DocumentDefinitionForm
         '
         'FourthColumn
         '
-        Me.FourthColumn.Caption = "Onaylayan"
+        Me.FourthColumn.Caption = "Zorunlu"
         Me.FourthColumn.FieldName = "Onaylayan"
         Me.FourthColumn.Name = "FourthColumn"
         Me.FourthColumn.OptionsColumn.ReadOnly = True
