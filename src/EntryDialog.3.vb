@@ -81,6 +81,8 @@ Partial Public NotInheritable Class EntryDialog
             ' entryForm is Nothing here if the constructor threw.
             ErrorReporter.HandleDialogError(ex, Me, sender, e, dt, entryForm)
             Throw
+        Finally
+            If entryForm IsNot Nothing Then entryForm.Dispose()
         End Try
     End Sub
 
@@ -96,6 +98,8 @@ Partial Public NotInheritable Class EntryDialog
         Catch ex As Exception
             ErrorReporter.HandleDialogError(ex, Me, sender, e, dt, entryForm)
             Throw
+        Finally
+            If entryForm IsNot Nothing Then entryForm.Dispose()
         End Try
     End Sub
 
