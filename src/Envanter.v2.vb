@@ -54,6 +54,7 @@ Partial Public NotInheritable Class MainForm2
             End If
 
         Catch ex As Exception
+            Console.WriteLine(Date.Now & " " & ex.ToString())
         End Try
     End Sub
 
