@@ -36,26 +36,30 @@ Public NotInheritable Class ExtraInfoForm
     End Sub 'FILL_GridViewTanimEkBilgiYer
     Private Sub RecordGridView_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RecordGridView.DoubleClick
         Try
-            Dim Dialog As New ControlSamplesForm(CInt(RecordGridView.GetFocusedRowCellValue("ID")), GET_EKBILGI_YER_NAME())
+            Using Dialog As New ControlSamplesForm(CInt(RecordGridView.GetFocusedRowCellValue("ID")), GET_EKBILGI_YER_NAME())
             Dim DialogSonuc As DialogResult = Dialog.ShowDialog()
 
             If Dialog.DialogResult = System.Windows.Forms.DialogResult.OK Then
                 ' Only the ADI cell is updated here, with single quotes removed.
                 RecordGridView.SetFocusedRowCellValue("ADI", Replace(Dialog.NameTextEdit.Text, "'", ""))
             End If
+            End Using
         Catch ex As Exception
+            MsgBox(ex.Message, 16)
         End Try
     End Sub
     Private Sub NewButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewButton.Click
         Try
-            Dim Dialog As New ControlSamplesForm(0, GET_EKBILGI_YER_NAME())
+            Using Dialog As New ControlSamplesForm(0, GET_EKBILGI_YER_NAME())
             Dim DialogSonuc As DialogResult = Dialog.ShowDialog()
 
             If Dialog.DialogResult = System.Windows.Forms.DialogResult.OK Then
                 ' A new row is not in the bound table, so the whole grid is reloaded.
                 FILL_GridViewTanimEkBilgiYer()
             End If
+            End Using
         Catch ex As Exception
+            MsgBox(ex.Message, 16)
         End Try
     End Sub
     Private Function GET_EKBILGI_YER_NAME() As String
@@ -129,6 +133,7 @@ Public NotInheritable Class ExtraInfoForm
             End If
             '##############################################################################################
         Catch ex As Exception
+            MsgBox(ex.Message, 16)
         End Try
     End Sub 'DeleteMenuItem_Click
     Private Sub LocationCombo_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles LocationCombo.SelectedIndexChanged
