@@ -50,6 +50,8 @@ Partial Public NotInheritable Class GridEditForm
                 MessageBoxHelper.ShowMessage(StringTable.GetString2(40251), CType(EmbeddedData.ReadInt32(112196), MsgBoxStyle), SessionSettings.Value)
             End If
         Catch ex As Exception
+            e.Valid = False
+            e.ErrorText = ex.Message
         End Try
     End Sub
 
@@ -62,8 +64,10 @@ Partial Public NotInheritable Class GridEditForm
             If SlotHolder110.Apply(ProtectedInstanceHolder026.Execute(RecordsView, StringTable.GetString2(20649)), EmbeddedData.ReadInt32(112212), EmbeddedData.ReadInt32(112216) <> 0) Then
                 Ayarlari_Kaydet = New PersonnelEditForm(InstanceHolder70.Convert2(ProtectedInstanceHolder026.Execute(RecordsView, StringTable.GetString2(20649))), EmbeddedData.ReadInt32(112220) <> 0)
                 Falcon.Execute(Ayarlari_Kaydet)
+                Ayarlari_Kaydet.Dispose()
             End If
         Catch ex As Exception
+            MessageBoxHelper.ShowMessage(ex.Message, MsgBoxStyle.Critical, SessionSettings.Value)
         End Try
     End Sub
 
@@ -71,6 +75,7 @@ Partial Public NotInheritable Class GridEditForm
         Try
             PageScraper.ShowErrorDialog(InstanceHolder402.Apply(PhotoHolder080.Execute(ProtectedInstanceHolder026.Execute(RecordsView, StringTable.GetString2(20649)))), EmbeddedData.ReadInt32(112224) <> 0)
         Catch ex As Exception
+            MessageBoxHelper.ShowMessage(ex.Message, MsgBoxStyle.Critical, SessionSettings.Value)
         End Try
     End Sub
 
