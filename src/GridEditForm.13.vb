@@ -38,6 +38,7 @@ Partial Public NotInheritable Class GridEditForm
                 SharedHolder107.Activate(yeniHesapHareket)
             End If
         Catch ex As Exception
+            MessageBoxHelper.ShowMessage(ex.Message, MsgBoxStyle.Critical, SessionSettings.Value)
         End Try
     End Sub
 
@@ -76,6 +77,7 @@ Partial Public NotInheritable Class GridEditForm
                     End If
 
                 Catch ex As Exception
+                    MessageBoxHelper.ShowMessage(ex.Message, MsgBoxStyle.Critical, SessionSettings.Value)
                 End Try
 
             End If
@@ -102,6 +104,7 @@ Partial Public NotInheritable Class GridEditForm
                     End If
 
                 Catch ex As Exception
+                    MessageBoxHelper.ShowMessage(ex.Message, MsgBoxStyle.Critical, SessionSettings.Value)
                 End Try
 
 
@@ -126,6 +129,7 @@ Partial Public NotInheritable Class GridEditForm
                         End If
                     End If
                 Catch ex As Exception
+                    MessageBoxHelper.ShowMessage(ex.Message, MsgBoxStyle.Critical, SessionSettings.Value)
                 End Try
 
             End If
@@ -154,6 +158,7 @@ Partial Public NotInheritable Class GridEditForm
                     End If
 
                 Catch ex As Exception
+                    MessageBoxHelper.ShowMessage(ex.Message, MsgBoxStyle.Critical, SessionSettings.Value)
                 End Try
 
             End If
