@@ -51,7 +51,7 @@ Partial Public NotInheritable Class GridEditForm
     End Sub
     ''' <summary>
     ''' Fields left as DBNull count as zero. The event is cancelled for the first column only when
-    ''' the second field is above zero.
+    ''' the second field is above zero, or holds a value while the fields cannot be read as numbers.
     ''' </summary>
     Private Sub HandleFormClosingValidation(sender As Object, e As CancelEventArgs)
         Dim t As Decimal
@@ -82,6 +82,9 @@ Partial Public NotInheritable Class GridEditForm
                 End If
             End If
         Catch ex As Exception
+            If GridView1.FocusedColumn Is Nothing OrElse GridView1.FocusedColumn.FieldName = ResourceStrings2.GetString2(48433) AndAlso GridView1.GetFocusedRowCellValue(ResourceStrings2.GetString2(341815)) IsNot Nothing Then
+                e.Cancel = True
+            End If
         End Try
     End Sub
     ''' <summary>
