@@ -58,7 +58,7 @@ Partial Public NotInheritable Class GridEditForm
         End Try
     End Sub
     Private Sub OnShowSelectDialog(ByVal sender As Object, ByVal e As EventArgs)
-        Dim noteForm As NoteEditForm
+        Dim noteForm As NoteEditForm = Nothing
         Try
             noteForm = New NoteEditForm(EmbeddedData.ReadInt32(113176), _recordId)
             Dim result As DialogResult = Falcon.Invoke(noteForm)
@@ -67,10 +67,12 @@ Partial Public NotInheritable Class GridEditForm
             End If
         Catch ex As Exception
             Throw
+        Finally
+            If noteForm IsNot Nothing Then noteForm.Dispose()
         End Try
     End Sub
     Private Sub OnConfirmDelete(ByVal sender As Object, ByVal e As EventArgs)
-        Dim configForm As ConfigurationForm
+        Dim configForm As ConfigurationForm = Nothing
         Try
             configForm = New ConfigurationForm(InstanceHolder70.Convert2(ProtectedInstanceHolder026.Invoke(GridView6, StringTable.GetString(20649))), EmbeddedData.ReadInt32(113184))
             Falcon.Invoke(configForm)
@@ -78,10 +80,13 @@ Partial Public NotInheritable Class GridEditForm
                 PageScraper.LoadRecords(GridControl3, _recordId)
             End If
         Catch ex As Exception
+            Throw
+        Finally
+            If configForm IsNot Nothing Then configForm.Dispose()
         End Try
     End Sub
     Private Sub OnProcessDialogResult(ByVal sender As Object, ByVal e As EventArgs)
-        Dim noteForm As NoteEditForm
+        Dim noteForm As NoteEditForm = Nothing
         Try
             Dim rowId As Integer = InstanceHolder70.Convert2(ProtectedInstanceHolder026.Invoke(GridView7, StringTable.GetString(20649)))
             noteForm = New NoteEditForm(rowId, EmbeddedData.ReadInt32(113196))
@@ -93,10 +98,13 @@ Partial Public NotInheritable Class GridEditForm
                 InstanceHolder183.Invoke(GridView7, FocusedRowReader.Invoke(GridView7))
             End If
         Catch ex As Exception
+            Throw
+        Finally
+            If noteForm IsNot Nothing Then noteForm.Dispose()
         End Try
     End Sub
     Private Sub OnShowInfoDialog(ByVal sender As Object, ByVal e As EventArgs)
-        Dim configForm As ConfigurationForm
+        Dim configForm As ConfigurationForm = Nothing
         Try
             configForm = New ConfigurationForm(EmbeddedData.ReadInt32(113208), _recordId)
             Dim result As DialogResult = Falcon.Invoke(configForm)
@@ -105,10 +113,12 @@ Partial Public NotInheritable Class GridEditForm
             End If
         Catch ex As Exception
             Throw
+        Finally
+            If configForm IsNot Nothing Then configForm.Dispose()
         End Try
     End Sub
     Private Sub OnShowInputDialog(ByVal sender As Object, ByVal e As EventArgs)
-        Dim entryForm As DataEntryForm2
+        Dim entryForm As DataEntryForm2 = Nothing
         Try
             entryForm = New DataEntryForm2(InstanceHolder70.Convert2(ProtectedInstanceHolder026.Invoke(GridView8, StringTable.GetString(20649))), "", EmbeddedData.ReadInt32(113216), EmbeddedData.ReadInt32(113220), "", DateTime.MinValue)
             Falcon.Invoke(entryForm)
@@ -116,10 +126,13 @@ Partial Public NotInheritable Class GridEditForm
                 PageScraper.LoadGridHeaders(GridControl4, _recordId)
             End If
         Catch ex As Exception
+            Throw
+        Finally
+            If entryForm IsNot Nothing Then entryForm.Dispose()
         End Try
     End Sub
     Private Sub OnShowPromptDialog(ByVal sender As Object, ByVal e As EventArgs)
-        Dim entryForm As DataEntryForm2
+        Dim entryForm As DataEntryForm2 = Nothing
         Try
             entryForm = New DataEntryForm2(EmbeddedData.ReadInt32(113232), "", _recordId, EmbeddedData.ReadInt32(113236), "", DateTime.MinValue)
             Dim result As DialogResult = Falcon.Invoke(entryForm)
@@ -127,12 +140,15 @@ Partial Public NotInheritable Class GridEditForm
                 Dim loaded As Object = PageScraper.LoadGridHeaders(GridControl4, _recordId)
             End If
         Catch ex As Exception
+            Throw
+        Finally
+            If entryForm IsNot Nothing Then entryForm.Dispose()
         End Try
     End Sub
     Private Sub OnOpenFile(ByVal sender As Object, ByVal e As EventArgs)
         Dim button As SimpleButton
-        Dim entryForm As DataEntryForm
-        Dim importForm As ImageImportForm
+        Dim entryForm As DataEntryForm = Nothing
+        Dim importForm As ImageImportForm = Nothing
         Try
             button = SimpleButtonCaster.[TryCast](sender)
             Dim buttonText As String = SharedInstanceHolder040.Invoke(button)
@@ -147,14 +163,17 @@ Partial Public NotInheritable Class GridEditForm
             End If
         Catch ex As Exception
             Throw
+        Finally
+            If entryForm IsNot Nothing Then entryForm.Dispose()
+            If importForm IsNot Nothing Then importForm.Dispose()
         End Try
     End Sub
     Private Sub OnLoadImage(ByVal sender As Object, ByVal e As EventArgs)
         Dim i As Integer
         Dim fileName As String
-        Dim picker As PhotoPickerForm
-        Dim img As Image
-        Dim entryForm As DataEntryForm
+        Dim picker As PhotoPickerForm = Nothing
+        Dim img As Image = Nothing
+        Dim entryForm As DataEntryForm = Nothing
         Try
             fileName = StringSlicer.Invoke(PhotoHolder080.Invoke(ProtectedInstanceHolder026.Invoke(GridView9, StringTable.GetString(85702))), EmbeddedData.ReadInt32(113284), EmbeddedData.ReadInt32(113288))
             i = InstanceHolder402.Invoke(TypeHolder78.Invoke(PhotoHolder080.Invoke(ProtectedInstanceHolder026.Invoke(GridView9, StringTable.GetString(85702))), fileName, ""))
@@ -171,6 +190,11 @@ Partial Public NotInheritable Class GridEditForm
                 End If
             End If
         Catch ex As Exception
+            Throw
+        Finally
+            If picker IsNot Nothing Then picker.Dispose()
+            If img IsNot Nothing Then img.Dispose()
+            If entryForm IsNot Nothing Then entryForm.Dispose()
         End Try
     End Sub
 #End Region
