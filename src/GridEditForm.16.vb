@@ -5,7 +5,7 @@ Partial Public NotInheritable Class GridEditForm
 
     ''' <summary>
     ''' Shows the row's stored photo when the column check passes, and otherwise opens image import.
-    ''' Any exception is swallowed, so a failure leaves the grid as it was.
+    ''' Any exception is shown to the user, and a failure leaves the grid as it was.
     ''' </summary>
     Private Sub ShowImageClick(sender As Object, e As EventArgs)
         Try
@@ -17,12 +17,15 @@ Partial Public NotInheritable Class GridEditForm
                 Dim photoForm As PhotoPickerForm = New PhotoPickerForm(photo, EmbeddedData.ReadInt32(113344) <> 0)
                 ProtectedHolder125.SetAllowClose(photoForm.ImageBox, EmbeddedData.ReadInt32(113348) <> 0)
                 Falcon.Invoke(photoForm)
+                photoForm.Dispose()
+                If photo IsNot Nothing Then photo.Dispose()
             Else
                 Dim importForm As ImageImportForm = New ImageImportForm(recordNo, EmbeddedData.ReadInt32(113352))
                 Falcon.Invoke(importForm)
                 ' The import form's result is read twice and tested against two values. Either
                 ' match triggers the reload.
                 result = SharedHolder104.Invoke(importForm) = EmbeddedData.ReadInt32(113356) Or SharedHolder104.Invoke(importForm) = EmbeddedData.ReadInt32(113360)
+                importForm.Dispose()
                 If result Then
                     ' The grid is reloaded only on the import branch, after the import window call
                     ' returns.
@@ -30,12 +33,14 @@ Partial Public NotInheritable Class GridEditForm
                 End If
             End If
         Catch ex As Exception
+            MessageBoxHelper.ShowMessage(ex.Message, MsgBoxStyle.Critical, SessionSettings.Value)
         End Try
     End Sub
 
     Private Sub OpenRecordClick(sender As Object, e As EventArgs)
         Dim reportForm As SampleReportForm = New SampleReportForm(EmbeddedData.ReadInt32(113372), _recordId)
         Falcon.Invoke(reportForm)
+        reportForm.Dispose()
         ' The detail grid is reloaded after the report window call returns.
         PageScraper.LoadRecords(DetailGridControl, _recordId, EmbeddedData.ReadInt32(113376))
     End Sub
@@ -49,20 +54,24 @@ Partial Public NotInheritable Class GridEditForm
                     Dim entryId As Integer = InstanceHolder70.Convert2(ProtectedInstanceHolder026.Invoke(DetailGridView, StringTable.GetString(184710)))
                     Dim entryForm As DataEntryForm = New DataEntryForm(entryId, EmbeddedData.ReadInt32(113392))
                     Falcon.Invoke(entryForm)
+                    entryForm.Dispose()
                     ' Returning here skips the report window and the detail reload below.
                     Exit Sub
                 End If
             End If
             Dim reportForm As SampleReportForm = New SampleReportForm(InstanceHolder70.Convert2(ProtectedInstanceHolder026.Invoke(DetailGridView, StringTable.GetString(20649))), _recordId)
             Falcon.Invoke(reportForm)
+            reportForm.Dispose()
             PageScraper.LoadRecords(DetailGridControl, _recordId, EmbeddedData.ReadInt32(113396))
         Catch ex As Exception
+            MessageBoxHelper.ShowMessage(ex.Message, MsgBoxStyle.Critical, SessionSettings.Value)
         End Try
     End Sub
 
     Private Sub AlertClick(sender As Object, e As AlertClickEventArgs)
         Dim noteForm As NoteEditForm = New NoteEditForm(InstanceHolder70.Convert2(InstanceHolder703.Invoke(SlotHolder093.Invoke(e))), EmbeddedData.ReadInt32(113400))
         Falcon.Invoke(noteForm)
+        noteForm.Dispose()
     End Sub
 
     ''' <summary>
