@@ -127,7 +127,7 @@ Partial Public NotInheritable Class GridEditForm
                 End Select
             End If
         Catch ex As Exception
-
+            Throw
         End Try
     End Sub
 
