@@ -18,7 +18,7 @@ Partial Public NotInheritable Class GridEditForm
             If TypeOf item Is EditorRow Then
                 Dim rp As RowProperties = TryCast(item.Properties, RowProperties)
                 If rp IsNot Nothing Then
-                    If rp.Value = True Then
+                    If TypeOf rp.Value Is Boolean AndAlso CBool(rp.Value) Then
                         Dim caption As String = rp.Caption
                         ' Captions must match exactly, including case and the Turkish dotted İ;
                         ' rows with any other caption are skipped.
