@@ -37,6 +37,7 @@ Partial Public NotInheritable Class GridForm
                 SharedHolder107.Activate(detailForm)
             End If
         Catch ex As Exception
+            MessageBoxHelper.ShowMessage(ex.Message, MsgBoxStyle.Critical, SessionSettings.Value)
         End Try
     End Sub
 
