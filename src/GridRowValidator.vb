@@ -62,6 +62,7 @@ Public NotInheritable Class GridRowValidator
             End If
 
         Catch ex As Exception
+            Return ex.Message
         End Try
 
 
@@ -168,6 +169,7 @@ Public NotInheritable Class GridRowValidator
             End If
 
         Catch ex As Exception
+            Return ex.Message
         End Try
 
         If SharedHolder048.Compare(str555, "", EmbeddedData.ReadInt32(196468) <> 0) = EmbeddedData.ReadInt32(196472) Then
@@ -278,6 +280,7 @@ Public NotInheritable Class GridRowValidator
             End If
 
         Catch ex As Exception
+            Return ex.Message
         End Try
 
         If SharedHolder732.Compare(dec_tong_solydinh_gao, Decimal.Zero) = EmbeddedData.ReadInt32(196620) And SharedHolder732.Compare(dec_tong_soquyetdinh_gao, Decimal.Zero) = EmbeddedData.ReadInt32(196624) And SharedHolder732.Compare(dec_tong_soquyetdinh123456, Decimal.Zero) = EmbeddedData.ReadInt32(196628) And SharedHolder048.Compare(str_sothutuhang, "", EmbeddedData.ReadInt32(196632) <> 0) = EmbeddedData.ReadInt32(196636) And int_dem = EmbeddedData.ReadInt32(196640) Then
@@ -371,6 +374,7 @@ Public NotInheritable Class GridRowValidator
             End If
 
         Catch ex As Exception
+            Return ex.Message
         End Try
 
 
@@ -448,9 +452,9 @@ Public NotInheritable Class GridRowValidator
         End Try
 
         ngayQuyetDinh = TextFormatter.Concat(ResourceStrings2.GetString2(35428), CommandKind.FormatDate(SharedHolder021.ToDate(ProtectedInstanceHolder026.GetCellValue(gridView, ResourceStrings2.GetString2(20593))), ResourceStrings2.GetString2(19945)), ResourceStrings2.GetString2(35428))
-        soQuyetDinh = DefaultHolder55.ToStr(InstanceHolder162.Concat(InstanceHolder162.Concat(ResourceStrings2.GetString2(35428), ProtectedInstanceHolder026.GetCellValue(gridView, ResourceStrings2.GetString2(20632))), ResourceStrings2.GetString2(35428)))
-        noiDung = TypeHolder78.Replace(PhotoHolder080.ToText(ProtectedInstanceHolder026.GetCellValue(gridView, ResourceStrings2.GetString2(321294))), ResourceStrings2.GetString2(36914), ResourceStrings2.GetString2(48356))
-        nam = DefaultHolder55.ToStr(InstanceHolder162.Concat(InstanceHolder162.Concat(ResourceStrings2.GetString2(35428), ProtectedInstanceHolder026.GetCellValue(gridView, ResourceStrings2.GetString2(322578))), ResourceStrings2.GetString2(35428)))
+        soQuyetDinh = DefaultHolder55.ToStr(InstanceHolder162.Concat(InstanceHolder162.Concat(ResourceStrings2.GetString2(35428), TypeHolder78.Replace(DefaultHolder55.ToStr(InstanceHolder162.Concat(ProtectedInstanceHolder026.GetCellValue(gridView, ResourceStrings2.GetString2(20632)), "")), ResourceStrings2.GetString2(35428), "")), ResourceStrings2.GetString2(35428)))
+        noiDung = TypeHolder78.Replace(TypeHolder78.Replace(PhotoHolder080.ToText(ProtectedInstanceHolder026.GetCellValue(gridView, ResourceStrings2.GetString2(321294))), ResourceStrings2.GetString2(36914), ResourceStrings2.GetString2(48356)), ResourceStrings2.GetString2(35428), "")
+        nam = DefaultHolder55.ToStr(InstanceHolder162.Concat(InstanceHolder162.Concat(ResourceStrings2.GetString2(35428), TypeHolder78.Replace(DefaultHolder55.ToStr(InstanceHolder162.Concat(ProtectedInstanceHolder026.GetCellValue(gridView, ResourceStrings2.GetString2(322578)), "")), ResourceStrings2.GetString2(35428), "")), ResourceStrings2.GetString2(35428)))
 
         If InstanceHolder772.GetRowHandle(args) = EmbeddedData.ReadInt32(197136) Then
             Dim str_text() As String = StringArrayFactory.CreateArray(EmbeddedData.ReadInt32(197140))
@@ -516,7 +520,7 @@ Public NotInheritable Class GridRowValidator
         Try
 
             If If(ProtectedInstanceHolder026.GetCellValue(gridView, ResourceStrings2.GetString2(367785)) Is DBNull.Value, 1, 0) = EmbeddedData.ReadInt32(197328) Then
-                nam = TypeHolder78.Replace(PhotoHolder080.ToText(ProtectedInstanceHolder026.GetCellValue(gridView, ResourceStrings2.GetString2(367785))), ResourceStrings2.GetString2(36914), ResourceStrings2.GetString2(48356))
+                nam = TypeHolder78.Replace(TypeHolder78.Replace(PhotoHolder080.ToText(ProtectedInstanceHolder026.GetCellValue(gridView, ResourceStrings2.GetString2(367785))), ResourceStrings2.GetString2(36914), ResourceStrings2.GetString2(48356)), ResourceStrings2.GetString2(35428), "")
             End If
             If If(ProtectedInstanceHolder026.GetCellValue(gridView, ResourceStrings2.GetString2(20632)) Is DBNull.Value, 1, 0) = EmbeddedData.ReadInt32(197332) Then
                 str_sothutuhang = TypeHolder78.Replace(PhotoHolder080.ToText(ProtectedInstanceHolder026.GetCellValue(gridView, ResourceStrings2.GetString2(20632))), ResourceStrings2.GetString2(35428), "")
@@ -612,6 +616,8 @@ Public NotInheritable Class GridRowValidator
             End Select
 
         Catch ex As Exception
+            MessageBoxHelper.ShowMessage(ex.Message, CType(EmbeddedData.ReadInt32(197632), MsgBoxStyle), SessionSettings.Value)
+            Return Nothing
         End Try
         sophanbontohop = InstanceHolder70.Convert2(ProtectedInstanceHolder026.GetCellValue(gridView, ResourceStrings2.GetString2(20649)))
         Dim str_text() As String = StringArrayFactory.CreateArray(EmbeddedData.ReadInt32(197512))
