@@ -28,6 +28,7 @@ Partial Public NotInheritable Class ImageImportForm
         If SharedHolder048.Execute(Secilen, StringTable.GetString2(369734), EmbeddedData.ReadInt32(88556) <> 0) = EmbeddedData.ReadInt32(88560) Then
             PlaceForm = New ProductionPlaceForm(CType(EmbeddedData.ReadInt32(88564), PageScraper.ResponseKind))
             PlaceForm.ShowDialog()
+            PlaceForm.Dispose()
             ' ShowDialog is modal, so the task list is reloaded only after the place dialog has
             ' closed and picks up any changes made there.
             LoadTaskRows()
