@@ -45,7 +45,7 @@ Partial NotInheritable Class ImageImportForm
                         Dim strsplit() As Char = CharArrayFactory.CreateChars(EmbeddedData.ReadInt32(89000))
                         strsplit(EmbeddedData.ReadInt32(89004)) = ChrW(EmbeddedData.ReadInt32(89008))
                         maNguoiDungText = InstanceHolder773.Run(maNguoiDungText, strsplit)(EmbeddedData.ReadInt32(89012))
-                        maNguoiDung = maNguoiDungText
+                        maNguoiDung = TypeHolder78.Run(maNguoiDungText, StringTable.GetString(35428), "")
                     End If
                 End If
             Next
@@ -112,6 +112,7 @@ Partial NotInheritable Class ImageImportForm
             SiteNoteSync.RunStartupChecks(Me, Me._recordId, CBool(EmbeddedData.ReadInt32(89276)))
             Return CBool(EmbeddedData.ReadInt32(89280))
         Catch ex As Exception
+            MessageBoxHelper.ShowMessage(ex.Message, MsgBoxStyle.Critical, SessionSettings.Value)
             Return CBool(EmbeddedData.ReadInt32(89284))
         End Try
     End Function
