@@ -26,6 +26,7 @@ Partial Public NotInheritable Class ImageImportForm
             Gb_Nakit.Visible = EmbeddedData.ReadInt32(89388) <> 0
             _defaultValue = EmbeddedData.ReadInt32(89392)
         End If
+        searchForm.Dispose()
     End Sub
 
     Private Sub ImportImage(sender As Object, e As EventArgs)
@@ -54,6 +55,9 @@ Partial Public NotInheritable Class ImageImportForm
                 End If
             End If
         Catch ex As Exception
+            MessageBoxHelper.ShowMessage(ex.Message, MsgBoxStyle.Critical, SessionSettings.Value)
+        Finally
+            If pickerForm IsNot Nothing Then pickerForm.Dispose()
         End Try
     End Sub
 
