@@ -119,11 +119,12 @@ Partial Public NotInheritable Class ImportForm
             Return EmbeddedData.ReadInt32(31792) <> 0
 
         Catch ex As Exception
+            Dim msr As MsgBoxResult = MessageBoxHelper.ShowMessage(ex.Message, MsgBoxStyle.Critical, SessionSettings.Value)
+        Finally
+            ' This runs on every path: a normal finish, an early return and an exception, after
+            ' which the function ends without a Return and yields False.
+            ProtectedHolder125.SetAllowClose(importProgress, EmbeddedData.ReadInt32(31796) <> 0)
         End Try
-
-        ' This runs only after an exception. Every other path returns earlier, so a normal finish
-        ' never reaches it. The function then ends without a Return and yields False.
-        ProtectedHolder125.SetAllowClose(importProgress, EmbeddedData.ReadInt32(31796) <> 0)
 
     End Function
 
