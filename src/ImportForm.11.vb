@@ -42,13 +42,16 @@ Partial Public NotInheritable Class ImportForm
                             End If
                         End If
                     Catch fileEx As Exception
+                        MessageBoxHelper.ShowMessage(NickelHolder.Concat(filePath, ": " & fileEx.Message), MsgBoxStyle.Critical, SessionSettings.Value)
                     End Try
                 End If
             Next
             Return EmbeddedData.ReadInt32(31952) <> 0
         Catch ex As Exception
+            MessageBoxHelper.ShowMessage(ex.Message, MsgBoxStyle.Critical, SessionSettings.Value)
+        Finally
+            ProtectedHolder125.SetAllowClose(progressBar, EmbeddedData.ReadInt32(31956) <> 0)
         End Try
-        ProtectedHolder125.SetAllowClose(progressBar, EmbeddedData.ReadInt32(31956) <> 0)
         Return False
     End Function
 
@@ -83,8 +86,10 @@ Partial Public NotInheritable Class ImportForm
             Next
             Return EmbeddedData.ReadInt32(32100) <> 0
         Catch ex As Exception
+            MessageBoxHelper.ShowMessage(ex.Message, MsgBoxStyle.Critical, SessionSettings.Value)
+        Finally
+            ProtectedHolder125.SetAllowClose(progressBar, EmbeddedData.ReadInt32(32104) <> 0)
         End Try
-        ProtectedHolder125.SetAllowClose(progressBar, EmbeddedData.ReadInt32(32104) <> 0)
         Return False
     End Function
 
@@ -117,6 +122,7 @@ Partial Public NotInheritable Class ImportForm
             Next
             Return EmbeddedData.ReadInt32(32180) <> 0
         Catch ex As Exception
+            MessageBoxHelper.ShowMessage(ex.Message, MsgBoxStyle.Critical, SessionSettings.Value)
         End Try
         ProtectedHolder125.SetAllowClose(progressBar, EmbeddedData.ReadInt32(32184) <> 0)
         Return False
