@@ -146,6 +146,8 @@ Partial Public NotInheritable Class ImportForm
             ExceptionReporter.Report(ex, state)
             ' Rethrowing after the report lets the caller still see the failure.
             Throw
+        Finally
+            If connectionForm IsNot Nothing Then connectionForm.Dispose()
         End Try
     End Sub
 
