@@ -64,14 +64,16 @@ Partial Public NotInheritable Class ImportForm
                 Next
             ElseIf currentStep = checkStepLabel.Text Then
                 connectionStatusLabel.Font = New Font(connectionStatusLabel.Font, CType(EmbeddedData.ReadInt32(29520), FontStyle))
+                _isReady = False
+                _errorMessage = ""
+                _databaseName = ""
                 table = AppStartup.QueryTable(StringTable.GetString2(136794), CType(EmbeddedData.ReadInt32(29524), AccessFlags.DbConnection), "", EmbeddedData.ReadInt32(29528))
                 If table.Rows.Count = EmbeddedData.ReadInt32(29532) Then
-                    ' The DBNull checks guard the reads. Where a value is skipped, the field keeps
-                    ' what it held from an earlier visit.
+                    ' The DBNull checks guard the reads. Where a value is skipped, the field stays
+                    ' empty.
                     If (table.Rows(EmbeddedData.ReadInt32(29536))(StringTable.GetString2(136978)) Is DBNull.Value) = (EmbeddedData.ReadInt32(29540) <> 0) Then _errorMessage = table.Rows(EmbeddedData.ReadInt32(29544))(StringTable.GetString2(136978))
                     If (table.Rows(EmbeddedData.ReadInt32(29548))(StringTable.GetString2(137013)) Is DBNull.Value) = (EmbeddedData.ReadInt32(29552) <> 0) Then _databaseName = table.Rows(EmbeddedData.ReadInt32(29556))(StringTable.GetString2(137013))
-                    ' _isReady is only ever set here, never cleared, so a value from an earlier
-                    ' pass carries over.
+                    ' _isReady is cleared at the start of this step and set here.
                     If (_errorMessage = "") = (EmbeddedData.ReadInt32(29568) <> 0) And (_databaseName = "") = (EmbeddedData.ReadInt32(29580) <> 0) Then _isReady = EmbeddedData.ReadInt32(29584) <> 0
                     If _isReady Then
                         ' CDate on DBNull would throw, so a missing timestamp is handled first.
@@ -94,7 +96,7 @@ Partial Public NotInheritable Class ImportForm
                 End If
                 checkTitleLabel.Font = New Font(checkTitleLabel.Font, CType(EmbeddedData.ReadInt32(29636), FontStyle))
                 connectionStatusLabel.Font = New Font(connectionStatusLabel.Font, CType(EmbeddedData.ReadInt32(29640), FontStyle))
-                connectionStatusPicture.Image = AppResources.checkbox_16x16
+                If _isReady Then connectionStatusPicture.Image = AppResources.checkbox_16x16
                 versionStatusPicture.Visible = EmbeddedData.ReadInt32(29644) <> 0
                 versionStatusPicture.Image = AppResources.checkbox_16x16
                 versionStatusPicture.Visible = EmbeddedData.ReadInt32(29648) <> 0
@@ -136,9 +138,8 @@ Partial Public NotInheritable Class ImportForm
                     ' succeeds.
                     If SiteNoteSync.DeleteCompanySites(_errorMessage, _databaseName) Then
                         affected = AppStartup.ExecuteCommand(StringTable.GetString2(139499), CType(EmbeddedData.ReadInt32(29792), AccessFlags.DbConnection), "", EmbeddedData.ReadInt32(29796), "", Nothing, "", DefaultOptions.Value)
-                        ' affected keeps only this second command's count, because the first count
-                        ' is overwritten.
-                        affected = AppStartup.ExecuteCommand(StringTable.GetString2(139713), CType(EmbeddedData.ReadInt32(29800), AccessFlags.DbConnection), "", EmbeddedData.ReadInt32(29804), "", Nothing, "", DefaultOptions.Value)
+                        ' affected keeps the lower of the two commands' counts.
+                        affected = Math.Min(affected, AppStartup.ExecuteCommand(StringTable.GetString2(139713), CType(EmbeddedData.ReadInt32(29800), AccessFlags.DbConnection), "", EmbeddedData.ReadInt32(29804), "", Nothing, "", DefaultOptions.Value))
                     Else
                         ' Both failure paths show the same message and leave the step without
                         ' validating.
