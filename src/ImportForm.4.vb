@@ -8,8 +8,8 @@ Partial Public NotInheritable Class ImportForm
 #End Region
 
     ''' <summary>
-    ''' Any exception is swallowed by the empty Catch, so the method returns False instead of
-    ''' propagating it.
+    ''' Any exception is shown in a message and the method returns False, which the caller
+    ''' reports as a failed step.
     ''' </summary>
     Private Function CheckUpdateStatus() As Boolean
         Dim connectionText As String
@@ -50,7 +50,7 @@ Partial Public NotInheritable Class ImportForm
             End If
             Return EmbeddedData.ReadInt32(29984) <> 0
         Catch ex As Exception
-
+            MessageBoxHelper.ShowMessage(ex.Message, MsgBoxStyle.Critical, SessionSettings.Value)
         End Try
         Return False
     End Function
