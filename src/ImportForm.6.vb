@@ -39,6 +39,8 @@ Partial Public NotInheritable Class ImportForm
                 kodu = DefaultHolder55.ToSafeString(ProtectedInstanceHolder026.GetFocusedValue(recordGridView, StringTable.GetString2(21345)))
                 recordId = InstanceHolder70.Convert2(ProtectedInstanceHolder026.GetFocusedValue(recordGridView, StringTable.GetString2(141565)))
                 If CInt(MessageBoxHelper.ShowMessage(InstanceHolder162.Concat(InstanceHolder162.Concat(InstanceHolder162.Concat(InstanceHolder162.Concat(InstanceHolder162.Concat(InstanceHolder162.Concat(StringTable.GetString2(141582), ObjectReader.ReadValue(modeRadioGroup)), StringTable.GetString2(141655)), selectedCode), StringTable.GetString2(141704)), kodu), StringTable.GetString2(141777)), CType(EmbeddedData.ReadInt32(30208), MsgBoxStyle), SessionSettings.Value)) = EmbeddedData.ReadInt32(30212) Then Exit Sub
+                kodu = kodu.Replace("'", "''")
+                selectedCode = selectedCode.Replace("'", "''")
                 If PopoverHost.Matches(ObjectReader.ReadValue(modeRadioGroup), StringTable.GetString2(130095), EmbeddedData.ReadInt32(30216) <> 0) Then
                     parts = StringArrayFactory.CreateArray(EmbeddedData.ReadInt32(30220))
                     parts(EmbeddedData.ReadInt32(30224)) = StringTable.GetString2(141866)
