@@ -112,8 +112,10 @@ Partial Public NotInheritable Class ImportForm
 
             Return EmbeddedData.ReadInt32(31512) <> 0
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, SessionSettings.Value)
+        Finally
+            loadProgressBar.Visible = EmbeddedData.ReadInt32(31516) <> 0
         End Try
-        loadProgressBar.Visible = EmbeddedData.ReadInt32(31516) <> 0
     End Function
 
 End Class
