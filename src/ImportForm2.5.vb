@@ -16,7 +16,7 @@ Partial Public NotInheritable Class ImportForm2
     ''' <summary>
     ''' Looks up the visit for the current record. If the row count matches the expected count, it
     ''' inserts a visit and shows the active image. Otherwise it shows the passive image and writes
-    ''' a note. Any exception ends the function returning False, the default Boolean value.
+    ''' a note. Any exception is passed on to the caller.
     ''' </summary>
     Private Function TrySave() As Boolean
         AppendNote(StringTable.GetString2(456083))
@@ -57,6 +57,7 @@ Partial Public NotInheritable Class ImportForm2
             Return PhotoHolder046.GetValue()
 
         Catch ex As Exception
+            Throw
         End Try
 
     End Function
@@ -87,6 +88,7 @@ Partial Public NotInheritable Class ImportForm2
             End With
 
         Catch ex As Exception
+            MessageBoxHelper.ShowMessage(ex.Message, MsgBoxStyle.Critical, SessionSettings.Value)
         End Try
     End Sub
 
