@@ -11,7 +11,7 @@ Partial Public NotInheritable Class MainForm
             ' If the database returns no rows, the video list comes from SiteNoteSync instead.
             ' Video buttons go in first and the three fixed buttons follow them.
             Dim dt As DataTable = AppStartup.QueryTable(StringTable.GetString(22882), CType(EmbeddedData.ReadInt32(3744), AccessFlags.DbConnection), "", EmbeddedData.ReadInt32(3748))
-            If dt.Rows.Count = 0 Then
+            If IsNothing(dt) OrElse dt.Rows.Count = 0 Then
 
                 dt = SiteNoteSync.LoadVideoTable()
             End If
@@ -23,14 +23,13 @@ Partial Public NotInheritable Class MainForm
                     Call AddRibbonButton(RibbonPageMain, dt.Rows(i)(StringTable.GetString(22989)).ToString(), dt.Rows(i)(StringTable.GetString(21270)).ToString(), dt.Rows(i)(StringTable.GetString(23002)).ToString(), dt.Rows(i)(StringTable.GetString(17442)).ToString(), AppResources.videocontent_32x32)
                 Next
             End If
-            Call AddRibbonButton(RibbonPageMain, StringTable.GetString(5081), StringTable.GetString(16189), Application.StartupPath & StringTable.GetString(21903), StringTable.GetString(23013), AppResources.windows_32x32)
-            Call AddRibbonButton(RibbonPageMain, StringTable.GetString(23086), StringTable.GetString(16189), StringTable.GetString(23141), StringTable.GetString(23158), AppResources.refreshpivottable_32x32)
-
-            Call AddRibbonButton(RibbonPageMain, StringTable.GetString(23344), StringTable.GetString(16189), StringTable.GetString(23385), StringTable.GetString(23404), AppResources.send_32x32)
-
         Catch ex As Exception
-
+            Debug.WriteLine(ex.ToString())
         End Try
+        Call AddRibbonButton(RibbonPageMain, StringTable.GetString(5081), StringTable.GetString(16189), Application.StartupPath & StringTable.GetString(21903), StringTable.GetString(23013), AppResources.windows_32x32)
+        Call AddRibbonButton(RibbonPageMain, StringTable.GetString(23086), StringTable.GetString(16189), StringTable.GetString(23141), StringTable.GetString(23158), AppResources.refreshpivottable_32x32)
+
+        Call AddRibbonButton(RibbonPageMain, StringTable.GetString(23344), StringTable.GetString(16189), StringTable.GetString(23385), StringTable.GetString(23404), AppResources.send_32x32)
     End Sub
 
     Private Sub OnRibbonItemClick(sender As Object, e As ItemClickEventArgs)
@@ -44,8 +43,9 @@ Partial Public NotInheritable Class MainForm
             Call ClearPageGroups(RibbonPageMain)
             Call LoadData()
         ElseIf yada = StringTable.GetString(23385) Then
-            Dim settings As New SettingsDialog
-            settings.ShowDialog()
+            Using settings As New SettingsDialog
+                settings.ShowDialog()
+            End Using
         ElseIf yada Like StringTable.GetString(23554) Then
             If File.Exists(yada) Then
                 Dim h = Shell(yada, CType(EmbeddedData.ReadInt32(3792), AppWinStyle), EmbeddedData.ReadInt32(3796) <> 0, EmbeddedData.ReadInt32(3800))
