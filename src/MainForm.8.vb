@@ -148,10 +148,11 @@ Partial Public NotInheritable Class MainForm
 
     Private Sub LaunchExternalApp()
         Try
-            ' Any exception from the launch is swallowed, so if the external program is missing or
-            ' fails to start, the menu item silently does nothing.
+            ' Any exception from the launch is shown to the user, so if the external program is
+            ' missing or fails to start, the menu item reports an error.
             Dim Sonuc As Integer = NumberFormats.Call(TextFormatter.Call(InstanceHolder0432.Call(), ResourceStrings2.GetString2(21564), ProtectedInstanceHolder078.Invoke(ExternalAppPathItem)), CType(EmbeddedData.ReadInt32(3096), AppWinStyle), EmbeddedData.ReadInt32(3100) <> 0, EmbeddedData.ReadInt32(3104))
         Catch ex As Exception
+            MessageBoxHelper.ShowMessage(ex.Message, MsgBoxStyle.Critical, SessionSettings.Value)
         End Try
     End Sub
 
