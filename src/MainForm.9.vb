@@ -105,6 +105,7 @@ Partial Public NotInheritable Class MainForm
                 ' values.
                 NumberFormats.RunProgram(NickelHolder.Combine(InstanceHolder0432.GetDirectory(), ResourceStrings2.GetString2(21903)), CType(EmbeddedData.ReadInt32(3140), AppWinStyle), EmbeddedData.ReadInt32(3144) <> 0, EmbeddedData.ReadInt32(3148))
             Catch ex
+                Throw
             End Try
 
         Catch outerEx As Exception
@@ -134,6 +135,8 @@ Partial Public NotInheritable Class MainForm
         Dim ex As Exception = Nothing
         Try
             Try
+                ' Clearing the editor below raises this handler again with an empty value.
+                If Convert.ToString(ProtectedInstanceHolder007.GetValue(StartupEditor)) = "" Then Exit Sub
                 ' The group ID is read from StartupEditor's current value before any dialog opens.
                 AyarGrupID = InstanceHolder70.Convert2(ProtectedInstanceHolder007.GetValue(StartupEditor))
                 Ayarlar = CType(EmbeddedData.ReadInt32(3160), PageScraper.CellStatus)
@@ -142,6 +145,7 @@ Partial Public NotInheritable Class MainForm
                 ' the inner catch skips this line and the typed value stays in place.
                 TextSetter.SetText(StartupEditor, "")
             Catch ex
+                Throw
             End Try
         Catch outerEx As Exception
             ErrorReporter.HandleEventError(outerEx, Me, e, o, Ayarlar, AyarGrupID, ex)
@@ -173,6 +177,7 @@ Partial Public NotInheritable Class MainForm
                     SharedHolder107.Activate(dddasd)
                 End If
             Catch ex
+                Throw
             End Try
 
         Catch outerEx As Exception
