@@ -64,6 +64,7 @@ Partial Public NotInheritable Class MainForm3
         ' SelectedLabel.
         frm = New EditDialog(GV, PhotoHolder102.GetValue(GV), "")
         DialogService.ShowDialog(frm, Me)
+        frm.Dispose()
 
     End Sub
     Private Sub OnEditClick(sender As Object, e As EventArgs)
@@ -74,7 +75,9 @@ Partial Public NotInheritable Class MainForm3
             SharedInstanceHolder035.Hide(gridContextMenu)
             frm = New EditDialog(GV, Nothing, SelectedLabel)
             Dim res As DialogResult = DialogService.ShowDialog(frm, Me)
+            frm.Dispose()
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -165,6 +168,7 @@ Partial Public NotInheritable Class MainForm3
             ZoomLevels.Launch(frm, TypeHolder53.GetOwner(Me))
             SharedHolder107.Activate(frm)
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 End Class
