@@ -22,8 +22,8 @@ Partial Public NotInheritable Class MainForm3
         Dim lookupTable As DataTable
         Dim queryTable As DataTable
 
-        ' Any exception in this block is caught and discarded. A failure in one panel therefore
-        ' ends the whole refresh without a message. Panels after the failing one keep their old
+        ' Any exception in this block is caught and its message is shown. A failure in one panel
+        ' therefore ends the whole refresh. Panels after the failing one keep their old
         ' data and their old text.
         Try
             view = GridViewCastHelper.Cast(FilterChains.GetMainView(mainGrid))
@@ -199,6 +199,7 @@ Partial Public NotInheritable Class MainForm3
                 End If
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
