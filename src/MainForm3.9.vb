@@ -27,7 +27,7 @@ Partial Public NotInheritable Class MainForm3
     End Sub
 
     Private Sub OnDockPanelVisibilityChanged(sender As Object, e As DockPanelEventArgs)
-        AccordionControl.Width = CInt(Me.Width - 2)
+        AccordionControl.Width = CInt(If(DocDonHang.Visibility = DockVisibility.Visible, Me.Width - DocDonHang.Width - 2, Me.Width - 2))
     End Sub
 
     Private Sub OnDockPanelSizeChanged(sender As Object, e As DockPanelEventArgs)
