@@ -44,7 +44,7 @@ Partial Public NotInheritable Class MainForm4
 
             sql = DefaultHolder55.ToText(DecimalBoxer.Concat(sql, InstanceHolder162.Join(InstanceHolder162.Join(SharedHolder051.Map(If(SharedHolder048.Compare(sql, "", EmbeddedData.ReadInt32(64920) <> 0) = EmbeddedData.ReadInt32(64924), 1, 0) = EmbeddedData.ReadInt32(64928), StringTable.GetString(36914), ""), StringTable.GetString(335957)),
                     SharedHolder051.Map(If(SharedHolder048.Compare(ReaderHost.GetValue(textEdit1), "", EmbeddedData.ReadInt32(64932) <> 0) = EmbeddedData.ReadInt32(64936), 1, 0) = EmbeddedData.ReadInt32(64940),
-                        TextFormatter.Format(StringTable.GetString(35428), TypeHolder78.Replace(ReaderHost.GetValue(textEdit1), StringTable.GetString(36914), StringTable.GetString(48356)), StringTable.GetString(35428)), StringTable.GetString(35431)))))
+                        TextFormatter.Format(StringTable.GetString(35428), TypeHolder78.Replace(TypeHolder78.Replace(ReaderHost.GetValue(textEdit1), StringTable.GetString(35428), ""), StringTable.GetString(36914), StringTable.GetString(48356)), StringTable.GetString(35428)), StringTable.GetString(35431)))))
 
             sql = DefaultHolder55.ToText(DecimalBoxer.Concat(sql, InstanceHolder162.Join(InstanceHolder162.Join(SharedHolder051.Map(If(SharedHolder048.Compare(sql, "", EmbeddedData.ReadInt32(64944) <> 0) = EmbeddedData.ReadInt32(64948), 1, 0) = EmbeddedData.ReadInt32(64952), StringTable.GetString(36914), ""), StringTable.GetString(335982)),
                     SharedHolder051.Map(If(SharedHolder048.Compare(ReaderHost.GetValue(textEdit2), "", EmbeddedData.ReadInt32(64956) <> 0) = EmbeddedData.ReadInt32(64960), 1, 0) = EmbeddedData.ReadInt32(64964),
