@@ -20,6 +20,7 @@ Partial Public NotInheritable Class MainForm4
             ZoomLevels.Launch(frm, TypeHolder53.Invoke(Me))
             SharedHolder107.Activate(frm)
         Catch ex As Exception
+            MessageBoxHelper.ShowMessage(ex.Message, MsgBoxStyle.Critical, SessionSettings.Value)
         End Try
 
     End Sub
@@ -89,7 +90,11 @@ Partial Public NotInheritable Class MainForm4
                 If If(QuartzHolder.Invoke(ObjectIdentityProvider.Invoke(InstanceHolder742.Invoke(e))), 1, 0) = EmbeddedData.ReadInt32(65172) Then
                     If -If(CUInt(If(Dynamo.Invoke(e), 1, 0)) > CUInt(EmbeddedData.ReadInt32(65176)), 1, 0) > EmbeddedData.ReadDouble(65180) Then
                         Dim answer As MsgBoxResult = MessageBoxHelper.ShowMessage(StringTable.GetString2(336615), CType(EmbeddedData.ReadInt32(65188), MsgBoxStyle), SessionSettings.Value)
-                        PermissionSets.Invoke(e, EmbeddedData.ReadInt32(65192) <> 0)
+                        If answer <> MsgBoxResult.Yes AndAlso answer <> MsgBoxResult.Ok Then
+                            PermissionSets.Invoke(e, EmbeddedData.ReadInt32(65192) <> 0)
+                            e.Valid = False
+                            Exit Sub
+                        End If
                     End If
                 End If
                 WO_PARAMETERS = StringArrayFactory.CreateArray(EmbeddedData.ReadInt32(65196))
@@ -117,7 +122,8 @@ Partial Public NotInheritable Class MainForm4
 
             End If
         Catch ex As Exception
-
+            e.Valid = False
+            e.ErrorText = ex.Message
         End Try
     End Sub
 
