@@ -130,7 +130,7 @@ Partial Public NotInheritable Class MainForm4
                 ' both payment controls are left as they were.
                 t = PhotoHolder117.GetCount(SharedInstanceHolder062.GetRows(r)) = EmbeddedData.ReadInt32(65912)
                 If t Then
-                    _limit = InstanceHolder402.Convert(PhotoHolder080.GetValue(SingletonHolder32.GetItem(ColumnAccessor.GetRow(SharedInstanceHolder062.GetRows(q), EmbeddedData.ReadInt32(65916)), StringTable.GetString(20649))))
+                    _limit = InstanceHolder402.Convert(PhotoHolder080.GetValue(SingletonHolder32.GetItem(ColumnAccessor.GetRow(SharedInstanceHolder062.GetRows(r), EmbeddedData.ReadInt32(65916)), StringTable.GetString(20649))))
                     ProtectedHolder125.SetAllowClose(PaymentEdit, DocumentFormatEnum.IsAllowed(CType(EmbeddedData.ReadInt32(65920), DocumentFormatEnum.ButtonKind), CType(EmbeddedData.ReadInt32(65924), DocumentFormatEnum.IconKind)))
                     ' PaymentCheck gets its setting from a stored value alone, with no
                     ' permission check.
