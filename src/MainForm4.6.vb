@@ -41,6 +41,7 @@ Partial Public NotInheritable Class MainForm4
             End If
 
         Catch ex As Exception
+            MessageBoxHelper.ShowMessage(ex.Message, MsgBoxStyle.Critical, SessionSettings.Value)
         End Try
 
     End Sub
@@ -63,6 +64,7 @@ Partial Public NotInheritable Class MainForm4
         If SharedHolder104.c10979748b38de911641157d6c7fb43f4(dialog) = EmbeddedData.ReadInt32(66032) Then
             ReloadData()
         End If
+        dialog.Dispose()
 
     End Sub
 
@@ -95,7 +97,9 @@ Partial Public NotInheritable Class MainForm4
             If SharedHolder104.c10979748b38de911641157d6c7fb43f4(dialog) = EmbeddedData.ReadInt32(66072) Or SharedHolder104.c10979748b38de911641157d6c7fb43f4(dialog) = EmbeddedData.ReadInt32(66076) Then
                 ReloadData()
             End If
+            dialog.Dispose()
         Catch ex As Exception
+            MessageBoxHelper.ShowMessage(ex.Message, MsgBoxStyle.Critical, SessionSettings.Value)
         End Try
 
     End Sub
@@ -149,8 +153,8 @@ Partial Public NotInheritable Class MainForm4
 
     ''' <summary>
     ''' Runs after every cell change in the totalled column, every row deletion and some row-object
-    ''' changes, so each edit rewrites the stored total. Any exception is swallowed, so a failed
-    ''' save leaves no message.
+    ''' changes, so each edit rewrites the stored total. Any exception is shown to the user in a
+    ''' message.
     ''' </summary>
     Private Sub ExportSummaryReport()
 
@@ -166,7 +170,7 @@ Partial Public NotInheritable Class MainForm4
             total = SharedHolder812.c8a1ec3a5ce87197b4fd0b30211f1ec4e(InstanceHolder124.c10979748b38de911641157d6c7fb43f4(SharedInstanceHolder147.c10979748b38de911641157d6c7fb43f4(SharedHolder068.c10979748b38de911641157d6c7fb43f4(ColumnCollectionGetter.c10979748b38de911641157d6c7fb43f4(c1fe0bb7bb01f3a136de149538e608f4b), ResourceStrings2.GetString2(321294)))))
 
             ' The array size and the six indices are read separately. If they disagree, the
-            ' assignments throw, the catch swallows it, and nothing is saved.
+            ' assignments throw, the catch reports it, and nothing is saved.
             Dim parts As String() = StringArrayFactory.CreateArray(EmbeddedData.ReadInt32(66108))
             parts(EmbeddedData.ReadInt32(66112)) = ResourceStrings2.GetString2(341237)
             ' The total is formatted here before it is put into the command text. The record id
@@ -189,6 +193,7 @@ Partial Public NotInheritable Class MainForm4
             HelpHost.c10979748b38de911641157d6c7fb43f4(cb45562f655c98c060b3eb38471d40eb0, c1ccc0448d64966de376df6f41638c31a, EmbeddedData.ReadInt32(66152), total)
 
         Catch ex As Exception
+            MessageBoxHelper.ShowMessage(ex.Message, MsgBoxStyle.Critical, SessionSettings.Value)
         End Try
 
     End Sub
