@@ -75,6 +75,7 @@ Partial Public NotInheritable Class MainForm4
                 ProtectedHolder125.SetAllowClose(EditButton, ExportContext.IsAllowed(CType(EmbeddedData.ReadInt32(66200), ExportContext.ButtonKind), CType(EmbeddedData.ReadInt32(66204), ExportContext.IconKind)))
                 _limit = EmbeddedData.ReadInt32(66208)
             End If
+            entryForm.Dispose()
         Catch ex As Exception
             ' entryForm is Nothing here if the constructor itself threw.
             ErrorReporter.HandleItemClickError(ex, Me, e, o, entryForm)
@@ -101,6 +102,7 @@ Partial Public NotInheritable Class MainForm4
                 ProtectedHolder125.SetAllowClose(EditButton, EmbeddedData.ReadInt32(66220) <> 0)
                 ProtectedHolder125.SetAllowClose(AddButton, ExportContext.IsAllowed(CType(EmbeddedData.ReadInt32(66224), ExportContext.ButtonKind), CType(EmbeddedData.ReadInt32(66228), ExportContext.IconKind)))
             End If
+            entryForm.Dispose()
         Catch ex As Exception
             ErrorReporter.HandleItemClickError(ex, Me, e, o, entryForm)
             Throw
