@@ -56,6 +56,8 @@ Public NotInheritable Class NoteEditForm
                     ShowOnOpenCheck.Checked = CBool(noteTable.Rows(EmbeddedData.ReadInt32(77408))(ResourceStrings2.GetString2(364507)))
                 End If
             Catch ex As Exception
+                SaveButton.Enabled = False
+                MsgBox(ex.Message, MsgBoxStyle.Critical)
             End Try
         End If
     End Sub
