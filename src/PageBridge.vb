@@ -376,17 +376,17 @@ Public NotInheritable Class PageBridge
                                 ' The header line goes first. Each session line after it carries
                                 ' ApplicationNo twice, the session's Timestamp twice, and
                                 ' bilgi.Kind as text.
-                                satirlar(sira) = TextFormatter.Join(StringTable.GetString(479890), bilgi.ApplicationNo, StringTable.GetString(35428))
+                                satirlar(sira) = TextFormatter.Join(StringTable.GetString(479890), TypeHolder78.Replace(bilgi.ApplicationNo, StringTable.GetString(35428), ""), StringTable.GetString(35428))
                                 For Each oturum In oturumlar
                                     sira = sira + EmbeddedData.ReadInt32(136488)
                                     alan = SharedHolder58.ToDecimal(oturum.Title)
                                     Dim parcalar As String() = StringArrayFactory.CreateArray(EmbeddedData.ReadInt32(136492))
                                     parcalar(EmbeddedData.ReadInt32(136496)) = StringTable.GetString(479995)
-                                    parcalar(EmbeddedData.ReadInt32(136500)) = bilgi.ApplicationNo
+                                    parcalar(EmbeddedData.ReadInt32(136500)) = TypeHolder78.Replace(bilgi.ApplicationNo, StringTable.GetString(35428), "")
                                     parcalar(EmbeddedData.ReadInt32(136504)) = StringTable.GetString(480135)
                                     parcalar(EmbeddedData.ReadInt32(136508)) = IdFormatter.Format(oturum.Timestamp)
                                     parcalar(EmbeddedData.ReadInt32(136512)) = StringTable.GetString(480162)
-                                    parcalar(EmbeddedData.ReadInt32(136516)) = bilgi.ApplicationNo
+                                    parcalar(EmbeddedData.ReadInt32(136516)) = TypeHolder78.Replace(bilgi.ApplicationNo, StringTable.GetString(35428), "")
                                     parcalar(EmbeddedData.ReadInt32(136520)) = StringTable.GetString(62809)
                                     parcalar(EmbeddedData.ReadInt32(136524)) = IdFormatter.Format(oturum.Timestamp)
                                     parcalar(EmbeddedData.ReadInt32(136528)) = StringTable.GetString(36914)
