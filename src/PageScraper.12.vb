@@ -80,9 +80,9 @@ Partial Public NotInheritable Class PageScraper
                 ' the failure path and the log entry.
                 Dim _IsShow As Integer = AppStartup.ExecuteCommand("", CType(EmbeddedData.ReadInt32(206780), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(206784), "", Nothing, ResourceStrings2.GetString2(792053), _Size)
                 If _IsShow < EmbeddedData.ReadInt32(206788) Then
-                    ' The failure record carries the current user's credentials and the whole
+                    ' The failure record carries the current user's name and the whole
                     ' row array.
-                    CommandKind.ReportFailure(ResourceStrings2.GetString2(792076), ResourceStrings2.GetString2(792145), ExportContext.AuthCredentials.UserName, ExportContext.AuthCredentials.Password, _Size, ErrorHolder.Error)
+                    CommandKind.ReportFailure(ResourceStrings2.GetString2(792076), ResourceStrings2.GetString2(792145), ExportContext.AuthCredentials.UserName, "", _Size, ErrorHolder.Error)
                     ShowBalloonTip(ResourceStrings2.GetString2(790739), ResourceStrings2.GetString2(790780), CType(EmbeddedData.ReadInt32(206792), ToolTipIcon), EmbeddedData.ReadInt32(206796), Nothing, ErrorNotificationHolder.ErrorNotification)
                 Else
                     ' The logged item is taken from a fixed position in itemList, not from the
