@@ -52,6 +52,18 @@ Partial Public NotInheritable Class PageScraper
             'Başlangıç Tarihi
             BASLANGIC_TARIHI = Vortex.ToDate(TypeHolder78.Replace(TypeHolder106.Trim(SharedInstanceHolder069.GetInnerText(System.Linq.Enumerable.ElementAtOrDefault(Of HtmlAgilityPack.HtmlNode)(GlowEffects.GetChildren(System.Linq.Enumerable.ElementAtOrDefault(Of HtmlAgilityPack.HtmlNode)(element, EmbeddedData.ReadInt32(206916)), ResourceStrings2.GetString2(478946)), EmbeddedData.ReadInt32(206920)))), ResourceStrings2.GetString2(35428), ""))
 
+            ETSO = TypeHolder78.Replace(ETSO, "'", "''")
+            ETBO = TypeHolder78.Replace(ETBO, "'", "''")
+            KRL_KOD = TypeHolder78.Replace(KRL_KOD, "'", "''")
+            BDV_TUTAR = TypeHolder78.Replace(BDV_TUTAR, "'", "''")
+            TEVKIFATLI_KDV_TUTAR = TypeHolder78.Replace(TEVKIFATLI_KDV_TUTAR, "'", "''")
+            TEVKIFATLI_KDV_MATRAH = TypeHolder78.Replace(TEVKIFATLI_KDV_MATRAH, "'", "''")
+            TEVKIFATLI_KDV_ORAN = TypeHolder78.Replace(TEVKIFATLI_KDV_ORAN, "'", "''")
+            OIV_PESIN_TUTAR = TypeHolder78.Replace(OIV_PESIN_TUTAR, "'", "''")
+            OIV_PESIN_ORAN = TypeHolder78.Replace(OIV_PESIN_ORAN, "'", "''")
+            OIV_TUTAR = TypeHolder78.Replace(OIV_TUTAR, "'", "''")
+            OIV_ORAN = TypeHolder78.Replace(OIV_ORAN, "'", "''")
+
             Dim params As String()
 
             params = StringArrayFactory.CreateArray(EmbeddedData.ReadInt32(206924))
