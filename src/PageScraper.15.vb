@@ -49,8 +49,8 @@ Partial Public NotInheritable Class PageScraper
                     If Not rows(y).InnerText.Trim = "" Then
                         ' Two row layouts are tried. First the sequence is read from a cell
                         ' counted back from the end. If that fails, it is read from a fixed
-                        ' cell, and firstCell moves to match. If both fail, a fallback
-                        ' sequence is used.
+                        ' cell, and firstCell moves to match. If both fail, the row is
+                        ' skipped.
                         Try
                             cellCount = rows(y).Elements(ResourceStrings2.GetString2(478946)).Count
                             sequence = CInt(rows(y).Elements(ResourceStrings2.GetString2(478946))(cellCount - EmbeddedData.ReadInt32(207968)).InnerText.Trim)
@@ -61,6 +61,7 @@ Partial Public NotInheritable Class PageScraper
                                 firstCell = EmbeddedData.ReadInt32(207980)
                             Catch ex2 As Exception
                                 sequence = EmbeddedData.ReadInt32(207984)
+                                Throw
                             End Try
                         End Try
 
