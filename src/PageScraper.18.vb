@@ -1,8 +1,7 @@
 Partial Public NotInheritable Class PageScraper
     ''' <summary>
     ''' Returns the first category whose keyword test matches, so branch and test order is
-    ''' significant. Any exception is swallowed and the function ends without a Return, which yields
-    ''' Nothing, the enum's zero value.
+    ''' significant. Any exception is passed on to the caller.
     ''' </summary>
     Public Shared Function Classify(ByVal e As String, Optional ByVal o As String = "") As Category
         Try
@@ -59,6 +58,7 @@ Partial Public NotInheritable Class PageScraper
             ' Reached only when normalized e matches none of the branch keywords.
             Return CType(EmbeddedData.ReadInt32(210988), Category)
         Catch ex As Exception
+            Throw
         End Try
     End Function
 End Class
