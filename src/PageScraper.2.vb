@@ -19,32 +19,32 @@ Partial Public NotInheritable Class PageScraper
             satirIndexi = EmbeddedData.ReadInt32(201232)
 
             grid(satirIndexi) = ResourceStrings2.GetString2(776644) & e.YibfNo & ResourceStrings2.GetString2(361012) & ResourceStrings2.GetString2(776759) & ResourceStrings2.GetString2(776772) & ResourceStrings2.GetString2(777350) &
-                e.Durum & ResourceStrings2.GetString2(40244) & e.YapiSahibi & ResourceStrings2.GetString2(40244) & e.YapiSahibiAdres & ResourceStrings2.GetString2(40244) &
-                e.Muteahhit & ResourceStrings2.GetString2(40244) & e.Pafta & ResourceStrings2.GetString2(40244) & e.Mahalle & ResourceStrings2.GetString2(40244) &
+                SqlMetniKacir(e.Durum) & ResourceStrings2.GetString2(40244) & SqlMetniKacir(e.YapiSahibi) & ResourceStrings2.GetString2(40244) & SqlMetniKacir(e.YapiSahibiAdres) & ResourceStrings2.GetString2(40244) &
+                SqlMetniKacir(e.Muteahhit) & ResourceStrings2.GetString2(40244) & SqlMetniKacir(e.Pafta) & ResourceStrings2.GetString2(40244) & SqlMetniKacir(e.Mahalle) & ResourceStrings2.GetString2(40244) &
                 e.InsaatAlani.ToString().Replace(ResourceStrings2.GetString2(36914), ResourceStrings2.GetString2(48356)) & ResourceStrings2.GetString2(40244) &
                 e.KismiAlan.ToString().Replace(ResourceStrings2.GetString2(36914), ResourceStrings2.GetString2(48356)) & ResourceStrings2.GetString2(40244) &
-                e.RuhsatNo & ResourceStrings2.GetString2(62809) & ResourceStrings2.GetString2(35428) & e.TasiyiciSistem & ResourceStrings2.GetString2(40244) &
+                SqlMetniKacir(e.RuhsatNo) & ResourceStrings2.GetString2(62809) & ResourceStrings2.GetString2(35428) & SqlMetniKacir(e.TasiyiciSistem) & ResourceStrings2.GetString2(40244) &
                 e.Sozlesmesuresi.ToString().Replace(ResourceStrings2.GetString2(36914), ResourceStrings2.GetString2(48356)) & ResourceStrings2.GetString2(40244) &
                 e.DenetimOraniSozlesme.ToString().Replace(ResourceStrings2.GetString2(36914), ResourceStrings2.GetString2(48356)) & ResourceStrings2.GetString2(40244) &
                 e.DenetimOraniGuncel.ToString().Replace(ResourceStrings2.GetString2(36914), ResourceStrings2.GetString2(48356)) & ResourceStrings2.GetString2(40244) &
                 e.BirimFiyat.ToString().Replace(ResourceStrings2.GetString2(36914), ResourceStrings2.GetString2(48356)) & ResourceStrings2.GetString2(40244) &
                 e.YibfNo & ResourceStrings2.GetString2(62809) &
                 IIf(e.AnaYibf > EmbeddedData.ReadInt32(201236), ResourceStrings2.GetString2(35428) & e.AnaYibf & ResourceStrings2.GetString2(35428), ResourceStrings2.GetString2(35431)) &
-                ResourceStrings2.GetString2(42852) & e.RuhsatBilgileri & ResourceStrings2.GetString2(40244) & e.SantiyeSefi & ResourceStrings2.GetString2(40244) &
-                e.YapiSinifi & ResourceStrings2.GetString2(40244) & e.Idare.Replace(ResourceStrings2.GetString2(35428), "") &
+                ResourceStrings2.GetString2(42852) & SqlMetniKacir(e.RuhsatBilgileri) & ResourceStrings2.GetString2(40244) & SqlMetniKacir(e.SantiyeSefi) & ResourceStrings2.GetString2(40244) &
+                SqlMetniKacir(e.YapiSinifi) & ResourceStrings2.GetString2(40244) & e.Idare.Replace(ResourceStrings2.GetString2(35428), "") &
                 ResourceStrings2.GetString2(777369) & ResourceStrings2.GetString2(490544) & ResourceStrings2.GetString2(777376) & ResourceStrings2.GetString2(776759) & ResourceStrings2.GetString2(777387) &
                 IIf(e.AnaYibf > EmbeddedData.ReadInt32(201240), ResourceStrings2.GetString2(35428) & e.AnaYibf & ResourceStrings2.GetString2(35428), ResourceStrings2.GetString2(35431)) &
-                ResourceStrings2.GetString2(777468) & e.Durum & ResourceStrings2.GetString2(764787) & e.Idare.Replace(ResourceStrings2.GetString2(35428), "") &
-                ResourceStrings2.GetString2(777485) & e.YapiSahibi & ResourceStrings2.GetString2(777518) & e.YapiSahibiAdres & ResourceStrings2.GetString2(777563) &
-                e.Muteahhit & ResourceStrings2.GetString2(777594) & e.Pafta & ResourceStrings2.GetString2(777617) & e.Mahalle & ResourceStrings2.GetString2(777644) &
+                ResourceStrings2.GetString2(777468) & SqlMetniKacir(e.Durum) & ResourceStrings2.GetString2(764787) & e.Idare.Replace(ResourceStrings2.GetString2(35428), "") &
+                ResourceStrings2.GetString2(777485) & SqlMetniKacir(e.YapiSahibi) & ResourceStrings2.GetString2(777518) & SqlMetniKacir(e.YapiSahibiAdres) & ResourceStrings2.GetString2(777563) &
+                SqlMetniKacir(e.Muteahhit) & ResourceStrings2.GetString2(777594) & SqlMetniKacir(e.Pafta) & ResourceStrings2.GetString2(777617) & SqlMetniKacir(e.Mahalle) & ResourceStrings2.GetString2(777644) &
                 e.InsaatAlani.ToString().Replace(ResourceStrings2.GetString2(36914), ResourceStrings2.GetString2(48356)) & ResourceStrings2.GetString2(62809) & ResourceStrings2.GetString2(777679) &
                 e.KismiAlan.ToString().Replace(ResourceStrings2.GetString2(36914), ResourceStrings2.GetString2(48356)) & ResourceStrings2.GetString2(777706) &
-                e.RuhsatNo & ResourceStrings2.GetString2(777735) & e.TasiyiciSistem & ResourceStrings2.GetString2(777776) &
+                SqlMetniKacir(e.RuhsatNo) & ResourceStrings2.GetString2(777735) & SqlMetniKacir(e.TasiyiciSistem) & ResourceStrings2.GetString2(777776) &
                 e.Sozlesmesuresi.ToString().Replace(ResourceStrings2.GetString2(36914), ResourceStrings2.GetString2(48356)) & ResourceStrings2.GetString2(777797) &
                 e.DenetimOraniSozlesme.ToString().Replace(ResourceStrings2.GetString2(36914), ResourceStrings2.GetString2(48356)) & ResourceStrings2.GetString2(777844) &
                 e.DenetimOraniGuncel.ToString().Replace(ResourceStrings2.GetString2(36914), ResourceStrings2.GetString2(48356)) & ResourceStrings2.GetString2(777893) &
                 e.BirimFiyat.ToString().Replace(ResourceStrings2.GetString2(36914), ResourceStrings2.GetString2(48356)) & ResourceStrings2.GetString2(777926) &
-                e.RuhsatBilgileri & ResourceStrings2.GetString2(777969) & e.SantiyeSefi & ResourceStrings2.GetString2(778004) & e.YapiSinifi &
+                SqlMetniKacir(e.RuhsatBilgileri) & ResourceStrings2.GetString2(777969) & SqlMetniKacir(e.SantiyeSefi) & ResourceStrings2.GetString2(778004) & SqlMetniKacir(e.YapiSinifi) &
                 ResourceStrings2.GetString2(107896) & e.YibfNo & ResourceStrings2.GetString2(750112)
 
             satirIndexi += EmbeddedData.ReadInt32(201244)
@@ -110,7 +110,7 @@ Partial Public NotInheritable Class PageScraper
                             ResourceStrings2.GetString2(780074),
                             ResourceStrings2.GetString2(780117) & e.YibfNo,
                             ExportContext.AuthCredentials.UserName,
-                            ExportContext.AuthCredentials.Password,
+                            "",
                             {CStr(ResourceStrings2.GetString2(779971) & dtPafta.Rows(ilkBosSatirIndex)(ResourceStrings2.GetString2(18382)) & ResourceStrings2.GetString2(480135) & e.YibfNo)},
                             ErrorHolder.Error)
                         ShowBalloonTip(
@@ -130,10 +130,10 @@ Partial Public NotInheritable Class PageScraper
                 If m.ApplicationNo <> "" And IsNumeric(m.ApplicationNo) Then
                     satirIndexi += EmbeddedData.ReadInt32(201580)
                     grid(satirIndexi) = ResourceStrings2.GetString2(780200) & m.ApplicationNo & ResourceStrings2.GetString2(780321) & m.ApplicationNo & ResourceStrings2.GetString2(40244) &
-                        m.ApplicantName & ResourceStrings2.GetString2(40244) & m.Status & ResourceStrings2.GetString2(40244) & m.Summary & ResourceStrings2.GetString2(40244) &
-                        m.Location & ResourceStrings2.GetString2(40244) & m.DistrictName & ResourceStrings2.GetString2(780513) & m.ApplicantName & ResourceStrings2.GetString2(780624) &
-                        m.Status & ResourceStrings2.GetString2(42995) & m.Summary & ResourceStrings2.GetString2(43016) & m.Location & ResourceStrings2.GetString2(780651) &
-                        m.DistrictName & ResourceStrings2.GetString2(461731) & m.ApplicationNo & ResourceStrings2.GetString2(780672)
+                        SqlMetniKacir(m.ApplicantName) & ResourceStrings2.GetString2(40244) & SqlMetniKacir(m.Status) & ResourceStrings2.GetString2(40244) & SqlMetniKacir(m.Summary) & ResourceStrings2.GetString2(40244) &
+                        SqlMetniKacir(m.Location) & ResourceStrings2.GetString2(40244) & SqlMetniKacir(m.DistrictName) & ResourceStrings2.GetString2(780513) & SqlMetniKacir(m.ApplicantName) & ResourceStrings2.GetString2(780624) &
+                        SqlMetniKacir(m.Status) & ResourceStrings2.GetString2(42995) & SqlMetniKacir(m.Summary) & ResourceStrings2.GetString2(43016) & SqlMetniKacir(m.Location) & ResourceStrings2.GetString2(780651) &
+                        SqlMetniKacir(m.DistrictName) & ResourceStrings2.GetString2(461731) & m.ApplicationNo & ResourceStrings2.GetString2(780672)
                     satirIndexi += EmbeddedData.ReadInt32(201696)
                     grid(satirIndexi) = ResourceStrings2.GetString2(780685) & e.YibfNo & ResourceStrings2.GetString2(780815) & m.ApplicationNo & ResourceStrings2.GetString2(780846) &
                         m.ApplicationNo & ResourceStrings2.GetString2(40244) & e.YibfNo & ResourceStrings2.GetString2(40244) & m.Kind & ResourceStrings2.GetString2(781010) &
@@ -141,9 +141,9 @@ Partial Public NotInheritable Class PageScraper
 
                 ElseIf m.ApplicantName <> "" And m.ApplicantName <> ResourceStrings2.GetString2(781142) Then
                     satirIndexi += EmbeddedData.ReadInt32(201796)
-                    grid(satirIndexi) = ResourceStrings2.GetString2(781191) & m.ApplicantName & ResourceStrings2.GetString2(781310) & m.Kind & ResourceStrings2.GetString2(781347) &
-                        m.ApplicantName & ResourceStrings2.GetString2(40244) & m.Status & ResourceStrings2.GetString2(40244) & m.Kind & ResourceStrings2.GetString2(40244) &
-                        m.Summary & ResourceStrings2.GetString2(40244) & m.Location & ResourceStrings2.GetString2(781529)
+                    grid(satirIndexi) = ResourceStrings2.GetString2(781191) & SqlMetniKacir(m.ApplicantName) & ResourceStrings2.GetString2(781310) & SqlMetniKacir(m.Kind) & ResourceStrings2.GetString2(781347) &
+                        SqlMetniKacir(m.ApplicantName) & ResourceStrings2.GetString2(40244) & SqlMetniKacir(m.Status) & ResourceStrings2.GetString2(40244) & SqlMetniKacir(m.Kind) & ResourceStrings2.GetString2(40244) &
+                        SqlMetniKacir(m.Summary) & ResourceStrings2.GetString2(40244) & SqlMetniKacir(m.Location) & ResourceStrings2.GetString2(781529)
                 End If
             Next
 
@@ -166,7 +166,7 @@ Partial Public NotInheritable Class PageScraper
                             ResourceStrings2.GetString2(781633),
                             ResourceStrings2.GetString2(780117) & e.YibfNo,
                             ExportContext.AuthCredentials.UserName,
-                            ExportContext.AuthCredentials.Password,
+                            "",
                             {CStr(ResourceStrings2.GetString2(479890) & dtBudama.Rows(budamaSatirIndex)(ResourceStrings2.GetString2(18382)) & ResourceStrings2.GetString2(480135) & e.YibfNo)},
                             ErrorHolder.Error)
                         Dim cCn As Boolean = ShowBalloonTip(
@@ -186,8 +186,8 @@ Partial Public NotInheritable Class PageScraper
                 If m.ApplicationNo <> "" And IsNumeric(m.ApplicationNo) Then
                     satirIndexi += EmbeddedData.ReadInt32(201948)
                     grid(satirIndexi) = ResourceStrings2.GetString2(781713) & m.ApplicationNo & ResourceStrings2.GetString2(781836) & m.ApplicationNo & ResourceStrings2.GetString2(40244) &
-                        m.ApplicantName & ResourceStrings2.GetString2(40244) & m.Status & ResourceStrings2.GetString2(40244) & m.Kind & ResourceStrings2.GetString2(782006) &
-                        m.ApplicantName & ResourceStrings2.GetString2(780624) & m.Status & ResourceStrings2.GetString2(782119) & m.Kind & ResourceStrings2.GetString2(461731) &
+                        SqlMetniKacir(m.ApplicantName) & ResourceStrings2.GetString2(40244) & m.Status & ResourceStrings2.GetString2(40244) & m.Kind & ResourceStrings2.GetString2(782006) &
+                        SqlMetniKacir(m.ApplicantName) & ResourceStrings2.GetString2(780624) & m.Status & ResourceStrings2.GetString2(782119) & m.Kind & ResourceStrings2.GetString2(461731) &
                         m.ApplicationNo & ResourceStrings2.GetString2(780672)
                     satirIndexi += EmbeddedData.ReadInt32(202032)
                     grid(satirIndexi) = ResourceStrings2.GetString2(782144) & e.YibfNo & ResourceStrings2.GetString2(780815) & m.ApplicationNo & ResourceStrings2.GetString2(782276) &
@@ -203,8 +203,8 @@ Partial Public NotInheritable Class PageScraper
             For Each m In e.KontrolElemanlari
                 If m.ApplicationNo <> "" And IsNumeric(m.ApplicationNo) Then
                     grid(satirIndexi) = ResourceStrings2.GetString2(781713) & m.ApplicationNo & ResourceStrings2.GetString2(781836) & m.ApplicationNo & ResourceStrings2.GetString2(40244) &
-                        m.ApplicantName & ResourceStrings2.GetString2(40244) & m.Status & ResourceStrings2.GetString2(40244) & m.Kind & ResourceStrings2.GetString2(782006) &
-                        m.ApplicantName & ResourceStrings2.GetString2(780624) & m.Status & ResourceStrings2.GetString2(782119) & m.Kind & ResourceStrings2.GetString2(461731) &
+                        SqlMetniKacir(m.ApplicantName) & ResourceStrings2.GetString2(40244) & m.Status & ResourceStrings2.GetString2(40244) & m.Kind & ResourceStrings2.GetString2(782006) &
+                        SqlMetniKacir(m.ApplicantName) & ResourceStrings2.GetString2(780624) & m.Status & ResourceStrings2.GetString2(782119) & m.Kind & ResourceStrings2.GetString2(461731) &
                         m.ApplicationNo & ResourceStrings2.GetString2(780672)
                     satirIndexi += EmbeddedData.ReadInt32(202204)
                     grid(satirIndexi) = ResourceStrings2.GetString2(782144) & e.YibfNo & ResourceStrings2.GetString2(780815) & m.ApplicationNo & ResourceStrings2.GetString2(782276) &
@@ -221,7 +221,7 @@ Partial Public NotInheritable Class PageScraper
                     grid(satirIndexi) = ResourceStrings2.GetString2(782568) & e.YibfNo & ResourceStrings2.GetString2(782708) &
                         Mid(e.YapiSahibiTel.Trim(), EmbeddedData.ReadInt32(202320), EmbeddedData.ReadInt32(202324)) &
                         ResourceStrings2.GetString2(782731) & e.YibfNo & ResourceStrings2.GetString2(40244) &
-                        Mid(e.YapiSahibi.Trim(), EmbeddedData.ReadInt32(202344), EmbeddedData.ReadInt32(202348)) &
+                        SqlMetniKacir(Mid(e.YapiSahibi.Trim(), EmbeddedData.ReadInt32(202344), EmbeddedData.ReadInt32(202348))) &
                         ResourceStrings2.GetString2(782909) &
                         Mid(e.YapiSahibiTel.Trim(), EmbeddedData.ReadInt32(202360), EmbeddedData.ReadInt32(202364)) &
                         ResourceStrings2.GetString2(782944)
@@ -235,7 +235,7 @@ Partial Public NotInheritable Class PageScraper
                    ResourceStrings2.GetString2(782984),
                    ResourceStrings2.GetString2(780117) & e.YibfNo,
                    ExportContext.AuthCredentials.UserName,
-                   ExportContext.AuthCredentials.Password,
+                   "",
                    grid,
                    ErrorHolder.Error)
 
@@ -257,5 +257,11 @@ Partial Public NotInheritable Class PageScraper
             End If
         End Try
         Return False
+    End Function
+
+    Private Shared Function SqlMetniKacir(s As String) As String
+        If s Is Nothing Then Return s
+        Dim q As String = ResourceStrings2.GetString2(35428)
+        Return s.Replace(q, q & q)
     End Function
 End Class
