@@ -30,15 +30,15 @@ Partial Public NotInheritable Class PageScraper
                     If trs.Count >= 2 Then
                         Dim tr1 = trs(0)
                         Dim tr2 = trs(1)
-                        Dim tr2td1 = trs(2)
-                        Dim tr2td2 = trs(3)
-                        Dim tr1td1 = trs(4)
-                        Dim tr3td1 = trs(5)
-                        Dim tr4td1 = trs(6)
-                        Dim tr5td1 = trs(7)
-                        Dim tr6td1 = trs(8)
-                        Dim tr7td1 = trs(9)
-                        Dim tr8td1 = trs(10)
+                        Dim tr2td1 = If(trs.Count > 2, trs(2), Nothing)
+                        Dim tr2td2 = If(trs.Count > 3, trs(3), Nothing)
+                        Dim tr1td1 = If(trs.Count > 4, trs(4), Nothing)
+                        Dim tr3td1 = If(trs.Count > 5, trs(5), Nothing)
+                        Dim tr4td1 = If(trs.Count > 6, trs(6), Nothing)
+                        Dim tr5td1 = If(trs.Count > 7, trs(7), Nothing)
+                        Dim tr6td1 = If(trs.Count > 8, trs(8), Nothing)
+                        Dim tr7td1 = If(trs.Count > 9, trs(9), Nothing)
+                        Dim tr8td1 = If(trs.Count > 10, trs(10), Nothing)
                         ' The last row is always taken as the panel holder, whatever the row
                         ' count.
                         Dim panelkapsayici = trs(trs.Count - 1)
@@ -137,9 +137,10 @@ Partial Public NotInheritable Class PageScraper
                 bas = New PersonnelEditForm(gkod, melekece)
                 ' Blocks until the dialog closes. The dialog result is not used afterwards.
                 Dim s = bas.ShowDialog()
+                bas.Dispose()
             End If
         Catch ex As Exception
-
+            MessageBoxHelper.ShowMessage(ex.Message, MsgBoxStyle.Critical, SessionSettings.Value)
         End Try
     End Sub
 End Class
