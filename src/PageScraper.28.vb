@@ -84,8 +84,9 @@ Partial Public NotInheritable Class PageScraper
 
             vg.DataSource = dt
         Catch ex As Exception
-            ' Errors are swallowed, and DataSource may be left unset.
+            ' Errors are passed on to the caller, and DataSource may be left unset.
             If Debugger.IsAttached Then Debugger.Break()
+            Throw
         End Try
     End Function
 
