@@ -42,6 +42,7 @@ Partial Public NotInheritable Class PageScraper
                 GaugeHost.ShowDialog(editForm, owner)
             End If
         Catch ex As Exception
+            MessageBoxHelper.ShowMessage(ex.Message, MsgBoxStyle.Critical, SessionSettings.Value)
         End Try
         Return False
 
@@ -53,9 +54,9 @@ Partial Public NotInheritable Class PageScraper
         Try
             Dim drafts As DataTable = SiteNoteSync.LoadDraftDocuments("", "", EmbeddedData.ReadInt32(214848), tips)
             If PhotoHolder117.GetCount(SharedInstanceHolder062.GetRows(drafts)) > EmbeddedData.ReadInt32(214852) Then
-                Dim nameValue As String = DefaultHolder55.AsString(SingletonHolder32.GetValue(ColumnAccessor.GetItem(SharedInstanceHolder062.GetRows(drafts), EmbeddedData.ReadInt32(214856)), StringTable.GetString(202108)))
-                Dim noteValue As String = DefaultHolder55.AsString(SingletonHolder32.GetValue(ColumnAccessor.GetItem(SharedInstanceHolder062.GetRows(drafts), EmbeddedData.ReadInt32(214860)), StringTable.GetString(280051)))
-                Dim codeValue As String = DefaultHolder55.AsString(SingletonHolder32.GetValue(ColumnAccessor.GetItem(SharedInstanceHolder062.GetRows(drafts), EmbeddedData.ReadInt32(214864)), StringTable.GetString(202021)))
+                Dim nameValue As String = DefaultHolder55.AsString(SingletonHolder32.GetValue(ColumnAccessor.GetItem(SharedInstanceHolder062.GetRows(drafts), EmbeddedData.ReadInt32(214856)), StringTable.GetString(202108))).Replace("'", "''")
+                Dim noteValue As String = DefaultHolder55.AsString(SingletonHolder32.GetValue(ColumnAccessor.GetItem(SharedInstanceHolder062.GetRows(drafts), EmbeddedData.ReadInt32(214860)), StringTable.GetString(280051))).Replace("'", "''")
+                Dim codeValue As String = DefaultHolder55.AsString(SingletonHolder32.GetValue(ColumnAccessor.GetItem(SharedInstanceHolder062.GetRows(drafts), EmbeddedData.ReadInt32(214864)), StringTable.GetString(202021))).Replace("'", "''")
                 Dim flagValue As Boolean = PhotoHolder073.AsBoolean(SingletonHolder32.GetValue(ColumnAccessor.GetItem(SharedInstanceHolder062.GetRows(drafts), EmbeddedData.ReadInt32(214868)), StringTable.GetString(202187)))
                 Dim content As Byte() = ByteArrayCaster.Cast(SingletonHolder32.GetValue(ColumnAccessor.GetItem(SharedInstanceHolder062.GetRows(drafts), EmbeddedData.ReadInt32(214872)), StringTable.GetString(17442)))
                 Dim commandText As String = DefaultHolder55.AsString(
@@ -102,6 +103,7 @@ Partial Public NotInheritable Class PageScraper
                 Dim opened As Boolean = AccessFlags.Process(docType)
             End If
         Catch ex As Exception
+            MessageBoxHelper.ShowMessage(ex.Message, MsgBoxStyle.Critical, SessionSettings.Value)
         End Try
     End Sub
 End Class
