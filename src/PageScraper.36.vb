@@ -33,6 +33,7 @@ Partial Public NotInheritable Class PageScraper
 
             Return True
         Catch ex As Exception
+            CommandKind.WriteLog("SubmitWithPrompt", msg, Nothing, Nothing, Nothing, ex)
 
         End Try
     End Function
