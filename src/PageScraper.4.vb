@@ -33,7 +33,7 @@ Partial Public NotInheritable Class PageScraper
             End If
 
 
-            Dim sonuc As Integer = AppStartup.ExecuteCommand("" & baslik & "" & IcerikNode & "" & Kime & "", CommandKind.DbConnection.Main, "", 0, "", Nothing, "", DefaultOptions.Value)
+            Dim sonuc As Integer = AppStartup.ExecuteCommand("" & baslik.Replace("'", "''") & "" & IcerikNode.Replace("'", "''") & "" & Kime.Replace("'", "''") & "", CommandKind.DbConnection.Main, "", 0, "", Nothing, "", DefaultOptions.Value)
 
             If sonuc < 1 Then
                 MsgBox("İşlem Hatalı Oldu. Mesaj Gönderilemedi.", MsgBoxStyle.Exclamation, SessionSettings.Value)
