@@ -63,13 +63,13 @@ Partial Public NotInheritable Class PageScraper
                         End If
                     End If
                 Next
-                district = DefaultHolder55.ToText(SharedHolder051.Map((If(SharedHolder048.Compare(gender, "", EmbeddedData.ReadInt32(203156) <> 0) = EmbeddedData.ReadInt32(203160), 1, 0)) = EmbeddedData.ReadInt32(203164), TextFormatter.Concat(StringTable.GetString(784411), gender, StringTable.GetString(784432)), ""))
+                district = DefaultHolder55.ToText(SharedHolder051.Map((If(SharedHolder048.Compare(gender, "", EmbeddedData.ReadInt32(203156) <> 0) = EmbeddedData.ReadInt32(203160), 1, 0)) = EmbeddedData.ReadInt32(203164), TextFormatter.Concat(StringTable.GetString(784411), gender.Replace("'", "''"), StringTable.GetString(784432)), ""))
                 param = StringArrayFactory.CreateArray(EmbeddedData.ReadInt32(203168))
                 param(EmbeddedData.ReadInt32(203172)) = district
                 param(EmbeddedData.ReadInt32(203176)) = StringTable.GetString(784443)
-                param(EmbeddedData.ReadInt32(203180)) = name
+                param(EmbeddedData.ReadInt32(203180)) = name.Replace("'", "''")
                 param(EmbeddedData.ReadInt32(203184)) = StringTable.GetString(96991)
-                param(EmbeddedData.ReadInt32(203188)) = pains
+                param(EmbeddedData.ReadInt32(203188)) = pains.Replace("'", "''")
                 param(EmbeddedData.ReadInt32(203192)) = StringTable.GetString(35428)
                 district = Cobalt.Concat(param)
                 table = AppStartup.QueryTable(NickelHolder.Concat(StringTable.GetString(784452), district), CType(EmbeddedData.ReadInt32(203196), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(203200))
@@ -96,7 +96,7 @@ Partial Public NotInheritable Class PageScraper
                     End If
                 Else
                     If SharedHolder048.Compare(PhotoHolder080.ToText(SingletonHolder32.GetField(ColumnAccessor.GetItem(SharedInstanceHolder062.GetRows(table), EmbeddedData.ReadInt32(203256)), StringTable.GetString(784590))), "", EmbeddedData.ReadInt32(203260) <> 0) = EmbeddedData.ReadInt32(203264) Then
-                        Dim affected As Integer = AppStartup.ExecuteCommand(SharedHolder432.Concat(StringTable.GetString(784607), linkId, StringTable.GetString(784670), district), CType(EmbeddedData.ReadInt32(203268), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(203272), "", Nothing, "", DefaultOptions.None)
+                        Dim affected As Integer = AppStartup.ExecuteCommand(SharedHolder432.Concat(StringTable.GetString(784607), TypeHolder78.Replace(linkId, "'", "''"), StringTable.GetString(784670), district), CType(EmbeddedData.ReadInt32(203268), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(203272), "", Nothing, "", DefaultOptions.None)
                     End If
                     SlotHolder053.SetAttributeValue(Enumerable.ElementAtOrDefault(GlowEffects.Elements(Enumerable.ElementAtOrDefault(r, rowIndex), StringTable.GetString(478946)), EmbeddedData.ReadInt32(203276)), StringTable.GetString(453343), StringTable.GetString(784687))
                 End If
