@@ -126,6 +126,7 @@ Partial Public NotInheritable Class PageScraper
 
                     ' Duplicates are detected by Name alone against everything gathered so far,
                     ' including earlier pages.
+                    alreadyExists = False
                     For Each existing In e.ContactList
                         If SharedHolder048.Compare(existing.Name, item.Name, EmbeddedData.ReadInt32(203760) <> 0) = EmbeddedData.ReadInt32(203764) Then
                             alreadyExists = EmbeddedData.ReadInt32(203768) <> 0
