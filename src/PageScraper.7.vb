@@ -39,14 +39,17 @@ Partial Public NotInheritable Class PageScraper
             ' Rows are gathered from every matched table together, in document order, so rows of
             ' later tables follow those of earlier ones.
             rows = tables.Descendants(ResourceStrings2.GetString2(478941))
-            startIndex = html.ToString.IndexOf(ResourceStrings2.GetString2(784783))
-            ' The search for the end marker starts at the start marker, so the end marker is only
-            ' found when it comes after it.
-            endIndex = html.ToString.IndexOf(ResourceStrings2.GetString2(784818), startIndex)
-            ' The text between the markers, without the start marker, must convert to an Integer.
-            ' If it doesn't, CInt throws, the outer Catch returns the normalized html, and no
-            ' records are saved.
-            recordNo = CInt(Replace(html.ToString.Substring(startIndex, endIndex - startIndex), ResourceStrings2.GetString2(784783), ""))
+            Try
+                startIndex = html.ToString.IndexOf(ResourceStrings2.GetString2(784783))
+                ' The search for the end marker starts at the start marker, so the end marker is only
+                ' found when it comes after it.
+                endIndex = html.ToString.IndexOf(ResourceStrings2.GetString2(784818), startIndex)
+                ' The text between the markers, without the start marker, should convert to an Integer.
+                ' If a marker is missing or it doesn't convert, recordNo is left unset and the rows
+                ' are still processed.
+                recordNo = CInt(Replace(html.ToString.Substring(startIndex, endIndex - startIndex), ResourceStrings2.GetString2(784783), ""))
+            Catch ex As Exception
+            End Try
 
             For rowIndex = 0 To rows.Count() - 1
                 ' A row whose cells can't all be read, such as too few cells, throws here and is
