@@ -21,22 +21,22 @@ Partial Public NotInheritable Class PersonnelEditForm
                     date2 = StringTable.GetString(401482)
                 End If
                 If If(SharedHolder048.Invoke(PhotoHolder080.InvokeInstance(InstanceHolder63.InvokeInstance(SharedHolder014.InvokeInstance(TextEdit1))), "", EmbeddedData.ReadInt32(99536) <> 0) = EmbeddedData.ReadInt32(99540), 1, 0) = EmbeddedData.ReadInt32(99544) Then
-                    text1 = TextFormatter.Invoke(StringTable.GetString(401525), PhotoHolder080.InvokeInstance(InstanceHolder63.InvokeInstance(SharedHolder014.InvokeInstance(TextEdit1))), StringTable.GetString(35428))
+                    text1 = TextFormatter.Invoke(StringTable.GetString(401525), TypeHolder78.Replace(PhotoHolder080.InvokeInstance(InstanceHolder63.InvokeInstance(SharedHolder014.InvokeInstance(TextEdit1))), "'", "''"), StringTable.GetString(35428))
                 Else
                     text1 = StringTable.GetString(401544)
                 End If
                 If If(SharedHolder048.Invoke(PhotoHolder080.InvokeInstance(InstanceHolder63.InvokeInstance(SharedHolder014.InvokeInstance(TextEdit2))), "", EmbeddedData.ReadInt32(99548) <> 0) = EmbeddedData.ReadInt32(99552), 1, 0) = EmbeddedData.ReadInt32(99556) Then
-                    text2 = TextFormatter.Invoke(StringTable.GetString(401569), PhotoHolder080.InvokeInstance(InstanceHolder63.InvokeInstance(SharedHolder014.InvokeInstance(TextEdit2))), StringTable.GetString(35428))
+                    text2 = TextFormatter.Invoke(StringTable.GetString(401569), TypeHolder78.Replace(PhotoHolder080.InvokeInstance(InstanceHolder63.InvokeInstance(SharedHolder014.InvokeInstance(TextEdit2))), "'", "''"), StringTable.GetString(35428))
                 Else
                     text2 = StringTable.GetString(401588)
                 End If
                 If If(SharedHolder048.Invoke(PhotoHolder080.InvokeInstance(InstanceHolder63.InvokeInstance(SharedHolder014.InvokeInstance(TextEdit3))), "", EmbeddedData.ReadInt32(99560) <> 0) = EmbeddedData.ReadInt32(99564), 1, 0) = EmbeddedData.ReadInt32(99568) Then
-                    text3 = TextFormatter.Invoke(StringTable.GetString(401613), PhotoHolder080.InvokeInstance(InstanceHolder63.InvokeInstance(SharedHolder014.InvokeInstance(TextEdit3))), StringTable.GetString(35428))
+                    text3 = TextFormatter.Invoke(StringTable.GetString(401613), TypeHolder78.Replace(PhotoHolder080.InvokeInstance(InstanceHolder63.InvokeInstance(SharedHolder014.InvokeInstance(TextEdit3))), "'", "''"), StringTable.GetString(35428))
                 Else
                     text3 = StringTable.GetString(401634)
                 End If
                 If If(SharedHolder048.Invoke(PhotoHolder080.InvokeInstance(InstanceHolder63.InvokeInstance(SharedHolder014.InvokeInstance(TextEdit4))), "", EmbeddedData.ReadInt32(99572) <> 0) = EmbeddedData.ReadInt32(99576), 1, 0) = EmbeddedData.ReadInt32(99580) Then
-                    text4 = TextFormatter.Invoke(StringTable.GetString(401661), PhotoHolder080.InvokeInstance(InstanceHolder63.InvokeInstance(SharedHolder014.InvokeInstance(TextEdit4))), StringTable.GetString(35428))
+                    text4 = TextFormatter.Invoke(StringTable.GetString(401661), TypeHolder78.Replace(PhotoHolder080.InvokeInstance(InstanceHolder63.InvokeInstance(SharedHolder014.InvokeInstance(TextEdit4))), "'", "''"), StringTable.GetString(35428))
                 Else
                     text4 = StringTable.GetString(401684)
                 End If
@@ -46,27 +46,27 @@ Partial Public NotInheritable Class PersonnelEditForm
                     date3 = StringTable.GetString(401738)
                 End If
                 If If(SharedHolder048.Invoke(PhotoHolder080.InvokeInstance(InstanceHolder63.InvokeInstance(SharedHolder014.InvokeInstance(TextEdit5))), "", EmbeddedData.ReadInt32(99596) <> 0) = EmbeddedData.ReadInt32(99600), 1, 0) = EmbeddedData.ReadInt32(99604) Then
-                    text5 = TextFormatter.Invoke(StringTable.GetString(401769), PhotoHolder080.InvokeInstance(InstanceHolder63.InvokeInstance(SharedHolder014.InvokeInstance(TextEdit5))), StringTable.GetString(35428))
+                    text5 = TextFormatter.Invoke(StringTable.GetString(401769), TypeHolder78.Replace(PhotoHolder080.InvokeInstance(InstanceHolder63.InvokeInstance(SharedHolder014.InvokeInstance(TextEdit5))), "'", "''"), StringTable.GetString(35428))
                 Else
                     text5 = StringTable.GetString(401784)
                 End If
                 If If(SharedHolder048.Invoke(PhotoHolder080.InvokeInstance(InstanceHolder63.InvokeInstance(SharedHolder014.InvokeInstance(TextEdit6))), "", EmbeddedData.ReadInt32(99608) <> 0) = EmbeddedData.ReadInt32(99612), 1, 0) = EmbeddedData.ReadInt32(99616) Then
-                    text6 = TextFormatter.Invoke(StringTable.GetString(401805), PhotoHolder080.InvokeInstance(InstanceHolder63.InvokeInstance(SharedHolder014.InvokeInstance(TextEdit6))), StringTable.GetString(35428))
+                    text6 = TextFormatter.Invoke(StringTable.GetString(401805), TypeHolder78.Replace(PhotoHolder080.InvokeInstance(InstanceHolder63.InvokeInstance(SharedHolder014.InvokeInstance(TextEdit6))), "'", "''"), StringTable.GetString(35428))
                 Else
                     text6 = StringTable.GetString(401820)
                 End If
                 If If(SharedHolder048.Invoke(PhotoHolder080.InvokeInstance(InstanceHolder63.InvokeInstance(SharedHolder014.InvokeInstance(TextEdit7))), "", EmbeddedData.ReadInt32(99620) <> 0) = EmbeddedData.ReadInt32(99624), 1, 0) = EmbeddedData.ReadInt32(99628) Then
-                    text7 = TextFormatter.Invoke(StringTable.GetString(401841), PhotoHolder080.InvokeInstance(InstanceHolder63.InvokeInstance(SharedHolder014.InvokeInstance(TextEdit7))), StringTable.GetString(35428))
+                    text7 = TextFormatter.Invoke(StringTable.GetString(401841), TypeHolder78.Replace(PhotoHolder080.InvokeInstance(InstanceHolder63.InvokeInstance(SharedHolder014.InvokeInstance(TextEdit7))), "'", "''"), StringTable.GetString(35428))
                 Else
                     text7 = StringTable.GetString(401858)
                 End If
                 If If(SharedHolder048.Invoke(PhotoHolder080.InvokeInstance(InstanceHolder63.InvokeInstance(SharedHolder014.InvokeInstance(TextEdit8))), "", EmbeddedData.ReadInt32(99632) <> 0) = EmbeddedData.ReadInt32(99636), 1, 0) = EmbeddedData.ReadInt32(99640) Then
-                    text8 = TextFormatter.Invoke(StringTable.GetString(401881), PhotoHolder080.InvokeInstance(InstanceHolder63.InvokeInstance(SharedHolder014.InvokeInstance(TextEdit8))), StringTable.GetString(35428))
+                    text8 = TextFormatter.Invoke(StringTable.GetString(401881), TypeHolder78.Replace(PhotoHolder080.InvokeInstance(InstanceHolder63.InvokeInstance(SharedHolder014.InvokeInstance(TextEdit8))), "'", "''"), StringTable.GetString(35428))
                 Else
                     text8 = StringTable.GetString(401898)
                 End If
                 If If(SharedHolder048.Invoke(PhotoHolder080.InvokeInstance(InstanceHolder63.InvokeInstance(SharedHolder014.InvokeInstance(NoteEdit))), "", EmbeddedData.ReadInt32(99644) <> 0) = EmbeddedData.ReadInt32(99648), 1, 0) = EmbeddedData.ReadInt32(99652) Then
-                    note = TextFormatter.Invoke(StringTable.GetString(401921), MessageShower.Transform(PhotoHolder080.InvokeInstance(InstanceHolder63.InvokeInstance(SharedHolder014.InvokeInstance(NoteEdit))), StringTable.GetString(401942)), StringTable.GetString(35428))
+                    note = TextFormatter.Invoke(StringTable.GetString(401921), TypeHolder78.Replace(MessageShower.Transform(PhotoHolder080.InvokeInstance(InstanceHolder63.InvokeInstance(SharedHolder014.InvokeInstance(NoteEdit))), StringTable.GetString(401942)), "'", "''"), StringTable.GetString(35428))
                 Else
                     note = StringTable.GetString(401967)
                 End If
@@ -97,7 +97,7 @@ Partial Public NotInheritable Class PersonnelEditForm
                     parts(EmbeddedData.ReadInt32(99752)) = StringTable.GetString(36914)
                     parts(EmbeddedData.ReadInt32(99756)) = note
                     parts(EmbeddedData.ReadInt32(99760)) = StringTable.GetString(402051)
-                    parts(EmbeddedData.ReadInt32(99764)) = PhotoHolder080.InvokeInstance(InstanceHolder63.InvokeInstance(SharedHolder014.InvokeInstance(NameEdit)))
+                    parts(EmbeddedData.ReadInt32(99764)) = TypeHolder78.Replace(PhotoHolder080.InvokeInstance(InstanceHolder63.InvokeInstance(SharedHolder014.InvokeInstance(NameEdit))), "'", "''")
                     parts(EmbeddedData.ReadInt32(99768)) = StringTable.GetString(35428)
                     commands(EmbeddedData.ReadInt32(99656)) = Cobalt.Invoke(parts)
                 Else
@@ -127,13 +127,13 @@ Partial Public NotInheritable Class PersonnelEditForm
                     parts(EmbeddedData.ReadInt32(99868)) = StringTable.GetString(36914)
                     parts(EmbeddedData.ReadInt32(99872)) = note
                     parts(EmbeddedData.ReadInt32(99876)) = StringTable.GetString(402051)
-                    parts(EmbeddedData.ReadInt32(99880)) = PhotoHolder080.InvokeInstance(InstanceHolder63.InvokeInstance(SharedHolder014.InvokeInstance(NameEdit)))
+                    parts(EmbeddedData.ReadInt32(99880)) = TypeHolder78.Replace(PhotoHolder080.InvokeInstance(InstanceHolder63.InvokeInstance(SharedHolder014.InvokeInstance(NameEdit))), "'", "''")
                     parts(EmbeddedData.ReadInt32(99884)) = StringTable.GetString(35428)
                     commands(EmbeddedData.ReadInt32(99772)) = Cobalt.Invoke(parts)
                 End If
             Else
                 If If(QuartzHolder.Invoke(ObjectIdentityProvider.Invoke(InstanceHolder63.InvokeInstance(SharedHolder014.InvokeInstance(CodeEdit)))), 1, 0) = EmbeddedData.ReadInt32(99888) Then
-                    codeValue = TextFormatter.Invoke(StringTable.GetString(35428), PhotoHolder080.InvokeInstance(InstanceHolder63.InvokeInstance(SharedHolder014.InvokeInstance(CodeEdit))), StringTable.GetString(35428))
+                    codeValue = TextFormatter.Invoke(StringTable.GetString(35428), TypeHolder78.Replace(PhotoHolder080.InvokeInstance(InstanceHolder63.InvokeInstance(SharedHolder014.InvokeInstance(CodeEdit))), "'", "''"), StringTable.GetString(35428))
                 Else
                     MessageBoxHelper.ShowMessage(StringTable.GetString(402086), EmbeddedData.ReadInt32(99892), SessionSettings.Value)
                     Exit Sub
@@ -142,7 +142,7 @@ Partial Public NotInheritable Class PersonnelEditForm
                     If (ProtectedHolder97.InvokeInstance(_photoPath) < EmbeddedData.ReadInt32(99900)) And (If(SharedHolder048.Invoke(_photoPath, PhotoHolder080.InvokeInstance(InstanceHolder63.InvokeInstance(SharedHolder014.InvokeInstance(NameEdit))), EmbeddedData.ReadInt32(99904) <> 0) = EmbeddedData.ReadInt32(99908), 1, 0) = EmbeddedData.ReadInt32(99912)) Then
                         parts = StringArrayFactory.CreateArray(EmbeddedData.ReadInt32(99920))
                         parts(EmbeddedData.ReadInt32(99924)) = StringTable.GetString(402139)
-                        parts(EmbeddedData.ReadInt32(99928)) = PhotoHolder080.InvokeInstance(InstanceHolder63.InvokeInstance(SharedHolder014.InvokeInstance(NameEdit)))
+                        parts(EmbeddedData.ReadInt32(99928)) = TypeHolder78.Replace(PhotoHolder080.InvokeInstance(InstanceHolder63.InvokeInstance(SharedHolder014.InvokeInstance(NameEdit))), "'", "''")
                         parts(EmbeddedData.ReadInt32(99932)) = StringTable.GetString(402226)
                         parts(EmbeddedData.ReadInt32(99936)) = _photoPath
                         parts(EmbeddedData.ReadInt32(99940)) = StringTable.GetString(402259)
@@ -150,7 +150,7 @@ Partial Public NotInheritable Class PersonnelEditForm
                         parts(EmbeddedData.ReadInt32(99948)) = StringTable.GetString(35428)
                         commands(EmbeddedData.ReadInt32(99916)) = Cobalt.Invoke(parts)
                     End If
-                    nameValue = TextFormatter.Invoke(StringTable.GetString(35428), PhotoHolder080.InvokeInstance(InstanceHolder63.InvokeInstance(SharedHolder014.InvokeInstance(NameEdit))), StringTable.GetString(35428))
+                    nameValue = TextFormatter.Invoke(StringTable.GetString(35428), TypeHolder78.Replace(PhotoHolder080.InvokeInstance(InstanceHolder63.InvokeInstance(SharedHolder014.InvokeInstance(NameEdit))), "'", "''"), StringTable.GetString(35428))
                 Else
                     MessageBoxHelper.ShowMessage(StringTable.GetString(402304), EmbeddedData.ReadInt32(99952), SessionSettings.Value)
                     Exit Sub
@@ -171,32 +171,32 @@ Partial Public NotInheritable Class PersonnelEditForm
                     date2 = StringTable.GetString(35431)
                 End If
                 If (If(InstanceHolder63.InvokeInstance(SharedHolder014.InvokeInstance(TextEdit3)) Is DBNull.Value, 1, 0) = EmbeddedData.ReadInt32(99988)) And (If(QuartzHolder.Invoke(ObjectIdentityProvider.Invoke(InstanceHolder63.InvokeInstance(SharedHolder014.InvokeInstance(TextEdit3)))), 1, 0) = EmbeddedData.ReadInt32(99992)) Then
-                    text3 = TextFormatter.Invoke(StringTable.GetString(35428), PhotoHolder080.InvokeInstance(InstanceHolder63.InvokeInstance(SharedHolder014.InvokeInstance(TextEdit3))), StringTable.GetString(35428))
+                    text3 = TextFormatter.Invoke(StringTable.GetString(35428), TypeHolder78.Replace(PhotoHolder080.InvokeInstance(InstanceHolder63.InvokeInstance(SharedHolder014.InvokeInstance(TextEdit3))), "'", "''"), StringTable.GetString(35428))
                 Else
                     text3 = StringTable.GetString(35431)
                 End If
                 If (If(InstanceHolder63.InvokeInstance(SharedHolder014.InvokeInstance(TextEdit4)) Is DBNull.Value, 1, 0) = EmbeddedData.ReadInt32(99996)) And (If(QuartzHolder.Invoke(ObjectIdentityProvider.Invoke(InstanceHolder63.InvokeInstance(SharedHolder014.InvokeInstance(TextEdit4)))), 1, 0) = EmbeddedData.ReadInt32(100000)) Then
-                    text4 = TextFormatter.Invoke(StringTable.GetString(35428), PhotoHolder080.InvokeInstance(InstanceHolder63.InvokeInstance(SharedHolder014.InvokeInstance(TextEdit4))), StringTable.GetString(35428))
+                    text4 = TextFormatter.Invoke(StringTable.GetString(35428), TypeHolder78.Replace(PhotoHolder080.InvokeInstance(InstanceHolder63.InvokeInstance(SharedHolder014.InvokeInstance(TextEdit4))), "'", "''"), StringTable.GetString(35428))
                 Else
                     text4 = StringTable.GetString(35431)
                 End If
                 If (If(InstanceHolder63.InvokeInstance(SharedHolder014.InvokeInstance(TextEdit5)) Is DBNull.Value, 1, 0) = EmbeddedData.ReadInt32(100004)) And (If(QuartzHolder.Invoke(ObjectIdentityProvider.Invoke(InstanceHolder63.InvokeInstance(SharedHolder014.InvokeInstance(TextEdit5)))), 1, 0) = EmbeddedData.ReadInt32(100008)) Then
-                    text5 = TextFormatter.Invoke(StringTable.GetString(35428), PhotoHolder080.InvokeInstance(InstanceHolder63.InvokeInstance(SharedHolder014.InvokeInstance(TextEdit5))), StringTable.GetString(35428))
+                    text5 = TextFormatter.Invoke(StringTable.GetString(35428), TypeHolder78.Replace(PhotoHolder080.InvokeInstance(InstanceHolder63.InvokeInstance(SharedHolder014.InvokeInstance(TextEdit5))), "'", "''"), StringTable.GetString(35428))
                 Else
                     text5 = StringTable.GetString(35431)
                 End If
                 If (If(InstanceHolder63.InvokeInstance(SharedHolder014.InvokeInstance(TextEdit6)) Is DBNull.Value, 1, 0) = EmbeddedData.ReadInt32(100012)) And (If(QuartzHolder.Invoke(ObjectIdentityProvider.Invoke(InstanceHolder63.InvokeInstance(SharedHolder014.InvokeInstance(TextEdit6)))), 1, 0) = EmbeddedData.ReadInt32(100016)) Then
-                    text6 = TextFormatter.Invoke(StringTable.GetString(35428), PhotoHolder080.InvokeInstance(InstanceHolder63.InvokeInstance(SharedHolder014.InvokeInstance(TextEdit6))), StringTable.GetString(35428))
+                    text6 = TextFormatter.Invoke(StringTable.GetString(35428), TypeHolder78.Replace(PhotoHolder080.InvokeInstance(InstanceHolder63.InvokeInstance(SharedHolder014.InvokeInstance(TextEdit6))), "'", "''"), StringTable.GetString(35428))
                 Else
                     text6 = StringTable.GetString(35431)
                 End If
                 If (If(InstanceHolder63.InvokeInstance(SharedHolder014.InvokeInstance(TextEdit7)) Is DBNull.Value, 1, 0) = EmbeddedData.ReadInt32(100020)) And (If(QuartzHolder.Invoke(ObjectIdentityProvider.Invoke(InstanceHolder63.InvokeInstance(SharedHolder014.InvokeInstance(TextEdit7)))), 1, 0) = EmbeddedData.ReadInt32(100024)) Then
-                    text7 = TextFormatter.Invoke(StringTable.GetString(35428), PhotoHolder080.InvokeInstance(InstanceHolder63.InvokeInstance(SharedHolder014.InvokeInstance(TextEdit7))), StringTable.GetString(35428))
+                    text7 = TextFormatter.Invoke(StringTable.GetString(35428), TypeHolder78.Replace(PhotoHolder080.InvokeInstance(InstanceHolder63.InvokeInstance(SharedHolder014.InvokeInstance(TextEdit7))), "'", "''"), StringTable.GetString(35428))
                 Else
                     text7 = StringTable.GetString(35431)
                 End If
                 If (If(InstanceHolder63.InvokeInstance(SharedHolder014.InvokeInstance(TextEdit8)) Is DBNull.Value, 1, 0) = EmbeddedData.ReadInt32(100028)) And (If(QuartzHolder.Invoke(ObjectIdentityProvider.Invoke(InstanceHolder63.InvokeInstance(SharedHolder014.InvokeInstance(TextEdit8)))), 1, 0) = EmbeddedData.ReadInt32(100032)) Then
-                    text8 = TextFormatter.Invoke(StringTable.GetString(35428), PhotoHolder080.InvokeInstance(InstanceHolder63.InvokeInstance(SharedHolder014.InvokeInstance(TextEdit8))), StringTable.GetString(35428))
+                    text8 = TextFormatter.Invoke(StringTable.GetString(35428), TypeHolder78.Replace(PhotoHolder080.InvokeInstance(InstanceHolder63.InvokeInstance(SharedHolder014.InvokeInstance(TextEdit8))), "'", "''"), StringTable.GetString(35428))
                 Else
                     text8 = StringTable.GetString(35431)
                 End If
@@ -260,6 +260,7 @@ Partial Public NotInheritable Class PersonnelEditForm
             End If
             SharedHolder042.InvokeInstance(Me)
         Catch ex As Exception
+            MessageBoxHelper.ShowMessage(ex.Message, MsgBoxStyle.Critical, SessionSettings.Value)
         End Try
     End Sub
 
