@@ -33,7 +33,7 @@ Partial Public NotInheritable Class PersonnelEditForm
             Dim otherDepts As String
             z = If(SharedHolder048.Call(PhotoHolder080.Invoke(SingletonHolder32.Invoke(ColumnAccessor.Invoke(SharedInstanceHolder062.Invoke(dtb), EmbeddedData.ReadInt32(100420)), StringTable.GetString2(399550))), "", CBool(EmbeddedData.ReadInt32(100424))) = EmbeddedData.ReadInt32(100428), 1, 0) = EmbeddedData.ReadInt32(100432)
             If z Then
-                otherDepts = TextFormatter.Call(StringTable.GetString2(401186), PhotoHolder080.Invoke(SingletonHolder32.Invoke(ColumnAccessor.Invoke(SharedInstanceHolder062.Invoke(dtb), EmbeddedData.ReadInt32(100436)), StringTable.GetString2(399550))), StringTable.GetString2(401334))
+                otherDepts = TextFormatter.Call(StringTable.GetString2(401186), CStr(PhotoHolder080.Invoke(SingletonHolder32.Invoke(ColumnAccessor.Invoke(SharedInstanceHolder062.Invoke(dtb), EmbeddedData.ReadInt32(100436)), StringTable.GetString2(399550)))).Replace("'", "''"), StringTable.GetString2(401334))
             Else
                 otherDepts = TextFormatter.Call(StringTable.GetString2(404172), pvQuery2, StringTable.GetString2(404273))
             End If
@@ -75,7 +75,7 @@ Partial Public NotInheritable Class PersonnelEditForm
 
             z = If(SharedHolder048.Call(PhotoHolder080.Invoke(SingletonHolder32.Invoke(ColumnAccessor.Invoke(SharedInstanceHolder062.Invoke(dtb), EmbeddedData.ReadInt32(100544)), StringTable.GetString2(18382))), "", CBool(EmbeddedData.ReadInt32(100548))) = EmbeddedData.ReadInt32(100552), 1, 0) = EmbeddedData.ReadInt32(100556)
             If z Then
-                Dim dtbDetail As DataTable = AppStartup.QueryTable(TextFormatter.Call(StringTable.GetString2(404331), PhotoHolder080.Invoke(SingletonHolder32.Invoke(ColumnAccessor.Invoke(SharedInstanceHolder062.Invoke(dtb), EmbeddedData.ReadInt32(100560)), StringTable.GetString2(18382))), StringTable.GetString2(35428)), CType(EmbeddedData.ReadInt32(100564), AccessFlags.DbConnection), "", EmbeddedData.ReadInt32(100568))
+                Dim dtbDetail As DataTable = AppStartup.QueryTable(TextFormatter.Call(StringTable.GetString2(404331), CStr(PhotoHolder080.Invoke(SingletonHolder32.Invoke(ColumnAccessor.Invoke(SharedInstanceHolder062.Invoke(dtb), EmbeddedData.ReadInt32(100560)), StringTable.GetString2(18382)))).Replace("'", "''"), StringTable.GetString2(35428)), CType(EmbeddedData.ReadInt32(100564), AccessFlags.DbConnection), "", EmbeddedData.ReadInt32(100568))
                 InstanceHolder013.Invoke(GridControl1, dtbDetail)
                 AccessChecker.SetupGridView(GridView1, CBool(EmbeddedData.ReadInt32(100572)), CBool(EmbeddedData.ReadInt32(100576)), CBool(EmbeddedData.ReadInt32(100580)), CBool(EmbeddedData.ReadInt32(100584)), CBool(EmbeddedData.ReadInt32(100588)), StringTable.GetString2(400620), CType(EmbeddedData.ReadInt32(100592), ScrollVisibility))
                 Dim columnAdded As Boolean = AccessChecker.AddColumn(GridView1, StringTable.GetString2(404887), "", CBool(EmbeddedData.ReadInt32(100596)), CBool(EmbeddedData.ReadInt32(100600)), CType(EmbeddedData.ReadInt32(100604), DevExpress.Data.SummaryItemType), CType(EmbeddedData.ReadInt32(100608), UnboundColumnType), CBool(EmbeddedData.ReadInt32(100612)), CBool(EmbeddedData.ReadInt32(100616)), CType(EmbeddedData.ReadInt32(100620), DevExpress.Utils.FormatType), "", CBool(EmbeddedData.ReadInt32(100624)), "")
