@@ -49,8 +49,9 @@ Public NotInheritable Class ProductionPlaceForm
             ' Checks every row except the one being validated, so saving an unchanged name does
             ' not count as a duplicate.
             For I = 0 To GridView.RowCount - 1
-                If DegerKontrol = CStr(GridView.GetRowCellValue(I, ResourceStrings2.GetString2(20632))) And
-                    GridView.GetVisibleRowHandle(I) <> e.RowHandle Then
+                Dim Handle As Integer = GridView.GetVisibleRowHandle(I)
+                If DegerKontrol = CStr(GridView.GetRowCellValue(Handle, ResourceStrings2.GetString2(20632))) And
+                    Handle <> e.RowHandle Then
                     e.Valid = False
                     e.ErrorText = DegerKontrol & ResourceStrings2.GetString2(364883)
                     Exit Sub
@@ -105,6 +106,7 @@ Public NotInheritable Class ProductionPlaceForm
                 GridView.DeleteRow(GridView.FocusedRowHandle)
             End If
         Catch ex As Exception
+            MessageBoxHelper.ShowMessage(ResourceStrings2.GetString2(362517), MsgBoxStyle.Critical, SessionSettings.Value)
         End Try
     End Sub
 
