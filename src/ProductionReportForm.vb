@@ -39,7 +39,9 @@ Partial Public NotInheritable Class ProductionReportForm
             If frm.DialogResult = DialogResult.OK Or frm.DialogResult = DialogResult.Yes Then
                 Listele()
             End If
+            frm.Dispose()
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -87,6 +89,7 @@ Partial Public NotInheritable Class ProductionReportForm
             frm.MdiParent = Me.MdiParent
             frm.Show()
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -95,6 +98,7 @@ Partial Public NotInheritable Class ProductionReportForm
         frm = New DataEntryForm(0, 0)
         frm.ShowDialog()
         If frm.DialogResult = DialogResult.OK Then Listele()
+        frm.Dispose()
     End Sub
 
     Private Sub OpenManufacturingMenuItem_Click(sender As Object, e As EventArgs) Handles OpenManufacturingMenuItem.Click
