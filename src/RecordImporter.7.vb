@@ -27,10 +27,12 @@ Partial Public NotInheritable Class RecordImporter
             Else
                 balance = Replace(Trim(ISLEMLER.kasaSonBakiye(accountKind, "sys_banks", "", 0, False, "", False)), ResourceStrings2.GetString2(35428), "")
             End If
-            ' The balance text must split on "." into at least three parts, with the third
-            ' parseable as a date. Otherwise CDate or the index throws and the call fails.
-            lastDate = CDate(Trim(balance.Split("."c)(2)))
-            lastPart = Replace(Trim(balance.Split("."c)(2)), ResourceStrings2.GetString2(35428), "")
+            ' The date and last part are read only when the balance text splits on "." into at
+            ' least three parts, and the date only when the third part is parseable as a date.
+            If balance.Split("."c).Length > 2 Then
+                If IsDate(Trim(balance.Split("."c)(2))) Then lastDate = CDate(Trim(balance.Split("."c)(2)))
+                lastPart = Replace(Trim(balance.Split("."c)(2)), ResourceStrings2.GetString2(35428), "")
+            End If
 
             values(0) = ResourceStrings2.GetString2(108629) & balance & ResourceStrings2.GetString2(108742) & gridSayi(report.Number)
 
