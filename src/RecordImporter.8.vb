@@ -469,7 +469,7 @@ Partial Public NotInheritable Class RecordImporter
                             Dim fieldName As String
                             Dim oldValue As String
                             Dim newValue As String
-                            Dim columnName As String
+                            Dim columnName As String = ""
                             entry = entries(entryIndex)
                             If CUInt((-If(CUInt(If(TypeHolder69.FindText(entry, ResourceStrings2.GetString2(761649)) > EmbeddedData.ReadInt32(192040), 1, 0)) > CUInt(EmbeddedData.ReadInt32(192044) And &HFFFFFFFFL), 1, 0) And TypeHolder69.FindText(entry, ResourceStrings2.GetString2(761674))) And &HFFFFFFFFL) > CUInt(EmbeddedData.ReadInt32(192048) And &HFFFFFFFFL) Then
                                 fieldName = TypeHolder106.TrimText(StringSlicer.Slice(entry, EmbeddedData.ReadInt32(192052), TypeHolder69.FindText(entry, ResourceStrings2.GetString2(761649))))
