@@ -102,11 +102,11 @@ Public NotInheritable Class RecordsForm
                 ' Repaints the form so the progress bar advances while the loop blocks the UI
                 ' thread.
                 Me.Refresh()
-                DataColumns(EmbeddedData.ReadInt32(132248)) = CStr(GridView.GetRowCellValue(RowIndex, ResourceStrings2.GetString2(471225)))
-                DataColumns(EmbeddedData.ReadInt32(132252)) = CStr(GridView.GetRowCellValue(RowIndex, ResourceStrings2.GetString2(471234)))
-                DataColumns(EmbeddedData.ReadInt32(132256)) = CStr(GridView.GetRowCellValue(RowIndex, ResourceStrings2.GetString2(471243)))
+                DataColumns(EmbeddedData.ReadInt32(132248)) = Convert.ToString(GridView.GetRowCellValue(RowIndex, ResourceStrings2.GetString2(471225)))
+                DataColumns(EmbeddedData.ReadInt32(132252)) = Convert.ToString(GridView.GetRowCellValue(RowIndex, ResourceStrings2.GetString2(471234)))
+                DataColumns(EmbeddedData.ReadInt32(132256)) = Convert.ToString(GridView.GetRowCellValue(RowIndex, ResourceStrings2.GetString2(471243)))
             Else
-                DataColumns(EmbeddedData.ReadInt32(132260)) = CStr(GridView.GetRowCellValue(RowIndex, ResourceStrings2.GetString2(471225)))
+                DataColumns(EmbeddedData.ReadInt32(132260)) = Convert.ToString(GridView.GetRowCellValue(RowIndex, ResourceStrings2.GetString2(471225)))
                 DataColumns(EmbeddedData.ReadInt32(132264)) = ""
                 DataColumns(EmbeddedData.ReadInt32(132268)) = ""
             End If
@@ -136,7 +136,7 @@ Public NotInheritable Class RecordsForm
         If If(IsAutomatic, 1, 0) = EmbeddedData.ReadInt32(132360) Then MsgBox(ResourceStrings2.GetString2(472087), CType(EmbeddedData.ReadInt32(132364), MsgBoxStyle), SessionSettings.Value)
 
         ' The text is trimmed and its length capped before it is shown.
-        RaporYapisi = _SQL & ResourceStrings2.GetString2(463827)
+        RaporYapisi = (_SQL & ResourceStrings2.GetString2(463827)).Trim()
         If If(IsNothing(NotifierContext.Current), 1, 0) = EmbeddedData.ReadInt32(132368) Then NotifierContext.Current.Text = RaporYapisi.Trim().Substring(EmbeddedData.ReadInt32(132372), CInt(IIf(RaporYapisi.Length > EmbeddedData.ReadInt32(132376), EmbeddedData.ReadInt32(132380), RaporYapisi.Length)))
 
         ' DialogResult is set before Close so a caller using ShowDialog receives it.
