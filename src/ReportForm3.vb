@@ -46,8 +46,8 @@ Public NotInheritable Class ReportForm3
     End Sub
 
     ''' <summary>
-    ''' This also runs on double-click. Any failure, such as no focused row, is swallowed and
-    ''' nothing opens.
+    ''' This also runs on double-click. Any failure, such as no focused row, is shown to the user
+    ''' and nothing opens.
     ''' </summary>
     Private Sub mnSantiyeKontrolAc_Click() Handles DataView.DoubleClick, OpenSiteMenuItem.Click
         Dim frm As ImageImportForm
@@ -59,9 +59,10 @@ Public NotInheritable Class ReportForm3
             If frm.DialogResult = Windows.Forms.DialogResult.OK Or frm.DialogResult = Windows.Forms.DialogResult.Abort Then
                 Load_Grid()
             End If
+            frm.Dispose()
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -72,13 +73,13 @@ Public NotInheritable Class ReportForm3
         Dim frm As GridEditForm
         Dim santiyeId As Integer
         Try
-            ' A missing or non-numeric site ID throws here and is ignored.
+            ' A missing or non-numeric site ID throws here and is shown to the user.
             santiyeId = CInt(DataView.GetFocusedRowCellValue("SANTIYEID"))
             frm = New GridEditForm(santiyeId)
             frm.MdiParent = Me.MdiParent
             frm.Show()
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -101,6 +102,7 @@ Public NotInheritable Class ReportForm3
         C.ShowDialog()
         ' Unlike opening an existing record, only OK triggers a reload here.
         If C.DialogResult = Windows.Forms.DialogResult.OK Then Load_Grid()
+        C.Dispose()
     End Sub
     Private Function GridLayout(ByVal view As GridView, ByVal key As String, ByVal save As Boolean, ByVal useDefault As Boolean) As Boolean
         Return AccessChecker.ApplyLayout(view, key, Not save, save)
