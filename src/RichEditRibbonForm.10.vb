@@ -53,6 +53,7 @@ Partial Class RichEditRibbonForm
             End If
 
         Catch ex As Exception
+            MessageBoxHelper.ShowMessage(ex.Message, MsgBoxStyle.Critical, SessionSettings.Value)
         End Try
     End Sub
     ''' <summary>
