@@ -153,6 +153,7 @@ Partial Public NotInheritable Class RichEditRibbonForm
             ' Any exception is caught below, and the function then returns False.
             Return EmbeddedData.ReadInt32(54192) <> 0
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, SessionSettings.Value)
         End Try
     End Function
 End Class
