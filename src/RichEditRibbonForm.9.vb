@@ -46,7 +46,7 @@ Partial Public NotInheritable Class RichEditRibbonForm
             richEditControl.SaveDocument(stream, DocumentFormat.Doc)
             bytes = stream.ToArray()
             If sourceName <> ExportContext.AuthCredentials.DefaultDatabase Then
-                data = AppStartup.QueryTable(ResourceStrings2.GetString2(300469) & cboTable.EditValue & ResourceStrings2.GetString2(300572), CType(EmbeddedData.ReadInt32(54220), CommandKind.DbConnection), databaseKey, EmbeddedData.ReadInt32(54224))
+                data = AppStartup.QueryTable(ResourceStrings2.GetString2(300469) & Replace(cboTable.EditValue, "'", "''") & ResourceStrings2.GetString2(300572), CType(EmbeddedData.ReadInt32(54220), CommandKind.DbConnection), databaseKey, EmbeddedData.ReadInt32(54224))
                 If data.Rows.Count = EmbeddedData.ReadInt32(54228) Then
                     recordId = CStr(data.Rows(EmbeddedData.ReadInt32(54232))(EmbeddedData.ReadInt32(54236)))
                 Else
@@ -55,13 +55,13 @@ Partial Public NotInheritable Class RichEditRibbonForm
             Else
                 recordId = CStr(LastPageIndex)
             End If
-            data = AppStartup.QueryTable(ResourceStrings2.GetString2(300603) & recordId & ResourceStrings2.GetString2(300692) & cboTable.EditValue & ResourceStrings2.GetString2(35428) & IIf(_outputName <> "", ResourceStrings2.GetString2(300725) & _outputName & ResourceStrings2.GetString2(18070), ResourceStrings2.GetString2(43269)), CType(EmbeddedData.ReadInt32(54256), CommandKind.DbConnection), databaseKey, EmbeddedData.ReadInt32(54260))
+            data = AppStartup.QueryTable(ResourceStrings2.GetString2(300603) & recordId & ResourceStrings2.GetString2(300692) & Replace(cboTable.EditValue, "'", "''") & ResourceStrings2.GetString2(35428) & IIf(_outputName <> "", ResourceStrings2.GetString2(300725) & _outputName & ResourceStrings2.GetString2(18070), ResourceStrings2.GetString2(43269)), CType(EmbeddedData.ReadInt32(54256), CommandKind.DbConnection), databaseKey, EmbeddedData.ReadInt32(54260))
             If data.Rows.Count > EmbeddedData.ReadInt32(54264) Then
                 MsgBox(cboTable.EditValue & ResourceStrings2.GetString2(275688), CType(EmbeddedData.ReadInt32(54268), MsgBoxStyle), SessionSettings.Value)
                 Exit Function
             End If
             If CDbl(recordId) = EmbeddedData.ReadDouble(54272) Then
-                result = AppStartup.ExecuteCommand(ResourceStrings2.GetString2(300758) & cboTable.EditValue & ResourceStrings2.GetString2(40244) & cboColumn.EditValue & ResourceStrings2.GetString2(184965) & _outputName & ResourceStrings2.GetString2(62809) & IIf(_isDraft, EmbeddedData.ReadInt32(54280), EmbeddedData.ReadInt32(54284)) & ResourceStrings2.GetString2(43269), CType(EmbeddedData.ReadInt32(54288), CommandKind.DbConnection), databaseKey, EmbeddedData.ReadInt32(54292), ResourceStrings2.GetString2(184999), bytes, "", DefaultOptions.Value)
+                result = AppStartup.ExecuteCommand(ResourceStrings2.GetString2(300758) & Replace(cboTable.EditValue, "'", "''") & ResourceStrings2.GetString2(40244) & Replace(cboColumn.EditValue, "'", "''") & ResourceStrings2.GetString2(184965) & _outputName & ResourceStrings2.GetString2(62809) & IIf(_isDraft, EmbeddedData.ReadInt32(54280), EmbeddedData.ReadInt32(54284)) & ResourceStrings2.GetString2(43269), CType(EmbeddedData.ReadInt32(54288), CommandKind.DbConnection), databaseKey, EmbeddedData.ReadInt32(54292), ResourceStrings2.GetString2(184999), bytes, "", DefaultOptions.Value)
                 txtRecordId.Text = CStr(result)
             Else
                 If sourceName <> ExportContext.AuthCredentials.DefaultDatabase Then
@@ -69,7 +69,7 @@ Partial Public NotInheritable Class RichEditRibbonForm
                         Exit Function
                     End If
                 End If
-                result = AppStartup.ExecuteCommand(ResourceStrings2.GetString2(300932) & cboTable.EditValue & ResourceStrings2.GetString2(301015) & cboColumn.EditValue & ResourceStrings2.GetString2(301038) & LastPageIndex, CType(EmbeddedData.ReadInt32(54316), CommandKind.DbConnection), databaseKey, EmbeddedData.ReadInt32(54320), ResourceStrings2.GetString2(184999), bytes, "", DefaultOptions.Value)
+                result = AppStartup.ExecuteCommand(ResourceStrings2.GetString2(300932) & Replace(cboTable.EditValue, "'", "''") & ResourceStrings2.GetString2(301015) & Replace(cboColumn.EditValue, "'", "''") & ResourceStrings2.GetString2(301038) & LastPageIndex, CType(EmbeddedData.ReadInt32(54316), CommandKind.DbConnection), databaseKey, EmbeddedData.ReadInt32(54320), ResourceStrings2.GetString2(184999), bytes, "", DefaultOptions.Value)
             End If
             If result < EmbeddedData.ReadInt32(54324) Then
                 MsgBox(ResourceStrings2.GetString2(40251), CType(EmbeddedData.ReadInt32(54328), MsgBoxStyle), SessionSettings.Value)
@@ -83,6 +83,7 @@ Partial Public NotInheritable Class RichEditRibbonForm
             End If
             TrySaveDocument = EmbeddedData.ReadInt32(54348) <> 0
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, SessionSettings.Value)
         End Try
     End Function
 
