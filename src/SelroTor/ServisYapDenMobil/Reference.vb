@@ -117,7 +117,7 @@ Namespace Global.SelroTor.ServisYapDenMobil
             Set
                 If (Me.KodField.Equals(value) <> true) Then
                     Me.KodField = value
-                    Me.OnPropertyChanged("Kod")
+                    Me.OnPropertyChanged("Code")
                 End If
             End Set
         End Property
