@@ -179,8 +179,8 @@ Public Class KarotNumune
         Set(value As String)
             If (Object.ReferenceEquals(Me.AksField, value) <> True) Then
                 Me.AksField = value
-                ' Listeners receive "Aks" here, the data member name, not "Axis".
-                Me.OnPropertyChanged("Aks")
+                ' Listeners receive "Axis" here, the property name, not the data member name "Aks".
+                Me.OnPropertyChanged("Axis")
             End If
         End Set
     End Property
@@ -251,8 +251,8 @@ Public Class KarotNumune
     End Property
 
     ''' <summary>
-    ''' The data member name "Kat" is what the service sees. Listeners are notified with "Kat", not
-    ''' "Layer".
+    ''' The data member name "Kat" is what the service sees. Listeners are notified with "Layer", not
+    ''' "Kat".
     ''' </summary>
     <Global.System.Runtime.Serialization.DataMemberAttribute(Name:="Kat")>  _
     Public Property Layer() As String
@@ -262,13 +262,13 @@ Public Class KarotNumune
         Set(value As String)
             If (Object.ReferenceEquals(Me.KatField, value) <> True) Then
                 Me.KatField = value
-                Me.OnPropertyChanged("Kat")
+                Me.OnPropertyChanged("Layer")
             End If
         End Set
     End Property
 
     ''' <summary>
-    ''' Serialized as "Ort". The change notice also uses "Ort", not "Average".
+    ''' Serialized as "Ort". The change notice uses "Average", not "Ort".
     ''' </summary>
     <Global.System.Runtime.Serialization.DataMemberAttribute(Name:="Ort")>  _
     Public Property Average() As Global.System.Nullable(Of Decimal)
@@ -278,13 +278,13 @@ Public Class KarotNumune
         Set(value As Global.System.Nullable(Of Decimal))
             If (Me.OrtField.Equals(value) <> True) Then
                 Me.OrtField = value
-                Me.OnPropertyChanged("Ort")
+                Me.OnPropertyChanged("Average")
             End If
         End Set
     End Property
 
     ''' <summary>
-    ''' Serialized as "Yukseklik". The change notice also uses "Yukseklik", not "Height".
+    ''' Serialized as "Yukseklik". The change notice uses "Height", not "Yukseklik".
     ''' </summary>
     <Global.System.Runtime.Serialization.DataMemberAttribute(Name:="Yukseklik")>  _
     Public Property Height() As Global.System.Nullable(Of Decimal)
@@ -294,7 +294,7 @@ Public Class KarotNumune
         Set(value As Global.System.Nullable(Of Decimal))
             If (Me.YukseklikField.Equals(value) <> True) Then
                 Me.YukseklikField = value
-                Me.OnPropertyChanged("Yukseklik")
+                Me.OnPropertyChanged("Height")
             End If
         End Set
     End Property
