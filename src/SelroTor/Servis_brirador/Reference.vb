@@ -112,9 +112,9 @@ Namespace Global.SelroTor.Servis_brirador
             Set
                 If (Me.KodField.Equals(value) <> true) Then
                     Me.KodField = value
-                    ' The change is announced as "Kod", the wire name, not as the property name
-                    ' Code, so a handler filtering on PropertyName must test for "Kod".
-                    Me.OnPropertyChanged("Kod")
+                    ' The change is announced as the property name Code, not as the wire name
+                    ' "Kod", so a handler filtering on PropertyName must test for "Code".
+                    Me.OnPropertyChanged("Code")
                 End If
             End Set
         End Property
