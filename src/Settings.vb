@@ -104,6 +104,7 @@ Partial Public NotInheritable Class DataEntryForm3
                     MessageBoxHelper.ShowMessage(NickelHolder.Concat(MaskHost.GetText(MainGridView), ResourceStrings2.GetString2(52543)), CType(EmbeddedData.ReadInt32(10296), MsgBoxStyle), SessionSettings.Value)
                 End If
             Catch innerError
+                Throw
             End Try
         Catch ex As Exception
             ErrorReporter.ReportGridError(ex, Me, sender, e, recordCode, recordId, isValid, innerError)
