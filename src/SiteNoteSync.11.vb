@@ -11,7 +11,7 @@ Partial Public NotInheritable Class SiteNoteSync
         Dim address As ServiceModel.EndpointAddress
         Dim affected As Integer
         Dim query As String
-        Dim client As ServerServiceClient
+        Dim client As ServerServiceClient = Nothing
         Dim localId As Integer
         Dim payment As SelroTor.ServisYapDenMobil.Hakedis
         Dim index As Integer
@@ -149,6 +149,14 @@ Partial Public NotInheritable Class SiteNoteSync
             Dim SatirNo As Object = PageScraper.RunGuarded(ResourceStrings2.GetString2(518467), "", Nothing, ex)
             SharedHolder5.CloseForm(EmbeddedData.ReadInt32(148744) <> 0)
             Dim sonuc1 As MsgBoxResult = MessageBoxHelper.ShowMessage(NickelHolder.Append(ResourceStrings2.GetString2(506832), InstanceHolder403.GetMessage(ex)), CType(EmbeddedData.ReadInt32(148748), MsgBoxStyle), SessionSettings.Value)
+        Finally
+            If client IsNot Nothing Then
+                If client.State = ServiceModel.CommunicationState.Faulted Then
+                    client.Abort()
+                Else
+                    client.Close()
+                End If
+            End If
         End Try
         Return result
     End Function
