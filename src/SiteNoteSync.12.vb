@@ -10,6 +10,7 @@ Partial Public NotInheritable Class SiteNoteSync
     ''' to the query text.
     ''' </summary>
     Public Shared Function SyncSiteRecords(e As DevExpress.XtraEditors.XtraForm, Optional o As Integer = Nothing) As Boolean
+        Dim cl As ServerServiceClient = Nothing
         Try
 
             Dim s As String
@@ -29,7 +30,7 @@ Partial Public NotInheritable Class SiteNoteSync
 
             Dim bs As New BasicHttpBinding
             Dim ea As New EndpointAddress(EndpointUrl)
-            Dim cl As New ServerServiceClient(bs, ea)
+            cl = New ServerServiceClient(bs, ea)
 
             Dim r As Sonuc
             Dim r2 As SonucOflong
@@ -144,6 +145,18 @@ Partial Public NotInheritable Class SiteNoteSync
             SplashScreenManager.CloseForm(False)
             MsgBox(ex.Message, vbOKOnly + vbCritical, SessionSettings.Value)
             Return False
+        Finally
+            If cl IsNot Nothing Then
+                If cl.State = CommunicationState.Faulted Then
+                    cl.Abort()
+                Else
+                    Try
+                        cl.Close()
+                    Catch
+                        cl.Abort()
+                    End Try
+                End If
+            End If
         End Try
 
 
