@@ -23,7 +23,13 @@ Partial Public NotInheritable Class SiteNoteSync
             Dim ows() As String
             Dim a As Integer = 0
 
-            t = w.FirmaSantiyeleriSil(e, o)
+            Try
+                t = w.FirmaSantiyeleriSil(e, o)
+                w.Close()
+            Catch
+                w.Abort()
+                Throw
+            End Try
             If t.Basarili = True Then
                 ' ows(8) holds nine slots; only the first three are filled, and the rest stay
                 ' Nothing.
@@ -57,6 +63,7 @@ Partial Public NotInheritable Class SiteNoteSync
             Dim R As New ServiceModel.BasicHttpBinding
             Dim S As New ServiceModel.EndpointAddress(EndpointUrl)
             Dim W As New ServerServiceClient(R, S)
+            Try
             Dim SC As New SelroTor.ServisYapDenMobil.SilinenKayit
             Dim SGD As New SelroTor.ServisYapDenMobil.SonucOfArrayOfSilinenKayitOF0CRfDP
             SGD = W.SilinenKayitList(ExportContext.AuthCredentials.LoginCredentials.AktifYil, ExportContext.AuthCredentials.LoginCredentials.AktifAy)
@@ -68,7 +75,7 @@ Partial Public NotInheritable Class SiteNoteSync
             ' There are 8 * count + 3 slots, and each record writes at most four lines. For
             ' example, 2 records give 19 slots and use at most 8.
             ReDim ows(8 * SGD.Deger.Count + 2)
-            Dim List(SGD.Deger.Count) As Long
+            Dim List(SGD.Deger.Count - 1) As Long
             Dim n As Integer = 0
             Dim L As Integer = 0
             ' An error here is logged and stops the loop. Lines and Ids gathered so far still go
@@ -111,6 +118,13 @@ Partial Public NotInheritable Class SiteNoteSync
                 End Try
 
             End If
+            Finally
+                Try
+                    W.Close()
+                Catch
+                    W.Abort()
+                End Try
+            End Try
 
         Catch ex As Exception
             PageScraper.RunGuarded(My.Resources.Resource.CariDurumlariListesiDataGridViewdoldu, "", Nothing, ex)
