@@ -47,7 +47,7 @@ Partial Public NotInheritable Class SiteNoteSync
             End If
 
             dizi = New String(eslenmemisimalatlar.Deger.Count) {}
-            Ids = New Long(eslenmemisimalatlar.Deger.Count + 1) {}
+            Ids = New Long(eslenmemisimalatlar.Deger.Count - 1) {}
 
             sayac = 0
             Try
@@ -95,8 +95,16 @@ Partial Public NotInheritable Class SiteNoteSync
                 End Try
             End If
         Catch ex As Exception
-            PageScraper.RunGuarded(Space(523281), Space(523371) & SantiyeId, Nothing, Nothing)
+            PageScraper.RunGuarded(Space(523281), Space(523371) & SantiyeId, Nothing, ex)
             MsgBox(Space(506832) & ex.Message, MsgBoxStyle.Critical)
+        Finally
+            If _servis IsNot Nothing Then
+                Try
+                    _servis.Close()
+                Catch
+                    _servis.Abort()
+                End Try
+            End If
         End Try
     End Function
 
