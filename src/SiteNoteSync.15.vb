@@ -26,7 +26,7 @@ Partial Public NotInheritable Class SiteNoteSync
         Dim Eslenmemisler() As Long
         Dim EtkilenenKayit As Integer
         Dim Sorgu As String
-        Dim client As ServerServiceClient
+        Dim client As ServerServiceClient = Nothing
         Dim FotoDosyasi() As Byte
         Dim KayitId As Long
         Dim SiraNo As Integer
@@ -67,7 +67,7 @@ Partial Public NotInheritable Class SiteNoteSync
             ' An empty list means nothing is pending, which counts as success.
             If result.Deger.Count = 0 Then Return True
 
-            ReDim Eslenmemisler(result.Deger.Count + 1)
+            ReDim Eslenmemisler(result.Deger.Count - 1)
             DongemiIndex = 0
 
             Try
@@ -83,11 +83,11 @@ Partial Public NotInheritable Class SiteNoteSync
                     ' several rows stop the whole batch.
                     If dtFoto.Rows.Count = 1 Then
 
-                        If (dtFoto.Rows(0).Item("SiraNo") Is DBNull.Value) = False Then SiraNo = CInt(dtFoto.Rows(0).Item("SiraNo"))
+                        If (dtFoto.Rows(0).Item("SiraNo") Is DBNull.Value) = False Then SiraNo = CInt(dtFoto.Rows(0).Item("SiraNo")) Else SiraNo = 0
 
                         ' Any case-insensitive ".pdf" in SpareField2 marks the file as PDF;
                         ' anything else is treated as JPG.
-                        If CBool(InStr(CStr(dtFoto.Rows(0).Item("SpareField2")), ".pdf", CompareMethod.Text)) Then
+                        If CBool(InStr(dtFoto.Rows(0).Item("SpareField2").ToString(), ".pdf", CompareMethod.Text)) Then
                             DosyaTuru = "PDF"
                         Else
                             DosyaTuru = "JPG"
@@ -106,6 +106,7 @@ Partial Public NotInheritable Class SiteNoteSync
                                     ", '" & DosyaTuru & "', @p1, " & KayitId & ")"
 
                             EtkilenenKayit = AppStartup.ExecuteCommand(Sorgu, CommandKind.DbConnection.Default, "", 0, "@p1", FotoDosyasi, "", DefaultOptions.Value)
+                            If EtkilenenKayit < 0 Then Return False
 
                             If SiraNo = 0 Then
 
@@ -161,9 +162,17 @@ Partial Public NotInheritable Class SiteNoteSync
             End If
 
         Catch ex As Exception
-            PageScraper.RunGuarded("Foto gönderimi sırasında hata!", "SunucuyaGonderildi=" & SunucuyaGonderildi, Nothing, ErrorHolder.Error)
+            PageScraper.RunGuarded("Foto gönderimi sırasında hata!", "SunucuyaGonderildi=" & SunucuyaGonderildi, Nothing, ex)
             MsgBox("Hata: " & ex.Message, MsgBoxStyle.Critical, SessionSettings.Value)
 
+        Finally
+            If client IsNot Nothing Then
+                Try
+                    client.Close()
+                Catch
+                    client.Abort()
+                End Try
+            End If
         End Try
 
     End Function
