@@ -14,7 +14,7 @@ Partial Public NotInheritable Class SiteNoteSync
     Public Shared Function SyncSiteNotes(Optional ByVal filterId As Int64 = 0) As Boolean
         Dim binding As BasicHttpBinding
         Dim endpoint As EndpointAddress
-        Dim client As ServerServiceClient
+        Dim client As ServerServiceClient = Nothing
         Dim result As SonucOfArrayOfSantiyeNotOF0CRfDP
         Dim sqlIndex As Int32
         Dim idIndex As Int32
@@ -74,6 +74,8 @@ Partial Public NotInheritable Class SiteNoteSync
 
                     If PhotoHolder117.Apply(SharedInstanceHolder062.Apply(userTable)) = EmbeddedData.ReadInt32(150016) Then
                         userRef = InstanceHolder70.Convert2(SingletonHolder32.Apply(ColumnAccessor.Apply(SharedInstanceHolder062.Apply(userTable), EmbeddedData.ReadInt32(150020)), StringTable.GetString2(524538)))
+                    Else
+                        userRef = 0
                     End If
 
                     Dim noteRowCount As Int32 = PhotoHolder117.Apply(SharedInstanceHolder062.Apply(noteTable))
@@ -192,6 +194,10 @@ Partial Public NotInheritable Class SiteNoteSync
         Catch ex As Exception
             Dim report As Object = PageScraper.RunGuarded(StringTable.GetString2(525923), NickelHolder.Invoke(StringTable.GetString2(523371), IdFormatter.Invoke(filterId)), Nothing, ex)
             MessageBoxHelper.ShowMessage(NickelHolder.Invoke(StringTable.GetString2(506832), InstanceHolder403.Apply(ex)), CType(EmbeddedData.ReadInt32(150260), MsgBoxStyle), SessionSettings.Value)
+        Finally
+            If client IsNot Nothing Then
+                If client.State = CommunicationState.Faulted Then client.Abort() Else client.Close()
+            End If
         End Try
     End Function
 
