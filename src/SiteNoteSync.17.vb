@@ -27,7 +27,12 @@ Partial Public NotInheritable Class SiteNoteSync
             Dim request As New TaslakBelgeIstek
             request.IstekId = istekId
             request.TanitimKod = tanitimKod
-            Dim sonuc As BelgeIcerikList() = client.BelgeGetir(request)
+            Dim sonuc As BelgeIcerikList()
+            Try
+                sonuc = client.BelgeGetir(request)
+            Finally
+                CloseClient(client)
+            End Try
             ' A Nothing result makes For Each throw, which leads to the fallback table.
             For Each item As BelgeIcerikList In sonuc
                 ' Values are added by position, so this argument list must stay in the same order
@@ -51,6 +56,18 @@ Partial Public NotInheritable Class SiteNoteSync
             Return EmptyTableHolder.Value
         End Try
     End Function
+
+    Private Shared Sub CloseClient(client As YdsServiceClient)
+        Try
+            If client.State = CommunicationState.Faulted Then
+                client.Abort()
+            Else
+                client.Close()
+            End If
+        Catch
+            client.Abort()
+        End Try
+    End Sub
 
 
 End Class
