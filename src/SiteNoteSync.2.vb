@@ -23,7 +23,13 @@ Partial Public NotInheritable Class SiteNoteSync
             Dim svr As New ServerServiceClient(basicAuth, endpoint)
             Dim result As New SonucOfArrayOfFirmaKullaniciOF0CRfDP
 
-            result = svr.FirmaKullaniciList(ExportContext.AuthCredentials.LoginCredentials.UserName, ExportContext.AuthCredentials.LoginCredentials.Password)
+            Try
+                result = svr.FirmaKullaniciList(ExportContext.AuthCredentials.LoginCredentials.UserName, ExportContext.AuthCredentials.LoginCredentials.Password)
+                svr.Close()
+            Catch
+                svr.Abort()
+                Throw
+            End Try
 
             ' On any exception the handler runs and the function falls through, so callers get
             ' Nothing both with missing credentials and on failure.
@@ -48,7 +54,13 @@ Partial Public NotInheritable Class SiteNoteSync
 
             ' Only the new user's password goes through Transform; the login credentials are sent
             ' as stored.
-            result = svr.FirmaKullaniciKaydet(ExportContext.AuthCredentials.LoginCredentials.UserName, ExportContext.AuthCredentials.LoginCredentials.Password, userName, TypeHolder78.Transform(password, ResourceStrings2.GetString2(96991), ""))
+            Try
+                result = svr.FirmaKullaniciKaydet(ExportContext.AuthCredentials.LoginCredentials.UserName, ExportContext.AuthCredentials.LoginCredentials.Password, userName, TypeHolder78.Transform(password, ResourceStrings2.GetString2(96991), ""))
+                svr.Close()
+            Catch
+                svr.Abort()
+                Throw
+            End Try
 
             Return result.Basarili
 
@@ -69,7 +81,13 @@ Partial Public NotInheritable Class SiteNoteSync
             Dim svr As New ServerServiceClient(basicAuth, endpoint)
             Dim result As New Sonuc
 
-            result = svr.FirmaKullaniciSil(ExportContext.AuthCredentials.LoginCredentials.UserName, ExportContext.AuthCredentials.LoginCredentials.Password, userId)
+            Try
+                result = svr.FirmaKullaniciSil(ExportContext.AuthCredentials.LoginCredentials.UserName, ExportContext.AuthCredentials.LoginCredentials.Password, userId)
+                svr.Close()
+            Catch
+                svr.Abort()
+                Throw
+            End Try
 
             Return result.Basarili
 
