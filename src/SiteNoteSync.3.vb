@@ -27,6 +27,8 @@ Partial Public NotInheritable Class SiteNoteSync
             ' Islem starts as a new object so Basarili can be read even on a row where no Case
             ' assigns it.
             Islem = New SelroTor.ServisYapDenMobil.Sonuc
+            Dim Silindi(Tablo.Rows.Count) As Boolean
+            Try
             For i As Integer = 0 To Tablo.Rows.Count - 1
                 Select Case e
                     Case ResourceStrings2.GetString2(200765)
@@ -46,14 +48,21 @@ Partial Public NotInheritable Class SiteNoteSync
                 End Select
                 If Islem.Basarili Then
                     ' Sonuc only signals whether any server deletion succeeded. The commands below
-                    ' are built for every row of Tablo.
+                    ' are built only for rows the server deleted.
+                    Silindi(i) = True
                     Sonuc = CStr(Sonuc & IIf((Sonuc = "") = False, ResourceStrings2.GetString2(36914), "") & Tablo.Rows(i)("IDTip"))
                 End If
             Next
+            Catch
+                Hazirla.Abort()
+                Throw
+            End Try
+            Hazirla.Close()
             If (Sonuc = "") = False Then
                 ' The array has Rows.Count + 1 slots, and any slot no Case fills stays Nothing.
                 Dim Komutlar(Tablo.Rows.Count) As String
                 For j As Integer = 0 To Tablo.Rows.Count - 1
+                    If Not Silindi(j) Then Continue For
                     Select Case e
                         Case ResourceStrings2.GetString2(200765)
                             Komutlar(j) = CStr(ResourceStrings2.GetString2(501915) & Tablo.Rows(j)("IDTip"))
