@@ -35,6 +35,9 @@ Partial Public NotInheritable Class SiteNoteSync
             End If
 
             Dim formGecerli As Boolean = ValidateForm()
+            If Not formGecerli Then
+                Return False
+            End If
 
             ' When FormGörünümYetkiControl is set, the method returns here after a tray notice, so
             ' none of the save or sync steps below run for that call.
