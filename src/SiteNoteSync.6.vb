@@ -19,7 +19,13 @@ Partial Public NotInheritable Class SiteNoteSync
             Dim servisIstemci As New ServerServiceClient(basicHttpsBinding, ep)
 
             Dim _Sonuc As New SonucOfstring
-            _Sonuc = servisIstemci.SantiyeKonumuGetir(ExportContext.AuthCredentials.LoginCredentials.UserName, ExportContext.AuthCredentials.LoginCredentials.Password, Turu)
+            Try
+                _Sonuc = servisIstemci.SantiyeKonumuGetir(ExportContext.AuthCredentials.LoginCredentials.UserName, ExportContext.AuthCredentials.LoginCredentials.Password, Turu)
+                servisIstemci.Close()
+            Catch
+                servisIstemci.Abort()
+                Throw
+            End Try
             If String.IsNullOrEmpty(_Sonuc.Deger) Then
                 Return ""
             End If
