@@ -24,6 +24,7 @@ Retry:
             Dim bs As New BasicHttpBinding()
             Dim ea As New EndpointAddress(EndpointUrl)
             Dim s As New ServerServiceClient(bs, ea)
+            Try
             ' The wait form is shown only when rows exist. An empty table returns before any
             ' splash is opened.
             If dt.Rows.Count > 0 Then
@@ -59,7 +60,7 @@ Retry:
                 If dt.Rows(m)(ResourceStrings2.GetString2(375759)) Is DBNull.Value = False Then p.Miktar = CDec(dt.Rows(m)(ResourceStrings2.GetString2(375759)))
                 If dt.Rows(m)(ResourceStrings2.GetString2(375870)) Is DBNull.Value = False Then p.NumuneAdedi = CInt(dt.Rows(m)(ResourceStrings2.GetString2(375870)))
                 If dt.Rows(m)(ResourceStrings2.GetString2(509356)) Is DBNull.Value = False Then p.KaydedenId = CInt(dt.Rows(m)(ResourceStrings2.GetString2(509356)))
-                p.SantiyeId = CLng(dt.Rows(m)(ResourceStrings2.GetString2(509389)))
+                If dt.Rows(m)(ResourceStrings2.GetString2(509389)) Is DBNull.Value = False Then p.SantiyeId = CLng(dt.Rows(m)(ResourceStrings2.GetString2(509389)))
                 If dt.Rows(m)(ResourceStrings2.GetString2(48433)) Is DBNull.Value = False Then p.Seviye = CInt(dt.Rows(m)(ResourceStrings2.GetString2(48433)))
                 p.Tarih = CDate(dt.Rows(m)(ResourceStrings2.GetString2(20593)))
 
@@ -169,6 +170,8 @@ Retry:
                             PageScraper.RunGuarded(ResourceStrings2.GetString2(511179), msj & ResourceStrings2.GetString2(506234) & ds.Aciklama, Nothing, ErrorHolder.Error)
                             If MsgBox(ResourceStrings2.GetString2(511230) & msj & ResourceStrings2.GetString2(511277), MsgBoxStyle.YesNo + MsgBoxStyle.Exclamation, SessionSettings.Value) = MsgBoxResult.No Then
                                 SplashScreenManager.CloseForm(False) : Return True
+                            Else
+                                SplashScreenManager.ShowForm(e, GetType(WaitForm1), True, True, False)
                             End If
                         End If
                     End If
@@ -177,6 +180,9 @@ Retry:
             Next
 
             SplashScreenManager.CloseForm(False) : Return True
+            Finally
+                If s.State = CommunicationState.Opened Then s.Close() Else s.Abort()
+            End Try
 
         Catch ex As Exception
 
