@@ -4,6 +4,7 @@ Imports DevExpress.XtraSplashScreen
 Partial Public NotInheritable Class SiteNoteSync
 
     Public Shared Function SaveManufacturingPhoto(ByVal e As DevExpress.XtraEditors.XtraForm, Optional ByVal o As Int32 = 0) As Boolean
+        Dim servis As ServerServiceClient = Nothing
         Try
             Dim kullaniciKodu As String = ExportContext.AuthCredentials.LoginCredentials.KullaniciKodu
 
@@ -27,7 +28,7 @@ Partial Public NotInheritable Class SiteNoteSync
             ' EndpointUrl must be set before this call, or creating the address fails into the
             ' catch.
             Dim endpointAddress = New EndpointAddress(EndpointUrl)
-            Dim servis As New ServerServiceClient(binding, endpointAddress)
+            servis = New ServerServiceClient(binding, endpointAddress)
 
             If dtAra.Rows.Count > 0 Then
 
@@ -88,6 +89,14 @@ Cik:
             Dim msj = PageScraper.RunGuarded(StringTable.GetString(512952), "", Nothing, ex)
             SplashScreenManager.CloseForm(False)
             Dim mesaj = MsgBox(StringTable.GetString(506832) & ex.Message, 0 + MsgBoxStyle.YesNo, SessionSettings.Value)
+        Finally
+            If servis IsNot Nothing Then
+                Try
+                    servis.Close()
+                Catch
+                    servis.Abort()
+                End Try
+            End If
         End Try
 
     End Function
