@@ -16,7 +16,7 @@ Partial Public NotInheritable Class SiteNoteSync
         Dim DT_Santiye As DataTable
         Dim EndPoint1 As System.ServiceModel.EndpointAddress
         Dim SON_ID As Integer
-        Dim SrvSantiye As ServerServiceClient
+        Dim SrvSantiye As ServerServiceClient = Nothing
         Dim i As Integer
         Dim hataMesaji As String
         Dim guncellemeHataMesaji As String
@@ -89,6 +89,14 @@ Partial Public NotInheritable Class SiteNoteSync
             PageScraper.RunGuarded(ResourceStrings2.GetString2(514846), "", Nothing, ex)
             SplashScreenManager.CloseForm(False)
             MsgBox(ResourceStrings2.GetString2(506832) & ex.Message, MsgBoxStyle.Critical, SessionSettings.Value)
+        Finally
+            If SrvSantiye IsNot Nothing Then
+                Try
+                    If SrvSantiye.State = System.ServiceModel.CommunicationState.Faulted Then SrvSantiye.Abort() Else SrvSantiye.Close()
+                Catch
+                    SrvSantiye.Abort()
+                End Try
+            End If
         End Try
         Return basarili
     End Function
