@@ -130,6 +130,8 @@ Partial Public NotInheritable Class SiteNoteSync
             values(EmbeddedData.ReadInt32(145952)) = networkError
             ExceptionReporter.Report(reportedException, values)
             Throw
+        Finally
+            CloseClient(client)
         End Try
     End Function
     Public Shared Function VerifyCompany(ByVal companyCode As String, ByVal password As String) As Boolean
@@ -162,6 +164,8 @@ Partial Public NotInheritable Class SiteNoteSync
         Catch reportedException As Exception
             ExceptionReporter.ReportWithValues(reportedException, companyCode, password, VerifyCompany, binding, address, result, client, loginError)
             Throw
+        Finally
+            CloseClient(client)
         End Try
     End Function
     Public Shared Function ChangeCompanyPassword(ByVal currentPassword As String, ByVal newPassword As String) As Boolean
@@ -191,6 +195,20 @@ Partial Public NotInheritable Class SiteNoteSync
         Catch reportedException As Exception
             ExceptionReporter.ReportWithValues(reportedException, currentPassword, newPassword, ChangeCompanyPassword, binding, address, result, client, loginError)
             Throw
+        Finally
+            CloseClient(client)
         End Try
     End Function
+    Private Shared Sub CloseClient(ByVal client As ServerServiceClient)
+        If client Is Nothing Then Return
+        Try
+            If client.State = CommunicationState.Faulted Then
+                client.Abort()
+            Else
+                client.Close()
+            End If
+        Catch
+            client.Abort()
+        End Try
+    End Sub
 End Class
