@@ -38,7 +38,7 @@ Partial Public NotInheritable Class SpreadsheetRibbonForm
             document = st.ToArray()
 
             tblData = AppStartup.QueryTable(CStr(ResourceStrings2.GetString2(275556) & CStr(DefaultSheetCount) & ResourceStrings2.GetString2(275657) &
-                                                 titleEdit.EditValue & ResourceStrings2.GetString2(35428)),
+                                                 Replace(CStr(titleEdit.EditValue), "'", "''") & ResourceStrings2.GetString2(35428)),
                                             CType(EmbeddedData.ReadInt32(47496), CommandKind.DbConnection), refName, EmbeddedData.ReadInt32(47500))
 
             If tblData.Rows.Count > 0 Then
@@ -47,8 +47,8 @@ Partial Public NotInheritable Class SpreadsheetRibbonForm
             End If
 
             If DefaultSheetCount = EmbeddedData.ReadInt32(47512) Then
-                iRs = AppStartup.ExecuteCommand(CStr(ResourceStrings2.GetString2(275749) & titleEdit.EditValue & ResourceStrings2.GetString2(275889) &
-                                                     codeEdit.EditValue & ResourceStrings2.GetString2(275908)),
+                iRs = AppStartup.ExecuteCommand(CStr(ResourceStrings2.GetString2(275749) & Replace(CStr(titleEdit.EditValue), "'", "''") & ResourceStrings2.GetString2(275889) &
+                                                     Replace(CStr(codeEdit.EditValue), "'", "''") & ResourceStrings2.GetString2(275908)),
                                                 CType(EmbeddedData.ReadInt32(47516), CommandKind.DbConnection), refName, EmbeddedData.ReadInt32(47520),
                                                 ResourceStrings2.GetString2(184999), document, "", DefaultOptions.Value)
             Else
@@ -69,6 +69,7 @@ Partial Public NotInheritable Class SpreadsheetRibbonForm
 
             saved = True
         Catch ex As Exception
+            Dim ip = MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, SessionSettings.Value)
         End Try
 
         Return saved
@@ -103,7 +104,7 @@ Partial Public NotInheritable Class SpreadsheetRibbonForm
 
             ' Kiểm tra đã tồn tại sổ
             If tblData.Rows.Count = EmbeddedData.ReadInt32(47564) Then
-                iRs = AppStartup.ExecuteCommand(CStr(ResourceStrings2.GetString2(276310) & _message & ResourceStrings2.GetString2(40244) & _displayName &
+                iRs = AppStartup.ExecuteCommand(CStr(ResourceStrings2.GetString2(276310) & Replace(_message, "'", "''") & ResourceStrings2.GetString2(40244) & _displayName &
                                                      ResourceStrings2.GetString2(184965) & _fileName & ResourceStrings2.GetString2(62809) &
                                                      IIf(_includeHeader, EmbeddedData.ReadInt32(47568), EmbeddedData.ReadInt32(47572)) &
                                                      ResourceStrings2.GetString2(43269)),
@@ -152,9 +153,9 @@ Partial Public NotInheritable Class SpreadsheetRibbonForm
 
             If a = DialogResult.Yes Then
                 If CInt(_exportMode) = EmbeddedData.ReadInt32(47712) Then
-                    o.Cancel = (ExportToSpreadsheet() = True)
+                    o.Cancel = (ExportToSpreadsheet() = False) OrElse spreadsheetControl.Modified
                 Else
-                    o.Cancel = (ExportKeyValueRows() = True)
+                    o.Cancel = (ExportKeyValueRows() = False) OrElse spreadsheetControl.Modified
                 End If
             ElseIf a = DialogResult.No Then
                 o.Cancel = False
