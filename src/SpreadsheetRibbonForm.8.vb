@@ -45,6 +45,7 @@ Partial Public NotInheritable Class SpreadsheetRibbonForm
             End If
 
         Catch ex As Exception
+            Dim ip = MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, SessionSettings.Value)
         End Try
     End Sub
 
