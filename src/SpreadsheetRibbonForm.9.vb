@@ -3,12 +3,12 @@ Partial Public NotInheritable Class SpreadsheetRibbonForm
 
     Private Sub ReloadRecords(sender As Object, e As EventArgs)
         Try
-            Dim Records As DataTable = AppStartup.QueryTable(DefaultHolder55.Invoke(InstanceHolder162.Invoke(InstanceHolder162.Invoke(ResourceStrings2.GetString2(277299), ProtectedInstanceHolder007.Apply(beiSelection)), ResourceStrings2.GetString2(277797))), CType(EmbeddedData.ReadInt32(48124), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(48128))
+            Dim Records As DataTable = AppStartup.QueryTable(DefaultHolder55.Invoke(InstanceHolder162.Invoke(InstanceHolder162.Invoke(ResourceStrings2.GetString2(277299), EscapeSqlText(DefaultHolder55.Invoke(ProtectedInstanceHolder007.Apply(beiSelection)))), ResourceStrings2.GetString2(277797))), CType(EmbeddedData.ReadInt32(48124), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(48128))
             InstanceHolder453.Apply(lookupPrimary, Records)
             TargetHost.Apply(lookupPrimary, ResourceStrings2.GetString2(16747))
             ColumnFormatSetter.Apply(lookupPrimary, ResourceStrings2.GetString2(275322))
 
-            Dim selectionText As String = DefaultHolder55.Invoke(ProtectedInstanceHolder007.Apply(beiSelection))
+            Dim selectionText As String = EscapeSqlText(DefaultHolder55.Invoke(ProtectedInstanceHolder007.Apply(beiSelection)))
 
             If If(SharedHolder048.Invoke(selectionText, "", EmbeddedData.ReadInt32(48132) <> 0) = EmbeddedData.ReadInt32(48136), 1, 0) = EmbeddedData.ReadInt32(48140) Then
                 SharedHolder119.Apply(TypeHolder73.Apply(ItemBuilder.Apply(ProtectedInstanceHolder061.Apply(InstanceHolder1052.Apply(SharedHolder14.Apply(detailPanel)), ResourceStrings2.GetString2(269583))), ResourceStrings2.GetString2(270162)), ValueConverter.Invoke(ProtectedInstanceHolder026.Apply(mainGridView, ResourceStrings2.GetString2(19811))))
@@ -17,7 +17,7 @@ Partial Public NotInheritable Class SpreadsheetRibbonForm
             End If
 
             If If(SharedHolder048.Invoke(selectionText, "", EmbeddedData.ReadInt32(48144) <> 0) = EmbeddedData.ReadInt32(48148), 1, 0) = EmbeddedData.ReadInt32(48152) Then
-                Dim Details As DataTable = AppStartup.QueryTable(DefaultHolder55.Invoke(InstanceHolder162.Invoke(InstanceHolder162.Invoke(ResourceStrings2.GetString2(277866), ProtectedInstanceHolder007.Apply(beiSelection)), ResourceStrings2.GetString2(35428))), CType(EmbeddedData.ReadInt32(48156), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(48160))
+                Dim Details As DataTable = AppStartup.QueryTable(DefaultHolder55.Invoke(InstanceHolder162.Invoke(InstanceHolder162.Invoke(ResourceStrings2.GetString2(277866), selectionText), ResourceStrings2.GetString2(35428))), CType(EmbeddedData.ReadInt32(48156), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(48160))
 
                 Dim firstValue As String
                 If PhotoHolder117.Apply(SharedInstanceHolder062.Apply(Details)) = EmbeddedData.ReadInt32(48164) Then firstValue = DefaultHolder55.Invoke(PrintSettings.Apply(ColumnAccessor.Apply(SharedInstanceHolder062.Apply(Details), EmbeddedData.ReadInt32(48168)), EmbeddedData.ReadInt32(48172)))
@@ -67,6 +67,7 @@ Partial Public NotInheritable Class SpreadsheetRibbonForm
                 ColumnFormatSetter.Apply(lookupSecondary, ResourceStrings2.GetString2(19811))
             End If
         Catch ex As Exception
+            Dim ip = MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, SessionSettings.Value)
         End Try
     End Sub
 
@@ -81,6 +82,7 @@ Partial Public NotInheritable Class SpreadsheetRibbonForm
                 SharedHolder119.Apply(TypeHolder73.Apply(ItemBuilder.Apply(ProtectedInstanceHolder061.Apply(InstanceHolder1052.Apply(SharedHolder14.Apply(detailPanel)), ResourceStrings2.GetString2(269583))), ResourceStrings2.GetString2(270176)), InstanceHolder162.Invoke(InstanceHolder162.Invoke(ProtectedInstanceHolder026.Apply(View, ResourceStrings2.GetString2(85392)), ResourceStrings2.GetString2(187037)), ProtectedInstanceHolder026.Apply(View, ResourceStrings2.GetString2(85392))))
             End If
         Catch ex As Exception
+            Dim ip = MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, SessionSettings.Value)
         End Try
     End Sub
 
@@ -92,8 +94,14 @@ Partial Public NotInheritable Class SpreadsheetRibbonForm
             SharedHolder119.Apply(TypeHolder73.Apply(ItemBuilder.Apply(ProtectedInstanceHolder061.Apply(InstanceHolder1052.Apply(SharedHolder14.Apply(detailPanel)), ResourceStrings2.GetString2(269583))), ResourceStrings2.GetString2(270197)), ValueConverter.Invoke(ProtectedInstanceHolder026.Apply(View, ResourceStrings2.GetString2(263325))))
             SharedHolder119.Apply(TypeHolder73.Apply(ItemBuilder.Apply(ProtectedInstanceHolder061.Apply(InstanceHolder1052.Apply(SharedHolder14.Apply(detailPanel)), ResourceStrings2.GetString2(269583))), ResourceStrings2.GetString2(270232)), InstanceHolder162.Invoke(InstanceHolder162.Invoke(ProtectedInstanceHolder026.Apply(View, ResourceStrings2.GetString2(85392)), ResourceStrings2.GetString2(187037)), ProtectedInstanceHolder026.Apply(View, ResourceStrings2.GetString2(85392))))
         Catch ex As Exception
+            Dim ip = MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, SessionSettings.Value)
         End Try
     End Sub
+
+    Private Shared Function EscapeSqlText(value As String) As String
+        If value Is Nothing Then Return value
+        Return value.Replace("'", "''")
+    End Function
 
     Private Sub ShowStartupMessage()
         BuildReport(EmbeddedData.ReadInt32(48312))
