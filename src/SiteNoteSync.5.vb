@@ -16,7 +16,7 @@ Partial Public NotInheritable Class SiteNoteSync 'Santiye
         Dim sql As String
         Dim dt As DataTable
         Dim endpoint As EndpointAddress
-        Dim client As ServerServiceClient
+        Dim client As ServerServiceClient = Nothing
         Dim etkilenen As Integer
         Try
             kullaniciKod = ExportContext.AuthCredentials.LoginCredentials.Kod
@@ -218,6 +218,8 @@ Partial Public NotInheritable Class SiteNoteSync 'Santiye
             PageScraper.RunGuarded(StringTable.GetString(506791), "", Nothing, ex)
             SplashScreenManager.CloseForm(CBool(EmbeddedData.ReadInt32(147108)))
             Dim cvpAlert As MsgBoxResult = MsgBox(StringTable.GetString(506832) & ex.Message, EmbeddedData.ReadInt32(147112), SessionSettings.Value)
+        Finally
+            CloseClient(client)
         End Try
         ' This is reached only through the Catch block.
         Return False
