@@ -4,6 +4,7 @@ Partial Public NotInheritable Class SiteNoteSync
     ''' True.
     ''' </summary>
     Public Shared Function SyncSiteNotes2(parentForm As DevExpress.XtraEditors.XtraForm, Optional siteId As Integer = 0) As Boolean
+        Dim client As ServerServiceClient = Nothing
         Try
             Dim serverAddress = ExportContext.AuthCredentials.LoginCredentials.ServerAddress
 
@@ -17,7 +18,7 @@ Partial Public NotInheritable Class SiteNoteSync
             Dim table = AppStartup.QueryTable(DefaultHolder55.AsText(InstanceHolder162.Append(InstanceHolder162.Append(StringTable.GetString(514869), SharedHolder051.Map(siteId > 0, NickelHolder.Join(StringTable.GetString(515895), InstanceHolder02.Format(siteId)), "")), StringTable.GetString(515946))), CommandKind.DbConnection.Local, "", 0)
             Dim binding = PathHost.CreateBinding()
             Dim address = EndpointAddressFactory.Create(EndpointUrl)
-            Dim client = New ServerServiceClient(binding, address)
+            client = New ServerServiceClient(binding, address)
             If (PhotoHolder117.Count(SharedInstanceHolder062.Rows(table)) > 0) Then
                 JuniperHolder.ShowForm(parentForm, ColumnTypeCatalog.FromHandle(UsedTypeFourHandles.TypeHandleOfUsedTypeFour()), True, True, False)
             Else
@@ -119,6 +120,8 @@ Partial Public NotInheritable Class SiteNoteSync
             SharedHolder5.CloseForm(False)
             Dim iso = MessageBoxHelper.ShowMessage(NickelHolder.Join(StringTable.GetString(506832), InstanceHolder403.Message(ex)), MsgBoxStyle.Critical, SessionSettings.Value)
             Return False
+        Finally
+            CloseClient(client)
         End Try
     End Function
 End Class
