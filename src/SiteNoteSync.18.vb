@@ -36,7 +36,11 @@ Partial Public NotInheritable Class SiteNoteSync
             Dim tcpEndPnt As New EndpointAddress(ServiceKey)
             Dim vbServisClient = New YdsServiceClient(binding, tcpEndPnt)
             Dim VideoListleri() As VideoIcerikList
-            VideoListleri = vbServisClient.VideoListGetir()
+            Try
+                VideoListleri = vbServisClient.VideoListGetir()
+            Finally
+                CloseClient(vbServisClient)
+            End Try
 
             ReDim girenIslemCiltleriVeri(VideoListleri.Length + 10)
             Dim i As Integer
