@@ -124,7 +124,7 @@ Partial Public NotInheritable Class PageScraper
                     Next
                     Dim varmi = AppStartup.ExecuteCommand("", CType(EmbeddedData.ReadInt32(206244), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(206248), "", Nothing, ResourceStrings2.GetString2(131790), p)
                     If varmi < EmbeddedData.ReadInt32(206252) Then
-                        CommandKind.LogFailure(ResourceStrings2.GetString2(790629), NickelHolder.Concat(ResourceStrings2.GetString2(790690), e), ExportContext.AuthCredentials.UserName, ExportContext.AuthCredentials.Password, Nothing, ErrorHolder.Error)
+                        CommandKind.LogFailure(ResourceStrings2.GetString2(790629), NickelHolder.Concat(ResourceStrings2.GetString2(790690), e), ExportContext.AuthCredentials.UserName, "", Nothing, ErrorHolder.Error)
                         ShowBalloonTip(ResourceStrings2.GetString2(790739), ResourceStrings2.GetString2(790780), CType(EmbeddedData.ReadInt32(206256), ToolTipIcon), EmbeddedData.ReadInt32(206260), Nothing, ErrorNotificationHolder.ErrorNotification)
                     Else
                         ft = ListItemAccessor.GetItem(emirTalimat, EmbeddedData.ReadInt32(206264))
