@@ -91,6 +91,7 @@ Partial Public NotInheritable Class GridEditForm
         ' empty text; ShowPrintDialog passes Nothing and a value taken from the form.
         dialog = New EditDialog(view, PhotoHolder102.Invoke(view), "")
         Falcon.Invoke(dialog)
+        dialog.Dispose()
     End Sub
 
     Private Sub ShowPrintDialog(sender As Object, e As EventArgs)
@@ -99,6 +100,7 @@ Partial Public NotInheritable Class GridEditForm
         view = GridViewCastHelper.Cast(FilterChains.Invoke(gcPrimary))
         dialog = New EditDialog(view, Nothing, SharedInstanceHolder040.Invoke(Me))
         Dim result As DialogResult = Falcon.Invoke(dialog)
+        dialog.Dispose()
     End Sub
 
     Private Sub PreviewSecondaryGrid(sender As Object, e As EventArgs)
@@ -107,6 +109,7 @@ Partial Public NotInheritable Class GridEditForm
         view = GridViewCastHelper.Cast(FilterChains.Invoke(gcSecondary))
         dialog = New EditDialog(view, PhotoHolder102.Invoke(view), "")
         Dim result As DialogResult = Falcon.Invoke(dialog)
+        dialog.Dispose()
     End Sub
 
     Private Sub ShowSecondaryDialog(sender As Object, e As EventArgs)
@@ -115,6 +118,7 @@ Partial Public NotInheritable Class GridEditForm
         view = GridViewCastHelper.Cast(FilterChains.Invoke(gcSecondary))
         dialog = New EditDialog(view, Nothing, SharedInstanceHolder040.Invoke(Me))
         Dim result As DialogResult = Falcon.Invoke(dialog)
+        dialog.Dispose()
     End Sub
 
     Private Sub OnPopupMenuShowing(sender As Object, e As PopupMenuShowingEventArgs)
