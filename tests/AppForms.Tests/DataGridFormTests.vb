@@ -41,4 +41,18 @@ Public Class DataGridFormTests
             If Directory.Exists(folder) Then Directory.Delete(folder, True)
         End Try
     End Sub
+
+    <Fact>
+    Public Sub TheTablePropertiesDialogIsReleasedOnceItCloses()
+        Using form As New DataGridForm("Pasif")
+            Dim shown As EditDialog = Nothing
+            Using OnDialog(Sub(dialog)
+                               shown = dialog
+                               dialog.Close()
+                           End Sub)
+                form._tablePropertiesMenuItem.PerformClick()
+            End Using
+            Assert.True(shown.IsDisposed)
+        End Using
+    End Sub
 End Class
