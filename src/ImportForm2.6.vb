@@ -27,7 +27,7 @@ Partial Public NotInheritable Class ImportForm2
                 affected = AppStartup.ExecuteCommand("", CType(EmbeddedData.ReadInt32(128712), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(128716), "", Nothing, ResourceStrings2.GetString2(15073), commands)
                 flag = affected < EmbeddedData.ReadInt32(128720)
                 If flag Then
-                    CommandKind.WriteLog(ResourceStrings2.GetString2(464317), NickelHolder.Concat(ResourceStrings2.GetString2(464380), commands(EmbeddedData.ReadInt32(128724))), ExportContext.AuthCredentials.UserName, ExportContext.AuthCredentials.Password, commands, ErrorHolder.Error)
+                    CommandKind.WriteLog(ResourceStrings2.GetString2(464317), NickelHolder.Concat(ResourceStrings2.GetString2(464380), commands(EmbeddedData.ReadInt32(128724))), ExportContext.AuthCredentials.UserName, "", commands, ErrorHolder.Error)
                     PageScraper.ShowBalloonTip(ResourceStrings2.GetString2(106070), ResourceStrings2.GetString2(464389), CType(EmbeddedData.ReadInt32(128728), ToolTipIcon), EmbeddedData.ReadInt32(128732), Nothing, ErrorNotificationHolder.ErrorNotification)
                     Return EmbeddedData.ReadInt32(128736) <> 0
                 End If
