@@ -57,17 +57,5 @@ Partial Public NotInheritable Class SiteNoteSync
         End Try
     End Function
 
-    Private Shared Sub CloseClient(client As YdsServiceClient)
-        Try
-            If client.State = CommunicationState.Faulted Then
-                client.Abort()
-            Else
-                client.Close()
-            End If
-        Catch
-            client.Abort()
-        End Try
-    End Sub
-
 
 End Class
