@@ -46,6 +46,7 @@ Partial Public NotInheritable Class SpreadsheetRibbonForm
         _GlobalData.ProgramName.EditValue = index
         _includeHeader = includeHeader
         _fileName = fileName
+        Dim titleExtended As Boolean = False
 
         ' The comparison values come from embedded data. Which branch runs depends only on the id
         ' and the mode.
@@ -55,6 +56,7 @@ Partial Public NotInheritable Class SpreadsheetRibbonForm
 
                 _message = AccessFlags.GetDisplayName(source)
                 Me.Text = Me.Text & StringTable.GetString(278960) & _message
+                titleExtended = True
 
                 Dim fileData As Byte() = AccessFlags.GetFileBytes(source, EmbeddedData.ReadInt32(48332) <> 0, StringTable.GetString(63057))
                 Using fileStream As New MemoryStream(fileData)
@@ -93,6 +95,7 @@ Partial Public NotInheritable Class SpreadsheetRibbonForm
             _displayName = CStr(table.Rows(EmbeddedData.ReadInt32(48392))(StringTable.GetString(202021)))
 
             Me.Text = Me.Text & StringTable.GetString(278960) & _message
+            titleExtended = True
             ' The stored column must hold a byte array; DBNull fails this cast.
             Dim layoutData() As Byte = CType(table.Rows(EmbeddedData.ReadInt32(48396))(StringTable.GetString(17442)), Byte())
 
@@ -121,7 +124,7 @@ Partial Public NotInheritable Class SpreadsheetRibbonForm
 
         ' In VB an unset string compares equal to "", so the title is left alone when no branch
         ' set the message.
-        If _message <> "" Then
+        If _message <> "" AndAlso Not titleExtended Then
             Me.Text = Me.Text & StringTable.GetString(96991) & _message
         End If
 
