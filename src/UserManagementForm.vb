@@ -61,9 +61,16 @@ Public NotInheritable Class UserManagementForm
         Dim accountForm As UserAccountForm
         accountForm = New UserAccountForm(CStr(UsersGridView.GetFocusedRowCellValue("KullaniciAdi")))
         Dim result As DialogResult = accountForm.ShowDialog()
+        If result = DialogResult.OK Then
+            LoadUsers()
+        End If
+        accountForm.Dispose()
     End Sub
 
     Private Sub UsersGridView_DoubleClick(sender As Object, e As EventArgs) Handles UsersGridView.DoubleClick
+        If ExportContext.IsAllowed(ExportContext.ButtonKind.Users, ExportContext.IconKind.Update) = False Then
+            Exit Sub
+        End If
         Dim accountForm As UserAccountForm
         accountForm = New UserAccountForm(CStr(UsersGridView.GetFocusedRowCellValue("KullaniciAdi")))
         Dim result As DialogResult = accountForm.ShowDialog()
@@ -78,6 +85,7 @@ Public NotInheritable Class UserManagementForm
             Case DialogResult.Abort
                 UsersGridView.SetFocusedRowCellValue("Aktif", False)
         End Select
+        accountForm.Dispose()
     End Sub
 
     Private Sub NewUserButton_Click(sender As Object, e As EventArgs) Handles NewUserButton.Click, NewUserMenuItem.Click
@@ -89,6 +97,7 @@ Public NotInheritable Class UserManagementForm
         If accountForm.DialogResult = DialogResult.OK Then
             LoadUsers()
         End If
+        accountForm.Dispose()
     End Sub
 
     Private Sub UsersGrid_Click(sender As Object, e As EventArgs) Handles UsersGrid.Click

@@ -30,4 +30,34 @@ Public Class UserManagementFormTests
             AppStartup.QueryOverride = Nothing
         End Try
     End Sub
+
+    <Fact>
+    Public Sub DoubleClickOpensTheAccountOnlyForUsersWithUpdatePermission()
+        Dim opened As Integer = 0
+        Dim timer As New Windows.Forms.Timer With {.Interval = 20}
+        AddHandler timer.Tick, Sub()
+                                   Dim dialog = Windows.Forms.Application.OpenForms.OfType(Of UserAccountForm)().FirstOrDefault(Function(d) d.Visible)
+                                   If dialog Is Nothing Then Return
+                                   opened += 1
+                                   dialog.Close()
+                               End Sub
+        AppStartup.QueryOverride = AddressOf Users
+        Try
+            Using form As New UserManagementForm()
+                form.Show()
+                Dim grid = form.UsersGrid.Controls.OfType(Of Windows.Forms.DataGridView)().First()
+                Dim doubleClick = GetType(Windows.Forms.Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                timer.Start()
+                doubleClick.Invoke(grid, {EventArgs.Empty})
+                Assert.Equal(0, opened)
+                ExportContext.AuthCredentials.Permissions = CInt(ExportContext.ButtonKind.Users) & "." & CInt(ExportContext.IconKind.Update)
+                doubleClick.Invoke(grid, {EventArgs.Empty})
+                Assert.Equal(1, opened)
+            End Using
+        Finally
+            timer.Dispose()
+            ExportContext.AuthCredentials.Permissions = ""
+            AppStartup.QueryOverride = Nothing
+        End Try
+    End Sub
 End Class
