@@ -27,11 +27,11 @@ Partial Public NotInheritable Class PageScraper
             Dim tg = TypeHolder78.Replace(TypeHolder106.Trim(SharedInstanceHolder069.GetText(GlowEffects.GetDescendants(nodestr.ElementAtOrDefault(EmbeddedData.ReadInt32(202568)), ResourceStrings2.GetString2(478946)).ElementAtOrDefault(EmbeddedData.ReadInt32(202572)))), ResourceStrings2.GetString2(35428), "")
             Dim ln = StringArrayFactory.CreateArray(EmbeddedData.ReadInt32(202576))
             ln(EmbeddedData.ReadInt32(202580)) = ResourceStrings2.GetString2(783447)
-            ln(EmbeddedData.ReadInt32(202584)) = EscapeSqlLiteral(tg)
+            ln(EmbeddedData.ReadInt32(202584)) = CommandKind.CleanText(tg)
             ln(EmbeddedData.ReadInt32(202588)) = ResourceStrings2.GetString2(783524)
-            ln(EmbeddedData.ReadInt32(202592)) = EscapeSqlLiteral(tt)
+            ln(EmbeddedData.ReadInt32(202592)) = CommandKind.CleanText(tt)
             ln(EmbeddedData.ReadInt32(202596)) = ResourceStrings2.GetString2(107896)
-            ln(EmbeddedData.ReadInt32(202600)) = EscapeSqlLiteral(ngay_qd)
+            ln(EmbeddedData.ReadInt32(202600)) = CommandKind.CleanText(ngay_qd)
             Dim t = AppStartup.ExecuteCommand(Cobalt.Join(ln), EmbeddedData.ReadInt32(202604), "", EmbeddedData.ReadInt32(202608), "", Nothing, "", DefaultOptions.Value)
 
             If t < EmbeddedData.ReadInt32(202612) Then
@@ -76,7 +76,7 @@ Partial Public NotInheritable Class PageScraper
                 tg = TypeHolder78.Replace(TypeHolder106.Trim(SharedInstanceHolder069.GetText(GlowEffects.GetDescendants(nodestr.ElementAtOrDefault(EmbeddedData.ReadInt32(202744)), ResourceStrings2.GetString2(478946)).ElementAtOrDefault(EmbeddedData.ReadInt32(202748)))), ResourceStrings2.GetString2(35428), "")
                 tt = TypeHolder78.Replace(TypeHolder106.Trim(SharedInstanceHolder069.GetText(GlowEffects.GetDescendants(nodestr.ElementAtOrDefault(EmbeddedData.ReadInt32(202752)), ResourceStrings2.GetString2(478946)).ElementAtOrDefault(EmbeddedData.ReadInt32(202756)))), ResourceStrings2.GetString2(35428), "")
             End If
-            Dim t = AppStartup.ExecuteCommand(SharedHolder432.Concat(ResourceStrings2.GetString2(748104), CommandKind.Format(Vortex.Clean(tg), ResourceStrings2.GetString2(19945)), ResourceStrings2.GetString2(107896), EscapeSqlLiteral(ngay_qd)), EmbeddedData.ReadInt32(202760), "", EmbeddedData.ReadInt32(202764), "", Nothing, "", DefaultOptions.Value)
+            Dim t = AppStartup.ExecuteCommand(SharedHolder432.Concat(ResourceStrings2.GetString2(748104), CommandKind.Format(Vortex.Clean(tg), ResourceStrings2.GetString2(19945)), ResourceStrings2.GetString2(107896), CommandKind.CleanText(ngay_qd)), EmbeddedData.ReadInt32(202760), "", EmbeddedData.ReadInt32(202764), "", Nothing, "", DefaultOptions.Value)
             If t < EmbeddedData.ReadInt32(202768) Then
                 MessageBoxHelper.ShowMessage(ResourceStrings2.GetString2(783575), EmbeddedData.ReadInt32(202772), SessionSettings.Value)
                 Return EmbeddedData.ReadInt32(202776) <> 0
@@ -91,10 +91,5 @@ Partial Public NotInheritable Class PageScraper
             If SlotHolder011.Contains(e, ResourceStrings2.GetString2(776439), EmbeddedData.ReadInt32(202788)) Then Return EmbeddedData.ReadInt32(202792) <> 0
             Return EmbeddedData.ReadInt32(202796) <> 0
         End Try
-    End Function
-
-    Private Shared Function EscapeSqlLiteral(value As String) As String
-        If value Is Nothing Then Return Nothing
-        Return value.Replace("'", "''")
     End Function
 End Class
