@@ -60,7 +60,7 @@ Partial Public NotInheritable Class BuildingReportSender
         Catch ex As Exception
             PageScraper.RunGuarded(StringTable.GetString2(763472), "", Nothing, ex)
         Finally
-            CloseClient(CreateXtraReport)
+            SiteNoteSync.CloseClient(CreateXtraReport)
         End Try
     End Function
 #Region "Müşteri"
@@ -119,19 +119,10 @@ Partial Public NotInheritable Class BuildingReportSender
         Catch ex As Exception
             PageScraper.RunGuarded(StringTable.GetString2(763880), "", Nothing, ex)
         Finally
-            CloseClient(CreateXtraReport)
+            SiteNoteSync.CloseClient(CreateXtraReport)
         End Try
 
     End Function
 #End Region
-
-    Private Shared Sub CloseClient(ByVal client As ReportServicesClient)
-        If client Is Nothing Then Return
-        Try
-            If client.State = CommunicationState.Faulted Then client.Abort() Else client.Close()
-        Catch
-            client.Abort()
-        End Try
-    End Sub
 
 End Class

@@ -53,7 +53,7 @@ Partial Public NotInheritable Class BuildingReportSender
         Catch ex As Exception
             PageScraper.RunGuarded("Cbofsec_Tip : Select2Combobox - ", "", Nothing, ex)
         Finally
-            CloseClient(client)
+            SiteNoteSync.CloseClient(client)
         End Try
         Return result
     End Function

@@ -34,11 +34,7 @@ Partial Public NotInheritable Class BuildingReportSender
             Try
                 SonucNumuneNo = Servis.NumuneNoListesi(YapDenkull)
             Finally
-                If Servis.State = CommunicationState.Faulted Then
-                    Servis.Abort()
-                Else
-                    Servis.Close()
-                End If
+                SiteNoteSync.CloseClient(Servis)
             End Try
             ' This block only logs and shows the service's message. Execution continues into
             ' the sample list afterwards either way.

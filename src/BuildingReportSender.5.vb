@@ -24,10 +24,8 @@ Partial Public NotInheritable Class BuildingReportSender
             Dim Sonuc = New SonucOfArrayOfYapDenRaporBetonD3WTrpqc
             Try
                 Sonuc = Cli.BetonListesi(kullanici)
-                Cli.Close()
-            Catch
-                Cli.Abort()
-                Throw
+            Finally
+                SiteNoteSync.CloseClient(Cli)
             End Try
             If Sonuc.Aciklama <> "" And Sonuc.Basarili = True Then
                 PageScraper.RunGuarded(StringTable.GetString(765950), StringTable.GetString(763541) & Sonuc.Aciklama, Nothing, ErrorHolder.Error)

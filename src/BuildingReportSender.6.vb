@@ -52,10 +52,8 @@ Partial Public NotInheritable Class BuildingReportSender
             Dim _celikSonuc As New SonucOfArrayOfYapDenRaporCelikD3WTrpqc
             Try
                 _celikSonuc = istemciCelik.CelikListesi(kullanici)
-                istemciCelik.Close()
-            Catch
-                istemciCelik.Abort()
-                Throw
+            Finally
+                SiteNoteSync.CloseClient(istemciCelik)
             End Try
 
             ' The service note is logged and shown only when the call succeeded and the note is

@@ -69,7 +69,7 @@ Partial Public NotInheritable Class BuildingReportSender
         Catch ex As Exception
             PageScraper.RunGuarded(StringTable.GetString(766883), "", Nothing, ex)
         Finally
-            CloseClient(yol)
+            SiteNoteSync.CloseClient(yol)
         End Try
         Return sonuc
     End Function

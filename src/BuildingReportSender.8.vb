@@ -62,7 +62,7 @@ Partial Public NotInheritable Class BuildingReportSender
         Catch ex As Exception
             PageScraper.RunGuarded(ResourceStrings2.GetString2(767690), "", Nothing, ex)
         Finally
-            If servis IsNot Nothing Then servis.Abort()
+            SiteNoteSync.CloseClient(servis)
         End Try
         Return ValidateReport_
     End Function

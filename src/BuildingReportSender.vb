@@ -166,15 +166,7 @@ Partial Public NotInheritable Class BuildingReportSender
 
                 sonuc = istemci.Giris(uye)
             Finally
-                If istemci.State = CommunicationState.Opened Then
-                    Try
-                        istemci.Close()
-                    Catch
-                        istemci.Abort()
-                    End Try
-                Else
-                    istemci.Abort()
-                End If
+                SiteNoteSync.CloseClient(istemci)
             End Try
 
             ' The message box only informs the user. The result still comes from Basarili alone.

@@ -150,13 +150,7 @@ Partial Public NotInheritable Class SiteNoteSync
             SharedHolder5.CloseForm(EmbeddedData.ReadInt32(148744) <> 0)
             Dim sonuc1 As MsgBoxResult = MessageBoxHelper.ShowMessage(NickelHolder.Append(ResourceStrings2.GetString2(506832), InstanceHolder403.GetMessage(ex)), CType(EmbeddedData.ReadInt32(148748), MsgBoxStyle), SessionSettings.Value)
         Finally
-            If client IsNot Nothing Then
-                If client.State = ServiceModel.CommunicationState.Faulted Then
-                    client.Abort()
-                Else
-                    client.Close()
-                End If
-            End If
+            CloseClient(client)
         End Try
         Return result
     End Function

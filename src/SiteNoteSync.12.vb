@@ -146,17 +146,7 @@ Partial Public NotInheritable Class SiteNoteSync
             MsgBox(ex.Message, vbOKOnly + vbCritical, SessionSettings.Value)
             Return False
         Finally
-            If cl IsNot Nothing Then
-                If cl.State = CommunicationState.Faulted Then
-                    cl.Abort()
-                Else
-                    Try
-                        cl.Close()
-                    Catch
-                        cl.Abort()
-                    End Try
-                End If
-            End If
+            CloseClient(cl)
         End Try
 
 

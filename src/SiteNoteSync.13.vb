@@ -25,10 +25,8 @@ Partial Public NotInheritable Class SiteNoteSync
 
             Try
                 t = w.FirmaSantiyeleriSil(e, o)
-                w.Close()
-            Catch
-                w.Abort()
-                Throw
+            Finally
+                CloseClient(w)
             End Try
             If t.Basarili = True Then
                 ' ows(8) holds nine slots; only the first three are filled, and the rest stay
@@ -119,11 +117,7 @@ Partial Public NotInheritable Class SiteNoteSync
 
             End If
             Finally
-                Try
-                    W.Close()
-                Catch
-                    W.Abort()
-                End Try
+                CloseClient(W)
             End Try
 
         Catch ex As Exception

@@ -98,13 +98,7 @@ Partial Public NotInheritable Class SiteNoteSync
             PageScraper.RunGuarded(Space(523281), Space(523371) & SantiyeId, Nothing, ex)
             MsgBox(Space(506832) & ex.Message, MsgBoxStyle.Critical)
         Finally
-            If _servis IsNot Nothing Then
-                Try
-                    _servis.Close()
-                Catch
-                    _servis.Abort()
-                End Try
-            End If
+            CloseClient(_servis)
         End Try
     End Function
 

@@ -166,13 +166,7 @@ Partial Public NotInheritable Class SiteNoteSync
             MsgBox("Hata: " & ex.Message, MsgBoxStyle.Critical, SessionSettings.Value)
 
         Finally
-            If client IsNot Nothing Then
-                Try
-                    client.Close()
-                Catch
-                    client.Abort()
-                End Try
-            End If
+            CloseClient(client)
         End Try
 
     End Function

@@ -195,9 +195,7 @@ Partial Public NotInheritable Class SiteNoteSync
             Dim report As Object = PageScraper.RunGuarded(StringTable.GetString2(525923), NickelHolder.Invoke(StringTable.GetString2(523371), IdFormatter.Invoke(filterId)), Nothing, ex)
             MessageBoxHelper.ShowMessage(NickelHolder.Invoke(StringTable.GetString2(506832), InstanceHolder403.Apply(ex)), CType(EmbeddedData.ReadInt32(150260), MsgBoxStyle), SessionSettings.Value)
         Finally
-            If client IsNot Nothing Then
-                If client.State = CommunicationState.Faulted Then client.Abort() Else client.Close()
-            End If
+            CloseClient(client)
         End Try
     End Function
 

@@ -25,10 +25,8 @@ Partial Public NotInheritable Class SiteNoteSync
 
             Try
                 result = svr.FirmaKullaniciList(ExportContext.AuthCredentials.LoginCredentials.UserName, ExportContext.AuthCredentials.LoginCredentials.Password)
-                svr.Close()
-            Catch
-                svr.Abort()
-                Throw
+            Finally
+                CloseClient(svr)
             End Try
 
             ' On any exception the handler runs and the function falls through, so callers get
@@ -56,10 +54,8 @@ Partial Public NotInheritable Class SiteNoteSync
             ' as stored.
             Try
                 result = svr.FirmaKullaniciKaydet(ExportContext.AuthCredentials.LoginCredentials.UserName, ExportContext.AuthCredentials.LoginCredentials.Password, userName, TypeHolder78.Transform(password, ResourceStrings2.GetString2(96991), ""))
-                svr.Close()
-            Catch
-                svr.Abort()
-                Throw
+            Finally
+                CloseClient(svr)
             End Try
 
             Return result.Basarili
@@ -83,10 +79,8 @@ Partial Public NotInheritable Class SiteNoteSync
 
             Try
                 result = svr.FirmaKullaniciSil(ExportContext.AuthCredentials.LoginCredentials.UserName, ExportContext.AuthCredentials.LoginCredentials.Password, userId)
-                svr.Close()
-            Catch
-                svr.Abort()
-                Throw
+            Finally
+                CloseClient(svr)
             End Try
 
             Return result.Basarili

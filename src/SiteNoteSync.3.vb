@@ -53,11 +53,9 @@ Partial Public NotInheritable Class SiteNoteSync
                     Sonuc = CStr(Sonuc & IIf((Sonuc = "") = False, ResourceStrings2.GetString2(36914), "") & Tablo.Rows(i)("IDTip"))
                 End If
             Next
-            Catch
-                Hazirla.Abort()
-                Throw
+            Finally
+                CloseClient(Hazirla)
             End Try
-            Hazirla.Close()
             If (Sonuc = "") = False Then
                 ' The array has Rows.Count + 1 slots, and any slot no Case fills stays Nothing.
                 Dim Komutlar(Tablo.Rows.Count) As String

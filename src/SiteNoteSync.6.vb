@@ -21,10 +21,8 @@ Partial Public NotInheritable Class SiteNoteSync
             Dim _Sonuc As New SonucOfstring
             Try
                 _Sonuc = servisIstemci.SantiyeKonumuGetir(ExportContext.AuthCredentials.LoginCredentials.UserName, ExportContext.AuthCredentials.LoginCredentials.Password, Turu)
-                servisIstemci.Close()
-            Catch
-                servisIstemci.Abort()
-                Throw
+            Finally
+                CloseClient(servisIstemci)
             End Try
             If String.IsNullOrEmpty(_Sonuc.Deger) Then
                 Return ""

@@ -181,7 +181,7 @@ Retry:
 
             SplashScreenManager.CloseForm(False) : Return True
             Finally
-                If s.State = CommunicationState.Opened Then s.Close() Else s.Abort()
+                CloseClient(s)
             End Try
 
         Catch ex As Exception

@@ -90,13 +90,7 @@ Cik:
             SplashScreenManager.CloseForm(False)
             Dim mesaj = MsgBox(StringTable.GetString(506832) & ex.Message, 0 + MsgBoxStyle.YesNo, SessionSettings.Value)
         Finally
-            If servis IsNot Nothing Then
-                Try
-                    servis.Close()
-                Catch
-                    servis.Abort()
-                End Try
-            End If
+            CloseClient(servis)
         End Try
 
     End Function

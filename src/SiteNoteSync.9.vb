@@ -90,13 +90,7 @@ Partial Public NotInheritable Class SiteNoteSync
             SplashScreenManager.CloseForm(False)
             MsgBox(ResourceStrings2.GetString2(506832) & ex.Message, MsgBoxStyle.Critical, SessionSettings.Value)
         Finally
-            If SrvSantiye IsNot Nothing Then
-                Try
-                    If SrvSantiye.State = System.ServiceModel.CommunicationState.Faulted Then SrvSantiye.Abort() Else SrvSantiye.Close()
-                Catch
-                    SrvSantiye.Abort()
-                End Try
-            End If
+            CloseClient(SrvSantiye)
         End Try
         Return basarili
     End Function

@@ -199,7 +199,7 @@ Partial Public NotInheritable Class SiteNoteSync
             CloseClient(client)
         End Try
     End Function
-    Private Shared Sub CloseClient(ByVal client As ICommunicationObject)
+    Friend Shared Sub CloseClient(ByVal client As ICommunicationObject)
         If client Is Nothing Then Return
         Try
             If client.State = CommunicationState.Faulted Then
