@@ -466,7 +466,7 @@ Public NotInheritable Class PageBridge
                             Dim cevap As MsgBoxResult = MessageBoxHelper.ShowMessage(StringTable.GetString(481026), EmbeddedData.ReadInt32(136820), SessionSettings.Value)
                             Return ""
                         End If
-                        Dim gecerli As Boolean = PageScraper.IsPageValid(data)
+                        Dim gonderildi As Boolean = PageScraper.SendPageEmail(data)
                         Return data
                     End If
                     ' Only an address that none of the branches above took gets here, since each

@@ -9,31 +9,31 @@ Imports DevExpress.Spreadsheet
 Imports DevExpress.XtraBars
 Imports DevExpress.XtraGrid
 Partial Public NotInheritable Class PageScraper
-    Public Shared Function IsPageValid(e As String) As Boolean
+    Public Shared Function SendPageEmail(html As String) As Boolean
 
 
         Try
 
             Sable.ShowStatus("Email Gönderiliyor")
-            e = DragHandlers.Normalize(e)
+            html = DragHandlers.Normalize(html)
 
             Dim doc As HtmlDocument = New HtmlDocument()
 
-            doc.LoadHtml(SharedHolder151.GetContent(e))
+            doc.LoadHtml(SharedHolder151.GetContent(html))
 
             Dim Kime As String = doc.GetElementbyId("confirm-email").Attributes("value").Value
             Dim baslik As String = doc.GetElementbyId("confirm-subject").Attributes("value").Value
-            Dim IcerikNode As String = doc.GetElementbyId("confirm-content").Attributes("value").Value
+            Dim Icerik As String = doc.GetElementbyId("confirm-content").Attributes("value").Value
 
 
             If Kime = "" Then
-                CommandKind.WriteLog("", "" & e, ExportContext.AuthCredentials.Mail, ExportContext.AuthCredentials.Warning, Nothing, ErrorHolder.Error)
+                CommandKind.WriteLog("", "" & html, ExportContext.AuthCredentials.Mail, ExportContext.AuthCredentials.Warning, Nothing, ErrorHolder.Error)
                 ShowBalloonTip("", "E-Mail hesap adresi boş olamaz." & vbNewLine & "Kullanıcı İşlemlerinden detayları girilmeli.", ToolTipIcon.Info, 5000, Nothing, ErrorNotificationHolder.ErrorNotification)
                 Return False
             End If
 
 
-            Dim sonuc As Integer = AppStartup.ExecuteCommand("" & baslik.Replace("'", "''") & "" & IcerikNode.Replace("'", "''") & "" & Kime.Replace("'", "''") & "", CommandKind.DbConnection.Main, "", 0, "", Nothing, "", DefaultOptions.Value)
+            Dim sonuc As Integer = AppStartup.ExecuteCommand("" & baslik.Replace("'", "''") & "" & Icerik.Replace("'", "''") & "" & Kime.Replace("'", "''") & "", CommandKind.DbConnection.Main, "", 0, "", Nothing, "", DefaultOptions.Value)
 
             If sonuc < 1 Then
                 MsgBox("İşlem Hatalı Oldu. Mesaj Gönderilemedi.", MsgBoxStyle.Exclamation, SessionSettings.Value)
@@ -46,7 +46,7 @@ Partial Public NotInheritable Class PageScraper
                 CommandKind.SetErrorCode(999)
                 InstanceHolder12.Run()
             End If
-            If e Like "Error in email address" Then
+            If html Like "Error in email address" Then
                 Return False
             Else
                 Return False
