@@ -8,15 +8,15 @@ Imports HtmlAgilityPack
 ''' </summary>
 <System.Runtime.InteropServices.ComVisible(True)>
 Public NotInheritable Class PageBridge
-    Private ReadOnly _wbrayar As WebBrowser
-    Private ReadOnly _fyst As FilterDialog
+    Private ReadOnly _browser As WebBrowser
+    Private ReadOnly _dialog As FilterDialog
     Public Sub New(ByVal frm As Form, ByVal wbr As WebBrowser)
 
-        ' Almost every handler reads YeniSayfaAcildiMi_, Nesnetip or Durum from _fyst, so it must
+        ' Almost every handler reads YeniSayfaAcildiMi_, Nesnetip or Durum from _dialog, so it must
         ' be set before the page can call in.
-        _fyst = ReferencedTypeCaster3.Cast(frm)
+        _dialog = ReferencedTypeCaster3.Cast(frm)
 
-        _wbrayar = wbr
+        _browser = wbr
     End Sub
     Public Sub AjaxSuccess(ByVal caller As String, ByVal result As String, ByVal status As String, ByVal xhr As String)
         Try
@@ -67,7 +67,7 @@ Public NotInheritable Class PageBridge
         Dim hata3 As Exception = Nothing
         Try
             EklenecekData = data
-            If _fyst.YeniSayfaAcildiMi_ Then
+            If _dialog.YeniSayfaAcildiMi_ Then
                 Sonuc = EklenecekData
             Else
                 Dim menu As String = MenuAdi
@@ -78,7 +78,7 @@ Public NotInheritable Class PageBridge
                         Dim cevap As MsgBoxResult = MessageBoxHelper.ShowMessage(StringTable.GetString(478445), EmbeddedData.ReadInt32(135904), SessionSettings.Value)
                         Return ""
                     End If
-                    If If(SharedHolder048.Compare(data, "", EmbeddedData.ReadInt32(135908) <> 0) = EmbeddedData.ReadInt32(135912), 1, 0) = EmbeddedData.ReadInt32(135916) Then EklenecekData = PageScraper.ReadTable(_fyst, data)
+                    If If(SharedHolder048.Compare(data, "", EmbeddedData.ReadInt32(135908) <> 0) = EmbeddedData.ReadInt32(135912), 1, 0) = EmbeddedData.ReadInt32(135916) Then EklenecekData = PageScraper.ReadTable(_dialog, data)
                     Dim tablo As String = PageScraper.ExtractTableText(data)
                 ElseIf SharedHolder048.Compare(menu, StringTable.GetString(475610), EmbeddedData.ReadInt32(135920) <> 0) = EmbeddedData.ReadInt32(135924) Then
                     If If(ExportContext.IsAllowed(EmbeddedData.ReadInt32(135928), EmbeddedData.ReadInt32(135932)), 1, 0) = EmbeddedData.ReadInt32(135936) Then
@@ -91,11 +91,11 @@ Public NotInheritable Class PageBridge
                         Return data
                     End If
                     If SharedHolder048.Compare(islem, StringTable.GetString(475639), EmbeddedData.ReadInt32(135952) <> 0) = EmbeddedData.ReadInt32(135956) Then
-                        If If(SharedHolder048.Compare(data, "", EmbeddedData.ReadInt32(135960) <> 0) = EmbeddedData.ReadInt32(135964), 1, 0) = EmbeddedData.ReadInt32(135968) Then EklenecekData = PageScraper.ScrapeContent(_fyst, data)
+                        If If(SharedHolder048.Compare(data, "", EmbeddedData.ReadInt32(135960) <> 0) = EmbeddedData.ReadInt32(135964), 1, 0) = EmbeddedData.ReadInt32(135968) Then EklenecekData = PageScraper.ScrapeContent(_dialog, data)
                     End If
                 ElseIf SharedHolder048.Compare(menu, StringTable.GetString(478636), EmbeddedData.ReadInt32(135972) <> 0) = EmbeddedData.ReadInt32(135976) Then
                     Try
-                        If If(SharedHolder048.Compare(data, "", EmbeddedData.ReadInt32(135980) <> 0) = EmbeddedData.ReadInt32(135984), 1, 0) = EmbeddedData.ReadInt32(135988) Then EklenecekData = PageScraper.ScrapePage(_fyst, data)
+                        If If(SharedHolder048.Compare(data, "", EmbeddedData.ReadInt32(135980) <> 0) = EmbeddedData.ReadInt32(135984), 1, 0) = EmbeddedData.ReadInt32(135988) Then EklenecekData = PageScraper.ScrapePage(_dialog, data)
                     Catch ex As Exception
                         ' A failure in this scrape is kept in hata1 and not rethrown, and
                         ' EklenecekData keeps data. hata1 is only reported if a later exception
@@ -113,7 +113,7 @@ Public NotInheritable Class PageBridge
                             ' This branch is blocked only when both the Durum.Bekleniyor test and
                             ' the permission test match. Gorevsonucu sets Bekleniyor for two of
                             ' its tasks. And evaluates both sides every time.
-                            If (If(_fyst.Durum.Bekleniyor = EmbeddedData.ReadInt32(136028), 1, 0) = EmbeddedData.ReadInt32(136032)) And (If(ExportContext.IsAllowed(EmbeddedData.ReadInt32(136036), EmbeddedData.ReadInt32(136040)), 1, 0) = EmbeddedData.ReadInt32(136044)) Then
+                            If (If(_dialog.Durum.Bekleniyor = EmbeddedData.ReadInt32(136028), 1, 0) = EmbeddedData.ReadInt32(136032)) And (If(ExportContext.IsAllowed(EmbeddedData.ReadInt32(136036), EmbeddedData.ReadInt32(136040)), 1, 0) = EmbeddedData.ReadInt32(136044)) Then
                                 Dim cevap As MsgBoxResult = MessageBoxHelper.ShowMessage(StringTable.GetString(478665), EmbeddedData.ReadInt32(136048), SessionSettings.Value)
                                 Return ""
                             End If
@@ -123,7 +123,7 @@ Public NotInheritable Class PageBridge
                         hata2 = ex
                     End Try
                 ElseIf SharedHolder048.Compare(menu, StringTable.GetString(465106), EmbeddedData.ReadInt32(136064) <> 0) = EmbeddedData.ReadInt32(136068) Then
-                    If If(SharedHolder048.Compare(data, "", EmbeddedData.ReadInt32(136072) <> 0) = EmbeddedData.ReadInt32(136076), 1, 0) = EmbeddedData.ReadInt32(136080) Then EklenecekData = PageScraper.ScrapePage(_fyst, data)
+                    If If(SharedHolder048.Compare(data, "", EmbeddedData.ReadInt32(136072) <> 0) = EmbeddedData.ReadInt32(136076), 1, 0) = EmbeddedData.ReadInt32(136080) Then EklenecekData = PageScraper.ScrapePage(_dialog, data)
                 Else
                     Try
 
@@ -144,12 +144,12 @@ Public NotInheritable Class PageBridge
     End Function
     Public Sub GorevAdimla(ByVal MenuAdi As String, ByVal data As String, ByVal GorevAdimi As String)
         Try
-            Dim tip As PageScraper.CellStatus = _fyst.Nesnetip
+            Dim tip As PageScraper.CellStatus = _dialog.Nesnetip
             ' Whether Notify runs depends on Nesnetip, which Gorevsonucu sets. One stored flag
             ' decides when Nesnetip equals either listed value, and another decides when it equals
             ' neither.
             If If(Not (tip <> EmbeddedData.ReadInt32(136088) AndAlso tip <> EmbeddedData.ReadInt32(136092)), EmbeddedData.ReadInt32(136100), EmbeddedData.ReadInt32(136096)) <> 0 Then
-                ResultNotifier.Notify(_fyst.WebSayfasi, DefaultHolder10.Convert(_fyst.Durum.Kimlik), data)
+                ResultNotifier.Notify(_dialog.WebSayfasi, DefaultHolder10.Convert(_dialog.Durum.Kimlik), data)
             End If
         Catch ex As Exception
             ErrorReporter.HandleItemClickError(ex, Me, MenuAdi, data, GorevAdimi)
@@ -165,7 +165,7 @@ Public NotInheritable Class PageBridge
         ' ReportWithLocals.
         Dim doc_ As HtmlAgilityPack.HtmlDocument = Nothing
         Dim url_ As String = Nothing
-        Dim twwitter_ As IEnumerable(Of HtmlNode) = Nothing
+        Dim rows_ As IEnumerable(Of HtmlNode) = Nothing
         Dim tbl As HtmlNodeCollection = Nothing
         Dim a As Integer
         Dim Kacadet As Integer
@@ -173,15 +173,15 @@ Public NotInheritable Class PageBridge
         Try
             Dim gorevAdi As String = Gorev
             If SharedHolder048.Compare(gorevAdi, StringTable.GetString(200765), EmbeddedData.ReadInt32(136104) <> 0) = EmbeddedData.ReadInt32(136108) Then
-                _fyst.Nesnetip = EmbeddedData.ReadInt32(136112)
-                _fyst.Durum.Bekleniyor = EmbeddedData.ReadInt32(136116)
+                _dialog.Nesnetip = EmbeddedData.ReadInt32(136112)
+                _dialog.Durum.Bekleniyor = EmbeddedData.ReadInt32(136116)
             ElseIf SharedHolder048.Compare(gorevAdi, StringTable.GetString(478763), EmbeddedData.ReadInt32(136120) <> 0) = EmbeddedData.ReadInt32(136124) Then
                 ' ImportDocument runs before Nesnetip and Bekleniyor change, and its result does
                 ' not alter what follows.
                 If PageScraper.ImportDocument(data, Trestle.Charts) Then
                 End If
-                _fyst.Nesnetip = EmbeddedData.ReadInt32(136128)
-                _fyst.Durum.Bekleniyor = EmbeddedData.ReadInt32(136132)
+                _dialog.Nesnetip = EmbeddedData.ReadInt32(136128)
+                _dialog.Durum.Bekleniyor = EmbeddedData.ReadInt32(136132)
             ElseIf SharedHolder048.Compare(gorevAdi, StringTable.GetString(478792), EmbeddedData.ReadInt32(136136) <> 0) = EmbeddedData.ReadInt32(136140) Then
                 If PageScraper.ImportDocument(data, Trestle.Charts) Then
                 End If
@@ -195,12 +195,12 @@ Public NotInheritable Class PageBridge
                     ' normally and no command is run.
                     Exit Try
                 End If
-                twwitter_ = ProtectedHolder83.Descendants(tbl, StringTable.GetString(478941))
+                rows_ = ProtectedHolder83.Descendants(tbl, StringTable.GetString(478941))
                 ' VB evaluates the For limit and step once, before the first pass, so the node
                 ' count is fixed when the loop starts.
-                For a = EmbeddedData.ReadInt32(136160) To twwitter_.Count() - EmbeddedData.ReadInt32(136164) Step EmbeddedData.ReadInt32(136184)
-                    If SharedHolder048.Compare(TypeHolder106.GetValue(SharedInstanceHolder069.GetAttributes(GlowEffects.Descendants(twwitter_.ElementAtOrDefault(a), StringTable.GetString(478946)).ElementAtOrDefault(EmbeddedData.ReadInt32(136168)))), StringTable.GetString(59153), EmbeddedData.ReadInt32(136172) <> 0) = EmbeddedData.ReadInt32(136176) Then
-                        url_ = TypeHolder106.GetValue(SharedInstanceHolder069.GetAttributes(GlowEffects.Descendants(twwitter_.ElementAtOrDefault(a), StringTable.GetString(478946)).ElementAtOrDefault(EmbeddedData.ReadInt32(136180))))
+                For a = EmbeddedData.ReadInt32(136160) To rows_.Count() - EmbeddedData.ReadInt32(136164) Step EmbeddedData.ReadInt32(136184)
+                    If SharedHolder048.Compare(TypeHolder106.GetValue(SharedInstanceHolder069.GetAttributes(GlowEffects.Descendants(rows_.ElementAtOrDefault(a), StringTable.GetString(478946)).ElementAtOrDefault(EmbeddedData.ReadInt32(136168)))), StringTable.GetString(59153), EmbeddedData.ReadInt32(136172) <> 0) = EmbeddedData.ReadInt32(136176) Then
+                        url_ = TypeHolder106.GetValue(SharedInstanceHolder069.GetAttributes(GlowEffects.Descendants(rows_.ElementAtOrDefault(a), StringTable.GetString(478946)).ElementAtOrDefault(EmbeddedData.ReadInt32(136180))))
                         ' Only the first node whose attribute matches is used; later matches are
                         ' ignored.
                         Exit For
@@ -236,7 +236,7 @@ Public NotInheritable Class PageBridge
             _array(EmbeddedData.ReadInt32(136268)) = Ekbilgi
             _array(EmbeddedData.ReadInt32(136272)) = doc_
             _array(EmbeddedData.ReadInt32(136276)) = url_
-            _array(EmbeddedData.ReadInt32(136280)) = twwitter_
+            _array(EmbeddedData.ReadInt32(136280)) = rows_
             _array(EmbeddedData.ReadInt32(136284)) = tbl
             _array(EmbeddedData.ReadInt32(136288)) = a
             _array(EmbeddedData.ReadInt32(136292)) = Kacadet
@@ -248,11 +248,11 @@ Public NotInheritable Class PageBridge
     End Sub
     Public Sub TabAktifEdildi(ByVal MenuAdi As String, ByVal Action As String)
         Try
-            If _fyst.YeniSayfaAcildiMi_ = True Then Exit Sub
+            If _dialog.YeniSayfaAcildiMi_ = True Then Exit Sub
             ' This re-runs the menu dispatch with empty data and discards the result, so only its
             ' side effects matter here: permission messages and any scrape it starts. The guard
             ' above makes tab activation do nothing at all while a new page is open.
-            Dim __result As String = YeniTabAcildi(EmbeddedData.ReadInt32(136300) <> 0, MenuAdi, "", Action)
+            YeniTabAcildi(EmbeddedData.ReadInt32(136300) <> 0, MenuAdi, "", Action)
         Catch ex As Exception
             ErrorReporter.LogClosingException(ex, Me, MenuAdi, Action)
             Throw
@@ -277,7 +277,7 @@ Public NotInheritable Class PageBridge
 
     Public Sub ModalSayfaAcildiAylikSeviye(ByVal Url As String, ByVal data As String)
         Try
-            If _fyst.YeniSayfaAcildiMi_ = True Then Exit Sub
+            If _dialog.YeniSayfaAcildiMi_ = True Then Exit Sub
             ' Opening a modal while another is open only raises an error notification. Nothing
             ' else here acts on Url or data.
             If CommandKind.ModalAcikmi() Then
@@ -304,7 +304,7 @@ Public NotInheritable Class PageBridge
         Dim hata As Exception = Nothing
         Try
             ' While a new page is open, data is passed back untouched and Url is not examined.
-            If _fyst.YeniSayfaAcildiMi_ Then
+            If _dialog.YeniSayfaAcildiMi_ Then
                 Sonuc = data
             Else
                 Try
@@ -512,17 +512,17 @@ Public NotInheritable Class PageBridge
         Dim kaydedildi As Boolean
         Dim bilgi As PageScraper.Context = Nothing
         Try
-            If _fyst.YeniSayfaAcildiMi_ Then Exit Sub
-            Dim __paramyds As String() = StringArrayFactory.CreateArray(EmbeddedData.ReadInt32(136896))
-            __paramyds(EmbeddedData.ReadInt32(136900)) = StringTable.GetString(481974)
-            __paramyds(EmbeddedData.ReadInt32(136904)) = page
-            __paramyds(EmbeddedData.ReadInt32(136908)) = StringTable.GetString(482037)
-            __paramyds(EmbeddedData.ReadInt32(136912)) = ilavebilgi
-            __paramyds(EmbeddedData.ReadInt32(136916)) = StringTable.GetString(482070)
-            __paramyds(EmbeddedData.ReadInt32(136920)) = ParamYDS
+            If _dialog.YeniSayfaAcildiMi_ Then Exit Sub
+            Dim parcalar As String() = StringArrayFactory.CreateArray(EmbeddedData.ReadInt32(136896))
+            parcalar(EmbeddedData.ReadInt32(136900)) = StringTable.GetString(481974)
+            parcalar(EmbeddedData.ReadInt32(136904)) = page
+            parcalar(EmbeddedData.ReadInt32(136908)) = StringTable.GetString(482037)
+            parcalar(EmbeddedData.ReadInt32(136912)) = ilavebilgi
+            parcalar(EmbeddedData.ReadInt32(136916)) = StringTable.GetString(482070)
+            parcalar(EmbeddedData.ReadInt32(136920)) = ParamYDS
             ' The trace of page, ilavebilgi and ParamYDS is written before any parsing, so it
             ' exists even when parsing fails.
-            Sable.Write(Cobalt.Join(__paramyds))
+            Sable.Write(Cobalt.Join(parcalar))
 
             Dim sayfa As String = page
             If SharedHolder048.Compare(sayfa, StringTable.GetString(200765), EmbeddedData.ReadInt32(136924) <> 0) = EmbeddedData.ReadInt32(136928) Then
@@ -544,10 +544,10 @@ Public NotInheritable Class PageBridge
                     Dim yazildi As Boolean = CommandKind.WriteLog(StringTable.GetString(482226), NickelHolder.Join(StringTable.GetString(479493), data), ExportContext.AuthCredentials.Kayit, ExportContext.AuthCredentials.Bilgi, Nothing, ErrorHolder.Error)
                     Dim gosterildi As Boolean = PageScraper.ShowBalloonTip(StringTable.GetString(482263), NickelHolder.Join(InstanceHolder02.ToText(izin.YibfNo), StringTable.GetString(482274)), EmbeddedData.ReadInt32(136944), EmbeddedData.ReadInt32(136948), Nothing, ErrorNotificationHolder.ErrorNotification)
                 End If
-                If (_fyst.Nesnetip = EmbeddedData.ReadInt32(136952)) And (SharedInstanceHolder058.Count(UriFactory.GetKeys(_fyst.Bekleyenler)) > EmbeddedData.ReadInt32(136956)) Then
-                    SharedInstanceHolder050.Remove(UriFactory.GetKeys(_fyst.Bekleyenler), InstanceHolder024.Find(UriFactory.GetKeys(_fyst.Bekleyenler), _fyst.Veritabanicagir))
-                    _fyst.Nesnetip = EmbeddedData.ReadInt32(136960)
-                    _fyst.Resimvarmi()
+                If (_dialog.Nesnetip = EmbeddedData.ReadInt32(136952)) And (SharedInstanceHolder058.Count(UriFactory.GetKeys(_dialog.Bekleyenler)) > EmbeddedData.ReadInt32(136956)) Then
+                    SharedInstanceHolder050.Remove(UriFactory.GetKeys(_dialog.Bekleyenler), InstanceHolder024.Find(UriFactory.GetKeys(_dialog.Bekleyenler), _dialog.Veritabanicagir))
+                    _dialog.Nesnetip = EmbeddedData.ReadInt32(136960)
+                    _dialog.Resimvarmi()
                 End If
             ElseIf SharedHolder048.Compare(sayfa, StringTable.GetString(200748), EmbeddedData.ReadInt32(136964) <> 0) = EmbeddedData.ReadInt32(136968) Then
                 ' ilavebilgi and ParamYDS come from the page call here. ModalSayfaAcildi passes
@@ -622,12 +622,12 @@ Public NotInheritable Class PageBridge
         Dim Sonuc As String = Nothing
         Dim EklenecekData As String = Nothing
         Dim doc_ As HtmlAgilityPack.HtmlDocument = Nothing
-        Dim twwitter_ As IEnumerable(Of HtmlNode) = Nothing
+        Dim rows_ As IEnumerable(Of HtmlNode) = Nothing
         Dim tbl As HtmlNodeCollection = Nothing
         Dim hata As Exception = Nothing
         Try
             EklenecekData = data
-            If _fyst.YeniSayfaAcildiMi_ Then
+            If _dialog.YeniSayfaAcildiMi_ Then
                 Sonuc = data
             Else
                 Try
@@ -636,9 +636,9 @@ Public NotInheritable Class PageBridge
                         ' Nesnetip is read relative to a stored base. With base b, Nesnetip b+1
                         ' takes the table path and b does nothing. b+10 goes through
                         ' ProcessStatusPage, and any other value scrapes the content.
-                        Select Case _fyst.Nesnetip - EmbeddedData.ReadInt32(137032)
+                        Select Case _dialog.Nesnetip - EmbeddedData.ReadInt32(137032)
                             Case 1
-                                If (_fyst.Nesnetip = EmbeddedData.ReadInt32(137036)) Or (_fyst.Nesnetip = EmbeddedData.ReadInt32(137040)) Then
+                                If (_dialog.Nesnetip = EmbeddedData.ReadInt32(137036)) Or (_dialog.Nesnetip = EmbeddedData.ReadInt32(137040)) Then
                                     doc_ = ImageHost.Create()
                                     StripHost.Load(doc_, data)
                                     tbl = NodeSelector.Select(SlotHolder146.GetRoot(doc_), StringTable.GetString(482587))
@@ -648,27 +648,27 @@ Public NotInheritable Class PageBridge
                                         ' Nothing back, not data.
                                         Return Sonuc
                                     End If
-                                    twwitter_ = ProtectedHolder83.Descendants(tbl, StringTable.GetString(478941))
-                                    If twwitter_.Count() = EmbeddedData.ReadInt32(137052) Then
-                                        ResultNotifier.Show(_fyst, InstanceHolder402.Convert(SharedHolder151.Convert(_fyst.Durum.Kimlik)), EmbeddedData.ReadInt32(137056) <> 0)
-                                    ElseIf twwitter_.Count() < EmbeddedData.ReadInt32(137060) Then
+                                    rows_ = ProtectedHolder83.Descendants(tbl, StringTable.GetString(478941))
+                                    If rows_.Count() = EmbeddedData.ReadInt32(137052) Then
+                                        ResultNotifier.Show(_dialog, InstanceHolder402.Convert(SharedHolder151.Convert(_dialog.Durum.Kimlik)), EmbeddedData.ReadInt32(137056) <> 0)
+                                    ElseIf rows_.Count() < EmbeddedData.ReadInt32(137060) Then
                                         Dim yazildi As Boolean = CommandKind.WriteLog(StringTable.GetString(482708), NickelHolder.Join(StringTable.GetString(479493), data), ExportContext.AuthCredentials.Kayit, ExportContext.AuthCredentials.Bilgi, Nothing, ErrorHolder.Error)
                                         Dim gosterildi As Boolean = PageScraper.ShowBalloonTip(StringTable.GetString(482741), StringTable.GetString(482756), EmbeddedData.ReadInt32(137064), EmbeddedData.ReadInt32(137068), Nothing, ErrorNotificationHolder.ErrorNotification)
                                     End If
                                 End If
                             Case 0
                             Case 10
-                                If PageScraper.ProcessStatusPage(_fyst.Nesnetip, data) Then ResultNotifier.Show(_fyst, InstanceHolder402.Convert(SharedHolder151.Convert(_fyst.Durum.Kimlik)), EmbeddedData.ReadInt32(137072) <> 0)
+                                If PageScraper.ProcessStatusPage(_dialog.Nesnetip, data) Then ResultNotifier.Show(_dialog, InstanceHolder402.Convert(SharedHolder151.Convert(_dialog.Durum.Kimlik)), EmbeddedData.ReadInt32(137072) <> 0)
                             Case Else
-                                EklenecekData = PageScraper.ScrapeContent(_fyst, data)
+                                EklenecekData = PageScraper.ScrapeContent(_dialog, data)
                         End Select
                     ElseIf SharedHolder048.Compare(eleman, StringTable.GetString(482793), EmbeddedData.ReadInt32(137076) <> 0) = EmbeddedData.ReadInt32(137080) Then
-                        EklenecekData = PageScraper.ReadTable(_fyst, data)
-                        Dim tsata As String = PageScraper.ExtractTableText(data)
+                        EklenecekData = PageScraper.ReadTable(_dialog, data)
+                        PageScraper.ExtractTableText(data)
                     ElseIf SharedHolder048.Compare(eleman, StringTable.GetString(482826), EmbeddedData.ReadInt32(137084) <> 0) = EmbeddedData.ReadInt32(137088) Then
-                        EklenecekData = PageScraper.ScrapePage(_fyst, data)
+                        EklenecekData = PageScraper.ScrapePage(_dialog, data)
                     ElseIf PhotoHolder046.Check() Then
-                        Dim Msg_name As MsgBoxResult = MessageBoxHelper.ShowMessage(NickelHolder.Join(StringTable.GetString(482851), element), EmbeddedData.ReadInt32(137092), SessionSettings.Value)
+                        MessageBoxHelper.ShowMessage(NickelHolder.Join(StringTable.GetString(482851), element), EmbeddedData.ReadInt32(137092), SessionSettings.Value)
                     End If
                     Sonuc = EklenecekData
                 Catch ex As Exception
@@ -679,7 +679,7 @@ Public NotInheritable Class PageBridge
             End If
             Return Sonuc
         Catch ex As Exception
-            ErrorReporter.ReportFormResultError(ex, Me, data, element, Sonuc, EklenecekData, doc_, twwitter_, tbl, hata)
+            ErrorReporter.ReportFormResultError(ex, Me, data, element, Sonuc, EklenecekData, doc_, rows_, tbl, hata)
             Throw
 
         End Try
@@ -700,14 +700,14 @@ Public NotInheritable Class PageBridge
     Public Function ModalAc(ByVal _url As String, ByVal _param As String, ByVal _modal As String, ByVal data As String) As String
         Dim Sonuc As String = Nothing
         Try
-            If Not _fyst.YeniSayfaAcildiMi_ Then
+            If Not _dialog.YeniSayfaAcildiMi_ Then
                 Dim adres As String = _url
                 If SharedHolder048.Compare(adres, StringTable.GetString(482943), EmbeddedData.ReadInt32(137100) <> 0) = EmbeddedData.ReadInt32(137104) Then
 
                 ElseIf SharedHolder048.Compare(adres, StringTable.GetString(483079), EmbeddedData.ReadInt32(137108) <> 0) = EmbeddedData.ReadInt32(137112) Then
 
                 ElseIf PhotoHolder046.Check() Then
-                    Dim Msg_nam As MsgBoxResult = MessageBoxHelper.ShowMessage(_url, EmbeddedData.ReadInt32(137116), SessionSettings.Value)
+                    MessageBoxHelper.ShowMessage(_url, EmbeddedData.ReadInt32(137116), SessionSettings.Value)
                 End If
             End If
             Return Sonuc
