@@ -20,29 +20,29 @@ Partial Public NotInheritable Class PageScraper
     ''' The result comes from embedded integers. Any exception returns the 206808 value, so
     ''' callers cannot tell a parse error from a failed save.
     ''' </summary>
-    Public Shared Function ScrapeAndNotify(ByVal e As String) As Boolean
+    Public Shared Function ScrapeAndNotify(ByVal html As String) As Boolean
         Try
             ' This guard runs before any logging or parsing, so an early exit leaves no trace
             ' in the log.
-            If TypeHolder69.Run(e, ResourceStrings2.GetString2(789117)) > EmbeddedData.ReadInt32(206660) Then
+            If TypeHolder69.Run(html, ResourceStrings2.GetString2(789117)) > EmbeddedData.ReadInt32(206660) Then
                 Return EmbeddedData.ReadInt32(206664)
             End If
             Sable.Invoke(ResourceStrings2.GetString2(791428))
             Dim htmlDoc As HtmlAgilityPack.HtmlDocument = ImageHost.Invoke()
-            StripHost.Run(htmlDoc, e)
-            Dim itemList = ParseTable(e)
+            StripHost.Run(htmlDoc, html)
+            Dim itemList = ParseTable(html)
             Sable.Invoke(NickelHolder.Invoke(ResourceStrings2.GetString2(791517), InstanceHolder02.Invoke(SharedInstanceHolder084.Run(itemList))))
             ' An empty list skips saving entirely and returns the same value as a completed
             ' save.
             If SharedInstanceHolder084.Run(itemList) > EmbeddedData.ReadInt32(206668) Then
                 ' The array is sized from the item count plus an offset so that every position
-                ' _Pt can reach fits.
-                Dim _Size = StringArrayFactory.CreateArray(SharedInstanceHolder084.Run(itemList) + EmbeddedData.ReadInt32(206672))
-                Dim _Pt As Integer = 0
+                ' rowIndex can reach fits.
+                Dim rows = StringArrayFactory.CreateArray(SharedInstanceHolder084.Run(itemList) + EmbeddedData.ReadInt32(206672))
+                Dim rowIndex As Integer = 0
                 For Each item In itemList
-                    ' _Pt advances for every item, matched or not, so each row keeps its
+                    ' rowIndex advances for every item, matched or not, so each row keeps its
                     ' source entry's position and skipped entries leave unset slots.
-                    _Pt += EmbeddedData.ReadInt32(206676)
+                    rowIndex += EmbeddedData.ReadInt32(206676)
                     If SharedHolder1472.Invoke(item.DueDate, Vortex.Invoke(ResourceStrings2.GetString2(321979))) > EmbeddedData.ReadInt32(206680) Then
                         ' This is a fixed-position template with resource text interleaved
                         ' with item values. Month, Status, DueDate and the combined value
@@ -73,16 +73,16 @@ Partial Public NotInheritable Class PageScraper
                         rowParts(EmbeddedData.ReadInt32(206768)) = ResourceStrings2.GetString2(791677)
                         rowParts(EmbeddedData.ReadInt32(206772)) = item.Status
                         rowParts(EmbeddedData.ReadInt32(206776)) = ResourceStrings2.GetString2(792040)
-                        _Size(_Pt) = Cobalt.Invoke(rowParts)
+                        rows(rowIndex) = Cobalt.Invoke(rowParts)
                     End If
                 Next
                 ' All rows are saved in one call, and its return value alone decides between
                 ' the failure path and the log entry.
-                Dim _IsShow As Integer = AppStartup.ExecuteCommand("", CType(EmbeddedData.ReadInt32(206780), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(206784), "", Nothing, ResourceStrings2.GetString2(792053), _Size)
-                If _IsShow < EmbeddedData.ReadInt32(206788) Then
+                Dim affected As Integer = AppStartup.ExecuteCommand("", CType(EmbeddedData.ReadInt32(206780), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(206784), "", Nothing, ResourceStrings2.GetString2(792053), rows)
+                If affected < EmbeddedData.ReadInt32(206788) Then
                     ' The failure record carries the current user's name and the whole
                     ' row array.
-                    CommandKind.ReportFailure(ResourceStrings2.GetString2(792076), ResourceStrings2.GetString2(792145), ExportContext.AuthCredentials.UserName, "", _Size, ErrorHolder.Error)
+                    CommandKind.ReportFailure(ResourceStrings2.GetString2(792076), ResourceStrings2.GetString2(792145), ExportContext.AuthCredentials.UserName, "", rows, ErrorHolder.Error)
                     ShowBalloonTip(ResourceStrings2.GetString2(790739), ResourceStrings2.GetString2(790780), CType(EmbeddedData.ReadInt32(206792), ToolTipIcon), EmbeddedData.ReadInt32(206796), Nothing, ErrorNotificationHolder.ErrorNotification)
                 Else
                     ' The logged item is taken from a fixed position in itemList, not from the
