@@ -8,23 +8,23 @@ Partial Public NotInheritable Class PageScraper
     ''' Turns one page into schedule rows; any failure gives the shared empty result instead of a
     ''' partial list.
     ''' </summary>
-    Public Shared Function ParseTable(id As String) As List(Of Listing)
+    Public Shared Function ParseTable(html As String) As List(Of Listing)
         Try
             ' This check runs before anything is parsed, so a page it matches returns the shared
             ' empty result and never a list of its own.
-            If TypeHolder69.Invoke(id, StringTable.GetString(789117)) > EmbeddedData.ReadInt32(206432) Then
+            If TypeHolder69.Invoke(html, StringTable.GetString(789117)) > EmbeddedData.ReadInt32(206432) Then
                 Return EmptyResults.Value
             End If
 
             Sable.Run(StringTable.GetString(791285))
-            id = DragHandlers.Run(id)
+            html = DragHandlers.Run(html)
             ' The list is created before the table lookup, so a page without the table returns
             ' this new, empty list rather than the shared empty result.
             Dim lst = SharedHolder1372.Run()
             Dim doc = ImageHost.Run()
-            StripHost.Invoke(doc, id)
+            StripHost.Invoke(doc, html)
             ' Worked out once per page; every row gets this same value as its Month.
-            Dim idx = InstanceHolder402.Run(VioletHolder.Invoke(AttributeReader.Invoke(PoplarHolder.Invoke(ProtectedHolder71.Invoke(doc, StringTable.GetString(463225))), StringTable.GetString(773813))))
+            Dim month = InstanceHolder402.Run(VioletHolder.Invoke(AttributeReader.Invoke(PoplarHolder.Invoke(ProtectedHolder71.Invoke(doc, StringTable.GetString(463225))), StringTable.GetString(773813))))
             Dim t = NodeSelector.Invoke(SlotHolder146.Invoke(doc), StringTable.GetString(771806))
             If (If(InstanceHolder87.Invoke(t) = EmbeddedData.ReadInt32(206436), 1, 0)) = EmbeddedData.ReadInt32(206440) Then
                 Return lst
@@ -72,7 +72,7 @@ Partial Public NotInheritable Class PageScraper
                     obj.Status = ""
                 End If
 
-                obj.Month = idx
+                obj.Month = month
                 ' Added only after every field is set, so a row that throws midway is never
                 ' half-added.
                 RowCollection.Invoke(lst, obj)
