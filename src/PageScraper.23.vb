@@ -1,10 +1,10 @@
 Partial Public NotInheritable Class PageScraper
 
     ''' <summary>
-    ''' This returns a user message for the record numbered cariEFKOD. TumKullanicilar is optional
+    ''' This returns a user message for the record numbered cariEFKOD. form is optional
     ''' and is written to only in the branches guarded by QuartzHolder.
     ''' </summary>
-    Public Shared Function ValidateRecord(ByVal cariEFKOD As Long, Optional ByVal TumKullanicilar As ImportForm2 = Nothing) As String
+    Public Shared Function ValidateRecord(ByVal cariEFKOD As Long, Optional ByVal form As ImportForm2 = Nothing) As String
         Try
             Dim dt As DataTable
             Dim uyariMesaj As String
@@ -17,13 +17,13 @@ Partial Public NotInheritable Class PageScraper
             Dim kontrol As Boolean
             Try
                 ' The note goes to Sable when this is true. AppendNote on the form runs only on
-                ' the Else branch, so that is the only place in this block where TumKullanicilar
+                ' the Else branch, so that is the only place in this block where form
                 ' is used.
-                kontrol1 = QuartzHolder.Invoke(TumKullanicilar)
+                kontrol1 = QuartzHolder.Invoke(form)
                 If kontrol1 Then
                     Sable.Invoke(NickelHolder.Invoke(ResourceStrings2.GetString2(811212), IdFormatter.Invoke(cariEFKOD)))
                 Else
-                    TumKullanicilar.AppendNote(NickelHolder.Invoke(ResourceStrings2.GetString2(811212), IdFormatter.Invoke(cariEFKOD)))
+                    form.AppendNote(NickelHolder.Invoke(ResourceStrings2.GetString2(811212), IdFormatter.Invoke(cariEFKOD)))
                 End If
 
                 kontrol1 = PhotoHolder117.Apply(SharedInstanceHolder062.Apply(dt)) = EmbeddedData.ReadInt32(212180)
@@ -243,8 +243,8 @@ Partial Public NotInheritable Class PageScraper
                 ' In the error path the note is added to the form only when the QuartzHolder
                 ' result, taken as 1 or 0, equals the stored value. The logging and both
                 ' notifications below run whatever the result.
-                kontrol = If(QuartzHolder.Invoke(TumKullanicilar), 1, 0) = EmbeddedData.ReadInt32(212480)
-                If kontrol Then TumKullanicilar.AppendNote(TextFormatter.Invoke(ResourceStrings2.GetString2(812589), IdFormatter.Invoke(cariEFKOD), InstanceHolder403.Apply(hata)))
+                kontrol = If(QuartzHolder.Invoke(form), 1, 0) = EmbeddedData.ReadInt32(212480)
+                If kontrol Then form.AppendNote(TextFormatter.Invoke(ResourceStrings2.GetString2(812589), IdFormatter.Invoke(cariEFKOD), InstanceHolder403.Apply(hata)))
                 CommandKind.Execute(ResourceStrings2.GetString2(812680), NickelHolder.Invoke(ResourceStrings2.GetString2(812576), TypeHolder106.Apply(PhotoHolder080.Apply(PrintSettings.Apply(ColumnAccessor.Apply(SharedInstanceHolder062.Apply(dt), EmbeddedData.ReadInt32(212484)), EmbeddedData.ReadInt32(212488))))), ExportContext.AuthCredentials.Primary, ExportContext.AuthCredentials.Secondary, Nothing, ErrorHolder.[Error])
                 ' The balloon text is built from the same status column, so the notification shows
                 ' which record's status was being handled when the error occurred.
