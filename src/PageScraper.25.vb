@@ -126,18 +126,18 @@ Partial Public NotInheritable Class PageScraper
     ''' Opens the edit dialog for record gkod as a modal window. Nothing happens when permission is
     ''' denied or gkod is zero or negative.
     ''' </summary>
-    Public Shared Sub ShowErrorDialog(ByVal gkod As Integer, Optional ByVal melekece As Boolean = False)
-        Dim bas As PersonnelEditForm
+    Public Shared Sub ShowErrorDialog(ByVal gkod As Integer, Optional ByVal dirty As Boolean = False)
+        Dim dialog As PersonnelEditForm
         Try
             ' Permission is checked first, so a user without it never gets a dialog, whatever gkod
             ' is.
             If ExportContext.IsAllowed(15#, 7.0) = False Then Exit Sub
             If gkod > 0 Then
 
-                bas = New PersonnelEditForm(gkod, melekece)
+                dialog = New PersonnelEditForm(gkod, dirty)
                 ' Blocks until the dialog closes. The dialog result is not used afterwards.
-                Dim s = bas.ShowDialog()
-                bas.Dispose()
+                dialog.ShowDialog()
+                dialog.Dispose()
             End If
         Catch ex As Exception
             MessageBoxHelper.ShowMessage(ex.Message, MsgBoxStyle.Critical, SessionSettings.Value)
