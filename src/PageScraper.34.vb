@@ -3,18 +3,17 @@ Partial Public NotInheritable Class PageScraper
     Public Shared Function ShowDatabaseDialog(recordId As Integer, docType As String, owner As IWin32Window, Optional confirm As Boolean = True) As Boolean
         Try
             Dim tips As String
-            Dim aaa = docType
             Dim matched As Integer
-            If SharedHolder048.Compare(aaa, StringTable.GetString(22836), EmbeddedData.ReadInt32(214664) <> 0) <> EmbeddedData.ReadInt32(214668) AndAlso
-               SharedHolder048.Compare(aaa, StringTable.GetString(274961), EmbeddedData.ReadInt32(214672) <> 0) <> EmbeddedData.ReadInt32(214676) AndAlso
-               SharedHolder048.Compare(aaa, StringTable.GetString(274922), EmbeddedData.ReadInt32(214680) <> 0) <> EmbeddedData.ReadInt32(214684) Then
+            If SharedHolder048.Compare(docType, StringTable.GetString(22836), EmbeddedData.ReadInt32(214664) <> 0) <> EmbeddedData.ReadInt32(214668) AndAlso
+               SharedHolder048.Compare(docType, StringTable.GetString(274961), EmbeddedData.ReadInt32(214672) <> 0) <> EmbeddedData.ReadInt32(214676) AndAlso
+               SharedHolder048.Compare(docType, StringTable.GetString(274922), EmbeddedData.ReadInt32(214680) <> 0) <> EmbeddedData.ReadInt32(214684) Then
                 matched = EmbeddedData.ReadInt32(214688)
             Else
                 matched = EmbeddedData.ReadInt32(214692)
             End If
             If (matched And &HFF) <> 0 Then
                 tips = StringTable.GetString(274961)
-            ElseIf SharedHolder048.Compare(aaa, StringTable.GetString(270743), EmbeddedData.ReadInt32(214696) <> 0) = EmbeddedData.ReadInt32(214700) Then
+            ElseIf SharedHolder048.Compare(docType, StringTable.GetString(270743), EmbeddedData.ReadInt32(214696) <> 0) = EmbeddedData.ReadInt32(214700) Then
                 If confirm Then
                     ShowExportDialog(CType(EmbeddedData.ReadInt32(214704), CellStatus), InstanceHolder02.ToText(EmbeddedData.ReadInt32(214708) * recordId), owner, EmbeddedData.ReadInt32(214712) <> 0)
                 End If
