@@ -1,9 +1,9 @@
 Partial Public NotInheritable Class PageScraper
-    Public Shared Function ReadTable(ByVal e As FilterDialog, ByVal o As String) As String
-        Dim h As HtmlAgilityPack.HtmlDocument
+    Public Shared Function ReadTable(ByVal dialog As FilterDialog, ByVal html As String) As String
+        Dim document As HtmlAgilityPack.HtmlDocument
         Dim added As Boolean
         Dim r As IEnumerable(Of HtmlAgilityPack.HtmlNode)
-        Dim t As HtmlAgilityPack.HtmlNodeCollection
+        Dim tables As HtmlAgilityPack.HtmlNodeCollection
         Dim name As String
         Dim loc As String
         Dim table As DataTable
@@ -17,14 +17,14 @@ Partial Public NotInheritable Class PageScraper
         Dim found As Boolean
         Dim param As String()
         Try
-            o = DragHandlers.Normalize(o)
+            html = DragHandlers.Normalize(html)
 
-            SlotHolder085.Clear(UriFactory.GetItems(e.CheckList))
-            h = ImageHost.Create()
-            StripHost.LoadHtml(h, o)
-            t = NodeSelector.SelectNodes(SlotHolder146.GetDocumentNode(h), StringTable.GetString(784281))
-            If (If(InstanceHolder87.Count(t) = EmbeddedData.ReadInt32(202944), 1, 0)) = EmbeddedData.ReadInt32(202948) Then Return o
-            r = ProtectedHolder83.Descendants(t, StringTable.GetString(478941))
+            SlotHolder085.Clear(UriFactory.GetItems(dialog.CheckList))
+            document = ImageHost.Create()
+            StripHost.LoadHtml(document, html)
+            tables = NodeSelector.SelectNodes(SlotHolder146.GetDocumentNode(document), StringTable.GetString(784281))
+            If (If(InstanceHolder87.Count(tables) = EmbeddedData.ReadInt32(202944), 1, 0)) = EmbeddedData.ReadInt32(202948) Then Return html
+            r = ProtectedHolder83.Descendants(tables, StringTable.GetString(478941))
             For rowIndex As Integer = EmbeddedData.ReadInt32(202952) To Enumerable.Count(r) - EmbeddedData.ReadInt32(202956) Step EmbeddedData.ReadInt32(203280)
                 found = False : gender = "" : name = "" : pains = "" : code = "" : group = "" : time = "" : linkId = ""
                 If (If(SharedHolder048.Compare(SharedInstanceHolder069.GetInnerText(Enumerable.ElementAtOrDefault(GlowEffects.Elements(Enumerable.ElementAtOrDefault(r, rowIndex), StringTable.GetString(478946)), EmbeddedData.ReadInt32(202960))), "", EmbeddedData.ReadInt32(202964) <> 0) = EmbeddedData.ReadInt32(202968), 1, 0)) = EmbeddedData.ReadInt32(202972) Then
@@ -74,7 +74,7 @@ Partial Public NotInheritable Class PageScraper
                 district = Cobalt.Concat(param)
                 table = AppStartup.QueryTable(NickelHolder.Concat(StringTable.GetString(784452), district), CType(EmbeddedData.ReadInt32(203196), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(203200))
                 If PhotoHolder117.GetCount(SharedInstanceHolder062.GetRows(table)) = EmbeddedData.ReadInt32(203204) Then
-                    For Each item As DevExpress.XtraEditors.Controls.CheckedListBoxItem In UriFactory.GetItems(e.CheckList)
+                    For Each item As DevExpress.XtraEditors.Controls.CheckedListBoxItem In UriFactory.GetItems(dialog.CheckList)
                         If PopoverHost.ObjectEquals(Heron.GetValue(item), SharedHolder432.Concat(StringTable.GetString(784563), linkId, StringTable.GetString(784572), gender), EmbeddedData.ReadInt32(203208) <> 0) Then
                             found = EmbeddedData.ReadInt32(203212) <> 0
                             Exit For
@@ -91,7 +91,7 @@ Partial Public NotInheritable Class PageScraper
                         param(EmbeddedData.ReadInt32(203248)) = code
                         PhotoHolder071.SetDescription(newItem, Cobalt.Concat(param))
                         TypeHolder145.SetValue(newItem, SharedHolder432.Concat(StringTable.GetString(784585), name, StringTable.GetString(96991), pains))
-                        UndoStacks.Add(UriFactory.GetItems(e.CheckList), newItem)
+                        UndoStacks.Add(UriFactory.GetItems(dialog.CheckList), newItem)
                         added = EmbeddedData.ReadInt32(203252) <> 0
                     End If
                 Else
@@ -100,13 +100,12 @@ Partial Public NotInheritable Class PageScraper
                     End If
                     SlotHolder053.SetAttributeValue(Enumerable.ElementAtOrDefault(GlowEffects.Elements(Enumerable.ElementAtOrDefault(r, rowIndex), StringTable.GetString(478946)), EmbeddedData.ReadInt32(203276)), StringTable.GetString(453343), StringTable.GetString(784687))
                 End If
-                Dim value As String = ProtectedInstanceHolder032.GetOuterHtml(Enumerable.ElementAtOrDefault(r, rowIndex))
+                ProtectedInstanceHolder032.GetOuterHtml(Enumerable.ElementAtOrDefault(r, rowIndex))
             Next
-            If added Then e.RefreshItems()
-            Dim html As String = ProtectedInstanceHolder032.GetOuterHtml(SlotHolder146.GetDocumentNode(h))
-            Return html
+            If added Then dialog.RefreshItems()
+            Return ProtectedInstanceHolder032.GetOuterHtml(SlotHolder146.GetDocumentNode(document))
         Catch ex As Exception
-            Return o
+            Return html
         End Try
     End Function
 End Class
