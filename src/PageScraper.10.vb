@@ -3,20 +3,20 @@ Imports HtmlAgilityPack
 Imports System.IO
 Imports DevExpress.XtraRichEdit.API.Native
 Partial Public NotInheritable Class PageScraper
-    Public Shared Function ImportDocument(ByVal e As String, Optional o As ImportForm2 = Nothing) As Boolean
+    Public Shared Function ImportDocument(ByVal page As String, Optional form As ImportForm2 = Nothing) As Boolean
         Dim yibfno As Integer
         Try
-            If TypeHolder69.Find(e, ResourceStrings2.GetString2(789117)) > EmbeddedData.ReadInt32(205804) Then
+            If TypeHolder69.Find(page, ResourceStrings2.GetString2(789117)) > EmbeddedData.ReadInt32(205804) Then
                 Return EmbeddedData.ReadInt32(205808) <> 0
             End If
-            If QuartzHolder.IsMissing(o) Then
+            If QuartzHolder.IsMissing(form) Then
                 Sable.Write(ResourceStrings2.GetString2(789579))
             Else
-                o.AppendNote(ResourceStrings2.GetString2(789579))
+                form.AppendNote(ResourceStrings2.GetString2(789579))
             End If
             Dim sdoc = ImageHost.Create()
-            StripHost.Load(sdoc, e)
-            Dim emirTalimat = ParseRecords(e, o)
+            StripHost.Load(sdoc, page)
+            Dim emirTalimat = ParseRecords(page, form)
             If If(QuartzHolder.IsMissing(emirTalimat), 1, 0) = EmbeddedData.ReadInt32(205812) Then
                 If SingletonHolder05.Count(emirTalimat) > EmbeddedData.ReadInt32(205816) Then
                     Sable.Write(NickelHolder.Concat(ResourceStrings2.GetString2(789672), InstanceHolder02.ToText(SingletonHolder05.Count(emirTalimat))))
@@ -122,9 +122,9 @@ Partial Public NotInheritable Class PageScraper
                         parca(EmbeddedData.ReadInt32(206240)) = ResourceStrings2.GetString2(490544)
                         p(kayir.No) = Cobalt.Join(parca)
                     Next
-                    Dim varmi = AppStartup.ExecuteCommand("", CType(EmbeddedData.ReadInt32(206244), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(206248), "", Nothing, ResourceStrings2.GetString2(131790), p)
-                    If varmi < EmbeddedData.ReadInt32(206252) Then
-                        CommandKind.LogFailure(ResourceStrings2.GetString2(790629), NickelHolder.Concat(ResourceStrings2.GetString2(790690), e), ExportContext.AuthCredentials.UserName, "", Nothing, ErrorHolder.Error)
+                    Dim affected = AppStartup.ExecuteCommand("", CType(EmbeddedData.ReadInt32(206244), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(206248), "", Nothing, ResourceStrings2.GetString2(131790), p)
+                    If affected < EmbeddedData.ReadInt32(206252) Then
+                        CommandKind.LogFailure(ResourceStrings2.GetString2(790629), NickelHolder.Concat(ResourceStrings2.GetString2(790690), page), ExportContext.AuthCredentials.UserName, "", Nothing, ErrorHolder.Error)
                         ShowBalloonTip(ResourceStrings2.GetString2(790739), ResourceStrings2.GetString2(790780), CType(EmbeddedData.ReadInt32(206256), ToolTipIcon), EmbeddedData.ReadInt32(206260), Nothing, ErrorNotificationHolder.ErrorNotification)
                     Else
                         ft = ListItemAccessor.GetItem(emirTalimat, EmbeddedData.ReadInt32(206264))
@@ -139,14 +139,14 @@ Partial Public NotInheritable Class PageScraper
                     Dim ayirac() As Char = CharArrayFactory.CreateChars(EmbeddedData.ReadInt32(206284))
                     ayirac(EmbeddedData.ReadInt32(206288)) = ChrW(EmbeddedData.ReadInt32(206292))
                     Dim ürünadı = TypeHolder78.Replace(InstanceHolder773.Split(data, ayirac)(EmbeddedData.ReadInt32(206296)), ResourceStrings2.GetString2(468560), "")
-                    ResultNotifier.Notify(o, InstanceHolder02.ToText(yibfno), ürünadı)
+                    ResultNotifier.Notify(form, InstanceHolder02.ToText(yibfno), ürünadı)
                 Catch ex As Exception
                 End Try
             Next
             Return EmbeddedData.ReadInt32(206304) <> 0
         Catch ex As Exception
-            If If(QuartzHolder.IsMissing(o), 1, 0) = EmbeddedData.ReadInt32(206308) Then
-                o.AppendNote(NickelHolder.Concat(ResourceStrings2.GetString2(791174), InstanceHolder403.GetMessage(ex)))
+            If If(QuartzHolder.IsMissing(form), 1, 0) = EmbeddedData.ReadInt32(206308) Then
+                form.AppendNote(NickelHolder.Concat(ResourceStrings2.GetString2(791174), InstanceHolder403.GetMessage(ex)))
             End If
             Return EmbeddedData.ReadInt32(206312) <> 0
         End Try
