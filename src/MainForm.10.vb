@@ -33,25 +33,25 @@ Partial Public NotInheritable Class MainForm
     End Sub
 
     Private Sub OnRibbonItemClick(sender As Object, e As ItemClickEventArgs)
-        Dim y As BarButtonItem = TryCast(e.Item, BarButtonItem)
+        Dim item As BarButtonItem = TryCast(e.Item, BarButtonItem)
 
-        Dim yada As String = y.Name.ToString()
-        If yada = StringTable.GetString(23141) Then
+        Dim itemName As String = item.Name
+        If itemName = StringTable.GetString(23141) Then
             Dim videos As DataTable = SiteNoteSync.LoadVideoTable()
             ' Refresh removes every group first; without this, LoadData would add a second copy of
             ' each button to the groups it finds by text.
             Call ClearPageGroups(RibbonPageMain)
             Call LoadData()
-        ElseIf yada = StringTable.GetString(23385) Then
+        ElseIf itemName = StringTable.GetString(23385) Then
             Using settings As New SettingsDialog
                 settings.ShowDialog()
             End Using
-        ElseIf yada Like StringTable.GetString(23554) Then
-            If File.Exists(yada) Then
-                Dim h = Shell(yada, CType(EmbeddedData.ReadInt32(3792), AppWinStyle), EmbeddedData.ReadInt32(3796) <> 0, EmbeddedData.ReadInt32(3800))
+        ElseIf itemName Like StringTable.GetString(23554) Then
+            If File.Exists(itemName) Then
+                Dim h = Shell(itemName, CType(EmbeddedData.ReadInt32(3792), AppWinStyle), EmbeddedData.ReadInt32(3796) <> 0, EmbeddedData.ReadInt32(3800))
             End If
         Else
-            Call Process.Start(yada)
+            Call Process.Start(itemName)
         End If
     End Sub
 
@@ -104,22 +104,22 @@ Partial Public NotInheritable Class MainForm
     End Sub
 
     Private Sub OnPageItemClick(sender As Object, e As ItemClickEventArgs)
-        Dim q As BarButtonItem = CType(e.Item, BarButtonItem)
-        Dim yada As String = q.Name
-        ' mpform is set only for one item name; every other item opens with the enum's default
+        Dim item As BarButtonItem = CType(e.Item, BarButtonItem)
+        Dim itemName As String = item.Name
+        ' mode is set only for one item name; every other item opens with the enum's default
         ' value.
-        Dim mpform As MainForm3.AccessMode
-        If yada = StringTable.GetString(14360) Then
-            mpform = CType(EmbeddedData.ReadInt32(3900), MainForm3.AccessMode)
+        Dim mode As MainForm3.AccessMode
+        If itemName = StringTable.GetString(14360) Then
+            mode = CType(EmbeddedData.ReadInt32(3900), MainForm3.AccessMode)
 
         End If
         ' If this returns True, the form is not opened.
-        If AccessChecker.HasAccess(ModuleName, q.Name, StringTable.GetString(21453), EmbeddedData.ReadInt32(3904) <> 0) Then
+        If AccessChecker.HasAccess(ModuleName, item.Name, StringTable.GetString(21453), EmbeddedData.ReadInt32(3904) <> 0) Then
             Return
         End If
-        Dim davaGir As New MainForm3(mpform, q.Name)
-        davaGir.Show(Me)
-        davaGir.Activate()
+        Dim siteForm As New MainForm3(mode, item.Name)
+        siteForm.Show(Me)
+        siteForm.Activate()
     End Sub
 
     ''' <summary>The ribbon's list and report items open their screen as a child window of the main form.</summary>

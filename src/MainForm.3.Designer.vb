@@ -105,7 +105,7 @@ Public NotInheritable Partial Class MainForm
         End Try
     End Sub
 
-    Private Sub HandleReportItemClick(ByVal e As System.Object, ByVal o As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenBankListItemClick(ByVal e As System.Object, ByVal o As DevExpress.XtraBars.ItemClickEventArgs)
         Dim frm As BankListForm = Nothing
         Try
             If Global.AccessChecker.HasAccess(Me.Name, ResourceStrings2.GetString2(22178), 
@@ -119,7 +119,7 @@ Public NotInheritable Partial Class MainForm
         End Try
     End Sub
 
-    Private Sub HandleFilterItemClick(ByVal e As System.Object, ByVal o As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenDashboardItemClick(ByVal e As System.Object, ByVal o As DevExpress.XtraBars.ItemClickEventArgs)
         Dim frm As DashboardForm = Nothing
         Try
             If Global.AccessChecker.HasAccess(Me.Name, ResourceStrings2.GetString2(22260), 
@@ -133,7 +133,7 @@ Public NotInheritable Partial Class MainForm
         End Try
     End Sub
 
-    Private Sub HandleSummaryItemClick(ByVal e As System.Object, ByVal o As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenExtraInfoItemClick(ByVal e As System.Object, ByVal o As DevExpress.XtraBars.ItemClickEventArgs)
         Dim frm As ExtraInfoForm = Nothing
         Try
             If Global.AccessChecker.HasAccess(Me.Name, ResourceStrings2.GetString2(22295), 
@@ -147,7 +147,7 @@ Public NotInheritable Partial Class MainForm
         End Try
     End Sub
 
-    Private Sub HandleArchiveItemClick(ByVal e As System.Object, ByVal o As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenNotesItemClick(ByVal e As System.Object, ByVal o As DevExpress.XtraBars.ItemClickEventArgs)
         Dim frm As NotesForm = Nothing
         Try
             If Global.AccessChecker.HasAccess(Me.Name, ResourceStrings2.GetString2(8476), 
@@ -161,7 +161,7 @@ Public NotInheritable Partial Class MainForm
         End Try
     End Sub
 
-    Private Sub HandleAuditItemClick(ByVal e As System.Object, ByVal o As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenCorrespondenceItemClick(ByVal e As System.Object, ByVal o As DevExpress.XtraBars.ItemClickEventArgs)
         Dim frm As CorrespondenceForm = Nothing
         Try
             If Global.AccessChecker.HasAccess(Me.Name, ResourceStrings2.GetString2(8716), 

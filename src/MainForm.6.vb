@@ -1,7 +1,7 @@
 Partial Public NotInheritable Class MainForm
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private Sub RefreshRecords(e As Object, o As EventArgs)
+    Private Sub HandleFormLoad(e As Object, o As EventArgs)
         Dim otherOption As Boolean
         Dim startExternal As Boolean
         Dim table As DataTable
@@ -83,8 +83,8 @@ Partial Public NotInheritable Class MainForm
             ExportContext.AuthCredentials.Notice = PhotoHolder080.ToText(SingletonHolder32.GetValue(ColumnAccessor.GetRow(SharedInstanceHolder062.GetRows(table), EmbeddedData.ReadInt32(2340)), ResourceStrings2.GetString2(19140)))
             SlotHolder126.Apply(NoticePanel, PhotoHolder073.ToFlag(SingletonHolder32.GetValue(ColumnAccessor.GetRow(SharedInstanceHolder062.GetRows(table), EmbeddedData.ReadInt32(2344)), ResourceStrings2.GetString2(19161))))
             Dim imported As Boolean = PageScraper.ImportRecords()
-            ' OnFormLoaded runs only inside this block, so when IdleMinutes does not exceed
-            ' the threshold the idle timer is never started and OnFormLoaded is not called
+            ' OnIdleTimerTick runs only inside this block, so when IdleMinutes does not exceed
+            ' the threshold the idle timer is never started and OnIdleTimerTick is not called
             ' from here.
             If ExportContext.AuthCredentials.LoginCredentials.IdleMinutes > EmbeddedData.ReadInt32(2348) Then
                 ' The interval is IdleMinutes scaled by three stored factors; changing the
@@ -92,7 +92,7 @@ Partial Public NotInheritable Class MainForm
                 ProtectedInstanceHolder037.SetInterval(IdleTimer, ExportContext.AuthCredentials.LoginCredentials.IdleMinutes * EmbeddedData.ReadInt32(2352) * EmbeddedData.ReadInt32(2356) * EmbeddedData.ReadInt32(2360))
                 PhotoHolder127.SetEnabled(IdleTimer, EmbeddedData.ReadInt32(2364) <> 0)
                 PrinterQueues.Start(IdleTimer)
-                OnFormLoaded(ValueConverter.Unwrap(e), o)
+                OnIdleTimerTick(ValueConverter.Unwrap(e), o)
             End If
             ' startExternal and otherOption are assigned only in this single-row branch; on
             ' every other path they keep their default False, so LaunchExternalApp below
@@ -131,7 +131,7 @@ Partial Public NotInheritable Class MainForm
             Next
         End If
 
-        ReadUserIdentity()
+        ApplyLookupGridSettings()
         PopulateRibbon(EmbeddedData.ReadInt32(2448))
 
         If If(PhotoHolder046.IsReady(), 1, 0) = EmbeddedData.ReadInt32(2452) Then

@@ -26,7 +26,7 @@ Partial Public NotInheritable Class MainForm
         End If
     End Sub
 
-    Private Sub OpenEditItemClick(e As Object, o As ItemClickEventArgs)
+    Private Sub OpenFilterDialogItemClick(e As Object, o As ItemClickEventArgs)
         ' Belge stays Nothing, so FilterDialog opens with no document and two empty filter values,
         ' unlike the split-list path, which passes the parsed values.
         Dim Belge As PageScraper.Document = Nothing
@@ -80,7 +80,7 @@ Partial Public NotInheritable Class MainForm
         End If
     End Sub
 
-    Private Sub OpenReportItemClick(e As Object, o As ItemClickEventArgs)
+    Private Sub OpenDataEntryItemClick(e As Object, o As ItemClickEventArgs)
         ' Unlike the other handlers, this one runs no access check and hands the form to Falcon
         ' instead of Launch and Activate.
         Dim Forma As New DataEntryForm3(CType(EmbeddedData.ReadInt32(2992), DataEntryForm3.ActionChoice))
@@ -117,7 +117,7 @@ Partial Public NotInheritable Class MainForm
         End If
     End Sub
 
-    Private Function ContainsText(value As String, control As String, Optional trueondeger As Boolean = False) As Boolean
+    Private Function RemoveMatchingItem(value As String, control As String, Optional trueondeger As Boolean = False) As Boolean
         Try
             ' This goes through the items in order and stops at the first one that passes the
             ' combined test.
@@ -130,7 +130,7 @@ Partial Public NotInheritable Class MainForm
                     ' Only the first matching item is removed. Exit Try also leaves the loop, so
                     ' later matches are kept.
                     ItemRemover.Invoke(Xenon.Invoke(SharedInstanceHolder133.Invoke(PhotoHolder086.Invoke(LayoutControl2), i)))
-                    ContainsText = EmbeddedData.ReadInt32(3084) <> 0
+                    RemoveMatchingItem = EmbeddedData.ReadInt32(3084) <> 0
                     Exit Try
                 End If
             Next

@@ -3,96 +3,96 @@ Partial Public NotInheritable Class MainForm
 
 
     Private Sub OpenDocumentItemClick(ByVal e As System.Object, ByVal o As DevExpress.XtraBars.ItemClickEventArgs)
-        Dim ddsdasad As DataGridForm = Nothing
+        Dim frm As DataGridForm = Nothing
         Try
             ' The screen opens only when HasAccess returns False; a True result leaves the handler
             ' without doing anything. Every menu handler in this class follows the same pattern.
-            If AccessChecker.HasAccess(CurrentUser, ResourceStrings2.GetString2(2692), ResourceStrings2.GetString2(21668), EmbeddedData.ReadInt32(3112) <> 0) Then
+            If AccessChecker.HasAccess(ModuleName, ResourceStrings2.GetString2(2692), ResourceStrings2.GetString2(21668), EmbeddedData.ReadInt32(3112) <> 0) Then
             Else
-                ddsdasad = New DataGridForm(ResourceStrings2.GetString2(21704))
-                ZoomLevels.Launch(ddsdasad, Me)
-                SharedHolder107.Activate(ddsdasad)
+                frm = New DataGridForm(ResourceStrings2.GetString2(21704))
+                ZoomLevels.Launch(frm, Me)
+                SharedHolder107.Activate(frm)
             End If
         Catch ex As Exception
-            ' ddsdasad is still Nothing here when the failure happened before or during
+            ' frm is still Nothing here when the failure happened before or during
             ' construction, so the reporter can receive a null form.
-            ErrorReporter.HandleItemClickError(ex, Me, e, o, ddsdasad)
+            ErrorReporter.HandleItemClickError(ex, Me, e, o, frm)
             ' A bare Throw rethrows the same exception with its original stack trace after it has
             ' been reported.
             Throw
         End Try
     End Sub
     Private Sub OpenAlternateDocumentClick(ByVal e As System.Object, ByVal o As DevExpress.XtraBars.ItemClickEventArgs)
-        Dim ddsdasad As DataGridForm = Nothing
+        Dim frm As DataGridForm = Nothing
         Try
-            If AccessChecker.HasAccess(CurrentUser, ResourceStrings2.GetString2(2841), ResourceStrings2.GetString2(21668), EmbeddedData.ReadInt32(3116) <> 0) Then
+            If AccessChecker.HasAccess(ModuleName, ResourceStrings2.GetString2(2841), ResourceStrings2.GetString2(21668), EmbeddedData.ReadInt32(3116) <> 0) Then
             Else
-                ddsdasad = New DataGridForm(ResourceStrings2.GetString2(21725))
-                ZoomLevels.Launch(ddsdasad, Me)
-                SharedHolder107.Activate(ddsdasad)
+                frm = New DataGridForm(ResourceStrings2.GetString2(21725))
+                ZoomLevels.Launch(frm, Me)
+                SharedHolder107.Activate(frm)
             End If
         Catch ex As Exception
-            ErrorReporter.HandleItemClickError(ex, Me, e, o, ddsdasad)
+            ErrorReporter.HandleItemClickError(ex, Me, e, o, frm)
             Throw
         End Try
     End Sub
     Private Sub OpenSummaryItemClick(ByVal e As System.Object, ByVal o As DevExpress.XtraBars.ItemClickEventArgs)
-        Dim ddsdasad As ReportForm2 = Nothing
+        Dim frm As ReportForm2 = Nothing
         Try
-            If AccessChecker.HasAccess(CurrentUser, ResourceStrings2.GetString2(21740), ResourceStrings2.GetString2(21543), EmbeddedData.ReadInt32(3120) <> 0) Then
+            If AccessChecker.HasAccess(ModuleName, ResourceStrings2.GetString2(21740), ResourceStrings2.GetString2(21543), EmbeddedData.ReadInt32(3120) <> 0) Then
             Else
-                ddsdasad = New ReportForm2(ResourceStrings2.GetString2(21740))
-                ZoomLevels.Launch(ddsdasad, Me)
-                SharedHolder107.Activate(ddsdasad)
+                frm = New ReportForm2(ResourceStrings2.GetString2(21740))
+                ZoomLevels.Launch(frm, Me)
+                SharedHolder107.Activate(frm)
             End If
         Catch ex As Exception
-            ErrorReporter.HandleItemClickError(ex, Me, e, o, ddsdasad)
+            ErrorReporter.HandleItemClickError(ex, Me, e, o, frm)
             Throw
         End Try
     End Sub
     Private Sub OpenDetailItemClick2(ByVal e As System.Object, ByVal o As DevExpress.XtraBars.ItemClickEventArgs)
-        Dim ddsdasad As DashboardForm = Nothing
+        Dim frm As DashboardForm = Nothing
         Try
 
-            If AccessChecker.HasAccess(CurrentUser, ResourceStrings2.GetString2(21769), ResourceStrings2.GetString2(21800), EmbeddedData.ReadInt32(3124) <> 0) Then
+            If AccessChecker.HasAccess(ModuleName, ResourceStrings2.GetString2(21769), ResourceStrings2.GetString2(21800), EmbeddedData.ReadInt32(3124) <> 0) Then
             Else
                 ' The load mode comes from a stored integer. CType to an enum does not check that
                 ' the value is a defined member.
-                ddsdasad = New DashboardForm(CType(EmbeddedData.ReadInt32(3128), DashboardForm.LoadMode))
-                ZoomLevels.Launch(ddsdasad, Me)
-                SharedHolder107.Activate(ddsdasad)
+                frm = New DashboardForm(CType(EmbeddedData.ReadInt32(3128), DashboardForm.LoadMode))
+                ZoomLevels.Launch(frm, Me)
+                SharedHolder107.Activate(frm)
             End If
         Catch ex As Exception
-            ErrorReporter.HandleItemClickError(ex, Me, e, o, ddsdasad)
+            ErrorReporter.HandleItemClickError(ex, Me, e, o, frm)
             Throw
         End Try
     End Sub
     Private Sub OpenNewRecordItemClick(ByVal e As System.Object, ByVal o As DevExpress.XtraBars.ItemClickEventArgs)
-        Dim ddsdasad As GridForm2 = Nothing
+        Dim frm As GridForm2 = Nothing
         Try
-            If AccessChecker.HasAccess(CurrentUser, ResourceStrings2.GetString2(4633), ResourceStrings2.GetString2(21823), EmbeddedData.ReadInt32(3132) <> 0) Then
+            If AccessChecker.HasAccess(ModuleName, ResourceStrings2.GetString2(4633), ResourceStrings2.GetString2(21823), EmbeddedData.ReadInt32(3132) <> 0) Then
             Else
-                ddsdasad = New GridForm2()
-                ZoomLevels.Launch(ddsdasad, Me)
-                SharedHolder107.Activate(ddsdasad)
+                frm = New GridForm2()
+                ZoomLevels.Launch(frm, Me)
+                SharedHolder107.Activate(frm)
 
             End If
         Catch ex As Exception
-            ErrorReporter.HandleItemClickError(ex, Me, e, o, ddsdasad)
+            ErrorReporter.HandleItemClickError(ex, Me, e, o, frm)
             Throw
         End Try
     End Sub
-    Private Sub OpenHistoryItemClick(ByVal e As System.Object, ByVal o As DevExpress.XtraBars.ItemClickEventArgs)
-        Dim dd As DocumentDefinitionForm = Nothing
+    Private Sub OpenDocumentDefinitionsItemClick(ByVal e As System.Object, ByVal o As DevExpress.XtraBars.ItemClickEventArgs)
+        Dim frm As DocumentDefinitionForm = Nothing
         Try
-            If AccessChecker.HasAccess(CurrentUser, ResourceStrings2.GetString2(4869), ResourceStrings2.GetString2(21866), EmbeddedData.ReadInt32(3136) <> 0) Then
+            If AccessChecker.HasAccess(ModuleName, ResourceStrings2.GetString2(4869), ResourceStrings2.GetString2(21866), EmbeddedData.ReadInt32(3136) <> 0) Then
             Else
-                dd = New DocumentDefinitionForm
-                ZoomLevels.Launch(dd, Me)
-                SharedHolder107.Activate(dd)
+                frm = New DocumentDefinitionForm
+                ZoomLevels.Launch(frm, Me)
+                SharedHolder107.Activate(frm)
             End If
         Catch ex As Exception
-            ErrorReporter.HandleItemClickError(ex, Me, e, o, dd)
+            ErrorReporter.HandleItemClickError(ex, Me, e, o, frm)
             Throw
         End Try
     End Sub
@@ -118,7 +118,7 @@ Partial Public NotInheritable Class MainForm
     ''' first call throws, the second editor is left untouched and the error is reported and
     ''' rethrown.
     ''' </summary>
-    Private Sub ReadUserIdentity()
+    Private Sub ApplyLookupGridSettings()
 
         Try
             PageScraper.ApplyGridSettings(UserLookup, EmbeddedData.ReadInt32(3152))
@@ -154,7 +154,7 @@ Partial Public NotInheritable Class MainForm
 
     End Sub
     Private Sub CheckAndOpenSession(ByVal e As System.Object, ByVal o As System.EventArgs)
-        Dim dddasd As GridEditForm = Nothing
+        Dim frm As GridEditForm = Nothing
         Dim AyarGrupID As Integer = 0
         Dim ex As Exception = Nothing
         Try
@@ -164,24 +164,24 @@ Partial Public NotInheritable Class MainForm
                 ' text joined with a fixed suffix, so each settings group has its own entry. If
                 ' either check returns True the screen is not opened, and the second check runs
                 ' only when the first returns False.
-                If AccessChecker.HasAccess(CurrentUser, NickelHolder.Combine(InstanceHolder02.ToText(AyarGrupID), ResourceStrings2.GetString2(21956)), ResourceStrings2.GetString2(22003), EmbeddedData.ReadInt32(3168) <> 0) = True Then
+                If AccessChecker.HasAccess(ModuleName, NickelHolder.Combine(InstanceHolder02.ToText(AyarGrupID), ResourceStrings2.GetString2(21956)), ResourceStrings2.GetString2(22003), EmbeddedData.ReadInt32(3168) <> 0) = True Then
 
-                ElseIf AccessChecker.HasAccess(CurrentUser, ResourceStrings2.GetString2(11893), ResourceStrings2.GetString2(22024), EmbeddedData.ReadInt32(3172) <> 0) = True Then
+                ElseIf AccessChecker.HasAccess(ModuleName, ResourceStrings2.GetString2(11893), ResourceStrings2.GetString2(22024), EmbeddedData.ReadInt32(3172) <> 0) = True Then
 
                 Else
                     ' The editor is built for the group ID read above. If that conversion throws,
                     ' this line is never reached because control jumps straight to the inner
                     ' catch.
-                    dddasd = New GridEditForm(AyarGrupID)
-                    ZoomLevels.Launch(dddasd, Me)
-                    SharedHolder107.Activate(dddasd)
+                    frm = New GridEditForm(AyarGrupID)
+                    ZoomLevels.Launch(frm, Me)
+                    SharedHolder107.Activate(frm)
                 End If
             Catch ex
                 Throw
             End Try
 
         Catch outerEx As Exception
-            ErrorReporter.HandleEventError(outerEx, Me, e, o, dddasd, AyarGrupID, ex)
+            ErrorReporter.HandleEventError(outerEx, Me, e, o, frm, AyarGrupID, ex)
             Throw
         End Try
     End Sub
@@ -189,8 +189,7 @@ Partial Public NotInheritable Class MainForm
         Dim status As PageScraper.CellStatus = Nothing
         Try
 
-            Dim b = ProtectedInstanceHolder007.GetValue(FlagsEditor)
-            Dim AyarGrupID = b
+            Dim AyarGrupID = ProtectedInstanceHolder007.GetValue(FlagsEditor)
             ' The comparisons run in order and only the first match opens a dialog. A value that
             ' matches none of them opens nothing.
             If PopoverHost.Compare(AyarGrupID, ResourceStrings2.GetString2(5989), EmbeddedData.ReadInt32(3176) <> 0) Then
@@ -271,17 +270,17 @@ Partial Public NotInheritable Class MainForm
             Throw
         End Try
     End Sub
-    Private Sub OpenTemplatesItemClick(ByVal e As System.Object, ByVal o As DevExpress.XtraBars.ItemClickEventArgs)
-        Dim ddsdasad As AccountMovementForm = Nothing
+    Private Sub OpenAccountMovementsItemClick(ByVal e As System.Object, ByVal o As DevExpress.XtraBars.ItemClickEventArgs)
+        Dim frm As AccountMovementForm = Nothing
         Try
-            If AccessChecker.HasAccess(CurrentUser, ResourceStrings2.GetString2(22069), ResourceStrings2.GetString2(22116), EmbeddedData.ReadInt32(3296) <> 0) Then
+            If AccessChecker.HasAccess(ModuleName, ResourceStrings2.GetString2(22069), ResourceStrings2.GetString2(22116), EmbeddedData.ReadInt32(3296) <> 0) Then
             Else
-                ddsdasad = New AccountMovementForm()
-                ZoomLevels.Launch(ddsdasad, Me)
-                SharedHolder107.Activate(ddsdasad)
+                frm = New AccountMovementForm()
+                ZoomLevels.Launch(frm, Me)
+                SharedHolder107.Activate(frm)
             End If
         Catch ex As Exception
-            ErrorReporter.HandleItemClickError(ex, Me, e, o, ddsdasad)
+            ErrorReporter.HandleItemClickError(ex, Me, e, o, frm)
             Throw
         End Try
     End Sub

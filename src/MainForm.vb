@@ -231,12 +231,6 @@ Partial Public NotInheritable Class MainForm
     Friend WithEvents BarBtnSfrEgitimSayfala, BarBtnSfrEgitimPrd, BarBtnSfrSaeEgitimSayfasi, BarBtnUpdateHatirlaticiBasliyorum, BarBtnStkEkleHosGeldin As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents BarSubItem3 As DevExpress.XtraBars.BarSubItem
 
-    Private ReadOnly Property CurrentUser As String
-        Get
-            Return Name
-        End Get
-    End Property
-
     Private ReadOnly Property ModuleName As String
         Get
             Return Name
@@ -297,9 +291,9 @@ Partial Public NotInheritable Class MainForm
         Me.NewsList = BarFilterList
         Me.BarSubItem3 = New DevExpress.XtraBars.BarSubItem() With {.Name = "BarSubItem3"}
         Me._barButtonItemListImalat = NewButton("ListImalat", "İmalat Listesi", AddressOf OpenChildItemClick(Of ProductionReportForm))
-        Me._barButtonItemEkBilgi = NewButton("EkBilgi", "Ek Bilgi", AddressOf HandleSummaryItemClick)
-        Me._barButtonItemNotListesi = NewButton("NotListesi", "Not Listesi", AddressOf HandleArchiveItemClick)
-        Me._barButtonItemYazismalar = NewButton("Yazismalar", "Yazışmalar", AddressOf HandleAuditItemClick)
+        Me._barButtonItemEkBilgi = NewButton("EkBilgi", "Ek Bilgi", AddressOf OpenExtraInfoItemClick)
+        Me._barButtonItemNotListesi = NewButton("NotListesi", "Not Listesi", AddressOf OpenNotesItemClick)
+        Me._barButtonItemYazismalar = NewButton("Yazismalar", "Yazışmalar", AddressOf OpenCorrespondenceItemClick)
         Me._barButtonItemSantiyeKontrolleri = NewButton("SantiyeKontrolleri", "Şantiye Kontrolleri", AddressOf OpenChildItemClick(Of ReportForm3))
         Me._barButtonItemRolListesi = NewButton("RolListesi", "Rol Listesi", AddressOf OpenChildItemClick(Of RoleManagementForm))
         Me._barButtonItemKullaniciListesi = NewButton("KullaniciListesi", "Kullanıcı Listesi", AddressOf OpenChildItemClick(Of UserManagementForm))
@@ -313,19 +307,19 @@ Partial Public NotInheritable Class MainForm
         Me._barButtonItem2 = NewButton("barButtonItem2", "barButtonItem2", AddressOf OpenDocumentItemClick)
         Me._barButtonItem3 = NewButton("barButtonItem3", "barButtonItem3", AddressOf OpenAlternateDocumentClick)
         Me._barButtonItem11 = NewButton("barButtonItem11", "barButtonItem11", AddressOf OpenSettingsItemClick)
-        Me._barButtonItem20 = NewButton("barButtonItem20", "barButtonItem20", AddressOf HandleFilterItemClick)
-        Me._barButtonItemCariHareketler = NewButton("CariHareketler", "Cari Hareketler", AddressOf OpenTemplatesItemClick)
-        Me._barButtonItemBanka = NewButton("Banka", "Banka", AddressOf HandleReportItemClick)
+        Me._barButtonItem20 = NewButton("barButtonItem20", "barButtonItem20", AddressOf OpenDashboardItemClick)
+        Me._barButtonItemCariHareketler = NewButton("CariHareketler", "Cari Hareketler", AddressOf OpenAccountMovementsItemClick)
+        Me._barButtonItemBanka = NewButton("Banka", "Banka", AddressOf OpenBankListItemClick)
         Me._barButtonItemDagitimlaGelenSantiyeler = NewButton("DagitimlaGelenSantiyeler", "Dağıtımla Gelen Şantiyeler", AddressOf OpenSummaryItemClick)
         Me._barButtonItemSozlesmeBekleyen = NewButton("SozlesmeBekleyen", "Sözleşme Bekleyen", AddressOf OpenDetailItemClick)
         Me._barButtonItemDusenIsler = NewButton("DusenIsler", "Düşen İşler", AddressOf OpenDetailItemClick2)
         Me._barButtonItem1 = NewButton("barButtonItem1", "barButtonItem1", AddressOf OpenNewRecordItemClick)
-        Me._barButtonItem12 = NewButton("barButtonItem12", "barButtonItem12", AddressOf OpenHistoryItemClick)
-        Me._barButtonItem8 = NewButton("barButtonItem8", "barButtonItem8", AddressOf OpenReportItemClick)
+        Me._barButtonItem12 = NewButton("barButtonItem12", "barButtonItem12", AddressOf OpenDocumentDefinitionsItemClick)
+        Me._barButtonItem8 = NewButton("barButtonItem8", "barButtonItem8", AddressOf OpenDataEntryItemClick)
         Me._cmdTeamviewer = NewButton("cmdTeamviewer", "Teamviewer", AddressOf LaunchExternalProgram)
         Me._barButtonItemYardim = NewButton("Yardim", "Yardım", AddressOf EmptyItemClick)
         Me._barButtonYeniListe = NewButton("YeniListe", "Yeni Liste", AddressOf OpenNewItemClick)
-        Me._barButtonItem30 = NewButton("barButtonItem30", "barButtonItem30", AddressOf OpenEditItemClick)
+        Me._barButtonItem30 = NewButton("barButtonItem30", "barButtonItem30", AddressOf OpenFilterDialogItemClick)
         Me.BarStatusItem1 = NewButton("BarStatusItem1", "BarStatusItem1", AddressOf OpenStatusItemClick)
         Me.BarStatusItem2 = NewButton("BarStatusItem2", "BarStatusItem2", AddressOf OpenStatusItemClick)
         Me.BarStatusItem3 = NewButton("BarStatusItem3", "BarStatusItem3", AddressOf OpenStatusItemClick)
@@ -374,9 +368,9 @@ Partial Public NotInheritable Class MainForm
         Me.Controls.Add(Me._statusStrip1)
         Me.Controls.Add(Me.MainRibbon)
         Me.Name = "MainForm"
-        AddHandler Me.Load, AddressOf RefreshRecords
+        AddHandler Me.Load, AddressOf HandleFormLoad
         AddHandler Me.FormClosing, AddressOf HandleFormClosing
-        AddHandler IdleTimer.Tick, AddressOf OnFormLoaded
+        AddHandler IdleTimer.Tick, AddressOf OnIdleTimerTick
         AddHandler StartupEditor.EditValueChanged, AddressOf RunStartupTask
         AddHandler SessionEditor.EditValueChanged, AddressOf CheckAndOpenSession
         AddHandler FlagsEditor.EditValueChanged, AddressOf ApplyConfiguredFlags
@@ -424,7 +418,7 @@ Partial Public NotInheritable Class MainForm
         Throw New NotSupportedException("MainForm.SyncGalleryItems: what it does with the gallery item names is not in the program's source.")
     End Sub
 
-    Private Sub OnFormLoaded(sender As Object, e As EventArgs)
+    Private Sub OnIdleTimerTick(sender As Object, e As EventArgs)
         SiteNoteSync.RunStartupChecks(Me)
     End Sub
 End Class
