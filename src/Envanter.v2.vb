@@ -1,7 +1,7 @@
 Partial Public NotInheritable Class MainForm2
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private Sub OnDocumentCompleted(e As Object, o As WebBrowserDocumentCompletedEventArgs)
+    Private Sub OnDocumentCompleted(sender As Object, e As WebBrowserDocumentCompletedEventArgs)
         Try
 
             Dim scriptElement As HtmlElement = WebBrowser1.Document.CreateElement(ResourceStrings2.GetString2(453321))
@@ -25,7 +25,7 @@ Partial Public NotInheritable Class MainForm2
 
             ' The match is on path plus query string, so any extra query parameter skips this
             ' branch.
-            If o.Url.PathAndQuery = ExportContext.LoginPageUrl Then
+            If e.Url.PathAndQuery = ExportContext.LoginPageUrl Then
 
                 Session.LoggedIn = CBool(EmbeddedData.ReadInt32(134708))
                 CurrentMode = CType(EmbeddedData.ReadInt32(134712), ExportContext.Mode)
@@ -36,7 +36,7 @@ Partial Public NotInheritable Class MainForm2
 
             End If
 
-            If o.Url.PathAndQuery = ExportContext.ListPageUrl Then
+            If e.Url.PathAndQuery = ExportContext.ListPageUrl Then
 
                 CurrentRecord.PageLoaded = CBool(EmbeddedData.ReadInt32(134724))
 
@@ -58,30 +58,30 @@ Partial Public NotInheritable Class MainForm2
         End Try
     End Sub
 
-    Private Sub OnFormLoad(e As Object, o As EventArgs)
+    Private Sub OnFormLoad(sender As Object, e As EventArgs)
 
         WebLogin.SignIn(WebBrowser1, ExportContext.AuthCredentials.UserName, ExportContext.AuthCredentials.Password)
 
     End Sub
 
-    Private Sub OnHtmlScriptError(e As Object, o As HtmlElementErrorEventArgs)
+    Private Sub OnHtmlScriptError(sender As Object, e As HtmlElementErrorEventArgs)
 
         ' When Handled is True the browser shows no script error dialog of its own.
-        o.Handled = CBool(EmbeddedData.ReadInt32(134732))
+        e.Handled = CBool(EmbeddedData.ReadInt32(134732))
 
-        Dim lineNumber As Integer = o.LineNumber
+        Dim lineNumber As Integer = e.LineNumber
 
-        Console.WriteLine(lineNumber.ToString() & ResourceStrings2.GetString2(20604) & o.Description)
+        Console.WriteLine(lineNumber.ToString() & ResourceStrings2.GetString2(20604) & e.Description)
 
     End Sub
 
-    Private Sub OnShowInfo(e As Object, o As EventArgs)
+    Private Sub OnShowInfo(sender As Object, e As EventArgs)
 
         MessageBox.Show(ResourceStrings2.GetString2(470995))
 
     End Sub
 
-    Private Sub OnNavigated(e As Object, o As WebBrowserNavigatedEventArgs)
+    Private Sub OnNavigated(sender As Object, e As WebBrowserNavigatedEventArgs)
 
         If WebBrowser1.Document IsNot Nothing Then
 
@@ -94,20 +94,20 @@ Partial Public NotInheritable Class MainForm2
 
     End Sub
 
-    Private Sub OnButtonPressed(e As Object, o As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs)
+    Private Sub OnButtonPressed(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs)
 
         PopulateEditor()
 
     End Sub
 
-    Private Sub OnGridPopupMenuShowing(e As Object, o As DevExpress.XtraGrid.Views.Grid.PopupMenuShowingEventArgs)
+    Private Sub OnGridPopupMenuShowing(sender As Object, e As DevExpress.XtraGrid.Views.Grid.PopupMenuShowingEventArgs)
 
         Dim hitInfo As DevExpress.XtraGrid.Views.Grid.ViewInfo.GridHitInfo
         Dim view As DevExpress.XtraGrid.Views.Grid.GridView
 
-        view = GridViewCastHelper.Cast(e)
+        view = GridViewCastHelper.Cast(sender)
 
-        hitInfo = view.CalcHitInfo(o.Point)
+        hitInfo = view.CalcHitInfo(e.Point)
 
         If hitInfo.InRow Then
 
@@ -115,7 +115,7 @@ Partial Public NotInheritable Class MainForm2
             ' delete handler, act on the right-clicked row.
             view.FocusedRowHandle = hitInfo.RowHandle
 
-            GridContextMenu.Show(view.GridControl, o.Point)
+            GridContextMenu.Show(view.GridControl, e.Point)
 
         End If
 
@@ -160,7 +160,7 @@ Partial Public NotInheritable Class MainForm2
 
     End Sub
 
-    Private Sub OnDownloadRequested(e As Object, o As EventArgs)
+    Private Sub OnDownloadRequested(sender As Object, e As EventArgs)
 
         Dim recordId As Integer
         Dim affected As Integer
@@ -203,13 +203,13 @@ Partial Public NotInheritable Class MainForm2
 
     End Sub
 
-    Private Sub OnStartupTick(e As Object, o As EventArgs)
+    Private Sub OnStartupTick(sender As Object, e As EventArgs)
 
         RefreshGridData()
 
     End Sub
 
-    Private Sub OnShutdownRequested(e As Object, o As EventArgs)
+    Private Sub OnShutdownRequested(sender As Object, e As EventArgs)
 
         ApplyDockingState()
 

@@ -4,11 +4,11 @@ Partial Public NotInheritable Class MainForm2
     Inherits DevExpress.XtraEditors.XtraForm
 
     ''' <summary>
-    ''' Loads the grid row at index e into CurrentRecord and, depending on the record's state, date
-    ''' and file, either shows a message or prepares DocumentEditor. The optional o is stored in
+    ''' Loads the grid row at rowIndex into CurrentRecord and, depending on the record's state, date
+    ''' and file, either shows a message or prepares DocumentEditor. The optional choice is stored in
     ''' SelectedChoice only on the branches that open the editor.
     ''' </summary>
-    Private Sub ImportItem(ByVal e As Integer, Optional ByVal o As ExportContext.Choice = CType(21, ExportContext.Choice))
+    Private Sub ImportItem(ByVal rowIndex As Integer, Optional ByVal choice As ExportContext.Choice = CType(21, ExportContext.Choice))
         Dim fi As FileInfo = Nothing
         Dim check As Boolean = ShowWarnings
 
@@ -20,20 +20,20 @@ Partial Public NotInheritable Class MainForm2
             CurrentRecord = Nothing
             ' ReadFileRecord returns Nothing on any exception or failed file write, so
             ' CurrentRecord is empty after a failed read.
-            CurrentRecord = ReadFileRecord(e)
+            CurrentRecord = ReadFileRecord(rowIndex)
             check = QuartzHolder.IsEmpty(CurrentRecord)
             If check Then ProcessPendingRows(EmbeddedData.ReadInt32(134232) <> 0)
 
             check = CurrentRecord.ayarlar_infomasg > EmbeddedData.ReadInt32(134236) Or CurrentRecord.KullanildiMi
             If check Then
-                CurrentRecord.RowIndex = e
+                CurrentRecord.RowIndex = rowIndex
                 check = SharedHolder1472.Compare(CurrentRecord.Timestamp, ExportContext.AuthCredentials.ReferenceValue) < EmbeddedData.ReadInt32(134240)
                 If check Then
                     ' This uses And, not AndAlso, so FileExists is always called, even when
                     ' KullanildiMi alone decides the result.
                     Dim match As Boolean = (If(CommandKind.FileExists(CurrentRecord.FileName), 1, 0) = EmbeddedData.ReadInt32(134244)) And (If(CurrentRecord.KullanildiMi, 1, 0) = EmbeddedData.ReadInt32(134248))
                     If match Then
-                        ShowMessage(ResourceStrings2.GetString2(475074), EmbeddedData.ReadInt32(134252) <> 0, e)
+                        ShowMessage(ResourceStrings2.GetString2(475074), EmbeddedData.ReadInt32(134252) <> 0, rowIndex)
                         ProcessPendingRows(EmbeddedData.ReadInt32(134256) <> 0)
                     Else
                         match = If(CurrentRecord.KullanildiMi, 1, 0) = EmbeddedData.ReadInt32(134260)
@@ -41,12 +41,12 @@ Partial Public NotInheritable Class MainForm2
                             fi = YokeHolder.GetFile(PaperSizes.GetPath(AppPaths.TempFolder), CurrentRecord.FileName)
                             match = FileSizeHelper.GetLength(fi) > EmbeddedData.ReadInt32(134264)
                             If match Then
-                                ShowMessage(TextFormatter.Concat(ResourceStrings2.GetString2(475129), ApiEndpoints.Format(ObjectConverter.Round(FileSizeHelper.GetLength(fi) / EmbeddedData.ReadDouble(134268), EmbeddedData.ReadInt32(134276))), ResourceStrings2.GetString2(475160)), EmbeddedData.ReadInt32(134280) <> 0, e)
+                                ShowMessage(TextFormatter.Concat(ResourceStrings2.GetString2(475129), ApiEndpoints.Format(ObjectConverter.Round(FileSizeHelper.GetLength(fi) / EmbeddedData.ReadDouble(134268), EmbeddedData.ReadInt32(134276))), ResourceStrings2.GetString2(475160)), EmbeddedData.ReadInt32(134280) <> 0, rowIndex)
                                 ProcessPendingRows(EmbeddedData.ReadInt32(134284) <> 0)
                             Else
                                 ' This setup block is repeated at the other editor branch below,
                                 ' so changes must be made in both places.
-                                SelectedChoice = o
+                                SelectedChoice = choice
                                 Session.IsActive = EmbeddedData.ReadInt32(134288) <> 0
                                 CurrentMode = CType(EmbeddedData.ReadInt32(134292), ExportContext.Mode)
                                 ' This is a reference check that tests whether the editor
@@ -68,7 +68,7 @@ Partial Public NotInheritable Class MainForm2
                                 End If
                             End If
                         Else
-                            SelectedChoice = o
+                            SelectedChoice = choice
                             Session.IsActive = EmbeddedData.ReadInt32(134312) <> 0
                             CurrentMode = CType(EmbeddedData.ReadInt32(134316), ExportContext.Mode)
                             match = If(ProtectedHolder72.GetDocument(DocumentEditor) Is DocumentHolder.Document, 1, 0) = EmbeddedData.ReadInt32(134320)
@@ -92,7 +92,7 @@ Partial Public NotInheritable Class MainForm2
                     CurrentMode = CType(EmbeddedData.ReadInt32(134344), ExportContext.Mode)
                 End If
             Else
-                ' The row argument here comes from EmbeddedData, not from e.
+                ' The row argument here comes from EmbeddedData, not from rowIndex.
                 ShowMessage(ResourceStrings2.GetString2(475220), EmbeddedData.ReadInt32(134348) <> 0, EmbeddedData.ReadInt32(134352))
                 ProcessPendingRows(EmbeddedData.ReadInt32(134356) <> 0)
             End If
@@ -100,10 +100,10 @@ Partial Public NotInheritable Class MainForm2
     End Sub
 
     ''' <summary>
-    ''' Builds a record from row e of RecordsView. CInt narrows e, so a value outside the Integer
+    ''' Builds a record from row rowIndex of RecordsView. CInt narrows rowIndex, so a value outside the Integer
     ''' range throws, and the Catch below then returns Nothing.
     ''' </summary>
-    Private Function ReadFileRecord(ByVal e As Long) As ExportContext.ImportOutcome
+    Private Function ReadFileRecord(ByVal rowIndex As Long) As ExportContext.ImportOutcome
         Dim result As ExportContext.ImportOutcome
         Dim record As ExportContext.ImportOutcome
         Dim filePath As String
@@ -111,17 +111,17 @@ Partial Public NotInheritable Class MainForm2
 
         Try
             record = Nothing
-            record.RowIndex = CInt(e)
-            record.Timestamp = SharedHolder021.ToText(NettleHolder.GetCellValue(RecordsView, CInt(e), ResourceStrings2.GetString2(20593)))
+            record.RowIndex = CInt(rowIndex)
+            record.Timestamp = SharedHolder021.ToText(NettleHolder.GetCellValue(RecordsView, CInt(rowIndex), ResourceStrings2.GetString2(20593)))
             Dim amount As Single
             ' The same column is tested five times with different flag pairs. Each test decides
             ' which group of fields gets filled.
-            Dim check As Boolean = PopoverHost.Matches(NettleHolder.GetCellValue(RecordsView, CInt(e), ResourceStrings2.GetString2(79447)), EmbeddedData.ReadInt32(134360) <> 0, EmbeddedData.ReadInt32(134364) <> 0)
+            Dim check As Boolean = PopoverHost.Matches(NettleHolder.GetCellValue(RecordsView, CInt(rowIndex), ResourceStrings2.GetString2(79447)), EmbeddedData.ReadInt32(134360) <> 0, EmbeddedData.ReadInt32(134364) <> 0)
             If check Then
-                record.ayarlar_infomasg = InstanceHolder70.Convert2(NettleHolder.GetCellValue(RecordsView, CInt(e), ResourceStrings2.GetString2(85726)))
+                record.ayarlar_infomasg = InstanceHolder70.Convert2(NettleHolder.GetCellValue(RecordsView, CInt(rowIndex), ResourceStrings2.GetString2(85726)))
             End If
-            check = PopoverHost.Matches(NettleHolder.GetCellValue(RecordsView, CInt(e), ResourceStrings2.GetString2(79447)), EmbeddedData.ReadInt32(134368) <> 0, EmbeddedData.ReadInt32(134372) <> 0)
-            If check Then record.Amount = InstanceHolder70.Convert2(NettleHolder.GetCellValue(RecordsView, CInt(e), ResourceStrings2.GetString2(48433)))
+            check = PopoverHost.Matches(NettleHolder.GetCellValue(RecordsView, CInt(rowIndex), ResourceStrings2.GetString2(79447)), EmbeddedData.ReadInt32(134368) <> 0, EmbeddedData.ReadInt32(134372) <> 0)
+            If check Then record.Amount = InstanceHolder70.Convert2(NettleHolder.GetCellValue(RecordsView, CInt(rowIndex), ResourceStrings2.GetString2(48433)))
             ' The amount is split across the tiers. Below the first threshold, all of it goes to
             ' Tier1. In each later band, the earlier tiers get fixed values and the rest goes to
             ' the next tier. An amount outside every band leaves the tiers as they were after the
@@ -157,13 +157,13 @@ Partial Public NotInheritable Class MainForm2
                     End If
                 End If
             End If
-            check = PopoverHost.Matches(NettleHolder.GetCellValue(RecordsView, CInt(e), ResourceStrings2.GetString2(79447)), EmbeddedData.ReadInt32(134464) <> 0, EmbeddedData.ReadInt32(134468) <> 0)
-            If check Then record.Title = DefaultHolder55.ToText(NettleHolder.GetCellValue(RecordsView, CInt(e), ResourceStrings2.GetString2(20632)))
-            record.DocumentNo = InstanceHolder70.Convert2(NettleHolder.GetCellValue(RecordsView, CInt(e), ResourceStrings2.GetString2(16747)))
-            record.Notes = DefaultHolder55.ToText(NettleHolder.GetCellValue(RecordsView, CInt(e), ResourceStrings2.GetString2(35404)))
-            check = PopoverHost.Matches(NettleHolder.GetCellValue(RecordsView, CInt(e), ResourceStrings2.GetString2(79447)), EmbeddedData.ReadInt32(134472) <> 0, EmbeddedData.ReadInt32(134476) <> 0)
-            If check Then record.Photo = PhotoHolder080.GetValue(NettleHolder.GetCellValue(RecordsView, CInt(e), ResourceStrings2.GetString2(85702)))
-            check = PopoverHost.Matches(NettleHolder.GetCellValue(RecordsView, CInt(e), ResourceStrings2.GetString2(79447)), EmbeddedData.ReadInt32(134480) <> 0, EmbeddedData.ReadInt32(134484) <> 0)
+            check = PopoverHost.Matches(NettleHolder.GetCellValue(RecordsView, CInt(rowIndex), ResourceStrings2.GetString2(79447)), EmbeddedData.ReadInt32(134464) <> 0, EmbeddedData.ReadInt32(134468) <> 0)
+            If check Then record.Title = DefaultHolder55.ToText(NettleHolder.GetCellValue(RecordsView, CInt(rowIndex), ResourceStrings2.GetString2(20632)))
+            record.DocumentNo = InstanceHolder70.Convert2(NettleHolder.GetCellValue(RecordsView, CInt(rowIndex), ResourceStrings2.GetString2(16747)))
+            record.Notes = DefaultHolder55.ToText(NettleHolder.GetCellValue(RecordsView, CInt(rowIndex), ResourceStrings2.GetString2(35404)))
+            check = PopoverHost.Matches(NettleHolder.GetCellValue(RecordsView, CInt(rowIndex), ResourceStrings2.GetString2(79447)), EmbeddedData.ReadInt32(134472) <> 0, EmbeddedData.ReadInt32(134476) <> 0)
+            If check Then record.Photo = PhotoHolder080.GetValue(NettleHolder.GetCellValue(RecordsView, CInt(rowIndex), ResourceStrings2.GetString2(85702)))
+            check = PopoverHost.Matches(NettleHolder.GetCellValue(RecordsView, CInt(rowIndex), ResourceStrings2.GetString2(79447)), EmbeddedData.ReadInt32(134480) <> 0, EmbeddedData.ReadInt32(134484) <> 0)
             If check Then
                 ' The file name is a prefix, then DocumentNo, then a suffix, so records with the
                 ' same DocumentNo map to the same path.
