@@ -30,11 +30,11 @@ Partial Public NotInheritable Class MainForm3
 
 
     ''' <summary>
-    ''' Sets which screen sections and toolbar commands are shown for role group e, then sets each
+    ''' Sets which screen sections and toolbar commands are shown for the selected role group, then sets each
     ''' command's permission state. Every call first applies a full baseline, so the result depends
-    ''' only on e and not on any earlier call.
+    ''' only on selected and not on any earlier call.
     ''' </summary>
-    Private Sub ApplyPermissions(ByVal e As String)
+    Private Sub ApplyPermissions(ByVal selected As String)
         Try
             ' Baseline for all 17 sections and 14 commands. The group branches below change only
             ' some items, and every item they skip keeps this value. Without this reset, calling
@@ -73,7 +73,6 @@ Partial Public NotInheritable Class MainForm3
             SlotHolder075.Apply(moduleBarItem12, CType(EmbeddedData.ReadInt32(122420), BarItemVisibility))
             SlotHolder075.Apply(moduleBarItem13, CType(EmbeddedData.ReadInt32(122424), BarItemVisibility))
             SlotHolder075.Apply(moduleBarItem14, CType(EmbeddedData.ReadInt32(122428), BarItemVisibility))
-            Dim selected As String = e
             ' The groups are tested in order, and the first match wins. A name that matches an
             ' earlier test never reaches the later branches, so moving a test changes which
             ' settings a group gets.
@@ -215,13 +214,13 @@ Partial Public NotInheritable Class MainForm3
             Else
                 ' The empty ElseIf just above leaves its group on the baseline with no warning.
                 ' Only a name that matches none of the tests reaches this Else. The warning
-                ' appears only when the Check result for e, turned into 1 or 0, equals the stored
+                ' appears only when the Check result for selected, turned into 1 or 0, equals the stored
                 ' value, so some unmatched names pass silently with the baseline.
-                If If(QuartzHolder.Check(e), 1, 0) = EmbeddedData.ReadInt32(122972) Then
+                If If(QuartzHolder.Check(selected), 1, 0) = EmbeddedData.ReadInt32(122972) Then
                     ' The message combines the group name with a stored text. The style comes from
                     ' a stored integer cast to MsgBoxStyle. The method goes on to the permission
                     ' pass whatever the user answers.
-                    Dim answer As MsgBoxResult = MessageBoxHelper.ShowMessage(NickelHolder.Combine(e, ResourceStrings2.GetString2(383835)), CType(EmbeddedData.ReadInt32(122976), MsgBoxStyle), SessionSettings.Value)
+                    Dim answer As MsgBoxResult = MessageBoxHelper.ShowMessage(NickelHolder.Combine(selected, ResourceStrings2.GetString2(383835)), CType(EmbeddedData.ReadInt32(122976), MsgBoxStyle), SessionSettings.Value)
                 End If
             End If
             ' This runs after the If chain on every path, including the empty branch and an
@@ -247,7 +246,7 @@ Partial Public NotInheritable Class MainForm3
             ' The group name is passed along with the form, so the report shows which group was
             ' being applied. Any items set before the failure stay as they were set, so the window
             ' can be left partly configured.
-            ErrorReporter.HandleFormError(ex, Me, e)
+            ErrorReporter.HandleFormError(ex, Me, selected)
             ' A bare Throw rethrows the same exception with its original stack trace, so the
             ' caller still sees the failure after it has been reported.
             Throw

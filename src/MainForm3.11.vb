@@ -145,13 +145,13 @@ Partial Public NotInheritable Class MainForm3
 
     End Sub
 
-    Private Sub OnPrintClick2(sender As Object, e As EventArgs)
+    Private Sub OnDetailViewDoubleClick(sender As Object, e As EventArgs)
         ' The editor takes one value from the master row and one from the detail row, so both
         ' views need a focused row.
         Dim f = New RichEditRibbonForm(InstanceHolder70.Convert2(ProtectedInstanceHolder026.GetValue(masterGridView, ResourceStrings2.GetString2(20649))), CType(EmbeddedData.ReadInt32(123372), RichEditRibbonForm.DocumentMode), InstanceHolder70.Convert2(ProtectedInstanceHolder026.GetValue(detailGridView, ResourceStrings2.GetString2(16747))), ResourceStrings2.GetString2(196778), EmbeddedData.ReadInt32(123376), EmbeddedData.ReadInt32(123380) <> 0, "", EmbeddedData.ReadInt32(123384) <> 0, DefaultOptions.Instance)
         SharedHolder107.Activate(f)
     End Sub
-    Private Sub OnRemoveClick(sender As Object, e As EventArgs)
+    Private Sub OnMainViewDoubleClick(sender As Object, e As EventArgs)
         Dim frm As GridEditForm
         Dim GV As GridView
         Try

@@ -7,7 +7,7 @@ Partial Public NotInheritable Class MainForm3
     ''' The row's id is read from the records grid by column, so this acts on whichever row is
     ''' focused when the button is clicked.
     ''' </summary>
-    Private Sub OnFirstButtonClick(sender As Object, e As EventArgs)
+    Private Sub OnRecordsViewDoubleClick(sender As Object, e As EventArgs)
         Try
             PageScraper.ShowErrorDialog(
                 InstanceHolder402.ToInt32(PhotoHolder080.ToText(ProtectedInstanceHolder026.GetCellValue(recordsView, StringTable.GetString(20649)))),
@@ -31,7 +31,7 @@ Partial Public NotInheritable Class MainForm3
         End Try
     End Sub
 
-    Private Sub OnSaveClick(sender As Object, e As EventArgs)
+    Private Sub OnSavedViewDoubleClick(sender As Object, e As EventArgs)
         Dim form As MainForm4
         Dim recordId As Integer
         Dim caught As Exception
@@ -62,7 +62,7 @@ Partial Public NotInheritable Class MainForm3
         End Try
     End Sub
 
-    Private Sub OnPrintPreviewClick(sender As Object, e As EventArgs)
+    Private Sub OnPrintViewDoubleClick(sender As Object, e As EventArgs)
         Dim recordId As Integer
         Dim key As String
         Dim ownerId As Integer
@@ -122,7 +122,7 @@ Partial Public NotInheritable Class MainForm3
         End Try
     End Sub
 
-    Private Sub OnPrintClick(sender As Object, e As EventArgs)
+    Private Sub OnPreviewSourceViewDoubleClick(sender As Object, e As EventArgs)
         Dim recordId As Integer
         Dim key As String
         Dim ownerId As Integer
@@ -132,7 +132,7 @@ Partial Public NotInheritable Class MainForm3
         Dim caught As Exception
         Try
             Try
-                ' This mirrors OnPrintPreviewClick but reads previewSourceView, opens
+                ' This mirrors OnPrintViewDoubleClick but reads previewSourceView, opens
                 ' ImageImportForm and reloads previewResultGrid. Changes to one handler
                 ' usually need to be made in the other as well.
                 key = StringSlicer.Slice(PhotoHolder080.ToText(ProtectedInstanceHolder026.GetCellValue(previewSourceView, StringTable.GetString(85702))), EmbeddedData.ReadInt32(123448), EmbeddedData.ReadInt32(123452))

@@ -46,57 +46,57 @@ Partial Public Class MainForm3
     ''' and the focused row's id is passed to it. Any exception ends the handler without opening
     ''' anything.
     ''' </summary>
-    Private Sub OnOpenSelectedRow(e As Object, o As EventArgs)
+    Private Sub OnOpenSelectedRow(sender As Object, e As EventArgs)
         Try
-            Dim x As GridView = CType(mainGrid.MainView, GridView)
+            Dim view As GridView = CType(mainGrid.MainView, GridView)
             ' ShowDialog blocks until the editor closes, so the menu is hidden first rather than
             ' left open behind it.
             itemPopupMenu.HidePopup()
-            Dim q As String = CStr(CType(CType(o, ItemClickEventArgs).Item, BarButtonItem).Tag)
+            Dim editorKey As String = CStr(CType(CType(e, ItemClickEventArgs).Item, BarButtonItem).Tag)
             ' If no row is focused or the cell is empty, CInt throws and no editor opens.
-            Dim v As Integer = CInt(x.GetFocusedRowCellValue(StringTable.GetString2(16747)))
-            Select Case q
+            Dim rowId As Integer = CInt(view.GetFocusedRowCellValue(StringTable.GetString2(16747)))
+            Select Case editorKey
                 Case StringTable.GetString2(383649)
-                    Dim rKural As New DataEntryForm(AccessMode.Arayüz_Kuralları, v)
+                    Dim rKural As New DataEntryForm(AccessMode.Arayüz_Kuralları, rowId)
                     rKural.ShowDialog(Me)
                     ' A form shown with ShowDialog is not disposed when it closes, so each editor
                     ' is disposed here.
                     rKural.Dispose()
                 Case StringTable.GetString2(383670)
-                    Dim rKural As New ImageImportForm(AccessMode.Özel_kural, v)
+                    Dim rKural As New ImageImportForm(AccessMode.Özel_kural, rowId)
                     rKural.ShowDialog(Me)
                     rKural.Dispose()
                 Case StringTable.GetString2(383707)
-                    Dim rKural As New SampleReportForm(AccessMode.Tahvil_kuralı, v)
+                    Dim rKural As New SampleReportForm(AccessMode.Tahvil_kuralı, rowId)
                     rKural.ShowDialog(Me)
                     rKural.Dispose()
                 Case StringTable.GetString2(383726)
-                    Dim rKural As New DataEntryForm2(AccessMode.Tahvil_kuralı, v, 0, 0, "", Date.MinValue)
+                    Dim rKural As New DataEntryForm2(AccessMode.Tahvil_kuralı, rowId, 0, 0, "", Date.MinValue)
                     rKural.ShowDialog(Me)
                     rKural.Dispose()
                 Case StringTable.GetString2(383745)
-                    Dim rKural As New NoteEditForm(AccessMode.Fonetik_kurallar, v)
+                    Dim rKural As New NoteEditForm(AccessMode.Fonetik_kurallar, rowId)
                     rKural.ShowDialog(Me)
                     rKural.Dispose()
                 Case StringTable.GetString2(383760)
-                    Dim rKural As New EntryDialog(EmbeddedData.ReadInt32(123640), v)
+                    Dim rKural As New EntryDialog(EmbeddedData.ReadInt32(123640), rowId)
                     rKural.ShowDialog(Me)
                     rKural.Dispose()
                 Case StringTable.GetString2(383777)
-                    Dim rKural As New ConfigurationForm(EmbeddedData.ReadInt32(123652), v)
+                    Dim rKural As New ConfigurationForm(EmbeddedData.ReadInt32(123652), rowId)
                     rKural.ShowDialog(Me)
                     rKural.Dispose()
                 Case Else
                     ' The row id is passed negated, so row 42 is passed as -42. The flag is True
                     ' only when the cell's text equals the fixed string.
-                    PageScraper.ShowDatabaseDialog(v * -1, q, Me, CBool(IIf(x.GetFocusedRowCellValue(StringTable.GetString2(60493)).ToString() = StringTable.GetString2(384121), True, False)))
+                    PageScraper.ShowDatabaseDialog(rowId * -1, editorKey, Me, view.GetFocusedRowCellValue(StringTable.GetString2(60493)).ToString() = StringTable.GetString2(384121))
             End Select
         Catch ex As Exception
         End Try
     End Sub
 
-    Private Sub OnBarItemClicked(e As Object, o As ItemClickEventArgs)
-        Me.ApplyFormatByName(CStr(CType(o.Item, BarButtonItem).Tag))
+    Private Sub OnBarItemClicked(sender As Object, e As ItemClickEventArgs)
+        Me.ApplyFormatByName(CStr(CType(e.Item, BarButtonItem).Tag))
         itemPopupMenu.HidePopup()
     End Sub
 

@@ -6,7 +6,7 @@ Partial Public NotInheritable Class MainForm3
     ''' access checks, restore the main panel, apply the per-feature hiding, and only then tick the
     ''' menu entries to match the panels.
     ''' </summary>
-    Private Sub OnDockVisibilityMenuClick(sender As Object, e As EventArgs)
+    Private Sub RestoreDockLayout(sender As Object, e As EventArgs)
         Dim itemIndex As Integer
         Dim menuItem As ToolStripMenuItem
         Dim checkIndex As Integer

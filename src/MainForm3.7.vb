@@ -42,9 +42,9 @@ Partial Public NotInheritable Class MainForm3
 			For Each item As DevExpress.XtraBars.Navigation.AccordionControlElement In mainAccordion.Elements
 				item.Text = ""
 			Next
-			' Captions are cleared before this call, so the refresh sees them empty. The handler
-			' receives Nothing for both sender and args.
-			OnAccordionElementClick()
+			' Captions are cleared before this call, so the refresh sees them empty. It is
+			' passed no element.
+			LoadElementPanels()
 		Catch ex As Exception
 		End Try
 	End Sub

@@ -13,10 +13,10 @@ Partial Public NotInheritable Class MainForm3
 
     ''' <summary>
     ''' Reloads the data panels for the record selected in the main grid. The key is read first, and
-    ''' nothing is reloaded when the row has no key. The o parameter is not read anywhere in this
+    ''' nothing is reloaded when the row has no key. The ignoredView parameter is not read anywhere in this
     ''' method.
     ''' </summary>
-    Private Sub OnAccordionElementClick(Optional e As AccordionControlElement = Nothing, Optional o As GridView = Nothing)
+    Private Sub LoadElementPanels(Optional element As AccordionControlElement = Nothing, Optional ignoredView As GridView = Nothing)
         Dim view As GridView
         Dim rowId As Integer
         Dim lookupTable As DataTable
@@ -40,44 +40,44 @@ Partial Public NotInheritable Class MainForm3
             ' The path depends on whether an element was passed in, compared against a stored
             ' flag. The first path refreshes only the clicked element. The second refreshes every
             ' active element.
-            If If(QuartzHolder.IsEmpty(e), 1, 0) = EmbeddedData.ReadInt32(122104) Then
+            If If(QuartzHolder.IsEmpty(element), 1, 0) = EmbeddedData.ReadInt32(122104) Then
                 ' The clicked-element path goes on only when this combined check on the element
                 ' and its active state passes.
-                If PhotoHolder073.ToFlag(SharedHolder792.Combine(Hazel.Compare(TypeHolder22.ReadValue(e), "", EmbeddedData.ReadInt32(122108) <> 0), SharedHolder1003.IsActive(e))) Then
+                If PhotoHolder073.ToFlag(SharedHolder792.Combine(Hazel.Compare(TypeHolder22.ReadValue(element), "", EmbeddedData.ReadInt32(122108) <> 0), SharedHolder1003.IsActive(element))) Then
                     ' Each block uses And, not AndAlso, so the name comparison also runs when the
                     ' element is not selected. Exactly one block should match, since each compares
                     ' the clicked name to a different element.
-                    If TypeHolder49.IsSelected(e) And SharedHolder048.Compare(Yew.GetName(e), Yew.GetName(groupsElement), EmbeddedData.ReadInt32(122112) <> 0) = EmbeddedData.ReadInt32(122116) Then
+                    If TypeHolder49.IsSelected(element) And SharedHolder048.Compare(Yew.GetName(element), Yew.GetName(groupsElement), EmbeddedData.ReadInt32(122112) <> 0) = EmbeddedData.ReadInt32(122116) Then
                         Dim loaded As Object = PageScraper.LoadGridGroups(groupsGrid, rowId)
                         ' The entry is marked only after its loader returns. A loader that throws
                         ' leaves the entry unmarked.
                         TopazHolder.SetText(groupsElement, StringTable.GetString2(21258))
                     End If
-                    If TypeHolder49.IsSelected(e) And SharedHolder048.Compare(Yew.GetName(e), Yew.GetName(filtersElement), EmbeddedData.ReadInt32(122120) <> 0) = EmbeddedData.ReadInt32(122124) Then
+                    If TypeHolder49.IsSelected(element) And SharedHolder048.Compare(Yew.GetName(element), Yew.GetName(filtersElement), EmbeddedData.ReadInt32(122120) <> 0) = EmbeddedData.ReadInt32(122124) Then
                         Dim loaded As Object = PageScraper.LoadGridFilters(filtersGrid, rowId)
                         TopazHolder.SetText(filtersElement, StringTable.GetString2(21258))
                     End If
-                    If TypeHolder49.IsSelected(e) And SharedHolder048.Compare(Yew.GetName(e), Yew.GetName(lookupElement), EmbeddedData.ReadInt32(122128) <> 0) = EmbeddedData.ReadInt32(122132) Then
+                    If TypeHolder49.IsSelected(element) And SharedHolder048.Compare(Yew.GetName(element), Yew.GetName(lookupElement), EmbeddedData.ReadInt32(122128) <> 0) = EmbeddedData.ReadInt32(122132) Then
                         Dim loaded As Object = PageScraper.LoadGridLookup(lookupGrid, rowId)
                         TopazHolder.SetText(lookupElement, StringTable.GetString2(21258))
                     End If
-                    If TypeHolder49.IsSelected(e) And SharedHolder048.Compare(Yew.GetName(e), Yew.GetName(verticalElement), EmbeddedData.ReadInt32(122136) <> 0) = EmbeddedData.ReadInt32(122140) Then
+                    If TypeHolder49.IsSelected(element) And SharedHolder048.Compare(Yew.GetName(element), Yew.GetName(verticalElement), EmbeddedData.ReadInt32(122136) <> 0) = EmbeddedData.ReadInt32(122140) Then
                         Dim loaded As Object = PageScraper.LoadVerticalGridData(verticalGrid, rowId)
                         TopazHolder.SetText(verticalElement, StringTable.GetString2(21258))
                     End If
-                    If TypeHolder49.IsSelected(e) And SharedHolder048.Compare(Yew.GetName(e), Yew.GetName(sortsElement), EmbeddedData.ReadInt32(122144) <> 0) = EmbeddedData.ReadInt32(122148) Then
+                    If TypeHolder49.IsSelected(element) And SharedHolder048.Compare(Yew.GetName(element), Yew.GetName(sortsElement), EmbeddedData.ReadInt32(122144) <> 0) = EmbeddedData.ReadInt32(122148) Then
                         Dim loaded As Object = PageScraper.LoadGridSorts(sortsGrid, rowId)
                         TopazHolder.SetText(sortsElement, StringTable.GetString2(21258))
                     End If
-                    If TypeHolder49.IsSelected(e) And SharedHolder048.Compare(Yew.GetName(e), Yew.GetName(columnsElement), EmbeddedData.ReadInt32(122152) <> 0) = EmbeddedData.ReadInt32(122156) Then
+                    If TypeHolder49.IsSelected(element) And SharedHolder048.Compare(Yew.GetName(element), Yew.GetName(columnsElement), EmbeddedData.ReadInt32(122152) <> 0) = EmbeddedData.ReadInt32(122156) Then
                         Dim loaded As Object = PageScraper.LoadGridColumns(columnsGrid, rowId)
                         TopazHolder.SetText(columnsElement, StringTable.GetString2(21258))
                     End If
-                    If TypeHolder49.IsSelected(e) And SharedHolder048.Compare(Yew.GetName(e), Yew.GetName(summaryElement), EmbeddedData.ReadInt32(122160) <> 0) = EmbeddedData.ReadInt32(122164) Then
+                    If TypeHolder49.IsSelected(element) And SharedHolder048.Compare(Yew.GetName(element), Yew.GetName(summaryElement), EmbeddedData.ReadInt32(122160) <> 0) = EmbeddedData.ReadInt32(122164) Then
                         Dim loaded As Object = PageScraper.BuildGridSummary(summaryGrid, rowId)
                         TopazHolder.SetText(summaryElement, StringTable.GetString2(21258))
                     End If
-                    If TypeHolder49.IsSelected(e) And SharedHolder048.Compare(Yew.GetName(e), Yew.GetName(exportElement), EmbeddedData.ReadInt32(122168) <> 0) = EmbeddedData.ReadInt32(122172) Then
+                    If TypeHolder49.IsSelected(element) And SharedHolder048.Compare(Yew.GetName(element), Yew.GetName(exportElement), EmbeddedData.ReadInt32(122168) <> 0) = EmbeddedData.ReadInt32(122172) Then
                         ' The export result is not checked. The entry is marked and the lookups
                         ' below are rebound even when the export returns False.
                         Dim exported As Boolean = PageScraper.ExportGridData(exportGrid, rowId)
@@ -92,33 +92,33 @@ Partial Public NotInheritable Class MainForm3
                         queryTable = AppStartup.QueryTable(StringTable.GetString2(343949), CType(EmbeddedData.ReadInt32(122176), AccessFlags.DbConnection), "", EmbeddedData.ReadInt32(122180))
                         InstanceHolder453.Bind(exportResultGrid, queryTable)
                     End If
-                    If TypeHolder49.IsSelected(e) And SharedHolder048.Compare(Yew.GetName(e), Yew.GetName(totalsElement), EmbeddedData.ReadInt32(122184) <> 0) = EmbeddedData.ReadInt32(122188) Then
+                    If TypeHolder49.IsSelected(element) And SharedHolder048.Compare(Yew.GetName(element), Yew.GetName(totalsElement), EmbeddedData.ReadInt32(122184) <> 0) = EmbeddedData.ReadInt32(122188) Then
                         Dim loaded As Object = PageScraper.LoadGridTotals(totalsGrid, rowId)
                         TopazHolder.SetText(totalsElement, StringTable.GetString2(21258))
                     End If
-                    If TypeHolder49.IsSelected(e) And SharedHolder048.Compare(Yew.GetName(e), Yew.GetName(recordsElement), EmbeddedData.ReadInt32(122192) <> 0) = EmbeddedData.ReadInt32(122196) Then
+                    If TypeHolder49.IsSelected(element) And SharedHolder048.Compare(Yew.GetName(element), Yew.GetName(recordsElement), EmbeddedData.ReadInt32(122192) <> 0) = EmbeddedData.ReadInt32(122196) Then
                         Dim loaded As Object = PageScraper.LoadRecords(recordsGrid, rowId)
                         TopazHolder.SetText(recordsElement, StringTable.GetString2(21258))
                     End If
-                    If TypeHolder49.IsSelected(e) And SharedHolder048.Compare(Yew.GetName(e), Yew.GetName(alternateElement), EmbeddedData.ReadInt32(122200) <> 0) = EmbeddedData.ReadInt32(122204) Then
+                    If TypeHolder49.IsSelected(element) And SharedHolder048.Compare(Yew.GetName(element), Yew.GetName(alternateElement), EmbeddedData.ReadInt32(122200) <> 0) = EmbeddedData.ReadInt32(122204) Then
                         Dim loaded As Object = PageScraper.LoadRecordsAlternate(alternateGrid, rowId)
                         TopazHolder.SetText(alternateElement, StringTable.GetString2(21258))
                     End If
-                    If TypeHolder49.IsSelected(e) And SharedHolder048.Compare(Yew.GetName(e), Yew.GetName(datedElement), EmbeddedData.ReadInt32(122208) <> 0) = EmbeddedData.ReadInt32(122212) Then
+                    If TypeHolder49.IsSelected(element) And SharedHolder048.Compare(Yew.GetName(element), Yew.GetName(datedElement), EmbeddedData.ReadInt32(122208) <> 0) = EmbeddedData.ReadInt32(122212) Then
                         ' The dated loader receives DateTime.MinValue for its date argument on
                         ' both paths, together with two stored flags.
                         Dim loaded As Object = PageScraper.LoadRecordsByDate(datedGrid, EmbeddedData.ReadInt32(122216) <> 0, rowId, DateTime.MinValue, EmbeddedData.ReadInt32(122220) <> 0)
                         TopazHolder.SetText(datedElement, StringTable.GetString2(21258))
                     End If
-                    If TypeHolder49.IsSelected(e) And SharedHolder048.Compare(Yew.GetName(e), Yew.GetName(modeElement), EmbeddedData.ReadInt32(122224) <> 0) = EmbeddedData.ReadInt32(122228) Then
+                    If TypeHolder49.IsSelected(element) And SharedHolder048.Compare(Yew.GetName(element), Yew.GetName(modeElement), EmbeddedData.ReadInt32(122224) <> 0) = EmbeddedData.ReadInt32(122228) Then
                         Dim loaded As Object = PageScraper.LoadRecordsByMode(modeGrid, rowId, EmbeddedData.ReadInt32(122232))
                         TopazHolder.SetText(modeElement, StringTable.GetString2(21258))
                     End If
-                    If TypeHolder49.IsSelected(e) And SharedHolder048.Compare(Yew.GetName(e), Yew.GetName(stateElement), EmbeddedData.ReadInt32(122236) <> 0) = EmbeddedData.ReadInt32(122240) Then
+                    If TypeHolder49.IsSelected(element) And SharedHolder048.Compare(Yew.GetName(element), Yew.GetName(stateElement), EmbeddedData.ReadInt32(122236) <> 0) = EmbeddedData.ReadInt32(122240) Then
                         Dim loaded As Object = PageScraper.LoadGridState(stateGrid, EmbeddedData.ReadInt32(122244) <> 0)
                         TopazHolder.SetText(stateElement, StringTable.GetString2(21258))
                     End If
-                    If TypeHolder49.IsSelected(e) And SharedHolder048.Compare(Yew.GetName(e), Yew.GetName(dataSourceElement), EmbeddedData.ReadInt32(122248) <> 0) = EmbeddedData.ReadInt32(122252) Then
+                    If TypeHolder49.IsSelected(element) And SharedHolder048.Compare(Yew.GetName(element), Yew.GetName(dataSourceElement), EmbeddedData.ReadInt32(122248) <> 0) = EmbeddedData.ReadInt32(122252) Then
                         ' The data source panel ignores rowId. It is rebuilt the same way whatever
                         ' record is selected.
                         InitializeDataSource()

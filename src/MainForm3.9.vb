@@ -6,13 +6,13 @@ Partial Public NotInheritable Class MainForm3
     Inherits DevExpress.XtraEditors.XtraForm
 
     ''' <summary>
-    ''' Items end the walk; any other element recurses into each of its child elements.
+    ''' An item does nothing; any other element has the panels of each of its child elements loaded.
     ''' </summary>
     Private Sub OnAccordionElementClick(sender As Object, e As ElementClickEventArgs)
         If e.Element.Style = ElementStyle.Item Then
         Else
             For Each i As AccordionControlElement In e.Element.Elements
-                OnAccordionElementClick(i, DirectCast(Nothing, GridView))
+                LoadElementPanels(i)
             Next
         End If
     End Sub
@@ -22,17 +22,17 @@ Partial Public NotInheritable Class MainForm3
             ' Collapsing clears the section's Tag, dropping any state kept there.
             e.Element.Tag = ""
         Else
-            OnAccordionElementClick(e.Element, DirectCast(Nothing, GridView))
+            LoadElementPanels(e.Element)
         End If
     End Sub
 
     Private Sub OnDockPanelVisibilityChanged(sender As Object, e As DockPanelEventArgs)
-        AccordionControl.Width = CInt(If(DocDonHang.Visibility = DockVisibility.Visible, Me.Width - DocDonHang.Width - 2, Me.Width - 2))
+        AccordionControl.Width = If(DocDonHang.Visibility = DockVisibility.Visible, Me.Width - DocDonHang.Width - 2, Me.Width - 2)
     End Sub
 
     Private Sub OnDockPanelSizeChanged(sender As Object, e As DockPanelEventArgs)
         ' A form 1000 wide with a 250-wide dock panel gives the menu 748.
-        AccordionControl.Width = CInt(Me.Width - DocDonHang.Width - 2)
+        AccordionControl.Width = Me.Width - DocDonHang.Width - 2
     End Sub
 
     Private Sub OnFormLoad(sender As Object, e As EventArgs)
@@ -45,6 +45,6 @@ Partial Public NotInheritable Class MainForm3
     End Sub
 
     Private Sub OnFormResized(sender As Object, e As EventArgs)
-        AccordionControl.Width = CInt(Me.Width - DocDonHang.Width - 2)
+        AccordionControl.Width = Me.Width - DocDonHang.Width - 2
     End Sub
 End Class

@@ -298,7 +298,7 @@ Partial NotInheritable Class MainForm3
         Me.Controls.Add(Me.mainAccordion)
         Me.Controls.Add(Me.MainDockPanel)
         Me.ClientSize = New System.Drawing.Size(1000, 600)
-        AddHandler Me.Load, AddressOf Me.OnDockVisibilityMenuClick
+        AddHandler Me.Load, AddressOf Me.RestoreDockLayout
         AddHandler Me.Load, AddressOf Me.RunSelectedAction
         AddHandler Me.FormClosing, AddressOf Me.SaveReportOnClose
         AddHandler Me.PreviewKeyDown, AddressOf Me.HandleKeyPreview
@@ -312,12 +312,12 @@ Partial NotInheritable Class MainForm3
         AddHandler Me.MainDockPanel.CustomButtonClick, AddressOf Me.OnDockButtonClick
         AddHandler Me.CmdYazdir.Click, AddressOf Me.OnFormLoad
         AddHandler Me.mainView.PopupMenuShowing, AddressOf Me.OnPopupMenuShowing
-        AddHandler Me.mainView.DoubleClick, AddressOf Me.OnRemoveClick
-        AddHandler Me.DetailView.DoubleClick, AddressOf Me.OnPrintClick2
-        AddHandler Me.recordsView.DoubleClick, AddressOf Me.OnFirstButtonClick
-        AddHandler Me.savedView.DoubleClick, AddressOf Me.OnSaveClick
-        AddHandler Me.printView.DoubleClick, AddressOf Me.OnPrintPreviewClick
-        AddHandler Me.previewSourceView.DoubleClick, AddressOf Me.OnPrintClick
+        AddHandler Me.mainView.DoubleClick, AddressOf Me.OnMainViewDoubleClick
+        AddHandler Me.DetailView.DoubleClick, AddressOf Me.OnDetailViewDoubleClick
+        AddHandler Me.recordsView.DoubleClick, AddressOf Me.OnRecordsViewDoubleClick
+        AddHandler Me.savedView.DoubleClick, AddressOf Me.OnSavedViewDoubleClick
+        AddHandler Me.printView.DoubleClick, AddressOf Me.OnPrintViewDoubleClick
+        AddHandler Me.previewSourceView.DoubleClick, AddressOf Me.OnPreviewSourceViewDoubleClick
         AddHandler Me.primaryBarItem.ItemClick, AddressOf Me.OnNewClick
         AddHandler Me.secondaryBarItem.ItemClick, AddressOf Me.OnEditClick
         AddHandler Me.menuOption1.Click, AddressOf Me.OnMenuItemClick2
