@@ -25,7 +25,7 @@ Partial Public NotInheritable Class MainForm4
 
     End Sub
 
-    Private Sub HandleFormLoad(sender As Object, e As EventArgs)
+    Private Sub CloseButtonClick(sender As Object, e As EventArgs)
 
         SharedHolder042.Invoke(Me)
 

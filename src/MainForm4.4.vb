@@ -26,7 +26,7 @@ Partial Public NotInheritable Class MainForm4
     End Sub
 
 
-    Private Sub SaveRecord(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnFilesViewDoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim fle As RichEditRibbonForm
         fle = New RichEditRibbonForm(InstanceHolder70.Convert2(ProtectedInstanceHolder026.Invoke(Me.DocumentsView, StringTable.GetString2(20649))), CType(EmbeddedData.ReadInt32(65008), RichEditRibbonForm.DocumentMode), _recordId, "", _ownerId, EmbeddedData.ReadInt32(65012) <> 0, "", EmbeddedData.ReadInt32(65016) <> 0, DefaultOptions.Value)
 

@@ -1,7 +1,7 @@
 Partial Public NotInheritable Class MainForm4
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private Sub GenerateReport(ByVal e As Object, ByVal o As EventArgs)
+    Private Sub LoadRecord(ByVal e As Object, ByVal o As EventArgs)
         ' The three tables are declared before Try so the handler can pass all of them to
         ' ExceptionReporter. Any query that has not run yet is still Nothing at that point.
         Dim q As DataTable = Nothing, r As DataTable = Nothing, s As DataTable = Nothing

@@ -16,25 +16,25 @@ Partial Public NotInheritable Class MainForm4
 
                 ' These branches are separate Ifs rather than ElseIf, so each one is tested
                 ' against the same element in turn.
-                If SharedHolder048.c8a1ec3a5ce87197b4fd0b30211f1ec4e(Yew.c10979748b38de911641157d6c7fb43f4(e), Yew.c10979748b38de911641157d6c7fb43f4(cd6e53452b957cef5661b4ddeca00d555), EmbeddedData.ReadInt32(65944) <> 0) = EmbeddedData.ReadInt32(65948) Then ReloadData()
+                If SharedHolder048.c8a1ec3a5ce87197b4fd0b30211f1ec4e(Yew.c10979748b38de911641157d6c7fb43f4(e), Yew.c10979748b38de911641157d6c7fb43f4(TasksElement), EmbeddedData.ReadInt32(65944) <> 0) = EmbeddedData.ReadInt32(65948) Then ReloadData()
 
-                If SharedHolder048.c8a1ec3a5ce87197b4fd0b30211f1ec4e(Yew.c10979748b38de911641157d6c7fb43f4(e), Yew.c10979748b38de911641157d6c7fb43f4(c912a949ccc7d1487cca8b8a191541803), EmbeddedData.ReadInt32(65952) <> 0) = EmbeddedData.ReadInt32(65956) Then
+                If SharedHolder048.c8a1ec3a5ce87197b4fd0b30211f1ec4e(Yew.c10979748b38de911641157d6c7fb43f4(e), Yew.c10979748b38de911641157d6c7fb43f4(DeductionsElement), EmbeddedData.ReadInt32(65952) <> 0) = EmbeddedData.ReadInt32(65956) Then
                     ' The query is keyed by _recordId. The table is bound before the access
                     ' settings are applied to the view.
                     table = AppStartup.QueryTable(TextFormatter.c8a1ec3a5ce87197b4fd0b30211f1ec4e(ResourceStrings2.GetString2(340336), InstanceHolder02.c8a1ec3a5ce87197b4fd0b30211f1ec4e(_recordId), ResourceStrings2.GetString2(340810)), CType(EmbeddedData.ReadInt32(65960), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(65964))
-                    InstanceHolder013.c10979748b38de911641157d6c7fb43f4(cb2a3f43c62de65c366cf7e32042dc926, table)
-                    AccessChecker.c62d652597d87feaf69090b669a3150fd(c3bd2a7a4fbe41d3b0b4015a79f7ec5ee, EmbeddedData.ReadInt32(65968) <> 0, EmbeddedData.ReadInt32(65972) <> 0, EmbeddedData.ReadInt32(65976) <> 0, EmbeddedData.ReadInt32(65980) <> 0, EmbeddedData.ReadInt32(65984) <> 0, ResourceStrings2.GetString2(340861), CType(EmbeddedData.ReadInt32(65988), DevExpress.XtraGrid.Views.Base.ScrollVisibility))
+                    InstanceHolder013.c10979748b38de911641157d6c7fb43f4(DeductionsGrid, table)
+                    AccessChecker.c62d652597d87feaf69090b669a3150fd(DeductionsView, EmbeddedData.ReadInt32(65968) <> 0, EmbeddedData.ReadInt32(65972) <> 0, EmbeddedData.ReadInt32(65976) <> 0, EmbeddedData.ReadInt32(65980) <> 0, EmbeddedData.ReadInt32(65984) <> 0, ResourceStrings2.GetString2(340861), CType(EmbeddedData.ReadInt32(65988), DevExpress.XtraGrid.Views.Base.ScrollVisibility))
                 End If
 
-                If SharedHolder048.c8a1ec3a5ce87197b4fd0b30211f1ec4e(Yew.c10979748b38de911641157d6c7fb43f4(e), Yew.c10979748b38de911641157d6c7fb43f4(ca95936c55443dd2ed3a5560d5ec85297), EmbeddedData.ReadInt32(65992) <> 0) = EmbeddedData.ReadInt32(65996) Then
-                    Dim gridResult As Object = PageScraper.LoadVerticalGridData(ce67f42ec9b5231e568837d889d9136de, _recordId)
+                If SharedHolder048.c8a1ec3a5ce87197b4fd0b30211f1ec4e(Yew.c10979748b38de911641157d6c7fb43f4(e), Yew.c10979748b38de911641157d6c7fb43f4(DatesElement), EmbeddedData.ReadInt32(65992) <> 0) = EmbeddedData.ReadInt32(65996) Then
+                    Dim gridResult As Object = PageScraper.LoadVerticalGridData(DatesGrid, _recordId)
                 End If
 
-                If SharedHolder048.c8a1ec3a5ce87197b4fd0b30211f1ec4e(Yew.c10979748b38de911641157d6c7fb43f4(e), Yew.c10979748b38de911641157d6c7fb43f4(c241bcb64962d5cda3452a176549a55b0), EmbeddedData.ReadInt32(66000) <> 0) = EmbeddedData.ReadInt32(66004) Then PageScraper.c85859a4697acac8c6a6acd88cd37edbb(ce6d3db5d4e762b20dce039543ceeee7a, EmbeddedData.ReadInt32(66008) <> 0)
+                If SharedHolder048.c8a1ec3a5ce87197b4fd0b30211f1ec4e(Yew.c10979748b38de911641157d6c7fb43f4(e), Yew.c10979748b38de911641157d6c7fb43f4(LabCariElement), EmbeddedData.ReadInt32(66000) <> 0) = EmbeddedData.ReadInt32(66004) Then PageScraper.c85859a4697acac8c6a6acd88cd37edbb(OtherDeductionsGrid, EmbeddedData.ReadInt32(66008) <> 0)
 
                 ' Passes both _recordId and _ownerId. The other branches use only one of the two
                 ' ids.
-                If SharedHolder048.c8a1ec3a5ce87197b4fd0b30211f1ec4e(Yew.c10979748b38de911641157d6c7fb43f4(e), Yew.c10979748b38de911641157d6c7fb43f4(cef2361e15fb21d5fefc91f6b8d6d4358), EmbeddedData.ReadInt32(66012) <> 0) = EmbeddedData.ReadInt32(66016) Then PageScraper.PopulateGrid(c957da7f1b8ca41fc078a18b4f1c36507, _recordId, c8199bf790fc09ee826b1e198cd01ffe3, cd83c9b23ef5f60e653e0fab4e2632219, c91a7a6df830b69476d61eda53f3c55b7, cbe5d34d3e639658997f7431a15be1ed4, cb226023c9453fd6e3e6d98301a81e036, ResourceStrings2.GetString2(55478), _ownerId)
+                If SharedHolder048.c8a1ec3a5ce87197b4fd0b30211f1ec4e(Yew.c10979748b38de911641157d6c7fb43f4(e), Yew.c10979748b38de911641157d6c7fb43f4(ExtraInfoElement), EmbeddedData.ReadInt32(66012) <> 0) = EmbeddedData.ReadInt32(66016) Then PageScraper.PopulateGrid(ExtraInfoGrid, _recordId, GridTextRepository, GridCheckRepository, GridComboRepository, GridNoteRepository, GridDateRepository, ResourceStrings2.GetString2(55478), _ownerId)
 
                 TopazHolder.c10979748b38de911641157d6c7fb43f4(e, ResourceStrings2.GetString2(21258))
 
@@ -57,7 +57,7 @@ Partial Public NotInheritable Class MainForm4
 
     Private Sub OpenEditDialog(sender As Object, e As EventArgs)
 
-        Dim dialog As New DataEntryForm2(EmbeddedData.ReadInt32(66028), ResourceStrings2.GetString2(317719), _recordId, _ownerId, DefaultHolder55.c8a1ec3a5ce87197b4fd0b30211f1ec4e(InstanceHolder162.c8a1ec3a5ce87197b4fd0b30211f1ec4e(InstanceHolder63.c10979748b38de911641157d6c7fb43f4(SharedHolder014.c10979748b38de911641157d6c7fb43f4(c3f32c4649c89c3dce15d0b4fb6db82e0)), ResourceStrings2.GetString2(340904))), ThistleHolder.c8a1ec3a5ce87197b4fd0b30211f1ec4e())
+        Dim dialog As New DataEntryForm2(EmbeddedData.ReadInt32(66028), ResourceStrings2.GetString2(317719), _recordId, _ownerId, DefaultHolder55.c8a1ec3a5ce87197b4fd0b30211f1ec4e(InstanceHolder162.c8a1ec3a5ce87197b4fd0b30211f1ec4e(InstanceHolder63.c10979748b38de911641157d6c7fb43f4(SharedHolder014.c10979748b38de911641157d6c7fb43f4(IdRow)), ResourceStrings2.GetString2(340904))), ThistleHolder.c8a1ec3a5ce87197b4fd0b30211f1ec4e())
         Dim result As DialogResult = Falcon.c10979748b38de911641157d6c7fb43f4(dialog)
         ' Reads the outcome from the dialog itself after it closes, and reloads only on that one
         ' outcome.
@@ -78,10 +78,10 @@ Partial Public NotInheritable Class MainForm4
         ' Only the second outcome binds the new table. On the first outcome the previously bound
         ' data stays and only the close permission changes.
         If PhotoHolder117.c10979748b38de911641157d6c7fb43f4(SharedInstanceHolder062.c10979748b38de911641157d6c7fb43f4(table)) = EmbeddedData.ReadInt32(66044) Then
-            ProtectedHolder125.SetAllowClose(ce94ad50b4b1b0e2719cca1472f6c2c67, ExportContext.IsAllowed(CType(EmbeddedData.ReadInt32(66048), ExportContext.ButtonKind), CType(EmbeddedData.ReadInt32(66052), ExportContext.IconKind)))
+            ProtectedHolder125.SetAllowClose(NewTaskButton, ExportContext.IsAllowed(CType(EmbeddedData.ReadInt32(66048), ExportContext.ButtonKind), CType(EmbeddedData.ReadInt32(66052), ExportContext.IconKind)))
         ElseIf PhotoHolder117.c10979748b38de911641157d6c7fb43f4(SharedInstanceHolder062.c10979748b38de911641157d6c7fb43f4(table)) = EmbeddedData.ReadInt32(66056) Then
-            ProtectedHolder125.SetAllowClose(ce94ad50b4b1b0e2719cca1472f6c2c67, EmbeddedData.ReadInt32(66060) <> 0)
-            InstanceHolder013.c10979748b38de911641157d6c7fb43f4(ce057466012f904963cbffc07ef1f2adc, table)
+            ProtectedHolder125.SetAllowClose(NewTaskButton, EmbeddedData.ReadInt32(66060) <> 0)
+            InstanceHolder013.c10979748b38de911641157d6c7fb43f4(TasksGrid, table)
         End If
 
     End Sub
@@ -91,7 +91,7 @@ Partial Public NotInheritable Class MainForm4
         Dim dialog As DataEntryForm2
 
         Try
-            dialog = New DataEntryForm2(InstanceHolder70.Convert2(ProtectedInstanceHolder026.c10979748b38de911641157d6c7fb43f4(cb3affb188210fae7946df382d3425a6c, ResourceStrings2.GetString2(20649))), "", EmbeddedData.ReadInt32(66064), EmbeddedData.ReadInt32(66068), "", DateTime.MinValue)
+            dialog = New DataEntryForm2(InstanceHolder70.Convert2(ProtectedInstanceHolder026.c10979748b38de911641157d6c7fb43f4(TasksView, ResourceStrings2.GetString2(20649))), "", EmbeddedData.ReadInt32(66064), EmbeddedData.ReadInt32(66068), "", DateTime.MinValue)
             Dim result As DialogResult = Falcon.c10979748b38de911641157d6c7fb43f4(dialog)
             ' Reloads on either of two dialog outcomes, unlike OpenEditDialog.
             If SharedHolder104.c10979748b38de911641157d6c7fb43f4(dialog) = EmbeddedData.ReadInt32(66072) Or SharedHolder104.c10979748b38de911641157d6c7fb43f4(dialog) = EmbeddedData.ReadInt32(66076) Then
@@ -106,7 +106,7 @@ Partial Public NotInheritable Class MainForm4
 
     Private Sub OnNavButtonClick(sender As Object, e As DevExpress.XtraBars.Docking2010.BaseButtonEventArgs)
 
-        InstanceHolder372.c10979748b38de911641157d6c7fb43f4(c6b0393348c0676385749b5f245b89609, cbda44fb4a701b0b57cc82f96209c5088, PhotoHolder035.c10979748b38de911641157d6c7fb43f4(cbda44fb4a701b0b57cc82f96209c5088))
+        InstanceHolder372.c10979748b38de911641157d6c7fb43f4(MainContextMenu, MainGroup, PhotoHolder035.c10979748b38de911641157d6c7fb43f4(MainGroup))
 
     End Sub
 
@@ -164,10 +164,10 @@ Partial Public NotInheritable Class MainForm4
         Try
             ' This call and the total read below both work on the same view, so keep it ahead of
             ' that read.
-            SingletonHolder45.c10979748b38de911641157d6c7fb43f4(c1fe0bb7bb01f3a136de149538e608f4b)
+            SingletonHolder45.c10979748b38de911641157d6c7fb43f4(SummaryView)
             ' The column name must match the one checked in OnCellValueChanged; both use the same
             ' resource string.
-            total = SharedHolder812.c8a1ec3a5ce87197b4fd0b30211f1ec4e(InstanceHolder124.c10979748b38de911641157d6c7fb43f4(SharedInstanceHolder147.c10979748b38de911641157d6c7fb43f4(SharedHolder068.c10979748b38de911641157d6c7fb43f4(ColumnCollectionGetter.c10979748b38de911641157d6c7fb43f4(c1fe0bb7bb01f3a136de149538e608f4b), ResourceStrings2.GetString2(321294)))))
+            total = SharedHolder812.c8a1ec3a5ce87197b4fd0b30211f1ec4e(InstanceHolder124.c10979748b38de911641157d6c7fb43f4(SharedInstanceHolder147.c10979748b38de911641157d6c7fb43f4(SharedHolder068.c10979748b38de911641157d6c7fb43f4(ColumnCollectionGetter.c10979748b38de911641157d6c7fb43f4(SummaryView), ResourceStrings2.GetString2(321294)))))
 
             ' The array size and the six indices are read separately. If they disagree, the
             ' assignments throw, the catch reports it, and nothing is saved.
@@ -190,7 +190,7 @@ Partial Public NotInheritable Class MainForm4
                 Exit Sub
             End If
 
-            HelpHost.c10979748b38de911641157d6c7fb43f4(cb45562f655c98c060b3eb38471d40eb0, c1ccc0448d64966de376df6f41638c31a, EmbeddedData.ReadInt32(66152), total)
+            HelpHost.c10979748b38de911641157d6c7fb43f4(ProgressInfoGrid, ProgressTotalRow, EmbeddedData.ReadInt32(66152), total)
 
         Catch ex As Exception
             MessageBoxHelper.ShowMessage(ex.Message, MsgBoxStyle.Critical, SessionSettings.Value)

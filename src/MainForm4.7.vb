@@ -44,7 +44,7 @@ Partial Public NotInheritable Class MainForm4
         End Try
     End Sub
 
-    Private Sub OnFormLoad(e As Object, o As EventArgs)
+    Private Sub OnUydsButtonClick(e As Object, o As EventArgs)
         Try
             If ValidateAndSave() Then PageScraper.ShowDatabaseDialog(_ownerId, ResourceStrings2.GetString2(272973), InstanceHolder212.Invoke(Me), EmbeddedData.ReadInt32(66180) <> 0)
         Catch ex As Exception
@@ -53,7 +53,7 @@ Partial Public NotInheritable Class MainForm4
         End Try
     End Sub
 
-    Private Sub ApplyWindowState(e As Object, o As EventArgs)
+    Private Sub OnPrintInvoiceClick(e As Object, o As EventArgs)
         Try
             PageScraper.ShowExportDialog(CType(EmbeddedData.ReadInt32(66184), PageScraper.CellStatus), InstanceHolder02.Invoke(_recordId), InstanceHolder212.Invoke(Me), EmbeddedData.ReadInt32(66188) <> 0)
         Catch ex As Exception

@@ -197,21 +197,21 @@ Partial Public NotInheritable Class MainForm4
     Private _ownerId As Integer
     Private _activeIndex As Integer
     Private _recordId As Integer
-    Private GorevOlustur, MainRibbon, LinkedGrid, cb45562f655c98c060b3eb38471d40eb0, ce67f42ec9b5231e568837d889d9136de, c957da7f1b8ca41fc078a18b4f1c36507 As VGridControl
+    Private GorevOlustur, MainRibbon, LinkedGrid, ProgressInfoGrid, DatesGrid, ExtraInfoGrid As VGridControl
     Private codeEdit, textEdit1, textEdit2, Edit1, Edit8 As DevExpress.XtraEditors.TextEdit
     Private valueEdit, amountEdit1, amountEdit2, amountEdit3, amountEdit4, amountEdit5, Edit2, Edit3, Edit4, Edit5, Edit6, Edit7 As DateEdit
-    Private CloseItem, ActionItem1, PaymentEdit, PaymentCheck, AddButton, EditButton, ce94ad50b4b1b0e2719cca1472f6c2c67 As SimpleButton
+    Private CloseItem, ActionItem1, PaymentEdit, PaymentCheck, AddButton, EditButton, NewTaskButton As SimpleButton
     Private UserInfoItem, AmountEdit As DevExpress.XtraBars.Docking.DockPanel
-    Private EditPanel, cbda44fb4a701b0b57cc82f96209c5088 As Control
-    Private MenuBar, c6b0393348c0676385749b5f245b89609 As ContextMenuStrip
-    Private RecordsView, DocumentsView, SourceEdit, SubGrid, c1fe0bb7bb01f3a136de149538e608f4b, c3bd2a7a4fbe41d3b0b4015a79f7ec5ee, cb3affb188210fae7946df382d3425a6c As GridView
-    Private cb2a3f43c62de65c366cf7e32042dc926, ce057466012f904963cbffc07ef1f2adc, ce6d3db5d4e762b20dce039543ceeee7a As GridControl
-    Private cd6e53452b957cef5661b4ddeca00d555, c912a949ccc7d1487cca8b8a191541803, ca95936c55443dd2ed3a5560d5ec85297, c241bcb64962d5cda3452a176549a55b0, cef2361e15fb21d5fefc91f6b8d6d4358 As DevExpress.XtraBars.Navigation.AccordionControlElement
-    Private c1ccc0448d64966de376df6f41638c31a, c3f32c4649c89c3dce15d0b4fb6db82e0 As DevExpress.XtraVerticalGrid.Rows.EditorRow
-    Private c8199bf790fc09ee826b1e198cd01ffe3, cbe5d34d3e639658997f7431a15be1ed4 As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
-    Private cd83c9b23ef5f60e653e0fab4e2632219 As DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit
-    Private c91a7a6df830b69476d61eda53f3c55b7 As DevExpress.XtraEditors.Repository.RepositoryItemComboBox
-    Private cb226023c9453fd6e3e6d98301a81e036 As DevExpress.XtraEditors.Repository.RepositoryItemDateEdit
+    Private EditPanel, MainGroup As Control
+    Private MenuBar, MainContextMenu As ContextMenuStrip
+    Private RecordsView, DocumentsView, SourceEdit, SubGrid, SummaryView, DeductionsView, TasksView As GridView
+    Private DeductionsGrid, TasksGrid, OtherDeductionsGrid As GridControl
+    Private TasksElement, DeductionsElement, DatesElement, LabCariElement, ExtraInfoElement As DevExpress.XtraBars.Navigation.AccordionControlElement
+    Private ProgressTotalRow As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Private GridTextRepository, GridNoteRepository As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
+    Private GridCheckRepository As DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit
+    Private GridComboRepository As DevExpress.XtraEditors.Repository.RepositoryItemComboBox
+    Private GridDateRepository As DevExpress.XtraEditors.Repository.RepositoryItemDateEdit
 
     Private Function NewGrid(ByRef view As GridView) As GridControl
         Dim grid As New GridControl() With {.Dock = DockStyle.Fill}
@@ -296,17 +296,16 @@ Partial Public NotInheritable Class MainForm4
         Me.MainGrid = Me._vGridProgressInfo
         Me.GorevOlustur = Me._vGridProgressInfo
         Me.MainRibbon = Me._vGridProgressInfo
-        Me.cb45562f655c98c060b3eb38471d40eb0 = Me._vGridProgressInfo
-        Me.c1ccc0448d64966de376df6f41638c31a = Me._rowTotal
-        Me.c3f32c4649c89c3dce15d0b4fb6db82e0 = Me._idRow
+        Me.ProgressInfoGrid = Me._vGridProgressInfo
+        Me.ProgressTotalRow = Me._rowTotal
         Me.LinkedGrid = Me._vGridDates
-        Me.ce67f42ec9b5231e568837d889d9136de = Me._vGridDates
-        Me.c957da7f1b8ca41fc078a18b4f1c36507 = Me._vGridExtraInfo
-        Me.c8199bf790fc09ee826b1e198cd01ffe3 = Me._repositoryText
-        Me.cd83c9b23ef5f60e653e0fab4e2632219 = Me._repositoryCheck
-        Me.c91a7a6df830b69476d61eda53f3c55b7 = Me._repositoryCombo
-        Me.cbe5d34d3e639658997f7431a15be1ed4 = Me._repositoryNote
-        Me.cb226023c9453fd6e3e6d98301a81e036 = Me._repositoryDate
+        Me.DatesGrid = Me._vGridDates
+        Me.ExtraInfoGrid = Me._vGridExtraInfo
+        Me.GridTextRepository = Me._repositoryText
+        Me.GridCheckRepository = Me._repositoryCheck
+        Me.GridComboRepository = Me._repositoryCombo
+        Me.GridNoteRepository = Me._repositoryNote
+        Me.GridDateRepository = Me._repositoryDate
         Me.codeEdit = Me._textInvoiceNo
         Me.Edit1 = Me._textInvoiceNo
         Me.valueEdit = Me._dateInvoice
@@ -335,33 +334,33 @@ Partial Public NotInheritable Class MainForm4
         Me.PaymentCheck = Me._buttonShowTask
         Me.EditButton = Me._buttonShowTask
         Me.ShowTaskButton = Me._buttonShowTask
-        Me.ce94ad50b4b1b0e2719cca1472f6c2c67 = Me._buttonNewTask
+        Me.NewTaskButton = Me._buttonNewTask
         Me.DockManager = Me._dockManager
         Me.DockPanel1 = Me._dockPanel1
         Me.UserInfoItem = Me._dockPanel1
         Me.AmountEdit = Me._dockPanel1
         Me.EditPanel = Me._groupMain
-        Me.cbda44fb4a701b0b57cc82f96209c5088 = Me._groupMain
+        Me.MainGroup = Me._groupMain
         Me.MenuBar = Me._contextMenuMain
-        Me.c6b0393348c0676385749b5f245b89609 = Me._contextMenuMain
+        Me.MainContextMenu = Me._contextMenuMain
         Me.RecordsView = Me._gridViewOther
         Me.DocumentsView = Me._gridViewFiles
         Me.SourceEdit = Me.DetailGridView
         Me.SubGrid = Me.DetailGridView
-        Me.c1fe0bb7bb01f3a136de149538e608f4b = Me.DetailGridView
+        Me.SummaryView = Me.DetailGridView
         Me.ItemColumn = Me._columnFile1
         Me.ItemButtonEdit = Me._itemButtonEdit
         Me.IdRow = Me._idRow
-        Me.cb3affb188210fae7946df382d3425a6c = Me._gridViewTasks
-        Me.ce057466012f904963cbffc07ef1f2adc = Me._gridTasks
-        Me.cb2a3f43c62de65c366cf7e32042dc926 = Me._gridDeductions
-        Me.c3bd2a7a4fbe41d3b0b4015a79f7ec5ee = Me._gridViewDeductions
-        Me.ce6d3db5d4e762b20dce039543ceeee7a = Me._gridOtherDeductions
-        Me.cd6e53452b957cef5661b4ddeca00d555 = Me._accordionElementTasks
-        Me.c912a949ccc7d1487cca8b8a191541803 = Me._accordionElementDeductions
-        Me.c241bcb64962d5cda3452a176549a55b0 = Me._accordionElementLabCari
-        Me.ca95936c55443dd2ed3a5560d5ec85297 = Me._accordionElementDates
-        Me.cef2361e15fb21d5fefc91f6b8d6d4358 = Me._accordionElementExtraInfo
+        Me.TasksView = Me._gridViewTasks
+        Me.TasksGrid = Me._gridTasks
+        Me.DeductionsGrid = Me._gridDeductions
+        Me.DeductionsView = Me._gridViewDeductions
+        Me.OtherDeductionsGrid = Me._gridOtherDeductions
+        Me.TasksElement = Me._accordionElementTasks
+        Me.DeductionsElement = Me._accordionElementDeductions
+        Me.LabCariElement = Me._accordionElementLabCari
+        Me.DatesElement = Me._accordionElementDates
+        Me.ExtraInfoElement = Me._accordionElementExtraInfo
         Me.Controls.Add(Me.DetailGrid)
         Me.Controls.Add(Me._vGridProgressInfo)
         Me.Controls.Add(Me._groupMain)
@@ -370,18 +369,18 @@ Partial Public NotInheritable Class MainForm4
         Me._vGridProgressInfo.Height = 250
         Me.ClientSize = New System.Drawing.Size(1100, 700)
         Me.Text = "MainForm4"
-        AddHandler Me.Load, AddressOf Me.GenerateReport
+        AddHandler Me.Load, AddressOf Me.LoadRecord
         AddHandler Me.FormClosing, AddressOf Me.HandleFormClosing
-        AddHandler Me._buttonClose.Click, AddressOf Me.HandleFormLoad
+        AddHandler Me._buttonClose.Click, AddressOf Me.CloseButtonClick
         AddHandler Me._buttonSave.Click, AddressOf Me.ConfirmAndClose
-        AddHandler Me._buttonUydsOpen.Click, AddressOf Me.OnFormLoad
-        AddHandler Me._buttonPrintInvoice.Click, AddressOf Me.ApplyWindowState
+        AddHandler Me._buttonUydsOpen.Click, AddressOf Me.OnUydsButtonClick
+        AddHandler Me._buttonPrintInvoice.Click, AddressOf Me.OnPrintInvoiceClick
         AddHandler Me._buttonCreateTask.Click, AddressOf Me.OnAddButtonClick
         AddHandler Me._buttonShowTask.Click, AddressOf Me.OnEditButtonClick
         AddHandler Me._buttonNewTask.Click, AddressOf Me.OpenEditDialog
         AddHandler Me.RefreshButton.Click, AddressOf Me.OnRefreshClick
         AddHandler Me._gridViewTasks.DoubleClick, AddressOf Me.ShowConfirmAndReload
-        AddHandler Me._gridViewFiles.DoubleClick, AddressOf Me.SaveRecord
+        AddHandler Me._gridViewFiles.DoubleClick, AddressOf Me.OnFilesViewDoubleClick
         AddHandler Me._vGridProgressInfo.ValidatingEditor, AddressOf Me.ValidateGridEditor
         AddHandler Me._vGridProgressInfo.Resize, AddressOf Me.CalculateBalance
         AddHandler Me._accordionMain.ExpandStateChanged, AddressOf Me.OnExpandStateChanged

@@ -7,13 +7,13 @@ Partial Public NotInheritable Class MainForm4
     Private _limit As Integer = EmbeddedData.ReadInt32(66232)
 
 
-    Sub New(e As Integer)
+    Sub New(ownerId As Integer)
 
         ' This call is required by the designer.
         InitializeComponent()
 
         ' Add any initialization after the InitializeComponent() call.
-        _ownerId = e
+        _ownerId = ownerId
 
         ' Runs after InitializeComponent so CloseItem exists; the permission is checked only once,
         ' at construction.
