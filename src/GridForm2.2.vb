@@ -611,12 +611,12 @@ Partial Public NotInheritable Class GridForm2
             Me.GridColumnElektrik = Me.GridColumn29
             Me.GridColumnMekanik = Me.GridColumn30
             Me.SecimleFiltreleToolStripMenuItem = Me.CheckEdit1
-            AddHandler Me.SimpleButton1.Click, AddressOf Me.OnRefreshClick
-            AddHandler Me.CheckEdit1.CheckedChanged, AddressOf Me.OnStatusCheckClick
+            AddHandler Me.SimpleButton1.Click, AddressOf Me.OnExportClick
+            AddHandler Me.CheckEdit1.CheckedChanged, AddressOf Me.OnFilterCheckChanged
             AddHandler Me.GridView1.CellValueChanged, AddressOf Me.OnCellValueChanged
             AddHandler Me.GridView1.PopupMenuShowing, AddressOf Me.OnGridPopupMenuShowing
-            AddHandler Me.GridView1.DoubleClick, AddressOf Me.SaveProgressRecord
-            AddHandler Me.ToolStripMenuItem1.Click, AddressOf Me.OpenEditDialog
+            AddHandler Me.GridView1.DoubleClick, AddressOf Me.OpenFocusedSite
+            AddHandler Me.ToolStripMenuItem1.Click, AddressOf Me.OpenColumnPropertiesDialog
             AddHandler Me.FormClosing, AddressOf Me.OnFormClosing
             AddHandler Me.Shown, AddressOf Me.OnFormShown
         Catch ex As Exception

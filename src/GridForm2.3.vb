@@ -9,22 +9,19 @@ Partial Public NotInheritable Class GridForm2
     Private Sub LoadProgressData()
 
         Dim dt As DataTable
-        Dim sql As String = vbNullString
 
-        sql = StringTable.GetString(352060)
-
-        dt = AppStartup.QueryTable(sql, CType(EmbeddedData.ReadInt32(71296), AccessFlags.DbConnection), "", EmbeddedData.ReadInt32(71300))
+        dt = AppStartup.QueryTable(StringTable.GetString(352060), CType(EmbeddedData.ReadInt32(71296), AccessFlags.DbConnection), "", EmbeddedData.ReadInt32(71300))
         GridControl1.DataSource = dt
 
     End Sub
 
-    Private Sub OnRefreshClick(sender As Object, e As EventArgs)
+    Private Sub OnExportClick(sender As Object, e As EventArgs)
 
         AccessChecker.CheckAccess(GridView1, "")
 
     End Sub
 
-    Private Sub OnStatusCheckClick(sender As Object, e As EventArgs)
+    Private Sub OnFilterCheckChanged(sender As Object, e As EventArgs)
 
         If SecimleFiltreleToolStripMenuItem.CheckState = EmbeddedData.ReadInt32(71304) Then
             GridView1.ActiveFilterString = StringTable.GetString(354886)
@@ -45,7 +42,7 @@ Partial Public NotInheritable Class GridForm2
 
             If result < EmbeddedData.ReadInt32(71324) Then
 
-                Dim answer As MsgBoxResult = MsgBox(StringTable.GetString(348602), CType(EmbeddedData.ReadInt32(71328), MsgBoxStyle), SessionSettings.Value)
+                MsgBox(StringTable.GetString(348602), CType(EmbeddedData.ReadInt32(71328), MsgBoxStyle), SessionSettings.Value)
 
             End If
 
@@ -68,15 +65,15 @@ Partial Public NotInheritable Class GridForm2
 
     End Sub
 
-    Private Sub OpenEditDialog(sender As Object, e As EventArgs)
+    Private Sub OpenColumnPropertiesDialog(sender As Object, e As EventArgs)
 
         Dim frm = New EditDialog(GridView1, GridView1.FocusedColumn, "")
 
-        Dim dr As DialogResult = frm.ShowDialog()
+        frm.ShowDialog()
 
     End Sub
 
-    Private Sub OpenNewDialog(sender As Object, e As EventArgs) Handles TabloÖzellikleriToolStripMenuItem.Click
+    Private Sub OpenTablePropertiesDialog(sender As Object, e As EventArgs) Handles TabloÖzellikleriToolStripMenuItem.Click
 
         Dim frm = New EditDialog(GridView1, Nothing, "")
 
@@ -92,11 +89,11 @@ Partial Public NotInheritable Class GridForm2
 
     Private Sub OnFormShown(sender As Object, e As EventArgs)
 
-        Dim applied As Boolean = AccessChecker.ApplySettings(GridView1, Me.Name, EmbeddedData.ReadInt32(71340) <> 0, EmbeddedData.ReadInt32(71344) <> 0)
+        AccessChecker.ApplySettings(GridView1, Me.Name, EmbeddedData.ReadInt32(71340) <> 0, EmbeddedData.ReadInt32(71344) <> 0)
 
     End Sub
 
-    Private Sub SaveProgressRecord(sender As Object, e As EventArgs)
+    Private Sub OpenFocusedSite(sender As Object, e As EventArgs)
 
         Dim frm As GridEditForm
         Dim id As Integer
