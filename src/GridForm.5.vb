@@ -52,7 +52,7 @@ Partial Public NotInheritable Class GridForm
         End If
     End Sub
 
-    Private Sub UpdateVisibilityState(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ToggleDetailPanel(ByVal sender As Object, ByVal e As EventArgs)
         ' The button caption holds the toggle state. Each branch sets a caption, so it keeps
         ' alternating only while the text stays one of the two strings used here.
         If SharedHolder048.Compare(ProtectedInstanceHolder071.GetText(Me.ToggleVisibilityButton), StringTable.GetString(109652), EmbeddedData.ReadInt32(24780) <> 0) = EmbeddedData.ReadInt32(24784) Then
@@ -66,7 +66,7 @@ Partial Public NotInheritable Class GridForm
         End If
     End Sub
 
-    Private Sub ApplyDisplaySettings(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ResetFocusedRowValues(ByVal sender As Object, ByVal e As EventArgs)
         LapisHolder.Apply(Me.MainGridView, StringTable.GetString(123073), EmbeddedData.ReadInt32(24796))
         LapisHolder.Apply(Me.MainGridView, StringTable.GetString(109327), EmbeddedData.ReadInt32(24800))
         LapisHolder.Apply(Me.MainGridView, StringTable.GetString(113145), EmbeddedData.ReadInt32(24804))
@@ -98,7 +98,7 @@ Partial Public NotInheritable Class GridForm
         LapisHolder.Apply(Me.MainGridView, StringTable.GetString(112971), SessionSettings.Value)
     End Sub
 
-    Private Sub RefreshAllRows(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub FillAllRows(ByVal sender As Object, ByVal e As EventArgs)
         Dim i As Integer
         For i = EmbeddedData.ReadInt32(24820) To RowCounter.Count(Me.MainGridView) - EmbeddedData.ReadInt32(24824) Step EmbeddedData.ReadInt32(24836)
             ' The fill value is read from the editor and mapped on every pass, and the same column

@@ -92,9 +92,9 @@ Partial Public NotInheritable Class GridForm
         AddHandler Me.BandedGridView1.PopupMenuShowing, AddressOf Me.OnGridPopupMenuShowing
         AddHandler Me.ViewPaymentMenuItem.Click, AddressOf Me.OpenSelectedItem
         AddHandler Me.OpenSiteMenuItem.Click, AddressOf Me.OpenDetailsView
-        AddHandler Me.SimpleButton1.Click, AddressOf Me.UpdateVisibilityState
-        AddHandler Me.ClearPaymentMenuItem.Click, AddressOf Me.ApplyDisplaySettings
-        AddHandler Me.CheckEdit1.CheckedChanged, AddressOf Me.RefreshAllRows
+        AddHandler Me.SimpleButton1.Click, AddressOf Me.ToggleDetailPanel
+        AddHandler Me.ClearPaymentMenuItem.Click, AddressOf Me.ResetFocusedRowValues
+        AddHandler Me.CheckEdit1.CheckedChanged, AddressOf Me.FillAllRows
     End Sub
 
     Friend WithEvents GroupControl1 As DevExpress.XtraEditors.GroupControl
