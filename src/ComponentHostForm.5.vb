@@ -12,14 +12,14 @@ Partial NotInheritable Class ComponentHostForm
             'Nakit Hesabı
                 Case "100"
                     Dim Nakit1 As New DataEntryForm(EmbeddedData.ReadInt32(90652), HesapgurupID)
-                    Dim Nakit As DialogResult = Nakit1.ShowDialog(Me)
+                    Nakit1.ShowDialog(Me)
                     ' Each editor is shown modally over this form and passed to TypeHolder123 once
                     ' it closes, whatever the result; the result itself is never read.
                     TypeHolder123.Invoke(Nakit1)
                 'Kredi Kartı Hesabı
                 Case "101"
                     Dim K = New ImageImportForm(EmbeddedData.ReadInt32(90664), HesapgurupID)
-                    Dim P As DialogResult = K.ShowDialog(Me)
+                    K.ShowDialog(Me)
                     TypeHolder123.Invoke(K)
                 'Banka Hesabı
                 Case "102"
@@ -32,29 +32,28 @@ Partial NotInheritable Class ComponentHostForm
                     ' InstanceHolder02.ToValue, along with two more stored values, an empty string
                     ' and Nothing.
                     Dim Cr As New DataEntryForm2(EmbeddedData.ReadInt32(90688), InstanceHolder02.ToValue(HesapgurupID), EmbeddedData.ReadInt32(90692), EmbeddedData.ReadInt32(90696), "", Nothing)
-                    Dim Cr2 As DialogResult = Cr.ShowDialog(Me)
+                    Cr.ShowDialog(Me)
                     TypeHolder123.Invoke(Cr)
                 'Personel Hesabı
                 Case "136"
                     Dim Personel As New NoteEditForm(EmbeddedData.ReadInt32(90708), HesapgurupID)
-                    Dim Prs As DialogResult = Personel.ShowDialog(Me)
+                    Personel.ShowDialog(Me)
                     TypeHolder123.Invoke(Personel)
                 'Personel Kredisi Hesabı
                 Case "137"
                     Dim Pers As New EntryDialog(EmbeddedData.ReadInt32(90720), HesapgurupID)
-                    Dim Krdmynx As DialogResult = Pers.ShowDialog(Me)
+                    Pers.ShowDialog(Me)
                     TypeHolder123.Invoke(Pers)
                 'Taşıt Hesabı
                 Case "254"
                     Dim Ta = New ConfigurationForm(EmbeddedData.ReadInt32(90732), HesapgurupID)
-                    Dim T As DialogResult = Ta.ShowDialog(Me)
+                    Ta.ShowDialog(Me)
                     TypeHolder123.Invoke(Ta)
             'Kasa Hesabı/ Banka Posu Hesapları/Gib Bekl,Dnm.Verg. Hesapları
                 Case Else
-                    Dim YenihesapCariKasaBankaGeneland1 As Boolean = False
                     ' The general dialog receives the group ID multiplied by a stored factor, plus
                     ' the raw code text.
-                    YenihesapCariKasaBankaGeneland1 = PageScraper.ShowDatabaseDialog(HesapgurupID * EmbeddedData.ReadInt32(90736), Hesapgurupkodu, Me, EmbeddedData.ReadInt32(90740))
+                    PageScraper.ShowDatabaseDialog(HesapgurupID * EmbeddedData.ReadInt32(90736), Hesapgurupkodu, Me, EmbeddedData.ReadInt32(90740))
             End Select
         Catch ex As Exception
             ' Errors are logged and not rethrown, so the screen stays open after a failed open.

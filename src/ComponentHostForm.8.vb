@@ -6,7 +6,7 @@ Partial Public Class ComponentHostForm
         Try
             SharedInstanceHolder035.Invoke(SplashScreenManager1)
             Det = New EditDialog(Sec_gridView1, PhotoHolder102.Invoke(Sec_gridView1), "")
-            Dim Bu As System.Windows.Forms.DialogResult = Falcon.Invoke(Det)
+            Falcon.Invoke(Det)
         Catch ex As Exception
             ' Det is still Nothing if the failure came before the dialog was constructed, and the
             ' handler receives it that way.
@@ -22,14 +22,14 @@ Partial Public Class ComponentHostForm
             ' Unlike opening an item, no current row is passed. The text given to the dialog is
             ' built from _selectedId.
             Det = New EditDialog(Sec_gridView1, Nothing, NickelHolder.Run(StringTable.GetString2(383640), InstanceHolder02.Run(_selectedId)))
-            Dim Bu As System.Windows.Forms.DialogResult = Falcon.Invoke(Det)
+            Falcon.Invoke(Det)
         Catch ex As Exception
             ExceptionReporter.HandleItemClickError(ex, Me, sender, e, Det)
             Throw
         End Try
     End Sub
 
-    Private Sub OnRefreshClick(sender As Object, e As EventArgs)
+    Private Sub OnExportClick(sender As Object, e As EventArgs)
         Try
             AccessChecker.Apply(Sec_gridView1, "")
         Catch ex As Exception
@@ -85,7 +85,7 @@ Partial Public Class ComponentHostForm
             ColumnHeight.Invoke(Item, EmbeddedData.ReadInt32(91620))
             ListHost.Invoke(Item, Odeme_ID)
 
-            Dim Sonuc As Integer = RowFinder.Invoke(ColumnCollectionGetter.Invoke(Sec_gridView1), Item)
+            RowFinder.Invoke(ColumnCollectionGetter.Invoke(Sec_gridView1), Item)
         Catch ex As Exception
             ExceptionReporter.ReportGridError(ex, Me, sender, e, Item, Odeme_ID, BoslukSay_, i)
             Throw
@@ -155,9 +155,8 @@ Partial Public Class ComponentHostForm
     End Sub
 
     <DebuggerStepThrough()>
-    Private Sub OnCloseClick(sender As Object, e As EventArgs)
+    Private Sub OnRefreshGridClick(sender As Object, e As EventArgs)
         Try
-            ' Despite the handler's name, this reloads the grid data.
             LoadGridData()
         Catch ex As Exception
             ExceptionReporter.LogClosingException(ex, Me, sender, e)

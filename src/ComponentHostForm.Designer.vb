@@ -77,10 +77,10 @@ Partial Public NotInheritable Class ComponentHostForm
         Me.FormContext = Me.GridView1
         Me.ResultGrid = Me.GridView1
         Me.CellEditor = Me.RepositoryItemEdit1
-        AddHandler Me.btnExport.Click, AddressOf Me.OnRefreshClick
+        AddHandler Me.btnExport.Click, AddressOf Me.OnExportClick
         AddHandler Me.Shown, AddressOf Me.HandleFormShown
         AddHandler Me.FormClosing, AddressOf Me.HandleFormClosing
-        AddHandler Me.btnRefresh.Click, AddressOf Me.OnCloseClick
+        AddHandler Me.btnRefresh.Click, AddressOf Me.OnRefreshGridClick
         AddHandler Me.BarButtonItem1.ItemClick, AddressOf Me.OnCreateItemClick
         AddHandler Me.BarButtonItem2.ItemClick, AddressOf Me.OnOpenItemClick
         For Each item As DevExpress.XtraBars.BarButtonItem In New DevExpress.XtraBars.BarButtonItem() {BarButtonItem3, BarButtonItem4, BarButtonItem5, BarButtonItem6, BarButtonItem7, BarButtonItem8, BarButtonItem9, BarButtonItem10, BarButtonItem11, BarButtonItem12, BarButtonItem13, BarButtonItem14, BarButtonItem15, BarButtonItem16}
