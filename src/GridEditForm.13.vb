@@ -1,34 +1,34 @@
 Partial Public NotInheritable Class GridEditForm
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private Sub OnSaveClicked(sender As Object, e As EventArgs)
+    Private Sub OpenDocumentEditor(sender As Object, e As EventArgs)
         ' Opens the document editor for the focused row of mainGridView, tied to this screen's
         ' _recordId.
-        Dim yeniSponsormasraf As New RichEditRibbonForm(
+        Dim editorForm As New RichEditRibbonForm(
             InstanceHolder70.Convert2(ProtectedInstanceHolder026.GetValue(mainGridView, StringTable.GetString(20649))),
             CType(EmbeddedData.ReadInt32(112540), RichEditRibbonForm.DocumentMode),
             _recordId, "", EmbeddedData.ReadInt32(112544), EmbeddedData.ReadInt32(112548) <> 0, "", EmbeddedData.ReadInt32(112552) <> 0,
             DefaultOptions.Value)
-        SharedHolder107.Activate(yeniSponsormasraf)
+        SharedHolder107.Activate(editorForm)
     End Sub
 
     Private Sub OnRefreshClicked(sender As Object, e As EventArgs)
-        Dim sonuc As Object = PageScraper.RefreshView(
+        PageScraper.RefreshView(
             exportGridControl,
             EmbeddedData.ReadInt32(112556) <> 0)
     End Sub
 
-    Private Sub OnBindClicked(sender As Object, e As EventArgs)
+    Private Sub OpenExportDialog(sender As Object, e As EventArgs)
         ' The export dialog gets _recordId as text and this form's owner.
         PageScraper.ShowExportDialog(CType(EmbeddedData.ReadInt32(112560), PageScraper.CellStatus), InstanceHolder02.ToText(_recordId), InstanceHolder212.GetOwner(Me), EmbeddedData.ReadInt32(112564) <> 0)
     End Sub
 
-    Private Sub OnAddItemClicked(sender As Object, e As EventArgs)
+    Private Sub OpenAccountMovements(sender As Object, e As EventArgs)
         Try
-            Dim sponsorAdi As String = PhotoHolder080.ToText(ProtectedInstanceHolder026.GetValue(accountGridView, StringTable.GetString(60493)))
+            Dim accountName As String = PhotoHolder080.ToText(ProtectedInstanceHolder026.GetValue(accountGridView, StringTable.GetString(60493)))
             ' When the account name matches the stored text, no window opens. Any other name opens
             ' the movements window for that row's account ID.
-            If SharedHolder048.CompareText(sponsorAdi, StringTable.GetString(123029), EmbeddedData.ReadInt32(112568) <> 0) = EmbeddedData.ReadInt32(112572) Then
+            If SharedHolder048.CompareText(accountName, StringTable.GetString(123029), EmbeddedData.ReadInt32(112568) <> 0) = EmbeddedData.ReadInt32(112572) Then
 
             Else
                 Dim hesapID As Integer = InstanceHolder70.Convert2(ProtectedInstanceHolder026.GetValue(accountGridView, StringTable.GetString(20649)))
@@ -42,7 +42,7 @@ Partial Public NotInheritable Class GridEditForm
         End Try
     End Sub
 
-    Private Sub OnUpdateClicked(sender As Object, e As EventArgs)
+    Private Sub DeleteFocusedRow(sender As Object, e As EventArgs)
         ' The object shown in hostGridControl decides which of the four lists the delete applies
         ' to. The branches are tested in order and the first match wins; if none matches, the
         ' handler does nothing.
@@ -51,7 +51,7 @@ Partial Public NotInheritable Class GridEditForm
             ' The permission result is turned into 1 or 0 so it can be compared with a stored
             ' number. On a match the user only gets a message and nothing is deleted.
             If If(ExportContext.IsAllowed(CType(EmbeddedData.ReadInt32(112580), ExportContext.ButtonKind), CType(EmbeddedData.ReadInt32(112584), ExportContext.IconKind)), 1, 0) = EmbeddedData.ReadInt32(112588) Then
-                Dim big As MsgBoxResult = MessageBoxHelper.ShowMessage(StringTable.GetString(427607), CType(EmbeddedData.ReadInt32(112592), MsgBoxStyle), SessionSettings.Value)
+                MessageBoxHelper.ShowMessage(StringTable.GetString(427607), CType(EmbeddedData.ReadInt32(112592), MsgBoxStyle), SessionSettings.Value)
             Else
                 Try
                     ' The ID comes from the focused row before the user is asked. Converting it to
@@ -70,9 +70,9 @@ Partial Public NotInheritable Class GridEditForm
                             ' Unlike the other three lists, a successful delete here rebuilds the
                             ' summary in summaryGridControl for _recordId instead of reloading
                             ' firstGridView.
-                            Dim ozet As Object = PageScraper.BuildGridSummary(summaryGridControl, _recordId)
+                            PageScraper.BuildGridSummary(summaryGridControl, _recordId)
                         Else
-                            Dim bir As MsgBoxResult = MessageBoxHelper.ShowMessage(StringTable.GetString(341672), CType(EmbeddedData.ReadInt32(112616), MsgBoxStyle), SessionSettings.Value)
+                            MessageBoxHelper.ShowMessage(StringTable.GetString(341672), CType(EmbeddedData.ReadInt32(112616), MsgBoxStyle), SessionSettings.Value)
                         End If
                     End If
 
@@ -98,7 +98,7 @@ Partial Public NotInheritable Class GridEditForm
                             ' list.
                             InstanceHolder183.Assign(secondGridView, GridDataLoader.Load(secondGridView))
                         Else
-                            Dim bir As MsgBoxResult = MessageBoxHelper.ShowMessage(StringTable.GetString(341672), CType(EmbeddedData.ReadInt32(112660), MsgBoxStyle), SessionSettings.Value)
+                            MessageBoxHelper.ShowMessage(StringTable.GetString(341672), CType(EmbeddedData.ReadInt32(112660), MsgBoxStyle), SessionSettings.Value)
 
                         End If
                     End If
@@ -124,7 +124,7 @@ Partial Public NotInheritable Class GridEditForm
                         If Sonuc = EmbeddedData.ReadInt32(112700) Then
                             InstanceHolder183.Assign(thirdGridView, GridDataLoader.Load(thirdGridView))
                         Else
-                            Dim bir As MsgBoxResult = MessageBoxHelper.ShowMessage(StringTable.GetString(341672), CType(EmbeddedData.ReadInt32(112704), MsgBoxStyle), SessionSettings.Value)
+                            MessageBoxHelper.ShowMessage(StringTable.GetString(341672), CType(EmbeddedData.ReadInt32(112704), MsgBoxStyle), SessionSettings.Value)
 
                         End If
                     End If
@@ -136,7 +136,7 @@ Partial Public NotInheritable Class GridEditForm
 
         ElseIf PopoverHost.AreEqual(hesapSeciliID, ProtectedInstanceHolder038.ReadValue(fourthGridView), EmbeddedData.ReadInt32(112708) <> 0) Then
             If If(ExportContext.IsAllowed(CType(EmbeddedData.ReadInt32(112712), ExportContext.ButtonKind), CType(EmbeddedData.ReadInt32(112716), ExportContext.IconKind)), 1, 0) = EmbeddedData.ReadInt32(112720) Then
-                Dim big As MsgBoxResult = MessageBoxHelper.ShowMessage(StringTable.GetString(427607), CType(EmbeddedData.ReadInt32(112724), MsgBoxStyle), SessionSettings.Value)
+                MessageBoxHelper.ShowMessage(StringTable.GetString(427607), CType(EmbeddedData.ReadInt32(112724), MsgBoxStyle), SessionSettings.Value)
             Else
                 Try
                     Dim fatSponsorID As Integer = InstanceHolder70.Convert2(ProtectedInstanceHolder026.GetValue(fourthGridView, StringTable.GetString(20649)))
@@ -149,7 +149,7 @@ Partial Public NotInheritable Class GridEditForm
                             InstanceHolder183.Assign(fourthGridView, GridDataLoader.Load(fourthGridView))
                             ' Only a delete from this fourth list is followed by RunStartupChecks
                             ' on this form for _recordId.
-                            Dim renklendir As Boolean = SiteNoteSync.RunStartupChecks(Me, _recordId, EmbeddedData.ReadInt32(112748) <> 0)
+                            SiteNoteSync.RunStartupChecks(Me, _recordId, EmbeddedData.ReadInt32(112748) <> 0)
                         Else
                             MessageBoxHelper.ShowMessage(StringTable.GetString(341672), CType(EmbeddedData.ReadInt32(112752), MsgBoxStyle), SessionSettings.Value)
 

@@ -53,7 +53,7 @@ Partial Public NotInheritable Class GridEditForm
     ''' Fields left as DBNull count as zero. The event is cancelled for the first column only when
     ''' the second field is above zero, or holds a value while the fields cannot be read as numbers.
     ''' </summary>
-    Private Sub HandleFormClosingValidation(sender As Object, e As CancelEventArgs)
+    Private Sub HandleShowingEditor(sender As Object, e As CancelEventArgs)
         Dim t As Decimal
         Dim f As Decimal
         DecimalResetter.Reset(t)
@@ -122,7 +122,7 @@ Partial Public NotInheritable Class GridEditForm
             e.Valid = False
         End If
     End Sub
-    Private Sub HandleClosingConfirm(sender As Object, e As CancelEventArgs)
+    Private Sub RestrictEditableColumns(sender As Object, e As CancelEventArgs)
         ' For rows matching either code, only the five listed columns may be edited. Any other
         ' column is cancelled.
         If GridView5.GetFocusedRowCellValue(ResourceStrings2.GetString2(367678)) = EmbeddedData.ReadInt32(113044) Or GridView5.GetFocusedRowCellValue(ResourceStrings2.GetString2(367678)) = EmbeddedData.ReadInt32(113052) Then

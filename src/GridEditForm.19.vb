@@ -83,41 +83,41 @@ Partial Public NotInheritable Class GridEditForm
         LoadTabContent(tabDocument)
     End Sub
 
-    Private Sub ShowPreview(sender As Object, e As EventArgs)
+    Private Sub ShowColumnProperties(sender As Object, e As EventArgs)
         Dim dialog As EditDialog
         Dim view As GridView
         view = GridViewCastHelper.Cast(FilterChains.Invoke(gcPrimary))
         ' The same EditDialog serves both grids. Here it gets a value taken from the view and
-        ' empty text; ShowPrintDialog passes Nothing and a value taken from the form.
+        ' empty text; ShowTableProperties passes Nothing and a value taken from the form.
         dialog = New EditDialog(view, PhotoHolder102.Invoke(view), "")
         Falcon.Invoke(dialog)
         dialog.Dispose()
     End Sub
 
-    Private Sub ShowPrintDialog(sender As Object, e As EventArgs)
+    Private Sub ShowTableProperties(sender As Object, e As EventArgs)
         Dim dialog As EditDialog
         Dim view As GridView
         view = GridViewCastHelper.Cast(FilterChains.Invoke(gcPrimary))
         dialog = New EditDialog(view, Nothing, SharedInstanceHolder040.Invoke(Me))
-        Dim result As DialogResult = Falcon.Invoke(dialog)
+        Falcon.Invoke(dialog)
         dialog.Dispose()
     End Sub
 
-    Private Sub PreviewSecondaryGrid(sender As Object, e As EventArgs)
+    Private Sub ShowSecondaryColumnProperties(sender As Object, e As EventArgs)
         Dim dialog As EditDialog
         Dim view As GridView
         view = GridViewCastHelper.Cast(FilterChains.Invoke(gcSecondary))
         dialog = New EditDialog(view, PhotoHolder102.Invoke(view), "")
-        Dim result As DialogResult = Falcon.Invoke(dialog)
+        Falcon.Invoke(dialog)
         dialog.Dispose()
     End Sub
 
-    Private Sub ShowSecondaryDialog(sender As Object, e As EventArgs)
+    Private Sub ShowSecondaryTableProperties(sender As Object, e As EventArgs)
         Dim dialog As EditDialog
         Dim view As GridView
         view = GridViewCastHelper.Cast(FilterChains.Invoke(gcSecondary))
         dialog = New EditDialog(view, Nothing, SharedInstanceHolder040.Invoke(Me))
-        Dim result As DialogResult = Falcon.Invoke(dialog)
+        Falcon.Invoke(dialog)
         dialog.Dispose()
     End Sub
 
@@ -137,7 +137,7 @@ Partial Public NotInheritable Class GridEditForm
         End Try
     End Sub
 
-    Private Sub HandleLoad(sender As Object, e As EventArgs)
+    Private Sub OnRecordsDoubleClick(sender As Object, e As EventArgs)
         RefreshLockState()
     End Sub
 

@@ -29,7 +29,7 @@ Partial Public NotInheritable Class GridEditForm
                 End If
             End If
             ' Runs whether or not the close was cancelled above. Each of these six values is
-            ' stored under the form's key plus a suffix. HandleRefreshClick reads them back with
+            ' stored under the form's key plus a suffix. RestoreSavedState reads them back with
             ' the same suffixes, so each suffix must stay paired with the same control and
             ' property in both places.
             AppStartup.TrySendContent(StringTable.GetString2(17421), StringTable.GetString2(17442), NickelHolder.Run(SharedInstanceHolder040.Invoke(Me), StringTable.GetString2(424286)), InstanceHolder02.Run(SingletonHolder16.Invoke(PanelHeader)))
@@ -50,7 +50,7 @@ Partial Public NotInheritable Class GridEditForm
         End Try
     End Sub
 
-    Private Sub HandleRefreshClick(sender As Object, e As EventArgs)
+    Private Sub RestoreSavedState(sender As Object, e As EventArgs)
         ' Declared outside the Try so the Catch can pass the last table and row index to the
         ' logger.
         Dim table As DataTable = Nothing

@@ -608,7 +608,7 @@ Partial Public NotInheritable Class GridEditForm
         Me.Controls.AddRange(New Control() {Me.PanelLeft, Me.PanelHeader, Me.PanelBottom})
         Me.ClientSize = New System.Drawing.Size(1100, 900)
         AddHandler Me.Load, AddressOf Me.HandleFormLoad
-        AddHandler Me.Load, AddressOf Me.HandleRefreshClick
+        AddHandler Me.Load, AddressOf Me.RestoreSavedState
         AddHandler Me.Load, AddressOf Me.OnFormLoad
         AddHandler Me.FormClosing, AddressOf Me.HandleFormClosing
         AddHandler Me.FormClosing, AddressOf Me.OnFormClosing
@@ -625,7 +625,7 @@ Partial Public NotInheritable Class GridEditForm
         AddHandler Me.EditKey.EditValueChanged, AddressOf Me.OnToggleBusy
         AddHandler Me.ActionButton.Click, AddressOf Me.OnUpdateButtonStates
         AddHandler Me.EditButton.Click, AddressOf Me.ShowAccessDialog
-        AddHandler Me.DeleteButton.Click, AddressOf Me.OnUpdateClicked
+        AddHandler Me.DeleteButton.Click, AddressOf Me.DeleteFocusedRow
         AddHandler Me.btnPrint.Click, AddressOf Me.PrintPages
         AddHandler Me.SimpleButton1.Click, AddressOf Me.OnOpenFile
         AddHandler Me.SimpleButton2.Click, AddressOf Me.OnOpenFile
@@ -638,15 +638,15 @@ Partial Public NotInheritable Class GridEditForm
         AddHandler Me.GridView8.DoubleClick, AddressOf Me.OnShowInputDialog
         AddHandler Me.GridView9.DoubleClick, AddressOf Me.OnLoadImage
         AddHandler Me.MainGridView.DoubleClick, AddressOf Me.ShowImageClick
-        AddHandler Me.RecordsView.DoubleClick, AddressOf Me.HandleLoad
+        AddHandler Me.RecordsView.DoubleClick, AddressOf Me.OnRecordsDoubleClick
         AddHandler Me.DetailGridView.DoubleClick, AddressOf Me.CheckAndOpenRecordClick
         AddHandler Me.GridView1.ValidateRow, AddressOf Me.HandleValidateRowAndSave
         AddHandler Me.GridView2.ValidateRow, AddressOf Me.HandleValidateRowName
         AddHandler Me.GridView3.ValidateRow, AddressOf Me.HandleValidateRowCondition
         AddHandler Me.GridView4.ValidateRow, AddressOf Me.HandleValidateRowCheck
         AddHandler Me.GridView5.ValidateRow, AddressOf Me.OnGridValidateRow
-        AddHandler Me.GridView1.ShowingEditor, AddressOf Me.HandleFormClosingValidation
-        AddHandler Me.GridView5.ShowingEditor, AddressOf Me.HandleClosingConfirm
+        AddHandler Me.GridView1.ShowingEditor, AddressOf Me.HandleShowingEditor
+        AddHandler Me.GridView5.ShowingEditor, AddressOf Me.RestrictEditableColumns
         AddHandler Me.GridView1.CustomSummaryCalculate, AddressOf Me.AccumulateCustomSummary
         AddHandler Me.GridView5.CustomSummaryCalculate, AddressOf Me.CalculateCustomSummary
         AddHandler Me.GridView1.PopupMenuShowing, AddressOf Me.HandlePopupMenuShowing
@@ -656,14 +656,14 @@ Partial Public NotInheritable Class GridEditForm
         AddHandler Me.GridView5.PopupMenuShowing, AddressOf Me.HandlePopupMenuShowing
         AddHandler Me.accountGridView.PopupMenuShowing, AddressOf Me.OnPopupMenuShowing
         AddHandler CType(Me.gcSecondary.MainView, DevExpress.XtraGrid.Views.Grid.GridView).PopupMenuShowing, AddressOf Me.OnPopupMenuShowing
-        AddHandler Me.ColumnPropertiesMenuItem.Click, AddressOf Me.ShowPreview
-        AddHandler Me.TablePropertiesMenuItem.Click, AddressOf Me.ShowPrintDialog
-        AddHandler Me.ContextColumnPropertiesMenuItem.Click, AddressOf Me.PreviewSecondaryGrid
-        AddHandler Me.ContextTablePropertiesMenuItem.Click, AddressOf Me.ShowSecondaryDialog
-        AddHandler Me.ActionMenuItem.Click, AddressOf Me.OnSaveClicked
-        AddHandler Me.SecondaryActionMenuItem.Click, AddressOf Me.OnAddItemClicked
+        AddHandler Me.ColumnPropertiesMenuItem.Click, AddressOf Me.ShowColumnProperties
+        AddHandler Me.TablePropertiesMenuItem.Click, AddressOf Me.ShowTableProperties
+        AddHandler Me.ContextColumnPropertiesMenuItem.Click, AddressOf Me.ShowSecondaryColumnProperties
+        AddHandler Me.ContextTablePropertiesMenuItem.Click, AddressOf Me.ShowSecondaryTableProperties
+        AddHandler Me.ActionMenuItem.Click, AddressOf Me.OpenDocumentEditor
+        AddHandler Me.SecondaryActionMenuItem.Click, AddressOf Me.OpenAccountMovements
         AddHandler Me.ExtraMenuItem1.Click, AddressOf Me.OnRefreshClicked
-        AddHandler Me.ExtraMenuItem2.Click, AddressOf Me.OnBindClicked
+        AddHandler Me.ExtraMenuItem2.Click, AddressOf Me.OpenExportDialog
         AddHandler Me.ExtraMenuItem3.Click, AddressOf Me.RefreshDocument
         AddHandler Me.AlertNotes.AlertClick, AddressOf Me.AlertClick
         AddHandler Me.AlertNotes.ButtonClick, AddressOf Me.AlertButtonClick
