@@ -3,7 +3,7 @@ Partial Public NotInheritable Class DataGridForm
 
     Private Sub HandleFormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs)
         AccessChecker.ApplyLayout(gridView1, NickelHolder.Combine(SharedInstanceHolder040.Read(Me), _filterValue), EmbeddedData.ReadInt32(102172) <> 0, EmbeddedData.ReadInt32(102176) <> 0)
-        Dim applied As Boolean = AccessChecker.ApplyLayout(gridView2, NickelHolder.Combine(SharedInstanceHolder040.Read(Me), _filterValue), EmbeddedData.ReadInt32(102180) <> 0, EmbeddedData.ReadInt32(102184) <> 0)
+        AccessChecker.ApplyLayout(gridView2, NickelHolder.Combine(SharedInstanceHolder040.Read(Me), _filterValue), EmbeddedData.ReadInt32(102180) <> 0, EmbeddedData.ReadInt32(102184) <> 0)
         AppStartup.TrySendContent(ResourceStrings2.GetString2(17421), ResourceStrings2.GetString2(17442), NickelHolder.Combine(ResourceStrings2.GetString2(410304), _filterValue), InstanceHolder02.Format(CInt(SharedInstanceHolder151.Read(dockPanel1))))
         AppStartup.TrySendContent(ResourceStrings2.GetString2(17421), ResourceStrings2.GetString2(17442), NickelHolder.Combine(ResourceStrings2.GetString2(410357), _filterValue), InstanceHolder02.Format(SingletonHolder16.Read(dockPanel1)))
     End Sub
@@ -15,8 +15,8 @@ Partial Public NotInheritable Class DataGridForm
     End Sub
 
     Private Sub HandleFormLoad(ByVal sender As Object, ByVal e As EventArgs)
-        Dim firstApplied As Boolean = AccessChecker.ApplyLayout(gridView1, NickelHolder.Combine(SharedInstanceHolder040.Read(Me), _filterValue), EmbeddedData.ReadInt32(102200) <> 0, EmbeddedData.ReadInt32(102204) <> 0)
-        Dim secondApplied As Boolean = AccessChecker.ApplyLayout(gridView2, NickelHolder.Combine(SharedInstanceHolder040.Read(Me), _filterValue), EmbeddedData.ReadInt32(102208) <> 0, EmbeddedData.ReadInt32(102212) <> 0)
+        AccessChecker.ApplyLayout(gridView1, NickelHolder.Combine(SharedInstanceHolder040.Read(Me), _filterValue), EmbeddedData.ReadInt32(102200) <> 0, EmbeddedData.ReadInt32(102204) <> 0)
+        AccessChecker.ApplyLayout(gridView2, NickelHolder.Combine(SharedInstanceHolder040.Read(Me), _filterValue), EmbeddedData.ReadInt32(102208) <> 0, EmbeddedData.ReadInt32(102212) <> 0)
         SharedHolder057.Apply(dockPanel1, CType(InstanceHolder402.Parse(AppStartup.FetchContent(ResourceStrings2.GetString2(17421), ResourceStrings2.GetString2(17442), NickelHolder.Combine(ResourceStrings2.GetString2(410304), _filterValue), InstanceHolder02.Format(EmbeddedData.ReadInt32(102216)))), DevExpress.XtraBars.Docking.DockVisibility))
         ProtectedInstanceHolder013.Apply(dockPanel1, InstanceHolder402.Parse(AppStartup.FetchContent(ResourceStrings2.GetString2(17421), ResourceStrings2.GetString2(17442), NickelHolder.Combine(ResourceStrings2.GetString2(410357), _filterValue), InstanceHolder02.Format(SingletonHolder16.Read(dockPanel1)))))
         ProtectedHolder125.SetAllowClose(commandItem2, ExportContext.IsAllowed(CType(EmbeddedData.ReadInt32(102220), ExportContext.ButtonKind), CType(EmbeddedData.ReadInt32(102224), ExportContext.IconKind)))
@@ -37,7 +37,7 @@ Partial Public NotInheritable Class DataGridForm
             SharedHolder144.Apply(SharedHolder068.Find(ColumnCollectionGetter.Read(gridView1), ResourceStrings2.GetString2(405579)), EmbeddedData.ReadInt32(102284) <> 0)
             ProtectedInstanceHolder013.Apply(sidePanel, SingletonHolder16.Read(mainPanel))
             SharedHolder140.Apply(gridControl1, gridView3)
-            Dim result As MsgBoxResult = MessageBoxHelper.ShowMessage(ResourceStrings2.GetString2(410408), CType(EmbeddedData.ReadInt32(102288), MsgBoxStyle), SessionSettings.Value)
+            MessageBoxHelper.ShowMessage(ResourceStrings2.GetString2(410408), CType(EmbeddedData.ReadInt32(102288), MsgBoxStyle), SessionSettings.Value)
         ElseIf SharedHolder048.Compare(filter, ResourceStrings2.GetString2(21725), EmbeddedData.ReadInt32(102292) <> 0) = EmbeddedData.ReadInt32(102296) Then
             ProtectedHolder125.SetAllowClose(commandItem1, EmbeddedData.ReadInt32(102300) <> 0)
             ProtectedHolder125.SetAllowClose(commandItem2, EmbeddedData.ReadInt32(102304) <> 0)
@@ -82,19 +82,19 @@ Partial Public NotInheritable Class DataGridForm
     Private Sub HandleNoOp(ByVal sender As Object, ByVal e As EventArgs)
     End Sub
 
-    Private Sub ValidateInput(ByVal sender As Object, ByVal e As EventArgs)
-        Dim valid As Boolean = AccessChecker.Validate(gridView1, "")
+    Private Sub OnPrintClick(ByVal sender As Object, ByVal e As EventArgs)
+        AccessChecker.Validate(gridView1, "")
     End Sub
 
     Private Sub OpenDialog(ByVal sender As Object, ByVal e As EventArgs)
         Dim dialog As EditDialog = New EditDialog(gridView1, PhotoHolder102.Read(gridView1), "")
-        Dim result As DialogResult = Falcon.Show(dialog)
+        Falcon.Show(dialog)
         dialog.Dispose()
     End Sub
 
     Private Sub OpenNewDialog(ByVal sender As Object, ByVal e As EventArgs)
         Dim dialog As EditDialog = New EditDialog(gridView1, Nothing, NickelHolder.Combine(SharedInstanceHolder040.Read(Me), _filterValue))
-        Dim result As DialogResult = Falcon.Show(dialog)
+        Falcon.Show(dialog)
         dialog.Dispose()
     End Sub
 

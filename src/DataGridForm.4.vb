@@ -36,7 +36,7 @@ Partial Public NotInheritable Class DataGridForm
     End Sub
 
     Private Sub OnNameChanged(sender As Object, e As EventArgs)
-        Dim isValid As Boolean = AccessChecker.Check(NameTextBox, "")
+        AccessChecker.Check(NameTextBox, "")
     End Sub
 
     Private Sub OnOpenDetailsView(sender As Object, e As EventArgs)
@@ -47,7 +47,7 @@ Partial Public NotInheritable Class DataGridForm
         PageScraper.ShowTrayNotification(EmbeddedData.ReadInt32(102408) <> 0, EmbeddedData.ReadInt32(102412) <> 0, ResourceStrings2.GetString2(15073), Nothing, ResourceStrings2.GetString2(196573), ResourceStrings2.GetString2(411121), EmbeddedData.ReadInt32(102416) <> 0)
     End Sub
 
-    Private Sub LoadGridData()
+    Private Sub OpenFocusedPersonnel()
         Dim isChecked As Boolean
         Try
             If CBool(MainGridView.GetFocusedRowCellValue(ResourceStrings2.GetString2(400555))) Then
@@ -114,7 +114,7 @@ Partial Public NotInheritable Class DataGridForm
         PageScraper.ShowExportDialog(CType(EmbeddedData.ReadInt32(102556), PageScraper.CellStatus), "", ParentForm, EmbeddedData.ReadInt32(102560) <> 0)
     End Sub
 
-    Private Sub OnConfirmRefresh(sender As Object, e As EventArgs)
+    Private Sub OpenPersonnelEditor(sender As Object, e As EventArgs)
         Dim editForm As PersonnelEditForm
         editForm = New PersonnelEditForm(EmbeddedData.ReadInt32(102564), EmbeddedData.ReadInt32(102568) <> 0)
         editForm.ShowDialog()

@@ -800,7 +800,7 @@ Partial Public NotInheritable Class DataGridForm
         AddHandler Me.GridView_Kontrol_TakipEdilen.FocusedRowChanged, AddressOf Me.OnFocusedRowChanged
         AddHandler Me.GridView_Kontrol_TakipEdilen.FocusedRowChanged, AddressOf Me.LoadData
         AddHandler Me.GridView_Kontrol_TakipEdilen.ValidateRow, AddressOf Me.OnValidateRow
-        AddHandler Me.GridView_Kontrol_TakipEdilen.DoubleClick, AddressOf Me.LoadGridData
+        AddHandler Me.GridView_Kontrol_TakipEdilen.DoubleClick, AddressOf Me.OpenFocusedPersonnel
         AddHandler Me.GridView_Arama.DoubleClick, AddressOf Me.OnGridRefresh
         AddHandler Me.ToolStripMenuItem_Detay.Click, AddressOf Me.OnOpenDetailsView
         AddHandler Me.ToolStripMenuItem_Fark.Click, AddressOf Me.OpenDialog
@@ -808,9 +808,9 @@ Partial Public NotInheritable Class DataGridForm
         AddHandler Me.ToolStripMenuItem_Pdf.Click, AddressOf Me.OnRefreshClicked
         AddHandler Me.ToolStripMenuItem_Kapat.Click, AddressOf Me.OnShowMessageBox
         AddHandler Me.SimpleButton_Yetkili.Click, AddressOf Me.OnShowStatusMessage
-        AddHandler Me.SimpleButton_Fark.Click, AddressOf Me.OnConfirmRefresh
+        AddHandler Me.SimpleButton_Fark.Click, AddressOf Me.OpenPersonnelEditor
         AddHandler Me.SimpleButton_Yenile.Click, AddressOf Me.HandleRefresh
-        AddHandler Me.SimpleButton_Query.Click, AddressOf Me.ValidateInput
+        AddHandler Me.SimpleButton_Query.Click, AddressOf Me.OnPrintClick
         AddHandler Me.SimpleButton_Watch.Click, AddressOf Me.OnNameChanged
 
     End Sub
