@@ -66,7 +66,7 @@ Partial Public NotInheritable Class GridForm
         End If
     End Sub
 
-    Private Sub ResetFocusedRowValues(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub SetFocusedRowValues(ByVal sender As Object, ByVal e As EventArgs)
         LapisHolder.Apply(Me.MainGridView, StringTable.GetString(123073), EmbeddedData.ReadInt32(24796))
         LapisHolder.Apply(Me.MainGridView, StringTable.GetString(109327), EmbeddedData.ReadInt32(24800))
         LapisHolder.Apply(Me.MainGridView, StringTable.GetString(113145), EmbeddedData.ReadInt32(24804))

@@ -93,7 +93,7 @@ Partial Public NotInheritable Class GridForm
         AddHandler Me.ViewPaymentMenuItem.Click, AddressOf Me.OpenSelectedItem
         AddHandler Me.OpenSiteMenuItem.Click, AddressOf Me.OpenDetailsView
         AddHandler Me.SimpleButton1.Click, AddressOf Me.ToggleDetailPanel
-        AddHandler Me.ClearPaymentMenuItem.Click, AddressOf Me.ResetFocusedRowValues
+        AddHandler Me.ClearPaymentMenuItem.Click, AddressOf Me.SetFocusedRowValues
         AddHandler Me.CheckEdit1.CheckedChanged, AddressOf Me.FillAllRows
     End Sub
 
