@@ -15,16 +15,16 @@ Partial Public NotInheritable Class GridEditForm
     End Sub
 
     Private Sub ValidateEditorInput(sender As Object, e As DevExpress.XtraEditors.Controls.BaseContainerValidateEditorEventArgs)
-        Dim yazici_ As String, Row As DevExpress.XtraVerticalGrid.Rows.EditorRow, Secilen_Siralama_ As Integer, Yazici_Yeni As String
+        Dim valueText As String, Row As DevExpress.XtraVerticalGrid.Rows.EditorRow, affectedRows As Integer, commandText As String
         Dim myGridCntrl As DevExpress.XtraVerticalGrid.VGridControl
         Dim Yazici_Ayar As String()
         Try
             myGridCntrl = VGridControlCaster.TryAsVGridControl(sender)
             Row = EditorRowCaster2.TryAsEditorRow(Nexus.Execute(myGridCntrl))
             If If(SharedHolder048.Apply(TypeHolder78.Execute(PhotoHolder080.Execute(InstanceHolder742.Execute(e)), StringTable.GetString2(35428), ""), "", EmbeddedData.ReadInt32(112100) <> 0) = EmbeddedData.ReadInt32(112104), 1, 0) = EmbeddedData.ReadInt32(112108) Then
-                yazici_ = TextFormatter.Apply(StringTable.GetString2(35428), TypeHolder78.Execute(PhotoHolder080.Execute(InstanceHolder742.Execute(e)), StringTable.GetString2(35428), ""), StringTable.GetString2(35428))
+                valueText = TextFormatter.Apply(StringTable.GetString2(35428), TypeHolder78.Execute(PhotoHolder080.Execute(InstanceHolder742.Execute(e)), StringTable.GetString2(35428), ""), StringTable.GetString2(35428))
             Else
-                yazici_ = StringTable.GetString2(336719)
+                valueText = StringTable.GetString2(336719)
             End If
             Yazici_Ayar = StringArrayFactory.CreateArray(EmbeddedData.ReadInt32(112112))
             Yazici_Ayar(EmbeddedData.ReadInt32(112116)) = StringTable.GetString2(336724)
@@ -32,7 +32,7 @@ Partial Public NotInheritable Class GridEditForm
             Yazici_Ayar(EmbeddedData.ReadInt32(112124)) = StringTable.GetString2(336847)
             Yazici_Ayar(EmbeddedData.ReadInt32(112128)) = StatusMessages.Execute(SharedHolder014.Execute(Row))
             Yazici_Ayar(EmbeddedData.ReadInt32(112132)) = StringTable.GetString2(336903)
-            Yazici_Ayar(EmbeddedData.ReadInt32(112136)) = yazici_
+            Yazici_Ayar(EmbeddedData.ReadInt32(112136)) = valueText
             Yazici_Ayar(EmbeddedData.ReadInt32(112140)) = StringTable.GetString2(336998)
             Yazici_Ayar(EmbeddedData.ReadInt32(112144)) = InstanceHolder02.Apply(_recordId)
             Yazici_Ayar(EmbeddedData.ReadInt32(112148)) = StringTable.GetString2(336847)
@@ -42,11 +42,11 @@ Partial Public NotInheritable Class GridEditForm
             Yazici_Ayar(EmbeddedData.ReadInt32(112164)) = StringTable.GetString2(36914)
             Yazici_Ayar(EmbeddedData.ReadInt32(112168)) = StatusMessages.Execute(SharedHolder014.Execute(Row))
             Yazici_Ayar(EmbeddedData.ReadInt32(112172)) = StringTable.GetString2(36914)
-            Yazici_Ayar(EmbeddedData.ReadInt32(112176)) = yazici_
+            Yazici_Ayar(EmbeddedData.ReadInt32(112176)) = valueText
             Yazici_Ayar(EmbeddedData.ReadInt32(112180)) = StringTable.GetString2(43269)
-            Yazici_Yeni = Cobalt.Apply(Yazici_Ayar)
-            Secilen_Siralama_ = AppStartup.ExecuteCommand(Yazici_Yeni, CType(EmbeddedData.ReadInt32(112184), AccessFlags.DbConnection), "", EmbeddedData.ReadInt32(112188), "", Nothing, "", DefaultOptions.Value)
-            If Secilen_Siralama_ < EmbeddedData.ReadInt32(112192) Then
+            commandText = Cobalt.Apply(Yazici_Ayar)
+            affectedRows = AppStartup.ExecuteCommand(commandText, CType(EmbeddedData.ReadInt32(112184), AccessFlags.DbConnection), "", EmbeddedData.ReadInt32(112188), "", Nothing, "", DefaultOptions.Value)
+            If affectedRows < EmbeddedData.ReadInt32(112192) Then
                 MessageBoxHelper.ShowMessage(StringTable.GetString2(40251), CType(EmbeddedData.ReadInt32(112196), MsgBoxStyle), SessionSettings.Value)
             End If
         Catch ex As Exception
@@ -55,23 +55,23 @@ Partial Public NotInheritable Class GridEditForm
         End Try
     End Sub
 
-    Private Sub ShowAccessDialog(sender As Object, e As System.EventArgs)
-        Dim Ayarlari_Kaydet As PersonnelEditForm
+    Private Sub EditFocusedPersonnel(sender As Object, e As System.EventArgs)
+        Dim personnelForm As PersonnelEditForm
         Try
             If If(DocumentFormatEnum.IsAllowed(CType(EmbeddedData.ReadInt32(112200), DocumentFormatEnum.ButtonKind), CType(EmbeddedData.ReadInt32(112204), DocumentFormatEnum.IconKind)), 1, 0) = EmbeddedData.ReadInt32(112208) Then
                 Exit Sub
             End If
             If SlotHolder110.Apply(ProtectedInstanceHolder026.Execute(RecordsView, StringTable.GetString2(20649)), EmbeddedData.ReadInt32(112212), EmbeddedData.ReadInt32(112216) <> 0) Then
-                Ayarlari_Kaydet = New PersonnelEditForm(InstanceHolder70.Convert2(ProtectedInstanceHolder026.Execute(RecordsView, StringTable.GetString2(20649))), EmbeddedData.ReadInt32(112220) <> 0)
-                Falcon.Execute(Ayarlari_Kaydet)
-                Ayarlari_Kaydet.Dispose()
+                personnelForm = New PersonnelEditForm(InstanceHolder70.Convert2(ProtectedInstanceHolder026.Execute(RecordsView, StringTable.GetString2(20649))), EmbeddedData.ReadInt32(112220) <> 0)
+                Falcon.Execute(personnelForm)
+                personnelForm.Dispose()
             End If
         Catch ex As Exception
             MessageBoxHelper.ShowMessage(ex.Message, MsgBoxStyle.Critical, SessionSettings.Value)
         End Try
     End Sub
 
-    Private Sub RefreshLockState()
+    Private Sub OpenFocusedPersonnel()
         Try
             PageScraper.ShowErrorDialog(InstanceHolder402.Apply(PhotoHolder080.Execute(ProtectedInstanceHolder026.Execute(RecordsView, StringTable.GetString2(20649)))), EmbeddedData.ReadInt32(112224) <> 0)
         Catch ex As Exception

@@ -138,7 +138,7 @@ Partial Public NotInheritable Class GridEditForm
     End Sub
 
     Private Sub OnRecordsDoubleClick(sender As Object, e As EventArgs)
-        RefreshLockState()
+        OpenFocusedPersonnel()
     End Sub
 
 End Class

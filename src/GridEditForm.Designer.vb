@@ -624,7 +624,7 @@ Partial Public NotInheritable Class GridEditForm
         AddHandler Me.FilterEdit1.EditValueChanged, AddressOf Me.OnApplyFilter
         AddHandler Me.EditKey.EditValueChanged, AddressOf Me.OnToggleBusy
         AddHandler Me.ActionButton.Click, AddressOf Me.OnUpdateButtonStates
-        AddHandler Me.EditButton.Click, AddressOf Me.ShowAccessDialog
+        AddHandler Me.EditButton.Click, AddressOf Me.EditFocusedPersonnel
         AddHandler Me.DeleteButton.Click, AddressOf Me.DeleteFocusedRow
         AddHandler Me.btnPrint.Click, AddressOf Me.PrintPages
         AddHandler Me.SimpleButton1.Click, AddressOf Me.OnOpenFile
