@@ -62,7 +62,7 @@ Partial Public NotInheritable Class ComponentHostForm
             ElseIf If(QuartzHolder.Check(e), 1, 0) = EmbeddedData.ReadInt32(91048) Then
                 ' Only a command accepted by QuartzHolder.Check gets this message, and the
                 ' export dialog still opens after it.
-                Dim answer As MsgBoxResult = MessageBoxHelper.ShowMessage(NickelHolder.Concat(e, ResourceStrings2.GetString2(383835)), CType(EmbeddedData.ReadInt32(91052), MsgBoxStyle), SessionSettings.Value)
+                MessageBoxHelper.ShowMessage(NickelHolder.Concat(e, ResourceStrings2.GetString2(383835)), CType(EmbeddedData.ReadInt32(91052), MsgBoxStyle), SessionSettings.Value)
             End If
             PageScraper.ShowExportDialog(status, formTitle, InstanceHolder212.GetOwner(Me), EmbeddedData.ReadInt32(91056) <> 0)
         Catch ex As Exception

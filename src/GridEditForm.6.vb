@@ -45,7 +45,6 @@ Partial Public NotInheritable Class GridEditForm
             ' IIf evaluates both icon resources, not just the chosen one.
             ItemNormal.ImageOptions.Image = IIf(Word = True, AppResources.Word_2_icon, AppResources.Excel_2_icon)
             AddHandler ItemNormal.ItemClick, AddressOf OnBarItemClick
-            Dim p As Integer = Ekleme.ItemLinks.IndexOf(ItemNormal)
 
             ' Runs over the whole menu again after each single addition.
             MostYazılacakKolonAdresleriListele(Ekleme)
