@@ -41,7 +41,7 @@ Partial Public NotInheritable Class ImportForm
         End Try
         ProtectedHolder125.SetAllowClose(submitButton, EmbeddedData.ReadInt32(32308) <> 0)
     End Function
-    Private Sub ImportRecords(e As Object, o As EventArgs)
+    Private Sub OnConfirmClick(e As Object, o As EventArgs)
         Dim tik_Var As Boolean
         Dim Alici_ADRESLR As String
         Dim dt As DataTable

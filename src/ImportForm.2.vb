@@ -10,7 +10,7 @@ Partial Public NotInheritable Class ImportForm
     ''' The order is fixed: local check, server choice, table copy, confirmation, folder check,
     ''' per-row rewrite, then the optional follow-up commands.
     ''' </summary>
-    Private Sub RunImport2(sender As Object, e As EventArgs)
+    Private Sub OnUpdateLinkClick(sender As Object, e As EventArgs)
         Dim table As DataTable = Nothing
         Dim isValid As Boolean
         Dim connectionForm As ServerConnectionForm = Nothing

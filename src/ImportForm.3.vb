@@ -49,7 +49,7 @@ Partial Public NotInheritable Class ImportForm
                 table = AppStartup.QueryTable(StringTable.GetString2(135636), CType(EmbeddedData.ReadInt32(29448), AccessFlags.DbConnection), "", EmbeddedData.ReadInt32(29452))
                 If table.Rows.Count = EmbeddedData.ReadInt32(29456) Then
                     ' This runs before the grid is bound, and the table is still bound afterwards.
-                    ProcessSelectedItems(sender, e)
+                    OnNextClick(sender, e)
                 End If
                 selectionGridControl.DataSource = table
                 AccessChecker.ConfigureGridView(selectionGridView, EmbeddedData.ReadInt32(29460) <> 0, EmbeddedData.ReadInt32(29464) <> 0, EmbeddedData.ReadInt32(29468) <> 0, EmbeddedData.ReadInt32(29472) <> 0, EmbeddedData.ReadInt32(29476) <> 0, StringTable.GetString2(136650), CType(EmbeddedData.ReadInt32(29480), ScrollVisibility))
@@ -129,7 +129,7 @@ Partial Public NotInheritable Class ImportForm
                 detailGridControl.DataSource = detailTable
                 AccessChecker.ConfigureGridView(detailGridView, EmbeddedData.ReadInt32(29752) <> 0, EmbeddedData.ReadInt32(29756) <> 0, EmbeddedData.ReadInt32(29760) <> 0, EmbeddedData.ReadInt32(29764) <> 0, EmbeddedData.ReadInt32(29768) <> 0, "", CType(EmbeddedData.ReadInt32(29772), ScrollVisibility))
                 If table.Rows.Count = EmbeddedData.ReadInt32(29776) Then
-                    ProcessSelectedItems(sender, e)
+                    OnNextClick(sender, e)
                 End If
             ElseIf currentStep = confirmStepLabel.Text Then
                 If _isReady = (EmbeddedData.ReadInt32(29788) <> 0) Then

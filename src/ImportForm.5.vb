@@ -5,7 +5,7 @@ Imports DevExpress.XtraEditors.Controls
 Partial Public NotInheritable Class ImportForm
     Inherits XtraForm
 
-    Private Sub ProcessSelectedItems(sender As Object, e As EventArgs)
+    Private Sub OnNextClick(sender As Object, e As EventArgs)
         Dim fileList As String
         Dim index As Integer
         Dim table As DataTable
@@ -32,7 +32,7 @@ Partial Public NotInheritable Class ImportForm
                     Next
                     PageScraper.RunGuarded(CStr(ResourceStrings2.GetString2(140684) & fileStepGroup.Tag & ResourceStrings2.GetString2(140707)), fileList, Nothing, ErrorHolder.Error)
                 End If
-                ' HandleItemChecked switches this Tag back, so the two values must stay paired
+                ' OnBackClick switches this Tag back, so the two values must stay paired
                 ' in both places.
                 If fileStepGroup.Tag = ResourceStrings2.GetString2(130095) Then fileStepGroup.Tag = ResourceStrings2.GetString2(140730)
             ElseIf currentGroup = optionsStepGroup.Text Then
@@ -99,7 +99,7 @@ Partial Public NotInheritable Class ImportForm
     ''' Back handler. The Tag is restored while still on the file step, before the step number
     ''' drops.
     ''' </summary>
-    Private Sub HandleItemChecked(sender As Object, e As EventArgs)
+    Private Sub OnBackClick(sender As Object, e As EventArgs)
         Dim currentGroup As String = _groupControls(CInt(stepSpinEdit.Value)).Text
         If currentGroup = fileStepGroup.Text Then
             If fileStepGroup.Tag = ResourceStrings2.GetString2(140730) Then fileStepGroup.Tag = ResourceStrings2.GetString2(130095)

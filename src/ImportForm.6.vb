@@ -19,7 +19,7 @@ Partial Public NotInheritable Class ImportForm
         SharedHolder64.RefreshForm(Me)
     End Sub
 
-    Private Sub RunImport(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnTransferClick(ByVal sender As Object, ByVal e As EventArgs)
         Dim selectedCode As String = ""
         Dim msg As String = ""
         Dim sonuc As Integer

@@ -468,12 +468,12 @@ Partial Public NotInheritable Class ImportForm
         AddHandler Me.Load, AddressOf SetupGroupControls
         AddHandler Me.FormClosing, AddressOf HandleFormClosing
         AddHandler stepSpinEdit.EditValueChanged, AddressOf HandleFormLoad
-        AddHandler nextButton.Click, AddressOf ProcessSelectedItems
-        AddHandler backButton.Click, AddressOf HandleItemChecked
+        AddHandler nextButton.Click, AddressOf OnNextClick
+        AddHandler backButton.Click, AddressOf OnBackClick
         AddHandler cancelButton.Click, AddressOf ConfirmExit
-        AddHandler updateLinkLabel.Click, AddressOf RunImport2
-        AddHandler transferButton.Click, AddressOf RunImport
-        AddHandler confirmButton.Click, AddressOf ImportRecords
+        AddHandler updateLinkLabel.Click, AddressOf OnUpdateLinkClick
+        AddHandler transferButton.Click, AddressOf OnTransferClick
+        AddHandler confirmButton.Click, AddressOf OnConfirmClick
         AddHandler selectButton.Click, AddressOf ToggleSelection
         Me.ResumeLayout(False)
     End Sub
