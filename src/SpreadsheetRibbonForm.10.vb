@@ -1,4 +1,3 @@
-Imports DravatraUI = DevExpress.Utils
 Imports DevExpress.XtraGrid
 Partial Public NotInheritable Class SpreadsheetRibbonForm
     Inherits DevExpress.XtraBars.Ribbon.RibbonForm
@@ -14,12 +13,12 @@ Partial Public NotInheritable Class SpreadsheetRibbonForm
     Private Sub HandleLoad(sender As Object, e As System.EventArgs)
         ' Declared outside the Try so the error reporter receives it. It is still 0 if reading or
         ' converting the stored value fails.
-        Dim count As Integer
+        Dim recordId As Integer
         Try
-            count = InstanceHolder70.Convert2(ProtectedInstanceHolder007.GetValue(_GlobalData.ProgramName))
-            WriteReport(count)
+            recordId = InstanceHolder70.Convert2(ProtectedInstanceHolder007.GetValue(_GlobalData.ProgramName))
+            WriteReport(recordId)
         Catch ex As Exception
-            ErrorReporter.HandleItemClickError(ex, Me, sender, e, count)
+            ErrorReporter.HandleItemClickError(ex, Me, sender, e, recordId)
             ' A bare Throw rethrows the same exception with its original stack trace after
             ' reporting.
             Throw

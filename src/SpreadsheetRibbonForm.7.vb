@@ -14,12 +14,12 @@ Imports DevExpress.Utils.Drawing
 Partial Public NotInheritable Class SpreadsheetRibbonForm
     Inherits RibbonForm
 
-    Private Sub OnExportClick(ByVal e As Object, ByVal o As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OnExportClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
         Select Case CInt(_exportMode) - EmbeddedData.ReadInt32(47492)
             Case 5, 6
-                Dim result = ExportToSpreadsheet()
+                ExportToSpreadsheet()
             Case 0
-                Dim result = ExportKeyValueRows()
+                ExportKeyValueRows()
         End Select
     End Sub
 
@@ -37,7 +37,7 @@ Partial Public NotInheritable Class SpreadsheetRibbonForm
             spreadsheetControl.SaveDocument(st, DevExpress.Spreadsheet.DocumentFormat.Xlsx)
             document = st.ToArray()
 
-            tblData = AppStartup.QueryTable(CStr(ResourceStrings2.GetString2(275556) & CStr(DefaultSheetCount) & ResourceStrings2.GetString2(275657) &
+            tblData = AppStartup.QueryTable(CStr(ResourceStrings2.GetString2(275556) & CStr(CurrentRecordId) & ResourceStrings2.GetString2(275657) &
                                                  Replace(CStr(titleEdit.EditValue), "'", "''") & ResourceStrings2.GetString2(35428)),
                                             CType(EmbeddedData.ReadInt32(47496), CommandKind.DbConnection), refName, EmbeddedData.ReadInt32(47500))
 
@@ -46,21 +46,21 @@ Partial Public NotInheritable Class SpreadsheetRibbonForm
                 Return False
             End If
 
-            If DefaultSheetCount = EmbeddedData.ReadInt32(47512) Then
+            If CurrentRecordId = EmbeddedData.ReadInt32(47512) Then
                 iRs = AppStartup.ExecuteCommand(CStr(ResourceStrings2.GetString2(275749) & Replace(CStr(titleEdit.EditValue), "'", "''") & ResourceStrings2.GetString2(275889) &
                                                      Replace(CStr(codeEdit.EditValue), "'", "''") & ResourceStrings2.GetString2(275908)),
                                                 CType(EmbeddedData.ReadInt32(47516), CommandKind.DbConnection), refName, EmbeddedData.ReadInt32(47520),
                                                 ResourceStrings2.GetString2(184999), document, "", DefaultOptions.Value)
             Else
-                iRs = AppStartup.ExecuteCommand(ResourceStrings2.GetString2(275927) & CStr(DefaultSheetCount),
+                iRs = AppStartup.ExecuteCommand(ResourceStrings2.GetString2(275927) & CStr(CurrentRecordId),
                                                 CType(EmbeddedData.ReadInt32(47524), CommandKind.DbConnection), refName, EmbeddedData.ReadInt32(47528),
                                                 ResourceStrings2.GetString2(184999), document, "", DefaultOptions.Value)
             End If
 
             If iRs < 0 Then
-                Dim ip = MsgBox(ResourceStrings2.GetString2(40251), MsgBoxStyle.Information, SessionSettings.Value)
+                MsgBox(ResourceStrings2.GetString2(40251), MsgBoxStyle.Information, SessionSettings.Value)
             Else
-                DefaultSheetCount = iRs
+                CurrentRecordId = iRs
 
                 spreadsheetControl.Modified = False
                 DialogResult = DialogResult.OK
@@ -69,7 +69,7 @@ Partial Public NotInheritable Class SpreadsheetRibbonForm
 
             saved = True
         Catch ex As Exception
-            Dim ip = MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, SessionSettings.Value)
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, SessionSettings.Value)
         End Try
 
         Return saved
@@ -124,12 +124,12 @@ Partial Public NotInheritable Class SpreadsheetRibbonForm
             End If
 
             If iRs < 0 Then
-                Dim ip = MsgBox(ResourceStrings2.GetString2(40251), MsgBoxStyle.Information, SessionSettings.Value)
+                MsgBox(ResourceStrings2.GetString2(40251), MsgBoxStyle.Information, SessionSettings.Value)
             Else
                 spreadsheetControl.Modified = False
 
                 If key = ExportContext.AuthCredentials.DefaultKey Then
-                    DefaultSheetCount = iRs
+                    CurrentRecordId = iRs
                     DialogResult = DialogResult.OK
                     Close()
                 End If
@@ -137,43 +137,43 @@ Partial Public NotInheritable Class SpreadsheetRibbonForm
 
             saved = True
         Catch ex As Exception
-            Dim ip = MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, SessionSettings.Value)
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, SessionSettings.Value)
         End Try
 
         Return saved
     End Function
 
-    Private Sub OnTitleChanged(ByVal e As Object, ByVal o As EventArgs)
+    Private Sub OnTitleChanged(ByVal sender As Object, ByVal e As EventArgs)
         _message = CStr(titleEdit.EditValue)
     End Sub
 
-    Private Sub ConfirmClose(ByVal e As Object, ByVal o As FormClosingEventArgs)
+    Private Sub ConfirmClose(ByVal sender As Object, ByVal e As FormClosingEventArgs)
         If spreadsheetControl.Modified And Not (CInt(_exportMode) = EmbeddedData.ReadInt32(47696)) Then
             Dim a As DialogResult = CType(MsgBox(ResourceStrings2.GetString2(276739), MsgBoxStyle.YesNo + MsgBoxStyle.Information + MsgBoxStyle.DefaultButton1, SessionSettings.Value), DialogResult)
 
             If a = DialogResult.Yes Then
                 If CInt(_exportMode) = EmbeddedData.ReadInt32(47712) Then
-                    o.Cancel = (ExportToSpreadsheet() = False) OrElse spreadsheetControl.Modified
+                    e.Cancel = (ExportToSpreadsheet() = False) OrElse spreadsheetControl.Modified
                 Else
-                    o.Cancel = (ExportKeyValueRows() = False) OrElse spreadsheetControl.Modified
+                    e.Cancel = (ExportKeyValueRows() = False) OrElse spreadsheetControl.Modified
                 End If
             ElseIf a = DialogResult.No Then
-                o.Cancel = False
+                e.Cancel = False
             End If
         End If
     End Sub
 
-    Private Sub OnPreviewClick(ByVal e As Object, ByVal o As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OnPreviewClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
         Try
             saveDialog.FileName = _message & ResourceStrings2.GetString2(276862)
             If CInt(saveDialog.ShowDialog()) = EmbeddedData.ReadInt32(47732) Then
                 spreadsheetControl.SaveDocument(saveDialog.FileName, DevExpress.Spreadsheet.DocumentFormat.Xlsx)
             End If
         Catch ex As Exception
-            Dim ip = PageScraper.RunGuarded(ResourceStrings2.GetString2(276873), "", Nothing, ex)
+            PageScraper.RunGuarded(ResourceStrings2.GetString2(276873), "", Nothing, ex)
         End Try
     End Sub
 
-    Private Sub OnLoadPlaceholder(ByVal e As Object, ByVal o As EventArgs)
+    Private Sub OnLoadPlaceholder(ByVal sender As Object, ByVal e As EventArgs)
     End Sub
 End Class

@@ -19,11 +19,11 @@ Partial Public NotInheritable Class SpreadsheetRibbonForm
 
     End Sub
 
-    Private Sub WriteReport(e As Integer)
+    Private Sub WriteReport(recordId As Integer)
         Try
 
             Dim DT As DataTable = AppStartup.QueryTable(String.Format(My.Resources.leasing_izleme,
-                                                                      e
+                                                                      recordId
                                                                       ), , "", 270000)
 
             ' Cells are written and the report is built only when the lookup returns exactly one
@@ -41,11 +41,11 @@ Partial Public NotInheritable Class SpreadsheetRibbonForm
                 SpreadsheetControl1.Document.Worksheets("").Cells("").SetValue(DT.Rows(0)(""))
                 SpreadsheetControl1.Document.Worksheets("").Cells("").SetValue(DT.Rows(0)("") & "" & DT.Rows(0)(""))
                 ' Runs only after every cell above is set, and only for a single-row match.
-                BuildReport(e)
+                BuildReport(recordId)
             End If
 
         Catch ex As Exception
-            Dim ip = MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, SessionSettings.Value)
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, SessionSettings.Value)
         End Try
     End Sub
 

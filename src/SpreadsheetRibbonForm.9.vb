@@ -67,7 +67,7 @@ Partial Public NotInheritable Class SpreadsheetRibbonForm
                 ColumnFormatSetter.Apply(lookupSecondary, ResourceStrings2.GetString2(19811))
             End If
         Catch ex As Exception
-            Dim ip = MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, SessionSettings.Value)
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, SessionSettings.Value)
         End Try
     End Sub
 
@@ -82,7 +82,7 @@ Partial Public NotInheritable Class SpreadsheetRibbonForm
                 SharedHolder119.Apply(TypeHolder73.Apply(ItemBuilder.Apply(ProtectedInstanceHolder061.Apply(InstanceHolder1052.Apply(SharedHolder14.Apply(detailPanel)), ResourceStrings2.GetString2(269583))), ResourceStrings2.GetString2(270176)), InstanceHolder162.Invoke(InstanceHolder162.Invoke(ProtectedInstanceHolder026.Apply(View, ResourceStrings2.GetString2(85392)), ResourceStrings2.GetString2(187037)), ProtectedInstanceHolder026.Apply(View, ResourceStrings2.GetString2(85392))))
             End If
         Catch ex As Exception
-            Dim ip = MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, SessionSettings.Value)
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, SessionSettings.Value)
         End Try
     End Sub
 
@@ -94,7 +94,7 @@ Partial Public NotInheritable Class SpreadsheetRibbonForm
             SharedHolder119.Apply(TypeHolder73.Apply(ItemBuilder.Apply(ProtectedInstanceHolder061.Apply(InstanceHolder1052.Apply(SharedHolder14.Apply(detailPanel)), ResourceStrings2.GetString2(269583))), ResourceStrings2.GetString2(270197)), ValueConverter.Invoke(ProtectedInstanceHolder026.Apply(View, ResourceStrings2.GetString2(263325))))
             SharedHolder119.Apply(TypeHolder73.Apply(ItemBuilder.Apply(ProtectedInstanceHolder061.Apply(InstanceHolder1052.Apply(SharedHolder14.Apply(detailPanel)), ResourceStrings2.GetString2(269583))), ResourceStrings2.GetString2(270232)), InstanceHolder162.Invoke(InstanceHolder162.Invoke(ProtectedInstanceHolder026.Apply(View, ResourceStrings2.GetString2(85392)), ResourceStrings2.GetString2(187037)), ProtectedInstanceHolder026.Apply(View, ResourceStrings2.GetString2(85392))))
         Catch ex As Exception
-            Dim ip = MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, SessionSettings.Value)
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, SessionSettings.Value)
         End Try
     End Sub
 

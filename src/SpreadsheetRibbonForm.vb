@@ -18,7 +18,7 @@ Partial Public NotInheritable Class SpreadsheetRibbonForm
     ''' Every constructor overwrites this shared field with its record id, so all instances see the
     ''' id of the most recently created form.
     ''' </summary>
-    Public Shared DefaultSheetCount As Integer
+    Public Shared CurrentRecordId As Integer
 
 #End Region
 
@@ -40,7 +40,7 @@ Partial Public NotInheritable Class SpreadsheetRibbonForm
     Public Sub New(ByVal id As Integer, ByVal mode As ActionMode, Optional ByVal index As Integer = 0, Optional ByVal source As String = "", Optional ByVal fileName As String = "", Optional ByVal includeHeader As Boolean = False)
         InitializeComponent()
 
-        DefaultSheetCount = id
+        CurrentRecordId = id
         _exportMode = mode
         _selectedIndex = index
         _GlobalData.ProgramName.EditValue = index
@@ -81,7 +81,7 @@ Partial Public NotInheritable Class SpreadsheetRibbonForm
         ElseIf CInt(_exportMode) <> EmbeddedData.ReadInt32(48356) Then
             ' The query is built from the shared field, not from the id parameter, so it depends
             ' on the assignment above.
-            Dim table As DataTable = AppStartup.QueryTable(StringTable.GetString(278995) & DefaultSheetCount, CType(EmbeddedData.ReadInt32(48364), AccessFlags.DbConnection), "", EmbeddedData.ReadInt32(48368))
+            Dim table As DataTable = AppStartup.QueryTable(StringTable.GetString(278995) & CurrentRecordId, CType(EmbeddedData.ReadInt32(48364), AccessFlags.DbConnection), "", EmbeddedData.ReadInt32(48368))
             ' The result must contain the indexed row; an empty table throws here.
             _message = CStr(table.Rows(EmbeddedData.ReadInt32(48372))(StringTable.GetString(202108)))
 
