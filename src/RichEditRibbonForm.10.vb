@@ -2,12 +2,12 @@ Partial Class RichEditRibbonForm
     Inherits DevExpress.XtraEditors.XtraForm
 
     Private Sub SaveDocumentItemClick(sender As Object, e As Global.DevExpress.XtraBars.ItemClickEventArgs)
-        Dim __printForm As ConfigurationForm = Nothing
+        Dim configForm As ConfigurationForm = Nothing
         Try
             ' When the entered name matches the empty string, a message is shown and no path is
             ' built.
             If PopoverHost.Matches(ProtectedInstanceHolder007.GetValue(NameEditItem), "", EmbeddedData.ReadInt32(55792) <> 0) Then
-                Dim __pres As MsgBoxResult = MessageBoxHelper.ShowMessage(StringTable.GetString(317146), CType(EmbeddedData.ReadInt32(55796), MsgBoxStyle), SessionSettings.Value)
+                MessageBoxHelper.ShowMessage(StringTable.GetString(317146), CType(EmbeddedData.ReadInt32(55796), MsgBoxStyle), SessionSettings.Value)
                 Return
 
             End If
@@ -18,14 +18,13 @@ Partial Class RichEditRibbonForm
             ' The folder for the record is created before the file is written, so the save below
             ' has a target directory.
             If If(AccessFlags.CheckPath(_filePath), 1, 0) = EmbeddedData.ReadInt32(55804) Then
-                Dim __folder As IO.DirectoryInfo = DirectoryHelper.Create(PageScraper.BuildFileStatus(_documentId, CType(EmbeddedData.ReadInt32(55808), PageScraper.ChoiceKind)))
+                DirectoryHelper.Create(PageScraper.BuildFileStatus(_documentId, CType(EmbeddedData.ReadInt32(55808), PageScraper.ChoiceKind)))
             End If
 
             ' An existing file is never overwritten from here. The user is told the path and
             ' nothing is written.
-            Dim __checkFile = AccessFlags.FileExists(_filePath)
-            If __checkFile Then
-                Dim __pres As MsgBoxResult = MessageBoxHelper.ShowMessage(NickelHolder.Concat(_filePath, StringTable.GetString(317218)), CType(EmbeddedData.ReadInt32(55812), MsgBoxStyle), SessionSettings.Value)
+            If AccessFlags.FileExists(_filePath) Then
+                MessageBoxHelper.ShowMessage(NickelHolder.Concat(_filePath, StringTable.GetString(317218)), CType(EmbeddedData.ReadInt32(55812), MsgBoxStyle), SessionSettings.Value)
                 Return
 
             End If
@@ -35,14 +34,14 @@ Partial Class RichEditRibbonForm
             ' The document is written in the binary Word format (DocumentFormat.Doc) to the
             ' resolved path.
             TypeHolder92.Apply(DocumentEditor, TypeHolder78.Apply(_filePath, StringTable.GetString(35428), ""), DevExpress.XtraRichEdit.DocumentFormat.Doc)
-            __printForm = New ConfigurationForm(EmbeddedData.ReadInt32(55816), _documentId)
-            Orbit.Apply(__printForm.Rtf, TypeHolder78.Apply(_filePath, StringTable.GetString(35428), ""))
-            ControlEnabler.Apply(__printForm.Rtf, EmbeddedData.ReadInt32(55820) <> 0)
-            Falcon.Apply(__printForm)
+            configForm = New ConfigurationForm(EmbeddedData.ReadInt32(55816), _documentId)
+            Orbit.Apply(configForm.Rtf, TypeHolder78.Apply(_filePath, StringTable.GetString(35428), ""))
+            ControlEnabler.Apply(configForm.Rtf, EmbeddedData.ReadInt32(55820) <> 0)
+            Falcon.Apply(configForm)
             ' If this dialog result matches, the file just written is deleted and _filePath is
             ' cleared. SaveCopyItemClick then finds no file, so a further copy is only possible
             ' after a kept save.
-            If If(CInt(SharedHolder104.Apply(__printForm)) = EmbeddedData.ReadInt32(55824), 1, 0) = EmbeddedData.ReadInt32(55828) Then
+            If If(CInt(SharedHolder104.Apply(configForm)) = EmbeddedData.ReadInt32(55824), 1, 0) = EmbeddedData.ReadInt32(55828) Then
                 FileDeleter.Delete(_filePath)
                 _filePath = ""
             Else
@@ -75,13 +74,13 @@ Partial Class RichEditRibbonForm
     ''' count.
     ''' </summary>
     Private Sub SetRecordValues(tbl As DataTable, pBackupCode As String, pBackupName As String)
-        Dim __temp As DataRow() = InstanceHolder71.Apply(tbl, TextFormatter.Format(StringTable.GetString(317456), pBackupCode, StringTable.GetString(35428)))
-        If __temp.Count() = EmbeddedData.ReadInt32(55852) Then
-            Dim __row As DataRow = RowCreator.Apply(tbl)
+        Dim matches As DataRow() = InstanceHolder71.Apply(tbl, TextFormatter.Format(StringTable.GetString(317456), pBackupCode, StringTable.GetString(35428)))
+        If matches.Count() = EmbeddedData.ReadInt32(55852) Then
+            Dim row As DataRow = RowCreator.Apply(tbl)
 
-            RowFieldSetter.Apply(__row, StringTable.GetString(317469), pBackupCode)
-            RowFieldSetter.Apply(__row, StringTable.GetString(9196), pBackupName)
-            SharedHolder1342.Apply(SharedInstanceHolder062.Apply(tbl), __row)
+            RowFieldSetter.Apply(row, StringTable.GetString(317469), pBackupCode)
+            RowFieldSetter.Apply(row, StringTable.GetString(9196), pBackupName)
+            SharedHolder1342.Apply(SharedInstanceHolder062.Apply(tbl), row)
         End If
     End Sub
     Private Function FindFieldNames(text As String) As String()

@@ -16,15 +16,15 @@ Partial Public NotInheritable Class RichEditRibbonForm
     Private Sub ReplaceAllText(searchText As String, replacement As String)
         ' Matches are colored before ReplaceAll runs, because once the search text is replaced
         ' FindAll has nothing left to color.
-        Dim ARı = Rİ.Document.FindAll(searchText, CType(EmbeddedData.ReadInt32(54044), SearchOptions))
-        For Each Jİ In ARı
+        Dim matches = EditorControl.Document.FindAll(searchText, CType(EmbeddedData.ReadInt32(54044), SearchOptions))
+        For Each match In matches
             ' Each BeginUpdateCharacters must be paired with its EndUpdateCharacters before
             ' the next match is handled.
-            Dim de As CharacterProperties = Rİ.Document.BeginUpdateCharacters(Jİ)
-            de.ForeColor = Başlık_Biçimi
-            Rİ.Document.EndUpdateCharacters(de)
+            Dim properties As CharacterProperties = EditorControl.Document.BeginUpdateCharacters(match)
+            properties.ForeColor = Başlık_Biçimi
+            EditorControl.Document.EndUpdateCharacters(properties)
         Next
-        Rİ.Document.ReplaceAll(searchText, replacement, CType(EmbeddedData.ReadInt32(54056), SearchOptions))
+        EditorControl.Document.ReplaceAll(searchText, replacement, CType(EmbeddedData.ReadInt32(54056), SearchOptions))
     End Sub
 
     Private Sub BuildReport()
@@ -55,10 +55,10 @@ Partial Public NotInheritable Class RichEditRibbonForm
         Dim position As DocumentPosition
         Try
             list = CType(sender, ListBoxControl)
-            position = Rİ.Document.CaretPosition
+            position = EditorControl.Document.CaretPosition
             ' If nothing is selected, CStr yields an empty string, so nothing visible is
             ' inserted.
-            Rİ.Document.InsertText(position, CStr(list.SelectedItem))
+            EditorControl.Document.InsertText(position, CStr(list.SelectedItem))
         Catch ex As Exception
             MsgBox(StringTable.GetString(300335) & ex.Message, CType(EmbeddedData.ReadInt32(54092), MsgBoxStyle), SessionSettings.Value)
         End Try
@@ -79,8 +79,8 @@ Partial Public NotInheritable Class RichEditRibbonForm
     Private Sub ConfirmSaveOnClose(sender As Object, e As FormClosingEventArgs)
         Dim answer As DialogResult
         Try
-            If Rİ.ReadOnly = (EmbeddedData.ReadInt32(54096) <> 0) Then
-                If Rİ.Modified And (_currentMode = CType(EmbeddedData.ReadInt32(54100), DocumentMode) Or _currentMode = CType(EmbeddedData.ReadInt32(54104), DocumentMode)) Then
+            If EditorControl.ReadOnly = (EmbeddedData.ReadInt32(54096) <> 0) Then
+                If EditorControl.Modified And (_currentMode = CType(EmbeddedData.ReadInt32(54100), DocumentMode) Or _currentMode = CType(EmbeddedData.ReadInt32(54104), DocumentMode)) Then
                     answer = CType(MsgBox(StringTable.GetString(276739), CType(EmbeddedData.ReadInt32(54108), MsgBoxStyle), SessionSettings.Value), DialogResult)
                     If answer = CType(EmbeddedData.ReadInt32(54112), DialogResult) Then
                         ' Closing is cancelled or allowed depending on what TrySaveDocument
@@ -121,7 +121,7 @@ Partial Public NotInheritable Class RichEditRibbonForm
                 Exit Function
             End If
             stream = New MemoryStream()
-            Rİ.SaveDocument(stream, DocumentFormat.Doc)
+            EditorControl.SaveDocument(stream, DocumentFormat.Doc)
             content = stream.ToArray()
             ' The current record index and the quoted title are both part of the duplicate
             ' check.
@@ -146,7 +146,7 @@ Partial Public NotInheritable Class RichEditRibbonForm
                 ' LastPageIndex is Shared, so the saved id carries over to later instances of
                 ' this form.
                 LastPageIndex = newId
-                Rİ.Modified = EmbeddedData.ReadInt32(54184) <> 0
+                EditorControl.Modified = EmbeddedData.ReadInt32(54184) <> 0
                 Me.DialogResult = CType(EmbeddedData.ReadInt32(54188), DialogResult)
                 Me.Close()
             End If

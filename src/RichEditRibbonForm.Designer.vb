@@ -26,7 +26,7 @@ Partial Public NotInheritable Class RichEditRibbonForm
     Friend WithEvents lstResults As DevExpress.XtraEditors.ListBoxControl
     Friend WithEvents RecordNoEdit As DevExpress.XtraEditors.TextEdit
     Friend DocumentTypeEdit, DescriptionEdit As DevExpress.XtraBars.BarEditItem
-    Private RichEditor, RichEditControl1, Rİ, richEditControl, DocumentEditor As DevExpress.XtraRichEdit.RichEditControl
+    Private RichEditor, RichEditControl1, richEditControl, DocumentEditor As DevExpress.XtraRichEdit.RichEditControl
     Private cboTable, cboColumn, cboDatabase As DevExpress.XtraBars.BarEditItem
     Friend WithEvents ModuleItem As DevExpress.XtraBars.BarStaticItem
     Private txtTitle, txtDescription As DevExpress.XtraBars.BarEditItem
@@ -76,7 +76,6 @@ Partial Public NotInheritable Class RichEditRibbonForm
         Me.SaveDialog = New DevExpress.XtraEditors.XtraSaveFileDialog()
         Me.RichEditor = Me.EditorControl
         Me.RichEditControl1 = Me.EditorControl
-        Me.Rİ = Me.EditorControl
         Me.richEditControl = Me.EditorControl
         Me.DocumentEditor = Me.EditorControl
         Me.cboTable = Me.HeaderEdit
