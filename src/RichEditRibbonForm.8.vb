@@ -10,7 +10,7 @@ Partial Public NotInheritable Class RichEditRibbonForm
     Inherits DevExpress.XtraEditors.XtraForm
 
     Private _resultLines As List(Of String)
-    Public Shared LastPageIndex As Integer
+    Public Shared CurrentRecordId As Integer
     Private _currentMode As DocumentMode
 
     Private Sub ReplaceAllText(searchText As String, replacement As String)
@@ -125,27 +125,27 @@ Partial Public NotInheritable Class RichEditRibbonForm
             content = stream.ToArray()
             ' The current record index and the quoted title are both part of the duplicate
             ' check.
-            dt = AppStartup.QueryTable(Trim(StringTable.GetString(275556) & CStr(LastPageIndex) & StringTable.GetString(275657) & Replace(txtTitle.EditValue, "'", "''") & StringTable.GetString(35428)), CType(EmbeddedData.ReadInt32(54140), AccessFlags.DbConnection), sourceName, EmbeddedData.ReadInt32(54144))
+            dt = AppStartup.QueryTable(Trim(StringTable.GetString(275556) & CStr(CurrentRecordId) & StringTable.GetString(275657) & Replace(txtTitle.EditValue, "'", "''") & StringTable.GetString(35428)), CType(EmbeddedData.ReadInt32(54140), AccessFlags.DbConnection), sourceName, EmbeddedData.ReadInt32(54144))
             If dt.Rows.Count > EmbeddedData.ReadInt32(54148) Then
                 MsgBox(txtTitle.EditValue & StringTable.GetString(275688), CType(EmbeddedData.ReadInt32(54152), MsgBoxStyle), SessionSettings.Value)
                 Exit Function
             End If
             ' One branch inserts a new record and shows its id; the other updates the record
-            ' at LastPageIndex.
-            If LastPageIndex = EmbeddedData.ReadInt32(54156) Then
+            ' at CurrentRecordId.
+            If CurrentRecordId = EmbeddedData.ReadInt32(54156) Then
                 newId = AppStartup.ExecuteCommand(Trim(StringTable.GetString(275749) & Replace(txtTitle.EditValue, "'", "''") & StringTable.GetString(300450) & Replace(txtDescription.EditValue, "'", "''") & StringTable.GetString(275908)), CType(EmbeddedData.ReadInt32(54160), AccessFlags.DbConnection), sourceName, EmbeddedData.ReadInt32(54164), StringTable.GetString(184999), content, "", DefaultOptions.Value)
                 txtRecordId.Text = CStr(newId)
             Else
-                newId = AppStartup.ExecuteCommand(StringTable.GetString(275927) & CStr(LastPageIndex), CType(EmbeddedData.ReadInt32(54168), AccessFlags.DbConnection), sourceName, EmbeddedData.ReadInt32(54172), StringTable.GetString(184999), content, "", DefaultOptions.Value)
+                newId = AppStartup.ExecuteCommand(StringTable.GetString(275927) & CStr(CurrentRecordId), CType(EmbeddedData.ReadInt32(54168), AccessFlags.DbConnection), sourceName, EmbeddedData.ReadInt32(54172), StringTable.GetString(184999), content, "", DefaultOptions.Value)
             End If
             ' An id below the threshold counts as a failed save, so the form stays open and
             ' Modified is unchanged.
             If newId < EmbeddedData.ReadInt32(54176) Then
                 MsgBox(StringTable.GetString(40251), CType(EmbeddedData.ReadInt32(54180), MsgBoxStyle), SessionSettings.Value)
             Else
-                ' LastPageIndex is Shared, so the saved id carries over to later instances of
+                ' CurrentRecordId is Shared, so the saved id carries over to later instances of
                 ' this form.
-                LastPageIndex = newId
+                CurrentRecordId = newId
                 EditorControl.Modified = EmbeddedData.ReadInt32(54184) <> 0
                 Me.DialogResult = CType(EmbeddedData.ReadInt32(54188), DialogResult)
                 Me.Close()

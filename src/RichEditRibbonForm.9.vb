@@ -53,7 +53,7 @@ Partial Public NotInheritable Class RichEditRibbonForm
                     recordId = CStr(EmbeddedData.ReadInt32(54240))
                 End If
             Else
-                recordId = CStr(LastPageIndex)
+                recordId = CStr(CurrentRecordId)
             End If
             data = AppStartup.QueryTable(ResourceStrings2.GetString2(300603) & recordId & ResourceStrings2.GetString2(300692) & Replace(cboTable.EditValue, "'", "''") & ResourceStrings2.GetString2(35428) & IIf(_outputName <> "", ResourceStrings2.GetString2(300725) & _outputName & ResourceStrings2.GetString2(18070), ResourceStrings2.GetString2(43269)), CType(EmbeddedData.ReadInt32(54256), CommandKind.DbConnection), databaseKey, EmbeddedData.ReadInt32(54260))
             If data.Rows.Count > EmbeddedData.ReadInt32(54264) Then
@@ -69,14 +69,14 @@ Partial Public NotInheritable Class RichEditRibbonForm
                         Exit Function
                     End If
                 End If
-                result = AppStartup.ExecuteCommand(ResourceStrings2.GetString2(300932) & Replace(cboTable.EditValue, "'", "''") & ResourceStrings2.GetString2(301015) & Replace(cboColumn.EditValue, "'", "''") & ResourceStrings2.GetString2(301038) & LastPageIndex, CType(EmbeddedData.ReadInt32(54316), CommandKind.DbConnection), databaseKey, EmbeddedData.ReadInt32(54320), ResourceStrings2.GetString2(184999), bytes, "", DefaultOptions.Value)
+                result = AppStartup.ExecuteCommand(ResourceStrings2.GetString2(300932) & Replace(cboTable.EditValue, "'", "''") & ResourceStrings2.GetString2(301015) & Replace(cboColumn.EditValue, "'", "''") & ResourceStrings2.GetString2(301038) & CurrentRecordId, CType(EmbeddedData.ReadInt32(54316), CommandKind.DbConnection), databaseKey, EmbeddedData.ReadInt32(54320), ResourceStrings2.GetString2(184999), bytes, "", DefaultOptions.Value)
             End If
             If result < EmbeddedData.ReadInt32(54324) Then
                 MsgBox(ResourceStrings2.GetString2(40251), CType(EmbeddedData.ReadInt32(54328), MsgBoxStyle), SessionSettings.Value)
             Else
                 richEditControl.Modified = EmbeddedData.ReadInt32(54332) <> 0
                 If sourceName = ExportContext.AuthCredentials.DefaultDatabase Then
-                    LastPageIndex = result
+                    CurrentRecordId = result
                     Me.DialogResult = CType(EmbeddedData.ReadInt32(54344), DialogResult)
                     Me.Close()
                 End If

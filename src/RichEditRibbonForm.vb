@@ -24,10 +24,10 @@ Partial Public NotInheritable Class RichEditRibbonForm
         ' constructed, but every step after the failing one is skipped.
         Try
             InitializeComponent()
-            ' The record query further down reads LastPageIndex. A variable list can replace
+            ' The record query further down reads CurrentRecordId. A variable list can replace
             ' this value before that query runs.
-            LastPageIndex = moduleIndex
-            ProtectedHolder26.Apply(ModuleItem, InstanceHolder02.Invoke(LastPageIndex))
+            CurrentRecordId = moduleIndex
+            ProtectedHolder26.Apply(ModuleItem, InstanceHolder02.Invoke(CurrentRecordId))
             ' All arguments are stored before the branches, which read _currentMode,
             ' _variableList and _filePath.
             _hasChanges = hasChanges
@@ -59,10 +59,10 @@ Partial Public NotInheritable Class RichEditRibbonForm
                     _currentFileName = ResourceStrings2.GetString2(278976)
                 End If
             ElseIf If(CInt(_currentMode) = EmbeddedData.ReadInt32(55876), 1, 0) = EmbeddedData.ReadInt32(55880) Then
-                ' When a variable list is passed, its first entry replaces LastPageIndex. The
+                ' When a variable list is passed, its first entry replaces CurrentRecordId. The
                 ' record loaded below is then the one named by the list, not by moduleIndex.
-                If If(QuartzHolder.Invoke(_variableList), 1, 0) = EmbeddedData.ReadInt32(55884) Then LastPageIndex = InstanceHolder402.Invoke(variableList(EmbeddedData.ReadInt32(55888)))
-                table = AppStartup.QueryTable(NickelHolder.Invoke(ResourceStrings2.GetString2(317478), InstanceHolder02.Invoke(LastPageIndex)), CType(EmbeddedData.ReadInt32(55892), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(55896))
+                If If(QuartzHolder.Invoke(_variableList), 1, 0) = EmbeddedData.ReadInt32(55884) Then CurrentRecordId = InstanceHolder402.Invoke(variableList(EmbeddedData.ReadInt32(55888)))
+                table = AppStartup.QueryTable(NickelHolder.Invoke(ResourceStrings2.GetString2(317478), InstanceHolder02.Invoke(CurrentRecordId)), CType(EmbeddedData.ReadInt32(55892), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(55896))
                 _currentFileName = PhotoHolder080.Apply(SingletonHolder32.Apply(ColumnAccessor.Apply(SharedInstanceHolder062.Apply(table), EmbeddedData.ReadInt32(55900)), ResourceStrings2.GetString2(202108)))
                 _groupName = PhotoHolder080.Apply(SingletonHolder32.Apply(ColumnAccessor.Apply(SharedInstanceHolder062.Apply(table), EmbeddedData.ReadInt32(55904)), ResourceStrings2.GetString2(202021)))
                 SlotHolder008.Apply(Me, TextFormatter.Invoke(ProtectedInstanceHolder039.Apply(Me), ResourceStrings2.GetString2(278960), _currentFileName))
