@@ -1,6 +1,6 @@
 Partial Public NotInheritable Class RecordImporter
 
-  Public Shared Function TryImport(ByVal e As PageScraper.Report, ByVal o As String, ByVal q As String, ByVal r As DataTable, ByVal s As String) As Boolean
+  Public Shared Function TryImport(ByVal report As PageScraper.Report, ByVal content As String, ByVal source As String, ByVal table As DataTable, ByVal tag As String) As Boolean
     Dim contentFormat As PageScraper.ContentFormat
     Dim firstValue As String
     Dim extraValue As String
@@ -12,16 +12,16 @@ Partial Public NotInheritable Class RecordImporter
     Dim parts() As String
     Dim condition As Boolean
     Try
-      condition = SharedHolder83.AreEqual(e.IssuedOn, SingletonHolder32.GetItem(ColumnAccessor.GetRow(SharedInstanceHolder062.GetRows(r), EmbeddedData.ReadInt32(187840)), ResourceStrings2.GetString2(88375)), EmbeddedData.ReadInt32(187844) <> 0)
+      condition = SharedHolder83.AreEqual(report.IssuedOn, SingletonHolder32.GetItem(ColumnAccessor.GetRow(SharedInstanceHolder062.GetRows(table), EmbeddedData.ReadInt32(187840)), ResourceStrings2.GetString2(88375)), EmbeddedData.ReadInt32(187844) <> 0)
       If condition Then
         ShowWarnings = EmbeddedData.ReadInt32(187848) <> 0
       Else
         ShowWarnings = EmbeddedData.ReadInt32(187852) <> 0
       End If
 
-      Dim recipient As String = e.Recipient
-      Dim recordId As String = AccessFlags.ExtractBetween(o, ResourceStrings2.GetString2(752080), ResourceStrings2.GetString2(753229), EmbeddedData.ReadInt32(187856), EmbeddedData.ReadInt32(187860) <> 0, "", EmbeddedData.ReadInt32(187864) <> 0)
-      Dim sourceText As String = TypeHolder78.ReplaceText(TypeHolder78.ReplaceText(AccessFlags.ExtractBetween(o, ResourceStrings2.GetString2(753298), ResourceStrings2.GetString2(753335), EmbeddedData.ReadInt32(187868), EmbeddedData.ReadInt32(187872) <> 0, "", EmbeddedData.ReadInt32(187876) <> 0), ResourceStrings2.GetString2(35428), ""), ResourceStrings2.GetString2(753374), "")
+      Dim recipient As String = report.Recipient
+      Dim recordId As String = AccessFlags.ExtractBetween(content, ResourceStrings2.GetString2(752080), ResourceStrings2.GetString2(753229), EmbeddedData.ReadInt32(187856), EmbeddedData.ReadInt32(187860) <> 0, "", EmbeddedData.ReadInt32(187864) <> 0)
+      Dim sourceText As String = TypeHolder78.ReplaceText(TypeHolder78.ReplaceText(AccessFlags.ExtractBetween(content, ResourceStrings2.GetString2(753298), ResourceStrings2.GetString2(753335), EmbeddedData.ReadInt32(187868), EmbeddedData.ReadInt32(187872) <> 0, "", EmbeddedData.ReadInt32(187876) <> 0), ResourceStrings2.GetString2(35428), ""), ResourceStrings2.GetString2(753374), "")
 
       condition = SlotHolder011.IsMatch(sourceText, ResourceStrings2.GetString2(753381), CType(EmbeddedData.ReadInt32(187880), CompareMethod))
       If condition Then
@@ -70,7 +70,7 @@ Partial Public NotInheritable Class RecordImporter
       parts(EmbeddedData.ReadInt32(188040)) = ResourceStrings2.GetString2(753845)
       parts(EmbeddedData.ReadInt32(188044)) = recordId
       parts(EmbeddedData.ReadInt32(188048)) = ResourceStrings2.GetString2(753866)
-      parts(EmbeddedData.ReadInt32(188052)) = InstanceHolder02.NumberToText(e.Number)
+      parts(EmbeddedData.ReadInt32(188052)) = InstanceHolder02.NumberToText(report.Number)
       commandLines(EmbeddedData.ReadInt32(188024)) = Cobalt.Join(parts)
 
       parts = StringArrayFactory.CreateArray(EmbeddedData.ReadInt32(188060))
@@ -95,7 +95,7 @@ Partial Public NotInheritable Class RecordImporter
       parts(EmbeddedData.ReadInt32(188140)) = ResourceStrings2.GetString2(40244)
       parts(EmbeddedData.ReadInt32(188144)) = extraValue
       parts(EmbeddedData.ReadInt32(188148)) = ResourceStrings2.GetString2(754339)
-      parts(EmbeddedData.ReadInt32(188152)) = AccessFlags.FormatValue(e.IssuedOn, ResourceStrings2.GetString2(19945))
+      parts(EmbeddedData.ReadInt32(188152)) = AccessFlags.FormatValue(report.IssuedOn, ResourceStrings2.GetString2(19945))
       parts(EmbeddedData.ReadInt32(188156)) = ResourceStrings2.GetString2(18070)
       commandLines(EmbeddedData.ReadInt32(188056)) = Cobalt.Join(parts)
 
@@ -106,7 +106,7 @@ Partial Public NotInheritable Class RecordImporter
         Return EmbeddedData.ReadInt32(188172) <> 0
       End If
     Catch ex As Exception
-      AccessFlags.ReportError(NickelHolder.Join2(ResourceStrings2.GetString2(751467), e.Subject), o, ExportContext.AuthCredentials.UserName, ExportContext.AuthCredentials.Password, Nothing, ErrorHolder.Error)
+      AccessFlags.ReportError(NickelHolder.Join2(ResourceStrings2.GetString2(751467), report.Subject), content, ExportContext.AuthCredentials.UserName, ExportContext.AuthCredentials.Password, Nothing, ErrorHolder.Error)
       condition = PhotoHolder046.IsEnabled()
       If condition Then
         InstanceHolder12.Run()
