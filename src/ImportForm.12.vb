@@ -41,7 +41,7 @@ Partial Public NotInheritable Class ImportForm
         End Try
         ProtectedHolder125.SetAllowClose(submitButton, EmbeddedData.ReadInt32(32308) <> 0)
     End Function
-    Private Sub OnConfirmClick(e As Object, o As EventArgs)
+    Private Sub OnConfirmClick(sender As Object, e As EventArgs)
         Dim tik_Var As Boolean
         Dim Alici_ADRESLR As String
         Dim dt As DataTable
@@ -76,7 +76,7 @@ Partial Public NotInheritable Class ImportForm
             End If
         End If
     End Sub
-    Private Sub ToggleSelection(e As Object, o As EventArgs)
+    Private Sub ToggleSelection(sender As Object, e As EventArgs)
         Dim tik_Var As Boolean
         Dim j As Integer
         If SharedHolder048.Compare(ProtectedInstanceHolder071.GetText(selectButton), StringTable.GetString2(110503), EmbeddedData.ReadInt32(32420) <> 0) = EmbeddedData.ReadInt32(32424) Then
