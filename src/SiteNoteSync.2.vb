@@ -90,7 +90,7 @@ Partial Public NotInheritable Class SiteNoteSync
         End Try
     End Function
 
-    Public Shared Function ValidateForm() As Boolean
+    Public Shared Function SendQueuedDeletions() As Boolean
         Try
 
             ' Checks run in this order and the first match shows its notice and returns, so

@@ -11,7 +11,7 @@ Partial Public NotInheritable Class SiteNoteSync
     ''' </summary>
     Public Shared Function DeleteRemovedRecords(ByVal e As String) As Boolean
         Try
-            Dim Sonuc As String = ""
+            Dim silinenIdler As String = ""
             ' Single quotes in e are doubled so the type tag stays inside the SQL string literal.
             Dim Tablo As DataTable = AppStartup.QueryTable("SELECT * FROM Silim_Mobil WHERE Tip='" & Replace(e, "'", "''") & "'", CommandKind.DbConnection.Local, "", 0)
             ' Without both user name and password nothing is sent and the local queue is left as
@@ -23,7 +23,7 @@ Partial Public NotInheritable Class SiteNoteSync
             Dim Islem As SelroTor.ServisYapDenMobil.Sonuc
             Dim BasicHttp As BasicHttpBinding = New BasicHttpBinding
             EndPoint = New EndpointAddress(EndpointUrl)
-            Dim Hazirla As New ServerServiceClient(BasicHttp, EndPoint)
+            Dim client As New ServerServiceClient(BasicHttp, EndPoint)
             ' Islem starts as a new object so Basarili can be read even on a row where no Case
             ' assigns it.
             Islem = New SelroTor.ServisYapDenMobil.Sonuc
@@ -32,31 +32,31 @@ Partial Public NotInheritable Class SiteNoteSync
             For i As Integer = 0 To Tablo.Rows.Count - 1
                 Select Case e
                     Case ResourceStrings2.GetString2(200765)
-                        Islem = Hazirla.SantiyeSil(ExportContext.AuthCredentials.LoginCredentials.k01Kullanici, ExportContext.AuthCredentials.LoginCredentials.k02Sifre, CStr(Tablo.Rows(i)("IDTip")))
+                        Islem = client.SantiyeSil(ExportContext.AuthCredentials.LoginCredentials.k01Kullanici, ExportContext.AuthCredentials.LoginCredentials.k02Sifre, CStr(Tablo.Rows(i)("IDTip")))
                     ' Both tags use the same ImalatSil call on the service but get different local
                     ' commands further down.
                     Case ResourceStrings2.GetString2(501667), ResourceStrings2.GetString2(131718)
-                        Islem = Hazirla.ImalatSil(ExportContext.AuthCredentials.LoginCredentials.k01Kullanici, ExportContext.AuthCredentials.LoginCredentials.k02Sifre, CStr(Tablo.Rows(i)("IDTip")))
+                        Islem = client.ImalatSil(ExportContext.AuthCredentials.LoginCredentials.k01Kullanici, ExportContext.AuthCredentials.LoginCredentials.k02Sifre, CStr(Tablo.Rows(i)("IDTip")))
                     Case ResourceStrings2.GetString2(501694)
-                        Islem = Hazirla.ImalatFotoSil(ExportContext.AuthCredentials.LoginCredentials.k01Kullanici, ExportContext.AuthCredentials.LoginCredentials.k02Sifre, CStr(Tablo.Rows(i)("IDTip")))
+                        Islem = client.ImalatFotoSil(ExportContext.AuthCredentials.LoginCredentials.k01Kullanici, ExportContext.AuthCredentials.LoginCredentials.k02Sifre, CStr(Tablo.Rows(i)("IDTip")))
                     Case ResourceStrings2.GetString2(501717)
-                        Islem = Hazirla.SantiyeNotSil(ExportContext.AuthCredentials.LoginCredentials.k01Kullanici, ExportContext.AuthCredentials.LoginCredentials.k02Sifre, CStr(Tablo.Rows(i)("IDTip")))
+                        Islem = client.SantiyeNotSil(ExportContext.AuthCredentials.LoginCredentials.k01Kullanici, ExportContext.AuthCredentials.LoginCredentials.k02Sifre, CStr(Tablo.Rows(i)("IDTip")))
                     Case ResourceStrings2.GetString2(131790)
-                        Islem = Hazirla.HakedisSil(ExportContext.AuthCredentials.LoginCredentials.k01Kullanici, ExportContext.AuthCredentials.LoginCredentials.k02Sifre, CStr(Tablo.Rows(i)("IDTip")))
+                        Islem = client.HakedisSil(ExportContext.AuthCredentials.LoginCredentials.k01Kullanici, ExportContext.AuthCredentials.LoginCredentials.k02Sifre, CStr(Tablo.Rows(i)("IDTip")))
                     Case ResourceStrings2.GetString2(501730)
-                        Islem = Hazirla.SantiyeRehberSil(ExportContext.AuthCredentials.LoginCredentials.k01Kullanici, ExportContext.AuthCredentials.LoginCredentials.k02Sifre, CStr(Tablo.Rows(i)("IDTip")))
+                        Islem = client.SantiyeRehberSil(ExportContext.AuthCredentials.LoginCredentials.k01Kullanici, ExportContext.AuthCredentials.LoginCredentials.k02Sifre, CStr(Tablo.Rows(i)("IDTip")))
                 End Select
                 If Islem.Basarili Then
-                    ' Sonuc only signals whether any server deletion succeeded. The commands below
+                    ' silinenIdler only signals whether any server deletion succeeded. The commands below
                     ' are built only for rows the server deleted.
                     Silindi(i) = True
-                    Sonuc = CStr(Sonuc & IIf((Sonuc = "") = False, ResourceStrings2.GetString2(36914), "") & Tablo.Rows(i)("IDTip"))
+                    silinenIdler = CStr(silinenIdler & IIf((silinenIdler = "") = False, ResourceStrings2.GetString2(36914), "") & Tablo.Rows(i)("IDTip"))
                 End If
             Next
             Finally
-                CloseClient(Hazirla)
+                CloseClient(client)
             End Try
-            If (Sonuc = "") = False Then
+            If (silinenIdler = "") = False Then
                 ' The array has Rows.Count + 1 slots, and any slot no Case fills stays Nothing.
                 Dim Komutlar(Tablo.Rows.Count) As String
                 For j As Integer = 0 To Tablo.Rows.Count - 1

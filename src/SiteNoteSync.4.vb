@@ -9,9 +9,9 @@ Partial Public NotInheritable Class SiteNoteSync
     ''' Runs the checks in a fixed order and stops at the first step that returns its failure value,
     ''' so later steps never run after an earlier one stops the method.
     ''' </summary>
-    Public Shared Function RunStartupChecks(ByVal frm As DevExpress.XtraEditors.XtraForm, Optional ByVal YetkiNo As Integer = 0, Optional ByVal FormGörünümYetkiControl As Boolean = False) As Boolean
+    Public Shared Function RunStartupChecks(ByVal frm As DevExpress.XtraEditors.XtraForm, Optional ByVal santiyeId As Integer = 0, Optional ByVal FormGörünümYetkiControl As Boolean = False) As Boolean
         Try
-            If YetkiNo = EmbeddedData.ReadInt32(146476) And If(FormGörünümYetkiControl, 1, 0) = EmbeddedData.ReadInt32(146480) Then
+            If santiyeId = EmbeddedData.ReadInt32(146476) And If(FormGörünümYetkiControl, 1, 0) = EmbeddedData.ReadInt32(146480) Then
                 If If(PageScraper.SendTrayNotice(EmbeddedData.ReadInt32(146484) <> 0, StringTable.GetString2(358909), EmbeddedData.ReadInt32(146488)), 1, 0) = EmbeddedData.ReadInt32(146492) Then
                     Return EmbeddedData.ReadInt32(146496) <> 0
                 End If
@@ -23,18 +23,18 @@ Partial Public NotInheritable Class SiteNoteSync
             ' either one ends the check and clears both stored values.
             If SharedHolder048.Compare(ExportContext.AuthCredentials.LoginCredentials.UserName, "", EmbeddedData.ReadInt32(146500) <> 0) = EmbeddedData.ReadInt32(146504) _
                 Or SharedHolder048.Compare(ExportContext.AuthCredentials.LoginCredentials.Password, "", EmbeddedData.ReadInt32(146508) <> 0) = EmbeddedData.ReadInt32(146512) Then
-                ClearPendingValues()
+                ClearStoredLogin()
                 Return EmbeddedData.ReadInt32(146516) <> 0
             End If
 
             ' The stored login is verified against the company before any form or data step runs.
             ' A failed verification also clears the stored login.
             If If(VerifyCompany(ExportContext.AuthCredentials.LoginCredentials.UserName, ExportContext.AuthCredentials.LoginCredentials.Password), 1, 0) = EmbeddedData.ReadInt32(146520) Then
-                ClearPendingValues()
+                ClearStoredLogin()
                 Return False
             End If
 
-            Dim formGecerli As Boolean = ValidateForm()
+            Dim formGecerli As Boolean = SendQueuedDeletions()
             If Not formGecerli Then
                 Return False
             End If
@@ -49,53 +49,53 @@ Partial Public NotInheritable Class SiteNoteSync
             ' Each save or sync step below shows its own message, clears the stored login and
             ' returns. The user name and password are therefore reset on any failed step, not only
             ' on a failed login.
-            If If(SaveSiteData(frm, YetkiNo), 1, 0) = EmbeddedData.ReadInt32(146536) Then
+            If If(SaveSiteData(frm, santiyeId), 1, 0) = EmbeddedData.ReadInt32(146536) Then
                 MsgBox(StringTable.GetString2(502932), CType(EmbeddedData.ReadInt32(146540), MsgBoxStyle), SessionSettings.Value)
-                ClearPendingValues()
+                ClearStoredLogin()
                 Return EmbeddedData.ReadInt32(146544) <> 0
             End If
 
-            If If(SyncProduction(frm, YetkiNo), 1, 0) = EmbeddedData.ReadInt32(146548) Then
+            If If(SyncProduction(frm, santiyeId), 1, 0) = EmbeddedData.ReadInt32(146548) Then
                 MsgBox(StringTable.GetString2(503126), CType(EmbeddedData.ReadInt32(146552), MsgBoxStyle), SessionSettings.Value)
-                ClearPendingValues()
+                ClearStoredLogin()
                 Return EmbeddedData.ReadInt32(146556) <> 0
             End If
 
-            If If(SaveManufacturingPhoto(frm, YetkiNo), 1, 0) = EmbeddedData.ReadInt32(146560) Then
+            If If(SaveManufacturingPhoto(frm, santiyeId), 1, 0) = EmbeddedData.ReadInt32(146560) Then
                 MsgBox(StringTable.GetString2(503324), CType(EmbeddedData.ReadInt32(146564), MsgBoxStyle), SessionSettings.Value)
-                ClearPendingValues()
+                ClearStoredLogin()
                 Return EmbeddedData.ReadInt32(146568) <> 0
             End If
 
-            If If(SyncSiteNotes(frm, YetkiNo), 1, 0) = EmbeddedData.ReadInt32(146572) Then
+            If If(SyncSiteNotes(frm, santiyeId), 1, 0) = EmbeddedData.ReadInt32(146572) Then
                 MsgBox(StringTable.GetString2(503522), CType(EmbeddedData.ReadInt32(146576), MsgBoxStyle), SessionSettings.Value)
-                ClearPendingValues()
+                ClearStoredLogin()
                 Return EmbeddedData.ReadInt32(146580) <> 0
             End If
 
-            If If(SyncSiteNotes2(frm, YetkiNo), 1, 0) = EmbeddedData.ReadInt32(146584) Then
+            If If(SyncSiteNotes2(frm, santiyeId), 1, 0) = EmbeddedData.ReadInt32(146584) Then
                 MsgBox(StringTable.GetString2(503720), CType(EmbeddedData.ReadInt32(146588), MsgBoxStyle), SessionSettings.Value)
-                ClearPendingValues()
+                ClearStoredLogin()
                 Return EmbeddedData.ReadInt32(146592) <> 0
             End If
 
-            If If(SyncProgressPayments(frm, YetkiNo), 1, 0) = EmbeddedData.ReadInt32(146596) Then
+            If If(SyncProgressPayments(frm, santiyeId), 1, 0) = EmbeddedData.ReadInt32(146596) Then
                 MsgBox(StringTable.GetString2(503918), CType(EmbeddedData.ReadInt32(146600), MsgBoxStyle), SessionSettings.Value)
-                ClearPendingValues()
+                ClearStoredLogin()
                 Return EmbeddedData.ReadInt32(146604) <> 0
             End If
 
-            If If(SyncSiteRecords(frm, YetkiNo), 1, 0) = EmbeddedData.ReadInt32(146608) Then
+            If If(SyncSiteRecords(frm, santiyeId), 1, 0) = EmbeddedData.ReadInt32(146608) Then
                 MsgBox(StringTable.GetString2(504116), CType(EmbeddedData.ReadInt32(146612), MsgBoxStyle), SessionSettings.Value)
-                ClearPendingValues()
+                ClearStoredLogin()
                 Return EmbeddedData.ReadInt32(146616) <> 0
             End If
 
-            ' YetkiNo is passed on as kayitId, so it decides whether the last synced id is looked
+            ' santiyeId is passed on as kayitId, so it decides whether the last synced id is looked
             ' up from the database.
-            If If(ValidateDataRecord(YetkiNo), 1, 0) = EmbeddedData.ReadInt32(146620) Then
+            If If(PullServerChanges(santiyeId), 1, 0) = EmbeddedData.ReadInt32(146620) Then
                 MsgBox(StringTable.GetString2(504314), CType(EmbeddedData.ReadInt32(146624), MsgBoxStyle), SessionSettings.Value)
-                ClearPendingValues()
+                ClearStoredLogin()
                 Return EmbeddedData.ReadInt32(146628) <> 0
             End If
 
@@ -112,13 +112,13 @@ Partial Public NotInheritable Class SiteNoteSync
     ''' <summary>
     ''' Empties the stored user name and password after a tray notice.
     ''' </summary>
-    Private Shared Sub ClearPendingValues()
+    Private Shared Sub ClearStoredLogin()
         PageScraper.SendTrayNotice(EmbeddedData.ReadInt32(146644) <> 0, StringTable.GetString2(358909), EmbeddedData.ReadInt32(146648))
         ExportContext.AuthCredentials.LoginCredentials.UserName = ""
         ExportContext.AuthCredentials.LoginCredentials.Password = ""
     End Sub
 
-    Public Shared Function ValidateDataRecord(Optional ByVal kayitId As Integer = 0) As Boolean
+    Public Shared Function PullServerChanges(Optional ByVal kayitId As Integer = 0) As Boolean
         Dim sonId As Long
         Dim dt As DataTable
         Try

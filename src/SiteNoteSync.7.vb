@@ -21,9 +21,9 @@ Retry:
             If ExportContext.AuthCredentials.LoginCredentials.UserName = "" Or ExportContext.AuthCredentials.LoginCredentials.Password = "" Or ExportContext.AuthCredentials.UserId = 0 Then Return True
             Dim dt As DataTable = AppStartup.QueryTable(ResourceStrings2.GetString2(507125) & IIf(o > 0, ResourceStrings2.GetString2(509187) & o, "") & ResourceStrings2.GetString2(509258), CommandKind.DbConnection.Local, "", 0)
 
-            Dim bs As New BasicHttpBinding()
-            Dim ea As New EndpointAddress(EndpointUrl)
-            Dim s As New ServerServiceClient(bs, ea)
+            Dim binding As New BasicHttpBinding()
+            Dim endpoint As New EndpointAddress(EndpointUrl)
+            Dim client As New ServerServiceClient(binding, endpoint)
             Try
             ' The wait form is shown only when rows exist. An empty table returns before any
             ' splash is opened.
@@ -39,54 +39,54 @@ Retry:
                 ' against 2.
                 SplashScreenManager.Default.SetWaitFormDescription(ResourceStrings2.GetString2(509301) & m & ResourceStrings2.GetString2(272940) & (dt.Rows.Count - 1) & ResourceStrings2.GetString2(43269))
 
-                Dim p As New Imalat()
+                Dim imalat As New Imalat()
 
-                p.KullaniciAdi = ExportContext.AuthCredentials.LoginCredentials.UserName : p.Sifre = ExportContext.AuthCredentials.LoginCredentials.Password
+                imalat.KullaniciAdi = ExportContext.AuthCredentials.LoginCredentials.UserName : imalat.Sifre = ExportContext.AuthCredentials.LoginCredentials.Password
 
                 ' The text is cut to 250 characters; Mid returns the whole string when it is
                 ' shorter.
-                If dt.Rows(m)(ResourceStrings2.GetString2(20632)) Is DBNull.Value = False Then p.Aciklama = Mid(CStr(dt.Rows(m)(ResourceStrings2.GetString2(20632))), 1, 250)
+                If dt.Rows(m)(ResourceStrings2.GetString2(20632)) Is DBNull.Value = False Then imalat.Aciklama = Mid(CStr(dt.Rows(m)(ResourceStrings2.GetString2(20632))), 1, 250)
                 If dt.Rows(m)(ResourceStrings2.GetString2(375713)) Is DBNull.Value = False Then
                     ' Zero or negative ids leave the field at its default rather than sending
                     ' them.
-                    If dt.Rows(m)(ResourceStrings2.GetString2(375713)) > 0 Then p.BetonFirmaId = CLng(dt.Rows(m)(ResourceStrings2.GetString2(375713)))
+                    If dt.Rows(m)(ResourceStrings2.GetString2(375713)) > 0 Then imalat.BetonFirmaId = CLng(dt.Rows(m)(ResourceStrings2.GetString2(375713)))
                 End If
-                If dt.Rows(m)(ResourceStrings2.GetString2(375738)) Is DBNull.Value = False Then p.BetonSinifi = CStr(dt.Rows(m)(ResourceStrings2.GetString2(375738)))
+                If dt.Rows(m)(ResourceStrings2.GetString2(375738)) Is DBNull.Value = False Then imalat.BetonSinifi = CStr(dt.Rows(m)(ResourceStrings2.GetString2(375738)))
                 ' ImalatMi is only ever set to True here, so any other column value keeps the
                 ' default.
-                If dt.Rows(m)(ResourceStrings2.GetString2(60493)) = ResourceStrings2.GetString2(392848) Then p.ImalatMi = True
-                If dt.Rows(m)(ResourceStrings2.GetString2(48446)) Is DBNull.Value = False Then p.Koordinat = Mid(CStr(dt.Rows(m)(ResourceStrings2.GetString2(48446))), 1, 100)
-                If dt.Rows(m)(ResourceStrings2.GetString2(375840)) Is DBNull.Value = False Then If dt.Rows(m)(ResourceStrings2.GetString2(375840)) > 0 Then p.LaboratuvarId = CLng(dt.Rows(m)(ResourceStrings2.GetString2(375840)))
-                If dt.Rows(m)(ResourceStrings2.GetString2(375759)) Is DBNull.Value = False Then p.Miktar = CDec(dt.Rows(m)(ResourceStrings2.GetString2(375759)))
-                If dt.Rows(m)(ResourceStrings2.GetString2(375870)) Is DBNull.Value = False Then p.NumuneAdedi = CInt(dt.Rows(m)(ResourceStrings2.GetString2(375870)))
-                If dt.Rows(m)(ResourceStrings2.GetString2(509356)) Is DBNull.Value = False Then p.KaydedenId = CInt(dt.Rows(m)(ResourceStrings2.GetString2(509356)))
-                If dt.Rows(m)(ResourceStrings2.GetString2(509389)) Is DBNull.Value = False Then p.SantiyeId = CLng(dt.Rows(m)(ResourceStrings2.GetString2(509389)))
-                If dt.Rows(m)(ResourceStrings2.GetString2(48433)) Is DBNull.Value = False Then p.Seviye = CInt(dt.Rows(m)(ResourceStrings2.GetString2(48433)))
-                p.Tarih = CDate(dt.Rows(m)(ResourceStrings2.GetString2(20593)))
+                If dt.Rows(m)(ResourceStrings2.GetString2(60493)) = ResourceStrings2.GetString2(392848) Then imalat.ImalatMi = True
+                If dt.Rows(m)(ResourceStrings2.GetString2(48446)) Is DBNull.Value = False Then imalat.Koordinat = Mid(CStr(dt.Rows(m)(ResourceStrings2.GetString2(48446))), 1, 100)
+                If dt.Rows(m)(ResourceStrings2.GetString2(375840)) Is DBNull.Value = False Then If dt.Rows(m)(ResourceStrings2.GetString2(375840)) > 0 Then imalat.LaboratuvarId = CLng(dt.Rows(m)(ResourceStrings2.GetString2(375840)))
+                If dt.Rows(m)(ResourceStrings2.GetString2(375759)) Is DBNull.Value = False Then imalat.Miktar = CDec(dt.Rows(m)(ResourceStrings2.GetString2(375759)))
+                If dt.Rows(m)(ResourceStrings2.GetString2(375870)) Is DBNull.Value = False Then imalat.NumuneAdedi = CInt(dt.Rows(m)(ResourceStrings2.GetString2(375870)))
+                If dt.Rows(m)(ResourceStrings2.GetString2(509356)) Is DBNull.Value = False Then imalat.KaydedenId = CInt(dt.Rows(m)(ResourceStrings2.GetString2(509356)))
+                If dt.Rows(m)(ResourceStrings2.GetString2(509389)) Is DBNull.Value = False Then imalat.SantiyeId = CLng(dt.Rows(m)(ResourceStrings2.GetString2(509389)))
+                If dt.Rows(m)(ResourceStrings2.GetString2(48433)) Is DBNull.Value = False Then imalat.Seviye = CInt(dt.Rows(m)(ResourceStrings2.GetString2(48433)))
+                imalat.Tarih = CDate(dt.Rows(m)(ResourceStrings2.GetString2(20593)))
 
-                If dt.Rows(m)(ResourceStrings2.GetString2(509389)) Is DBNull.Value = False Then p.SantiyeId = CLng(dt.Rows(m)(ResourceStrings2.GetString2(509389)))
+                If dt.Rows(m)(ResourceStrings2.GetString2(509389)) Is DBNull.Value = False Then imalat.SantiyeId = CLng(dt.Rows(m)(ResourceStrings2.GetString2(509389)))
 
-                If dt.Rows(m)(ResourceStrings2.GetString2(509406)) Is DBNull.Value = False Then p.Id = CLng(dt.Rows(m)(ResourceStrings2.GetString2(509406)))
+                If dt.Rows(m)(ResourceStrings2.GetString2(509406)) Is DBNull.Value = False Then imalat.Id = CLng(dt.Rows(m)(ResourceStrings2.GetString2(509406)))
                 ' Id 0 means the row has no server id yet, so it is inserted; otherwise it is
                 ' updated.
-                If p.Id = 0 Then
+                If imalat.Id = 0 Then
 
-                    Dim sn As New SonucOflong() : sn = s.ImalatKaydet(p)
+                    Dim sn As New SonucOflong() : sn = client.ImalatKaydet(imalat)
                     If sn.Basarili Then
                         ' The server-assigned id is written back to the local row. ImalatMi
                         ' selects the table that holds it.
-                        Dim v As Integer = AppStartup.ExecuteCommand(ResourceStrings2.GetString2(509423) & IIf(p.ImalatMi, ResourceStrings2.GetString2(501667), ResourceStrings2.GetString2(131718)) & ResourceStrings2.GetString2(509454) & sn.Deger & ResourceStrings2.GetString2(509481) & dt.Rows(m)(ResourceStrings2.GetString2(20649)), CommandKind.DbConnection.Local, "", 0, "", Nothing, "", DefaultOptions.Parameters)
+                        Dim v As Integer = AppStartup.ExecuteCommand(ResourceStrings2.GetString2(509423) & IIf(imalat.ImalatMi, ResourceStrings2.GetString2(501667), ResourceStrings2.GetString2(131718)) & ResourceStrings2.GetString2(509454) & sn.Deger & ResourceStrings2.GetString2(509481) & dt.Rows(m)(ResourceStrings2.GetString2(20649)), CommandKind.DbConnection.Local, "", 0, "", Nothing, "", DefaultOptions.Parameters)
                     Else
                         ' The reply is matched with a Like pattern against the service message
                         ' text.
                         If sn.Aciklama Like ResourceStrings2.GetString2(505830) Then
-                            Dim v As Integer = AppStartup.ExecuteCommand(ResourceStrings2.GetString2(509423) & IIf(p.ImalatMi, ResourceStrings2.GetString2(501667), ResourceStrings2.GetString2(131718)) & ResourceStrings2.GetString2(509534) & dt.Rows(m)(ResourceStrings2.GetString2(20649)), CommandKind.DbConnection.Local, "", 0, "", Nothing, "", DefaultOptions.Parameters)
+                            Dim v As Integer = AppStartup.ExecuteCommand(ResourceStrings2.GetString2(509423) & IIf(imalat.ImalatMi, ResourceStrings2.GetString2(501667), ResourceStrings2.GetString2(131718)) & ResourceStrings2.GetString2(509534) & dt.Rows(m)(ResourceStrings2.GetString2(20649)), CommandKind.DbConnection.Local, "", 0, "", Nothing, "", DefaultOptions.Parameters)
                         ElseIf sn.Aciklama.Replace(ResourceStrings2.GetString2(509627), "") Like ResourceStrings2.GetString2(509630) Then
                             ' Both local commands are keyed by the recorder id and run only when
                             ' it is positive. The row is not retried in this run.
-                            If p.KaydedenId > 0 Then
-                                Dim ku As Integer = AppStartup.ExecuteCommand(ResourceStrings2.GetString2(510012) & p.KaydedenId, CommandKind.DbConnection.Local, "", 0, "", Nothing, "", DefaultOptions.Parameters)
-                                ku = AppStartup.ExecuteCommand(ResourceStrings2.GetString2(510164) & p.KaydedenId, CommandKind.DbConnection.Local, "", 0, "", Nothing, "", DefaultOptions.Parameters)
+                            If imalat.KaydedenId > 0 Then
+                                Dim ku As Integer = AppStartup.ExecuteCommand(ResourceStrings2.GetString2(510012) & imalat.KaydedenId, CommandKind.DbConnection.Local, "", 0, "", Nothing, "", DefaultOptions.Parameters)
+                                ku = AppStartup.ExecuteCommand(ResourceStrings2.GetString2(510164) & imalat.KaydedenId, CommandKind.DbConnection.Local, "", 0, "", Nothing, "", DefaultOptions.Parameters)
                             End If
                         ElseIf sn.Aciklama Like ResourceStrings2.GetString2(510314) Then
                             Dim dt2 As DataTable = AppStartup.QueryTable(ResourceStrings2.GetString2(510452), CommandKind.DbConnection.Local, "", 0)
@@ -119,7 +119,7 @@ Retry:
                                 If (sk < 0) = False Then GoTo Retry
                             End If
                         Else
-                            Dim msj As String = ResourceStrings2.GetString2(506161) & dt.Rows(m)(ResourceStrings2.GetString2(16747)) & ResourceStrings2.GetString2(20604) & ResourceStrings2.GetString2(20609) & p.Aciklama & ResourceStrings2.GetString2(511156) & p.Id
+                            Dim msj As String = ResourceStrings2.GetString2(506161) & dt.Rows(m)(ResourceStrings2.GetString2(16747)) & ResourceStrings2.GetString2(20604) & ResourceStrings2.GetString2(20609) & imalat.Aciklama & ResourceStrings2.GetString2(511156) & imalat.Id
                             Dim mb As Object = PageScraper.RunGuarded(ResourceStrings2.GetString2(511179), msj & ResourceStrings2.GetString2(506234) & sn.Aciklama, Nothing, ErrorHolder.Error)
                             ' The failure is logged first. Yes continues with the next row; No
                             ' closes the wait form and returns True.
@@ -133,12 +133,12 @@ Retry:
 
                     ' An update reply carries no id, so a successful update only changes the local
                     ' row's state.
-                    Dim ds As New Sonuc() : ds = s.ImalatGuncelle(p)
+                    Dim ds As New Sonuc() : ds = client.ImalatGuncelle(imalat)
                     If ds.Basarili Then
-                        Dim v As Integer = AppStartup.ExecuteCommand(ResourceStrings2.GetString2(509423) & IIf(p.ImalatMi, ResourceStrings2.GetString2(501667), ResourceStrings2.GetString2(131718)) & ResourceStrings2.GetString2(511547) & dt.Rows(m)(ResourceStrings2.GetString2(20649)), CommandKind.DbConnection.Local, "", 0, "", Nothing, "", DefaultOptions.Parameters)
+                        Dim v As Integer = AppStartup.ExecuteCommand(ResourceStrings2.GetString2(509423) & IIf(imalat.ImalatMi, ResourceStrings2.GetString2(501667), ResourceStrings2.GetString2(131718)) & ResourceStrings2.GetString2(511547) & dt.Rows(m)(ResourceStrings2.GetString2(20649)), CommandKind.DbConnection.Local, "", 0, "", Nothing, "", DefaultOptions.Parameters)
                     Else
                         If ds.Aciklama Like ResourceStrings2.GetString2(505830) Then
-                            Dim v As Integer = AppStartup.ExecuteCommand(ResourceStrings2.GetString2(509423) & IIf(p.ImalatMi, ResourceStrings2.GetString2(501667), ResourceStrings2.GetString2(131718)) & ResourceStrings2.GetString2(509534) & dt.Rows(m)(ResourceStrings2.GetString2(20649)), CommandKind.DbConnection.Local, "", 0, "", Nothing, "", DefaultOptions.Parameters)
+                            Dim v As Integer = AppStartup.ExecuteCommand(ResourceStrings2.GetString2(509423) & IIf(imalat.ImalatMi, ResourceStrings2.GetString2(501667), ResourceStrings2.GetString2(131718)) & ResourceStrings2.GetString2(509534) & dt.Rows(m)(ResourceStrings2.GetString2(20649)), CommandKind.DbConnection.Local, "", 0, "", Nothing, "", DefaultOptions.Parameters)
                         ElseIf ds.Aciklama Like ResourceStrings2.GetString2(510314) Then
                             Dim dt2 As DataTable = AppStartup.QueryTable(ResourceStrings2.GetString2(510452), CommandKind.DbConnection.Local, "", 0)
                             If dt2.Rows.Count > 0 Then
@@ -166,7 +166,7 @@ Retry:
                             ' The wait form is closed before the message box so the box is not
                             ' hidden behind it.
                             SplashScreenManager.CloseForm(False)
-                            Dim msj As String = ResourceStrings2.GetString2(506161) & dt.Rows(m)(ResourceStrings2.GetString2(16747)) & ResourceStrings2.GetString2(20604) & ResourceStrings2.GetString2(20609) & p.Aciklama & ResourceStrings2.GetString2(511156) & p.Id
+                            Dim msj As String = ResourceStrings2.GetString2(506161) & dt.Rows(m)(ResourceStrings2.GetString2(16747)) & ResourceStrings2.GetString2(20604) & ResourceStrings2.GetString2(20609) & imalat.Aciklama & ResourceStrings2.GetString2(511156) & imalat.Id
                             PageScraper.RunGuarded(ResourceStrings2.GetString2(511179), msj & ResourceStrings2.GetString2(506234) & ds.Aciklama, Nothing, ErrorHolder.Error)
                             If MsgBox(ResourceStrings2.GetString2(511230) & msj & ResourceStrings2.GetString2(511277), MsgBoxStyle.YesNo + MsgBoxStyle.Exclamation, SessionSettings.Value) = MsgBoxResult.No Then
                                 SplashScreenManager.CloseForm(False) : Return True
@@ -181,7 +181,7 @@ Retry:
 
             SplashScreenManager.CloseForm(False) : Return True
             Finally
-                CloseClient(s)
+                CloseClient(client)
             End Try
 
         Catch ex As Exception
