@@ -9,8 +9,8 @@ Partial Public NotInheritable Class SiteNoteSync
     ''' are missing, no rows come back, or an exception occurs. When o is above zero it is appended
     ''' to the query text.
     ''' </summary>
-    Public Shared Function SyncSiteRecords(e As DevExpress.XtraEditors.XtraForm, Optional o As Integer = Nothing) As Boolean
-        Dim cl As ServerServiceClient = Nothing
+    Public Shared Function SyncSiteRecords(ownerForm As DevExpress.XtraEditors.XtraForm, Optional filterId As Integer = Nothing) As Boolean
+        Dim client As ServerServiceClient = Nothing
         Try
 
             Dim s As String
@@ -23,14 +23,14 @@ Partial Public NotInheritable Class SiteNoteSync
 
 
             Dim cn As String
-            cn = "" & IIf(o > 0, "" & o, "")
+            cn = "" & IIf(filterId > 0, "" & filterId, "")
 
             Dim dt As DataTable
             dt = AppStartup.QueryTable(cn, CommandKind.DbConnection.Local, "", 0)
 
-            Dim bs As New BasicHttpBinding
-            Dim ea As New EndpointAddress(EndpointUrl)
-            cl = New ServerServiceClient(bs, ea)
+            Dim binding As New BasicHttpBinding
+            Dim endpoint As New EndpointAddress(EndpointUrl)
+            client = New ServerServiceClient(binding, endpoint)
 
             Dim r As Sonuc
             Dim r2 As SonucOflong
@@ -38,7 +38,7 @@ Partial Public NotInheritable Class SiteNoteSync
             ' The wait form is shown only when there are rows, so the early return has no form to
             ' close.
             If dt.Rows.Count > 0 Then
-                SplashScreenManager.ShowForm(e, GetType(WaitForm1), True, True, False)
+                SplashScreenManager.ShowForm(ownerForm, GetType(WaitForm1), True, True, False)
             Else
                 Return False
             End If
@@ -51,8 +51,8 @@ Partial Public NotInheritable Class SiteNoteSync
                 ' five rows.
                 SplashScreenManager.Default.SetWaitFormDescription("" & i & "" & (dt.Rows.Count - 1) & "")
 
-                Dim sr As New SantiyeRehber
-                With sr
+                Dim rehber As New SantiyeRehber
+                With rehber
                     ' The service checks the user name and password on each record, so they travel
                     ' with every call.
                     .KullaniciAdi = ExportContext.AuthCredentials.LoginCredentials.KullaniciAdi
@@ -91,7 +91,7 @@ Partial Public NotInheritable Class SiteNoteSync
                     ' while an existing Id is updated instead.
                     If .Id = 0 Then
                         r2 = New SonucOflong
-                        r2 = cl.SantiyeRehberKaydet(sr)
+                        r2 = client.SantiyeRehberKaydet(rehber)
                         If r2.Basarili = True Then
                             cnt = AppStartup.ExecuteCommand("Rehber başarıyla aktarıldı." & CStr(r2.Deger) & " Ad : " & dt.Rows(i)("AdiSoyadi"), CommandKind.DbConnection.Local, "", 0, "", Nothing, "", DefaultOptions.Value)
                         Else
@@ -102,7 +102,7 @@ Partial Public NotInheritable Class SiteNoteSync
                             Else
 
                                 Dim s2 As String
-                                s2 = "Sms Rehberi gönderilirken hata oluştu." & " KullaniciAdi:" & ExportContext.AuthCredentials.LoginCredentials.KullaniciAdi & " " & " Ad : " & sr.AdiSoyadi
+                                s2 = "Sms Rehberi gönderilirken hata oluştu." & " KullaniciAdi:" & ExportContext.AuthCredentials.LoginCredentials.KullaniciAdi & " " & " Ad : " & rehber.AdiSoyadi
                                 PageScraper.RunGuarded("", s2 & " " & r2.Aciklama, Nothing, ErrorHolder.Error)
                                 ' A failed row is logged and shown, then the loop moves on to the
                                 ' next row.
@@ -114,7 +114,7 @@ Partial Public NotInheritable Class SiteNoteSync
                     Else
                         r = New Sonuc
                         .Id = CInt(dt.Rows(i)("Id"))
-                        r = cl.SantiyeRehberGuncelle(sr)
+                        r = client.SantiyeRehberGuncelle(rehber)
                         If r.Basarili = True Then
                             cnt = AppStartup.ExecuteCommand("Rehber başarıyla aktarıldı." & " Ad : " & dt.Rows(i)("AdiSoyadi"), CommandKind.DbConnection.Local, "", 0, "", Nothing, "", DefaultOptions.Value)
                         Else
@@ -122,7 +122,7 @@ Partial Public NotInheritable Class SiteNoteSync
                                 cnt = AppStartup.ExecuteCommand("Rehber başarıyla aktarıldı." & " Ad : " & dt.Rows(i)("AdiSoyadi"), CommandKind.DbConnection.Local, "", 0, "", Nothing, "", DefaultOptions.Value)
                             Else
                                 Dim s2 As String
-                                s2 = "Sms Rehberi gönderilirken hata oluştu." & " KullaniciAdi:" & ExportContext.AuthCredentials.LoginCredentials.KullaniciAdi & " " & " Ad : " & sr.AdiSoyadi & " Id:" & sr.Id
+                                s2 = "Sms Rehberi gönderilirken hata oluştu." & " KullaniciAdi:" & ExportContext.AuthCredentials.LoginCredentials.KullaniciAdi & " " & " Ad : " & rehber.AdiSoyadi & " Id:" & rehber.Id
                                 PageScraper.RunGuarded("", s2 & " " & r.Aciklama, Nothing, ErrorHolder.Error)
                                 MsgBox(s2, vbOKOnly + vbCritical, SessionSettings.Value)
                             End If
@@ -146,7 +146,7 @@ Partial Public NotInheritable Class SiteNoteSync
             MsgBox(ex.Message, vbOKOnly + vbCritical, SessionSettings.Value)
             Return False
         Finally
-            CloseClient(cl)
+            CloseClient(client)
         End Try
 
 

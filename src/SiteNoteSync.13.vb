@@ -5,38 +5,38 @@ Imports ZalsaLin.DuruHelper
 Partial Public NotInheritable Class SiteNoteSync
 
     ''' <summary>
-    ''' Asks the user first, then asks the server to delete the sites for e and o. It returns True
-    ''' after any server reply; a refusal or an exception ends with False.
+    ''' Asks the user first, then asks the server to delete the sites for kullaniciAdi and sifre.
+    ''' It returns True after any server reply; a refusal or an exception ends with False.
     ''' </summary>
-    Public Shared Function DeleteCompanySites(e As String, o As String) As Boolean
+    Public Shared Function DeleteCompanySites(kullaniciAdi As String, sifre As String) As Boolean
 
         Try
             Dim q = MsgBox(My.Resources.Resource.Silmek_istediginizden_emin_misini, MsgBoxStyle.Question + MsgBoxStyle.YesNo, Application.ProductName)
             ' A refusal returns False, so the caller does not go on as if the sites were deleted.
             If q = MsgBoxResult.No Then Return False
 
-            Dim r As New ServiceModel.BasicHttpBinding
-            Dim s As New ServiceModel.EndpointAddress(EndpointUrl)
-            Dim w As New ServerServiceClient(r, s)
+            Dim binding As New ServiceModel.BasicHttpBinding
+            Dim address As New ServiceModel.EndpointAddress(EndpointUrl)
+            Dim client As New ServerServiceClient(binding, address)
 
-            Dim t As New SelroTor.ServisYapDenMobil.Sonuc
+            Dim sonuc As New SelroTor.ServisYapDenMobil.Sonuc
             Dim ows() As String
             Dim a As Integer = 0
 
             Try
-                t = w.FirmaSantiyeleriSil(e, o)
+                sonuc = client.FirmaSantiyeleriSil(kullaniciAdi, sifre)
             Finally
-                CloseClient(w)
+                CloseClient(client)
             End Try
-            If t.Basarili = True Then
+            If sonuc.Basarili = True Then
                 ' ows(8) holds nine slots; only the first three are filled, and the rest stay
                 ' Nothing.
                 ReDim ows(8)
                 ows(a) = My.Resources.Resource.SVC_FirmaSantiyeleriSil
                 a += 1
-                ows(a) = My.Resources.Resource.ID & " : " & o
+                ows(a) = My.Resources.Resource.ID & " : " & sifre
                 a += 1
-                ows(a) = My.Resources.Resource.Hata_Bilgisi & " : " & t.HataBilgisi
+                ows(a) = My.Resources.Resource.Hata_Bilgisi & " : " & sonuc.HataBilgisi
                 a += 1
 
                 Dim bc = AppStartup.ExecuteCommand("", CommandKind.DbConnection.PingTest, "", CommandKind.RunProgramParameters.Yok, "", Nothing, My.Resources.Resource.PingTesti, ows)
@@ -58,28 +58,28 @@ Partial Public NotInheritable Class SiteNoteSync
             ' MainHttpService at 0, it returns False before any server call.
             If ExportContext.AuthCredentials.LoginCredentials.AktifYil = "" Or ExportContext.AuthCredentials.LoginCredentials.AktifAy = "" Or ExportContext.AuthCredentials.MainHttpService = 0 Then Return False
 
-            Dim R As New ServiceModel.BasicHttpBinding
-            Dim S As New ServiceModel.EndpointAddress(EndpointUrl)
-            Dim W As New ServerServiceClient(R, S)
+            Dim binding As New ServiceModel.BasicHttpBinding
+            Dim address As New ServiceModel.EndpointAddress(EndpointUrl)
+            Dim client As New ServerServiceClient(binding, address)
             Try
             Dim SC As New SelroTor.ServisYapDenMobil.SilinenKayit
-            Dim SGD As New SelroTor.ServisYapDenMobil.SonucOfArrayOfSilinenKayitOF0CRfDP
-            SGD = W.SilinenKayitList(ExportContext.AuthCredentials.LoginCredentials.AktifYil, ExportContext.AuthCredentials.LoginCredentials.AktifAy)
+            Dim silinenler As New SelroTor.ServisYapDenMobil.SonucOfArrayOfSilinenKayitOF0CRfDP
+            silinenler = client.SilinenKayitList(ExportContext.AuthCredentials.LoginCredentials.AktifYil, ExportContext.AuthCredentials.LoginCredentials.AktifAy)
             ' An empty list needs no logging or confirmation.
-            If SGD.Deger.Count = 0 Then
+            If silinenler.Deger.Count = 0 Then
                 Return True
             End If
             Dim ows() As String
             ' There are 8 * count + 3 slots, and each record writes at most four lines. For
             ' example, 2 records give 19 slots and use at most 8.
-            ReDim ows(8 * SGD.Deger.Count + 2)
-            Dim List(SGD.Deger.Count - 1) As Long
+            ReDim ows(8 * silinenler.Deger.Count + 2)
+            Dim List(silinenler.Deger.Count - 1) As Long
             Dim n As Integer = 0
             Dim L As Integer = 0
             ' An error here is logged and stops the loop. Lines and Ids gathered so far still go
             ' on to logging and confirmation.
             Try
-                For Each SC In SGD.Deger
+                For Each SC In silinenler.Deger
                     Select Case SC.EntityName
                         Case "FirmaBaglanti"
                             ows(n) = My.Resources.Resource.SVC_FirmaSilindi : n += 1
@@ -108,7 +108,7 @@ Partial Public NotInheritable Class SiteNoteSync
             ' the default False.
             If x = clsResultType.Ok Then
                 Try
-                    W.SilinenKayitListSil(ExportContext.AuthCredentials.LoginCredentials.AktifYil, ExportContext.AuthCredentials.LoginCredentials.AktifAy, List)
+                    client.SilinenKayitListSil(ExportContext.AuthCredentials.LoginCredentials.AktifYil, ExportContext.AuthCredentials.LoginCredentials.AktifAy, List)
                     Return True
                 Catch ex As Exception
                     Dim t = PageScraper.RunGuarded(My.Resources.Resource.CariDurumlariListesiDataGridViewdoldu, "", Nothing, ex)
@@ -117,7 +117,7 @@ Partial Public NotInheritable Class SiteNoteSync
 
             End If
             Finally
-                CloseClient(W)
+                CloseClient(client)
             End Try
 
         Catch ex As Exception
