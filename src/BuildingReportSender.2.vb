@@ -5,12 +5,12 @@ Partial Public NotInheritable Class BuildingReportSender
 
     Private Shared Function ExportLaboratories() As Boolean
         Dim Dialog As Boolean
-        Dim BasicHttpBinding_SERVICE_DEGISTI As BasicHttpBinding
-        Dim EndpointAddress_SERVICE_DEGISTI As EndpointAddress
+        Dim binding As BasicHttpBinding
+        Dim address As EndpointAddress
         Dim WebServis As SonucOfArrayOfYapDenRaporLabsD3WTrpqc
         Dim TextFields As String()
         Dim Kullanici As YapDenRaporKullanici
-        Dim CreateXtraReport As ReportServicesClient = Nothing
+        Dim client As ReportServicesClient = Nothing
         Dim Durum As Integer
         Dim ReportDataDuzenlenenVeri As Integer
         Dim s As YapDenRaporLabs
@@ -21,13 +21,13 @@ Partial Public NotInheritable Class BuildingReportSender
             If IsNothing(Kullanici) Then
                 Return False
             End If
-            BasicHttpBinding_SERVICE_DEGISTI = New BasicHttpBinding()
-            EndpointAddress_SERVICE_DEGISTI = New EndpointAddress(_serviceAddress)
+            binding = New BasicHttpBinding()
+            address = New EndpointAddress(_serviceAddress)
 
-            CreateXtraReport = New ReportServicesClient(BasicHttpBinding_SERVICE_DEGISTI, EndpointAddress_SERVICE_DEGISTI)
+            client = New ReportServicesClient(binding, address)
 
             WebServis = New SonucOfArrayOfYapDenRaporLabsD3WTrpqc
-            WebServis = CreateXtraReport.LaboratuvarListesi(Kullanici)
+            WebServis = client.LaboratuvarListesi(Kullanici)
 
             If (WebServis.Aciklama = "") = False And WebServis.Basarili = True Then
                 PageScraper.RunGuarded(StringTable.GetString2(763472), StringTable.GetString2(763541) & WebServis.Aciklama, Nothing, ErrorHolder.Error)
@@ -60,18 +60,18 @@ Partial Public NotInheritable Class BuildingReportSender
         Catch ex As Exception
             PageScraper.RunGuarded(StringTable.GetString2(763472), "", Nothing, ex)
         Finally
-            SiteNoteSync.CloseClient(CreateXtraReport)
+            SiteNoteSync.CloseClient(client)
         End Try
     End Function
 #Region "Müşteri"
     Private Shared Function ExportCustomers() As Boolean
         Dim Dialog As Boolean
-        Dim BasicHttpBinding_SERVICE_DEGISTI As BasicHttpBinding
-        Dim EndpointAddress_SERVICE_DEGISTI As EndpointAddress
+        Dim binding As BasicHttpBinding
+        Dim address As EndpointAddress
         Dim WebServis As SonucOfArrayOfYapDenRaporMusteriD3WTrpqc
         Dim TextFields As String()
         Dim Kullanici As YapDenRaporKullanici
-        Dim CreateXtraReport As ReportServicesClient = Nothing
+        Dim client As ReportServicesClient = Nothing
         Dim Durum As Integer
         Dim ReportDataDuzenlenenVeri As Integer
         Dim s As YapDenRaporMusteri
@@ -80,15 +80,15 @@ Partial Public NotInheritable Class BuildingReportSender
             Kullanici = New YapDenRaporKullanici
             Kullanici = BuildReportUser()
             If IsNothing(Kullanici) Then Return False
-            BasicHttpBinding_SERVICE_DEGISTI = New BasicHttpBinding()
-            BasicHttpBinding_SERVICE_DEGISTI.MaxBufferPoolSize = AccessFlags.DbConnection.YPDS7
-            BasicHttpBinding_SERVICE_DEGISTI.MaxReceivedMessageSize = AccessFlags.DbConnection.YPDS7
-            EndpointAddress_SERVICE_DEGISTI = New EndpointAddress(_serviceAddress)
+            binding = New BasicHttpBinding()
+            binding.MaxBufferPoolSize = AccessFlags.DbConnection.YPDS7
+            binding.MaxReceivedMessageSize = AccessFlags.DbConnection.YPDS7
+            address = New EndpointAddress(_serviceAddress)
 
-            CreateXtraReport = New ReportServicesClient(BasicHttpBinding_SERVICE_DEGISTI, EndpointAddress_SERVICE_DEGISTI)
+            client = New ReportServicesClient(binding, address)
 
             WebServis = New SonucOfArrayOfYapDenRaporMusteriD3WTrpqc
-            WebServis = CreateXtraReport.MusteriListesi(Kullanici)
+            WebServis = client.MusteriListesi(Kullanici)
 
             If (WebServis.Aciklama = "") = False And WebServis.Basarili = True Then
                 PageScraper.RunGuarded(StringTable.GetString2(763880), StringTable.GetString2(763541) & WebServis.Aciklama, Nothing, ErrorHolder.Error)
@@ -119,7 +119,7 @@ Partial Public NotInheritable Class BuildingReportSender
         Catch ex As Exception
             PageScraper.RunGuarded(StringTable.GetString2(763880), "", Nothing, ex)
         Finally
-            SiteNoteSync.CloseClient(CreateXtraReport)
+            SiteNoteSync.CloseClient(client)
         End Try
 
     End Function

@@ -23,7 +23,7 @@ Imports SelroTor.Servis_brirador
 
 Partial Public NotInheritable Class BuildingReportSender
 
-    Private Shared Function Submit() As Boolean
+    Private Shared Function SendSteelReport() As Boolean
 
         Try
 
@@ -37,17 +37,17 @@ Partial Public NotInheritable Class BuildingReportSender
             ' not sent.
             If IsNothing(kullanici) = True Then Return Nothing
 
-            Dim myBinding1 As New System.ServiceModel.BasicHttpBinding()
+            Dim binding As New System.ServiceModel.BasicHttpBinding()
             ' The 90-minute send and receive timeouts and maximum sizes keep a long steel list
             ' from being cut off by the binding defaults.
-            myBinding1.ReceiveTimeout = New TimeSpan(1, 30, 0)
-            myBinding1.MaxBufferSize = Int32.MaxValue
-            myBinding1.MaxBufferPoolSize = Int32.MaxValue
-            myBinding1.MaxReceivedMessageSize = Int32.MaxValue
-            myBinding1.SendTimeout = New TimeSpan(1, 30, 0)
+            binding.ReceiveTimeout = New TimeSpan(1, 30, 0)
+            binding.MaxBufferSize = Int32.MaxValue
+            binding.MaxBufferPoolSize = Int32.MaxValue
+            binding.MaxReceivedMessageSize = Int32.MaxValue
+            binding.SendTimeout = New TimeSpan(1, 30, 0)
 
-            Dim endpoint1 As System.ServiceModel.EndpointAddress = New System.ServiceModel.EndpointAddress(_serviceAddress)
-            Dim istemciCelik As ReportServicesClient = New ReportServicesClient(myBinding1, endpoint1)
+            Dim endpoint As System.ServiceModel.EndpointAddress = New System.ServiceModel.EndpointAddress(_serviceAddress)
+            Dim istemciCelik As ReportServicesClient = New ReportServicesClient(binding, endpoint)
 
             Dim _celikSonuc As New SonucOfArrayOfYapDenRaporCelikD3WTrpqc
             Try

@@ -7,10 +7,10 @@ Partial Public NotInheritable Class BuildingReportSender
     Private Shared Function SendCoreSampleReport() As Boolean
         Dim hataVar As Boolean
         Dim sonuc As Boolean
-        Dim m1 As BasicHttpBinding
-        Dim w As EndpointAddress
+        Dim binding As BasicHttpBinding
+        Dim address As EndpointAddress
         Dim cevap As SonucOfArrayOfYapDenRaporKarotD3WTrpqc
-        Dim yol As ReportServicesClient = Nothing
+        Dim client As ReportServicesClient = Nothing
         Dim kul As YapDenRaporKullanici
         Dim tamsayi As Integer
         Dim karot As YapDenRaporKarot
@@ -22,13 +22,13 @@ Partial Public NotInheritable Class BuildingReportSender
             kul = New YapDenRaporKullanici
             kul = BuildReportUser()
             If kul Is Nothing Then Return EmbeddedData.ReadInt32(194928) <> 0
-            m1 = servisAyar()
-            m1.MaxReceivedMessageSize = EmbeddedData.ReadInt32(194932)
-            m1.MaxBufferSize = EmbeddedData.ReadInt32(194936)
-            w = New EndpointAddress(_serviceAddress)
-            yol = New ReportServicesClient(m1, w)
+            binding = servisAyar()
+            binding.MaxReceivedMessageSize = EmbeddedData.ReadInt32(194932)
+            binding.MaxBufferSize = EmbeddedData.ReadInt32(194936)
+            address = New EndpointAddress(_serviceAddress)
+            client = New ReportServicesClient(binding, address)
             cevap = New SonucOfArrayOfYapDenRaporKarotD3WTrpqc
-            cevap = yol.KarotListesi(kul)
+            cevap = client.KarotListesi(kul)
             If (cevap.Aciklama = "") = CBool(EmbeddedData.ReadInt32(194948)) And cevap.Basarili = CBool(EmbeddedData.ReadInt32(194952)) Then
                 PageScraper.RunGuarded(StringTable.GetString(766883), StringTable.GetString(763541) & cevap.Aciklama, Nothing, ErrorHolder.Error)
                 MsgBox(StringTable.GetString(501382) & cevap.Aciklama, CType(EmbeddedData.ReadInt32(194956), MsgBoxStyle), SessionSettings.Value)
@@ -69,7 +69,7 @@ Partial Public NotInheritable Class BuildingReportSender
         Catch ex As Exception
             PageScraper.RunGuarded(StringTable.GetString(766883), "", Nothing, ex)
         Finally
-            SiteNoteSync.CloseClient(yol)
+            SiteNoteSync.CloseClient(client)
         End Try
         Return sonuc
     End Function

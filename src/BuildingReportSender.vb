@@ -22,12 +22,10 @@ Partial Public NotInheritable Class BuildingReportSender
                 ExportContext.AuthCredentials.UserSettings.Password = ResourceStrings2.GetString2(762575)
             Else
                 Return EmbeddedData.ReadInt32(193068) <> 0
-                Exit Function
             End If
 
             If If(TryLogin(), 1, 0) = EmbeddedData.ReadInt32(193072) Then
                 Return EmbeddedData.ReadInt32(193076) <> 0
-                Exit Function
             End If
 
             JuniperHolder.ShowWaitForm(e, ColumnTypeCatalog.FromHandle(UsedTypeFourHandles.TypeHandleOfUsedTypeFour()), EmbeddedData.ReadInt32(193080) <> 0, EmbeddedData.ReadInt32(193084) <> 0, EmbeddedData.ReadInt32(193088) <> 0)
@@ -84,7 +82,7 @@ Partial Public NotInheritable Class BuildingReportSender
             IslemTarih = ThistleHolder.GetNow()
 
 
-            If Submit() Then ExportContext.AuthCredentials.UserSettings.LastSteelTime = IslemTarih
+            If SendSteelReport() Then ExportContext.AuthCredentials.UserSettings.LastSteelTime = IslemTarih
 
             InstanceHolder912.SetDescription(Sorrel.GetDefault(), ResourceStrings2.GetString2(762969))
 
@@ -144,21 +142,20 @@ Partial Public NotInheritable Class BuildingReportSender
             ' contacting the service.
             If QuartzHolder.IsMissing(uye) Then
                 Return EmbeddedData.ReadInt32(193160) <> 0
-                Exit Function
             End If
 
 
-            Dim radyodinamik As BasicHttpBinding
+            Dim binding As BasicHttpBinding
             Dim gidilecekadres As EndpointAddress
             Dim istemci As ReportServicesClient
             Dim sonuc As Servis_brirador.Sonuc
 
             ' The binding and endpoint are built on every call from _serviceAddress.
-            radyodinamik = PathHost.CreateBinding()
+            binding = PathHost.CreateBinding()
 
             gidilecekadres = EndpointAddressFactory.Create(_serviceAddress)
 
-            istemci = New ReportServicesClient(radyodinamik, gidilecekadres)
+            istemci = New ReportServicesClient(binding, gidilecekadres)
 
 
             Try
@@ -196,7 +193,6 @@ Partial Public NotInheritable Class BuildingReportSender
             ' set on it.
             If SharedHolder048.Compare(ExportContext.AuthCredentials.UserSettings.UserName, "", EmbeddedData.ReadInt32(193184) <> 0) = EmbeddedData.ReadInt32(193188) Or SharedHolder048.Compare(ExportContext.AuthCredentials.UserSettings.Password, "", EmbeddedData.ReadInt32(193192) <> 0) = EmbeddedData.ReadInt32(193196) Then
                 Return ReportUserHolder.ReportUser
-                Exit Function
             End If
 
 
