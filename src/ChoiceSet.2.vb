@@ -22,7 +22,7 @@ Partial Public NotInheritable Class ChoiceSet
             ' returns at once and none of the update blocks below run.
             If If(CheckSchema(EmbeddedData.ReadInt32(151772) <> 0), 1, 0) = EmbeddedData.ReadInt32(151776) Then
                 Return EmbeddedData.ReadInt32(151780) <> 0
-            ElseIf _processedRows < EmbeddedData.ReadInt32(151784) Then
+            ElseIf _storedLevel < EmbeddedData.ReadInt32(151784) Then
                 ' The results of these actions are not tested. Only an exception thrown from one
                 ' of them stops the block, by passing control to the handler below.
                 ChoiceSet.ExecuteAction(CType(EmbeddedData.ReadInt32(151788), ActionKind),
@@ -115,9 +115,9 @@ Partial Public NotInheritable Class ChoiceSet
                 End If
             End If
             ' This is a separate If and not part of the chain above, so the blocks add up. When
-            ' _processedRows is below every threshold, the earlier block runs, then this one, then
+            ' _storedLevel is below every threshold, the earlier block runs, then this one, then
             ' the next, in that order.
-            If _processedRows < EmbeddedData.ReadInt32(152036) Then
+            If _storedLevel < EmbeddedData.ReadInt32(152036) Then
                 i = AppStartup.ExecuteCommand(ResourceStrings2.GetString2(533776), CType(EmbeddedData.ReadInt32(152040), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(152044), "", Nothing, "", DefaultOptions.Value)
                 i = AppStartup.ExecuteCommand(ResourceStrings2.GetString2(534048), CType(EmbeddedData.ReadInt32(152048), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(152052), "", Nothing, "", DefaultOptions.Value)
                 ' Only the second command's result is tested, because the first value of i is
@@ -126,7 +126,7 @@ Partial Public NotInheritable Class ChoiceSet
                     Return EmbeddedData.ReadInt32(152060) <> 0
                 End If
             End If
-            If _processedRows < EmbeddedData.ReadInt32(152064) Then
+            If _storedLevel < EmbeddedData.ReadInt32(152064) Then
                 i = AppStartup.ExecuteCommand(ResourceStrings2.GetString2(534109), CType(EmbeddedData.ReadInt32(152068), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(152072), "", Nothing, "", DefaultOptions.Value)
                 ' Each command here is tested on its own. If the first result falls below its
                 ' threshold, the method returns and the second command never runs.

@@ -9,26 +9,26 @@ Imports DevExpress.Utils
 Partial Public NotInheritable Class ChoiceSet
 
     ''' <summary>
-    ''' Compares the requested period e with o and with counts read from the database, and returns
-    ''' whether processing may continue. Every exception is caught here, so callers get a Boolean
+    ''' Compares the stored level fromLevel with the target toLevel and with counts read from the
+    ''' database, and returns whether processing may continue. Every exception is caught here, so callers get a Boolean
     ''' and never an exception.
     ''' </summary>
-    Private Shared Function CheckRangeWithDialog(ByVal e As Integer, ByVal o As Integer) As Boolean
+    Private Shared Function CheckRangeWithDialog(ByVal fromLevel As Integer, ByVal toLevel As Integer) As Boolean
         Try
 
             Dim recordCount As Integer = AppStartup.ExecuteCommand(StringTable.GetString(534245), CType(EmbeddedData.ReadInt32(152112), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(152116), "", Nothing, "", DefaultOptions.Value)
-            ' This count query runs only when e is below the stored limit. A count below the limit
-            ' ends the check before any action runs.
-            If e < EmbeddedData.ReadInt32(152120) Then
+            ' This count query runs only when fromLevel is below the stored limit. A count below the
+            ' limit ends the check before any action runs.
+            If fromLevel < EmbeddedData.ReadInt32(152120) Then
                 recordCount = AppStartup.ExecuteCommand(StringTable.GetString(534401), CType(EmbeddedData.ReadInt32(152124), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(152128), "", Nothing, "", DefaultOptions.Value)
                 If recordCount < EmbeddedData.ReadInt32(152132) Then
                     Return EmbeddedData.ReadInt32(152136) <> 0
                 End If
             End If
 
-            ' The actions run only when e comes before o. When e equals or follows o, they are all
-            ' skipped.
-            If e < o Then
+            ' The actions run only when fromLevel comes before toLevel. When fromLevel equals or follows
+            ' toLevel, they are all skipped.
+            If fromLevel < toLevel Then
                 recordCount = AppStartup.ExecuteCommand(StringTable.GetString(535225), CType(EmbeddedData.ReadInt32(152140), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(152144), "", Nothing, "", DefaultOptions.Value)
                 ' Each count gate returns early, so no action runs unless both counts reach their
                 ' limits.
@@ -36,9 +36,9 @@ Partial Public NotInheritable Class ChoiceSet
                     Return EmbeddedData.ReadInt32(152152) <> 0
                 End If
 
-                ' The value of o is appended to the end of the command text, so this count depends
-                ' on the requested period.
-                recordCount = AppStartup.ExecuteCommand(StringTable.GetString(535346) & o, CType(EmbeddedData.ReadInt32(152156), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(152160), "", Nothing, "", DefaultOptions.Value)
+                ' The value of toLevel is appended to the end of the command text, so this count
+                ' depends on the target level.
+                recordCount = AppStartup.ExecuteCommand(StringTable.GetString(535346) & toLevel, CType(EmbeddedData.ReadInt32(152156), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(152160), "", Nothing, "", DefaultOptions.Value)
                 If recordCount < EmbeddedData.ReadInt32(152164) Then
                     Return EmbeddedData.ReadInt32(152168) <> 0
                 End If

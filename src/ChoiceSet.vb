@@ -5,26 +5,26 @@ Partial Public NotInheritable Class ChoiceSet
     ''' Shared, so both levels stay set after the call returns and are seen by every caller of
     ''' this class.
     ''' </summary>
-    Private Shared _processedRows As Integer
-    Private Shared _totalRows As Integer
+    Private Shared _storedLevel As Integer
+    Private Shared _targetLevel As Integer
 
     ''' <summary>
     ''' Connects, reads the stored database level and upgrades it when it is behind the target
-    ''' in _totalRows. When the mode check matches and q is True, only RunSiteChecks runs and
-    ''' nothing else is touched. Any exception shows a message and returns a fixed result rather
+    ''' in _targetLevel. When the mode check matches and withChecks is True, only RunSiteChecks runs
+    ''' and nothing else is touched. Any exception shows a message and returns a fixed result rather
     ''' than propagating.
     ''' </summary>
-    Public Shared Function LoadAndValidateRecords(e As XtraForm, Optional o As CommandKind.ImportMode = CommandKind.ImportMode.Normal, Optional q As Boolean = True) As Boolean
-        Dim u As System.Data.DataTable
-        Dim v As Int32
-        Dim w As Boolean
+    Public Shared Function LoadAndValidateRecords(ownerForm As XtraForm, Optional mode As CommandKind.ImportMode = CommandKind.ImportMode.Normal, Optional withChecks As Boolean = True) As Boolean
+        Dim levelTable As System.Data.DataTable
+        Dim affected As Int32
+        Dim updated As Boolean
         Dim waitShown As Boolean
         Try
-            v = EmbeddedData.ReadInt32(151580)
-            _totalRows = EmbeddedData.ReadInt32(151584)
+            affected = EmbeddedData.ReadInt32(151580)
+            _targetLevel = EmbeddedData.ReadInt32(151584)
             ' The operator is And, not AndAlso, so both sides are evaluated. With only a
             ' parameter on the right, that makes no difference here.
-            If o = EmbeddedData.ReadInt32(151588) And q Then
+            If mode = EmbeddedData.ReadInt32(151588) And withChecks Then
                 Return RunSiteChecks()
             End If
             If If(CommandKind.AreEqual(InstanceHolder128.Resolve(CType(EmbeddedData.ReadInt32(151592), CommandKind.DbConnection)), ExportContext.DefaultConnection), 1, 0) = EmbeddedData.ReadInt32(151596) Then
@@ -41,43 +41,43 @@ Partial Public NotInheritable Class ChoiceSet
             ' The row count of this query decides the path. The expected count reads the
             ' stored level. More rows ends the session. Any other count runs a command and
             ' starts from a fixed level.
-            u = AppStartup.QueryTable(ResourceStrings2.GetString2(532659), CType(EmbeddedData.ReadInt32(151660), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(151664))
-            If PhotoHolder117.GetCount(SharedInstanceHolder062.GetRows(u)) = EmbeddedData.ReadInt32(151668) Then
-                _processedRows = InstanceHolder70.Convert2(PrintSettings.GetField(ColumnAccessor.GetItem(SharedInstanceHolder062.GetRows(u), EmbeddedData.ReadInt32(151672)), EmbeddedData.ReadInt32(151676)))
-            ElseIf PhotoHolder117.GetCount(SharedInstanceHolder062.GetRows(u)) > EmbeddedData.ReadInt32(151680) Then
+            levelTable = AppStartup.QueryTable(ResourceStrings2.GetString2(532659), CType(EmbeddedData.ReadInt32(151660), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(151664))
+            If PhotoHolder117.GetCount(SharedInstanceHolder062.GetRows(levelTable)) = EmbeddedData.ReadInt32(151668) Then
+                _storedLevel = InstanceHolder70.Convert2(PrintSettings.GetField(ColumnAccessor.GetItem(SharedInstanceHolder062.GetRows(levelTable), EmbeddedData.ReadInt32(151672)), EmbeddedData.ReadInt32(151676)))
+            ElseIf PhotoHolder117.GetCount(SharedInstanceHolder062.GetRows(levelTable)) > EmbeddedData.ReadInt32(151680) Then
                 MessageBoxHelper.ShowMessage(ResourceStrings2.GetString2(532760), CType(EmbeddedData.ReadInt32(151684), MsgBoxStyle), SessionSettings.Value)
                 DialogHost.EndSession()
             Else
-                v = AppStartup.ExecuteCommand(ResourceStrings2.GetString2(532847), CType(EmbeddedData.ReadInt32(151688), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(151692), "", Nothing, "", DefaultOptions.Values)
-                _processedRows = EmbeddedData.ReadInt32(151696)
+                affected = AppStartup.ExecuteCommand(ResourceStrings2.GetString2(532847), CType(EmbeddedData.ReadInt32(151688), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(151692), "", Nothing, "", DefaultOptions.Values)
+                _storedLevel = EmbeddedData.ReadInt32(151696)
             End If
             ' The upgrade and its checks run only while the stored level is below the target
             ' read at the start.
-            If _processedRows < _totalRows Then
-                JuniperHolder.ShowWait(e, ColumnTypeCatalog.FromHandle(UsedTypeFourHandles.TypeHandleOfUsedTypeFour()), EmbeddedData.ReadInt32(151700) <> 0, EmbeddedData.ReadInt32(151704) <> 0, EmbeddedData.ReadInt32(151708) <> 0)
+            If _storedLevel < _targetLevel Then
+                JuniperHolder.ShowWait(ownerForm, ColumnTypeCatalog.FromHandle(UsedTypeFourHandles.TypeHandleOfUsedTypeFour()), EmbeddedData.ReadInt32(151700) <> 0, EmbeddedData.ReadInt32(151704) <> 0, EmbeddedData.ReadInt32(151708) <> 0)
                 waitShown = True
                 ' The same resource 532930 is prepared here and run again after the update, so
                 ' the two calls must stay on either side of RunUpdate.
                 ProtectedInstanceHolder050.Prepare(Sorrel.GetConnection(), ResourceStrings2.GetString2(532930))
                 InstanceHolder912.Run(Sorrel.GetConnection(), ResourceStrings2.GetString2(532985))
-                w = DataAccess2.RunUpdate(CType(EmbeddedData.ReadInt32(151712), CommandKind.ImportMode), NickelHolder.Join(ResourceStrings2.GetString2(533038), InstanceHolder02.Format(_processedRows)), "", EmbeddedData.ReadInt32(151716) <> 0, EmbeddedData.ReadInt32(151720), SharedHolder432.Join(ResourceStrings2.GetString2(533075), InstanceHolder02.Format(_processedRows), ResourceStrings2.GetString2(533126), InstanceHolder02.Format(_totalRows)), UpdateContext.Settings.Current)
-                If If(w, 1, 0) = EmbeddedData.ReadInt32(151724) Then
+                updated = DataAccess2.RunUpdate(CType(EmbeddedData.ReadInt32(151712), CommandKind.ImportMode), NickelHolder.Join(ResourceStrings2.GetString2(533038), InstanceHolder02.Format(_storedLevel)), "", EmbeddedData.ReadInt32(151716) <> 0, EmbeddedData.ReadInt32(151720), SharedHolder432.Join(ResourceStrings2.GetString2(533075), InstanceHolder02.Format(_storedLevel), ResourceStrings2.GetString2(533126), InstanceHolder02.Format(_targetLevel)), UpdateContext.Settings.Current)
+                If If(updated, 1, 0) = EmbeddedData.ReadInt32(151724) Then
                     MessageBoxHelper.ShowMessage(ResourceStrings2.GetString2(533131), CType(EmbeddedData.ReadInt32(151728), MsgBoxStyle), SessionSettings.Value)
                     DialogHost.EndSession()
                 End If
                 InstanceHolder912.Run(Sorrel.GetConnection(), ResourceStrings2.GetString2(532930))
-                ' _processedRows is not refreshed after the update, so these checks still
+                ' _storedLevel is not refreshed after the update, so these checks still
                 ' receive the pre-upgrade level.
-                If If(RunStartupChecks(_processedRows), 1, 0) = EmbeddedData.ReadInt32(151732) Then
+                If If(RunStartupChecks(_storedLevel), 1, 0) = EmbeddedData.ReadInt32(151732) Then
                     MessageBoxHelper.ShowMessage(ResourceStrings2.GetString2(533329), CType(EmbeddedData.ReadInt32(151736), MsgBoxStyle), SessionSettings.Value)
                     DialogHost.EndSession()
                 End If
-                If If(CheckRangeWithDialog(_processedRows, _totalRows), 1, 0) = EmbeddedData.ReadInt32(151740) Then
+                If If(CheckRangeWithDialog(_storedLevel, _targetLevel), 1, 0) = EmbeddedData.ReadInt32(151740) Then
                     MessageBoxHelper.ShowMessage(ResourceStrings2.GetString2(533392), CType(EmbeddedData.ReadInt32(151744), MsgBoxStyle), SessionSettings.Value)
                     DialogHost.EndSession()
                 End If
-                ' q also gates these final checks, as it does the early RunSiteChecks path.
-                If q Then
+                ' withChecks also gates these final checks, as it does the early RunSiteChecks path.
+                If withChecks Then
                     If If(RunChecks(), 1, 0) = EmbeddedData.ReadInt32(151748) Then
                         MessageBoxHelper.ShowMessage(ResourceStrings2.GetString2(533465), CType(EmbeddedData.ReadInt32(151752), MsgBoxStyle), SessionSettings.Value)
                         DialogHost.EndSession()
