@@ -10,11 +10,11 @@ Partial Public NotInheritable Class SettingsForm
     Inherits DevExpress.XtraEditors.XtraForm
 
     ''' <summary>
-    ''' Applies every setting key listed in e. A key gets the value stored in the settings table
-    ''' when enough rows match, otherwise a built-in default from the Select Case. Unknown keys may
-    ''' show a warning. Any exception is logged with the method's state and rethrown.
+    ''' Applies every setting key listed in keyList. A key gets the value stored in the settings
+    ''' table when enough rows match, otherwise a built-in default from the Select Case. Unknown
+    ''' keys may show a warning. Any exception is logged with the method's state and rethrown.
     ''' </summary>
-    Private Sub LoadSettings(ByVal e As String)
+    Private Sub LoadSettings(ByVal keyList As String)
         ' Every local starts as Nothing so the Catch can hand all of them to the logger whichever
         ' step failed. Locals for steps that were never reached are logged as Nothing.
         Dim ar As String() = Nothing
@@ -123,7 +123,7 @@ Partial Public NotInheritable Class SettingsForm
 
             ' If SplitKeys returns Nothing, no key is applied, but the addParametre calls above
             ' have already run on dt.
-            ar = SettingTools.SplitKeys(e)
+            ar = SettingTools.SplitKeys(keyList)
             If Not IsNothing(ar) Then
                 ' dos, drF and dr are reused for every key. After an exception, the logged values
                 ' belong to the key that was being processed when it happened.
@@ -482,7 +482,7 @@ Partial Public NotInheritable Class SettingsForm
             End If
 
         Catch ex As Exception
-            ErrorLogger.ErrorLog(ex, Me, e, ar, dt, dos, drF, dr, addParametrecustomAlt)
+            ErrorLogger.ErrorLog(ex, Me, keyList, ar, dt, dos, drF, dr, addParametrecustomAlt)
             ' Throw with no argument rethrows ex with its original stack trace, so the caller
             ' still sees the failure after it has been logged.
             Throw
