@@ -6,7 +6,7 @@ Partial Public NotInheritable Class DataEntryForm
     ''' write its dates back when allowed and show its photos. Other ids start a new record with two
     ''' default rows. Both paths end by filling PropertyGrid.
     ''' </summary>
-    Private Sub HandleExportClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub LoadRecord(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim recordTable As DataTable
         Dim rowIndex As Integer
         Dim secondUpdateCount As Integer

@@ -1,7 +1,7 @@
 Partial Public NotInheritable Class DataEntryForm
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private Sub OnPrintImageClick(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub OnPhotoSliderClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim picker As PhotoPickerForm = Nothing
         Dim photo As Image = Nothing
         Dim item As Object = Nothing
@@ -54,12 +54,12 @@ Partial Public NotInheritable Class DataEntryForm
         Catch ex As System.Exception
             ' picker, photo and item are still Nothing if the failure came before they were
             ' assigned.
-            ExceptionReporter.ReportGridError(ex, Me, e, o, picker, photo, item, lastError)
+            ExceptionReporter.ReportGridError(ex, Me, sender, e, picker, photo, item, lastError)
             Throw
         End Try
     End Sub
 
-    Private Sub OnExportScheduleClick(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub UpdateSchedule(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim table As System.Data.DataTable = Nothing
         Dim startRow As Integer = 0, rowIndex As Integer = 0
         Try
@@ -104,12 +104,12 @@ Partial Public NotInheritable Class DataEntryForm
                 End If
             End If
         Catch ex As System.Exception
-            ExceptionReporter.ReportExportError(ex, Me, e, o, table, startRow, rowIndex)
+            ExceptionReporter.ReportExportError(ex, Me, sender, e, table, startRow, rowIndex)
             Throw
         End Try
     End Sub
 
-    Private Sub OnCalculateBracketClick(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub CalculateBracket(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim bracket As Integer = 0
         Try
             Dim amount As Integer
@@ -158,23 +158,23 @@ Partial Public NotInheritable Class DataEntryForm
             End If
         Catch ex As System.Exception
             ' bracket is zero when the failure came before any branch assigned it.
-            ExceptionReporter.HandleItemClickError(ex, Me, e, o, bracket)
+            ExceptionReporter.HandleItemClickError(ex, Me, sender, e, bracket)
             Throw
         End Try
     End Sub
 
-    Private Sub OnFormLoad(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub OnFormLoad(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Try
         Catch ex As System.Exception
-            ExceptionReporter.LogClosingException(ex, Me, e, o)
+            ExceptionReporter.LogClosingException(ex, Me, sender, e)
             Throw
         End Try
     End Sub
 
-    Private Sub OnFormClosing(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub OnFormClosing(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Try
         Catch ex As System.Exception
-            ExceptionReporter.LogClosingException(ex, Me, e, o)
+            ExceptionReporter.LogClosingException(ex, Me, sender, e)
             Throw
         End Try
     End Sub

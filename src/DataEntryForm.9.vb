@@ -4,14 +4,14 @@ Imports DevExpress.XtraEditors.Repository
 Partial NotInheritable Class DataEntryForm
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private Sub HandleValidateEditor(ByVal e As System.Object, ByVal o As DevExpress.XtraEditors.Controls.BaseContainerValidateEditorEventArgs)
+    Private Sub HandleValidateEditor(ByVal sender As System.Object, ByVal e As DevExpress.XtraEditors.Controls.BaseContainerValidateEditorEventArgs)
         Try
-            Dim _GridView As DevExpress.XtraVerticalGrid.VGridControl = TryCast(e, DevExpress.XtraVerticalGrid.VGridControl)
+            Dim _GridView As DevExpress.XtraVerticalGrid.VGridControl = TryCast(sender, DevExpress.XtraVerticalGrid.VGridControl)
             Dim _Row As DevExpress.XtraVerticalGrid.Rows.EditorRow = TryCast(_GridView.FocusedRow, DevExpress.XtraVerticalGrid.Rows.EditorRow)
             Dim _Malzeme As String
 
-            If Replace(CStr(o.Value), ResourceStrings2.GetString2(35428), "") <> "" Then
-                _Malzeme = ResourceStrings2.GetString2(35428) & Replace(CStr(o.Value), ResourceStrings2.GetString2(35428), "") & ResourceStrings2.GetString2(35428)
+            If Replace(CStr(e.Value), ResourceStrings2.GetString2(35428), "") <> "" Then
+                _Malzeme = ResourceStrings2.GetString2(35428) & Replace(CStr(e.Value), ResourceStrings2.GetString2(35428), "") & ResourceStrings2.GetString2(35428)
             Else
                 _Malzeme = ResourceStrings2.GetString2(336719)
             End If
@@ -40,7 +40,7 @@ Partial NotInheritable Class DataEntryForm
     End Sub
 
 
-    Private Sub HandleShowSettingsDialog(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub HandleShowSettingsDialog(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim _SettingsDialog As New SettingsDialog
 
         _SettingsDialog.ListControl.Text = ResourceStrings2.GetString2(377576)
@@ -49,7 +49,7 @@ Partial NotInheritable Class DataEntryForm
         Dim _Result As System.Windows.Forms.DialogResult = _SettingsDialog.ShowDialog()
         _SettingsDialog.Dispose()
     End Sub
-    Private Sub HandleShowSimpleDialog(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub HandleShowSimpleDialog(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim _SettingsDialog As New SettingsDialog
 
         _SettingsDialog.ListControl.Text = ResourceStrings2.GetString2(377621)
@@ -59,11 +59,11 @@ Partial NotInheritable Class DataEntryForm
         _SettingsDialog.Dispose()
     End Sub
 
-    Private Sub HandleRefreshRequested(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub HandleRefreshRequested(ByVal sender As System.Object, ByVal e As System.EventArgs)
         LoadRecords()
     End Sub
 
-    Private Sub HandleFocusedRowChanged(ByVal e As System.Object, ByVal o As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs)
+    Private Sub HandleFocusedRowChanged(ByVal sender As System.Object, ByVal e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs)
         LoadRecords()
     End Sub
 End Class

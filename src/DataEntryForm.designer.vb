@@ -177,16 +177,16 @@ Partial Class DataEntryForm
         Me.columnControl = PropertyGrid
         Me.SettingsView = DetailGridView
         Me._structureGridView = DetailGridView
-        AddHandler Load, AddressOf HandleExportClick
+        AddHandler Load, AddressOf LoadRecord
         AddHandler Load, AddressOf OnFormLoad
         AddHandler FormClosing, AddressOf OnFormClosing
         AddHandler PhotoInfoControl.Click, AddressOf OnPhotoBrowseClick
-        AddHandler PhotoSlider.Click, AddressOf OnPrintImageClick
+        AddHandler PhotoSlider.Click, AddressOf OnPhotoSliderClick
         AddHandler EntryGridView.ValidateRow, AddressOf OnRowValidating
         AddHandler CategoryComboEdit.ButtonPressed, AddressOf OnRowButtonPressed
         AddHandler DocumentGridView.DoubleClick, AddressOf OnEditClick
-        AddHandler DocumentDateEdit.EditValueChanged, AddressOf OnExportScheduleClick
-        AddHandler AmountTextEdit.EditValueChanged, AddressOf OnCalculateBracketClick
+        AddHandler DocumentDateEdit.EditValueChanged, AddressOf UpdateSchedule
+        AddHandler AmountTextEdit.EditValueChanged, AddressOf CalculateBracket
         AddHandler PropertyGrid.ValidatingEditor, AddressOf HandleValidateEditor
         AddHandler TextField1.ButtonClick, AddressOf HandleShowSettingsDialog
         AddHandler NumericEdit1.ButtonClick, AddressOf HandleShowSimpleDialog
