@@ -3,24 +3,24 @@ Partial Public NotInheritable Class DataEntryForm2
 
 #Region "Öğeler"
 
-    Private Sub HandleExportClick(gnd As Object, e As EventArgs)
-        Dim itm As Integer
-        Dim FinalAktrmDzyzy As String()
+    Private Sub HandleExportClick(sender As Object, e As EventArgs)
+        Dim result As Integer
+        Dim commands As String()
         Try
 
-            FinalAktrmDzyzy = StringArrayFactory.CreateArray(EmbeddedData.ReadInt32(76124))
-            Dim msjbent As Boolean = MessageBoxHelper.ShowMessage(StringTable.GetString2(362174), CType(EmbeddedData.ReadInt32(76128), MsgBoxStyle), SessionSettings.Value) = EmbeddedData.ReadInt32(76132)
-            If Not msjbent Then
-                FinalAktrmDzyzy(EmbeddedData.ReadInt32(76136)) = NickelHolder.Join(StringTable.GetString2(362237), InstanceHolder02.ToText(_recordId))
-                FinalAktrmDzyzy(EmbeddedData.ReadInt32(76140)) = NickelHolder.Join(StringTable.GetString2(362322), InstanceHolder02.ToText(_recordId))
+            commands = StringArrayFactory.CreateArray(EmbeddedData.ReadInt32(76124))
+            Dim condition As Boolean = MessageBoxHelper.ShowMessage(StringTable.GetString2(362174), CType(EmbeddedData.ReadInt32(76128), MsgBoxStyle), SessionSettings.Value) = EmbeddedData.ReadInt32(76132)
+            If Not condition Then
+                commands(EmbeddedData.ReadInt32(76136)) = NickelHolder.Join(StringTable.GetString2(362237), InstanceHolder02.ToText(_recordId))
+                commands(EmbeddedData.ReadInt32(76140)) = NickelHolder.Join(StringTable.GetString2(362322), InstanceHolder02.ToText(_recordId))
 
-                msjbent = _mode > EmbeddedData.ReadInt32(76144) And SharedHolder048.Compare(_filterText, StringTable.GetString2(131805), EmbeddedData.ReadInt32(76148) <> 0) = EmbeddedData.ReadInt32(76152)
-                If msjbent Then FinalAktrmDzyzy(EmbeddedData.ReadInt32(76156)) = NickelHolder.Join(StringTable.GetString2(362397), InstanceHolder02.ToText(_mode))
+                condition = _mode > EmbeddedData.ReadInt32(76144) And SharedHolder048.Compare(_filterText, StringTable.GetString2(131805), EmbeddedData.ReadInt32(76148) <> 0) = EmbeddedData.ReadInt32(76152)
+                If condition Then commands(EmbeddedData.ReadInt32(76156)) = NickelHolder.Join(StringTable.GetString2(362397), InstanceHolder02.ToText(_mode))
 
-                itm = AppStartup.ExecuteCommand("", CType(EmbeddedData.ReadInt32(76160), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(76164), "", Nothing, StringTable.GetString2(362500), FinalAktrmDzyzy)
+                result = AppStartup.ExecuteCommand("", CType(EmbeddedData.ReadInt32(76160), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(76164), "", Nothing, StringTable.GetString2(362500), commands)
 
-                msjbent = itm < EmbeddedData.ReadInt32(76168)
-                If msjbent Then
+                condition = result < EmbeddedData.ReadInt32(76168)
+                If condition Then
                     Dim OK As Boolean = SiteNoteSync.RunStartupChecks(Me, _optionFlags, EmbeddedData.ReadInt32(76172) <> 0)
                     Dim msj As MsgBoxResult = MessageBoxHelper.ShowMessage(StringTable.GetString2(362517), CType(EmbeddedData.ReadInt32(76176), MsgBoxStyle), SessionSettings.Value)
                 Else
@@ -30,24 +30,24 @@ Partial Public NotInheritable Class DataEntryForm2
                 End If
             End If
 
-        Catch terr As Exception
-            ExceptionReporter.ReportError(terr, Me, gnd, e, itm, FinalAktrmDzyzy)
+        Catch ex As Exception
+            ExceptionReporter.ReportError(ex, Me, sender, e, result, commands)
             Throw
         End Try
     End Sub
 
 
-    Private Sub HandleCloseClick(e As Object, o As EventArgs)
+    Private Sub HandleCloseClick(sender As Object, e As EventArgs)
         Try
             SharedHolder042.CloseForm(Me)
-        Catch terr As Exception
-            ExceptionReporter.LogClosingException(terr, Me, e, o)
+        Catch ex As Exception
+            ExceptionReporter.LogClosingException(ex, Me, sender, e)
             Throw
         End Try
     End Sub
 
 
-    Private Sub HandleLoad(gnd As Object, e As EventArgs)
+    Private Sub HandleOptionChanged(sender As Object, e As EventArgs)
         Dim hata As Exception = Nothing
         Try
             Try
@@ -61,37 +61,37 @@ Partial Public NotInheritable Class DataEntryForm2
             Catch x As Exception
                 hata = x
             End Try
-        Catch terr As Exception
-            ExceptionReporter.HandleItemClickError(terr, Me, gnd, e, hata)
+        Catch ex As Exception
+            ExceptionReporter.HandleItemClickError(ex, Me, sender, e, hata)
             Throw
         End Try
 
     End Sub
 
-    Private Sub HandlePrintClick(e As Object, o As EventArgs)
+    Private Sub HandlePrintClick(sender As Object, e As EventArgs)
 
-        Dim itm As Integer
-        Dim DstrAktrm As String()
+        Dim result As Integer
+        Dim parts As String()
 
         Try
 
-            Dim msjbent As Boolean = If(SharedHolder048.Compare(TypeHolder78.GetText(ReaderHost.GetCurrent(MainView), StringTable.GetString2(35428), ""), "", EmbeddedData.ReadInt32(76196) <> 0) = EmbeddedData.ReadInt32(76200), 1, 0) = EmbeddedData.ReadInt32(76204)
-            If msjbent Then
+            Dim condition As Boolean = If(SharedHolder048.Compare(TypeHolder78.GetText(ReaderHost.GetCurrent(MainView), StringTable.GetString2(35428), ""), "", EmbeddedData.ReadInt32(76196) <> 0) = EmbeddedData.ReadInt32(76200), 1, 0) = EmbeddedData.ReadInt32(76204)
+            If condition Then
 
-                DstrAktrm = StringArrayFactory.CreateArray(EmbeddedData.ReadInt32(76208))
+                parts = StringArrayFactory.CreateArray(EmbeddedData.ReadInt32(76208))
 
-                DstrAktrm(EmbeddedData.ReadInt32(76212)) = StringTable.GetString2(362569)
-                DstrAktrm(EmbeddedData.ReadInt32(76216)) = InstanceHolder02.ToText(_recordId)
-                DstrAktrm(EmbeddedData.ReadInt32(76220)) = StringTable.GetString2(362723)
-                DstrAktrm(EmbeddedData.ReadInt32(76224)) = InstanceHolder02.ToText(ExportContext.AuthCredentials.Current.UserCode)
-                DstrAktrm(EmbeddedData.ReadInt32(76228)) = StringTable.GetString2(42852)
-                DstrAktrm(EmbeddedData.ReadInt32(76232)) = CStr(TypeHolder78.GetText(ReaderHost.GetCurrent(MainView), StringTable.GetString2(35428), "")).Replace("'", "''")
-                DstrAktrm(EmbeddedData.ReadInt32(76236)) = StringTable.GetString2(18070)
+                parts(EmbeddedData.ReadInt32(76212)) = StringTable.GetString2(362569)
+                parts(EmbeddedData.ReadInt32(76216)) = InstanceHolder02.ToText(_recordId)
+                parts(EmbeddedData.ReadInt32(76220)) = StringTable.GetString2(362723)
+                parts(EmbeddedData.ReadInt32(76224)) = InstanceHolder02.ToText(ExportContext.AuthCredentials.Current.UserCode)
+                parts(EmbeddedData.ReadInt32(76228)) = StringTable.GetString2(42852)
+                parts(EmbeddedData.ReadInt32(76232)) = CStr(TypeHolder78.GetText(ReaderHost.GetCurrent(MainView), StringTable.GetString2(35428), "")).Replace("'", "''")
+                parts(EmbeddedData.ReadInt32(76236)) = StringTable.GetString2(18070)
 
-                itm = AppStartup.ExecuteCommand(Cobalt.Combine(DstrAktrm), CType(EmbeddedData.ReadInt32(76240), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(76244), "", Nothing, "", DefaultOptions.Value)
+                result = AppStartup.ExecuteCommand(Cobalt.Combine(parts), CType(EmbeddedData.ReadInt32(76240), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(76244), "", Nothing, "", DefaultOptions.Value)
 
-                msjbent = itm < EmbeddedData.ReadInt32(76248)
-                If msjbent Then
+                condition = result < EmbeddedData.ReadInt32(76248)
+                If condition Then
                     Dim msj As MsgBoxResult = MessageBoxHelper.ShowMessage(StringTable.GetString2(362746), CType(EmbeddedData.ReadInt32(76252), MsgBoxStyle), SessionSettings.Value)
                 Else
                     LoadDataTable()
@@ -100,8 +100,8 @@ Partial Public NotInheritable Class DataEntryForm2
 
             End If
 
-        Catch terr As Exception
-            ExceptionReporter.HandleItemClickError(terr, Me, e, o, itm)
+        Catch ex As Exception
+            ExceptionReporter.HandleItemClickError(ex, Me, sender, e, result)
             Throw
         End Try
 
@@ -113,8 +113,8 @@ Partial Public NotInheritable Class DataEntryForm2
         Try
             dataTable = AppStartup.QueryTable(TextFormatter.Format(StringTable.GetString2(362785), InstanceHolder02.ToText(_recordId), StringTable.GetString2(363107)), CType(EmbeddedData.ReadInt32(76256), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(76260))
             InstanceHolder013.Bind(MainGrid, dataTable)
-        Catch terr As Exception
-            ExceptionReporter.HandleFormError(terr, Me, dataTable)
+        Catch ex As Exception
+            ExceptionReporter.HandleFormError(ex, Me, dataTable)
             Throw
         End Try
     End Sub
@@ -124,7 +124,7 @@ Partial Public NotInheritable Class DataEntryForm2
 
 #Region "Kontrol"
 
-    Private Sub HandleModeChanged(e As Object, o As EventArgs)
+    Private Sub HandleModeChanged(sender As Object, e As EventArgs)
         Try
 
             Select Case LightHost.GetIndex(ModeSelector)
@@ -137,8 +137,8 @@ Partial Public NotInheritable Class DataEntryForm2
                     SlotHolder072.SetValue(SecondEditor, BrambleHolder.GetValue(FirstEditor))
             End Select
 
-        Catch terr As Exception
-            ExceptionReporter.LogClosingException(terr, Me, e, o)
+        Catch ex As Exception
+            ExceptionReporter.LogClosingException(ex, Me, sender, e)
             Throw
         End Try
 

@@ -76,7 +76,7 @@ Partial Public NotInheritable Class DataEntryForm2
             MainView = MemoEdit2
             MainGrid = GridControl1
             AddHandler Load, AddressOf HandleFormLoad
-            AddHandler OptionsEditor.EditValueChanged, AddressOf HandleLoad
+            AddHandler OptionsEditor.EditValueChanged, AddressOf HandleOptionChanged
             AddHandler btnExport.Click, AddressOf HandleExportClick
             AddHandler _exitButton.Click, AddressOf HandleCloseClick
             AddHandler btnPrint.Click, AddressOf HandlePrintClick
