@@ -101,14 +101,14 @@ Partial Class ImageImportForm
         OpenFileDialog = XtraOpenFileDialog1
         AddHandler Load, AddressOf OnFormLoad
         AddHandler Load, AddressOf LoadRecordData
-        AddHandler TaskListEdit.ButtonPressed, AddressOf OnDateButtonPressed
+        AddHandler TaskListEdit.ButtonPressed, AddressOf OnTaskListButtonPressed
         AddHandler PhotoAddButton.Click, AddressOf OnChooseFileClick
         AddHandler SimpleButton4.Click, AddressOf OnCancelClick
-        AddHandler _deleteButton.Click, AddressOf OnSaveClick
+        AddHandler _deleteButton.Click, AddressOf OnDeleteClick
         AddHandler SimpleButton5.Click, AddressOf HandleOkClick
-        AddHandler _showTaskButton.Click, AddressOf ShowSearchDialog
+        AddHandler _showTaskButton.Click, AddressOf ShowTaskDialog
         AddHandler Kapsayici.Click, AddressOf ImportImage
-        AddHandler DateTarih.EditValueChanged, AddressOf BuildReportTable
+        AddHandler DateTarih.EditValueChanged, AddressOf UpdateBalance
         ' Every BeginInit here is paired with an EndInit near the end of the method. Property
         ' values set in between are held and applied together, so the order of the property
         ' assignments does not trigger premature validation or redraws.

@@ -22,7 +22,7 @@ Partial Public NotInheritable Class ImageImportForm
         Next
     End Sub
 
-    Private Sub OnDateButtonPressed(sender As Object, e As ButtonPressedEventArgs)
+    Private Sub OnTaskListButtonPressed(sender As Object, e As ButtonPressedEventArgs)
         Dim PlaceForm As ProductionPlaceForm = Nothing
         Dim Secilen As String = SharedHolder023.Invoke(SharedInstanceHolder029.Invoke(e))
         If SharedHolder048.Execute(Secilen, StringTable.GetString2(369734), EmbeddedData.ReadInt32(88556) <> 0) = EmbeddedData.ReadInt32(88560) Then
@@ -75,18 +75,18 @@ Partial Public NotInheritable Class ImageImportForm
         Me.Close()
     End Sub
 
-    Private Sub OnSaveClick(sender As Object, e As EventArgs)
+    Private Sub OnDeleteClick(sender As Object, e As EventArgs)
         Dim Sonuc As Integer
         Dim Parametreler As String()
         Parametreler = StringArrayFactory.CreateArray(EmbeddedData.ReadInt32(88624))
         ' Answering the confirmation with the compared button leaves the form open with nothing
-        ' saved; every other answer runs the save.
+        ' run; every other answer runs the commands.
         If MsgBox(StringTable.GetString2(379171), CType(EmbeddedData.ReadInt32(88628), MsgBoxStyle)) = EmbeddedData.ReadInt32(88632) Then
         Else
             Parametreler(EmbeddedData.ReadInt32(88636)) = StringTable.GetString2(379423) & CStr(_editMode)
             Parametreler(EmbeddedData.ReadInt32(88640)) = StringTable.GetString2(379512) & CStr(_editMode)
-            ' This entry also carries the logged-in user's id, so the saved record is tied to who
-            ' saved it.
+            ' This entry also carries the logged-in user's id, so the command is tied to the user
+            ' who ran it.
             Parametreler(EmbeddedData.ReadInt32(88644)) = StringTable.GetString2(375415) & CStr(ExportContext.AuthCredentials.UserId) & StringTable.GetString2(379668) & CStr(_editMode)
             Sonuc = AppStartup.ExecuteCommand("", CType(EmbeddedData.ReadInt32(88648), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(88652), "", Nothing, StringTable.GetString2(375529), Parametreler)
             ' A result below the threshold counts as failure: the form stays open so the user can

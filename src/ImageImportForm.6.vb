@@ -16,17 +16,17 @@ Partial Public NotInheritable Class ImageImportForm
         End If
     End Sub
 
-    Private Sub ShowSearchDialog(sender As Object, e As EventArgs)
-        Dim searchForm As DataEntryForm2
-        searchForm = New DataEntryForm2(EmbeddedData.ReadInt32(89376), StringTable.GetString(381076), CInt(H02dLngCariKodu.EditValue), _editMode, "", Nothing)
-        Dim xyz As DialogResult = searchForm.ShowDialog()
+    Private Sub ShowTaskDialog(sender As Object, e As EventArgs)
+        Dim taskForm As DataEntryForm2
+        taskForm = New DataEntryForm2(EmbeddedData.ReadInt32(89376), StringTable.GetString(381076), CInt(H02dLngCariKodu.EditValue), _editMode, "", Nothing)
+        taskForm.ShowDialog()
 
-        If CInt(searchForm.DialogResult) = EmbeddedData.ReadInt32(89380) Then
+        If CInt(taskForm.DialogResult) = EmbeddedData.ReadInt32(89380) Then
             Gb_Senetli.Visible = EmbeddedData.ReadInt32(89384) <> 0
             Gb_Nakit.Visible = EmbeddedData.ReadInt32(89388) <> 0
             _defaultValue = EmbeddedData.ReadInt32(89392)
         End If
-        searchForm.Dispose()
+        taskForm.Dispose()
     End Sub
 
     Private Sub ImportImage(sender As Object, e As EventArgs)
@@ -61,7 +61,7 @@ Partial Public NotInheritable Class ImageImportForm
         End Try
     End Sub
 
-    Private Sub BuildReportTable(sender As Object, e As EventArgs)
+    Private Sub UpdateBalance(sender As Object, e As EventArgs)
         Dim table As DataTable
         Dim counter As Integer
         ' Below the threshold, the query is skipped and _balance keeps its earlier value.
