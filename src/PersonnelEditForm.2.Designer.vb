@@ -596,12 +596,12 @@ Partial Public Class PersonnelEditForm
         Me.DeleteButton = Me.MenuItem36
         Me.CloseButton = Me.SimpleButton2
         Me.InputDialog = Me.XtraOpenFileDialog1
-        AddHandler Me.Load, AddressOf Me.ValidateInput
+        AddHandler Me.Load, AddressOf Me.CheckAccessOnLoad
         AddHandler Me.SimpleButton1.Click, AddressOf Me.OkButton_Click
         AddHandler Me.SimpleButton2.Click, AddressOf Me.HandleCloseClick
         AddHandler Me.SimpleButton4.Click, AddressOf Me.ExportPages
-        AddHandler Me.MenuItem35.Click, AddressOf Me.OnSaveClick
-        AddHandler Me.MenuItem36.Click, AddressOf Me.OnDeleteClick
+        AddHandler Me.MenuItem35.Click, AddressOf Me.OnLoadPhotoClick
+        AddHandler Me.MenuItem36.Click, AddressOf Me.OnDeletePhotoClick
         AddHandler Me.RepositoryItemSearchLookUpEdit3.EditValueChanged, AddressOf Me.OnLookupEditValueChanged
 
     End Sub

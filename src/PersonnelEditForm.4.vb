@@ -1,7 +1,7 @@
 Partial Public NotInheritable Class PersonnelEditForm
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private Sub OnSaveClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnLoadPhotoClick(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim acceptedValue As String = Nothing, inputValue As String = Nothing
         Dim affectedRows As Integer = 0
         Try
@@ -22,7 +22,7 @@ Partial Public NotInheritable Class PersonnelEditForm
         End Try
     End Sub
 
-    Private Sub OnDeleteClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnDeletePhotoClick(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim affectedRows As Integer = 0
         Try
             If MessageBoxHelper.ShowMessage(StringTable.GetString(401022), EmbeddedData.ReadInt32(99472), SessionSettings.Value) = EmbeddedData.ReadInt32(99476) Then

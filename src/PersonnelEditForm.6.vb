@@ -22,9 +22,9 @@ Partial Public NotInheritable Class PersonnelEditForm
         End Try
     End Sub
 
-    Private Sub ValidateInput(sender As Object, e As EventArgs)
+    Private Sub CheckAccessOnLoad(sender As Object, e As EventArgs)
         Try
-            Dim cvcv As Boolean = AccessChecker.HasAccess(PermissionControl, "")
+            Dim hasAccess As Boolean = AccessChecker.HasAccess(PermissionControl, "")
         Catch ex As Exception
             ExceptionReporter.LogClosingException(ex, Me, sender, e)
             Throw
