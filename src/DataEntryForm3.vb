@@ -3,12 +3,12 @@ Partial Public NotInheritable Class DataEntryForm3
 
     'Required by the Windows Form Designer
 
-    Public Sub New(Optional e As DataEntryForm3.ActionChoice = DataEntryForm3.ActionChoice.First)
+    Public Sub New(Optional choice As DataEntryForm3.ActionChoice = DataEntryForm3.ActionChoice.First)
         ' This call is required by the Windows Form Designer.
         InitializeComponent()
 
         ' Add any initialization after the InitializeComponent() call.
-        Select Case CInt(e)
+        Select Case CInt(choice)
             ' Only modes 0 and 1 set up the pages and options; any other mode leaves the designer
             ' defaults.
             Case 0, 1
@@ -21,12 +21,12 @@ Partial Public NotInheritable Class DataEntryForm3
                 PARMAKTIF.PageVisible = False
                 PARPASIF.PageVisible = False
 
-                If e = 1 Then
+                If choice = ActionChoice.First Then
                     PARMAKPASIF.SelectedTabPage = PARMAKTIF
                 End If
 
 
-                If e = 2 Then
+                If choice = ActionChoice.Second Then
                     PARMAKPASIF.SelectedTabPage = PARPASIF
                 End If
                 barStaticItem1.Checked = True
@@ -34,7 +34,7 @@ Partial Public NotInheritable Class DataEntryForm3
                 PARDGEN.SelectedIndex = 2
 
         End Select
-        _currentMode = e
+        _currentMode = choice
         ' Runs in every mode and needs at least seven permissions.
         If ExportContext.AuthCredentials.Permissions.Count > 6 Then
             PARMAKDRKODU.Checked = True
