@@ -14,15 +14,15 @@ Partial Public NotInheritable Class ActiveItemsForm
 
     ''' <summary>
     ''' Builds the fixed item table, binds it to the grid, then applies the stored record whose id
-    ''' is e. The value of e is also kept as _currentRoleId and defaults to 0.
+    ''' is roleId. The value of roleId is also kept as _currentRoleId and defaults to 0.
     ''' </summary>
-    Public Sub New(Optional e As Integer = 0)
+    Public Sub New(Optional roleId As Integer = 0)
 
         ' Bu çağrı Windows Form Tasarımcısı için gereklidir.
         InitializeComponent()
 
         ' InitializeComponent() çağrısından sonra başlatma kodunuzu ekleyin.
-        _currentRoleId = e
+        _currentRoleId = roleId
 
         Dim d As DataTable
         Dim degerler As New DataTable
@@ -57,7 +57,7 @@ Partial Public NotInheritable Class ActiveItemsForm
         ' the bound view.
         InstanceHolder013.Invoke(GridControl1, degerler)
 
-        d = AppStartup.QueryTable(StringTable.GetString2(492520) & e, CType(EmbeddedData.ReadInt32(142900), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(142904))
+        d = AppStartup.QueryTable(StringTable.GetString2(492520) & roleId, CType(EmbeddedData.ReadInt32(142900), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(142904))
         ' All record handling, including the related-data load, runs only when the row count
         ' equals the stored value. On any other count the grid keeps its built-in flags and the
         ' check boxes and text fields keep their designer state.
@@ -129,7 +129,7 @@ Partial Public NotInheritable Class ActiveItemsForm
                     End If
                 End If
             Next
-            ' The related data is keyed by _currentRoleId, which equals e here. It is loaded only
+            ' The related data is keyed by _currentRoleId, which equals roleId here. It is loaded only
             ' inside the row-count check.
             d = AppStartup.QueryTable(StringTable.GetString2(492607) & _currentRoleId, CType(EmbeddedData.ReadInt32(143232), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(143236))
             ' This setting is applied before the data source is assigned on the next line.
