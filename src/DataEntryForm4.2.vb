@@ -741,7 +741,7 @@ Partial Public NotInheritable Class DataEntryForm4
         Me.PopupButton2 = Me.menuItem2
         AddHandler Me.Load, AddressOf Me.HandleLoad
         AddHandler Me.Load, AddressOf Me.HandleFormLoad
-        AddHandler Me.btnExportExcel.Click, AddressOf Me.ValidateAccess
+        AddHandler Me.btnExportExcel.Click, AddressOf Me.ExportToExcel
         AddHandler Me.Shown, AddressOf Me.HandleShown
         AddHandler Me.btnApply.Click, AddressOf Me.OnRefreshClick
         AddHandler Me.btnReset.Click, AddressOf Me.ConfirmAndRefresh

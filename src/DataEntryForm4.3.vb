@@ -61,19 +61,19 @@ Partial Public NotInheritable Class DataEntryForm4
 
 #End Region
 
-    Private Sub OnCellValueChanged(e As Object, o As DevExpress.XtraGrid.Views.Base.CellValueChangedEventArgs)
+    Private Sub OnCellValueChanged(sender As Object, e As DevExpress.XtraGrid.Views.Base.CellValueChangedEventArgs)
         Dim donenSatir As Integer
         Dim gelenSatir As Integer
         Dim hata As Exception
         Try
             Try
-                If If(SharedHolder048.Compare(SlotHolder025.GetName(SharedInstanceHolder082.GetColumn(o)), StringTable.GetString(79447), EmbeddedData.ReadInt32(94232) <> 0) = EmbeddedData.ReadInt32(94236), 1, 0) = EmbeddedData.ReadInt32(94240) Then
+                If If(SharedHolder048.Compare(SlotHolder025.GetName(SharedInstanceHolder082.GetColumn(e)), StringTable.GetString(79447), EmbeddedData.ReadInt32(94232) <> 0) = EmbeddedData.ReadInt32(94236), 1, 0) = EmbeddedData.ReadInt32(94240) Then
                     Exit Sub
                 End If
 
                 gelenSatir = InstanceHolder70.Convert2(ProtectedInstanceHolder026.GetRowValue(Me.MainGridView, StringTable.GetString(16747)))
 
-                donenSatir = AppStartup.ExecuteCommand(DefaultHolder55.Wrap(InstanceHolder162.Concat(InstanceHolder162.Concat(InstanceHolder162.Concat(StringTable.GetString(392759), SharedHolder051.Map(PopoverHost.Convert(SlotHolder021.GetValue(o), EmbeddedData.ReadInt32(94244) <> 0, EmbeddedData.ReadInt32(94248) <> 0), EmbeddedData.ReadInt32(94252), EmbeddedData.ReadInt32(94256))), StringTable.GetString(122180)), gelenSatir)), CType(EmbeddedData.ReadInt32(94260), AccessFlags.DbConnection), "", EmbeddedData.ReadInt32(94264), "", Nothing, "", DefaultOptions.Value)
+                donenSatir = AppStartup.ExecuteCommand(DefaultHolder55.Wrap(InstanceHolder162.Concat(InstanceHolder162.Concat(InstanceHolder162.Concat(StringTable.GetString(392759), SharedHolder051.Map(PopoverHost.Convert(SlotHolder021.GetValue(e), EmbeddedData.ReadInt32(94244) <> 0, EmbeddedData.ReadInt32(94248) <> 0), EmbeddedData.ReadInt32(94252), EmbeddedData.ReadInt32(94256))), StringTable.GetString(122180)), gelenSatir)), CType(EmbeddedData.ReadInt32(94260), AccessFlags.DbConnection), "", EmbeddedData.ReadInt32(94264), "", Nothing, "", DefaultOptions.Value)
 
                 If donenSatir < EmbeddedData.ReadInt32(94268) Then MessageBoxHelper.ShowMessage(StringTable.GetString(40251), CType(EmbeddedData.ReadInt32(94272), MsgBoxStyle), SessionSettings.Value)
 
@@ -82,12 +82,12 @@ Partial Public NotInheritable Class DataEntryForm4
                 MessageBoxHelper.ShowMessage(ex.Message, MsgBoxStyle.Critical, SessionSettings.Value)
             End Try
         Catch ex As Exception
-            ExceptionReporter.ReportError(ex, Me, e, o, donenSatir, gelenSatir, hata)
+            ExceptionReporter.ReportError(ex, Me, sender, e, donenSatir, gelenSatir, hata)
             Throw
         End Try
     End Sub
 
-    Private Sub HandleFormLoad(e As Object, o As System.EventArgs)
+    Private Sub HandleFormLoad(sender As Object, e As System.EventArgs)
         Dim gelenSatir As Integer
         Dim hata As Exception
         Try
@@ -100,12 +100,12 @@ Partial Public NotInheritable Class DataEntryForm4
                 MessageBoxHelper.ShowMessage(ex.Message, MsgBoxStyle.Critical, SessionSettings.Value)
             End Try
         Catch ex As Exception
-            ExceptionReporter.ReportFailure(ex, Me, e, o, gelenSatir, hata)
+            ExceptionReporter.ReportFailure(ex, Me, sender, e, gelenSatir, hata)
             Throw
         End Try
     End Sub
 
-    Private Sub ShowPreview(e As Object, o As System.EventArgs)
+    Private Sub ShowPreview(sender As Object, e As System.EventArgs)
         Dim TypeId As Integer
         Dim Sorgusu As String
         Dim gelenSatir As Integer
@@ -157,8 +157,8 @@ Partial Public NotInheritable Class DataEntryForm4
         Catch ex As Exception
             Dim degerler As Object() = ObjectArrayFactory.CreateObjectArray(EmbeddedData.ReadInt32(94364))
             degerler(EmbeddedData.ReadInt32(94368)) = Me
-            degerler(EmbeddedData.ReadInt32(94372)) = e
-            degerler(EmbeddedData.ReadInt32(94376)) = o
+            degerler(EmbeddedData.ReadInt32(94372)) = sender
+            degerler(EmbeddedData.ReadInt32(94376)) = e
             degerler(EmbeddedData.ReadInt32(94380)) = TypeId
             degerler(EmbeddedData.ReadInt32(94384)) = Sorgusu
             degerler(EmbeddedData.ReadInt32(94388)) = gelenSatir
@@ -173,7 +173,7 @@ Partial Public NotInheritable Class DataEntryForm4
 
     End Sub
 
-    Private Sub ConfirmAndRefresh(e As Object, o As System.EventArgs)
+    Private Sub ConfirmAndRefresh(sender As Object, e As System.EventArgs)
         Dim gelenRapor As Integer
         Try
             If MessageBoxHelper.ShowMessage(StringTable.GetString(392854), CType(EmbeddedData.ReadInt32(94412), MsgBoxStyle), SessionSettings.Value) = EmbeddedData.ReadInt32(94416) Then
@@ -190,44 +190,44 @@ Partial Public NotInheritable Class DataEntryForm4
             End If
 
         Catch ex As Exception
-            ExceptionReporter.HandleItemClickError(ex, Me, e, o, gelenRapor)
+            ExceptionReporter.HandleItemClickError(ex, Me, sender, e, gelenRapor)
             Throw
         End Try
     End Sub
 #Region "3D ViewDown Up PropetrtiesChanged"
 
-    Private Sub OnRefreshClick(e As Object, o As System.EventArgs)
+    Private Sub OnRefreshClick(sender As Object, e As System.EventArgs)
         Try
             Me.RefreshGrid()
         Catch ex As Exception
-            ExceptionReporter.LogClosingException(ex, Me, e, o)
+            ExceptionReporter.LogClosingException(ex, Me, sender, e)
             Throw
         End Try
 
     End Sub
 
-    Private Sub ValidateAccess(e As Object, o As System.EventArgs)
+    Private Sub ExportToExcel(sender As Object, e As System.EventArgs)
         Try
             If AccessChecker.Check(Me.MainGridView, "") Then
                 Exit Sub
             End If
 
         Catch ex As Exception
-            ExceptionReporter.LogClosingException(ex, Me, e, o)
+            ExceptionReporter.LogClosingException(ex, Me, sender, e)
             Throw
         End Try
     End Sub
 
-    Private Sub OpenDetail(e As Object, o As System.EventArgs)
-        Dim tip As DataEntryForm
+    Private Sub OpenDetail(sender As Object, e As System.EventArgs)
+        Dim entryForm As DataEntryForm
         Dim gelenRapor As Integer
         Try
             gelenRapor = InstanceHolder70.Convert2(ProtectedInstanceHolder026.GetRowValue(Me.MainGridView, StringTable.GetString(16747)))
 
-            tip = New DataEntryForm(EmbeddedData.ReadInt32(94440), gelenRapor)
-            DialogService.ShowChild(tip, Me)
+            entryForm = New DataEntryForm(EmbeddedData.ReadInt32(94440), gelenRapor)
+            DialogService.ShowChild(entryForm, Me)
         Catch ex As Exception
-            ExceptionReporter.ReportFailure(ex, Me, e, o, tip, gelenRapor)
+            ExceptionReporter.ReportFailure(ex, Me, sender, e, entryForm, gelenRapor)
             Throw
         End Try
     End Sub
