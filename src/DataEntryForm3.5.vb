@@ -4,7 +4,7 @@ Partial Public NotInheritable Class DataEntryForm3
     Private Sub OnGridRowValidate(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.ValidateRowEventArgs)
         Dim ngayq As String = Nothing
         Dim ngayqsql As String = Nothing
-        Dim macc1 As Integer
+        Dim commandResult As Integer
         Dim j As Integer
         Try
             ngayqsql = TypeHolder78.Invoke(PhotoHolder080.Invoke(ProtectedInstanceHolder026.Invoke(BandedGridView1, StringTable.GetString2(26695))), StringTable.GetString2(35428), "")
@@ -21,27 +21,27 @@ Partial Public NotInheritable Class DataEntryForm3
                     End If
                 Next
                 If InstanceHolder772.Invoke(e) = EmbeddedData.ReadInt32(9036) Then
-                    Dim strins() As String = StringArrayFactory.CreateArray(EmbeddedData.ReadInt32(9040))
-                    strins(EmbeddedData.ReadInt32(9044)) = StringTable.GetString2(41786)
-                    strins(EmbeddedData.ReadInt32(9048)) = ngayqsql
-                    strins(EmbeddedData.ReadInt32(9052)) = StringTable.GetString2(40244)
-                    strins(EmbeddedData.ReadInt32(9056)) = ngayq
-                    strins(EmbeddedData.ReadInt32(9060)) = StringTable.GetString2(18070)
-                    macc1 = AppStartup.ExecuteCommand(Cobalt.Apply(strins), CType(EmbeddedData.ReadInt32(9064), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(9068), "", Nothing, "", DefaultOptions.Value)
-                    If macc1 < EmbeddedData.ReadInt32(9072) Then
+                    Dim parts() As String = StringArrayFactory.CreateArray(EmbeddedData.ReadInt32(9040))
+                    parts(EmbeddedData.ReadInt32(9044)) = StringTable.GetString2(41786)
+                    parts(EmbeddedData.ReadInt32(9048)) = ngayqsql
+                    parts(EmbeddedData.ReadInt32(9052)) = StringTable.GetString2(40244)
+                    parts(EmbeddedData.ReadInt32(9056)) = ngayq
+                    parts(EmbeddedData.ReadInt32(9060)) = StringTable.GetString2(18070)
+                    commandResult = AppStartup.ExecuteCommand(Cobalt.Apply(parts), CType(EmbeddedData.ReadInt32(9064), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(9068), "", Nothing, "", DefaultOptions.Value)
+                    If commandResult < EmbeddedData.ReadInt32(9072) Then
                         Dim result As MsgBoxResult = MessageBoxHelper.ShowMessage(StringTable.GetString2(40251), CType(EmbeddedData.ReadInt32(9076), MsgBoxStyle), SessionSettings.Value)
                     Else
-                        SessionTokens.Invoke(BandedGridView1, InstanceHolder772.Invoke(e), StringTable.GetString2(20649), macc1)
+                        SessionTokens.Invoke(BandedGridView1, InstanceHolder772.Invoke(e), StringTable.GetString2(20649), commandResult)
                     End If
                 Else
-                    macc1 = AppStartup.ExecuteCommand(DefaultHolder55.Apply(InstanceHolder162.Apply(InstanceHolder162.Apply(InstanceHolder162.Apply(InstanceHolder162.Apply(InstanceHolder162.Apply(InstanceHolder162.Apply(InstanceHolder162.Apply(StringTable.GetString2(41909), SharedHolder051.Map(PopoverHost.Apply(ProtectedInstanceHolder026.Invoke(BandedGridView1, StringTable.GetString2(21693)), EmbeddedData.ReadInt32(9080) <> 0, EmbeddedData.ReadInt32(9084) <> 0), EmbeddedData.ReadInt32(9088), EmbeddedData.ReadInt32(9092))), StringTable.GetString2(41990)), ngayqsql), StringTable.GetString2(42007)), ngayq), StringTable.GetString2(40374)), PhotoHolder080.Invoke(ProtectedInstanceHolder026.Invoke(BandedGridView1, StringTable.GetString2(20649))))), CType(EmbeddedData.ReadInt32(9096), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(9100), "", Nothing, "", DefaultOptions.Value)
-                    If macc1 < EmbeddedData.ReadInt32(9104) Then
+                    commandResult = AppStartup.ExecuteCommand(DefaultHolder55.Apply(InstanceHolder162.Apply(InstanceHolder162.Apply(InstanceHolder162.Apply(InstanceHolder162.Apply(InstanceHolder162.Apply(InstanceHolder162.Apply(InstanceHolder162.Apply(StringTable.GetString2(41909), SharedHolder051.Map(PopoverHost.Apply(ProtectedInstanceHolder026.Invoke(BandedGridView1, StringTable.GetString2(21693)), EmbeddedData.ReadInt32(9080) <> 0, EmbeddedData.ReadInt32(9084) <> 0), EmbeddedData.ReadInt32(9088), EmbeddedData.ReadInt32(9092))), StringTable.GetString2(41990)), ngayqsql), StringTable.GetString2(42007)), ngayq), StringTable.GetString2(40374)), PhotoHolder080.Invoke(ProtectedInstanceHolder026.Invoke(BandedGridView1, StringTable.GetString2(20649))))), CType(EmbeddedData.ReadInt32(9096), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(9100), "", Nothing, "", DefaultOptions.Value)
+                    If commandResult < EmbeddedData.ReadInt32(9104) Then
                         Dim result As MsgBoxResult = MessageBoxHelper.ShowMessage(StringTable.GetString2(40251), CType(EmbeddedData.ReadInt32(9108), MsgBoxStyle), SessionSettings.Value)
                     End If
                 End If
             End If
         Catch ex As Exception
-            ExceptionReporter.ReportGridError(ex, Me, sender, e, ngayq, ngayqsql, macc1, j)
+            ExceptionReporter.ReportGridError(ex, Me, sender, e, ngayq, ngayqsql, commandResult, j)
             Throw
         End Try
     End Sub
@@ -58,15 +58,15 @@ Partial Public NotInheritable Class DataEntryForm3
         End Try
     End Sub
 
-    Private Function LoadStatusTable(ByVal sSQL As SiteNoteSync.Severity) As DataTable
+    Private Function LoadStatusTable(ByVal severity As SiteNoteSync.Severity) As DataTable
         Dim dt As DataTable = Nothing
         Dim re As DataTable = Nothing
         Try
-            dt = AppStartup.QueryTable(TextFormatter.Apply(StringTable.GetString2(42073), InstanceHolder02.Apply(CInt(sSQL)), StringTable.GetString2(42176)), CType(EmbeddedData.ReadInt32(9124), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(9128))
+            dt = AppStartup.QueryTable(TextFormatter.Apply(StringTable.GetString2(42073), InstanceHolder02.Apply(CInt(severity)), StringTable.GetString2(42176)), CType(EmbeddedData.ReadInt32(9124), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(9128))
             re = dt
             Return re
         Catch ex As Exception
-            ExceptionReporter.HandleItemClickError(ex, Me, sSQL, dt, re)
+            ExceptionReporter.HandleItemClickError(ex, Me, severity, dt, re)
             Throw
         End Try
     End Function
@@ -105,7 +105,7 @@ Partial Public NotInheritable Class DataEntryForm3
         End Try
     End Sub
 
-    Private Sub OnAddEntryClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnChangePasswordClick(ByVal sender As Object, ByVal e As EventArgs)
         Dim frm As EntryDialog2 = Nothing
         Dim i As Integer
         Try

@@ -334,7 +334,7 @@ Partial Public NotInheritable Class DataEntryForm3
         AddHandler _updateMobileConcreteButton.Click, AddressOf OnRefreshClick
         AddHandler _sharedFolderButton.Click, AddressOf OnOpenFileClick
         AddHandler _ydsActivationButton.Click, AddressOf OnShowSettingsClick
-        AddHandler _changeMobilePasswordButton.Click, AddressOf OnAddEntryClick
+        AddHandler _changeMobilePasswordButton.Click, AddressOf OnChangePasswordClick
         AddHandler _addMobileUserButton.Click, AddressOf OnDeleteButtonClick
         AddHandler grdView1.ValidateRow, AddressOf OnValidateRow2
         AddHandler _updateMobileButton.Click, AddressOf CheckAccessRights
