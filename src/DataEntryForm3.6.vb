@@ -24,7 +24,7 @@ Partial Public NotInheritable Class DataEntryForm3
         grdIsyeri.DataSource = jobTable
     End Sub
 
-    Private Sub OnDeleteButtonClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnAddUserClick(ByVal sender As Object, ByVal e As EventArgs)
         If txtFirmaKodu.Text <> "" Then
 
             Dim kacSatır As Integer = grdView1.RowCount - 1
@@ -66,7 +66,7 @@ Partial Public NotInheritable Class DataEntryForm3
         End If
     End Sub
 
-    Private Sub ClearEditors(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnDeleteCompanySitesClick(ByVal sender As Object, ByVal e As EventArgs)
         If SiteNoteSync.DeleteCompanySites(txtFirmaKodu.Text, txtFirmaAdi.Text) Then
             txtFirmaKodu.Text = ""
             txtFirmaAdi.Text = ""

@@ -335,10 +335,10 @@ Partial Public NotInheritable Class DataEntryForm3
         AddHandler _sharedFolderButton.Click, AddressOf OnOpenFileClick
         AddHandler _ydsActivationButton.Click, AddressOf OnShowSettingsClick
         AddHandler _changeMobilePasswordButton.Click, AddressOf OnChangePasswordClick
-        AddHandler _addMobileUserButton.Click, AddressOf OnDeleteButtonClick
+        AddHandler _addMobileUserButton.Click, AddressOf OnAddUserClick
         AddHandler grdView1.ValidateRow, AddressOf OnValidateRow2
         AddHandler _updateMobileButton.Click, AddressOf CheckAccessRights
-        AddHandler _deleteMobileInfoButton.Click, AddressOf ClearEditors
+        AddHandler _deleteMobileInfoButton.Click, AddressOf OnDeleteCompanySitesClick
         AddHandler _getMobileUsersButton.Click, AddressOf OnResetRequested
         AddHandler _multiCompanyShortcutButton.Click, AddressOf ShowConfirmation
         AddHandler _updateDataButton.Click, AddressOf OnCancelRequested
