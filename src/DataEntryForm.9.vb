@@ -46,7 +46,7 @@ Partial NotInheritable Class DataEntryForm
         _SettingsDialog.ListControl.Text = ResourceStrings2.GetString2(377576)
         _SettingsDialog.ListControl.Enabled = False
 
-        Dim _Result As System.Windows.Forms.DialogResult = _SettingsDialog.ShowDialog()
+        _SettingsDialog.ShowDialog()
         _SettingsDialog.Dispose()
     End Sub
     Private Sub HandleShowSimpleDialog(ByVal sender As System.Object, ByVal e As System.EventArgs)

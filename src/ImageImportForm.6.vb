@@ -37,7 +37,7 @@ Partial Public NotInheritable Class ImageImportForm
             pickedImage = Kapsayici.Image
             pickerForm = New PhotoPickerForm(pickedImage, EmbeddedData.ReadInt32(89396) <> 0)
             pickerForm.SecimPaneli.Visible = EmbeddedData.ReadInt32(89400) <> 0
-            Dim pickResult As DialogResult = pickerForm.ShowDialog()
+            pickerForm.ShowDialog()
             If CInt(pickerForm.DialogResult) = EmbeddedData.ReadInt32(89404) Then
                 ' A tag already matching the pattern leaves everything unchanged. Otherwise the
                 ' marker is first removed from every control in Kapsayici, so only the newly
