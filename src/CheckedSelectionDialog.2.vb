@@ -1,7 +1,7 @@
 Partial NotInheritable Class CheckedSelectionDialog
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private Sub ConfirmButtonClick(sender As Object, e As EventArgs)
+    Private Sub OnSaveClick(sender As Object, e As EventArgs)
         Dim noteText As String
         Dim nameText As String
         Dim descriptionText As String

@@ -1,7 +1,7 @@
 Partial Public NotInheritable Class CheckedSelectionDialog
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private Sub HandleEventSafely(ByVal e As Object, ByVal o As System.EventArgs)
+    Private Sub OnCloseClick(ByVal e As Object, ByVal o As System.EventArgs)
         Try
             SharedHolder042.Initialize(Me)
         Catch ex As Exception

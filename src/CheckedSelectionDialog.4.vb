@@ -1,7 +1,7 @@
 Partial Public NotInheritable Class CheckedSelectionDialog
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private Sub ConfirmClick(sender As Object, e As EventArgs)
+    Private Sub OnDeleteClick(sender As Object, e As EventArgs)
         Dim affectedRows As Integer = 0
         Try
             If CInt(MessageBoxHelper.ShowMessage(ResourceStrings2.GetString2(93653), CType(EmbeddedData.ReadInt32(16324), MsgBoxStyle), SessionSettings.Value)) <> EmbeddedData.ReadInt32(16328) Then
@@ -68,7 +68,7 @@ Partial Public NotInheritable Class CheckedSelectionDialog
     ''' becomes ListLookup's data source, and the third loads the current record by its id. Fields
     ''' are filled only when that record's row count passes the check.
     ''' </summary>
-    Private Sub BuildReport(sender As Object, e As EventArgs)
+    Private Sub LoadRecord(sender As Object, e As EventArgs)
         Dim table As DataTable = Nothing
         Dim rowIndex As Integer = 0
         Dim picture As Image = Nothing

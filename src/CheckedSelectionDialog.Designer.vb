@@ -370,11 +370,11 @@ Partial Public NotInheritable Class CheckedSelectionDialog
         Me.RatioEdit = Me.cboloaihang
         Me.CheckedItemsEdit = Me.CheckedComboBoxEdit2
         Me.ConfirmButton = Me.SimpleButton1
-        AddHandler Me.SimpleButton1.Click, AddressOf Me.ConfirmClick
-        AddHandler Me.SimpleButton2.Click, AddressOf Me.ConfirmButtonClick
-        AddHandler Me.SimpleButton3.Click, AddressOf Me.HandleEventSafely
+        AddHandler Me.SimpleButton1.Click, AddressOf Me.OnDeleteClick
+        AddHandler Me.SimpleButton2.Click, AddressOf Me.OnSaveClick
+        AddHandler Me.SimpleButton3.Click, AddressOf Me.OnCloseClick
         AddHandler Me.SimpleButton4.Click, AddressOf Me.LoadSelectedImages
-        AddHandler Me.Load, AddressOf Me.BuildReport
+        AddHandler Me.Load, AddressOf Me.LoadRecord
         AddHandler Me.Load, AddressOf Me.OnFormLoad
         Catch ex As Exception
             ExceptionReporter.ShowException(ex, Me)
