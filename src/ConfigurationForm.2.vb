@@ -18,28 +18,28 @@ Partial Public NotInheritable Class ConfigurationForm
         Try
 
 
-            If _initialLimit < 1 Then  'HİÇKİMSE EKLENMEMİŞ
+            If _recordId < 1 Then  'HİÇKİMSE EKLENMEMİŞ
                 BankaEkle(TxtMakam, "")
             End If
 
             ' Row 0 of sistemverisi must exist, or this jumps to the catch.
-            SistemVerisi.Tables!sistemverisi.Rows(0)("sonsatir") = _option
+            SistemVerisi.Tables!sistemverisi.Rows(0)("sonsatir") = _ownerId
             BuGridviewHucreRenk(Me.Name, 0, False)
-            If _option > 1 Then
+            If _ownerId > 1 Then
                 ' Runs only above 1, so the stored first row is at least 1; e.g. 5 stores 4.
-                SistemVerisi.Tables!sistemverisi.Rows(0)("gridokunanilksatir") = _option - 1
+                SistemVerisi.Tables!sistemverisi.Rows(0)("gridokunanilksatir") = _ownerId - 1
                 BuGridviewGosterilecekSatir(Me.Name, True)
             End If
 
 
-            If _initialLimit > 4 Then
+            If _recordId > 4 Then
 
-                ' Passes one past the limit; e.g. a limit of 5 passes 6.
-                Dim Dt As DataTable = GridDoldurSpreadsheet(SecilenBirimDbYolu, "Falbant_temp", Val(_initialLimit) + 1)
+                ' Passes one past the record id; e.g. a record id of 5 passes 6.
+                Dim Dt As DataTable = GridDoldurSpreadsheet(SecilenBirimDbYolu, "Falbant_temp", Val(_recordId) + 1)
                 TxtMakam.Text = BuDataTablodanSutundakiİlkveri(Dt, 0)
             End If
             CheckGorevolustur.Checked = False
-            If _option < 50000 Then
+            If _ownerId < 50000 Then
                 CheckGorevolustur.Enabled = False
             End If
             ' Checked was just cleared, so the button always starts hidden on load.

@@ -23,8 +23,8 @@ Partial Public NotInheritable Class ConfigurationForm
             If CInt(MessageBoxHelper.ShowMessage(ResourceStrings2.GetString2(365887), CType(EmbeddedData.ReadInt32(78948), MsgBoxStyle), SessionSettings.Value)) = EmbeddedData.ReadInt32(78952) Then
                 Exit Sub
             End If
-            parameters(EmbeddedData.ReadInt32(78956)) = NickelHolder.Concat(ResourceStrings2.GetString2(365956), InstanceHolder02.ToText(_initialLimit))
-            parameters(EmbeddedData.ReadInt32(78960)) = NickelHolder.Concat(ResourceStrings2.GetString2(366045), InstanceHolder02.ToText(_initialLimit))
+            parameters(EmbeddedData.ReadInt32(78956)) = NickelHolder.Concat(ResourceStrings2.GetString2(365956), InstanceHolder02.ToText(_recordId))
+            parameters(EmbeddedData.ReadInt32(78960)) = NickelHolder.Concat(ResourceStrings2.GetString2(366045), InstanceHolder02.ToText(_recordId))
             result = AppStartup.ExecuteCommand("", CType(EmbeddedData.ReadInt32(78964), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(78968), "", Nothing, ResourceStrings2.GetString2(366183), parameters)
             ' The file step runs whatever value the command returned.
             If If(SharedHolder048.Compare(path, "", CBool(EmbeddedData.ReadInt32(78972))) = EmbeddedData.ReadInt32(78976), 1, 0) = EmbeddedData.ReadInt32(78980) Then

@@ -3,7 +3,7 @@ Imports DevExpress.XtraEditors
 Partial Public NotInheritable Class ConfigurationForm
     Inherits XtraForm
 
-    Private Sub HandleExportClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnSaveClick(ByVal sender As Object, ByVal e As EventArgs)
 
 #Region " VAR DEĞİŞKENLERİ "
         Dim paymentType As String
@@ -86,7 +86,7 @@ Partial Public NotInheritable Class ConfigurationForm
 
                 commands = StringArrayFactory.CreateArray(EmbeddedData.ReadInt32(79160))
 
-                If _initialLimit < EmbeddedData.ReadInt32(79164) Then
+                If _recordId < EmbeddedData.ReadInt32(79164) Then
                     Dim commandIndex As Integer = EmbeddedData.ReadInt32(79168)
                     parts = StringArrayFactory.CreateArray(EmbeddedData.ReadInt32(79172))
                     parts(EmbeddedData.ReadInt32(79176)) = ResourceStrings2.GetString2(366435)
@@ -127,7 +127,7 @@ Partial Public NotInheritable Class ConfigurationForm
                     parts(EmbeddedData.ReadInt32(79308)) = ResourceStrings2.GetString2(366818)
                     parts(EmbeddedData.ReadInt32(79312)) = quotedPath
                     parts(EmbeddedData.ReadInt32(79316)) = ResourceStrings2.GetString2(185115)
-                    parts(EmbeddedData.ReadInt32(79320)) = InstanceHolder02.Invoke(_initialLimit)
+                    parts(EmbeddedData.ReadInt32(79320)) = InstanceHolder02.Invoke(_recordId)
                     commands(commandIndex) = Cobalt.Invoke(parts)
                 End If
 
@@ -136,14 +136,14 @@ Partial Public NotInheritable Class ConfigurationForm
                 If commandResult < EmbeddedData.ReadInt32(79336) Then
                     MessageBoxHelper.ShowMessage(ResourceStrings2.GetString2(361978), CType(EmbeddedData.ReadInt32(79340), MsgBoxStyle), SessionSettings.Value)
                 Else
-                    If _initialLimit < EmbeddedData.ReadInt32(79344) Then
-                        _initialLimit = commandResult
+                    If _recordId < EmbeddedData.ReadInt32(79344) Then
+                        _recordId = commandResult
                     End If
 
                     If AxleHolder.Apply(Me.DueTrackingCheck) And SharedHolder97.Apply(Me.DueTrackingCheck) Then
                         entryForm = New DataEntryForm2(EmbeddedData.ReadInt32(79348), ResourceStrings2.GetString2(358862),
                                                        InstanceHolder70.Convert2(StreamPoolHost.Apply(Me.AccountCodeEdit)),
-                                                       _initialLimit,
+                                                       _recordId,
                                                        NickelHolder.Invoke(TypeHolder78.Apply(ReaderHost.Apply(Me.PaymentTypeEdit), ResourceStrings2.GetString2(35428), ""), ResourceStrings2.GetString2(366839)),
                                                        PhotoHolder128.Apply(Me.DueDateEdit)
                                                        )

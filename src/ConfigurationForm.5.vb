@@ -7,7 +7,7 @@ Partial Public NotInheritable Class ConfigurationForm
         ' fails.
         Try
             q = New DataEntryForm2(
-                        EmbeddedData.ReadInt32(79420), StringTable.GetString(358862), InstanceHolder70.Convert2(StreamPoolHost.Invoke(SourceEdit)), _initialLimit, "", DateTime.MinValue)
+                        EmbeddedData.ReadInt32(79420), StringTable.GetString(358862), InstanceHolder70.Convert2(StreamPoolHost.Invoke(SourceEdit)), _recordId, "", DateTime.MinValue)
 
             Dim w As System.Windows.Forms.DialogResult = Falcon.Invoke(q)
 
@@ -49,7 +49,7 @@ Partial Public NotInheritable Class ConfigurationForm
 
     End Sub
 
-    Private Sub OnFormShown(ByVal e As Object, ByVal o As System.EventArgs)
+    Private Sub OnCancelClick(ByVal e As Object, ByVal o As System.EventArgs)
         Try
             SharedHolder042.Invoke(Me)
         Catch q As Exception
@@ -59,7 +59,7 @@ Partial Public NotInheritable Class ConfigurationForm
 
     End Sub
 
-    Private Sub OnRefreshClick(ByVal e As Object, ByVal o As System.EventArgs)
+    Private Sub OnOpenFileClick(ByVal e As Object, ByVal o As System.EventArgs)
         Dim q As Exception
         Try
 
@@ -67,7 +67,7 @@ Partial Public NotInheritable Class ConfigurationForm
             ' reset, so the click still completes and only failures in that handling reach the
             ' outer catch.
             Try
-                PageScraper.LogMessage(_option, ReaderHost.Invoke(PathEdit))
+                PageScraper.LogMessage(_ownerId, ReaderHost.Invoke(PathEdit))
             Catch u As Exception
                 InstanceHolder252.LogError(u)
                 q = u

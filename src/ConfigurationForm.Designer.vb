@@ -471,11 +471,11 @@ Partial Public NotInheritable Class ConfigurationForm
         Me.ModeCheck = Me.btnReference
         Me.FastModeCheck = Me.chkManualReference
         Me.OptionEdit = Me.dlgOpenFile
-        AddHandler Me.btnOk.Click, AddressOf Me.HandleExportClick
+        AddHandler Me.btnOk.Click, AddressOf Me.OnSaveClick
         AddHandler Me.btnPrint.Click, AddressOf Me.OnDeleteClick
-        AddHandler Me.btnCancel.Click, AddressOf Me.OnFormShown
+        AddHandler Me.btnCancel.Click, AddressOf Me.OnCancelClick
         AddHandler Me.btnReference.Click, AddressOf Me.OnOpenDialogClick
-        AddHandler Me.btnOperation.Click, AddressOf Me.OnRefreshClick
+        AddHandler Me.btnOperation.Click, AddressOf Me.OnOpenFileClick
         AddHandler Me.btnEditJournal.ButtonPressed, AddressOf Me.OnActionButtonPressed
 
     End Sub

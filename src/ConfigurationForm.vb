@@ -39,18 +39,18 @@ Partial Public NotInheritable Class ConfigurationForm
     Friend WithEvents _makamCombo As ComboBoxEdit
     Friend WithEvents _cmdDosyayiAc As SimpleButton
 
-    Dim _initialLimit As Integer
+    Dim _recordId As Integer
     Dim _initialMode As Integer
-    Dim _option As Integer
+    Dim _ownerId As Integer
 
-    Public Sub New(ByVal e As Integer, Optional o As Integer = 0)
+    Public Sub New(ByVal recordId As Integer, Optional ownerId As Integer = 0)
 
         ' Bu çağrı tasarımcı için gereklidir.
         InitializeComponent()
 
         ' InitializeComponent() çağrısından sonra başlangıç bildirimlerinizi ekleyin.
-        _initialLimit = e
-        _option = o
+        _recordId = recordId
+        _ownerId = ownerId
         ' The delete button's initial state comes from the user's permission check.
         ProtectedHolder125.SetAllowClose(_deleteButton, ExportContext.IsAllowed(EmbeddedData.ReadInt32(79452), EmbeddedData.ReadInt32(79456)))
         SlotHolder072.Invoke(_checkGorevolustur, BrambleHolder.Invoke(_saveButton))
@@ -63,7 +63,7 @@ Partial Public NotInheritable Class ConfigurationForm
             ' leaves the list empty.
             ListPopulator.Invoke(PhotoHolder015.Invoke(Gorse.Invoke(_makamCombo)), ValueConverter.Run(PrintSettings.Invoke(ColumnAccessor.Invoke(SharedInstanceHolder062.Invoke(table), index), EmbeddedData.ReadInt32(79476))))
         Next
-        If _initialLimit < EmbeddedData.ReadInt32(79484) Then ProtectedHolder125.SetAllowClose(_deleteButton, EmbeddedData.ReadInt32(79488) <> 0)
+        If _recordId < EmbeddedData.ReadInt32(79484) Then ProtectedHolder125.SetAllowClose(_deleteButton, EmbeddedData.ReadInt32(79488) <> 0)
         ' The save button's state is set from its own permission check, independent of the delete
         ' button.
         ProtectedHolder125.SetAllowClose(_saveButton, ExportContext.IsAllowed(EmbeddedData.ReadInt32(79492), EmbeddedData.ReadInt32(79496)))
