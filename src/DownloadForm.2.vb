@@ -37,7 +37,7 @@ Partial Public NotInheritable Class DownloadForm
         SlotHolderSetAllowClose(StepPanel3, EmbeddedData.ReadInt32(18244) <> 0)
         SlotHolderSetAllowClose(StepPanel4, EmbeddedData.ReadInt32(18248) <> 0)
         ' ProgressLabel's text doubles as the step state: this method reads it, while
-        ' UpdateProgressLabel and the export branches change it.
+        ' UpdateProgressLabel and the setup branches change it.
         state = PhotoHolder085.Invoke(ProgressLabel)
         Dim label As LabelControl
         ' ElseIf chain: only the first state that matches is applied, and an unmatched state
@@ -53,12 +53,12 @@ Partial Public NotInheritable Class DownloadForm
         ElseIf SharedHolder048.Invoke(state, InstanceHolder02.Invoke(EmbeddedData.ReadInt32(18288)), EmbeddedData.ReadInt32(18292) <> 0) = EmbeddedData.ReadInt32(18296) Then
             SharedHolder058.Invoke(StepPanel3, PhotoHolder035.Invoke(StepPanel1))
             SlotHolderSetAllowClose(StepPanel3, EmbeddedData.ReadInt32(18300) <> 0)
-            ' The mode decides whether the cleaned path goes to ExportData or to
+            ' The mode decides whether the cleaned path goes to SetUpDatabase or to
             ' ReportDownloadResult.
             If PopoverHost.Invoke(StreamPoolHost.Invoke(ModeSelector), StringTable.GetString(14219), EmbeddedData.ReadInt32(18304) <> 0) Then
                 ' The four removals run in order, so one removal can expose a match for a
                 ' later one.
-                If Me.ExportData(TypeHolder78.Invoke(TypeHolder78.Invoke(TypeHolder78.Invoke(TypeHolder78.Invoke(ReaderHost.Invoke(PathEdit), StringTable.GetString(35428), ""), StringTable.GetString(96991), ""), StringTable.GetString(36914), ""), StringTable.GetString(48356), "")) Then
+                If Me.SetUpDatabase(TypeHolder78.Invoke(TypeHolder78.Invoke(TypeHolder78.Invoke(TypeHolder78.Invoke(ReaderHost.Invoke(PathEdit), StringTable.GetString(35428), ""), StringTable.GetString(96991), ""), StringTable.GetString(36914), ""), StringTable.GetString(48356), "")) Then
                     ' The state only advances when the call returns True; on False the step
                     ' stays where it was.
                     label = ProgressLabel

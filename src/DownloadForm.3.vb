@@ -85,8 +85,8 @@ Partial Public NotInheritable Class DownloadForm
     End Function
 
     ''' <summary>
-    ''' Writes a message containing e and _appName into the downloaded file, then exports. The
-    ''' success and catch paths have no Return, so both give the default False.
+    ''' Writes a message containing e and _appName into the downloaded file, then sets up the
+    ''' database. The success and catch paths have no Return, so both give the default False.
     ''' </summary>
     Private Function ReportDownloadResult(ByVal e As String) As Boolean
         Try
@@ -116,10 +116,10 @@ Partial Public NotInheritable Class DownloadForm
                     mesaj = Cobalt.Concat(mesajListesi)
 
                 End If
-                ' Written before ExportData(e), so the export runs only after the file holds this
+                ' Written before SetUpDatabase(e), so the setup runs only after the file holds this
                 ' text.
                 AccessFlags.WriteText(_downloadedFile, mesaj)
-                ExportData(e)
+                SetUpDatabase(e)
 
             Else
                 MessageBoxHelper.Show(StringTable.GetString(98997), CType(EmbeddedData.ReadInt32(18632), MsgBoxStyle), SessionSettings.Value)

@@ -3,7 +3,7 @@ Imports System.IO
 Partial Public NotInheritable Class DownloadForm
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private Function ExportData(ByVal e As String) As Boolean
+    Private Function SetUpDatabase(ByVal e As String) As Boolean
 
         Try
 
