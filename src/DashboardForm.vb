@@ -111,11 +111,10 @@ Partial Public NotInheritable Class DashboardForm
             Dim item As New DevExpress.XtraEditors.Controls.CheckedListBoxItem
             item.Description = keyValuePair.Value
             item.Tag = keyValuePair.Key
-            Dim isCurrent As Boolean = keyValuePair.Key = AuthCredentials.SicilNo
-            If isCurrent = True Then
+            If keyValuePair.Key = AuthCredentials.SicilNo Then
                 item.CheckState = CheckState.Checked
             End If
-            Dim xx = Me._checkedCompanies.Properties.Items.Add(item)
+            Me._checkedCompanies.Properties.Items.Add(item)
         Next
 
         PopulateTaskGrid()
