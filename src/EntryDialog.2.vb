@@ -51,7 +51,7 @@ Partial Public NotInheritable Class EntryDialog
     End Function
 
     Private Function UserTanimliYibf() As Integer
-        Return _itemCount
+        Return _yibfId
     End Function
 
     Private Shared Sub FillSearchLookupWith(ByVal lookup As DevExpress.XtraEditors.SearchLookUpEdit, ByVal value As Object)

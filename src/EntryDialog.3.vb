@@ -6,18 +6,18 @@ Partial Public NotInheritable Class EntryDialog
     Inherits XtraForm
 
     ''' <summary>
-    ''' Fills the editors from one stored record, but only when _attemptCount is above the stored
-    ''' threshold. _attemptCount is appended to the query text, so it must be set before this runs.
+    ''' Fills the editors from one stored record, but only when _recordId is above the stored
+    ''' threshold. _recordId is appended to the query text, so it must be set before this runs.
     ''' </summary>
     Private Sub LoadOrderDetails(sender As Object, e As EventArgs)
         Dim dt As DataTable = Nothing
         Try
-            If _attemptCount > EmbeddedData.ReadInt32(59660) Then
+            If _recordId > EmbeddedData.ReadInt32(59660) Then
 
-                dt = AppStartup.QueryTable(ResourceStrings2.GetString2(322455) & _attemptCount, CType(EmbeddedData.ReadInt32(59664), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(59668))
+                dt = AppStartup.QueryTable(ResourceStrings2.GetString2(322455) & _recordId, CType(EmbeddedData.ReadInt32(59664), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(59668))
                 ' Each guarded column is copied only when it is not DBNull. On a null, the editor
-                ' or _itemCount keeps its previous value.
-                If (If(dt.Rows(EmbeddedData.ReadInt32(59672)).Item(ResourceStrings2.GetString2(16747)) Is DBNull.Value, 1, 0)) = EmbeddedData.ReadInt32(59676) Then _itemCount = CInt(dt.Rows(EmbeddedData.ReadInt32(59680)).Item(ResourceStrings2.GetString2(16747)))
+                ' or _yibfId keeps its previous value.
+                If (If(dt.Rows(EmbeddedData.ReadInt32(59672)).Item(ResourceStrings2.GetString2(16747)) Is DBNull.Value, 1, 0)) = EmbeddedData.ReadInt32(59676) Then _yibfId = CInt(dt.Rows(EmbeddedData.ReadInt32(59680)).Item(ResourceStrings2.GetString2(16747)))
                 txtName.Text = dt.Rows(EmbeddedData.ReadInt32(59684)).Item(ResourceStrings2.GetString2(20632)).ToString()
                 spnQuantity.EditValue = CDate(dt.Rows(EmbeddedData.ReadInt32(59688)).Item(ResourceStrings2.GetString2(20593)))
                 If (If(dt.Rows(EmbeddedData.ReadInt32(59692)).Item(ResourceStrings2.GetString2(322542)) Is DBNull.Value, 1, 0)) = EmbeddedData.ReadInt32(59696) Then lookupCustomer.EditValue = dt.Rows(EmbeddedData.ReadInt32(59700)).Item(ResourceStrings2.GetString2(322542))
@@ -37,10 +37,10 @@ Partial Public NotInheritable Class EntryDialog
 
             End If
 
-            ' This runs even when no record was loaded above, so _itemCount may come from an
+            ' This runs even when no record was loaded above, so _yibfId may come from an
             ' earlier call.
-            If _itemCount > EmbeddedData.ReadInt32(59756) Then
-                lookupGroup.EditValue = _itemCount
+            If _yibfId > EmbeddedData.ReadInt32(59756) Then
+                lookupGroup.EditValue = _yibfId
                 lookupGroup.Enabled = EmbeddedData.ReadInt32(59760) <> 0
             End If
 

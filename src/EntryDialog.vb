@@ -41,17 +41,17 @@ Partial Public NotInheritable Class EntryDialog
     Friend WithEvents CmdYeniFirma As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents CmdYeniislemkalemi As DevExpress.XtraEditors.SimpleButton
 
-    Dim _attemptCount As Integer
-    Dim _itemCount As Integer ' Boş olabilir
+    Dim _recordId As Integer
+    Dim _yibfId As Integer ' Boş olabilir
 
     ''' <summary>
     ''' An omitted second argument arrives as 0, because Nothing for an Integer is its default
-    ''' value, so code reading _itemCount cannot tell a passed 0 from no argument.
+    ''' value, so code reading _yibfId cannot tell a passed 0 from no argument.
     ''' </summary>
-    Sub New(e As Integer, Optional o As Integer = Nothing)
+    Sub New(recordId As Integer, Optional yibfId As Integer = Nothing)
         InitializeComponent()
-        _attemptCount = e
-        _itemCount = o
+        _recordId = recordId
+        _yibfId = yibfId
         ' This runs after InitializeComponent, because the lookups that receive these tables below
         ' must already exist.
         Dim FirmaList As DataTable = AppStartup.QueryTable(TUM_SATISALACAKTAKI_CARILER, CommandKind.DbConnection.Main, "")
