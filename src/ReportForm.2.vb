@@ -31,50 +31,50 @@ Partial Public NotInheritable Class ReportForm
     Friend OpenRecordMenuItem As System.Windows.Forms.ToolStripMenuItem
 
     Private Sub LoadData()
-        Dim dsDocNgoai As DataSet = Nothing
-        Dim phieuBH As DataTable = Nothing
-        Dim phieuNg As DataTable = Nothing
-        Dim T_BB As DataColumn = Nothing
-        Dim T_BBP As DataColumn = Nothing
-        Dim data_method As String = Nothing
-        Dim So_Hieu As String = Nothing
-        Dim TenPhieu As String = Nothing
+        Dim reportSet As DataSet = Nothing
+        Dim headerTable As DataTable = Nothing
+        Dim detailTable As DataTable = Nothing
+        Dim detailKeyColumn As DataColumn = Nothing
+        Dim headerKeyColumn As DataColumn = Nothing
+        Dim dateClause As String = Nothing
+        Dim filterClause As String = Nothing
+        Dim condition As String = Nothing
         Try
-            ' Only category indexes 0 to 2 set data_method. Any other index leaves it as Nothing
-            ' when TenPhieu is built.
+            ' Only category indexes 0 to 2 set dateClause. Any other index leaves it as Nothing
+            ' when condition is built.
             Select Case LightHost.Invoke(Me.CategoryComboBox)
                 Case 0
-                    data_method = TextFormatter.Map(ResourceStrings2.GetString2(19842), CommandKind.BuildClause(ResourceStrings2.GetString2(19845), PhotoHolder128.Invoke(Me.GroupColumn), PhotoHolder128.Invoke(Me.ValueColumn), EmbeddedData.ReadInt32(95456) <> 0, ResourceStrings2.GetString2(19945)), ResourceStrings2.GetString2(43269))
+                    dateClause = TextFormatter.Map(ResourceStrings2.GetString2(19842), CommandKind.BuildClause(ResourceStrings2.GetString2(19845), PhotoHolder128.Invoke(Me.GroupColumn), PhotoHolder128.Invoke(Me.ValueColumn), EmbeddedData.ReadInt32(95456) <> 0, ResourceStrings2.GetString2(19945)), ResourceStrings2.GetString2(43269))
                 Case 1
-                    data_method = TextFormatter.Map(ResourceStrings2.GetString2(19842), CommandKind.BuildClause(ResourceStrings2.GetString2(19845), Vortex.Map(ResourceStrings2.GetString2(19924)), PhotoHolder128.Invoke(Me.ValueColumn), EmbeddedData.ReadInt32(95460) <> 0, ResourceStrings2.GetString2(19945)), ResourceStrings2.GetString2(19966))
+                    dateClause = TextFormatter.Map(ResourceStrings2.GetString2(19842), CommandKind.BuildClause(ResourceStrings2.GetString2(19845), Vortex.Map(ResourceStrings2.GetString2(19924)), PhotoHolder128.Invoke(Me.ValueColumn), EmbeddedData.ReadInt32(95460) <> 0, ResourceStrings2.GetString2(19945)), ResourceStrings2.GetString2(19966))
                 Case 2
-                    data_method = TextFormatter.Map(ResourceStrings2.GetString2(19842), CommandKind.BuildClause(ResourceStrings2.GetString2(19845), PhotoHolder128.Invoke(Me.GroupColumn), PhotoHolder128.Invoke(Me.ValueColumn), EmbeddedData.ReadInt32(95464) <> 0, ResourceStrings2.GetString2(19945)), ResourceStrings2.GetString2(393847))
+                    dateClause = TextFormatter.Map(ResourceStrings2.GetString2(19842), CommandKind.BuildClause(ResourceStrings2.GetString2(19845), PhotoHolder128.Invoke(Me.GroupColumn), PhotoHolder128.Invoke(Me.ValueColumn), EmbeddedData.ReadInt32(95464) <> 0, ResourceStrings2.GetString2(19945)), ResourceStrings2.GetString2(393847))
             End Select
             ' The database name is inserted twice and the schema once. The active-only option adds
             ' its own clause, or an empty string when it isn't set.
-            So_Hieu = DefaultHolder55.Map(InstanceHolder162.Map(InstanceHolder162.Map(NickelHolder.Map(NickelHolder.Map(NickelHolder.Map(NickelHolder.Map(NickelHolder.Map(ResourceStrings2.GetString2(393892), InstanceHolder02.Map(ExportContext.AuthCredentials.Current.Database)), ResourceStrings2.GetString2(393925)), InstanceHolder02.Map(ExportContext.AuthCredentials.Current.Database)), ResourceStrings2.GetString2(20058)), InstanceHolder02.Map(ExportContext.AuthCredentials.Current.Schema)), SharedHolder051.Map(SharedHolder97.Invoke(Me.ActiveCheckBox), ResourceStrings2.GetString2(393948), "")), ResourceStrings2.GetString2(43269)))
-            TenPhieu = SharedHolder432.Map(ResourceStrings2.GetString2(19842), data_method, So_Hieu, ResourceStrings2.GetString2(393969))
-            dsDocNgoai = DataSetHolder.Map()
-            ' The header and detail queries share one condition, TenPhieu. This keeps the detail
+            filterClause = DefaultHolder55.Map(InstanceHolder162.Map(InstanceHolder162.Map(NickelHolder.Map(NickelHolder.Map(NickelHolder.Map(NickelHolder.Map(NickelHolder.Map(ResourceStrings2.GetString2(393892), InstanceHolder02.Map(ExportContext.AuthCredentials.Current.Database)), ResourceStrings2.GetString2(393925)), InstanceHolder02.Map(ExportContext.AuthCredentials.Current.Database)), ResourceStrings2.GetString2(20058)), InstanceHolder02.Map(ExportContext.AuthCredentials.Current.Schema)), SharedHolder051.Map(SharedHolder97.Invoke(Me.ActiveCheckBox), ResourceStrings2.GetString2(393948), "")), ResourceStrings2.GetString2(43269)))
+            condition = SharedHolder432.Map(ResourceStrings2.GetString2(19842), dateClause, filterClause, ResourceStrings2.GetString2(393969))
+            reportSet = DataSetHolder.Map()
+            ' The header and detail queries share one condition. This keeps the detail
             ' rows limited to the same set as the header rows.
-            phieuBH = AppStartup.QueryTable(TextFormatter.Map(ResourceStrings2.GetString2(394143), TenPhieu, ResourceStrings2.GetString2(395217)), CType(EmbeddedData.ReadInt32(95468), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(95472))
+            headerTable = AppStartup.QueryTable(TextFormatter.Map(ResourceStrings2.GetString2(394143), condition, ResourceStrings2.GetString2(395217)), CType(EmbeddedData.ReadInt32(95468), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(95472))
             ' This name is what later lookups, the relation and the grid binding use to find this
             ' table.
-            ProtectedHolder132.Invoke(phieuBH, ResourceStrings2.GetString2(131827))
-            phieuNg = AppStartup.QueryTable(TextFormatter.Map(ResourceStrings2.GetString2(395254), TenPhieu, ResourceStrings2.GetString2(43269)), CType(EmbeddedData.ReadInt32(95476), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(95480))
-            ProtectedHolder132.Invoke(phieuNg, ResourceStrings2.GetString2(393269))
-            InstanceHolder034.Invoke(InstanceSharedHolder118.Invoke(dsDocNgoai), phieuBH)
-            InstanceHolder034.Invoke(InstanceSharedHolder118.Invoke(dsDocNgoai), phieuNg)
+            ProtectedHolder132.Invoke(headerTable, ResourceStrings2.GetString2(131827))
+            detailTable = AppStartup.QueryTable(TextFormatter.Map(ResourceStrings2.GetString2(395254), condition, ResourceStrings2.GetString2(43269)), CType(EmbeddedData.ReadInt32(95476), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(95480))
+            ProtectedHolder132.Invoke(detailTable, ResourceStrings2.GetString2(393269))
+            InstanceHolder034.Invoke(InstanceSharedHolder118.Invoke(reportSet), headerTable)
+            InstanceHolder034.Invoke(InstanceSharedHolder118.Invoke(reportSet), detailTable)
             ' The tables are looked up again by the names given to them earlier, so the name
             ' strings here and at the naming calls must stay the same.
-            T_BBP = SharedInstanceHolder073.Invoke(DualInstanceHolder.Invoke(InstanceHolder05.Invoke(InstanceSharedHolder118.Invoke(dsDocNgoai), ResourceStrings2.GetString2(131827))), ResourceStrings2.GetString2(20649))
-            T_BB = SharedInstanceHolder073.Invoke(DualInstanceHolder.Invoke(InstanceHolder05.Invoke(InstanceSharedHolder118.Invoke(dsDocNgoai), ResourceStrings2.GetString2(393269))), ResourceStrings2.GetString2(345888))
+            headerKeyColumn = SharedInstanceHolder073.Invoke(DualInstanceHolder.Invoke(InstanceHolder05.Invoke(InstanceSharedHolder118.Invoke(reportSet), ResourceStrings2.GetString2(131827))), ResourceStrings2.GetString2(20649))
+            detailKeyColumn = SharedInstanceHolder073.Invoke(DualInstanceHolder.Invoke(InstanceHolder05.Invoke(InstanceSharedHolder118.Invoke(reportSet), ResourceStrings2.GetString2(393269))), ResourceStrings2.GetString2(345888))
             ' The relation is built only after both tables are in the DataSet. It links the first
             ' table's column to the second table's column.
-            Dim Rel_BBP As DataRelation = ProtectedInstanceHolder051.Invoke(InstanceSharedHolder112.Invoke(dsDocNgoai), ResourceStrings2.GetString2(396062), T_BBP, T_BB)
+            Dim relation As DataRelation = ProtectedInstanceHolder051.Invoke(InstanceSharedHolder112.Invoke(reportSet), ResourceStrings2.GetString2(396062), headerKeyColumn, detailKeyColumn)
             ' The grid is bound to the first table, and the second table is reached only through
             ' the relation.
-            InstanceHolder013.Invoke(Me.MainGrid, InstanceHolder05.Invoke(InstanceSharedHolder118.Invoke(dsDocNgoai), ResourceStrings2.GetString2(131827)))
+            InstanceHolder013.Invoke(Me.MainGrid, InstanceHolder05.Invoke(InstanceSharedHolder118.Invoke(reportSet), ResourceStrings2.GetString2(131827)))
             TypeHolder144.Invoke(Me.MainGrid)
             ' The level name is the same resource string as the relation name. The grid shows the
             ' detail view only when the two names match.
@@ -82,7 +82,7 @@ Partial Public NotInheritable Class ReportForm
         Catch ex As Exception
             ' The partly built locals go to the error handler first, and then the exception is
             ' rethrown to the caller.
-            ErrorReporter.HandleDataError(ex, Me, dsDocNgoai, phieuBH, phieuNg, T_BB, T_BBP, data_method, So_Hieu, TenPhieu)
+            ErrorReporter.HandleDataError(ex, Me, reportSet, headerTable, detailTable, detailKeyColumn, headerKeyColumn, dateClause, filterClause, condition)
             Throw
         End Try
     End Sub
@@ -119,12 +119,12 @@ Partial Public NotInheritable Class ReportForm
     End Sub
 
     Private Sub OnOpenMenuClick(sender As Object, e As EventArgs) Handles OpenMenuItem.Click
-        Dim objTimeFromTo As EditDialog = Nothing
+        Dim editDialog As EditDialog = Nothing
         Try
-            objTimeFromTo = New EditDialog(Me.Session, PhotoHolder102.Invoke(Me.Session), "")
-            Dim ref As DialogResult = Falcon.Invoke(objTimeFromTo)
+            editDialog = New EditDialog(Me.Session, PhotoHolder102.Invoke(Me.Session), "")
+            Dim ref As DialogResult = Falcon.Invoke(editDialog)
         Catch ex As Exception
-            ErrorReporter.HandleItemClickError(ex, Me, sender, e, objTimeFromTo)
+            ErrorReporter.HandleItemClickError(ex, Me, sender, e, editDialog)
             Throw
         End Try
     End Sub

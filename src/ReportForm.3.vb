@@ -10,17 +10,17 @@ Partial Public NotInheritable Class ReportForm
         End Get
     End Property
 
-    Private Sub OnEditClick(sender As Object, e As EventArgs)
-        Dim form1 As New EditDialog(MainGridView, Nothing, "")
-        Dim result As DialogResult = form1.ShowDialog
+    Private Sub OnTableSettingsClick(sender As Object, e As EventArgs)
+        Dim settingsDialog As New EditDialog(MainGridView, Nothing, "")
+        Dim result As DialogResult = settingsDialog.ShowDialog
     End Sub
 
-    Private Sub OnSaveClick(sender As Object, e As EventArgs)
+    Private Sub OnEditTaskClick(sender As Object, e As EventArgs)
         Try
-            Dim form1 As New DataEntryForm2(CInt(SelectedRow(ResourceStrings2.GetString2(20649))), "", EmbeddedData.ReadInt32(95500), EmbeddedData.ReadInt32(95504), "", Date.MinValue)
-            Dim result As DialogResult = form1.ShowDialog
+            Dim taskForm As New DataEntryForm2(CInt(SelectedRow(ResourceStrings2.GetString2(20649))), "", EmbeddedData.ReadInt32(95500), EmbeddedData.ReadInt32(95504), "", Date.MinValue)
+            Dim result As DialogResult = taskForm.ShowDialog
             ' Either of the two stored results triggers a reload.
-            If form1.DialogResult = EmbeddedData.ReadInt32(95508) Or form1.DialogResult = EmbeddedData.ReadInt32(95512) Then
+            If taskForm.DialogResult = EmbeddedData.ReadInt32(95508) Or taskForm.DialogResult = EmbeddedData.ReadInt32(95512) Then
                 LoadData()
             End If
         Catch ex As Exception
@@ -53,22 +53,22 @@ Partial Public NotInheritable Class ReportForm
     Private Sub OnOpenRecordClick(sender As Object, e As EventArgs)
         Try
             Dim kayitid As Integer = CInt(SelectedRow(ResourceStrings2.GetString2(16747)))
-            Dim form1 As New GridEditForm(kayitid)
+            Dim editForm As New GridEditForm(kayitid)
             ' Opened modeless under the same MDI parent, so this list stays usable.
-            form1.MdiParent = Me.MdiParent
-            form1.Show()
+            editForm.MdiParent = Me.MdiParent
+            editForm.Show()
         Catch ex As Exception
 
         End Try
     End Sub
 
     Private Sub OnNewItemClick(sender As Object, e As EventArgs)
-        Dim form1 As New DataEntryForm2(EmbeddedData.ReadInt32(95520), "", EmbeddedData.ReadInt32(95524), EmbeddedData.ReadInt32(95528), "", Date.MinValue)
-        Dim result As DialogResult = form1.ShowDialog
-        If form1.DialogResult = EmbeddedData.ReadInt32(95532) Then LoadData()
+        Dim taskForm As New DataEntryForm2(EmbeddedData.ReadInt32(95520), "", EmbeddedData.ReadInt32(95524), EmbeddedData.ReadInt32(95528), "", Date.MinValue)
+        Dim result As DialogResult = taskForm.ShowDialog
+        If taskForm.DialogResult = EmbeddedData.ReadInt32(95532) Then LoadData()
     End Sub
 
-    Private Sub OnLoadComplete(sender As Object, e As EventArgs)
+    Private Sub OnRefreshClick(sender As Object, e As EventArgs)
         LoadData()
     End Sub
 End Class

@@ -511,11 +511,11 @@ Partial Public NotInheritable Class ReportForm
             Me._gridColumn13 = Me.DetailColumn3
             Me._memoEditRepository = Me.DetailColumn3Editor
             Me._allStaffCheck = Me.FilterCheckEdit
-            AddHandler ContextMenuItem1.Click, AddressOf OnSaveClick
+            AddHandler ContextMenuItem1.Click, AddressOf OnEditTaskClick
             AddHandler ContextMenuItem2.Click, AddressOf OnOpenRecordClick
-            AddHandler ContextMenuItem4.Click, AddressOf OnEditClick
+            AddHandler ContextMenuItem4.Click, AddressOf OnTableSettingsClick
             AddHandler AddButton.Click, AddressOf OnNewItemClick
-            AddHandler RefreshButton.Click, AddressOf OnLoadComplete
+            AddHandler RefreshButton.Click, AddressOf OnRefreshClick
             AddHandler MainGridView.PopupMenuShowing, AddressOf OnGridPopupMenuShowing
             AddHandler Me.Load, AddressOf OnFormLoad
             AddHandler Me.Shown, AddressOf OnFormShown
