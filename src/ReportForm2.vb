@@ -61,27 +61,27 @@ Public NotInheritable Class ReportForm2
     End Sub
 
     Private Sub ItemsView_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ItemsView.DoubleClick
-        Dim v As GridEditForm
-        Dim i As Integer
+        Dim editForm As GridEditForm
+        Dim recordId As Integer
         Try
             ' With no focused row or an empty ID the cast throws; the catch swallows it and
             ' nothing opens.
-            i = CInt(Me.ItemsView.GetFocusedRowCellValue(ResourceStrings2.GetString2(463225)))
-            v = New GridEditForm(i)
-            v.MdiParent = Me.MdiParent
-            v.Show()
+            recordId = CInt(Me.ItemsView.GetFocusedRowCellValue(ResourceStrings2.GetString2(463225)))
+            editForm = New GridEditForm(recordId)
+            editForm.MdiParent = Me.MdiParent
+            editForm.Show()
         Catch ex As System.Exception
         End Try
     End Sub
 
     Private Sub DetailView_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles DetailView.DoubleClick
-        Dim v As GridEditForm
-        Dim i As Integer
+        Dim editForm As GridEditForm
+        Dim recordId As Integer
         Try
-            i = CInt(Me.DetailView.GetFocusedRowCellValue(ResourceStrings2.GetString2(16747)))
-            v = New GridEditForm(i)
-            v.MdiParent = Me.MdiParent
-            v.Show()
+            recordId = CInt(Me.DetailView.GetFocusedRowCellValue(ResourceStrings2.GetString2(16747)))
+            editForm = New GridEditForm(recordId)
+            editForm.MdiParent = Me.MdiParent
+            editForm.Show()
         Catch ex As System.Exception
         End Try
     End Sub

@@ -24,7 +24,7 @@ Public NotInheritable Class ReportForm3
         Load_Grid()
     End Sub
 
-    Private Sub grv1_PopupMenuShowing(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Grid.PopupMenuShowingEventArgs) Handles DataView.PopupMenuShowing
+    Private Sub DataView_PopupMenuShowing(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Grid.PopupMenuShowingEventArgs) Handles DataView.PopupMenuShowing
         Dim CurrentView As GridView = DirectCast(sender, GridView)
         Dim hitInfo As DevExpress.XtraGrid.Views.Grid.ViewInfo.GridHitInfo = CurrentView.CalcHitInfo(e.Point)
 
@@ -36,12 +36,12 @@ Public NotInheritable Class ReportForm3
         End If
     End Sub
 
-    Private Sub FormTamir_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub ReportForm3_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         ' The layout is stored under the form's Name, so renaming the form loses the saved layout.
         GridLayout(DataView, Name, True, False)
     End Sub
 
-    Private Sub FormTamir_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+    Private Sub ReportForm3_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         Dim rslt As Boolean = GridLayout(DataView, Name, False, False)
     End Sub
 
@@ -84,13 +84,13 @@ Public NotInheritable Class ReportForm3
     End Sub
 
     Private Sub SütunÖzellikleriToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ColumnSettingsMenuItem.Click
-        Dim f As New EditDialog(DataView, DataView.FocusedColumn, "")
-        Dim rslt As DialogResult = f.ShowDialog()
+        Dim settingsDialog As New EditDialog(DataView, DataView.FocusedColumn, "")
+        Dim rslt As DialogResult = settingsDialog.ShowDialog()
     End Sub
 
     Private Sub TabloÖzellikleriToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles TableSettingsMenuItem.Click
-        Dim f As New EditDialog(DataView, Nothing, "")
-        Dim rslt As DialogResult = f.ShowDialog()
+        Dim settingsDialog As New EditDialog(DataView, Nothing, "")
+        Dim rslt As DialogResult = settingsDialog.ShowDialog()
     End Sub
 
     Private Sub CmdYazdir_Click(sender As Object, e As EventArgs) Handles PrintButton.Click
@@ -98,11 +98,11 @@ Public NotInheritable Class ReportForm3
     End Sub
 
     Private Sub CmdKontrolEkle_Click(sender As Object, e As EventArgs) Handles AddControlButton.Click
-        Dim C As New ImageImportForm(0, 0)
-        C.ShowDialog()
+        Dim controlForm As New ImageImportForm(0, 0)
+        controlForm.ShowDialog()
         ' Unlike opening an existing record, only OK triggers a reload here.
-        If C.DialogResult = Windows.Forms.DialogResult.OK Then Load_Grid()
-        C.Dispose()
+        If controlForm.DialogResult = Windows.Forms.DialogResult.OK Then Load_Grid()
+        controlForm.Dispose()
     End Sub
     Private Function GridLayout(ByVal view As GridView, ByVal key As String, ByVal save As Boolean, ByVal useDefault As Boolean) As Boolean
         Return AccessChecker.ApplyLayout(view, key, Not save, save)
