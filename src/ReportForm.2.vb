@@ -119,12 +119,12 @@ Partial Public NotInheritable Class ReportForm
     End Sub
 
     Private Sub OnOpenMenuClick(sender As Object, e As EventArgs) Handles OpenMenuItem.Click
-        Dim editDialog As EditDialog = Nothing
+        Dim settingsDialog As EditDialog = Nothing
         Try
-            editDialog = New EditDialog(Me.Session, PhotoHolder102.Invoke(Me.Session), "")
-            Dim ref As DialogResult = Falcon.Invoke(editDialog)
+            settingsDialog = New EditDialog(Me.Session, PhotoHolder102.Invoke(Me.Session), "")
+            Dim ref As DialogResult = Falcon.Invoke(settingsDialog)
         Catch ex As Exception
-            ErrorReporter.HandleItemClickError(ex, Me, sender, e, editDialog)
+            ErrorReporter.HandleItemClickError(ex, Me, sender, e, settingsDialog)
             Throw
         End Try
     End Sub
