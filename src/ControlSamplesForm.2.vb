@@ -7,18 +7,18 @@ Partial Public NotInheritable Class ControlSamplesForm
     Friend SelectionEdit As DevExpress.XtraEditors.RadioGroup
     Friend ValueEdit As DevExpress.XtraEditors.DateEdit
     Friend DetailGridView As DevExpress.XtraGrid.Views.Grid.GridView
-    Private _currentIndex As Integer
+    Private _recordId As Integer
     Private _recordTitle As String
 
-    Private Sub OnSaveClick(sender As Object, e As EventArgs)
+    Private Sub OnRefreshClick(sender As Object, e As EventArgs)
         TypeHolder132.Invoke(ValueEdit, ThistleHolder.Apply())
     End Sub
 
-    Private Sub OnCancelClick(sender As Object, e As EventArgs)
+    Private Sub OnCloseClick(sender As Object, e As EventArgs)
         SharedHolder042.Invoke(Me)
     End Sub
 
-    Private Sub OnOkClick(sender As Object, e As EventArgs)
+    Private Sub OnSaveClick(sender As Object, e As EventArgs)
         Dim table As DataTable
         Dim secondValue As Integer
         Dim affectedRows As Integer
@@ -35,14 +35,14 @@ Partial Public NotInheritable Class ControlSamplesForm
             MessageBoxHelper.ShowMessage(ResourceStrings2.GetString2(53985), CType(EmbeddedData.ReadInt32(12248), MsgBoxStyle), SessionSettings.Value)
             FjordHolder.Invoke(SelectionEdit)
         Else
-            table = AppStartup.QueryTable(DefaultHolder55.Apply(InstanceHolder162.Apply(NickelHolder.Apply(NickelHolder.Apply(NickelHolder.Apply(NickelHolder.Apply(ResourceStrings2.GetString2(57519), enteredText), ResourceStrings2.GetString2(57622)), _recordTitle), ResourceStrings2.GetString2(35428)), SharedHolder051.Map(If(_currentIndex < EmbeddedData.ReadInt32(12252), 1, 0) = EmbeddedData.ReadInt32(12256), NickelHolder.Apply(ResourceStrings2.GetString2(57655), InstanceHolder02.Apply(_currentIndex)), ""))), CType(EmbeddedData.ReadInt32(12260), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(12264))
+            table = AppStartup.QueryTable(DefaultHolder55.Apply(InstanceHolder162.Apply(NickelHolder.Apply(NickelHolder.Apply(NickelHolder.Apply(NickelHolder.Apply(ResourceStrings2.GetString2(57519), enteredText), ResourceStrings2.GetString2(57622)), _recordTitle), ResourceStrings2.GetString2(35428)), SharedHolder051.Map(If(_recordId < EmbeddedData.ReadInt32(12252), 1, 0) = EmbeddedData.ReadInt32(12256), NickelHolder.Apply(ResourceStrings2.GetString2(57655), InstanceHolder02.Apply(_recordId)), ""))), CType(EmbeddedData.ReadInt32(12260), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(12264))
             If SharedHolder048.Apply(selectedValue, ResourceStrings2.GetString2(56953), EmbeddedData.ReadInt32(12268) <> 0) = EmbeddedData.ReadInt32(12272) And RowCounter.Invoke(DetailGridView) < EmbeddedData.ReadInt32(12276) Then
                 MessageBoxHelper.ShowMessage(ResourceStrings2.GetString2(57684), CType(EmbeddedData.ReadInt32(12280), MsgBoxStyle), SessionSettings.Value)
             ElseIf PhotoHolder117.Invoke(SharedInstanceHolder062.Invoke(table)) > EmbeddedData.ReadInt32(12284) Then
                 MessageBoxHelper.ShowMessage(NickelHolder.Apply(ReaderHost.Invoke(NumberTextBox), ResourceStrings2.GetString2(57769)), CType(EmbeddedData.ReadInt32(12288), MsgBoxStyle), SessionSettings.Value)
             Else
-                If If(_currentIndex < EmbeddedData.ReadInt32(12292), 1, 0) = EmbeddedData.ReadInt32(12296) Then
-                    affectedRows = AppStartup.ExecuteCommand(SharedHolder432.Apply(ResourceStrings2.GetString2(57822), TypeHolder78.Invoke(ReaderHost.Invoke(NumberTextBox), ResourceStrings2.GetString2(35428), ""), ResourceStrings2.GetString2(40374), InstanceHolder02.Apply(_currentIndex)), CType(EmbeddedData.ReadInt32(12300), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(12304), "", Nothing, "", DefaultOptions.Value)
+                If If(_recordId < EmbeddedData.ReadInt32(12292), 1, 0) = EmbeddedData.ReadInt32(12296) Then
+                    affectedRows = AppStartup.ExecuteCommand(SharedHolder432.Apply(ResourceStrings2.GetString2(57822), TypeHolder78.Invoke(ReaderHost.Invoke(NumberTextBox), ResourceStrings2.GetString2(35428), ""), ResourceStrings2.GetString2(40374), InstanceHolder02.Apply(_recordId)), CType(EmbeddedData.ReadInt32(12300), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(12304), "", Nothing, "", DefaultOptions.Value)
                 Else
                     table = AppStartup.QueryTable(ResourceStrings2.GetString2(57907), CType(EmbeddedData.ReadInt32(12308), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(12312))
                     If PhotoHolder117.Invoke(SharedInstanceHolder062.Invoke(table)) > EmbeddedData.ReadInt32(12316) Then
@@ -73,7 +73,7 @@ Partial Public NotInheritable Class ControlSamplesForm
                 If affectedRows < EmbeddedData.ReadInt32(12404) Then
                     MessageBoxHelper.ShowMessage(ResourceStrings2.GetString2(40251), CType(EmbeddedData.ReadInt32(12408), MsgBoxStyle), SessionSettings.Value)
                 Else
-                    If SharedHolder048.Apply(selectedValue, ResourceStrings2.GetString2(56953), EmbeddedData.ReadInt32(12412) <> 0) = EmbeddedData.ReadInt32(12416) And _currentIndex < EmbeddedData.ReadInt32(12420) Then
+                    If SharedHolder048.Apply(selectedValue, ResourceStrings2.GetString2(56953), EmbeddedData.ReadInt32(12412) <> 0) = EmbeddedData.ReadInt32(12416) And _recordId < EmbeddedData.ReadInt32(12420) Then
                         commands = StringArrayFactory.CreateArray(RowCounter.Invoke(DetailGridView) + EmbeddedData.ReadInt32(12424) + EmbeddedData.ReadInt32(12428))
                         For rowIndex As Integer = EmbeddedData.ReadInt32(12432) To RowCounter.Invoke(DetailGridView) - EmbeddedData.ReadInt32(12436) Step EmbeddedData.ReadInt32(12480)
                             cellText = TypeHolder78.Invoke(PhotoHolder080.Invoke(NettleHolder.Invoke(DetailGridView, rowIndex, ResourceStrings2.GetString2(20632))), ResourceStrings2.GetString2(35428), "")

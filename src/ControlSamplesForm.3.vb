@@ -32,7 +32,7 @@ Partial Public NotInheritable Class ControlSamplesForm
                     matched = SharedHolder048.Compare(selection, StringTable.GetString(56953), EmbeddedData.ReadInt32(12596) <> 0) = EmbeddedData.ReadInt32(12600)
                     If matched Then
                         ProtectedHolder125.SetAllowClose(sectionItem4, EmbeddedData.ReadInt32(12604) <> 0)
-                        table = AppStartup.QueryTable(NickelHolder.Concat(StringTable.GetString(58670), InstanceHolder02.ToText(_currentIndex)), CType(EmbeddedData.ReadInt32(12608), AccessFlags.Mode), "", EmbeddedData.ReadInt32(12612))
+                        table = AppStartup.QueryTable(NickelHolder.Concat(StringTable.GetString(58670), InstanceHolder02.ToText(_recordId)), CType(EmbeddedData.ReadInt32(12608), AccessFlags.Mode), "", EmbeddedData.ReadInt32(12612))
                         InstanceHolder013.Bind(dataGrid, table)
                         ProtectedHolder125.SetAllowClose(sectionItem6, EmbeddedData.ReadInt32(12616) <> 0)
                     Else
@@ -83,7 +83,7 @@ Partial Public NotInheritable Class ControlSamplesForm
             Else
                 quantity = InstanceHolder70.Convert2(NettleHolder.GetCell(mainGridView, InstanceHolder772.GetRowHandle(e), StringTable.GetString(20649)))
             End If
-            condition = If(_currentIndex < EmbeddedData.ReadInt32(12652), 1, 0) = EmbeddedData.ReadInt32(12656)
+            condition = If(_recordId < EmbeddedData.ReadInt32(12652), 1, 0) = EmbeddedData.ReadInt32(12656)
             If condition Then
                 Dim check As Boolean = If(quantity < EmbeddedData.ReadInt32(12660), 1, 0) = EmbeddedData.ReadInt32(12664)
                 If check Then
@@ -91,11 +91,11 @@ Partial Public NotInheritable Class ControlSamplesForm
                 Else
                     parts = StringArrayFactory.CreateArray(EmbeddedData.ReadInt32(12676))
                     parts(EmbeddedData.ReadInt32(12680)) = StringTable.GetString(58350)
-                    parts(EmbeddedData.ReadInt32(12684)) = InstanceHolder02.ToText(_currentIndex)
+                    parts(EmbeddedData.ReadInt32(12684)) = InstanceHolder02.ToText(_recordId)
                     parts(EmbeddedData.ReadInt32(12688)) = StringTable.GetString(58490)
                     parts(EmbeddedData.ReadInt32(12692)) = stockCode
                     parts(EmbeddedData.ReadInt32(12696)) = StringTable.GetString(58521)
-                    parts(EmbeddedData.ReadInt32(12700)) = InstanceHolder02.ToText(_currentIndex)
+                    parts(EmbeddedData.ReadInt32(12700)) = InstanceHolder02.ToText(_recordId)
                     parts(EmbeddedData.ReadInt32(12704)) = StringTable.GetString(42852)
                     parts(EmbeddedData.ReadInt32(12708)) = stockCode
                     parts(EmbeddedData.ReadInt32(12712)) = StringTable.GetString(18070)

@@ -44,9 +44,9 @@ Partial Public NotInheritable Class ControlSamplesForm
     Friend WithEvents CloseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Private _components As System.ComponentModel.IContainer
 
-    Public Sub New(ByVal index As Integer, ByVal title As String)
+    Public Sub New(ByVal recordId As Integer, ByVal title As String)
         InitializeComponent()
-        _currentIndex = index
+        _recordId = recordId
         _recordTitle = title
     End Sub
 
@@ -417,11 +417,11 @@ Partial Public NotInheritable Class ControlSamplesForm
             Me.sectionItem5 = Me.OtherTextEdit
             Me.sectionItem6 = Me.TermDefinitionsGroupControl
             AddHandler Me.Load, AddressOf Me.OnFormLoad
-            AddHandler Me.GeneralSettingsButton.Click, AddressOf Me.OnOkClick
-            AddHandler Me.RefreshButton.Click, AddressOf Me.OnSaveClick
+            AddHandler Me.GeneralSettingsButton.Click, AddressOf Me.OnSaveClick
+            AddHandler Me.RefreshButton.Click, AddressOf Me.OnRefreshClick
             AddHandler Me.ExamSettingsGridView.PopupMenuShowing, AddressOf Me.OnPopupMenuShowing
             AddHandler Me.ExamSettingsGridView.ValidateRow, AddressOf Me.OnValidateRow
-            AddHandler Me.CloseToolStripMenuItem.Click, AddressOf Me.OnCancelClick
+            AddHandler Me.CloseToolStripMenuItem.Click, AddressOf Me.OnCloseClick
             AddHandler Me.DeleteRecordMenuItem.Click, AddressOf Me.OnDeleteClick
 
         Catch ex As Exception
