@@ -444,7 +444,7 @@ Partial Public NotInheritable Class AuthorizedPersonForm
             Me._labelControl17 = Me.LabelControl13
             Me._ibanLabel = Me.LabelControl18
             AddHandler Me.Load, AddressOf Me.LoadRecordData
-            AddHandler Me.SimpleButton1.Click, AddressOf Me.HandleFormLoad
+            AddHandler Me.SimpleButton1.Click, AddressOf Me.OnCloseClick
             AddHandler Me.SimpleButton2.Click, AddressOf Me.OnSaveClick
         Catch ex As Exception
             ErrorReporter.Report(ex, Me)

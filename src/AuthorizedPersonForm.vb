@@ -17,7 +17,7 @@ Partial Public NotInheritable Class AuthorizedPersonForm
     Friend WithEvents IbanEdit As DevExpress.XtraEditors.TextEdit
     Friend AuthorizedNameEdit As DevExpress.XtraEditors.TextEdit
 
-    Private Sub HandleFormLoad(sender As Object, e As EventArgs)
+    Private Sub OnCloseClick(sender As Object, e As EventArgs)
         Me.Close()
     End Sub
 
@@ -52,9 +52,9 @@ Partial Public NotInheritable Class AuthorizedPersonForm
         End If
 
 
-        Dim D As Integer = AppStartup.ExecuteCommand(SORGUSTR, EmbeddedData.ReadInt32(73688), "", EmbeddedData.ReadInt32(73692), "", Nothing, "", DefaultOptions.Value)
+        Dim result As Integer = AppStartup.ExecuteCommand(SORGUSTR, EmbeddedData.ReadInt32(73688), "", EmbeddedData.ReadInt32(73692), "", Nothing, "", DefaultOptions.Value)
 
-        If D < 1 Then MsgBox("Bir Hata Oluştu.Kayıt Yapılamadı", MsgBoxStyle.ApplicationModal + MsgBoxStyle.Critical, SessionSettings.Value) : Exit Sub
+        If result < 1 Then MsgBox("Bir Hata Oluştu.Kayıt Yapılamadı", MsgBoxStyle.ApplicationModal + MsgBoxStyle.Critical, SessionSettings.Value) : Exit Sub
 
         Me.DialogResult = Windows.Forms.DialogResult.OK
         Me.Close()
