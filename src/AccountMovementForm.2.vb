@@ -27,7 +27,7 @@ Partial Public NotInheritable Class AccountMovementForm
 
     ''' <summary>
     ''' The records grid is rebound from _recordsTable, which is only refetched in
-    ''' OnEditSettingsClick, so a refresh here redraws the list as last fetched there.
+    ''' OnAddMemberClick, so a refresh here redraws the list as last fetched there.
     ''' </summary>
     Private Sub LoadRecords()
         Dim AraToplamTable As DataTable
@@ -102,23 +102,23 @@ Partial Public NotInheritable Class AccountMovementForm
     End Sub
 
     Private Sub OnAddRecordClick(sender As Object, e As EventArgs)
-        Dim bsf As EntryDialog
-        bsf = New EntryDialog(EmbeddedData.ReadInt32(68260), EmbeddedData.ReadInt32(68264))
-        Falcon.ShowModal(bsf)
+        Dim dialog As EntryDialog
+        dialog = New EntryDialog(EmbeddedData.ReadInt32(68260), EmbeddedData.ReadInt32(68264))
+        Falcon.ShowModal(dialog)
         ' The list is reloaded only for the one dialog result checked here; any other result
         ' leaves the grids as they were.
-        If CInt(SharedHolder104.GetDialogResult(bsf)) = EmbeddedData.ReadInt32(68268) Then
+        If CInt(SharedHolder104.GetDialogResult(dialog)) = EmbeddedData.ReadInt32(68268) Then
             LoadRecords()
         End If
-        bsf.Dispose()
+        dialog.Dispose()
     End Sub
 
-    Private Sub OnEditSettingsClick(sender As Object, e As EventArgs)
-        Dim ctf As DataEntryForm3
-        ctf = New DataEntryForm3(CType(EmbeddedData.ReadInt32(68272), DataEntryForm3.ActionChoice))
-        Dim Sonuc As DialogResult = Falcon.ShowModal(ctf)
-        ctf.Dispose()
-        ' The records table is refetched whatever the settings dialog returned.
+    Private Sub OnAddMemberClick(sender As Object, e As EventArgs)
+        Dim memberForm As DataEntryForm3
+        memberForm = New DataEntryForm3(CType(EmbeddedData.ReadInt32(68272), DataEntryForm3.ActionChoice))
+        Dim Sonuc As DialogResult = Falcon.ShowModal(memberForm)
+        memberForm.Dispose()
+        ' The records table is refetched whatever the dialog returned.
         _recordsTable = PageScraper.GetTable("")
         InstanceHolder453.Bind(GridControl2, _recordsTable)
     End Sub

@@ -626,7 +626,7 @@ Partial Public NotInheritable Class AccountMovementForm
         Me.GridView5 = Me.AddMemberButton
         AddHandler Me.ShowButton.Click, AddressOf Me.OnRefreshRequested
         AddHandler Me.NewButton.Click, AddressOf Me.OnAddRecordClick
-        AddHandler Me.AddMemberButton.Click, AddressOf Me.OnEditSettingsClick
+        AddHandler Me.AddMemberButton.Click, AddressOf Me.OnAddMemberClick
         AddHandler Me.DeleteMenuItem.Click, AddressOf Me.OnDeleteRecordClick
         AddHandler Me.MainGridView.PopupMenuShowing, AddressOf Me.OnGridPopupMenuShowing
         AddHandler Me.MainGridView.ValidateRow, AddressOf Me.OnValidateRecordRow
