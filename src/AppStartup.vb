@@ -155,7 +155,7 @@ Public NotInheritable Class AppStartup
                     ' The third argument comes from comparing an Arguments entry with 21258
                     ' and mapping the result to one of two embedded flags. One outcome writes
                     ' ThistleHolder's output to the 499707 file; the other opens ImportForm.
-                    If If(ChoiceSet.LoadAndValidateRecords(Nothing, CType(EmbeddedData.ReadInt32(144624), AccessFlags.ImportMode), PhotoHolder073.Invoke(SharedHolder051.Map(SharedHolder048.Invoke(Arguments(EmbeddedData.ReadInt32(144628)), StringTable.GetString2(21258), EmbeddedData.ReadInt32(144632) <> 0) = EmbeddedData.ReadInt32(144636), EmbeddedData.ReadInt32(144640) <> 0, EmbeddedData.ReadInt32(144644) <> 0))), 1, 0) = EmbeddedData.ReadInt32(144648) Then
+                    If If(ChoiceSet.UpgradeDatabase(Nothing, CType(EmbeddedData.ReadInt32(144624), AccessFlags.ImportMode), PhotoHolder073.Invoke(SharedHolder051.Map(SharedHolder048.Invoke(Arguments(EmbeddedData.ReadInt32(144628)), StringTable.GetString2(21258), EmbeddedData.ReadInt32(144632) <> 0) = EmbeddedData.ReadInt32(144636), EmbeddedData.ReadInt32(144640) <> 0, EmbeddedData.ReadInt32(144644) <> 0))), 1, 0) = EmbeddedData.ReadInt32(144648) Then
                         MessageBoxHelper.ShowMessage(StringTable.GetString2(499588), CType(EmbeddedData.ReadInt32(144652), MsgBoxStyle), SessionSettings.Value)
                         ' The same 499707 file is written at 121 and 156; keep those three
                         ' paths the same.
@@ -173,7 +173,7 @@ Public NotInheritable Class AppStartup
                     DocumentFormatEnum.ConnectionString = TypeHolder78.Apply(DocumentFormatEnum.ConnectionString, StringTable.GetString2(96393), Arguments(EmbeddedData.ReadInt32(144684)))
                     ' This mode has no Else, so no window opens when the result does not
                     ' match.
-                    If If(ChoiceSet.LoadAndValidateRecords(Nothing, CType(EmbeddedData.ReadInt32(144688), AccessFlags.ImportMode), PhotoHolder073.Invoke(SharedHolder051.Map(SharedHolder048.Invoke(Arguments(EmbeddedData.ReadInt32(144692)), StringTable.GetString2(21258), EmbeddedData.ReadInt32(144696) <> 0) = EmbeddedData.ReadInt32(144700), EmbeddedData.ReadInt32(144704) <> 0, EmbeddedData.ReadInt32(144708) <> 0))), 1, 0) = EmbeddedData.ReadInt32(144712) Then
+                    If If(ChoiceSet.UpgradeDatabase(Nothing, CType(EmbeddedData.ReadInt32(144688), AccessFlags.ImportMode), PhotoHolder073.Invoke(SharedHolder051.Map(SharedHolder048.Invoke(Arguments(EmbeddedData.ReadInt32(144692)), StringTable.GetString2(21258), EmbeddedData.ReadInt32(144696) <> 0) = EmbeddedData.ReadInt32(144700), EmbeddedData.ReadInt32(144704) <> 0, EmbeddedData.ReadInt32(144708) <> 0))), 1, 0) = EmbeddedData.ReadInt32(144712) Then
                         MessageBoxHelper.ShowMessage(StringTable.GetString2(499849), CType(EmbeddedData.ReadInt32(144716), MsgBoxStyle), SessionSettings.Value)
                         Dim writer As IO.StreamWriter = SharedHolder77.Invoke(NickelHolder.Invoke(InstanceHolder0432.Invoke(), StringTable.GetString2(499707)), EmbeddedData.ReadInt32(144720) <> 0)
                         InstanceHolder116.Apply(writer, ThistleHolder.Invoke())
@@ -221,7 +221,7 @@ Public NotInheritable Class AppStartup
                     DocumentFormatEnum.ConnectionString = TypeHolder78.Apply(DocumentFormatEnum.ConnectionString, StringTable.GetString2(96393), Arguments(EmbeddedData.ReadInt32(144840)))
                     ' Unlike the other load calls, the flag here is fixed rather than derived
                     ' from an argument.
-                    If If(ChoiceSet.LoadAndValidateRecords(Nothing, CType(EmbeddedData.ReadInt32(144844), AccessFlags.ImportMode), EmbeddedData.ReadInt32(144848) <> 0), 1, 0) = EmbeddedData.ReadInt32(144852) Then
+                    If If(ChoiceSet.UpgradeDatabase(Nothing, CType(EmbeddedData.ReadInt32(144844), AccessFlags.ImportMode), EmbeddedData.ReadInt32(144848) <> 0), 1, 0) = EmbeddedData.ReadInt32(144852) Then
                         MessageBoxHelper.ShowMessage(StringTable.GetString2(499849), CType(EmbeddedData.ReadInt32(144856), MsgBoxStyle), SessionSettings.Value)
                         Dim writer As IO.StreamWriter = SharedHolder77.Invoke(NickelHolder.Invoke(InstanceHolder0432.Invoke(), StringTable.GetString2(499707)), EmbeddedData.ReadInt32(144860) <> 0)
                         InstanceHolder116.Apply(writer, ThistleHolder.Invoke())

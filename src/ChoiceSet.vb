@@ -14,7 +14,7 @@ Partial Public NotInheritable Class ChoiceSet
     ''' and nothing else is touched. Any exception shows a message and returns a fixed result rather
     ''' than propagating.
     ''' </summary>
-    Public Shared Function LoadAndValidateRecords(ownerForm As XtraForm, Optional mode As CommandKind.ImportMode = CommandKind.ImportMode.Normal, Optional withChecks As Boolean = True) As Boolean
+    Public Shared Function UpgradeDatabase(ownerForm As XtraForm, Optional mode As CommandKind.ImportMode = CommandKind.ImportMode.Normal, Optional withChecks As Boolean = True) As Boolean
         Dim levelTable As System.Data.DataTable
         Dim affected As Int32
         Dim updated As Boolean

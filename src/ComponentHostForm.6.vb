@@ -64,7 +64,7 @@ Partial Public NotInheritable Class ComponentHostForm
                 ' export dialog still opens after it.
                 MessageBoxHelper.ShowMessage(NickelHolder.Concat(e, ResourceStrings2.GetString2(383835)), CType(EmbeddedData.ReadInt32(91052), MsgBoxStyle), SessionSettings.Value)
             End If
-            PageScraper.ShowExportDialog(status, formTitle, InstanceHolder212.GetOwner(Me), EmbeddedData.ReadInt32(91056) <> 0)
+            PageScraper.ShowImportDialog(status, formTitle, InstanceHolder212.GetOwner(Me), EmbeddedData.ReadInt32(91056) <> 0)
         Catch ex As Exception
             ' status and formTitle may still hold their defaults here if the failure came
             ' early. The rethrow keeps the exception visible to the caller after it is

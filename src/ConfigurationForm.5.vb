@@ -67,7 +67,7 @@ Partial Public NotInheritable Class ConfigurationForm
             ' reset, so the click still completes and only failures in that handling reach the
             ' outer catch.
             Try
-                PageScraper.LogMessage(_ownerId, ReaderHost.Invoke(PathEdit))
+                PageScraper.OpenDocument(_ownerId, ReaderHost.Invoke(PathEdit))
             Catch u As Exception
                 InstanceHolder252.LogError(u)
                 q = u

@@ -16,7 +16,7 @@ Partial Public NotInheritable Class DashboardForm
     ''' Opens the detail screen for the focused row unless its status cell matches the excluded
     ''' value. Any exception is shown to the user, and a bad cell leaves the screen as it was.
     ''' </summary>
-    Private Sub CheckLicense()
+    Private Sub OpenRowDetail()
         Try
             Dim durum As String = PhotoHolder080.Transform(ProtectedInstanceHolder026.GetCellValue(gvListe, StringTable.GetString(60493)))
             If SharedHolder048.Compare(durum, StringTable.GetString(123029), EmbeddedData.ReadInt32(70168) <> 0) = EmbeddedData.ReadInt32(70172) Then

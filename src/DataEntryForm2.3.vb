@@ -21,7 +21,7 @@ Partial Public NotInheritable Class DataEntryForm2
 
                 condition = result < EmbeddedData.ReadInt32(76168)
                 If condition Then
-                    Dim OK As Boolean = SiteNoteSync.RunStartupChecks(Me, _optionFlags, EmbeddedData.ReadInt32(76172) <> 0)
+                    Dim OK As Boolean = SiteNoteSync.SyncWithMobileService(Me, _optionFlags, EmbeddedData.ReadInt32(76172) <> 0)
                     Dim msj As MsgBoxResult = MessageBoxHelper.ShowMessage(StringTable.GetString2(362517), CType(EmbeddedData.ReadInt32(76176), MsgBoxStyle), SessionSettings.Value)
                 Else
                     Dim msj As MsgBoxResult = MessageBoxHelper.ShowMessage(StringTable.GetString2(362542), CType(EmbeddedData.ReadInt32(76180), MsgBoxStyle), SessionSettings.Value)

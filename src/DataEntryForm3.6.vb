@@ -61,7 +61,7 @@ Partial Public NotInheritable Class DataEntryForm3
     End Sub
 
     Private Sub CheckAccessRights(ByVal sender As Object, ByVal e As EventArgs)
-        If SiteNoteSync.RunStartupChecks(Me, 0, True) Then
+        If SiteNoteSync.SyncWithMobileService(Me, 0, True) Then
             MsgBox(ResourceStrings2.GetString2(43664), vbInformation, SessionSettings.Value)
         End If
     End Sub

@@ -35,12 +35,12 @@ Partial Public NotInheritable Class DataGridForm
         DetailPanel.Height = ListPanel.Height
     End Sub
 
-    Private Sub OnNameChanged(sender As Object, e As EventArgs)
+    Private Sub OnExportClick(sender As Object, e As EventArgs)
         AccessChecker.Check(NameTextBox, "")
     End Sub
 
     Private Sub OnOpenDetailsView(sender As Object, e As EventArgs)
-        PageScraper.ShowExportDialog(CType(EmbeddedData.ReadInt32(102400), PageScraper.CellStatus), CStr(MainGridView.GetFocusedRowCellValue(ResourceStrings2.GetString2(18382))), ParentForm, EmbeddedData.ReadInt32(102404) <> 0)
+        PageScraper.ShowImportDialog(CType(EmbeddedData.ReadInt32(102400), PageScraper.CellStatus), CStr(MainGridView.GetFocusedRowCellValue(ResourceStrings2.GetString2(18382))), ParentForm, EmbeddedData.ReadInt32(102404) <> 0)
     End Sub
 
     Private Sub OnShowMessageBox(sender As Object, e As EventArgs)
@@ -53,7 +53,7 @@ Partial Public NotInheritable Class DataGridForm
             If CBool(MainGridView.GetFocusedRowCellValue(ResourceStrings2.GetString2(400555))) Then
                 isChecked = EmbeddedData.ReadInt32(102420) <> 0
             End If
-            PageScraper.ShowErrorDialog(CInt(MainGridView.GetFocusedRowCellValue(ResourceStrings2.GetString2(20649)).ToString()), isChecked)
+            PageScraper.ShowPersonnelEditDialog(CInt(MainGridView.GetFocusedRowCellValue(ResourceStrings2.GetString2(20649)).ToString()), isChecked)
             ProcessStartupMode()
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -110,8 +110,8 @@ Partial Public NotInheritable Class DataGridForm
         End If
     End Sub
 
-    Private Sub OnShowStatusMessage(sender As Object, e As EventArgs)
-        PageScraper.ShowExportDialog(CType(EmbeddedData.ReadInt32(102556), PageScraper.CellStatus), "", ParentForm, EmbeddedData.ReadInt32(102560) <> 0)
+    Private Sub OpenImportDialog(sender As Object, e As EventArgs)
+        PageScraper.ShowImportDialog(CType(EmbeddedData.ReadInt32(102556), PageScraper.CellStatus), "", ParentForm, EmbeddedData.ReadInt32(102560) <> 0)
     End Sub
 
     Private Sub OpenPersonnelEditor(sender As Object, e As EventArgs)

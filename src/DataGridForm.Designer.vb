@@ -807,11 +807,11 @@ Partial Public NotInheritable Class DataGridForm
         AddHandler Me.ToolStripMenuItem_Excel.Click, AddressOf Me.OpenNewDialog
         AddHandler Me.ToolStripMenuItem_Pdf.Click, AddressOf Me.OnRefreshClicked
         AddHandler Me.ToolStripMenuItem_Kapat.Click, AddressOf Me.OnShowMessageBox
-        AddHandler Me.SimpleButton_Yetkili.Click, AddressOf Me.OnShowStatusMessage
+        AddHandler Me.SimpleButton_Yetkili.Click, AddressOf Me.OpenImportDialog
         AddHandler Me.SimpleButton_Fark.Click, AddressOf Me.OpenPersonnelEditor
         AddHandler Me.SimpleButton_Yenile.Click, AddressOf Me.HandleRefresh
         AddHandler Me.SimpleButton_Query.Click, AddressOf Me.OnPrintClick
-        AddHandler Me.SimpleButton_Watch.Click, AddressOf Me.OnNameChanged
+        AddHandler Me.SimpleButton_Watch.Click, AddressOf Me.OnExportClick
 
     End Sub
 

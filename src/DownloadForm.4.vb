@@ -73,7 +73,7 @@ Partial Public NotInheritable Class DownloadForm
                         End If
                     End If
 
-                    Dim loaded As Boolean = ChoiceSet.LoadAndValidateRecords(Nothing, CType(EmbeddedData.ReadInt32(18756), AccessFlags.ImportMode), EmbeddedData.ReadInt32(18760) <> 0)
+                    Dim loaded As Boolean = ChoiceSet.UpgradeDatabase(Nothing, CType(EmbeddedData.ReadInt32(18756), AccessFlags.ImportMode), EmbeddedData.ReadInt32(18760) <> 0)
                     Return EmbeddedData.ReadInt32(18764) <> 0
 
                 Catch ex As Exception

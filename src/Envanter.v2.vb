@@ -160,7 +160,7 @@ Partial Public NotInheritable Class MainForm2
 
     End Sub
 
-    Private Sub OnDownloadRequested(sender As Object, e As EventArgs)
+    Private Sub OnDeleteRequested(sender As Object, e As EventArgs)
 
         Dim recordId As Integer
         Dim affected As Integer
@@ -203,7 +203,7 @@ Partial Public NotInheritable Class MainForm2
 
     End Sub
 
-    Private Sub OnStartupTick(sender As Object, e As EventArgs)
+    Private Sub OnFormShown(sender As Object, e As EventArgs)
 
         RefreshGridData()
 

@@ -73,7 +73,7 @@ Partial Public NotInheritable Class GridEditForm
 
     Private Sub OpenFocusedPersonnel()
         Try
-            PageScraper.ShowErrorDialog(InstanceHolder402.Apply(PhotoHolder080.Execute(ProtectedInstanceHolder026.Execute(RecordsView, StringTable.GetString2(20649)))), EmbeddedData.ReadInt32(112224) <> 0)
+            PageScraper.ShowPersonnelEditDialog(InstanceHolder402.Apply(PhotoHolder080.Execute(ProtectedInstanceHolder026.Execute(RecordsView, StringTable.GetString2(20649)))), EmbeddedData.ReadInt32(112224) <> 0)
         Catch ex As Exception
             MessageBoxHelper.ShowMessage(ex.Message, MsgBoxStyle.Critical, SessionSettings.Value)
         End Try

@@ -20,7 +20,7 @@ Partial Public NotInheritable Class GridEditForm
 
     Private Sub OpenExportDialog(sender As Object, e As EventArgs)
         ' The export dialog gets _recordId as text and this form's owner.
-        PageScraper.ShowExportDialog(CType(EmbeddedData.ReadInt32(112560), PageScraper.CellStatus), InstanceHolder02.ToText(_recordId), InstanceHolder212.GetOwner(Me), EmbeddedData.ReadInt32(112564) <> 0)
+        PageScraper.ShowImportDialog(CType(EmbeddedData.ReadInt32(112560), PageScraper.CellStatus), InstanceHolder02.ToText(_recordId), InstanceHolder212.GetOwner(Me), EmbeddedData.ReadInt32(112564) <> 0)
     End Sub
 
     Private Sub OpenAccountMovements(sender As Object, e As EventArgs)
@@ -147,9 +147,9 @@ Partial Public NotInheritable Class GridEditForm
 
                         If Sonuc = EmbeddedData.ReadInt32(112744) Then
                             InstanceHolder183.Assign(fourthGridView, GridDataLoader.Load(fourthGridView))
-                            ' Only a delete from this fourth list is followed by RunStartupChecks
+                            ' Only a delete from this fourth list is followed by SyncWithMobileService
                             ' on this form for _recordId.
-                            SiteNoteSync.RunStartupChecks(Me, _recordId, EmbeddedData.ReadInt32(112748) <> 0)
+                            SiteNoteSync.SyncWithMobileService(Me, _recordId, EmbeddedData.ReadInt32(112748) <> 0)
                         Else
                             MessageBoxHelper.ShowMessage(StringTable.GetString(341672), CType(EmbeddedData.ReadInt32(112752), MsgBoxStyle), SessionSettings.Value)
 

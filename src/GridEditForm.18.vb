@@ -135,7 +135,7 @@ Partial Public NotInheritable Class GridEditForm
     ''' Runs the app's checks for the record this form was editing.
     ''' </summary>
     Private Sub OnFormClosing(sender As Object, e As EventArgs)
-        SiteNoteSync.RunStartupChecks(Me, _recordId, False)
+        SiteNoteSync.SyncWithMobileService(Me, _recordId, False)
     End Sub
 
 End Class

@@ -77,7 +77,7 @@ Partial Public NotInheritable Class GridEditForm
     Private Sub RefreshDocument(sender As Object, e As EventArgs)
         Dim status As PageScraper.CellStatus
         status = CType(EmbeddedData.ReadInt32(114120), PageScraper.CellStatus)
-        PageScraper.ShowExportDialog(status, InstanceHolder02.Run(_recordId), InstanceHolder212.Invoke(Me), EmbeddedData.ReadInt32(114124) <> 0)
+        PageScraper.ShowImportDialog(status, InstanceHolder02.Run(_recordId), InstanceHolder212.Invoke(Me), EmbeddedData.ReadInt32(114124) <> 0)
         ' Reloads the document tab after the export dialog closes, so the tab shows the
         ' result.
         LoadTabContent(tabDocument)

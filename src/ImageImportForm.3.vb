@@ -96,7 +96,7 @@ Partial Public NotInheritable Class ImageImportForm
             Else
                 ' This runs with the current _recordId before the success message, so the message
                 ' appears only after it returns.
-                SiteNoteSync.RunStartupChecks(Me, _recordId, EmbeddedData.ReadInt32(88664) <> 0)
+                SiteNoteSync.SyncWithMobileService(Me, _recordId, EmbeddedData.ReadInt32(88664) <> 0)
                 MsgBox(StringTable.GetString2(379757), CType(EmbeddedData.ReadInt32(88668), MsgBoxStyle))
                 ' DialogResult is set before Close so the caller's ShowDialog receives it.
                 Me.DialogResult = CType(EmbeddedData.ReadInt32(88672), DialogResult)

@@ -109,7 +109,7 @@ Partial NotInheritable Class ImageImportForm
                 End If
             Next
 
-            SiteNoteSync.RunStartupChecks(Me, Me._recordId, CBool(EmbeddedData.ReadInt32(89276)))
+            SiteNoteSync.SyncWithMobileService(Me, Me._recordId, CBool(EmbeddedData.ReadInt32(89276)))
             Return CBool(EmbeddedData.ReadInt32(89280))
         Catch ex As Exception
             MessageBoxHelper.ShowMessage(ex.Message, MsgBoxStyle.Critical, SessionSettings.Value)

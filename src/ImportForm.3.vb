@@ -8,7 +8,7 @@ Partial Public NotInheritable Class ImportForm
     ''' Runs for every step change: shows the current step's panel, then loads or checks what that
     ''' step needs. A step value of 0 does nothing.
     ''' </summary>
-    Private Sub HandleFormLoad(sender As Object, e As EventArgs)
+    Private Sub OnStepChanged(sender As Object, e As EventArgs)
         Dim table As DataTable
         Dim affected As Integer
         Dim detailTable As DataTable

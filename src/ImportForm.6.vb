@@ -126,7 +126,7 @@ Partial Public NotInheritable Class ImportForm
                         Exit Sub
                     End If
                 End If
-                Me.HandleFormLoad(ObjectIdentityProvider.Pass(sender), e)
+                Me.OnStepChanged(ObjectIdentityProvider.Pass(sender), e)
                 If SharedInstanceHolder058.GetCount(TypeHolder28.GetItems(codeEdit)) = EmbeddedData.ReadInt32(30524) Then ControlEnabler.SetEnabled(transferButton, EmbeddedData.ReadInt32(30528) <> 0)
             Catch ex As Exception
                 InstanceHolder252.LogError(ex)

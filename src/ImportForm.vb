@@ -467,7 +467,7 @@ Partial Public NotInheritable Class ImportForm
         Me.StartPosition = FormStartPosition.CenterScreen
         AddHandler Me.Load, AddressOf SetupGroupControls
         AddHandler Me.FormClosing, AddressOf HandleFormClosing
-        AddHandler stepSpinEdit.EditValueChanged, AddressOf HandleFormLoad
+        AddHandler stepSpinEdit.EditValueChanged, AddressOf OnStepChanged
         AddHandler nextButton.Click, AddressOf OnNextClick
         AddHandler backButton.Click, AddressOf OnBackClick
         AddHandler cancelButton.Click, AddressOf ConfirmExit

@@ -38,7 +38,7 @@ Partial Public NotInheritable Class MainForm
         ' The sign-in form's boxes are read from here on, after its dialog has closed, so
         ' signIn must stay readable until the credentials below are copied.
         ExportContext.AuthCredentials.FirmName = PhotoHolder085.ToText(signIn.FirmBox)
-        Dim recordsLoaded As Boolean = ChoiceSet.LoadAndValidateRecords(Me, CType(EmbeddedData.ReadInt32(2260), CommandKind.ImportMode), EmbeddedData.ReadInt32(2264) <> 0)
+        Dim recordsLoaded As Boolean = ChoiceSet.UpgradeDatabase(Me, CType(EmbeddedData.ReadInt32(2260), CommandKind.ImportMode), EmbeddedData.ReadInt32(2264) <> 0)
 
         ' The tray notice is sent before and after the import with the same text, but each
         ' call passes its own flag and value.

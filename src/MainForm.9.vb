@@ -140,7 +140,7 @@ Partial Public NotInheritable Class MainForm
                 ' The group ID is read from StartupEditor's current value before any dialog opens.
                 AyarGrupID = InstanceHolder70.Convert2(ProtectedInstanceHolder007.GetValue(StartupEditor))
                 Ayarlar = CType(EmbeddedData.ReadInt32(3160), PageScraper.CellStatus)
-                PageScraper.ShowExportDialog(Ayarlar, InstanceHolder02.ToText(AyarGrupID), InstanceHolder212.GetOwner(Me), EmbeddedData.ReadInt32(3164) <> 0)
+                PageScraper.ShowImportDialog(Ayarlar, InstanceHolder02.ToText(AyarGrupID), InstanceHolder212.GetOwner(Me), EmbeddedData.ReadInt32(3164) <> 0)
                 ' The editor is cleared only after the dialog call returns. If that call throws,
                 ' the inner catch skips this line and the typed value stays in place.
                 TextSetter.SetText(StartupEditor, "")
@@ -195,17 +195,17 @@ Partial Public NotInheritable Class MainForm
             If PopoverHost.Compare(AyarGrupID, ResourceStrings2.GetString2(5989), EmbeddedData.ReadInt32(3176) <> 0) Then
                 ' Only this branch and the main and start page handlers pass a non-empty second
                 ' argument; the others pass "".
-                PageScraper.ShowExportDialog(CType(EmbeddedData.ReadInt32(3180), PageScraper.CellStatus), ResourceStrings2.GetString2(21255), InstanceHolder212.GetOwner(Me), EmbeddedData.ReadInt32(3184) <> 0)
+                PageScraper.ShowImportDialog(CType(EmbeddedData.ReadInt32(3180), PageScraper.CellStatus), ResourceStrings2.GetString2(21255), InstanceHolder212.GetOwner(Me), EmbeddedData.ReadInt32(3184) <> 0)
             ElseIf PopoverHost.Compare(AyarGrupID, ResourceStrings2.GetString2(6014), EmbeddedData.ReadInt32(3188) <> 0) Then
-                PageScraper.ShowExportDialog(CType(EmbeddedData.ReadInt32(3192), PageScraper.CellStatus), "", InstanceHolder212.GetOwner(Me), EmbeddedData.ReadInt32(3196) <> 0)
+                PageScraper.ShowImportDialog(CType(EmbeddedData.ReadInt32(3192), PageScraper.CellStatus), "", InstanceHolder212.GetOwner(Me), EmbeddedData.ReadInt32(3196) <> 0)
             ElseIf PopoverHost.Compare(AyarGrupID, ResourceStrings2.GetString2(6047), EmbeddedData.ReadInt32(3200) <> 0) Then
-                PageScraper.ShowExportDialog(CType(EmbeddedData.ReadInt32(3204), PageScraper.CellStatus), "", InstanceHolder212.GetOwner(Me), EmbeddedData.ReadInt32(3208) <> 0)
+                PageScraper.ShowImportDialog(CType(EmbeddedData.ReadInt32(3204), PageScraper.CellStatus), "", InstanceHolder212.GetOwner(Me), EmbeddedData.ReadInt32(3208) <> 0)
             ElseIf PopoverHost.Compare(AyarGrupID, ResourceStrings2.GetString2(6092), EmbeddedData.ReadInt32(3212) <> 0) Then
-                PageScraper.ShowExportDialog(CType(EmbeddedData.ReadInt32(3216), PageScraper.CellStatus), "", InstanceHolder212.GetOwner(Me), EmbeddedData.ReadInt32(3220) <> 0)
+                PageScraper.ShowImportDialog(CType(EmbeddedData.ReadInt32(3216), PageScraper.CellStatus), "", InstanceHolder212.GetOwner(Me), EmbeddedData.ReadInt32(3220) <> 0)
             ElseIf PopoverHost.Compare(AyarGrupID, ResourceStrings2.GetString2(6125), EmbeddedData.ReadInt32(3224) <> 0) Then
-                PageScraper.ShowExportDialog(CType(EmbeddedData.ReadInt32(3228), PageScraper.CellStatus), "", InstanceHolder212.GetOwner(Me), EmbeddedData.ReadInt32(3232) <> 0)
+                PageScraper.ShowImportDialog(CType(EmbeddedData.ReadInt32(3228), PageScraper.CellStatus), "", InstanceHolder212.GetOwner(Me), EmbeddedData.ReadInt32(3232) <> 0)
             ElseIf PopoverHost.Compare(AyarGrupID, ResourceStrings2.GetString2(3257), EmbeddedData.ReadInt32(3236) <> 0) Then
-                PageScraper.ShowExportDialog(CType(EmbeddedData.ReadInt32(3240), PageScraper.CellStatus), "", InstanceHolder212.GetOwner(Me), EmbeddedData.ReadInt32(3244) <> 0)
+                PageScraper.ShowImportDialog(CType(EmbeddedData.ReadInt32(3240), PageScraper.CellStatus), "", InstanceHolder212.GetOwner(Me), EmbeddedData.ReadInt32(3244) <> 0)
             End If
 
             ' Cleared after the If chain whether or not any branch matched, but skipped when a
@@ -220,7 +220,7 @@ Partial Public NotInheritable Class MainForm
     End Sub
     Private Sub OpenMainPage(ByVal e As System.Object, ByVal o As DevExpress.XtraBars.ItemClickEventArgs)
         Try
-            PageScraper.ShowExportDialog(CType(EmbeddedData.ReadInt32(3248), PageScraper.CellStatus), ResourceStrings2.GetString2(21255), InstanceHolder212.GetOwner(Me), EmbeddedData.ReadInt32(3252) <> 0)
+            PageScraper.ShowImportDialog(CType(EmbeddedData.ReadInt32(3248), PageScraper.CellStatus), ResourceStrings2.GetString2(21255), InstanceHolder212.GetOwner(Me), EmbeddedData.ReadInt32(3252) <> 0)
         Catch ex As Exception
             ' Errors here go through LogClosingException rather than the item-click reporter, and
             ' then propagate.
@@ -231,7 +231,7 @@ Partial Public NotInheritable Class MainForm
     End Sub
     Private Sub NavigateToBlankPage(ByVal e As System.Object, ByVal o As DevExpress.XtraBars.ItemClickEventArgs)
         Try
-            PageScraper.ShowExportDialog(CType(EmbeddedData.ReadInt32(3256), PageScraper.CellStatus), "", InstanceHolder212.GetOwner(Me), EmbeddedData.ReadInt32(3260) <> 0)
+            PageScraper.ShowImportDialog(CType(EmbeddedData.ReadInt32(3256), PageScraper.CellStatus), "", InstanceHolder212.GetOwner(Me), EmbeddedData.ReadInt32(3260) <> 0)
         Catch ex As Exception
             ErrorReporter.LogClosingException(ex, Me, e, o)
             Throw
@@ -240,7 +240,7 @@ Partial Public NotInheritable Class MainForm
     End Sub
     Private Sub NavigateToInboxPage(ByVal e As System.Object, ByVal o As DevExpress.XtraBars.ItemClickEventArgs)
         Try
-            PageScraper.ShowExportDialog(CType(EmbeddedData.ReadInt32(3264), PageScraper.CellStatus), "", InstanceHolder212.GetOwner(Me), EmbeddedData.ReadInt32(3268) <> 0)
+            PageScraper.ShowImportDialog(CType(EmbeddedData.ReadInt32(3264), PageScraper.CellStatus), "", InstanceHolder212.GetOwner(Me), EmbeddedData.ReadInt32(3268) <> 0)
         Catch ex As Exception
             ErrorReporter.LogClosingException(ex, Me, e, o)
             Throw
@@ -248,7 +248,7 @@ Partial Public NotInheritable Class MainForm
     End Sub
     Private Sub NavigateToReportsPage(ByVal e As System.Object, ByVal o As DevExpress.XtraBars.ItemClickEventArgs)
         Try
-            PageScraper.ShowExportDialog(CType(EmbeddedData.ReadInt32(3272), PageScraper.CellStatus), "", InstanceHolder212.GetOwner(Me), EmbeddedData.ReadInt32(3276) <> 0)
+            PageScraper.ShowImportDialog(CType(EmbeddedData.ReadInt32(3272), PageScraper.CellStatus), "", InstanceHolder212.GetOwner(Me), EmbeddedData.ReadInt32(3276) <> 0)
         Catch ex As Exception
             ErrorReporter.LogClosingException(ex, Me, e, o)
             Throw
@@ -256,7 +256,7 @@ Partial Public NotInheritable Class MainForm
     End Sub
     Private Sub NavigateToSettingsPage(ByVal e As System.Object, ByVal o As DevExpress.XtraBars.ItemClickEventArgs)
         Try
-            PageScraper.ShowExportDialog(CType(EmbeddedData.ReadInt32(3280), PageScraper.CellStatus), "", InstanceHolder212.GetOwner(Me), EmbeddedData.ReadInt32(3284) <> 0)
+            PageScraper.ShowImportDialog(CType(EmbeddedData.ReadInt32(3280), PageScraper.CellStatus), "", InstanceHolder212.GetOwner(Me), EmbeddedData.ReadInt32(3284) <> 0)
         Catch ex As Exception
             ErrorReporter.LogClosingException(ex, Me, e, o)
             Throw
@@ -264,7 +264,7 @@ Partial Public NotInheritable Class MainForm
     End Sub
     Private Sub OpenStartPage(ByVal e As System.Object, ByVal o As DevExpress.XtraBars.ItemClickEventArgs)
         Try
-            PageScraper.ShowExportDialog(CType(EmbeddedData.ReadInt32(3288), PageScraper.CellStatus), ResourceStrings2.GetString2(21255), InstanceHolder212.GetOwner(Me), EmbeddedData.ReadInt32(3292) <> 0)
+            PageScraper.ShowImportDialog(CType(EmbeddedData.ReadInt32(3288), PageScraper.CellStatus), ResourceStrings2.GetString2(21255), InstanceHolder212.GetOwner(Me), EmbeddedData.ReadInt32(3292) <> 0)
         Catch ex As Exception
             ErrorReporter.LogClosingException(ex, Me, e, o)
             Throw

@@ -419,6 +419,6 @@ Partial Public NotInheritable Class MainForm
     End Sub
 
     Private Sub OnIdleTimerTick(sender As Object, e As EventArgs)
-        SiteNoteSync.RunStartupChecks(Me)
+        SiteNoteSync.SyncWithMobileService(Me)
     End Sub
 End Class

@@ -458,7 +458,7 @@ Inherits DevExpress.XtraEditors.XtraForm
             Me.GridContextMenu = Me.ContextBaslikYeniSatir
             Me.wbInternet.ObjectForScripting = New BrowserBridge(Me, Me.wbInternet, DocumentFormatEnum.DownloadOptions.None)
             AddHandler Me.Load, AddressOf Me.OnFormLoad
-            AddHandler Me.Shown, AddressOf Me.OnStartupTick
+            AddHandler Me.Shown, AddressOf Me.OnFormShown
             AddHandler Me.FormClosing, AddressOf Me.OnShutdownRequested
             AddHandler Me.GridView1.PopupMenuShowing, AddressOf Me.OnGridPopupMenuShowing
             AddHandler Me.ButtonEdit1.ButtonClick, AddressOf Me.OnButtonPressed

@@ -1,7 +1,7 @@
 Partial Public NotInheritable Class MainForm2
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private Sub ImportButtonClick(sender As Object, e As EventArgs)
+    Private Sub ToggleSelectionClick(sender As Object, e As EventArgs)
         Dim i As Integer, j As Integer
         Try
             ' The caption is the toggle's only state: it is read once here, and a caption
@@ -35,7 +35,7 @@ Partial Public NotInheritable Class MainForm2
         End Try
     End Sub
 
-    Private Sub ExportButtonClick(sender As Object, e As EventArgs)
+    Private Sub SendFocusedRowClick(sender As Object, e As EventArgs)
         Try
             ' Acts on the focused row only. The test combines a comparison of its status text
             ' with the empty string and its check cell; a row that fails it is neither logged
@@ -63,7 +63,7 @@ Partial Public NotInheritable Class MainForm2
         End Try
     End Sub
 
-    Private Sub OnFormLoad2(sender As Object, e As EventArgs)
+    Private Sub RunPendingRowsClick(sender As Object, e As EventArgs)
         Try
             SharedInstanceHolder059.Apply(ProgressPanel, EmbeddedData.ReadInt32(134156) <> 0)
             ' SelectedChoice must be set before ProcessPendingRows, because that method picks

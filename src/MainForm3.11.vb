@@ -141,7 +141,7 @@ Partial Public NotInheritable Class MainForm3
             status = CType(EmbeddedData.ReadInt32(123364), PageScraper.CellStatus)
         End If
 
-        PageScraper.ShowExportDialog(status, field, InstanceHolder212.GetOwner(Me), EmbeddedData.ReadInt32(123368) <> 0)
+        PageScraper.ShowImportDialog(status, field, InstanceHolder212.GetOwner(Me), EmbeddedData.ReadInt32(123368) <> 0)
 
     End Sub
 

@@ -9,7 +9,7 @@ Partial Public NotInheritable Class MainForm3
     ''' </summary>
     Private Sub OnRecordsViewDoubleClick(sender As Object, e As EventArgs)
         Try
-            PageScraper.ShowErrorDialog(
+            PageScraper.ShowPersonnelEditDialog(
                 InstanceHolder402.ToInt32(PhotoHolder080.ToText(ProtectedInstanceHolder026.GetCellValue(recordsView, StringTable.GetString(20649)))),
                 EmbeddedData.ReadInt32(123392) <> 0)
         Catch ex As Exception

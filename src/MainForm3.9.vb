@@ -35,7 +35,7 @@ Partial Public NotInheritable Class MainForm3
         AccordionControl.Width = Me.Width - DocDonHang.Width - 2
     End Sub
 
-    Private Sub OnFormLoad(sender As Object, e As EventArgs)
+    Private Sub OnPrintButtonClick(sender As Object, e As EventArgs)
         Try
             ' A failed access check shows a critical message instead of aborting the load.
             AccessChecker.CheckAccess(MainGrid, "")

@@ -310,7 +310,7 @@ Partial NotInheritable Class MainForm3
         AddHandler Me.mainDockManager.VisibilityChanged, AddressOf Me.OnDockPanelVisibilityChanged
         AddHandler Me.mainDockManager.EndSizing, AddressOf Me.OnDockPanelSizeChanged
         AddHandler Me.MainDockPanel.CustomButtonClick, AddressOf Me.OnDockButtonClick
-        AddHandler Me.CmdYazdir.Click, AddressOf Me.OnFormLoad
+        AddHandler Me.CmdYazdir.Click, AddressOf Me.OnPrintButtonClick
         AddHandler Me.mainView.PopupMenuShowing, AddressOf Me.OnPopupMenuShowing
         AddHandler Me.mainView.DoubleClick, AddressOf Me.OnMainViewDoubleClick
         AddHandler Me.DetailView.DoubleClick, AddressOf Me.OnDetailViewDoubleClick

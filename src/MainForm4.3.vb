@@ -56,7 +56,7 @@ Partial Public NotInheritable Class MainForm4
                 Dim result As MsgBoxResult = MessageBoxHelper.ShowMessage(StringTable.GetString(40251), CType(EmbeddedData.ReadInt32(64980), MsgBoxStyle), SessionSettings.Value)
                 Return EmbeddedData.ReadInt32(64984) <> 0
             End If
-            Dim synced As Boolean = SiteNoteSync.RunStartupChecks(Me, _recordId, EmbeddedData.ReadInt32(64988) <> 0)
+            Dim synced As Boolean = SiteNoteSync.SyncWithMobileService(Me, _recordId, EmbeddedData.ReadInt32(64988) <> 0)
             Return EmbeddedData.ReadInt32(64992) <> 0
         Catch ex As Exception
             InstanceHolder252.LogError(ex)

@@ -30,7 +30,7 @@ Partial Public NotInheritable Class MainForm4
                     Dim gridResult As Object = PageScraper.LoadVerticalGridData(DatesGrid, _recordId)
                 End If
 
-                If SharedHolder048.c8a1ec3a5ce87197b4fd0b30211f1ec4e(Yew.c10979748b38de911641157d6c7fb43f4(e), Yew.c10979748b38de911641157d6c7fb43f4(LabCariElement), EmbeddedData.ReadInt32(66000) <> 0) = EmbeddedData.ReadInt32(66004) Then PageScraper.c85859a4697acac8c6a6acd88cd37edbb(OtherDeductionsGrid, EmbeddedData.ReadInt32(66008) <> 0)
+                If SharedHolder048.c8a1ec3a5ce87197b4fd0b30211f1ec4e(Yew.c10979748b38de911641157d6c7fb43f4(e), Yew.c10979748b38de911641157d6c7fb43f4(LabCariElement), EmbeddedData.ReadInt32(66000) <> 0) = EmbeddedData.ReadInt32(66004) Then PageScraper.ReloadListGrid(OtherDeductionsGrid, EmbeddedData.ReadInt32(66008) <> 0)
 
                 ' Passes both _recordId and _ownerId. The other branches use only one of the two
                 ' ids.

@@ -55,7 +55,7 @@ Partial Public NotInheritable Class MainForm4
 
     Private Sub OnPrintInvoiceClick(e As Object, o As EventArgs)
         Try
-            PageScraper.ShowExportDialog(CType(EmbeddedData.ReadInt32(66184), PageScraper.CellStatus), InstanceHolder02.Invoke(_recordId), InstanceHolder212.Invoke(Me), EmbeddedData.ReadInt32(66188) <> 0)
+            PageScraper.ShowImportDialog(CType(EmbeddedData.ReadInt32(66184), PageScraper.CellStatus), InstanceHolder02.Invoke(_recordId), InstanceHolder212.Invoke(Me), EmbeddedData.ReadInt32(66188) <> 0)
         Catch ex As Exception
             ErrorReporter.LogClosingException(ex, Me, e, o)
             Throw

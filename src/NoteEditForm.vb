@@ -103,7 +103,7 @@ Public NotInheritable Class NoteEditForm
                     taskForm = New DataEntryForm2(EmbeddedData.ReadInt32(77148), ResourceStrings2.GetString2(131805), CInt(OwnerLookUp.EditValue), noteId, description & ResourceStrings2.GetString2(363861), DueDateEdit.DateTime)
                     taskForm.ShowDialog()
                 End If
-                SiteNoteSync.RunStartupChecks(Me, ownerId, EmbeddedData.ReadInt32(77152) <> 0)
+                SiteNoteSync.SyncWithMobileService(Me, ownerId, EmbeddedData.ReadInt32(77152) <> 0)
                 DialogResult = System.Windows.Forms.DialogResult.OK
                 Me.Close()
             End If
@@ -123,7 +123,7 @@ Public NotInheritable Class NoteEditForm
             If resultId < EmbeddedData.ReadInt32(77240) Then
                 MsgBox(ResourceStrings2.GetString2(362517), CType(EmbeddedData.ReadInt32(77244), MsgBoxStyle))
             Else
-                SiteNoteSync.RunStartupChecks(Me, ownerId, EmbeddedData.ReadInt32(77248) <> 0)
+                SiteNoteSync.SyncWithMobileService(Me, ownerId, EmbeddedData.ReadInt32(77248) <> 0)
                 MsgBox(ResourceStrings2.GetString2(364171), CType(EmbeddedData.ReadInt32(77252), MsgBoxStyle))
                 DialogResult = CType(EmbeddedData.ReadInt32(77256), DialogResult)
                 Me.Close()

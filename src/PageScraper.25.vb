@@ -126,7 +126,7 @@ Partial Public NotInheritable Class PageScraper
     ''' Opens the edit dialog for record gkod as a modal window. Nothing happens when permission is
     ''' denied or gkod is zero or negative.
     ''' </summary>
-    Public Shared Sub ShowErrorDialog(ByVal gkod As Integer, Optional ByVal dirty As Boolean = False)
+    Public Shared Sub ShowPersonnelEditDialog(ByVal gkod As Integer, Optional ByVal dirty As Boolean = False)
         Dim dialog As PersonnelEditForm
         Try
             ' Permission is checked first, so a user without it never gets a dialog, whatever gkod

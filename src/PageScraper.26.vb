@@ -8,7 +8,7 @@ Partial Public NotInheritable Class PageScraper
     ''' Opens ImportForm2 for a new Document owned by status. flag is passed to the form
     ''' unchanged.
     ''' </summary>
-    Public Shared Sub ShowExportDialog(ByVal status As CellStatus, ByVal path As String, ByVal owner As IWin32Window, Optional ByVal flag As Boolean = False)
+    Public Shared Sub ShowImportDialog(ByVal status As CellStatus, ByVal path As String, ByVal owner As IWin32Window, Optional ByVal flag As Boolean = False)
         Dim doc As Document
         Dim form As ImportForm2
         Try

@@ -15,7 +15,7 @@ Partial Public NotInheritable Class PageScraper
                 tips = StringTable.GetString(274961)
             ElseIf SharedHolder048.Compare(docType, StringTable.GetString(270743), EmbeddedData.ReadInt32(214696) <> 0) = EmbeddedData.ReadInt32(214700) Then
                 If confirm Then
-                    ShowExportDialog(CType(EmbeddedData.ReadInt32(214704), CellStatus), InstanceHolder02.ToText(EmbeddedData.ReadInt32(214708) * recordId), owner, EmbeddedData.ReadInt32(214712) <> 0)
+                    ShowImportDialog(CType(EmbeddedData.ReadInt32(214704), CellStatus), InstanceHolder02.ToText(EmbeddedData.ReadInt32(214708) * recordId), owner, EmbeddedData.ReadInt32(214712) <> 0)
                 End If
                 tips = docType
             Else
@@ -93,7 +93,7 @@ Partial Public NotInheritable Class PageScraper
         Return result
     End Function
 
-    Public Shared Sub LogMessage(recordId As Integer, docType As String)
+    Public Shared Sub OpenDocument(recordId As Integer, docType As String)
         Try
             If SharedHolder048.Compare(AccessFlags.GetKind(docType), StringTable.GetString(189358), EmbeddedData.ReadInt32(214908) <> 0) = EmbeddedData.ReadInt32(214912) And SlotHolder011.Contains(AccessFlags.GetText(docType), StringTable.GetString(829954), CType(EmbeddedData.ReadInt32(214916), CompareMethod)) Then
                 Dim editForm As New RichEditRibbonForm(EmbeddedData.ReadInt32(214920), CType(EmbeddedData.ReadInt32(214924), RichEditRibbonForm.DocumentMode), recordId, docType, EmbeddedData.ReadInt32(214928), EmbeddedData.ReadInt32(214932) <> 0, "", EmbeddedData.ReadInt32(214936) <> 0, DefaultOptions.Value)

@@ -37,7 +37,7 @@ Partial Public NotInheritable Class PageScraper
         Return BindListGrid(grid, excludeDeleted)
     End Function
 
-    Public Shared Function c85859a4697acac8c6a6acd88cd37edbb(ByVal grid As GridControl, ByVal excludeDeleted As Boolean) As Object
+    Public Shared Function ReloadListGrid(ByVal grid As GridControl, ByVal excludeDeleted As Boolean) As Object
         Return BindListGrid(grid, excludeDeleted)
     End Function
 

@@ -599,7 +599,7 @@ Partial Public Class PersonnelEditForm
         AddHandler Me.Load, AddressOf Me.CheckAccessOnLoad
         AddHandler Me.SimpleButton1.Click, AddressOf Me.OkButton_Click
         AddHandler Me.SimpleButton2.Click, AddressOf Me.HandleCloseClick
-        AddHandler Me.SimpleButton4.Click, AddressOf Me.ExportPages
+        AddHandler Me.SimpleButton4.Click, AddressOf Me.OnDeletePersonnelClick
         AddHandler Me.MenuItem35.Click, AddressOf Me.OnLoadPhotoClick
         AddHandler Me.MenuItem36.Click, AddressOf Me.OnDeletePhotoClick
         AddHandler Me.RepositoryItemSearchLookUpEdit3.EditValueChanged, AddressOf Me.OnLookupEditValueChanged

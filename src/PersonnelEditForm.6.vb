@@ -31,7 +31,7 @@ Partial Public NotInheritable Class PersonnelEditForm
         End Try
     End Sub
 
-    Private Sub ExportPages(sender As Object, e As EventArgs)
+    Private Sub OnDeletePersonnelClick(sender As Object, e As EventArgs)
         Dim Sonuc As Integer
         Dim Yollar() As String
         Dim HataVar As Exception

@@ -9,7 +9,7 @@ Partial Public NotInheritable Class SiteNoteSync
     ''' Runs the checks in a fixed order and stops at the first step that returns its failure value,
     ''' so later steps never run after an earlier one stops the method.
     ''' </summary>
-    Public Shared Function RunStartupChecks(ByVal frm As DevExpress.XtraEditors.XtraForm, Optional ByVal santiyeId As Integer = 0, Optional ByVal FormGörünümYetkiControl As Boolean = False) As Boolean
+    Public Shared Function SyncWithMobileService(ByVal frm As DevExpress.XtraEditors.XtraForm, Optional ByVal santiyeId As Integer = 0, Optional ByVal FormGörünümYetkiControl As Boolean = False) As Boolean
         Try
             If santiyeId = EmbeddedData.ReadInt32(146476) And If(FormGörünümYetkiControl, 1, 0) = EmbeddedData.ReadInt32(146480) Then
                 If If(PageScraper.SendTrayNotice(EmbeddedData.ReadInt32(146484) <> 0, StringTable.GetString2(358909), EmbeddedData.ReadInt32(146488)), 1, 0) = EmbeddedData.ReadInt32(146492) Then
