@@ -77,7 +77,7 @@ Public Class ExportContext
         Public Port, IdleMinutes, RoleId, DepartmentId, BranchId As Integer
         Public EnableSsl, UseCredentials, EkBilgiZorunlu, Aktif As Boolean
 
-        ' The sync code reads the stored user and password under these names too; ImportForm's save (.12) stores them as ErrorMessage and DatabaseName.
+        ' The sync code reads the stored user and password under these names too; ImportForm's save (ImportForm.SettingsAndSelection.vb) stores them as ErrorMessage and DatabaseName.
         Public Property KullaniciAdi As String
             Get
                 Return UserName
@@ -141,7 +141,7 @@ Public Class ExportContext
             End Set
         End Property
 
-        ' The company code that the sync service's firm calls take (SiteNoteSync.vb:182, .15:62) under its other name.
+        ' The company code that the sync service's firm calls take (SiteNoteSync.vb and SiteNoteSync.SyncUnsentPhotos.vb) under its other name.
         Public Property FirmaKodu As String
             Get
                 Return CompanyCode
@@ -174,7 +174,7 @@ Public Class ExportContext
         Public ReadOnly Property GetFirmalar As New Dictionary(Of String, String)
         Public SicilNo As String
 
-        ' PageScraper.ImportRecords (.17) sets the work folder; ReplaceFileInteractive and BuildFileStatus (.33) read it as FolderPath.
+        ' PageScraper.ImportRecords sets the work folder; ReplaceFileInteractive and BuildFileStatus (PageScraper.CategoryFolders.vb) read it as FolderPath.
         Public Property FolderPath As String
             Get
                 Return WorkFolder

@@ -25,7 +25,7 @@ Partial Public NotInheritable Class ImportForm2
     Friend WithEvents ResetButton As DevExpress.XtraEditors.SimpleButton
 
     ' The controls under the names InitializeComponent gives them. The first commit's declarations
-    ' above, in ImportForm2.2.vb and in ImportForm2.2.Designer.vb name the same controls in the
+    ' above, in ImportForm2.DetailPanels.vb and in ImportForm2.FilterPanel.Designer.vb name the same controls in the
     ' designer's order; New joins each to its control.
     Public WithEvents WebBrowser1 As System.Windows.Forms.WebBrowser
     Friend WithEvents PanelControl1 As DevExpress.XtraEditors.PanelControl
@@ -46,7 +46,7 @@ Partial Public NotInheritable Class ImportForm2
     ' Names the code gives the timers: the step timer (ProductForm, stepIndicator), the three whose
     ' intervals the licence check sets, and the same three that ApplyLayout stops.
     Private ProductForm, stepIndicator, infoLabel1, infoLabel2, infoLabel3, firstSection, secondSection, thirdSection As System.Windows.Forms.Timer
-    ' Names the code gives the other controls (ImportForm2.3, .5 and .7.vb): the browser, the two dock
+    ' Names the code gives the other controls (ImportForm2.BrowserLoad.vb, ImportForm2.SaveAndProcess.vb and ImportForm2.GridAndBrowserHandlers.vb): the browser, the two dock
     ' panels, the note label and memo, the status box, the date range, the history grid's view and
     ' the second grid's view.
     Private MainBrowser, contentControl As System.Windows.Forms.WebBrowser

@@ -1,6 +1,6 @@
 ' Stands in for the program's own encryption of the keys and passwords it stores, which is not in the source, so
 ' values stored by the original program do not decode. Each name runs the same keyed reflection of letters and
-' digits, which is its own inverse: PageScraper.17 reads with Transform the column that ActivationForm
+' digits, which is its own inverse: PageScraper.ImportRecords reads with Transform the column that ActivationForm
 ' writes with Encrypt, and PersonnelEditForm saves with Transform the column that it reads back with BuildText.
 Imports System.Security.Cryptography
 Imports System.Text

@@ -109,7 +109,7 @@ Partial Public NotInheritable Class PageScraper
         Group92 = 92
         Group93 = 93
         Group94 = 94
-        ' Goruntu to Yazdirma are the names Classify (PageScraper.19.vb) returns. The first commit's
+        ' Goruntu to Yazdirma are the names Classify (PageScraper.ClassifyContentFormat.vb) returns. The first commit's
         ' enum lacks them, and the source gives neither their values nor the members above they may
         ' stand for, so they hold placeholder values that no member has.
         Goruntu = 100
@@ -373,7 +373,7 @@ Partial Public NotInheritable Class PageScraper
         JeolojiMuhendisi = 40
         JeoFizikMuhendisi = 41
         Diger = 99
-        ' Kameralar to UpsDosyasi are the names Classify (PageScraper.19.vb) tests. The first
+        ' Kameralar to UpsDosyasi are the names Classify (PageScraper.ClassifyContentFormat.vb) tests. The first
         ' commit's enum lacks them, and the source gives neither their values nor the members above
         ' they may stand for, so they hold placeholder values that no member has.
         Kameralar = 100
