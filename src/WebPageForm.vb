@@ -7,7 +7,7 @@ Public NotInheritable Class WebPageForm
         Browser.DocumentText = HTML
     End Sub
 
-    Private Sub SimpleButton1_Click(sender As Object, e As EventArgs) Handles MyBase.Click
+    Private Sub WebPageForm_Click(sender As Object, e As EventArgs) Handles MyBase.Click
         Try
 
 
@@ -33,7 +33,7 @@ Public NotInheritable Class WebPageForm
         End Try
     End Sub
 
-    Private Sub ActivationEditor_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub WebPageForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             Try
                 Browser.IsWebBrowserContextMenuEnabled = False
@@ -47,7 +47,7 @@ Public NotInheritable Class WebPageForm
 
     End Sub
 
-    Private Sub SimpleButton1_Click_1(sender As Object, e As EventArgs) Handles CancelButton.Click
+    Private Sub CancelButton_Click(sender As Object, e As EventArgs) Handles CancelButton.Click
         Try
             Me.Close()
 
