@@ -4,17 +4,17 @@
 Public NotInheritable Class PrintOptions
 
     Private _selected As Boolean
-    Private _caption As String
-    Private _description As String
-    Private _note As String
+    Private _key As String
+    Private _typeName As String
+    Private _detail As String
 
     Public Sub New()
         ' The default for Selected comes from stored data, not a literal.
         _selected = EmbeddedData.ReadInt32(114312) <> 0
         ' Empty strings let callers concatenate or compare these values without null checks.
-        _caption = ""
-        _description = ""
-        _note = ""
+        _key = ""
+        _typeName = ""
+        _detail = ""
     End Sub
 
     Public Property Selected As Boolean
@@ -28,28 +28,28 @@ Public NotInheritable Class PrintOptions
 
     Public Property Key As String
         Get
-            Return _caption
+            Return _key
         End Get
         Set(value As String)
-            _caption = value
+            _key = value
         End Set
     End Property
 
     Public Property TypeName As String
         Get
-            Return _description
+            Return _typeName
         End Get
         Set(value As String)
-            _description = value
+            _typeName = value
         End Set
     End Property
 
     Public Property Detail As String
         Get
-            Return _note
+            Return _detail
         End Get
         Set(value As String)
-            _note = value
+            _detail = value
         End Set
     End Property
 
