@@ -82,7 +82,8 @@ Public NotInheritable Class AppStartup
             Try
                 ' The Then branch is empty on purpose. Any first argument in this list skips
                 ' the busy check, and only other values reach the ImportQueue test. This list
-                ' must match the one at 212 when a mode is added or removed.
+                ' must match the ImportForm2 list at the end of Main when a mode is added
+                ' or removed.
                 If SharedHolder048.Invoke(firstArg, StringTable.GetString2(195917), EmbeddedData.ReadInt32(144352) <> 0) = EmbeddedData.ReadInt32(144356) OrElse
                     SharedHolder048.Invoke(firstArg, StringTable.GetString2(195954), EmbeddedData.ReadInt32(144360) <> 0) = EmbeddedData.ReadInt32(144364) OrElse
                     SharedHolder048.Invoke(firstArg, StringTable.GetString2(195995), EmbeddedData.ReadInt32(144368) <> 0) = EmbeddedData.ReadInt32(144372) OrElse
@@ -157,7 +158,7 @@ Public NotInheritable Class AppStartup
                     ' ThistleHolder's output to the 499707 file; the other opens ImportForm.
                     If If(ChoiceSet.UpgradeDatabase(Nothing, CType(EmbeddedData.ReadInt32(144624), AccessFlags.ImportMode), PhotoHolder073.Invoke(SharedHolder051.Map(SharedHolder048.Invoke(Arguments(EmbeddedData.ReadInt32(144628)), StringTable.GetString2(21258), EmbeddedData.ReadInt32(144632) <> 0) = EmbeddedData.ReadInt32(144636), EmbeddedData.ReadInt32(144640) <> 0, EmbeddedData.ReadInt32(144644) <> 0))), 1, 0) = EmbeddedData.ReadInt32(144648) Then
                         MessageBoxHelper.ShowMessage(StringTable.GetString2(499588), CType(EmbeddedData.ReadInt32(144652), MsgBoxStyle), SessionSettings.Value)
-                        ' The same 499707 file is written at 121 and 156; keep those three
+                        ' The next two modes write the same 499707 file; keep those three
                         ' paths the same.
                         Dim writer As IO.StreamWriter = SharedHolder77.Invoke(NickelHolder.Invoke(InstanceHolder0432.Invoke(), StringTable.GetString2(499707)), EmbeddedData.ReadInt32(144656) <> 0)
                         InstanceHolder116.Apply(writer, ThistleHolder.Invoke())
@@ -306,8 +307,8 @@ Public NotInheritable Class AppStartup
                     Record.Path = Arguments(EmbeddedData.ReadInt32(145316))
                     Record.Title = Arguments(EmbeddedData.ReadInt32(145320))
                     DocumentFormatEnum.ConnectionString = TypeHolder78.Apply(DocumentFormatEnum.ConnectionString, StringTable.GetString2(96393), Arguments(EmbeddedData.ReadInt32(145324)))
-                    ' This is the same call made at 29 and 162, repeated just before
-                    ' ImportForm2 opens.
+                    ' This is the same call made before the exception handlers are set and
+                    ' before the notifier starts, repeated just before ImportForm2 opens.
                     DefaultHolder09.Invoke()
                     ' ImportForm2 receives the Owner set by the chain above. If mode matched
                     ' none of those names, Owner keeps whatever value Record already held.
