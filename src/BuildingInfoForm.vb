@@ -2,7 +2,7 @@ Imports System.IO
 Imports DURU_Helper
 
 Public NotInheritable Class BuildingInfoForm
-    Dim G_List_Personel As New Dictionary(Of String, String)
+    Dim G_List_Firma As New Dictionary(Of String, String)
 #Region "Inis"
     Private Sub BuildingInfoForm_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Shown
         Dim GecenSayi As Integer
@@ -29,7 +29,7 @@ Public NotInheritable Class BuildingInfoForm
                         Try
                             ' The dictionary add comes first, so a duplicate key throws before the
                             ' list item is added and is skipped in both.
-                            G_List_Personel.Add(Oku, AppStartup.FetchContent("FIRMALAR", "TAM_ADI", Oku, Oku))
+                            G_List_Firma.Add(Oku, AppStartup.FetchContent("FIRMALAR", "TAM_ADI", Oku, Oku))
                             CompanyList.Items.Add(AppStartup.FetchContent("FIRMALAR", "TAM_ADI", Oku, Oku))
                         Catch ex As Exception
                         End Try
@@ -84,7 +84,7 @@ Public NotInheritable Class BuildingInfoForm
         If PersonnelEdit.Text <> "" Then
             Kriter += IIf(Kriter <> "", " AND ", "") & "YAPI_PERSONEL like '%" & Replace(PersonnelEdit.Text, "'", "''") & "%'"
         End If
-        For Each item As KeyValuePair(Of String, String) In G_List_Personel
+        For Each item As KeyValuePair(Of String, String) In G_List_Firma
             Sayi += 1
             Firma = item.Key
             ' With no criteria, "1=1" returns every row of each firm.
@@ -102,8 +102,8 @@ Public NotInheritable Class BuildingInfoForm
     End Sub
 
     Private Sub RecordsView_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles RecordsView.DoubleClick
-        ' The row's FIRMA_NO is its firm's 1-based place in G_List_Personel, so the detail reads that firm's database.
-        ExportContext.AktifBaglanti = ExportContext.Baglanti.Replace("Yapi2018", G_List_Personel.Keys.ElementAt(CInt(RecordsView.GetFocusedRowCellValue("FIRMA_NO")) - 1))
+        ' The row's FIRMA_NO is its firm's 1-based place in G_List_Firma, so the detail reads that firm's database.
+        ExportContext.AktifBaglanti = ExportContext.Baglanti.Replace("Yapi2018", G_List_Firma.Keys.ElementAt(CInt(RecordsView.GetFocusedRowCellValue("FIRMA_NO")) - 1))
         CommandKind.ShowRecord(New RecordDetailForm, CStr(RecordsView.GetFocusedRowCellValue("SIRA_NO")))
     End Sub
 
