@@ -9,7 +9,7 @@ Public NotInheritable Class EditDialog
     ''' With no column the dialog edits grid-wide options; with a column it edits only that column's
     ''' pinning and header colours.
     ''' </summary>
-    Public Sub New(ByVal vGrid As DevExpress.XtraGrid.Views.Grid.GridView, Optional ByVal strSutunAdi As DevExpress.XtraGrid.Columns.GridColumn = Nothing, Optional ByVal strIslemTuru As String = "")
+    Public Sub New(ByVal vGrid As DevExpress.XtraGrid.Views.Grid.GridView, Optional ByVal sutun As DevExpress.XtraGrid.Columns.GridColumn = Nothing, Optional ByVal strIslemTuru As String = "")
         ' Bu çağrı Windows Form Tasarımcısı için gereklidir.
         InitializeComponent()
 
@@ -18,7 +18,7 @@ Public NotInheritable Class EditDialog
             ' The fields are set before any editor because setting Checked, Value or Color fires
             ' the handlers below, which write straight to GridView or GridColumn.
             Me.GridView = vGrid
-            Me.GridColumn = strSutunAdi
+            Me.GridColumn = sutun
             Me.IslemTuru = strIslemTuru
             If IsNothing(GridColumn) Then
                 CheckOtoSutunGenislik.Checked = GridView.OptionsView.ColumnAutoWidth = True
@@ -47,7 +47,7 @@ Public NotInheritable Class EditDialog
         GroupControlColumn.Top = GroupControlGrid.Top
         Me.Height = GroupControlColumn.Height + 3 * GroupControlColumn.Top
     End Sub
-    Private Sub CmdIptal_Click(ByVal sender As Object, ByVal e As EventArgs) Handles CmdKapat.Click
+    Private Sub CmdKapat_Click(ByVal sender As Object, ByVal e As EventArgs) Handles CmdKapat.Click
         Me.Close()
     End Sub
 
