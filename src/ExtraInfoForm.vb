@@ -45,7 +45,7 @@ Public NotInheritable Class ExtraInfoForm
             End If
             End Using
         Catch ex As Exception
-            MsgBox(ex.Message, 16)
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
     Private Sub NewButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewButton.Click
@@ -59,7 +59,7 @@ Public NotInheritable Class ExtraInfoForm
             End If
             End Using
         Catch ex As Exception
-            MsgBox(ex.Message, 16)
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
     Private Function GET_EKBILGI_YER_NAME() As String
@@ -104,36 +104,35 @@ Public NotInheritable Class ExtraInfoForm
         Try
             '##############################################################################################
             Dim veri() As String
-            Dim cvbl As Integer
+            Dim recordId As Integer
             Dim SilinecekBilgi As String
             Dim Sonuc As Integer
             ReDim veri(2)
             Try
-                cvbl = CInt(RecordGridView.GetFocusedRowCellValue("ID"))
+                recordId = CInt(RecordGridView.GetFocusedRowCellValue("ID"))
                 SilinecekBilgi = CStr(RecordGridView.GetFocusedRowCellValue("ADI"))
             Catch
             End Try
-            ' 4 + 32 shows Yes/No buttons with a question icon.
-            If MsgBox(SilinecekBilgi & " isimli ek bilgi yer tanımını silmek istediğinize emin misiniz?", 4 + 32) = vbNo Then
+            If MsgBox(SilinecekBilgi & " isimli ek bilgi yer tanımını silmek istediğinize emin misiniz?", MsgBoxStyle.YesNo + MsgBoxStyle.Question) = vbNo Then
                 Exit Sub
             Else
                 ' All three deletes use the same ID and go to EKBILGI_YER_SIL together. They
                 ' remove the definition, its values and its steps.
-                veri(0) = "DELETE FROM TANIM_EKBILGI_YER WHERE ID = " & CStr(cvbl)
-                veri(1) = "DELETE FROM EKBILGI_YER_DEGERLERI WHERE YER_ID = " & CStr(cvbl)
-                veri(2) = "DELETE FROM EKBILGI_YER_ADIMLARI WHERE YER_ID = " & CStr(cvbl)
+                veri(0) = "DELETE FROM TANIM_EKBILGI_YER WHERE ID = " & CStr(recordId)
+                veri(1) = "DELETE FROM EKBILGI_YER_DEGERLERI WHERE YER_ID = " & CStr(recordId)
+                veri(2) = "DELETE FROM EKBILGI_YER_ADIMLARI WHERE YER_ID = " & CStr(recordId)
             End If
             Sonuc = AppStartup.ExecuteCommand("", CommandKind.DbConnection.UpdateProcedure, "", 0, "", Nothing, "EKBILGI_YER_SIL", veri)
             ' A result of 0 means the delete failed, and the grid row is kept. Any other result
             ' removes the row locally without a reload.
             If Sonuc = 0 Then
-                MsgBox("Ek bilgi yer tanımı silinemedi.", 32)
+                MsgBox("Ek bilgi yer tanımı silinemedi.", MsgBoxStyle.Question)
             Else
                 Me.RecordGridView.DeleteRow(Me.RecordGridView.FocusedRowHandle)
             End If
             '##############################################################################################
         Catch ex As Exception
-            MsgBox(ex.Message, 16)
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub 'DeleteMenuItem_Click
     Private Sub LocationCombo_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles LocationCombo.SelectedIndexChanged
