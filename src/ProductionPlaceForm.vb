@@ -7,19 +7,19 @@ Imports DevExpress.XtraGrid.Views.Grid
 ''' </summary>
 Public NotInheritable Class ProductionPlaceForm
     Private kind As PageScraper.ResponseKind
-    Public Sub New(ByVal e As PageScraper.ResponseKind)
+    Public Sub New(ByVal kind As PageScraper.ResponseKind)
         ' This call is required by the designer.
         InitializeComponent()
         ' Add any initialization after the InitializeComponent() call.
-        Me.kind = e
+        Me.kind = kind
         ' Runs after kind is set, because both the query and the permission checks depend on it.
         Me.LoadData()
     End Sub
 
     Private Sub LoadData()
-        Dim e As Data.DataTable
-        e = AppStartup.QueryTable(ResourceStrings2.GetString2(364670) & CInt(Me.kind), CommandKind.DbConnection.Main, "", 0)
-        Me.MainGrid.DataSource = e
+        Dim table As Data.DataTable
+        table = AppStartup.QueryTable(ResourceStrings2.GetString2(364670) & CInt(Me.kind), CommandKind.DbConnection.Main, "", 0)
+        Me.MainGrid.DataSource = table
         ' Only the Yaslandirma kind gets permission-based add and edit settings. Other kinds keep
         ' the designer settings.
         Select Case Me.kind
@@ -61,9 +61,9 @@ Public NotInheritable Class ProductionPlaceForm
             If e.RowHandle = DevExpress.XtraGrid.GridControl.NewItemRowHandle Then
                 ' Single quotes are doubled so that a name containing an apostrophe does not end
                 ' the SQL string literal.
-                Dim HataSonucu As String() = {ResourceStrings2.GetString2(364940), DegerKontrol.Replace("'", "''"), ResourceStrings2.GetString2(62809), CStr(CInt(Me.kind)), ResourceStrings2.GetString2(43269)}
+                Dim insertParts As String() = {ResourceStrings2.GetString2(364940), DegerKontrol.Replace("'", "''"), ResourceStrings2.GetString2(62809), CStr(CInt(Me.kind)), ResourceStrings2.GetString2(43269)}
 
-                Dim sonuc As Integer = AppStartup.ExecuteCommand(String.Concat(HataSonucu), CommandKind.DbConnection.Main, "", 0, "", Nothing, "", DefaultOptions.Value)
+                Dim sonuc As Integer = AppStartup.ExecuteCommand(String.Concat(insertParts), CommandKind.DbConnection.Main, "", 0, "", Nothing, "", DefaultOptions.Value)
                 If sonuc < 0 Then
                     MessageBoxHelper.ShowMessage(ResourceStrings2.GetString2(40251), MsgBoxStyle.Critical, SessionSettings.Value)
                 Else
