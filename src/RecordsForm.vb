@@ -4,21 +4,21 @@
 ''' </summary>
 Public NotInheritable Class RecordsForm
     Private _Data As DataTable
-    Private _SQL As String
+    Private _tableName As String
 
     ''' <summary>
-    ''' The SQL parameter holds the table bound to the grid; TableName is kept in _SQL and later
-    ''' heads the text shown on NotifierContext.Current.
+    ''' The table is bound to the grid; TableName later heads the text shown on
+    ''' NotifierContext.Current.
     ''' </summary>
-    Public Sub New(ByVal SQL As DataTable, TableName As String)
+    Public Sub New(ByVal table As DataTable, TableName As String)
 
 
         ' This call is required by the designer.
         InitializeComponent()
 
         ' Add any initialization after the InitializeComponent() call.
-        _Data = SQL
-        _SQL = TableName
+        _Data = table
+        _tableName = TableName
 
     End Sub
 
@@ -136,7 +136,7 @@ Public NotInheritable Class RecordsForm
         If If(IsAutomatic, 1, 0) = EmbeddedData.ReadInt32(132360) Then MsgBox(ResourceStrings2.GetString2(472087), CType(EmbeddedData.ReadInt32(132364), MsgBoxStyle), SessionSettings.Value)
 
         ' The text is trimmed and its length capped before it is shown.
-        RaporYapisi = (_SQL & ResourceStrings2.GetString2(463827)).Trim()
+        RaporYapisi = (_tableName & ResourceStrings2.GetString2(463827)).Trim()
         If If(IsNothing(NotifierContext.Current), 1, 0) = EmbeddedData.ReadInt32(132368) Then NotifierContext.Current.Text = RaporYapisi.Trim().Substring(EmbeddedData.ReadInt32(132372), CInt(IIf(RaporYapisi.Length > EmbeddedData.ReadInt32(132376), EmbeddedData.ReadInt32(132380), RaporYapisi.Length)))
 
         ' DialogResult is set before Close so a caller using ShowDialog receives it.
