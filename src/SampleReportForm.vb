@@ -11,8 +11,8 @@ Public NotInheritable Class SampleReportForm
         ' InitializeComponent() çağrısından sonra ilk eklenecek kodu yapın.
         recordId = id
         sampleId = selectedSampleId
-        Dim Kullanici As Object = PageScraper.ApplyGridSettings(SampleLookUp, selectedSampleId)
-        Dim Laboratuvar As Object = PageScraper.ConfigureLookUpEdit(LaboratoryLookUp, CType(EmbeddedData.ReadInt32(87360), SiteNoteSync.Severity))
+        PageScraper.ApplyGridSettings(SampleLookUp, selectedSampleId)
+        PageScraper.ConfigureLookUpEdit(LaboratoryLookUp, CType(EmbeddedData.ReadInt32(87360), SiteNoteSync.Severity))
         If selectedSampleId > EmbeddedData.ReadInt32(87364) Then
             SampleLookUp.EditValue = sampleId
             SampleLookUp.Enabled = EmbeddedData.ReadInt32(87368) <> 0
@@ -30,31 +30,31 @@ Public NotInheritable Class SampleReportForm
     End Sub
 
     Private Sub SampleReportForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Dim tbl1 As DataTable
+        Dim recordTable As DataTable
         If recordId < EmbeddedData.ReadInt32(86920) Then
             ReportDateEdit.DateTime = Date.Now
         End If
-        Dim Kullanici As Object = PageScraper.ApplyGridSettings(SampleLookUp, EmbeddedData.ReadInt32(86924))
+        PageScraper.ApplyGridSettings(SampleLookUp, EmbeddedData.ReadInt32(86924))
         If sampleId > EmbeddedData.ReadInt32(86928) Then
             SampleLookUp.EditValue = sampleId
             SampleLookUp.Enabled = EmbeddedData.ReadInt32(86932) <> 0
         End If
         If recordId > EmbeddedData.ReadInt32(86936) Then
-            tbl1 = AppStartup.QueryTable(StringTable.GetString2(378183) & recordId, CType(EmbeddedData.ReadInt32(86940), AccessFlags.DbConnection), "", EmbeddedData.ReadInt32(86944))
+            recordTable = AppStartup.QueryTable(StringTable.GetString2(378183) & recordId, CType(EmbeddedData.ReadInt32(86940), AccessFlags.DbConnection), "", EmbeddedData.ReadInt32(86944))
             Try
-                Dim tbl11 As DataTable = AppStartup.QueryTable(StringTable.GetString2(378272) & recordId, CType(EmbeddedData.ReadInt32(86948), AccessFlags.DbConnection), "", EmbeddedData.ReadInt32(86952))
-                If tbl11.Rows.Count = EmbeddedData.ReadInt32(86956) Then
-                    taskId = CInt(tbl1.Rows(EmbeddedData.ReadInt32(86960))(StringTable.GetString2(20649)).ToString())
+                Dim taskTable As DataTable = AppStartup.QueryTable(StringTable.GetString2(378272) & recordId, CType(EmbeddedData.ReadInt32(86948), AccessFlags.DbConnection), "", EmbeddedData.ReadInt32(86952))
+                If taskTable.Rows.Count = EmbeddedData.ReadInt32(86956) Then
+                    taskId = CInt(recordTable.Rows(EmbeddedData.ReadInt32(86960))(StringTable.GetString2(20649)).ToString())
                     ShowTaskButton.Enabled = DocumentFormatEnum.IsAllowed(CType(EmbeddedData.ReadInt32(86964), DocumentFormatEnum.ButtonKind), CType(EmbeddedData.ReadInt32(86968), DocumentFormatEnum.IconKind))
                     CreateTaskCheckEdit.Enabled = EmbeddedData.ReadInt32(86972) <> 0
                 End If
-                SampleLookUp.EditValue = tbl1.Rows(EmbeddedData.ReadInt32(86976))(StringTable.GetString2(16747)).ToString()
-                If tbl1.Rows(EmbeddedData.ReadInt32(86980))(StringTable.GetString2(375840)) IsNot DBNull.Value Then LaboratoryLookUp.EditValue = tbl1.Rows(EmbeddedData.ReadInt32(86988))(StringTable.GetString2(375840))
-                If tbl1.Rows(EmbeddedData.ReadInt32(86992))(StringTable.GetString2(54795)) IsNot DBNull.Value Then SampleTypeComboBox.Text = tbl1.Rows(EmbeddedData.ReadInt32(87000))(StringTable.GetString2(54795)).ToString()
-                ReportNumberEdit.Text = tbl1.Rows(EmbeddedData.ReadInt32(87004))(StringTable.GetString2(370989)).ToString()
-                ReportDateEdit.DateTime = CDate(tbl1.Rows(EmbeddedData.ReadInt32(87008))(StringTable.GetString2(20593)))
-                If tbl1.Rows(EmbeddedData.ReadInt32(87012))(StringTable.GetString2(20632)) IsNot DBNull.Value Then DescriptionMemo.Text = tbl1.Rows(EmbeddedData.ReadInt32(87020))(StringTable.GetString2(20632)).ToString()
-                If tbl1.Rows(EmbeddedData.ReadInt32(87024))(StringTable.GetString2(371088)) IsNot DBNull.Value Then BasisTextEdit.Text = CStr(tbl1.Rows(EmbeddedData.ReadInt32(87032))(StringTable.GetString2(371088)))
+                SampleLookUp.EditValue = recordTable.Rows(EmbeddedData.ReadInt32(86976))(StringTable.GetString2(16747)).ToString()
+                If recordTable.Rows(EmbeddedData.ReadInt32(86980))(StringTable.GetString2(375840)) IsNot DBNull.Value Then LaboratoryLookUp.EditValue = recordTable.Rows(EmbeddedData.ReadInt32(86988))(StringTable.GetString2(375840))
+                If recordTable.Rows(EmbeddedData.ReadInt32(86992))(StringTable.GetString2(54795)) IsNot DBNull.Value Then SampleTypeComboBox.Text = recordTable.Rows(EmbeddedData.ReadInt32(87000))(StringTable.GetString2(54795)).ToString()
+                ReportNumberEdit.Text = recordTable.Rows(EmbeddedData.ReadInt32(87004))(StringTable.GetString2(370989)).ToString()
+                ReportDateEdit.DateTime = CDate(recordTable.Rows(EmbeddedData.ReadInt32(87008))(StringTable.GetString2(20593)))
+                If recordTable.Rows(EmbeddedData.ReadInt32(87012))(StringTable.GetString2(20632)) IsNot DBNull.Value Then DescriptionMemo.Text = recordTable.Rows(EmbeddedData.ReadInt32(87020))(StringTable.GetString2(20632)).ToString()
+                If recordTable.Rows(EmbeddedData.ReadInt32(87024))(StringTable.GetString2(371088)) IsNot DBNull.Value Then BasisTextEdit.Text = CStr(recordTable.Rows(EmbeddedData.ReadInt32(87032))(StringTable.GetString2(371088)))
             Catch ex As Exception
             End Try
         End If
