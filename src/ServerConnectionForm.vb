@@ -10,7 +10,7 @@ Public NotInheritable Class ServerConnectionForm
         Me.Close()
     End Sub
 
-    Private Sub frmSqlBaglan_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub ServerConnectionForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim sFile As String
         Dim oReader As StreamReader
         Dim sFolder As String
@@ -57,19 +57,19 @@ Public NotInheritable Class ServerConnectionForm
 
     Private Sub ConnectButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ConnectButton.Click
         Dim dTable_GetInstances As DataTable
-        Dim s As String
+        Dim server As String
 
         If InstanceCombo.Text = "" Then
             MsgBox("Lütfen Bağlantı yapılacak server boş bırakmayınız !", MsgBoxStyle.Critical, SessionSettings.Value)
             InstanceCombo.SelectAll()
         Else
-            If InstanceCombo.Text <> "" Then s = InstanceCombo.Text
+            If InstanceCombo.Text <> "" Then server = InstanceCombo.Text
 
             ' The typed or chosen text replaces the <server> placeholder. It counts as a success
             ' only if exactly one row comes back with a non-null server name.
-            dTable_GetInstances = AppStartup.QueryTable("SELECT @@SERVERNAME AS SERVERNAME, @@SERVICENAME AS INSTANCENAME ", CommandKind.DbConnection.Master, ExportContext.ConnectionTemplate.Replace("<server>", s), 0)
+            dTable_GetInstances = AppStartup.QueryTable("SELECT @@SERVERNAME AS SERVERNAME, @@SERVICENAME AS INSTANCENAME ", CommandKind.DbConnection.Master, ExportContext.ConnectionTemplate.Replace("<server>", server), 0)
             If IsNothing(dTable_GetInstances) Then
-                MsgBox(s & "Sql Server bulunamadı !", MsgBoxStyle.Critical, SessionSettings.Value)
+                MsgBox(server & "Sql Server bulunamadı !", MsgBoxStyle.Critical, SessionSettings.Value)
             Else
                 If dTable_GetInstances.Rows.Count = 1 Then
                     If dTable_GetInstances.Rows(0).Item(0) IsNot DBNull.Value Then
@@ -79,14 +79,14 @@ Public NotInheritable Class ServerConnectionForm
                         End If
                         ' This edit is hidden and holds the confirmed instance for the caller
                         ' after OK.
-                        InstanceNameEdit.Text = s
+                        InstanceNameEdit.Text = server
                         Me.DialogResult = DialogResult.OK
                         Me.Close()
                     Else
-                        MsgBox(s & "Sql Server bulunamadı !", MsgBoxStyle.Critical, SessionSettings.Value)
+                        MsgBox(server & "Sql Server bulunamadı !", MsgBoxStyle.Critical, SessionSettings.Value)
                     End If
                 Else
-                    MsgBox(s & "Sql Server bulunamadı !", MsgBoxStyle.Critical, SessionSettings.Value)
+                    MsgBox(server & "Sql Server bulunamadı !", MsgBoxStyle.Critical, SessionSettings.Value)
                 End If
             End If
         End If
@@ -98,7 +98,7 @@ Public NotInheritable Class ServerConnectionForm
         End Get
     End Property
 
-    Private Sub Form1_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown
+    Private Sub ServerConnectionForm_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown
     End Sub
 
 End Class
