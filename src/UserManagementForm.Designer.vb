@@ -28,11 +28,11 @@ Partial Class UserManagementForm
         Me.DeleteUserMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.NewUserButton = New DevExpress.XtraEditors.SimpleButton()
         Me.RefreshButton = New DevExpress.XtraEditors.SimpleButton()
-        Me.ShowDeletedRolesCheck = New DevExpress.XtraEditors.CheckEdit()
+        Me.ShowDeletedUsersCheck = New DevExpress.XtraEditors.CheckEdit()
         CType(Me.UsersGrid, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.UsersGridView, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.GridContextMenu.SuspendLayout()
-        CType(Me.ShowDeletedRolesCheck.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.ShowDeletedUsersCheck.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
         'GridControl1
@@ -101,12 +101,12 @@ Partial Class UserManagementForm
         '
         'CheckSilinmişRoller
         '
-        Me.ShowDeletedRolesCheck.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.ShowDeletedRolesCheck.Location = New System.Drawing.Point(4, 644)
-        Me.ShowDeletedRolesCheck.Name = "CheckSilinmişRoller"
-        Me.ShowDeletedRolesCheck.Properties.Caption = "Silinmiş Kullanıcıları Göster"
-        Me.ShowDeletedRolesCheck.Size = New System.Drawing.Size(189, 19)
-        Me.ShowDeletedRolesCheck.TabIndex = 94
+        Me.ShowDeletedUsersCheck.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.ShowDeletedUsersCheck.Location = New System.Drawing.Point(4, 644)
+        Me.ShowDeletedUsersCheck.Name = "CheckSilinmişRoller"
+        Me.ShowDeletedUsersCheck.Properties.Caption = "Silinmiş Kullanıcıları Göster"
+        Me.ShowDeletedUsersCheck.Size = New System.Drawing.Size(189, 19)
+        Me.ShowDeletedUsersCheck.TabIndex = 94
         '
         'KullaniciEkrani
         '
@@ -114,7 +114,7 @@ Partial Class UserManagementForm
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(1409, 690)
         Me.Controls.Add(Me.RefreshButton)
-        Me.Controls.Add(Me.ShowDeletedRolesCheck)
+        Me.Controls.Add(Me.ShowDeletedUsersCheck)
         Me.Controls.Add(Me.NewUserButton)
         Me.Controls.Add(Me.UsersGrid)
         Me.Name = "KullaniciEkrani"
@@ -122,7 +122,7 @@ Partial Class UserManagementForm
         CType(Me.UsersGrid, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.UsersGridView, System.ComponentModel.ISupportInitialize).EndInit()
         Me.GridContextMenu.ResumeLayout(False)
-        CType(Me.ShowDeletedRolesCheck.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ShowDeletedUsersCheck.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
 
     End Sub
@@ -135,5 +135,5 @@ Partial Class UserManagementForm
     Friend WithEvents DeleteUserMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents NewUserButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents RefreshButton As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents ShowDeletedRolesCheck As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents ShowDeletedUsersCheck As DevExpress.XtraEditors.CheckEdit
 End Class

@@ -20,7 +20,7 @@ Public NotInheritable Class UserManagementForm
         filter = ""
         ' Unless the checkbox is ticked, rows with Silindi = 1 stay out of the grid. Ticking
         ' it drops the WHERE clause, so deleted users are listed too.
-        If ShowDeletedRolesCheck.Checked = False Then
+        If ShowDeletedUsersCheck.Checked = False Then
             filter = " WHERE Silindi = 0"
         End If
         table = AppStartup.QueryTable("SELECT * FROM Kullanicilar" & filter & " ORDER BY KullaniciAdi", CommandKind.DbConnection.Main, "", 0)
@@ -137,7 +137,7 @@ Public NotInheritable Class UserManagementForm
         LoadUsers()
     End Sub
 
-    Private Sub ShowDeletedRolesCheck_CheckedChanged(sender As Object, e As EventArgs) Handles ShowDeletedRolesCheck.CheckedChanged
+    Private Sub ShowDeletedRolesCheck_CheckedChanged(sender As Object, e As EventArgs) Handles ShowDeletedUsersCheck.CheckedChanged
         LoadUsers()
     End Sub
 
