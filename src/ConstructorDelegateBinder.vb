@@ -15,58 +15,57 @@ Friend NotInheritable Class ConstructorDelegateBinder
         End If
     End Sub
 
-    Public Shared Sub BindConstructorDelegates(ByVal t As Integer, ByVal m As Integer, ByVal g As Integer)
-        Dim dt As Type = Type.GetTypeFromHandle(_moduleHandle.ResolveTypeHandle(t))
-        ' When g equals 16777215 the method is resolved without a type handle; otherwise g
-        ' supplies one.
-        Dim dm As MethodBase = If(g = 16777215, MethodBase.GetMethodFromHandle(_moduleHandle.ResolveMethodHandle(m)), MethodBase.GetMethodFromHandle(_moduleHandle.ResolveMethodHandle(m), _moduleHandle.ResolveTypeHandle(g)))
-        Dim ctr As ConstructorInfo = ConstructorInfoCaster.ToConstructorInfo(dm)
+    Public Shared Sub BindConstructorDelegates(ByVal typeToken As Integer, ByVal methodToken As Integer, ByVal ownerToken As Integer)
+        Dim delegateType As Type = Type.GetTypeFromHandle(_moduleHandle.ResolveTypeHandle(typeToken))
+        ' When ownerToken equals 16777215 the method is resolved without a type handle;
+        ' otherwise ownerToken supplies one.
+        Dim method As MethodBase = If(ownerToken = 16777215, MethodBase.GetMethodFromHandle(_moduleHandle.ResolveMethodHandle(methodToken)), MethodBase.GetMethodFromHandle(_moduleHandle.ResolveMethodHandle(methodToken), _moduleHandle.ResolveTypeHandle(ownerToken)))
+        Dim constructor As ConstructorInfo = ConstructorInfoCaster.ToConstructorInfo(method)
         ' Every matching field gets the same delegate. A failing field is skipped silently and
         ' keeps its old value.
-        For Each fld In dt.GetFields(BindingFlags.Static Or BindingFlags.NonPublic Or BindingFlags.GetField)
+        For Each fld In delegateType.GetFields(BindingFlags.Static Or BindingFlags.NonPublic Or BindingFlags.GetField)
             Try
-                Dim psi = ctr.GetParameters()
-                Dim cnt As Integer = ParameterInfoLengths.CountParameterInfos(psi)
-                Dim ptp(cnt - 1) As Type
+                Dim parameters = constructor.GetParameters()
+                Dim count As Integer = ParameterInfoLengths.CountParameterInfos(parameters)
+                Dim parameterTypes(count - 1) As Type
                 Dim i As Integer
 
-                For i = 0 To cnt - 1
-                    ptp(i) = psi(i).ParameterType
+                For i = 0 To count - 1
+                    parameterTypes(i) = parameters(i).ParameterType
                 Next
 
                 ' skipVisibility True lets the generated IL call non-public constructors.
-                Dim mtd As DynamicMethod = New DynamicMethod(String.Empty, ctr.DeclaringType, ptp, dt, True)
-                Dim cgn As ILGenerator = mtd.GetILGenerator()
-                If cnt > 0 Then
-                    cgn.Emit(OpCodes.Ldarg_0)
+                Dim dynamicMethod As DynamicMethod = New DynamicMethod(String.Empty, constructor.DeclaringType, parameterTypes, delegateType, True)
+                Dim il As ILGenerator = dynamicMethod.GetILGenerator()
+                If count > 0 Then
+                    il.Emit(OpCodes.Ldarg_0)
                 End If
 
-                If cnt > 1 Then
-                    cgn.Emit(OpCodes.Ldarg_1)
+                If count > 1 Then
+                    il.Emit(OpCodes.Ldarg_1)
                 End If
 
-                If cnt > 2 Then
-                    cgn.Emit(OpCodes.Ldarg_2)
+                If count > 2 Then
+                    il.Emit(OpCodes.Ldarg_2)
                 End If
 
-                If cnt > 3 Then
-                    cgn.Emit(OpCodes.Ldarg_3)
+                If count > 3 Then
+                    il.Emit(OpCodes.Ldarg_3)
                 End If
 
-                If cnt > 4 Then
+                If count > 4 Then
                     i = 4
-                    Do While i < cnt
-                        cgn.Emit(OpCodes.Ldarg_S, CByte(i))
+                    Do While i < count
+                        il.Emit(OpCodes.Ldarg_S, CByte(i))
                         i += 1
                     Loop
                 End If
 
-                cgn.Emit(OpCodes.Newobj, ctr)
-                cgn.Emit(OpCodes.Ret)
-                ' Throws if dt's signature does not match the constructor. The empty Catch absorbs
-                ' that.
-                Dim rslt As [Delegate] = mtd.CreateDelegate(dt)
-                fld.SetValue(Nothing, rslt)
+                il.Emit(OpCodes.Newobj, constructor)
+                il.Emit(OpCodes.Ret)
+                ' Throws if delegateType's signature does not match the constructor. The empty
+                ' Catch absorbs that.
+                fld.SetValue(Nothing, dynamicMethod.CreateDelegate(delegateType))
             Catch
             End Try
 
