@@ -74,14 +74,14 @@ Friend NotInheritable Class TypeNameFormatter
                 builder.Append(StringTable.GetString(809948))
             End If
 
-            Dim Param_name = StringTable.GetString(850662)
+            Dim typeName = StringTable.GetString(850662)
 
             ' When ParameterType is Nothing, the placeholder text from the string table is kept.
             If parameters(i).ParameterType IsNot Nothing Then
-                Param_name = parameters(i).ParameterType.Name
+                typeName = parameters(i).ParameterType.Name
             End If
 
-            builder.Append(Param_name & StringTable.GetString(96991) & parameters(i).Name)
+            builder.Append(typeName & StringTable.GetString(96991) & parameters(i).Name)
 
             i += EmbeddedData.ReadInt32(222580)
         End While
