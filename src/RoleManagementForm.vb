@@ -34,23 +34,23 @@ Public NotInheritable Class RoleManagementForm
     End Sub
 
     Private Sub RolesGridView_DoubleClick(sender As Object, e As EventArgs) Handles RolesGridView.DoubleClick
-        Dim frmM As New ActiveItemsForm(CInt(RolesGridView.GetFocusedRowCellValue(ResourceStrings2.GetString2(20649)).ToString()))
+        Dim roleForm As New ActiveItemsForm(CInt(RolesGridView.GetFocusedRowCellValue(ResourceStrings2.GetString2(20649)).ToString()))
 
-        Dim dlgR As DialogResult = frmM.ShowDialog()
-        If frmM.DialogResult = DialogResult.OK Then
-            RolesGridView.SetFocusedRowCellValue(ResourceStrings2.GetString2(21693), frmM.c163332e91b0888602c025bb695d3e7e8.Checked)
+        roleForm.ShowDialog()
+        If roleForm.DialogResult = DialogResult.OK Then
+            RolesGridView.SetFocusedRowCellValue(ResourceStrings2.GetString2(21693), roleForm.c163332e91b0888602c025bb695d3e7e8.Checked)
 
-            RolesGridView.SetFocusedRowCellValue(ResourceStrings2.GetString2(27514), frmM.c83609e5d37c327619814d2d6e8dfb21f.EditValue)
-            RolesGridView.SetFocusedRowCellValue(ResourceStrings2.GetString2(20632), frmM.c5175a9e87408ad15d433d330b39101b5.EditValue)
-        ElseIf frmM.DialogResult = DialogResult.Yes Then
+            RolesGridView.SetFocusedRowCellValue(ResourceStrings2.GetString2(27514), roleForm.c83609e5d37c327619814d2d6e8dfb21f.EditValue)
+            RolesGridView.SetFocusedRowCellValue(ResourceStrings2.GetString2(20632), roleForm.c5175a9e87408ad15d433d330b39101b5.EditValue)
+        ElseIf roleForm.DialogResult = DialogResult.Yes Then
             RolesGridView.SetFocusedRowCellValue(ResourceStrings2.GetString2(21693), True)
         End If
     End Sub
 
     Private Sub NewRoleButton_Click(sender As Object, e As EventArgs) Handles NewRoleButton.Click
-        Dim frmM As New ActiveItemsForm(-1)
-        Dim dlgR As DialogResult = frmM.ShowDialog()
-        If frmM.DialogResult = DialogResult.OK Then
+        Dim roleForm As New ActiveItemsForm(-1)
+        roleForm.ShowDialog()
+        If roleForm.DialogResult = DialogResult.OK Then
             Me.LoadRoles()
         End If
     End Sub
