@@ -39,13 +39,13 @@ Public NotInheritable Class BankListForm
     End Sub
 
     Private Sub ColumnPropertiesMenuItem_Click(sender As Object, e As EventArgs) Handles ColumnPropertiesMenuItem.Click
-        Dim m As New EditDialog(Me.BankGridView, Me.BankGridView.FocusedColumn, "")
-        Dim r As DialogResult = m.ShowDialog()
+        Dim dialog As New EditDialog(Me.BankGridView, Me.BankGridView.FocusedColumn, "")
+        dialog.ShowDialog()
     End Sub
 
     Private Sub TablePropertiesMenuItem_Click(sender As Object, e As EventArgs) Handles TablePropertiesMenuItem.Click
-        Dim m As New EditDialog(Me.BankGridView, Nothing, "")
-        m.ShowDialog()
+        Dim dialog As New EditDialog(Me.BankGridView, Nothing, "")
+        dialog.ShowDialog()
     End Sub
 #End Region
 
