@@ -51,73 +51,73 @@ Public NotInheritable Class TextCustomFunction
         ' An error in the argument yields an empty string rather than an error value.
         If parameters(0).IsError Then Return ""
 
-        Dim so As Decimal = CDec(parameters(0).NumericValue)
+        Dim amount As Decimal = CDec(parameters(0).NumericValue)
 
         ' The format follows the current culture, so a comma separator becomes a dot before
         ' splitting. For example, 1234.5 becomes "1234.50".
-        Dim chs As String = so.ToString("0.00").Replace(","c, "."c)
+        Dim amountText As String = amount.ToString("0.00").Replace(","c, "."c)
 
-        Dim sofull As String = chs.Substring(0, chs.IndexOf("."c))
+        Dim wholeDigits As String = amountText.Substring(0, amountText.IndexOf("."c))
 
-        Dim phanle As String = chs.Substring(chs.IndexOf("."c) + 1, 2)
+        Dim fractionDigits As String = amountText.Substring(amountText.IndexOf("."c) + 1, 2)
 
-        Dim kq As String = ""
+        Dim result As String = ""
 
-        Dim giados() As String =
+        Dim units() As String =
         {"", "Một ", "Hai ", "Ba ", "Bốn ", "Năm ", "Sáu ", "Bảy ", "Tám ", "Chín "}
 
-        Dim vds() As String =
+        Dim tens() As String =
         {"", "Mười ", "Hai Mươi ", "Ba Mươi ", "Bốn Mươi ", "Năm Mươi ", "Sáu Mươi ", "Bảy Mươi ", "Tám Mươi ", "Chín Mươi "}
 
-        Dim lens() As String =
+        Dim scales() As String =
         {"Triệu Tỷ ", "Nghìn Tỷ ", "Tỷ ", "Triệu ", "Nghìn ", ""}
 
-        Dim sonhom As Integer = 6
+        Dim groupCount As Integer = 6
 
-        ' Padding to 18 digits gives six three-digit groups, and group vitri / 3 picks its
-        ' scale word from lens. For example, 1234 becomes "000000000000001234".
-        sofull = sofull.PadLeft(sonhom * 3, "0"c)
+        ' Padding to 18 digits gives six three-digit groups, and group position / 3 picks its
+        ' scale word from scales. For example, 1234 becomes "000000000000001234".
+        wholeDigits = wholeDigits.PadLeft(groupCount * 3, "0"c)
 
-        For vitri As Integer = 0 To sonhom * 3 - 1 Step 3
+        For position As Integer = 0 To groupCount * 3 - 1 Step 3
 
-            Dim bientam As String = ""
+            Dim groupText As String = ""
 
-            If sofull.Substring(vitri, 1) <> "0" Then
-                bientam = bientam & giados(CInt(sofull.Substring(vitri, 1))) & "Trăm "
+            If wholeDigits.Substring(position, 1) <> "0" Then
+                groupText = groupText & units(CInt(wholeDigits.Substring(position, 1))) & "Trăm "
             End If
 
-            If bientam = "Một Trăm " Then bientam = "Trăm "
+            If groupText = "Một Trăm " Then groupText = "Trăm "
 
-            bientam = bientam & vds(CInt(sofull.Substring(vitri + 1, 1)))
+            groupText = groupText & tens(CInt(wholeDigits.Substring(position + 1, 1)))
 
-            bientam = bientam & giados(CInt(sofull.Substring(vitri + 2, 1)))
+            groupText = groupText & units(CInt(wholeDigits.Substring(position + 2, 1)))
 
             ' An all-zero group adds no scale word.
-            If bientam <> "" Then bientam = bientam & lens(CInt(vitri / 3))
+            If groupText <> "" Then groupText = groupText & scales(CInt(position / 3))
 
-            If bientam = "Một Nghìn " Then bientam = "Nghìn "
+            If groupText = "Một Nghìn " Then groupText = "Nghìn "
 
-            kq = kq & bientam
+            result = result & groupText
 
         Next
 
-        If kq <> "" Then kq = kq & "Đồng "
+        If result <> "" Then result = result & "Đồng "
 
         ' Lets the decimal words get their own "Đồng " only when a nonzero decimal digit was
         ' appended.
-        Dim dodai As Integer = kq.Length
+        Dim wholeLength As Integer = result.Length
 
-        If phanle.Substring(0, 1) <> "0" Then kq = kq & vds(CInt(phanle.Substring(0, 1)))
+        If fractionDigits.Substring(0, 1) <> "0" Then result = result & tens(CInt(fractionDigits.Substring(0, 1)))
 
-        If phanle.Substring(1, 1) <> "0" Then kq = kq & giados(CInt(phanle.Substring(1, 1)))
+        If fractionDigits.Substring(1, 1) <> "0" Then result = result & units(CInt(fractionDigits.Substring(1, 1)))
 
-        If kq.Length > dodai Then
-            kq = kq & "Đồng "
+        If result.Length > wholeLength Then
+            result = result & "Đồng "
         Else
-            kq = kq & ""
+            result = result & ""
         End If
 
-        Return kq
+        Return result
     End Function
 
     Private Function GetName(ByVal culture As System.Globalization.CultureInfo) As String Implements IFunction.GetName
