@@ -78,63 +78,63 @@ Public NotInheritable Class NumberToWordsFunction
         ' Six scale words, the last one empty. The divisor in the loop must keep the index within
         ' these six entries.
         Dim basamakIs As String() = {StringTable.GetString(201637), StringTable.GetString(201656), StringTable.GetString(201671), StringTable.GetString(201684), StringTable.GetString(201697), ""}
-        Dim temp As String = ""
-        Dim t As Integer = EmbeddedData.ReadInt32(36740)
-        ' The loop bound below is built from the same t, so this length and the loop's last slice
-        ' must stay consistent.
-        basamaklar = InstanceHolder064.Invoke(basamaklar, t * EmbeddedData.ReadInt32(36744), ChrW(EmbeddedData.ReadInt32(36748)))
-        For i As Integer = EmbeddedData.ReadInt32(36752) To t * EmbeddedData.ReadInt32(36756) - EmbeddedData.ReadInt32(36760) Step EmbeddedData.ReadInt32(36836)
-            Dim temppp As String = ""
+        Dim result As String = ""
+        Dim groupCount As Integer = EmbeddedData.ReadInt32(36740)
+        ' The loop bound below is built from the same groupCount, so this length and the loop's
+        ' last slice must stay consistent.
+        basamaklar = InstanceHolder064.Invoke(basamaklar, groupCount * EmbeddedData.ReadInt32(36744), ChrW(EmbeddedData.ReadInt32(36748)))
+        For i As Integer = EmbeddedData.ReadInt32(36752) To groupCount * EmbeddedData.ReadInt32(36756) - EmbeddedData.ReadInt32(36760) Step EmbeddedData.ReadInt32(36836)
+            Dim groupText As String = ""
 
             If If(SharedHolder048.Run(StringSlicer.Invoke(basamaklar, i, EmbeddedData.ReadInt32(36764)), StringTable.GetString(21255), EmbeddedData.ReadInt32(36768) <> 0) = EmbeddedData.ReadInt32(36772), 1, 0) = EmbeddedData.ReadInt32(36776) Then
-                temppp = TextFormatter.Run(temppp, basamakCevir(RoleHost.Run(StringSlicer.Invoke(basamaklar, i, EmbeddedData.ReadInt32(36780)))), StringTable.GetString(201704))
+                groupText = TextFormatter.Run(groupText, basamakCevir(RoleHost.Run(StringSlicer.Invoke(basamaklar, i, EmbeddedData.ReadInt32(36780)))), StringTable.GetString(201704))
             End If
 
             ' A group whose text matches this fixed string is replaced outright instead of being
             ' extended.
-            If SharedHolder048.Run(temppp, StringTable.GetString(201711), EmbeddedData.ReadInt32(36784) <> 0) = EmbeddedData.ReadInt32(36788) Then
-                temppp = StringTable.GetString(201704)
+            If SharedHolder048.Run(groupText, StringTable.GetString(201711), EmbeddedData.ReadInt32(36784) <> 0) = EmbeddedData.ReadInt32(36788) Then
+                groupText = StringTable.GetString(201704)
             End If
 
-            temppp = NickelHolder.Run(temppp, basamakOncesi(RoleHost.Run(StringSlicer.Invoke(basamaklar, i + EmbeddedData.ReadInt32(36792), EmbeddedData.ReadInt32(36796)))))
-            temppp = NickelHolder.Run(temppp, basamakCevir(RoleHost.Run(StringSlicer.Invoke(basamaklar, i + EmbeddedData.ReadInt32(36800), EmbeddedData.ReadInt32(36804)))))
+            groupText = NickelHolder.Run(groupText, basamakOncesi(RoleHost.Run(StringSlicer.Invoke(basamaklar, i + EmbeddedData.ReadInt32(36792), EmbeddedData.ReadInt32(36796)))))
+            groupText = NickelHolder.Run(groupText, basamakCevir(RoleHost.Run(StringSlicer.Invoke(basamaklar, i + EmbeddedData.ReadInt32(36800), EmbeddedData.ReadInt32(36804)))))
 
             ' The scale word depends on comparing the group text with the empty string, so
             ' all-zero groups can be left without one.
-            If If(SharedHolder048.Run(temppp, "", EmbeddedData.ReadInt32(36808) <> 0) = EmbeddedData.ReadInt32(36812), 1, 0) = EmbeddedData.ReadInt32(36816) Then
-                temppp = NickelHolder.Run(temppp, basamakIs(CInt(Mantle.Run(i / EmbeddedData.ReadDouble(36820)))))
+            If If(SharedHolder048.Run(groupText, "", EmbeddedData.ReadInt32(36808) <> 0) = EmbeddedData.ReadInt32(36812), 1, 0) = EmbeddedData.ReadInt32(36816) Then
+                groupText = NickelHolder.Run(groupText, basamakIs(CInt(Mantle.Run(i / EmbeddedData.ReadDouble(36820)))))
             End If
 
-            If SharedHolder048.Run(temppp, StringTable.GetString(201724), EmbeddedData.ReadInt32(36828) <> 0) = EmbeddedData.ReadInt32(36832) Then
-                temppp = StringTable.GetString(201697)
+            If SharedHolder048.Run(groupText, StringTable.GetString(201724), EmbeddedData.ReadInt32(36828) <> 0) = EmbeddedData.ReadInt32(36832) Then
+                groupText = StringTable.GetString(201697)
             End If
 
-            temp = NickelHolder.Run(temp, temppp)
+            result = NickelHolder.Run(result, groupText)
 
         Next
 
-        If If(SharedHolder048.Run(temp, "", EmbeddedData.ReadInt32(36840) <> 0) = EmbeddedData.ReadInt32(36844), 1, 0) = EmbeddedData.ReadInt32(36848) Then
-            temp = NickelHolder.Run(temp, StringTable.GetString(201766))
+        If If(SharedHolder048.Run(result, "", EmbeddedData.ReadInt32(36840) <> 0) = EmbeddedData.ReadInt32(36844), 1, 0) = EmbeddedData.ReadInt32(36848) Then
+            result = NickelHolder.Run(result, StringTable.GetString(201766))
 
         End If
 
-        Dim uzunluk As Integer = ProtectedHolder97.Invoke(temp)
+        Dim uzunluk As Integer = ProtectedHolder97.Invoke(result)
 
         If If(SharedHolder048.Run(StringSlicer.Invoke(endeksler, EmbeddedData.ReadInt32(36852), EmbeddedData.ReadInt32(36856)), StringTable.GetString(21255), EmbeddedData.ReadInt32(36860) <> 0) = EmbeddedData.ReadInt32(36864), 1, 0) = EmbeddedData.ReadInt32(36868) Then
-            temp = NickelHolder.Run(temp, basamakOncesi(RoleHost.Run(StringSlicer.Invoke(endeksler, EmbeddedData.ReadInt32(36872), EmbeddedData.ReadInt32(36876)))))
+            result = NickelHolder.Run(result, basamakOncesi(RoleHost.Run(StringSlicer.Invoke(endeksler, EmbeddedData.ReadInt32(36872), EmbeddedData.ReadInt32(36876)))))
         End If
 
         If If(SharedHolder048.Run(StringSlicer.Invoke(endeksler, EmbeddedData.ReadInt32(36880), EmbeddedData.ReadInt32(36884)), StringTable.GetString(21255), EmbeddedData.ReadInt32(36888) <> 0) = EmbeddedData.ReadInt32(36892), 1, 0) = EmbeddedData.ReadInt32(36896) Then
-            temp = NickelHolder.Run(temp, basamakCevir(RoleHost.Run(StringSlicer.Invoke(endeksler, EmbeddedData.ReadInt32(36900), EmbeddedData.ReadInt32(36904)))))
+            result = NickelHolder.Run(result, basamakCevir(RoleHost.Run(StringSlicer.Invoke(endeksler, EmbeddedData.ReadInt32(36900), EmbeddedData.ReadInt32(36904)))))
         End If
 
         ' The trailing word is added only when the fraction added text.
-        If ProtectedHolder97.Invoke(temp) > uzunluk Then
-            temp = NickelHolder.Run(temp, StringTable.GetString(201775))
+        If ProtectedHolder97.Invoke(result) > uzunluk Then
+            result = NickelHolder.Run(result, StringTable.GetString(201775))
         Else
-            temp = NickelHolder.Run(temp, "")
+            result = NickelHolder.Run(result, "")
         End If
-        Return ValueFactory.Run(temp)
+        Return ValueFactory.Run(result)
 
     End Function
 
