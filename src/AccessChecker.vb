@@ -61,10 +61,6 @@ Namespace Global
             Return ApplyLayout(view, key, restore, save, kind)
         End Function
 
-        Public Shared Function c6fb59aae88e4a54313caa9571d260e19(view As Object, key As String, Optional restore As Boolean = True, Optional save As Boolean = False, Optional kind As LayoutKind = LayoutKind.Xml) As Boolean
-            Return ApplyLayout(view, key, restore, save, kind)
-        End Function
-
         Public Shared Function Grid_DefaultLayoutYukle(view As Object, key As String, Optional restore As Boolean = True, Optional save As Boolean = False, Optional kind As LayoutKind = LayoutKind.Xml) As Boolean
             Try
                 Dim file As String = Path.Combine(LayoutFolder, key & "." & CStr(view.Name) & ".default.xml")
@@ -168,10 +164,6 @@ Namespace Global
         End Sub
 
         Public Shared Sub SetupGridView(view As Object, editable As Boolean, groupPanel As Boolean, autoFilterRow As Boolean, autoWidth As Boolean, footer As Boolean, caption As String, scroll As ScrollVisibility)
-            ConfigureGridView(view, editable, groupPanel, autoFilterRow, autoWidth, footer, caption, scroll)
-        End Sub
-
-        Public Shared Sub c62d652597d87feaf69090b669a3150fd(view As Object, editable As Boolean, groupPanel As Boolean, autoFilterRow As Boolean, autoWidth As Boolean, footer As Boolean, caption As String, scroll As ScrollVisibility)
             ConfigureGridView(view, editable, groupPanel, autoFilterRow, autoWidth, footer, caption, scroll)
         End Sub
 

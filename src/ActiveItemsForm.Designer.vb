@@ -315,12 +315,10 @@ Partial Class ActiveItemsForm
         Me.TxtRolAdi = Me.txt_hesapAdi
         Me.TextEdit1 = Me.txt_hesapAdi
         Me.Ma_CT = Me.txt_hesapAdi
-        Me.c83609e5d37c327619814d2d6e8dfb21f = Me.txt_hesapAdi
         Me.LabelControl2 = Me.lbl_Aciklama
         Me.TxtAciklama = Me.mmo_Aciklama
         Me.TextEdit2 = Me.mmo_Aciklama
         Me.Ten_CT = Me.mmo_Aciklama
-        Me.c5175a9e87408ad15d433d330b39101b5 = Me.mmo_Aciklama
         Me.CmdKaydet = Me.btnTamam
         Me.ActionButton2 = Me.btnTamam
         Me.SimpleButton2 = Me.btnIptaL
@@ -353,7 +351,6 @@ Partial Class ActiveItemsForm
         Me.CheckAktif = Me.chk_DEFAULTHSBMI
         Me.CheckEdit1 = Me.chk_DEFAULTHSBMI
         Me.chk_nhom = Me.chk_DEFAULTHSBMI
-        Me.c163332e91b0888602c025bb695d3e7e8 = Me.chk_DEFAULTHSBMI
         AddHandler Me.btnTamam.Click, AddressOf Me.ValidateAndImport
 
     End Sub

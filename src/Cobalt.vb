@@ -20,9 +20,6 @@ Friend NotInheritable Class Cobalt
     Public Shared Function Combine(parts As String()) As String
         Return String.Concat(parts)
     End Function
-    Public Shared Function c8a1ec3a5ce87197b4fd0b30211f1ec4e(parts As String()) As String
-        Return String.Concat(parts)
-    End Function
     Public Shared Function Run(parts As String()) As String
         Return String.Concat(parts)
     End Function

@@ -8,7 +8,7 @@ Friend NotInheritable Class ColumnCollectionGetter
     Public Shared Function Apply(view As DevExpress.XtraGrid.Views.Grid.GridView) As DevExpress.XtraGrid.Columns.GridColumnCollection
         Return view.Columns
     End Function
-    Public Shared Function c10979748b38de911641157d6c7fb43f4(view As DevExpress.XtraGrid.Views.Grid.GridView) As DevExpress.XtraGrid.Columns.GridColumnCollection
+    Public Shared Function GetColumns(view As DevExpress.XtraGrid.Views.Grid.GridView) As DevExpress.XtraGrid.Columns.GridColumnCollection
         Return view.Columns
     End Function
 End Class

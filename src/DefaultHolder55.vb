@@ -32,9 +32,6 @@ Friend NotInheritable Class DefaultHolder55
     Public Shared Function Convert(value As Object) As String
         Return CStr(value)
     End Function
-    Public Shared Function c8a1ec3a5ce87197b4fd0b30211f1ec4e(value As Object) As String
-        Return CStr(value)
-    End Function
     Public Shared Function Wrap(value As Object) As String
         Return CStr(value)
     End Function

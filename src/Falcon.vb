@@ -20,7 +20,4 @@ Friend NotInheritable Class Falcon
     Friend Shared Function ShowModal(form As Form) As DialogResult
         Return form.ShowDialog()
     End Function
-    Friend Shared Function c10979748b38de911641157d6c7fb43f4(form As Form) As DialogResult
-        Return form.ShowDialog()
-    End Function
 End Class

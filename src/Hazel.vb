@@ -5,9 +5,6 @@ Friend NotInheritable Class Hazel
     Public Shared Function Invoke(left As Object, right As Object, textCompare As Boolean) As Object
         Return Microsoft.VisualBasic.CompilerServices.Operators.CompareObjectEqual(left, right, textCompare)
     End Function
-    Public Shared Function c8a1ec3a5ce87197b4fd0b30211f1ec4e(left As Object, right As Object, textCompare As Boolean) As Object
-        Return Microsoft.VisualBasic.CompilerServices.Operators.CompareObjectEqual(left, right, textCompare)
-    End Function
     Public Shared Function Compare(left As Object, right As Object, textCompare As Boolean) As Object
         Return Microsoft.VisualBasic.CompilerServices.Operators.CompareObjectEqual(left, right, textCompare)
     End Function

@@ -45,7 +45,7 @@ Partial Public NotInheritable Class ImportForm
             check = CInt(SharedHolder104.Invoke(connectionForm)) = EmbeddedData.ReadInt32(29056)
             If check Then
                 ' The selected database replaces any default folder set above.
-                _backupFolder = ReaderHost.Invoke(connectionForm.SelectedDatabase)
+                _backupFolder = ReaderHost.Invoke(connectionForm.InstanceNameEdit)
             Else
                 MessageBoxHelper.ShowMessage(StringTable.GetString(132478), CType(EmbeddedData.ReadInt32(29060), MsgBoxStyle), SessionSettings.Value)
                 SharedHolder042.Invoke(Me)

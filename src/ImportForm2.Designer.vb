@@ -55,7 +55,7 @@ Partial Public NotInheritable Class ImportForm2
         Me.GridColumn3 = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.GridColumn4 = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.GridColumn5 = New DevExpress.XtraGrid.Columns.GridColumn()
-        Me.RepositoryItem1 = InstanceHolder143.c8a1ec3a5ce87197b4fd0b30211f1ec4e()
+        Me.RepositoryItem1 = InstanceHolder143.Create()
         Me.SimpleButton17 = New DevExpress.XtraEditors.SimpleButton()
         Me.GroupControl3 = New DevExpress.XtraEditors.GroupControl()
         Me.Timer5 = New System.Windows.Forms.Timer(Me.components)

@@ -26,7 +26,4 @@ Friend NotInheritable Class InstanceHolder013
     Public Shared Sub SetValue(grid As DevExpress.XtraGrid.GridControl, source As Object)
         grid.DataSource = source
     End Sub
-    Public Shared Sub c10979748b38de911641157d6c7fb43f4(grid As DevExpress.XtraGrid.GridControl, source As Object)
-        grid.DataSource = source
-    End Sub
 End Class

@@ -38,9 +38,6 @@ Friend NotInheritable Class InstanceHolder02
     Public Shared Function ToValue(value As Integer) As String
         Return CStr(value)
     End Function
-    Public Shared Function c8a1ec3a5ce87197b4fd0b30211f1ec4e(value As Integer) As String
-        Return CStr(value)
-    End Function
     Public Shared Function FromValue(value As Integer) As String
         Return CStr(value)
     End Function

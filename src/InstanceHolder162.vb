@@ -26,9 +26,6 @@ Friend NotInheritable Class InstanceHolder162
     Public Shared Function Execute(left As Object, right As Object) As Object
         Return CompilerServices.Operators.ConcatenateObject(left, right)
     End Function
-    Public Shared Function c8a1ec3a5ce87197b4fd0b30211f1ec4e(left As Object, right As Object) As Object
-        Return CompilerServices.Operators.ConcatenateObject(left, right)
-    End Function
     Public Shared Function Run(left As Object, right As Object) As Object
         Return CompilerServices.Operators.ConcatenateObject(left, right)
     End Function

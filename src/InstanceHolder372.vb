@@ -11,9 +11,6 @@ Friend NotInheritable Class InstanceHolder372
     Public Shared Sub Invoke(menu As ContextMenuStrip, control As Control, position As Point)
         menu.Show(control, position)
     End Sub
-    Public Shared Sub c10979748b38de911641157d6c7fb43f4(menu As ContextMenuStrip, control As Control, position As Point)
-        menu.Show(control, position)
-    End Sub
     Public Shared Sub Show(menu As ContextMenuStrip, control As Control, position As Point)
         menu.Show(control, position)
     End Sub

@@ -8,7 +8,7 @@ Friend NotInheritable Class InstanceHolder63
     Public Shared Function InvokeInstance(properties As DevExpress.XtraVerticalGrid.Rows.RowProperties) As Object
         Return properties.Value
     End Function
-    Public Shared Function c10979748b38de911641157d6c7fb43f4(properties As DevExpress.XtraVerticalGrid.Rows.RowProperties) As Object
+    Public Shared Function GetValue(properties As DevExpress.XtraVerticalGrid.Rows.RowProperties) As Object
         Return properties.Value
     End Function
     Public Shared Function Resolve(properties As DevExpress.XtraVerticalGrid.Rows.RowProperties) As Object

@@ -5,7 +5,4 @@ Friend NotInheritable Class InstanceHolder772
     Public Shared Function Invoke(e As DevExpress.XtraGrid.Views.Base.RowObjectEventArgs) As Integer
         Return e.RowHandle
     End Function
-    Public Shared Function c10979748b38de911641157d6c7fb43f4(e As DevExpress.XtraGrid.Views.Base.RowObjectEventArgs) As Integer
-        Return e.RowHandle
-    End Function
 End Class

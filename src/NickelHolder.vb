@@ -32,9 +32,6 @@ Friend NotInheritable Class NickelHolder
     Public Shared Function Append(left As String, right As String) As String
         Return String.Concat(left, right)
     End Function
-    Public Shared Function c8a1ec3a5ce87197b4fd0b30211f1ec4e(left As String, right As String) As String
-        Return String.Concat(left, right)
-    End Function
     Public Shared Function JoinText(left As String, right As String) As String
         Return String.Concat(left, right)
     End Function

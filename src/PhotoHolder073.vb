@@ -23,7 +23,4 @@ Friend NotInheritable Class PhotoHolder073
     Public Shared Function ToBoolean(value As Object) As Boolean
         Return CBool(value)
     End Function
-    Public Shared Function c8a1ec3a5ce87197b4fd0b30211f1ec4e(value As Object) As Boolean
-        Return CBool(value)
-    End Function
 End Class

@@ -23,7 +23,4 @@ Friend NotInheritable Class PhotoHolder117
     Public Shared Function InvokeInstance(rows As DataRowCollection) As Integer
         Return rows.Count
     End Function
-    Public Shared Function c10979748b38de911641157d6c7fb43f4(rows As DataRowCollection) As Integer
-        Return rows.Count
-    End Function
 End Class

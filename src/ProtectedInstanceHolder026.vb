@@ -23,9 +23,6 @@ Friend NotInheritable Class ProtectedInstanceHolder026
     Public Shared Function GetValue(view As DevExpress.XtraGrid.Views.Grid.GridView, fieldName As String) As Object
         Return view.GetFocusedRowCellValue(fieldName)
     End Function
-    Public Shared Function c10979748b38de911641157d6c7fb43f4(view As DevExpress.XtraGrid.Views.Grid.GridView, fieldName As String) As Object
-        Return view.GetFocusedRowCellValue(fieldName)
-    End Function
     Public Shared Function ReadSetting(view As DevExpress.XtraGrid.Views.Grid.GridView, fieldName As String) As Object
         Return view.GetFocusedRowCellValue(fieldName)
     End Function

@@ -12,11 +12,11 @@ Public NotInheritable Class RoleManagementForm
     End Sub
 
     Private Sub RoleManagementForm_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        Dim s As Boolean = AccessChecker.c6fb59aae88e4a54313caa9571d260e19(RolesGridView, Me.Name, False, True)
+        Dim s As Boolean = AccessChecker.ApplyLayout(RolesGridView, Me.Name, False, True)
     End Sub
 
     Private Sub RoleManagementForm_Load(sender As Object, e As EventArgs) Handles Me.Load
-        Dim s As Boolean = AccessChecker.c6fb59aae88e4a54313caa9571d260e19(RolesGridView, Me.Name, True, False)
+        Dim s As Boolean = AccessChecker.ApplyLayout(RolesGridView, Me.Name, True, False)
         RolesGridView.OptionsView.NewItemRowPosition = NewItemRowPosition.Bottom
         LoadRoles()
         NewRoleButton.Enabled = ExportContext.IsAllowed(ExportContext.ButtonKind.Add, ExportContext.IconKind.Roles)
@@ -38,10 +38,10 @@ Public NotInheritable Class RoleManagementForm
 
         roleForm.ShowDialog()
         If roleForm.DialogResult = DialogResult.OK Then
-            RolesGridView.SetFocusedRowCellValue(ResourceStrings2.GetString2(21693), roleForm.c163332e91b0888602c025bb695d3e7e8.Checked)
+            RolesGridView.SetFocusedRowCellValue(ResourceStrings2.GetString2(21693), roleForm.CheckAktif.Checked)
 
-            RolesGridView.SetFocusedRowCellValue(ResourceStrings2.GetString2(27514), roleForm.c83609e5d37c327619814d2d6e8dfb21f.EditValue)
-            RolesGridView.SetFocusedRowCellValue(ResourceStrings2.GetString2(20632), roleForm.c5175a9e87408ad15d433d330b39101b5.EditValue)
+            RolesGridView.SetFocusedRowCellValue(ResourceStrings2.GetString2(27514), roleForm.TxtRolAdi.EditValue)
+            RolesGridView.SetFocusedRowCellValue(ResourceStrings2.GetString2(20632), roleForm.TxtAciklama.EditValue)
         ElseIf roleForm.DialogResult = DialogResult.Yes Then
             RolesGridView.SetFocusedRowCellValue(ResourceStrings2.GetString2(21693), True)
         End If

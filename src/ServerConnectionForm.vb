@@ -92,12 +92,6 @@ Public NotInheritable Class ServerConnectionForm
         End If
     End Sub
 
-    Public ReadOnly Property SelectedDatabase As DevExpress.XtraEditors.TextEdit
-        Get
-            Return InstanceNameEdit
-        End Get
-    End Property
-
     Private Sub ServerConnectionForm_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown
     End Sub
 

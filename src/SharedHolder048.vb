@@ -40,7 +40,4 @@ Friend NotInheritable Class SharedHolder048
     Friend Shared Function Run(left As String, right As String, textCompare As Boolean) As Integer
         Return Operators.CompareString(left, right, textCompare)
     End Function
-    Friend Shared Function c8a1ec3a5ce87197b4fd0b30211f1ec4e(left As String, right As String, textCompare As Boolean) As Integer
-        Return Operators.CompareString(left, right, textCompare)
-    End Function
 End Class

@@ -7,7 +7,4 @@ Friend NotInheritable Class SharedHolder068
     Friend Shared Function Invoke(columns As GridColumnCollection, fieldName As String) As GridColumn
         Return columns(fieldName)
     End Function
-    Friend Shared Function c10979748b38de911641157d6c7fb43f4(columns As GridColumnCollection, fieldName As String) As GridColumn
-        Return columns(fieldName)
-    End Function
 End Class

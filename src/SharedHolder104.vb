@@ -11,7 +11,4 @@ Friend NotInheritable Class SharedHolder104
     Friend Shared Function Invoke(form As Form) As DialogResult
         Return form.DialogResult
     End Function
-    Friend Shared Function c10979748b38de911641157d6c7fb43f4(form As Form) As DialogResult
-        Return form.DialogResult
-    End Function
 End Class

@@ -23,7 +23,4 @@ Friend NotInheritable Class SharedInstanceHolder062
     Friend Shared Function Run(table As DataTable) As DataRowCollection
         Return table.Rows
     End Function
-    Friend Shared Function c10979748b38de911641157d6c7fb43f4(table As DataTable) As DataRowCollection
-        Return table.Rows
-    End Function
 End Class

@@ -10,7 +10,7 @@ Friend NotInheritable Class SlotHolder025
     Friend Shared Function Invoke(column As GridColumn) As String
         Return column.FieldName
     End Function
-    Friend Shared Function c10979748b38de911641157d6c7fb43f4(column As GridColumn) As String
+    Friend Shared Function GetFieldName(column As GridColumn) As String
         Return column.FieldName
     End Function
 End Class

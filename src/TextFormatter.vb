@@ -35,7 +35,4 @@ Friend NotInheritable Class TextFormatter
     Friend Shared Function Run(first As String, second As String, third As String) As String
         Return String.Concat(first, second, third)
     End Function
-    Friend Shared Function c8a1ec3a5ce87197b4fd0b30211f1ec4e(first As String, second As String, third As String) As String
-        Return String.Concat(first, second, third)
-    End Function
 End Class

@@ -41,7 +41,4 @@ Friend NotInheritable Class TypeHolder78
     Friend Shared Function Transform(expression As String, find As String, replacement As String) As String
         Return Strings.Replace(expression, find, replacement)
     End Function
-    Friend Shared Function c10979748b38de911641157d6c7fb43f4(expression As String, find As String, replacement As String) As String
-        Return Strings.Replace(expression, find, replacement)
-    End Function
 End Class
