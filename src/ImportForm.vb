@@ -371,7 +371,7 @@ Partial Public NotInheritable Class ImportForm
         backButton = New DevExpress.XtraEditors.SimpleButton() With {.Text = "< Geri", .Location = New Point(330, 408), .Size = New Size(80, 24)}
         nextButton = New DevExpress.XtraEditors.SimpleButton() With {.Text = "İleri >", .Location = New Point(416, 408), .Size = New Size(80, 24)}
         cancelButton = New DevExpress.XtraEditors.SimpleButton() With {.Text = "İptal", .Location = New Point(502, 408), .Size = New Size(80, 24)}
-        ' The first commit's names for these controls, and the other names the code uses.
+        ' The declared names for these controls, and the other names the code uses.
         _groupStart = grp_stok_kodu
         _labelStep3 = checkStepLabel
         _labelStep2 = introStepLabel

@@ -24,7 +24,7 @@ Partial Public NotInheritable Class ImportForm2
     Friend WithEvents ApplyButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents ResetButton As DevExpress.XtraEditors.SimpleButton
 
-    ' The controls under the names InitializeComponent gives them. The first commit's declarations
+    ' The controls under the names InitializeComponent gives them. The declarations
     ' above, in ImportForm2.DetailPanels.vb and in ImportForm2.FilterPanel.Designer.vb name the same controls in the
     ' designer's order; New joins each to its control.
     Public WithEvents WebBrowser1 As System.Windows.Forms.WebBrowser

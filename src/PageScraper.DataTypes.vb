@@ -109,7 +109,7 @@ Partial Public NotInheritable Class PageScraper
         Group92 = 92
         Group93 = 93
         Group94 = 94
-        ' Goruntu to Yazdirma are the names Classify (PageScraper.ClassifyContentFormat.vb) returns. The first commit's
+        ' Goruntu to Yazdirma are the names Classify (PageScraper.ClassifyContentFormat.vb) returns. The declared
         ' enum lacks them, and the source gives neither their values nor the members above they may
         ' stand for, so they hold placeholder values that no member has.
         Goruntu = 100
@@ -213,7 +213,7 @@ Partial Public NotInheritable Class PageScraper
     Enum ResponseKind As Integer
         Primary = 1
         Secondary = 2
-        ' ProductionPlaceForm tests Yaslandirma, which the first commit's enum lacks; the source does
+        ' ProductionPlaceForm tests Yaslandirma, which the declared enum lacks; the source does
         ' not say whether it is Primary or Secondary, so it holds a placeholder no caller passes.
         Yaslandirma = 3
     End Enum
