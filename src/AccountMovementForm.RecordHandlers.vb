@@ -84,9 +84,9 @@ Partial Public NotInheritable Class AccountMovementForm
         ' The flag is set from a comparison against its own current value, so running this twice
         ' can give a different result.
         PhotoHolder034.SetFlag(SlotHolder054.GetOptionsBehavior(islemHareketleriGridView), If(InstanceHolder79.GetFlag(SlotHolder054.GetOptionsBehavior(islemHareketleriGridView)), 1, 0) = EmbeddedData.ReadInt32(68204))
-        ProtectedHolder125.SetAllowClose(GridView2, DocumentFormatEnum.IsAllowed(CType(EmbeddedData.ReadInt32(68208), DocumentFormatEnum.ButtonKind), CType(EmbeddedData.ReadInt32(68212), DocumentFormatEnum.IconKind)))
+        ProtectedHolder125.SetVisible(GridView2, DocumentFormatEnum.IsAllowed(CType(EmbeddedData.ReadInt32(68208), DocumentFormatEnum.ButtonKind), CType(EmbeddedData.ReadInt32(68212), DocumentFormatEnum.IconKind)))
         SlotHolder013.SetEnabled(GridView4, DocumentFormatEnum.IsAllowed(CType(EmbeddedData.ReadInt32(68216), DocumentFormatEnum.ButtonKind), CType(EmbeddedData.ReadInt32(68220), DocumentFormatEnum.IconKind)))
-        ProtectedHolder125.SetAllowClose(GridView5, DocumentFormatEnum.IsAllowed(CType(EmbeddedData.ReadInt32(68224), DocumentFormatEnum.ButtonKind), CType(EmbeddedData.ReadInt32(68228), DocumentFormatEnum.IconKind)))
+        ProtectedHolder125.SetVisible(GridView5, DocumentFormatEnum.IsAllowed(CType(EmbeddedData.ReadInt32(68224), DocumentFormatEnum.ButtonKind), CType(EmbeddedData.ReadInt32(68228), DocumentFormatEnum.IconKind)))
     End Sub
 
     Private Sub OnValidateRecordRow(sender As Object, e As ValidateRowEventArgs)

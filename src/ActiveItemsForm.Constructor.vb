@@ -75,7 +75,7 @@ Partial Public NotInheritable Class ActiveItemsForm
                     SlotHolder028.Invoke(CheckEdit1, CBool(d.Rows(EmbeddedData.ReadInt32(142920)).Item(k)))
                     ' This runs after the record's value is applied to CheckEdit1. The control's
                     ' state is turned into 1 or 0 before the comparison.
-                    ProtectedHolder125.SetAllowClose(CheckEdit1, If(SharedHolder97.Invoke(CheckEdit1), 1, 0) = EmbeddedData.ReadInt32(142924))
+                    ProtectedHolder125.SetVisible(CheckEdit1, If(SharedHolder97.Invoke(CheckEdit1), 1, 0) = EmbeddedData.ReadInt32(142924))
                 ElseIf DevKategori = StringTable.GetString2(27514) Then
                     Orbit.Invoke(TextEdit1, d.Rows(EmbeddedData.ReadInt32(142936)).Item(k).ToString)
                     InstanceHolder862.Invoke(TextEdit1, d.Rows(EmbeddedData.ReadInt32(142940)).Item(k).ToString)
@@ -137,7 +137,7 @@ Partial Public NotInheritable Class ActiveItemsForm
             TypeHolder20.Invoke(SourceEdit1, d)
             ' This is placed after the loop so any value the record set on CheckEdit1 is already
             ' in effect.
-            ProtectedHolder125.SetAllowClose(ActionButton1, If(AxleHolder.Invoke(CheckEdit1), 1, 0) = EmbeddedData.ReadInt32(143240))
+            ProtectedHolder125.SetVisible(ActionButton1, If(AxleHolder.Invoke(CheckEdit1), 1, 0) = EmbeddedData.ReadInt32(143240))
         End If
 
         ' These three calls run whether or not the record was found, so access rights always

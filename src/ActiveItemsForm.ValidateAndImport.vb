@@ -28,7 +28,7 @@ Partial Public NotInheritable Class ActiveItemsForm
             MessageBoxHelper.ShowMessage(ResourceStrings2.GetString2(489636), CType(EmbeddedData.ReadInt32(140816), MsgBoxStyle), SessionSettings.Value)
             Exit Sub
         End If
-        Dim slno As DataTable = AppStartup.QueryTable(DefaultHolder55.ToText(InstanceHolder162.Concat(NickelHolder.Concat(NickelHolder.Concat(ResourceStrings2.GetString2(489707), SharedHolder151.Trim(TypeHolder78.Replace(ReaderHost.GetText(Ma_CT), ResourceStrings2.GetString2(35428), ""))), ResourceStrings2.GetString2(35428)), SharedHolder051.Map(If(_currentRoleId = EmbeddedData.ReadInt32(140820), 1, 0) = EmbeddedData.ReadInt32(140824), NickelHolder.Concat(ResourceStrings2.GetString2(402478), InstanceHolder02.ToText(_currentRoleId)), ""))), CType(EmbeddedData.ReadInt32(140828), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(140832))
+        Dim slno As DataTable = AppStartup.QueryTable(DefaultHolder55.ToText(InstanceHolder162.Concat(NickelHolder.Concat(NickelHolder.Concat(ResourceStrings2.GetString2(489707), SharedHolder151.ToText(TypeHolder78.Replace(ReaderHost.GetText(Ma_CT), ResourceStrings2.GetString2(35428), ""))), ResourceStrings2.GetString2(35428)), SharedHolder051.Map(If(_currentRoleId = EmbeddedData.ReadInt32(140820), 1, 0) = EmbeddedData.ReadInt32(140824), NickelHolder.Concat(ResourceStrings2.GetString2(402478), InstanceHolder02.ToText(_currentRoleId)), ""))), CType(EmbeddedData.ReadInt32(140828), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(140832))
         If PhotoHolder117.GetCount(SharedInstanceHolder062.GetRows(slno)) = EmbeddedData.ReadInt32(140836) Then
             Dim bb3 As MsgBoxResult = MessageBoxHelper.ShowMessage(NickelHolder.Concat(ReaderHost.GetText(Ma_CT), ResourceStrings2.GetString2(489788)), CType(EmbeddedData.ReadInt32(140840), MsgBoxStyle), SessionSettings.Value)
         Else
@@ -243,9 +243,9 @@ Partial Public NotInheritable Class ActiveItemsForm
                 InstanceHolder162.Concat(InstanceHolder162.Concat(InstanceHolder162.Concat(InstanceHolder162.Concat(InstanceHolder162.Concat(InstanceHolder162.Concat(
                 NickelHolder.Concat(NickelHolder.Concat(NickelHolder.Concat(ResourceStrings2.GetString2(489845), InstanceHolder02.ToText(_currentRoleId)), ResourceStrings2.GetString2(361012)), ResourceStrings2.GetString2(489938)), SharedHolder051.Map(SharedHolder97.IsChecked(chk_loai), ResourceStrings2.GetString2(21258), ResourceStrings2.GetString2(21255))),
                 ResourceStrings2.GetString2(489993)),
-                SharedHolder151.Trim(TypeHolder78.Replace(ReaderHost.GetText(Ma_CT), ResourceStrings2.GetString2(35428), ""))),
+                SharedHolder151.ToText(TypeHolder78.Replace(ReaderHost.GetText(Ma_CT), ResourceStrings2.GetString2(35428), ""))),
                 ResourceStrings2.GetString2(490020)),
-                SharedHolder151.Trim(TypeHolder78.Replace(ReaderHost.GetText(Ten_CT), ResourceStrings2.GetString2(35428), ""))),
+                SharedHolder151.ToText(TypeHolder78.Replace(ReaderHost.GetText(Ten_CT), ResourceStrings2.GetString2(35428), ""))),
                 ResourceStrings2.GetString2(490053)),
                 MetricsCounters.GetValue(rieng)),
                 ResourceStrings2.GetString2(490084)),
@@ -291,9 +291,9 @@ Partial Public NotInheritable Class ActiveItemsForm
                 ResourceStrings2.GetString2(490544)),
                 ResourceStrings2.GetString2(490555)),
                 ResourceStrings2.GetString2(490985)),
-                SharedHolder151.Trim(TypeHolder78.Replace(ReaderHost.GetText(Ma_CT), ResourceStrings2.GetString2(35428), ""))),
+                SharedHolder151.ToText(TypeHolder78.Replace(ReaderHost.GetText(Ma_CT), ResourceStrings2.GetString2(35428), ""))),
                 ResourceStrings2.GetString2(40244)),
-                SharedHolder151.Trim(TypeHolder78.Replace(ReaderHost.GetText(Ten_CT), ResourceStrings2.GetString2(35428), ""))),
+                SharedHolder151.ToText(TypeHolder78.Replace(ReaderHost.GetText(Ten_CT), ResourceStrings2.GetString2(35428), ""))),
                 ResourceStrings2.GetString2(40244)),
                 MetricsCounters.GetValue(rieng))
             Dim message_err As String = DefaultHolder55.ToText(InstanceHolder162.Concat(InstanceHolder162.Concat(InstanceHolder162.Concat(InstanceHolder162.Concat(InstanceHolder162.Concat(InstanceHolder162.Concat(

@@ -1,7 +1,4 @@
 Friend NotInheritable Class Atoll
-    Public Shared Function GetName(value As Date) As String
-        Return CStr(value)
-    End Function
     Public Shared Function ToText(value As Date) As String
         Return CStr(value)
     End Function

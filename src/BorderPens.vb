@@ -8,7 +8,4 @@ Friend NotInheritable Class BorderPens
     Public Shared Function Invoke(view As DevExpress.XtraGrid.Views.Base.BaseView) As DevExpress.XtraGrid.GridControl
         Return view.GridControl
     End Function
-    Public Shared Function GetOwner(view As DevExpress.XtraGrid.Views.Base.BaseView) As DevExpress.XtraGrid.GridControl
-        Return view.GridControl
-    End Function
 End Class

@@ -60,7 +60,7 @@ Public NotInheritable Class BrowserBridge
             Else
                 If SharedHolder048.Compare(MenuAdi, StringTable.GetString(475610), EmbeddedData.ReadInt32(151376) <> 0) = EmbeddedData.ReadInt32(151380) Then
                     _host.AppendLogEntry(StringTable.GetString(529958))
-                    DefaultHolder03.Write(NickelHolder.Concat(Atoll.GetName(ThistleHolder.CurrentMethod()), StringTable.GetString(530001)))
+                    DefaultHolder03.Write(NickelHolder.Concat(Atoll.ToText(ThistleHolder.GetNow()), StringTable.GetString(530001)))
                     ' CurrentRecord must be set here, because its Id is read without a null check.
                     If CInt(_host.SelectedChoice) = EmbeddedData.ReadInt32(151384) Or CInt(_host.SelectedChoice) = EmbeddedData.ReadInt32(151388) Then
                         _host.HandleLookupChange(_host.CurrentRecord.Id, data)
@@ -77,7 +77,7 @@ Public NotInheritable Class BrowserBridge
         Try
             If SharedHolder048.Compare(MenuAdi, StringTable.GetString(475610), EmbeddedData.ReadInt32(151392) <> 0) = EmbeddedData.ReadInt32(151396) Then
                 _host.AppendLogEntry(StringTable.GetString(530054))
-                DefaultHolder03.Write(NickelHolder.Concat(Atoll.GetName(ThistleHolder.CurrentMethod()), StringTable.GetString(530109)))
+                DefaultHolder03.Write(NickelHolder.Concat(Atoll.ToText(ThistleHolder.GetNow()), StringTable.GetString(530109)))
                 If CInt(_host.SelectedChoice) = EmbeddedData.ReadInt32(151400) Or CInt(_host.SelectedChoice) = EmbeddedData.ReadInt32(151404) Then
                     ' Activation carries no payload, so HandleLookupChange receives an empty
                     ' string where YeniTabAcildi passes data.
@@ -94,7 +94,7 @@ Public NotInheritable Class BrowserBridge
         Try
             If sonuc Then
                 _host.AppendLogEntry(StringTable.GetString(530174))
-                DefaultHolder03.Write(NickelHolder.Concat(Atoll.GetName(ThistleHolder.CurrentMethod()), StringTable.GetString(530247)))
+                DefaultHolder03.Write(NickelHolder.Concat(Atoll.ToText(ThistleHolder.GetNow()), StringTable.GetString(530247)))
             Else
                 ' On failure, the page's own message is shown against the current record's code,
                 ' then pending rows are processed. CurrentRecord must be set.
@@ -110,7 +110,7 @@ Public NotInheritable Class BrowserBridge
         Try
             If sonuc Then
                 _host.AppendLogEntry(StringTable.GetString(530324))
-                DefaultHolder03.Write(NickelHolder.Concat(Atoll.GetName(ThistleHolder.CurrentMethod()), StringTable.GetString(530458)))
+                DefaultHolder03.Write(NickelHolder.Concat(Atoll.ToText(ThistleHolder.GetNow()), StringTable.GetString(530458)))
                 ' CurrentMode changes before the save button is pressed, because DuruTest picks
                 ' its branch from CurrentMode.
                 _host.CurrentMode = CType(EmbeddedData.ReadInt32(151416), DocumentFormatEnum.PageStep)
@@ -138,7 +138,7 @@ Public NotInheritable Class BrowserBridge
                 For Each ch In HTMLdokumanCollection
                     If SharedHolder048.Compare(TypeHolder106.ToText(SharedHolder151.Read(SharedHolder81.Read(ch))), StringTable.GetString(530609), EmbeddedData.ReadInt32(151432) <> 0) = EmbeddedData.ReadInt32(151436) Then
                         _host.AppendLogEntry(StringTable.GetString(530622))
-                        DefaultHolder03.Write(NickelHolder.Concat(Atoll.GetName(ThistleHolder.CurrentMethod()), StringTable.GetString(530697)))
+                        DefaultHolder03.Write(NickelHolder.Concat(Atoll.ToText(ThistleHolder.GetNow()), StringTable.GetString(530697)))
                         Dim sonuc As Object = ProtectedInstanceHolder022.Invoke(ch, StringTable.GetString(530782))
                         Exit For
                     End If
@@ -168,7 +168,7 @@ Public NotInheritable Class BrowserBridge
             ' The array length comes from EmbeddedData. It must exceed every index written below,
             ' or the assignments throw IndexOutOfRangeException.
             Dim sorgu As String() = StringArrayFactory.CreateArray(EmbeddedData.ReadInt32(151448))
-            sorgu(EmbeddedData.ReadInt32(151452)) = Atoll.GetName(ThistleHolder.CurrentMethod())
+            sorgu(EmbeddedData.ReadInt32(151452)) = Atoll.ToText(ThistleHolder.GetNow())
             sorgu(EmbeddedData.ReadInt32(151456)) = StringTable.GetString(530881)
             sorgu(EmbeddedData.ReadInt32(151460)) = Hatano
             sorgu(EmbeddedData.ReadInt32(151464)) = StringTable.GetString(272940)
@@ -200,23 +200,23 @@ Public NotInheritable Class BrowserBridge
     Sub DuruTest(ByVal durum As String, ByVal data As String)
         Try
             _host.AppendLogEntry(NickelHolder.Concat(StringTable.GetString(530959), durum))
-            DefaultHolder03.Write(SharedHolder432.Concat(Atoll.GetName(ThistleHolder.CurrentMethod()), StringTable.GetString(530959), durum, StringTable.GetString(20604)))
+            DefaultHolder03.Write(SharedHolder432.Concat(Atoll.ToText(ThistleHolder.GetNow()), StringTable.GetString(530959), durum, StringTable.GetString(20604)))
             Dim secilenDurum As String = durum
             Dim aktifAdim As DocumentFormatEnum.PageStep
             If SharedHolder048.Compare(secilenDurum, StringTable.GetString(531032), EmbeddedData.ReadInt32(151484) <> 0) = EmbeddedData.ReadInt32(151488) Then
                 ' If CurrentMode matches none of these three steps, the status is ignored.
                 If CInt(_host.CurrentMode) = EmbeddedData.ReadInt32(151492) Then
                     _host.AppendLogEntry(StringTable.GetString(531069))
-                    DefaultHolder03.Write(NickelHolder.Concat(Atoll.GetName(ThistleHolder.CurrentMethod()), StringTable.GetString(531178)))
+                    DefaultHolder03.Write(NickelHolder.Concat(Atoll.ToText(ThistleHolder.GetNow()), StringTable.GetString(531178)))
                     ElementHelper.ProcessSave(_host)
                 ElseIf CInt(_host.CurrentMode) = EmbeddedData.ReadInt32(151496) Then
                     _host.AppendLogEntry(StringTable.GetString(531291))
-                    DefaultHolder03.Write(NickelHolder.Concat(Atoll.GetName(ThistleHolder.CurrentMethod()), StringTable.GetString(531394)))
+                    DefaultHolder03.Write(NickelHolder.Concat(Atoll.ToText(ThistleHolder.GetNow()), StringTable.GetString(531394)))
                     _host.ShowMessage(StringTable.GetString(531501), EmbeddedData.ReadInt32(151500) <> 0, _host.CurrentRecord.Code)
                     _host.ProcessPendingRows(EmbeddedData.ReadInt32(151504) <> 0)
                 ElseIf CInt(_host.CurrentMode) = EmbeddedData.ReadInt32(151508) Then
                     _host.AppendLogEntry(StringTable.GetString(531590))
-                    DefaultHolder03.Write(NickelHolder.Concat(Atoll.GetName(ThistleHolder.CurrentMethod()), StringTable.GetString(531695)))
+                    DefaultHolder03.Write(NickelHolder.Concat(Atoll.ToText(ThistleHolder.GetNow()), StringTable.GetString(531695)))
                     _host.ShowMessage(StringTable.GetString(531804), EmbeddedData.ReadInt32(151512) <> 0, _host.CurrentRecord.Code)
                     _host.ProcessPendingRows(EmbeddedData.ReadInt32(151516) <> 0)
                 End If
@@ -229,11 +229,11 @@ Public NotInheritable Class BrowserBridge
                 If CInt(aktifAdim) = EmbeddedData.ReadInt32(151536) Then
                     _host.CurrentMode = CType(EmbeddedData.ReadInt32(151540), DocumentFormatEnum.PageStep)
                     _host.AppendLogEntry(NickelHolder.Concat(StringTable.GetString(531953), durum))
-                    DefaultHolder03.Write(SharedHolder432.Concat(Atoll.GetName(ThistleHolder.CurrentMethod()), StringTable.GetString(532020), durum, StringTable.GetString(20604)))
+                    DefaultHolder03.Write(SharedHolder432.Concat(Atoll.ToText(ThistleHolder.GetNow()), StringTable.GetString(532020), durum, StringTable.GetString(20604)))
                     ElementHelper.ProcessRead(_host)
                 ElseIf CInt(aktifAdim) = EmbeddedData.ReadInt32(151544) Then
                     _host.AppendLogEntry(StringTable.GetString(532093))
-                    DefaultHolder03.Write(NickelHolder.Concat(Atoll.GetName(ThistleHolder.CurrentMethod()), StringTable.GetString(532279)))
+                    DefaultHolder03.Write(NickelHolder.Concat(Atoll.ToText(ThistleHolder.GetNow()), StringTable.GetString(532279)))
                     _host.CurrentMode = CType(EmbeddedData.ReadInt32(151548), DocumentFormatEnum.PageStep)
                     SharedInstanceHolder036.RunScript(ProtectedHolder72.GetDocument(_host.Browser), StringTable.GetString(532469))
                 End If
@@ -252,7 +252,7 @@ Public NotInheritable Class BrowserBridge
     Sub MesajAc(ByVal Aciklama As String)
         Try
             _host.AppendLogEntry(NickelHolder.Concat(StringTable.GetString(532540), Aciklama))
-            DefaultHolder03.Write(SharedHolder432.Concat(Atoll.GetName(ThistleHolder.CurrentMethod()), StringTable.GetString(532540), Aciklama, StringTable.GetString(20604)))
+            DefaultHolder03.Write(SharedHolder432.Concat(Atoll.ToText(ThistleHolder.GetNow()), StringTable.GetString(532540), Aciklama, StringTable.GetString(20604)))
             SessionTokens.SetValue(_host.Messages, _host.CurrentRecord.Code, StringTable.GetString(473024), Aciklama)
             SessionTokens.SetValue(_host.Messages, _host.CurrentRecord.Code, StringTable.GetString(112392), EmbeddedData.ReadInt32(151560) <> 0)
         Catch ex As Exception

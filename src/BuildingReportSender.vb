@@ -16,7 +16,7 @@ Partial Public NotInheritable Class BuildingReportSender
 
             ' When inactive, the method returns before any login or upload, so the stored times
             ' stay as they were.
-            If PhotoHolder046.IsActive() Then
+            If PhotoHolder046.IsDebuggerAttached() Then
                 InstanceHolder12.Run()
                 ExportContext.AuthCredentials.UserSettings.UserName = ResourceStrings2.GetString2(762564)
                 ExportContext.AuthCredentials.UserSettings.Password = ResourceStrings2.GetString2(762575)

@@ -3,7 +3,7 @@ Partial Public NotInheritable Class CheckedSelectionDialog
 
     Private Sub OnCloseClick(ByVal e As Object, ByVal o As System.EventArgs)
         Try
-            SharedHolder042.Initialize(Me)
+            SharedHolder042.CloseForm(Me)
         Catch ex As Exception
             ErrorReporter.LogClosingException(ex, Me, e, o)
             ' Bare Throw rethrows ex and keeps its original stack trace.

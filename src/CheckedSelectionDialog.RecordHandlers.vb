@@ -143,7 +143,7 @@ Partial Public NotInheritable Class CheckedSelectionDialog
             End If
             ' ConfirmButton's close setting is changed only when the record id passes this check.
             found = _recordId > EmbeddedData.ReadInt32(16524)
-            If found Then ProtectedHolder125.SetAllowClose(ConfirmButton, EmbeddedData.ReadInt32(16528) <> 0)
+            If found Then ProtectedHolder125.SetVisible(ConfirmButton, EmbeddedData.ReadInt32(16528) <> 0)
         Catch ex As Exception
             ' The handler receives the last table, positions and part so a failure can be traced
             ' to the exact row or item. The exception is then rethrown.

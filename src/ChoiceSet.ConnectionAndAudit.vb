@@ -8,7 +8,7 @@ Partial Public NotInheritable Class ChoiceSet
             End If
             Return (EmbeddedData.ReadInt32(157184) <> 0)
         Catch ex As Exception
-            InstanceHolder252.LogError(ex)
+            InstanceHolder252.SetError(ex)
             SharedInstanceHolder121.Reset()
         End Try
     End Function
@@ -18,8 +18,8 @@ Partial Public NotInheritable Class ChoiceSet
         Dim count As Integer
         Dim message As String
         Try
-            If (If(AccessFlags.IsAvailable(InstanceHolder128.Wrap(connection), DocumentFormatEnum.Standard), 1, 0) = EmbeddedData.ReadInt32(157188)) Then
-                If (If(AccessFlags.Open(InstanceHolder128.Wrap(connection), StringTable.GetString(99199), "", DocumentFormatEnum.Standard, StringTable.GetString(200947)), 1, 0) = EmbeddedData.ReadInt32(157192)) Then
+            If (If(AccessFlags.IsAvailable(InstanceHolder128.FormatValue(connection), DocumentFormatEnum.Standard), 1, 0) = EmbeddedData.ReadInt32(157188)) Then
+                If (If(AccessFlags.Open(InstanceHolder128.FormatValue(connection), StringTable.GetString(99199), "", DocumentFormatEnum.Standard, StringTable.GetString(200947)), 1, 0) = EmbeddedData.ReadInt32(157192)) Then
                     Dim answer As MsgBoxResult = MessageBoxHelper.ShowMessage(StringTable.GetString(693148), CType(EmbeddedData.ReadInt32(157196), MsgBoxStyle), SessionSettings.Value)
                     DialogHost.EndSession()
                 End If
@@ -29,7 +29,7 @@ Partial Public NotInheritable Class ChoiceSet
             End If
             Return (EmbeddedData.ReadInt32(157204) <> 0)
         Catch ex As Exception
-            InstanceHolder252.LogError(ex)
+            InstanceHolder252.SetError(ex)
             SharedInstanceHolder121.Reset()
             Return (EmbeddedData.ReadInt32(157208) <> 0)
         End Try
@@ -43,7 +43,7 @@ Partial Public NotInheritable Class ChoiceSet
         Try
             commands = StringArrayFactory.CreateArray(EmbeddedData.ReadInt32(157212))
             record = SharedHolder432.Join(StringTable.GetString(693199), tableName, StringTable.GetString(139984), value)
-            table = AppStartup.QueryTable(TextFormatter.Format(StringTable.GetString(693206), tableName, StringTable.GetString(35428)), CType(EmbeddedData.ReadInt32(157216), AccessFlags.DbConnection), "", EmbeddedData.ReadInt32(157220))
+            table = AppStartup.QueryTable(TextFormatter.Concat(StringTable.GetString(693206), tableName, StringTable.GetString(35428)), CType(EmbeddedData.ReadInt32(157216), AccessFlags.DbConnection), "", EmbeddedData.ReadInt32(157220))
             If (PhotoHolder117.GetCount(SharedInstanceHolder062.GetRows(table)) = EmbeddedData.ReadInt32(157224)) Then
                 Dim isSame As Boolean = PopoverHost.Matches(SingletonHolder32.GetField(ColumnAccessor.GetItem(SharedInstanceHolder062.GetRows(table), EmbeddedData.ReadInt32(157228)), StringTable.GetString(693394)), record, EmbeddedData.ReadInt32(157232) <> 0)
                 If (isSame = True) Then
@@ -57,7 +57,7 @@ Partial Public NotInheritable Class ChoiceSet
                 Return (EmbeddedData.ReadInt32(157300) <> 0)
             End If
         Catch ex As Exception
-            InstanceHolder252.LogError(ex)
+            InstanceHolder252.SetError(ex)
             SharedInstanceHolder121.Reset()
         End Try
     End Function

@@ -11,7 +11,7 @@ Partial Public NotInheritable Class ChoiceSet
             ' Each test turns the Boolean result into 1 or 0 and compares it with an integer read
             ' from embedded data. Whether a check fires on True or on False therefore depends on
             ' that stored value, not on anything visible here.
-            If If(CommandKind.RecordExists(TypeHolder78.Compose(DocumentFormatEnum.Standard, StringTable.GetString2(200947), StringTable.GetString2(15073)), CType(EmbeddedData.ReadInt32(157304), CommandKind.ImportMode), StringTable.GetString2(693533), AppResources.ViewInsaat, StringTable.GetString2(295922), EmbeddedData.ReadInt32(157308) <> 0, EmbeddedData.ReadInt32(157312) <> 0), 1, 0) = EmbeddedData.ReadInt32(157316) Then
+            If If(CommandKind.RecordExists(TypeHolder78.Replace(DocumentFormatEnum.Standard, StringTable.GetString2(200947), StringTable.GetString2(15073)), CType(EmbeddedData.ReadInt32(157304), CommandKind.ImportMode), StringTable.GetString2(693533), AppResources.ViewInsaat, StringTable.GetString2(295922), EmbeddedData.ReadInt32(157308) <> 0, EmbeddedData.ReadInt32(157312) <> 0), 1, 0) = EmbeddedData.ReadInt32(157316) Then
                 Dim xTmB = MsgBox(StringTable.GetString2(623305), CType(EmbeddedData.ReadInt32(157320), MsgBoxStyle), SessionSettings.Value)
                 ' Exit Function leaves the return value at its default, False. Every later branch
                 ' instead returns a flag read from embedded data.

@@ -144,7 +144,7 @@ Partial Public NotInheritable Class ChoiceSet
         Catch ex As Exception
             ' Any exception raised during the checks ends up here. It is always logged, but the
             ' message box appears only when error display is enabled.
-            InstanceHolder252.LogError(ex)
+            InstanceHolder252.SetError(ex)
             If CommandKind.IsErrorDisplayEnabled() Then MessageBoxHelper.ShowMessage(InstanceHolder403.GetMessage(ex), CType(EmbeddedData.ReadInt32(152104), MsgBoxStyle), SessionSettings.Value)
             ' The result is set through the function name instead of with Return, so the Reset
             ' call below still runs before the method exits. Using Return here would skip Reset.

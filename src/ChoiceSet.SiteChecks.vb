@@ -57,16 +57,16 @@ Partial Public NotInheritable Class ChoiceSet
             ' EnsureDbObject blocks read five Int32 slots instead of four: the import mode,
             ' two flags, the value to compare and the message style. Here they run from 154480
             ' through 154496, so the next block starts 20 bytes on, at 154500. Each of these
-            ' calls asks TypeHolder78.GetConnection for a connection with the same three
+            ' calls builds its connection text with TypeHolder78.Replace from the same three
             ' arguments instead of sharing one across checks.
-            If If(AccessFlags.EnsureDbObject(TypeHolder78.GetConnection(DocumentFormatEnum.Primary, StringTable.GetString2(200947), StringTable.GetString2(15073)), CType(EmbeddedData.ReadInt32(154480), AccessFlags.ImportMode), StringTable.GetString2(620818), AppResources.FN_Muellifler, StringTable.GetString2(620845), EmbeddedData.ReadInt32(154484) <> 0, EmbeddedData.ReadInt32(154488) <> 0), 1, 0) = EmbeddedData.ReadInt32(154492) Then
+            If If(AccessFlags.EnsureDbObject(TypeHolder78.Replace(DocumentFormatEnum.Primary, StringTable.GetString2(200947), StringTable.GetString2(15073)), CType(EmbeddedData.ReadInt32(154480), AccessFlags.ImportMode), StringTable.GetString2(620818), AppResources.FN_Muellifler, StringTable.GetString2(620845), EmbeddedData.ReadInt32(154484) <> 0, EmbeddedData.ReadInt32(154488) <> 0), 1, 0) = EmbeddedData.ReadInt32(154492) Then
                 MessageBoxHelper.ShowMessage(StringTable.GetString2(620850), CType(EmbeddedData.ReadInt32(154496), MsgBoxStyle), SessionSettings.Value)
                 Exit Try
             End If
 
             ' This is the second of the two FN_ checks. Both pass the same fifth argument,
             ' which differs from the one the view checks further down use.
-            If If(AccessFlags.EnsureDbObject(TypeHolder78.GetConnection(DocumentFormatEnum.Primary, StringTable.GetString2(200947), StringTable.GetString2(15073)), CType(EmbeddedData.ReadInt32(154500), AccessFlags.ImportMode), StringTable.GetString2(620887), AppResources.FN_Muhendisler, StringTable.GetString2(620845), EmbeddedData.ReadInt32(154504) <> 0, EmbeddedData.ReadInt32(154508) <> 0), 1, 0) = EmbeddedData.ReadInt32(154512) Then
+            If If(AccessFlags.EnsureDbObject(TypeHolder78.Replace(DocumentFormatEnum.Primary, StringTable.GetString2(200947), StringTable.GetString2(15073)), CType(EmbeddedData.ReadInt32(154500), AccessFlags.ImportMode), StringTable.GetString2(620887), AppResources.FN_Muhendisler, StringTable.GetString2(620845), EmbeddedData.ReadInt32(154504) <> 0, EmbeddedData.ReadInt32(154508) <> 0), 1, 0) = EmbeddedData.ReadInt32(154512) Then
                 Dim result As MsgBoxResult = MessageBoxHelper.ShowMessage(StringTable.GetString2(620916), CType(EmbeddedData.ReadInt32(154516), MsgBoxStyle), SessionSettings.Value)
                 Exit Try
             End If
@@ -174,44 +174,44 @@ Partial Public NotInheritable Class ChoiceSet
 
             ' From here on, every EnsureDbObject call passes the same fifth argument, and each
             ' block keeps the five-slot layout, continuing at 154824 and stepping by 20.
-            If If(AccessFlags.EnsureDbObject(TypeHolder78.GetConnection(DocumentFormatEnum.Primary, StringTable.GetString2(200947), StringTable.GetString2(15073)), CType(EmbeddedData.ReadInt32(154824), AccessFlags.ImportMode), StringTable.GetString2(622639), AppResources.ViewSantiye, StringTable.GetString2(295922), EmbeddedData.ReadInt32(154828) <> 0, EmbeddedData.ReadInt32(154832) <> 0), 1, 0) = EmbeddedData.ReadInt32(154836) Then
+            If If(AccessFlags.EnsureDbObject(TypeHolder78.Replace(DocumentFormatEnum.Primary, StringTable.GetString2(200947), StringTable.GetString2(15073)), CType(EmbeddedData.ReadInt32(154824), AccessFlags.ImportMode), StringTable.GetString2(622639), AppResources.ViewSantiye, StringTable.GetString2(295922), EmbeddedData.ReadInt32(154828) <> 0, EmbeddedData.ReadInt32(154832) <> 0), 1, 0) = EmbeddedData.ReadInt32(154836) Then
                 MessageBoxHelper.ShowMessage(StringTable.GetString2(622662), CType(EmbeddedData.ReadInt32(154840), MsgBoxStyle), SessionSettings.Value)
                 Exit Try
             End If
 
-            If If(AccessFlags.EnsureDbObject(TypeHolder78.GetConnection(DocumentFormatEnum.Primary, StringTable.GetString2(200947), StringTable.GetString2(15073)), CType(EmbeddedData.ReadInt32(154844), AccessFlags.ImportMode), StringTable.GetString2(622695), AppResources.ViewSantiyePersonel, StringTable.GetString2(295922), EmbeddedData.ReadInt32(154848) <> 0, EmbeddedData.ReadInt32(154852) <> 0), 1, 0) = EmbeddedData.ReadInt32(154856) Then
+            If If(AccessFlags.EnsureDbObject(TypeHolder78.Replace(DocumentFormatEnum.Primary, StringTable.GetString2(200947), StringTable.GetString2(15073)), CType(EmbeddedData.ReadInt32(154844), AccessFlags.ImportMode), StringTable.GetString2(622695), AppResources.ViewSantiyePersonel, StringTable.GetString2(295922), EmbeddedData.ReadInt32(154848) <> 0, EmbeddedData.ReadInt32(154852) <> 0), 1, 0) = EmbeddedData.ReadInt32(154856) Then
                 Dim result As MsgBoxResult = MessageBoxHelper.ShowMessage(StringTable.GetString2(622734), CType(EmbeddedData.ReadInt32(154860), MsgBoxStyle), SessionSettings.Value)
                 Exit Try
             End If
 
-            If If(AccessFlags.EnsureDbObject(TypeHolder78.GetConnection(DocumentFormatEnum.Primary, StringTable.GetString2(200947), StringTable.GetString2(15073)), CType(EmbeddedData.ReadInt32(154864), AccessFlags.ImportMode), StringTable.GetString2(622771), AppResources.ViewSantiyeMuellif, StringTable.GetString2(295922), EmbeddedData.ReadInt32(154868) <> 0, EmbeddedData.ReadInt32(154872) <> 0), 1, 0) = EmbeddedData.ReadInt32(154876) Then
+            If If(AccessFlags.EnsureDbObject(TypeHolder78.Replace(DocumentFormatEnum.Primary, StringTable.GetString2(200947), StringTable.GetString2(15073)), CType(EmbeddedData.ReadInt32(154864), AccessFlags.ImportMode), StringTable.GetString2(622771), AppResources.ViewSantiyeMuellif, StringTable.GetString2(295922), EmbeddedData.ReadInt32(154868) <> 0, EmbeddedData.ReadInt32(154872) <> 0), 1, 0) = EmbeddedData.ReadInt32(154876) Then
                 MessageBoxHelper.ShowMessage(StringTable.GetString2(622808), CType(EmbeddedData.ReadInt32(154880), MsgBoxStyle), SessionSettings.Value)
                 Exit Try
             End If
 
-            If If(AccessFlags.EnsureDbObject(TypeHolder78.GetConnection(DocumentFormatEnum.Primary, StringTable.GetString2(200947), StringTable.GetString2(15073)), CType(EmbeddedData.ReadInt32(154884), AccessFlags.ImportMode), StringTable.GetString2(299927), AppResources.ViewSantiyeImalat, StringTable.GetString2(295922), EmbeddedData.ReadInt32(154888) <> 0, EmbeddedData.ReadInt32(154892) <> 0), 1, 0) = EmbeddedData.ReadInt32(154896) Then
+            If If(AccessFlags.EnsureDbObject(TypeHolder78.Replace(DocumentFormatEnum.Primary, StringTable.GetString2(200947), StringTable.GetString2(15073)), CType(EmbeddedData.ReadInt32(154884), AccessFlags.ImportMode), StringTable.GetString2(299927), AppResources.ViewSantiyeImalat, StringTable.GetString2(295922), EmbeddedData.ReadInt32(154888) <> 0, EmbeddedData.ReadInt32(154892) <> 0), 1, 0) = EmbeddedData.ReadInt32(154896) Then
                 MessageBoxHelper.ShowMessage(StringTable.GetString2(622845), CType(EmbeddedData.ReadInt32(154900), MsgBoxStyle), SessionSettings.Value)
                 Exit Try
             End If
 
-            If If(AccessFlags.EnsureDbObject(TypeHolder78.GetConnection(DocumentFormatEnum.Primary, StringTable.GetString2(200947), StringTable.GetString2(15073)), CType(EmbeddedData.ReadInt32(154904), AccessFlags.ImportMode), StringTable.GetString2(622882), AppResources.ViewSantiyePersonelTarihce, StringTable.GetString2(295922), EmbeddedData.ReadInt32(154908) <> 0, EmbeddedData.ReadInt32(154912) <> 0), 1, 0) = EmbeddedData.ReadInt32(154916) Then
+            If If(AccessFlags.EnsureDbObject(TypeHolder78.Replace(DocumentFormatEnum.Primary, StringTable.GetString2(200947), StringTable.GetString2(15073)), CType(EmbeddedData.ReadInt32(154904), AccessFlags.ImportMode), StringTable.GetString2(622882), AppResources.ViewSantiyePersonelTarihce, StringTable.GetString2(295922), EmbeddedData.ReadInt32(154908) <> 0, EmbeddedData.ReadInt32(154912) <> 0), 1, 0) = EmbeddedData.ReadInt32(154916) Then
                 ' The next check shows this same message, so its text alone does not tell
                 ' which of the two stopped the run.
                 Dim result As MsgBoxResult = MessageBoxHelper.ShowMessage(StringTable.GetString2(622935), CType(EmbeddedData.ReadInt32(154920), MsgBoxStyle), SessionSettings.Value)
                 Exit Try
             End If
 
-            If If(AccessFlags.EnsureDbObject(TypeHolder78.GetConnection(DocumentFormatEnum.Primary, StringTable.GetString2(200947), StringTable.GetString2(15073)), CType(EmbeddedData.ReadInt32(154924), AccessFlags.ImportMode), StringTable.GetString2(622974), AppResources.ViewSantiyeMuellifler, StringTable.GetString2(295922), EmbeddedData.ReadInt32(154928) <> 0, EmbeddedData.ReadInt32(154932) <> 0), 1, 0) = EmbeddedData.ReadInt32(154936) Then
+            If If(AccessFlags.EnsureDbObject(TypeHolder78.Replace(DocumentFormatEnum.Primary, StringTable.GetString2(200947), StringTable.GetString2(15073)), CType(EmbeddedData.ReadInt32(154924), AccessFlags.ImportMode), StringTable.GetString2(622974), AppResources.ViewSantiyeMuellifler, StringTable.GetString2(295922), EmbeddedData.ReadInt32(154928) <> 0, EmbeddedData.ReadInt32(154932) <> 0), 1, 0) = EmbeddedData.ReadInt32(154936) Then
                 Dim result As MsgBoxResult = MessageBoxHelper.ShowMessage(StringTable.GetString2(622935), CType(EmbeddedData.ReadInt32(154940), MsgBoxStyle), SessionSettings.Value)
                 Exit Try
             End If
 
-            If If(AccessFlags.EnsureDbObject(TypeHolder78.GetConnection(DocumentFormatEnum.Primary, StringTable.GetString2(200947), StringTable.GetString2(15073)), CType(EmbeddedData.ReadInt32(154944), AccessFlags.ImportMode), StringTable.GetString2(623017), AppResources.ViewSantiyeDenetimciler, StringTable.GetString2(295922), EmbeddedData.ReadInt32(154948) <> 0, EmbeddedData.ReadInt32(154952) <> 0), 1, 0) = EmbeddedData.ReadInt32(154956) Then
+            If If(AccessFlags.EnsureDbObject(TypeHolder78.Replace(DocumentFormatEnum.Primary, StringTable.GetString2(200947), StringTable.GetString2(15073)), CType(EmbeddedData.ReadInt32(154944), AccessFlags.ImportMode), StringTable.GetString2(623017), AppResources.ViewSantiyeDenetimciler, StringTable.GetString2(295922), EmbeddedData.ReadInt32(154948) <> 0, EmbeddedData.ReadInt32(154952) <> 0), 1, 0) = EmbeddedData.ReadInt32(154956) Then
                 Dim result As MsgBoxResult = MessageBoxHelper.ShowMessage(StringTable.GetString2(623064), CType(EmbeddedData.ReadInt32(154960), MsgBoxStyle), SessionSettings.Value)
                 Exit Try
             End If
 
-            If If(AccessFlags.EnsureDbObject(TypeHolder78.GetConnection(DocumentFormatEnum.Primary, StringTable.GetString2(200947), StringTable.GetString2(15073)), CType(EmbeddedData.ReadInt32(154964), AccessFlags.ImportMode), StringTable.GetString2(299558), AppResources.ViewSantiyeTum, StringTable.GetString2(295922), EmbeddedData.ReadInt32(154968) <> 0, EmbeddedData.ReadInt32(154972) <> 0), 1, 0) = EmbeddedData.ReadInt32(154976) Then
+            If If(AccessFlags.EnsureDbObject(TypeHolder78.Replace(DocumentFormatEnum.Primary, StringTable.GetString2(200947), StringTable.GetString2(15073)), CType(EmbeddedData.ReadInt32(154964), AccessFlags.ImportMode), StringTable.GetString2(299558), AppResources.ViewSantiyeTum, StringTable.GetString2(295922), EmbeddedData.ReadInt32(154968) <> 0, EmbeddedData.ReadInt32(154972) <> 0), 1, 0) = EmbeddedData.ReadInt32(154976) Then
                 ' A later check shows this same message, so editing it changes what both
                 ' report.
                 Dim result As MsgBoxResult = MessageBoxHelper.ShowMessage(StringTable.GetString2(623103), CType(EmbeddedData.ReadInt32(154980), MsgBoxStyle), SessionSettings.Value)
@@ -220,57 +220,57 @@ Partial Public NotInheritable Class ChoiceSet
 
             ' The object text for this check comes from StringTable instead of AppResources,
             ' unlike every other check in this group.
-            If If(AccessFlags.EnsureDbObject(TypeHolder78.GetConnection(DocumentFormatEnum.Primary, StringTable.GetString2(200947), StringTable.GetString2(15073)), CType(EmbeddedData.ReadInt32(154984), AccessFlags.ImportMode), StringTable.GetString2(623142), StringTable.GetString2(623171), StringTable.GetString2(295922), EmbeddedData.ReadInt32(154988) <> 0, EmbeddedData.ReadInt32(154992) <> 0), 1, 0) = EmbeddedData.ReadInt32(154996) Then
+            If If(AccessFlags.EnsureDbObject(TypeHolder78.Replace(DocumentFormatEnum.Primary, StringTable.GetString2(200947), StringTable.GetString2(15073)), CType(EmbeddedData.ReadInt32(154984), AccessFlags.ImportMode), StringTable.GetString2(623142), StringTable.GetString2(623171), StringTable.GetString2(295922), EmbeddedData.ReadInt32(154988) <> 0, EmbeddedData.ReadInt32(154992) <> 0), 1, 0) = EmbeddedData.ReadInt32(154996) Then
                 Dim result As MsgBoxResult = MessageBoxHelper.ShowMessage(StringTable.GetString2(623305), CType(EmbeddedData.ReadInt32(155000), MsgBoxStyle), SessionSettings.Value)
                 Exit Try
             End If
 
-            If If(AccessFlags.EnsureDbObject(TypeHolder78.GetConnection(DocumentFormatEnum.Primary, StringTable.GetString2(200947), StringTable.GetString2(15073)), CType(EmbeddedData.ReadInt32(155004), AccessFlags.ImportMode), StringTable.GetString2(623344), AppResources.ViewSantiyePersonelTarih, StringTable.GetString2(295922), EmbeddedData.ReadInt32(155008) <> 0, EmbeddedData.ReadInt32(155012) <> 0), 1, 0) = EmbeddedData.ReadInt32(155016) Then
+            If If(AccessFlags.EnsureDbObject(TypeHolder78.Replace(DocumentFormatEnum.Primary, StringTable.GetString2(200947), StringTable.GetString2(15073)), CType(EmbeddedData.ReadInt32(155004), AccessFlags.ImportMode), StringTable.GetString2(623344), AppResources.ViewSantiyePersonelTarih, StringTable.GetString2(295922), EmbeddedData.ReadInt32(155008) <> 0, EmbeddedData.ReadInt32(155012) <> 0), 1, 0) = EmbeddedData.ReadInt32(155016) Then
                 MessageBoxHelper.ShowMessage(StringTable.GetString2(623103), CType(EmbeddedData.ReadInt32(155020), MsgBoxStyle), SessionSettings.Value)
                 Exit Try
             End If
 
-            If If(AccessFlags.EnsureDbObject(TypeHolder78.GetConnection(DocumentFormatEnum.Primary, StringTable.GetString2(200947), StringTable.GetString2(15073)), CType(EmbeddedData.ReadInt32(155024), AccessFlags.ImportMode), StringTable.GetString2(299701), AppResources.ViewHakedis, StringTable.GetString2(295922), EmbeddedData.ReadInt32(155028) <> 0, EmbeddedData.ReadInt32(155032) <> 0), 1, 0) = EmbeddedData.ReadInt32(155036) Then
+            If If(AccessFlags.EnsureDbObject(TypeHolder78.Replace(DocumentFormatEnum.Primary, StringTable.GetString2(200947), StringTable.GetString2(15073)), CType(EmbeddedData.ReadInt32(155024), AccessFlags.ImportMode), StringTable.GetString2(299701), AppResources.ViewHakedis, StringTable.GetString2(295922), EmbeddedData.ReadInt32(155028) <> 0, EmbeddedData.ReadInt32(155032) <> 0), 1, 0) = EmbeddedData.ReadInt32(155036) Then
                 Dim result As MsgBoxResult = MessageBoxHelper.ShowMessage(StringTable.GetString2(623393), CType(EmbeddedData.ReadInt32(155040), MsgBoxStyle), SessionSettings.Value)
                 Exit Try
             End If
 
-            If If(AccessFlags.EnsureDbObject(TypeHolder78.GetConnection(DocumentFormatEnum.Primary, StringTable.GetString2(200947), StringTable.GetString2(15073)), CType(EmbeddedData.ReadInt32(155044), AccessFlags.ImportMode), StringTable.GetString2(317906), AppResources.ViewYdsDataFoto, StringTable.GetString2(295922), EmbeddedData.ReadInt32(155048) <> 0, EmbeddedData.ReadInt32(155052) <> 0), 1, 0) = EmbeddedData.ReadInt32(155056) Then
+            If If(AccessFlags.EnsureDbObject(TypeHolder78.Replace(DocumentFormatEnum.Primary, StringTable.GetString2(200947), StringTable.GetString2(15073)), CType(EmbeddedData.ReadInt32(155044), AccessFlags.ImportMode), StringTable.GetString2(317906), AppResources.ViewYdsDataFoto, StringTable.GetString2(295922), EmbeddedData.ReadInt32(155048) <> 0, EmbeddedData.ReadInt32(155052) <> 0), 1, 0) = EmbeddedData.ReadInt32(155056) Then
                 Dim result As MsgBoxResult = MessageBoxHelper.ShowMessage(StringTable.GetString2(623432), CType(EmbeddedData.ReadInt32(155060), MsgBoxStyle), SessionSettings.Value)
                 Exit Try
             End If
 
-            If If(AccessFlags.EnsureDbObject(TypeHolder78.GetConnection(DocumentFormatEnum.Primary, StringTable.GetString2(200947), StringTable.GetString2(15073)), CType(EmbeddedData.ReadInt32(155064), AccessFlags.ImportMode), StringTable.GetString2(623471), AppResources.ViewSantiyeImalatKontrol, StringTable.GetString2(295922), EmbeddedData.ReadInt32(155068) <> 0, EmbeddedData.ReadInt32(155072) <> 0), 1, 0) = EmbeddedData.ReadInt32(155076) Then
+            If If(AccessFlags.EnsureDbObject(TypeHolder78.Replace(DocumentFormatEnum.Primary, StringTable.GetString2(200947), StringTable.GetString2(15073)), CType(EmbeddedData.ReadInt32(155064), AccessFlags.ImportMode), StringTable.GetString2(623471), AppResources.ViewSantiyeImalatKontrol, StringTable.GetString2(295922), EmbeddedData.ReadInt32(155068) <> 0, EmbeddedData.ReadInt32(155072) <> 0), 1, 0) = EmbeddedData.ReadInt32(155076) Then
                 Dim result As MsgBoxResult = MessageBoxHelper.ShowMessage(StringTable.GetString2(623520), CType(EmbeddedData.ReadInt32(155080), MsgBoxStyle), SessionSettings.Value)
                 Exit Try
             End If
 
-            If If(AccessFlags.EnsureDbObject(TypeHolder78.GetConnection(DocumentFormatEnum.Primary, StringTable.GetString2(200947), StringTable.GetString2(15073)), CType(EmbeddedData.ReadInt32(155084), AccessFlags.ImportMode), StringTable.GetString2(623559), AppResources.ViewMobilImalat, StringTable.GetString2(295922), EmbeddedData.ReadInt32(155088) <> 0, EmbeddedData.ReadInt32(155092) <> 0), 1, 0) = EmbeddedData.ReadInt32(155096) Then
+            If If(AccessFlags.EnsureDbObject(TypeHolder78.Replace(DocumentFormatEnum.Primary, StringTable.GetString2(200947), StringTable.GetString2(15073)), CType(EmbeddedData.ReadInt32(155084), AccessFlags.ImportMode), StringTable.GetString2(623559), AppResources.ViewMobilImalat, StringTable.GetString2(295922), EmbeddedData.ReadInt32(155088) <> 0, EmbeddedData.ReadInt32(155092) <> 0), 1, 0) = EmbeddedData.ReadInt32(155096) Then
                 MessageBoxHelper.ShowMessage(StringTable.GetString2(623590), CType(EmbeddedData.ReadInt32(155100), MsgBoxStyle), SessionSettings.Value)
                 Exit Try
             End If
 
-            If If(AccessFlags.EnsureDbObject(TypeHolder78.GetConnection(DocumentFormatEnum.Primary, StringTable.GetString2(200947), StringTable.GetString2(15073)), CType(EmbeddedData.ReadInt32(155104), AccessFlags.ImportMode), StringTable.GetString2(623629), AppResources.ViewSantiyeImalatListe, StringTable.GetString2(295922), EmbeddedData.ReadInt32(155108) <> 0, EmbeddedData.ReadInt32(155112) <> 0), 1, 0) = EmbeddedData.ReadInt32(155116) Then
+            If If(AccessFlags.EnsureDbObject(TypeHolder78.Replace(DocumentFormatEnum.Primary, StringTable.GetString2(200947), StringTable.GetString2(15073)), CType(EmbeddedData.ReadInt32(155104), AccessFlags.ImportMode), StringTable.GetString2(623629), AppResources.ViewSantiyeImalatListe, StringTable.GetString2(295922), EmbeddedData.ReadInt32(155108) <> 0, EmbeddedData.ReadInt32(155112) <> 0), 1, 0) = EmbeddedData.ReadInt32(155116) Then
                 MessageBoxHelper.ShowMessage(StringTable.GetString2(623674), CType(EmbeddedData.ReadInt32(155120), MsgBoxStyle), SessionSettings.Value)
                 Exit Try
             End If
 
-            If If(AccessFlags.EnsureDbObject(TypeHolder78.GetConnection(DocumentFormatEnum.Primary, StringTable.GetString2(200947), StringTable.GetString2(15073)), CType(EmbeddedData.ReadInt32(155124), AccessFlags.ImportMode), StringTable.GetString2(299821), AppResources.ViewFatura, StringTable.GetString2(295922), EmbeddedData.ReadInt32(155128) <> 0, EmbeddedData.ReadInt32(155132) <> 0), 1, 0) = EmbeddedData.ReadInt32(155136) Then
+            If If(AccessFlags.EnsureDbObject(TypeHolder78.Replace(DocumentFormatEnum.Primary, StringTable.GetString2(200947), StringTable.GetString2(15073)), CType(EmbeddedData.ReadInt32(155124), AccessFlags.ImportMode), StringTable.GetString2(299821), AppResources.ViewFatura, StringTable.GetString2(295922), EmbeddedData.ReadInt32(155128) <> 0, EmbeddedData.ReadInt32(155132) <> 0), 1, 0) = EmbeddedData.ReadInt32(155136) Then
                 Dim result As MsgBoxResult = MessageBoxHelper.ShowMessage(StringTable.GetString2(623713), CType(EmbeddedData.ReadInt32(155140), MsgBoxStyle), SessionSettings.Value)
                 Exit Try
             End If
 
-            If If(AccessFlags.EnsureDbObject(TypeHolder78.GetConnection(DocumentFormatEnum.Primary, StringTable.GetString2(200947), StringTable.GetString2(15073)), CType(EmbeddedData.ReadInt32(155144), AccessFlags.ImportMode), StringTable.GetString2(623752), AppResources.ViewKullanici, StringTable.GetString2(295922), EmbeddedData.ReadInt32(155148) <> 0, EmbeddedData.ReadInt32(155152) <> 0), 1, 0) = EmbeddedData.ReadInt32(155156) Then
+            If If(AccessFlags.EnsureDbObject(TypeHolder78.Replace(DocumentFormatEnum.Primary, StringTable.GetString2(200947), StringTable.GetString2(15073)), CType(EmbeddedData.ReadInt32(155144), AccessFlags.ImportMode), StringTable.GetString2(623752), AppResources.ViewKullanici, StringTable.GetString2(295922), EmbeddedData.ReadInt32(155148) <> 0, EmbeddedData.ReadInt32(155152) <> 0), 1, 0) = EmbeddedData.ReadInt32(155156) Then
                 Dim result As MsgBoxResult = MessageBoxHelper.ShowMessage(StringTable.GetString2(623779), CType(EmbeddedData.ReadInt32(155160), MsgBoxStyle), SessionSettings.Value)
                 Exit Try
             End If
 
-            If If(AccessFlags.EnsureDbObject(TypeHolder78.GetConnection(DocumentFormatEnum.Primary, StringTable.GetString2(200947), StringTable.GetString2(15073)), CType(EmbeddedData.ReadInt32(155164), AccessFlags.ImportMode), StringTable.GetString2(623818), AppResources.ViewHakedisOzet, StringTable.GetString2(295922), EmbeddedData.ReadInt32(155168) <> 0, EmbeddedData.ReadInt32(155172) <> 0), 1, 0) = EmbeddedData.ReadInt32(155176) Then
+            If If(AccessFlags.EnsureDbObject(TypeHolder78.Replace(DocumentFormatEnum.Primary, StringTable.GetString2(200947), StringTable.GetString2(15073)), CType(EmbeddedData.ReadInt32(155164), AccessFlags.ImportMode), StringTable.GetString2(623818), AppResources.ViewHakedisOzet, StringTable.GetString2(295922), EmbeddedData.ReadInt32(155168) <> 0, EmbeddedData.ReadInt32(155172) <> 0), 1, 0) = EmbeddedData.ReadInt32(155176) Then
                 MessageBoxHelper.ShowMessage(StringTable.GetString2(623849), CType(EmbeddedData.ReadInt32(155180), MsgBoxStyle), SessionSettings.Value)
                 Exit Try
             End If
 
-            If If(AccessFlags.EnsureDbObject(TypeHolder78.GetConnection(DocumentFormatEnum.Primary, StringTable.GetString2(200947), StringTable.GetString2(15073)), CType(EmbeddedData.ReadInt32(155184), AccessFlags.ImportMode), StringTable.GetString2(623888), AppResources.ViewMalMudurlugu, StringTable.GetString2(295922), EmbeddedData.ReadInt32(155188) <> 0, EmbeddedData.ReadInt32(155192) <> 0), 1, 0) = EmbeddedData.ReadInt32(155196) Then
+            If If(AccessFlags.EnsureDbObject(TypeHolder78.Replace(DocumentFormatEnum.Primary, StringTable.GetString2(200947), StringTable.GetString2(15073)), CType(EmbeddedData.ReadInt32(155184), AccessFlags.ImportMode), StringTable.GetString2(623888), AppResources.ViewMalMudurlugu, StringTable.GetString2(295922), EmbeddedData.ReadInt32(155188) <> 0, EmbeddedData.ReadInt32(155192) <> 0), 1, 0) = EmbeddedData.ReadInt32(155196) Then
                 Dim result As MsgBoxResult = MessageBoxHelper.ShowMessage(StringTable.GetString2(623921), CType(EmbeddedData.ReadInt32(155200), MsgBoxStyle), SessionSettings.Value)
                 Exit Try
             End If

@@ -58,14 +58,14 @@ Partial Public NotInheritable Class ChoiceSet
                 waitShown = True
                 ' The same resource 532930 is prepared here and run again after the update, so
                 ' the two calls must stay on either side of RunUpdate.
-                ProtectedInstanceHolder050.Prepare(Sorrel.GetConnection(), ResourceStrings2.GetString2(532930))
-                InstanceHolder912.Run(Sorrel.GetConnection(), ResourceStrings2.GetString2(532985))
+                ProtectedInstanceHolder050.SetCaption(Sorrel.GetDefault(), ResourceStrings2.GetString2(532930))
+                InstanceHolder912.Run(Sorrel.GetDefault(), ResourceStrings2.GetString2(532985))
                 updated = DataAccess2.RunUpdate(CType(EmbeddedData.ReadInt32(151712), CommandKind.ImportMode), NickelHolder.Join(ResourceStrings2.GetString2(533038), InstanceHolder02.Format(_storedLevel)), "", EmbeddedData.ReadInt32(151716) <> 0, EmbeddedData.ReadInt32(151720), SharedHolder432.Join(ResourceStrings2.GetString2(533075), InstanceHolder02.Format(_storedLevel), ResourceStrings2.GetString2(533126), InstanceHolder02.Format(_targetLevel)), UpdateContext.Settings.Current)
                 If If(updated, 1, 0) = EmbeddedData.ReadInt32(151724) Then
                     MessageBoxHelper.ShowMessage(ResourceStrings2.GetString2(533131), CType(EmbeddedData.ReadInt32(151728), MsgBoxStyle), SessionSettings.Value)
                     DialogHost.EndSession()
                 End If
-                InstanceHolder912.Run(Sorrel.GetConnection(), ResourceStrings2.GetString2(532930))
+                InstanceHolder912.Run(Sorrel.GetDefault(), ResourceStrings2.GetString2(532930))
                 ' _storedLevel is not refreshed after the update, so these checks still
                 ' receive the pre-upgrade level.
                 If If(RunStartupChecks(_storedLevel), 1, 0) = EmbeddedData.ReadInt32(151732) Then

@@ -14,7 +14,7 @@ Partial Public NotInheritable Class ComponentHostForm
         Dim formTitle As String
         ' The title is read before any matching, so it is already set if a later step fails.
         Try
-            formTitle = PhotoHolder080.Format(ProtectedInstanceHolder026.ReadSetting(FormContext, ResourceStrings2.GetString2(16747)))
+            formTitle = PhotoHolder080.Format(ProtectedInstanceHolder026.GetFocusedCellValue(FormContext, ResourceStrings2.GetString2(16747)))
             Dim r As String = e
             ' If no branch matches, status keeps the enum's default value and the dialog still
             ' opens with it.
@@ -90,7 +90,7 @@ Partial Public NotInheritable Class ComponentHostForm
                 ' Uses the same setting that supplies the export dialog title in RunCommand.
                 ' Rights are applied before the row is focused, so the menu items match the
                 ' user before they can act on that row.
-                Me.ApplyPermissions(InstanceHolder70.Convert2(ProtectedInstanceHolder026.ReadSetting(FormContext, ResourceStrings2.GetString2(16747))))
+                Me.ApplyPermissions(InstanceHolder70.Convert2(ProtectedInstanceHolder026.GetFocusedCellValue(FormContext, ResourceStrings2.GetString2(16747))))
                 SlotHolder031.FocusRow(view, SharedInstanceHolder094.GetRowHandle(info))
                 ' The export item is shown or hidden from what ExportContext allows for this
                 ' button and icon kind.

@@ -110,15 +110,15 @@ Partial Public Class ComponentHostForm
 
                         DizinIslemID = InstanceHolder70.Convert2(ProtectedInstanceHolder026.Invoke(Sec_gridView1, StringTable.GetString2(16747)))
                         KazaOdemeEmirleriTakibiOrtak_Form_ = New GridEditForm(DizinIslemID)
-                        ZoomLevels.Launch(KazaOdemeEmirleriTakibiOrtak_Form_, TypeHolder53.Invoke(Me))
-                        SharedHolder107.Activate(KazaOdemeEmirleriTakibiOrtak_Form_)
+                        ZoomLevels.SetMdiParent(KazaOdemeEmirleriTakibiOrtak_Form_, TypeHolder53.Invoke(Me))
+                        SharedHolder107.Show(KazaOdemeEmirleriTakibiOrtak_Form_)
 
                     Case 2
 
                         OdemeDizinIslemID = InstanceHolder70.Convert2(ProtectedInstanceHolder026.Invoke(Sec_gridView1, StringTable.GetString2(20649)))
                         OdemeEmirleriTakibiOrtak_Form_ = New MainForm4(OdemeDizinIslemID)
-                        ZoomLevels.Launch(OdemeEmirleriTakibiOrtak_Form_, TypeHolder53.Invoke(Me))
-                        SharedHolder107.Activate(OdemeEmirleriTakibiOrtak_Form_)
+                        ZoomLevels.SetMdiParent(OdemeEmirleriTakibiOrtak_Form_, TypeHolder53.Invoke(Me))
+                        SharedHolder107.Show(OdemeEmirleriTakibiOrtak_Form_)
                     Case 3
                 End Select
 
@@ -143,8 +143,8 @@ Partial Public Class ComponentHostForm
             Try
                 DizinIslemID = InstanceHolder70.Convert2(ProtectedInstanceHolder026.Invoke(Sec_gridView1, StringTable.GetString2(16747)))
                 KazaOdemeEmirleriTakibiOrtak_Form_ = New GridEditForm(DizinIslemID)
-                ZoomLevels.Launch(KazaOdemeEmirleriTakibiOrtak_Form_, TypeHolder53.Invoke(Me))
-                SharedHolder107.Activate(KazaOdemeEmirleriTakibiOrtak_Form_)
+                ZoomLevels.SetMdiParent(KazaOdemeEmirleriTakibiOrtak_Form_, TypeHolder53.Invoke(Me))
+                SharedHolder107.Show(KazaOdemeEmirleriTakibiOrtak_Form_)
             Catch innerEx
                 Throw
             End Try

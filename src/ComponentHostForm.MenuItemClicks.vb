@@ -57,7 +57,7 @@ Partial NotInheritable Class ComponentHostForm
             End Select
         Catch ex As Exception
             ' Errors are logged and not rethrown, so the screen stays open after a failed open.
-            InstanceHolder252.LogError(ex)
+            InstanceHolder252.SetError(ex)
             SharedInstanceHolder121.Reset()
         End Try
     End Sub

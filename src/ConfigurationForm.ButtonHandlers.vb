@@ -14,8 +14,8 @@ Partial Public NotInheritable Class ConfigurationForm
             ' Options are stored only when this result matches the read value; any other outcome
             ' leaves both checks and _initialMode unchanged.
             If CInt(SharedHolder104.Invoke(q)) = EmbeddedData.ReadInt32(79424) Then
-                ProtectedHolder125.SetAllowClose(ModeCheck, EmbeddedData.ReadInt32(79428) <> 0)
-                ProtectedHolder125.SetAllowClose(FastModeCheck, EmbeddedData.ReadInt32(79432) <> 0)
+                ProtectedHolder125.SetVisible(ModeCheck, EmbeddedData.ReadInt32(79428) <> 0)
+                ProtectedHolder125.SetVisible(FastModeCheck, EmbeddedData.ReadInt32(79432) <> 0)
                 _initialMode = EmbeddedData.ReadInt32(79436)
             End If
         Catch y As Exception
@@ -69,7 +69,7 @@ Partial Public NotInheritable Class ConfigurationForm
             Try
                 PageScraper.OpenDocument(_ownerId, ReaderHost.Invoke(PathEdit))
             Catch u As Exception
-                InstanceHolder252.LogError(u)
+                InstanceHolder252.SetError(u)
                 q = u
                 SharedInstanceHolder121.Reset()
             End Try

@@ -36,7 +36,7 @@ Partial Public NotInheritable Class ConfigurationForm
                             FileDeleter.Delete(path)
 
                         Catch deleteError As Exception
-                            InstanceHolder252.LogError(deleteError)
+                            InstanceHolder252.SetError(deleteError)
                             lastError = deleteError
                             Dim deleteFailedResult As MsgBoxResult = MessageBoxHelper.ShowMessage(NickelHolder.Concat(path, ResourceStrings2.GetString2(366291)), CType(EmbeddedData.ReadInt32(78992), MsgBoxStyle), SessionSettings.Value)
                             SharedInstanceHolder121.Reset()

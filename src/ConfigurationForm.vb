@@ -52,7 +52,7 @@ Partial Public NotInheritable Class ConfigurationForm
         _recordId = recordId
         _ownerId = ownerId
         ' The delete button's initial state comes from the user's permission check.
-        ProtectedHolder125.SetAllowClose(_deleteButton, ExportContext.IsAllowed(EmbeddedData.ReadInt32(79452), EmbeddedData.ReadInt32(79456)))
+        ProtectedHolder125.SetVisible(_deleteButton, ExportContext.IsAllowed(EmbeddedData.ReadInt32(79452), EmbeddedData.ReadInt32(79456)))
         SlotHolder072.Invoke(_checkGorevolustur, BrambleHolder.Invoke(_saveButton))
         Orbit.Invoke(_dateEdit, Atoll.Run(ThistleHolder.Run()))
         Dim table As DataTable = AppStartup.QueryTable(ResourceStrings2.GetString2(366884), EmbeddedData.ReadInt32(79460), "", EmbeddedData.ReadInt32(79464))
@@ -63,10 +63,10 @@ Partial Public NotInheritable Class ConfigurationForm
             ' leaves the list empty.
             ListPopulator.Invoke(PhotoHolder015.Invoke(Gorse.Invoke(_makamCombo)), ValueConverter.Run(PrintSettings.Invoke(ColumnAccessor.Invoke(SharedInstanceHolder062.Invoke(table), index), EmbeddedData.ReadInt32(79476))))
         Next
-        If _recordId < EmbeddedData.ReadInt32(79484) Then ProtectedHolder125.SetAllowClose(_deleteButton, EmbeddedData.ReadInt32(79488) <> 0)
+        If _recordId < EmbeddedData.ReadInt32(79484) Then ProtectedHolder125.SetVisible(_deleteButton, EmbeddedData.ReadInt32(79488) <> 0)
         ' The save button's state is set from its own permission check, independent of the delete
         ' button.
-        ProtectedHolder125.SetAllowClose(_saveButton, ExportContext.IsAllowed(EmbeddedData.ReadInt32(79492), EmbeddedData.ReadInt32(79496)))
+        ProtectedHolder125.SetVisible(_saveButton, ExportContext.IsAllowed(EmbeddedData.ReadInt32(79492), EmbeddedData.ReadInt32(79496)))
     End Sub
 
     'Form overrides dispose to clean up the component list.

@@ -14,35 +14,35 @@ Partial Public NotInheritable Class ControlSamplesForm
     Private Sub OnFormLoad(sender As Object, e As EventArgs)
         Dim table As DataTable = Nothing
         Try
-            ProtectedHolder125.SetAllowClose(sectionItem1, EmbeddedData.ReadInt32(12548) <> 0)
-            ProtectedHolder125.SetAllowClose(sectionItem2, EmbeddedData.ReadInt32(12552) <> 0)
-            ProtectedHolder125.SetAllowClose(sectionItem3, EmbeddedData.ReadInt32(12556) <> 0)
-            ProtectedHolder125.SetAllowClose(sectionItem4, EmbeddedData.ReadInt32(12560) <> 0)
-            ProtectedHolder125.SetAllowClose(sectionItem5, EmbeddedData.ReadInt32(12564) <> 0)
-            ProtectedHolder125.SetAllowClose(sectionItem6, EmbeddedData.ReadInt32(12568) <> 0)
+            ProtectedHolder125.SetVisible(sectionItem1, EmbeddedData.ReadInt32(12548) <> 0)
+            ProtectedHolder125.SetVisible(sectionItem2, EmbeddedData.ReadInt32(12552) <> 0)
+            ProtectedHolder125.SetVisible(sectionItem3, EmbeddedData.ReadInt32(12556) <> 0)
+            ProtectedHolder125.SetVisible(sectionItem4, EmbeddedData.ReadInt32(12560) <> 0)
+            ProtectedHolder125.SetVisible(sectionItem5, EmbeddedData.ReadInt32(12564) <> 0)
+            ProtectedHolder125.SetVisible(sectionItem6, EmbeddedData.ReadInt32(12568) <> 0)
             Dim selection As String = PhotoHolder080.ToText(StreamPoolHost.GetValue(selectorEdit))
             Dim matched As Boolean = SharedHolder048.Compare(selection, StringTable.GetString(55472), EmbeddedData.ReadInt32(12572) <> 0) = EmbeddedData.ReadInt32(12576)
             If matched Then
-                ProtectedHolder125.SetAllowClose(sectionItem1, EmbeddedData.ReadInt32(12580) <> 0)
+                ProtectedHolder125.SetVisible(sectionItem1, EmbeddedData.ReadInt32(12580) <> 0)
             Else
                 matched = SharedHolder048.Compare(selection, StringTable.GetString(56891), EmbeddedData.ReadInt32(12584) <> 0) = EmbeddedData.ReadInt32(12588)
                 If matched Then
-                    ProtectedHolder125.SetAllowClose(sectionItem2, EmbeddedData.ReadInt32(12592) <> 0)
+                    ProtectedHolder125.SetVisible(sectionItem2, EmbeddedData.ReadInt32(12592) <> 0)
                 Else
                     matched = SharedHolder048.Compare(selection, StringTable.GetString(56953), EmbeddedData.ReadInt32(12596) <> 0) = EmbeddedData.ReadInt32(12600)
                     If matched Then
-                        ProtectedHolder125.SetAllowClose(sectionItem4, EmbeddedData.ReadInt32(12604) <> 0)
+                        ProtectedHolder125.SetVisible(sectionItem4, EmbeddedData.ReadInt32(12604) <> 0)
                         table = AppStartup.QueryTable(NickelHolder.Concat(StringTable.GetString(58670), InstanceHolder02.ToText(_recordId)), CType(EmbeddedData.ReadInt32(12608), AccessFlags.Mode), "", EmbeddedData.ReadInt32(12612))
                         InstanceHolder013.Bind(dataGrid, table)
-                        ProtectedHolder125.SetAllowClose(sectionItem6, EmbeddedData.ReadInt32(12616) <> 0)
+                        ProtectedHolder125.SetVisible(sectionItem6, EmbeddedData.ReadInt32(12616) <> 0)
                     Else
                         matched = SharedHolder048.Compare(selection, StringTable.GetString(56921), EmbeddedData.ReadInt32(12620) <> 0) = EmbeddedData.ReadInt32(12624)
                         If matched Then
-                            ProtectedHolder125.SetAllowClose(sectionItem3, EmbeddedData.ReadInt32(12628) <> 0)
+                            ProtectedHolder125.SetVisible(sectionItem3, EmbeddedData.ReadInt32(12628) <> 0)
                         Else
                             matched = SharedHolder048.Compare(selection, StringTable.GetString(56985), EmbeddedData.ReadInt32(12632) <> 0) = EmbeddedData.ReadInt32(12636)
                             If matched Then
-                                ProtectedHolder125.SetAllowClose(sectionItem5, EmbeddedData.ReadInt32(12640) <> 0)
+                                ProtectedHolder125.SetVisible(sectionItem5, EmbeddedData.ReadInt32(12640) <> 0)
                             End If
                         End If
                     End If
@@ -62,7 +62,7 @@ Partial Public NotInheritable Class ControlSamplesForm
             hitInfo = SharedHolder31.Calculate(view, SlotHolder052.Read(e))
             If HitInfoTest.Test(hitInfo) Then
                 SlotHolder031.Apply(view, SharedInstanceHolder094.Read(hitInfo))
-                InstanceHolder372.Show(gridPopupMenu, BorderPens.GetOwner(view), SlotHolder052.Read(e))
+                InstanceHolder372.Show(gridPopupMenu, BorderPens.GetGridControl(view), SlotHolder052.Read(e))
             End If
         Catch ex As Exception
             ExceptionReporter.ReportException4(ex, Me, sender, e, hitInfo, view)

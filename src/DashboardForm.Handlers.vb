@@ -25,8 +25,8 @@ Partial Public NotInheritable Class DashboardForm
 
             Dim Kayit_ID As Integer = InstanceHolder70.Convert2(ProtectedInstanceHolder026.GetCellValue(gvListe, StringTable.GetString(20649)))
             Dim fDetay As New MainForm4(Kayit_ID)
-            ZoomLevels.Launch(fDetay, TypeHolder53.GetOwner(Me))
-            SharedHolder107.Activate(fDetay)
+            ZoomLevels.SetMdiParent(fDetay, TypeHolder53.GetMdiParent(Me))
+            SharedHolder107.Show(fDetay)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try

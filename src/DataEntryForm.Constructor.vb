@@ -24,18 +24,18 @@ Partial Public NotInheritable Class DataEntryForm
         ' The record id picks one of two setups: the first uses fixed stored settings, the second
         ' asks ExportContext for each permission.
         If _currentRecordId < EmbeddedData.ReadInt32(86024) Then
-            ProtectedHolder125.SetAllowClose(barItem1, EmbeddedData.ReadInt32(86028) <> 0)
-            ProtectedHolder125.SetAllowClose(barItem2, EmbeddedData.ReadInt32(86032) <> 0)
-            ProtectedHolder125.SetAllowClose(barItem3, EmbeddedData.ReadInt32(86036) <> 0)
+            ProtectedHolder125.SetVisible(barItem1, EmbeddedData.ReadInt32(86028) <> 0)
+            ProtectedHolder125.SetVisible(barItem2, EmbeddedData.ReadInt32(86032) <> 0)
+            ProtectedHolder125.SetVisible(barItem3, EmbeddedData.ReadInt32(86036) <> 0)
 
             SharedHolder057.Apply(dockPanel1, CType(EmbeddedData.ReadInt32(86040), DevExpress.XtraBars.Docking.DockVisibility))
             SharedHolder057.Apply(dockPanel2, CType(EmbeddedData.ReadInt32(86044), DevExpress.XtraBars.Docking.DockVisibility))
             SharedHolder057.Apply(dockPanel3, CType(EmbeddedData.ReadInt32(86048), DevExpress.XtraBars.Docking.DockVisibility))
 
-            ProtectedHolder125.SetAllowClose(barItem4, ExportContext.IsAllowed(CType(EmbeddedData.ReadInt32(86052), ExportContext.ButtonKind), CType(EmbeddedData.ReadInt32(86056), ExportContext.IconKind)))
+            ProtectedHolder125.SetVisible(barItem4, ExportContext.IsAllowed(CType(EmbeddedData.ReadInt32(86052), ExportContext.ButtonKind), CType(EmbeddedData.ReadInt32(86056), ExportContext.IconKind)))
         Else
-            ProtectedHolder125.SetAllowClose(barItem4, ExportContext.IsAllowed(CType(EmbeddedData.ReadInt32(86060), ExportContext.ButtonKind), CType(EmbeddedData.ReadInt32(86064), ExportContext.IconKind)))
-            ProtectedHolder125.SetAllowClose(barItem2, ExportContext.IsAllowed(CType(EmbeddedData.ReadInt32(86068), ExportContext.ButtonKind), CType(EmbeddedData.ReadInt32(86072), ExportContext.IconKind)))
+            ProtectedHolder125.SetVisible(barItem4, ExportContext.IsAllowed(CType(EmbeddedData.ReadInt32(86060), ExportContext.ButtonKind), CType(EmbeddedData.ReadInt32(86064), ExportContext.IconKind)))
+            ProtectedHolder125.SetVisible(barItem2, ExportContext.IsAllowed(CType(EmbeddedData.ReadInt32(86068), ExportContext.ButtonKind), CType(EmbeddedData.ReadInt32(86072), ExportContext.IconKind)))
             ' The permission is turned into 1 or 0 and compared with a stored value, so either
             ' outcome can mean enabled.
             PhotoHolder034.Apply(SlotHolder054.Apply(detailControl), If(ExportContext.IsAllowed(CType(EmbeddedData.ReadInt32(86076), ExportContext.ButtonKind), CType(EmbeddedData.ReadInt32(86080), ExportContext.IconKind)), 1, 0) = EmbeddedData.ReadInt32(86084))

@@ -13,7 +13,7 @@ Partial Public NotInheritable Class DataEntryForm
                 picker = New PhotoPickerForm(photo, EmbeddedData.ReadInt32(85440) <> 0)
                 ' Close permission must be set before the dialog is shown, because the picker is
                 ' modal once Falcon runs.
-                ProtectedHolder125.SetAllowClose(picker.PhotoControl, EmbeddedData.ReadInt32(85444) <> 0)
+                ProtectedHolder125.SetVisible(picker.PhotoControl, EmbeddedData.ReadInt32(85444) <> 0)
                 Dim result As System.Windows.Forms.DialogResult = Falcon.Invoke(picker)
                 If CInt(SharedHolder104.Invoke(picker)) = EmbeddedData.ReadInt32(85448) Then
                     Dim args As Object()
@@ -38,14 +38,14 @@ Partial Public NotInheritable Class DataEntryForm
                         ' preview shows the cleaned result.
                         SharedHolder064.Invoke(photo, InstanceHolder162.Run(SlotHolder063.Invoke(photo), StringTable.GetString(374794)))
                         SharedHolder36.Invoke(Me.PreviewPhotoEdit, photo)
-                        ProtectedHolder125.SetAllowClose(Me.PreviewPhotoEdit, EmbeddedData.ReadInt32(85472) <> 0)
+                        ProtectedHolder125.SetVisible(Me.PreviewPhotoEdit, EmbeddedData.ReadInt32(85472) <> 0)
                     End If
                 End If
             Catch innerEx As System.Exception
                 ' This Catch logs the error, keeps it and resets the shared holder without
                 ' rethrowing. The outer Catch therefore only sees errors raised while logging or
                 ' resetting.
-                InstanceHolder252.LogError(innerEx)
+                InstanceHolder252.SetError(innerEx)
                 lastError = innerEx
                 SharedInstanceHolder121.Reset()
             Finally

@@ -46,9 +46,9 @@ Partial Public NotInheritable Class DataEntryForm
                     SharedHolder059.Invoke(DuneHolder.Invoke(PhotoSlider), photo)
                 End If
                 If PhotoHolder104.Invoke(DuneHolder.Invoke(PhotoSlider)) = EmbeddedData.ReadInt32(85316) Then
-                    ProtectedHolder125.SetAllowClose(PhotoInfoControl, EmbeddedData.ReadInt32(85320) <> 0)
+                    ProtectedHolder125.SetVisible(PhotoInfoControl, EmbeddedData.ReadInt32(85320) <> 0)
                     SharedHolder36.Invoke(PhotoPicture, PictureHolder97.Picture)
-                    ProtectedHolder125.SetAllowClose(PhotoPicture, EmbeddedData.ReadInt32(85324) <> 0)
+                    ProtectedHolder125.SetVisible(PhotoPicture, EmbeddedData.ReadInt32(85324) <> 0)
                 End If
                 MessageBoxHelper.ShowMessage(ResourceStrings2.GetString2(376738), CType(EmbeddedData.ReadInt32(85328), MsgBoxStyle), SessionSettings.Value)
                 SharedHolder075.Invoke(PhotoSlider)

@@ -111,7 +111,7 @@ Partial Public NotInheritable Class DataEntryForm2
     Private Sub LoadDataTable()
         Dim dataTable As DataTable = Nothing
         Try
-            dataTable = AppStartup.QueryTable(TextFormatter.Format(StringTable.GetString2(362785), InstanceHolder02.ToText(_recordId), StringTable.GetString2(363107)), CType(EmbeddedData.ReadInt32(76256), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(76260))
+            dataTable = AppStartup.QueryTable(TextFormatter.Concat(StringTable.GetString2(362785), InstanceHolder02.ToText(_recordId), StringTable.GetString2(363107)), CType(EmbeddedData.ReadInt32(76256), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(76260))
             InstanceHolder013.Bind(MainGrid, dataTable)
         Catch ex As Exception
             ExceptionReporter.HandleFormError(ex, Me, dataTable)
@@ -129,11 +129,11 @@ Partial Public NotInheritable Class DataEntryForm2
 
             Select Case LightHost.GetIndex(ModeSelector)
                 Case 0
-                    ProtectedHolder125.SetAllowClose(FirstEditor, EmbeddedData.ReadInt32(76264) <> 0)
-                    ProtectedHolder125.SetAllowClose(SecondEditor, EmbeddedData.ReadInt32(76268) <> 0)
+                    ProtectedHolder125.SetVisible(FirstEditor, EmbeddedData.ReadInt32(76264) <> 0)
+                    ProtectedHolder125.SetVisible(SecondEditor, EmbeddedData.ReadInt32(76268) <> 0)
                 Case 1
-                    ProtectedHolder125.SetAllowClose(FirstEditor, EmbeddedData.ReadInt32(76272) <> 0)
-                    ProtectedHolder125.SetAllowClose(SecondEditor, EmbeddedData.ReadInt32(76276) <> 0)
+                    ProtectedHolder125.SetVisible(FirstEditor, EmbeddedData.ReadInt32(76272) <> 0)
+                    ProtectedHolder125.SetVisible(SecondEditor, EmbeddedData.ReadInt32(76276) <> 0)
                     SlotHolder072.SetValue(SecondEditor, BrambleHolder.GetValue(FirstEditor))
             End Select
 

@@ -39,13 +39,13 @@ Partial Public NotInheritable Class DataEntryForm3
             table = AppStartup.QueryTable(query, CType(EmbeddedData.ReadInt32(10192), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(10196))
             InstanceHolder332.SetText(StatusLabel, CommandKind.Describe(setting))
             InstanceHolder332.SetText(SummaryLabel, DefaultHolder55.ToText(InstanceHolder162.Combine(NickelHolder.Concat(PhotoHolder080.Format(SingletonHolder32.GetField(ColumnAccessor.GetRow(SharedInstanceHolder062.GetRows(table), EmbeddedData.ReadInt32(10200)), ResourceStrings2.GetString2(50065))), ResourceStrings2.GetString2(50088)), SingletonHolder32.GetField(ColumnAccessor.GetRow(SharedInstanceHolder062.GetRows(table), EmbeddedData.ReadInt32(10204)), ResourceStrings2.GetString2(50125)))))
-            GasketHolder.SetValue(FirstDateEdit, SharedHolder812.ToDate(SingletonHolder32.GetField(ColumnAccessor.GetRow(SharedInstanceHolder062.GetRows(table), EmbeddedData.ReadInt32(10208)), ResourceStrings2.GetString2(34833))))
-            GasketHolder.SetValue(SecondDateEdit, SharedHolder812.ToDate(SingletonHolder32.GetField(ColumnAccessor.GetRow(SharedInstanceHolder062.GetRows(table), EmbeddedData.ReadInt32(10212)), ResourceStrings2.GetString2(34858))))
+            GasketHolder.SetValue(FirstDateEdit, SharedHolder812.ToNumber(SingletonHolder32.GetField(ColumnAccessor.GetRow(SharedInstanceHolder062.GetRows(table), EmbeddedData.ReadInt32(10208)), ResourceStrings2.GetString2(34833))))
+            GasketHolder.SetValue(SecondDateEdit, SharedHolder812.ToNumber(SingletonHolder32.GetField(ColumnAccessor.GetRow(SharedInstanceHolder062.GetRows(table), EmbeddedData.ReadInt32(10212)), ResourceStrings2.GetString2(34858))))
             query = ResourceStrings2.GetString2(50142)
             table = AppStartup.QueryTable(query, CType(EmbeddedData.ReadInt32(10216), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(10220))
             InstanceHolder013.SetDataSource(ReportGrid, table)
-            ProtectedHolder125.SetAllowClose(ReportGrid, EmbeddedData.ReadInt32(10224) <> 0)
-            ProtectedHolder37.SetEnabled(MainGridView, EmbeddedData.ReadInt32(10228) <> 0)
+            ProtectedHolder125.SetVisible(ReportGrid, EmbeddedData.ReadInt32(10224) <> 0)
+            ProtectedHolder37.SetMultiselect(MainGridView, EmbeddedData.ReadInt32(10228) <> 0)
         Catch ex As Exception
             ErrorReporter.HandleItemClickError(ex, Me, setting, table, query)
             Throw
@@ -55,14 +55,14 @@ Partial Public NotInheritable Class DataEntryForm3
     Private Sub OnConfirmRunClick(sender As Object, e As EventArgs)
         Dim succeeded As Boolean = False
         Try
-            Indigo.Initialize(PathResolver.Resolve(GetType(WaitForm1).TypeHandle), EmbeddedData.ReadInt32(10232) <> 0, EmbeddedData.ReadInt32(10236) <> 0)
-            InstanceHolder912.SetTitle(Sorrel.Instance(), ResourceStrings2.GetString2(51502))
+            Indigo.ShowForm(PathResolver.Resolve(GetType(WaitForm1).TypeHandle), EmbeddedData.ReadInt32(10232) <> 0, EmbeddedData.ReadInt32(10236) <> 0)
+            InstanceHolder912.SetDescription(Sorrel.Instance(), ResourceStrings2.GetString2(51502))
             ProtectedInstanceHolder050.SetMessage(Sorrel.Instance(), ResourceStrings2.GetString2(51537))
-            If If(DataAccess2.RunImport(CType(EmbeddedData.ReadInt32(10240), CommandKind.ImportMode), TextFormatter.Format(ResourceStrings2.GetString2(51578), ExportContext.AuthCredentials.UserName, ResourceStrings2.GetString2(43269)), "", EmbeddedData.ReadInt32(10244) <> 0, EmbeddedData.ReadInt32(10248), NickelHolder.Concat(ExportContext.AuthCredentials.UserName, ResourceStrings2.GetString2(51617)), SessionSettings.Value), 1, 0) = EmbeddedData.ReadInt32(10252) Then
+            If If(DataAccess2.RunImport(CType(EmbeddedData.ReadInt32(10240), CommandKind.ImportMode), TextFormatter.Concat(ResourceStrings2.GetString2(51578), ExportContext.AuthCredentials.UserName, ResourceStrings2.GetString2(43269)), "", EmbeddedData.ReadInt32(10244) <> 0, EmbeddedData.ReadInt32(10248), NickelHolder.Concat(ExportContext.AuthCredentials.UserName, ResourceStrings2.GetString2(51617)), SessionSettings.Value), 1, 0) = EmbeddedData.ReadInt32(10252) Then
                 MessageBoxHelper.ShowMessage(ResourceStrings2.GetString2(51672), CType(EmbeddedData.ReadInt32(10256), MsgBoxStyle), SessionSettings.Value)
                 succeeded = EmbeddedData.ReadInt32(10260) <> 0
             End If
-            SharedHolder5.SetBusy(EmbeddedData.ReadInt32(10264) <> 0)
+            SharedHolder5.CloseWaitForm(EmbeddedData.ReadInt32(10264) <> 0)
             If succeeded Then
                 MessageBoxHelper.ShowMessage(ResourceStrings2.GetString2(51735), CType(EmbeddedData.ReadInt32(10268), MsgBoxStyle), SessionSettings.Value)
                 LoadReportData()
@@ -117,10 +117,10 @@ Partial Public NotInheritable Class DataEntryForm3
         Dim table As DataTable = Nothing
         Dim rowIndex As Integer = 0
         Try
-            FeldsparHolder.SetFilter(MainGridView, "")
-            SharedHolder67.SetCaption(MainGridView, ResourceStrings2.GetString2(52602))
-            If CInt(ProtectedHolder65.GetState(MainGridView)) = EmbeddedData.ReadInt32(10300) Then
-                table = AppStartup.QueryTable(TextFormatter.Format(ResourceStrings2.GetString2(52635), MaskHost.GetText(MainGridView), ResourceStrings2.GetString2(52718)), CType(EmbeddedData.ReadInt32(10304), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(10308))
+            FeldsparHolder.SetFileName(MainGridView, "")
+            SharedHolder67.SetFilter(MainGridView, ResourceStrings2.GetString2(52602))
+            If CInt(ProtectedHolder65.ShowDialog(MainGridView)) = EmbeddedData.ReadInt32(10300) Then
+                table = AppStartup.QueryTable(TextFormatter.Concat(ResourceStrings2.GetString2(52635), MaskHost.GetText(MainGridView), ResourceStrings2.GetString2(52718)), CType(EmbeddedData.ReadInt32(10304), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(10308))
                 column = InstanceHolder0232.NewColumn()
                 TypeHolder58.SetColumnName(column, ResourceStrings2.GetString2(32639))
                 TypeHolder127.SetDataType(column, SharedHolder1042.ResolveType(ResourceStrings2.GetString2(52755)))
@@ -148,7 +148,7 @@ Partial Public NotInheritable Class DataEntryForm3
 
     Private Sub OnCheckAccessClick(sender As Object, e As EventArgs)
         Try
-            If AccessChecker.HasAccess(SlotHolder022.GetConnection(), ResourceStrings2.GetString2(53031), ResourceStrings2.GetString2(53046), InstanceHolder0432.GetUserId()) Then MessageBoxHelper.ShowMessage(ResourceStrings2.GetString2(53085), CType(EmbeddedData.ReadInt32(10328), MsgBoxStyle), SessionSettings.Value)
+            If AccessChecker.HasAccess(SlotHolder022.GetActiveForm(), ResourceStrings2.GetString2(53031), ResourceStrings2.GetString2(53046), InstanceHolder0432.GetAppFolder()) Then MessageBoxHelper.ShowMessage(ResourceStrings2.GetString2(53085), CType(EmbeddedData.ReadInt32(10328), MsgBoxStyle), SessionSettings.Value)
         Catch ex As Exception
             ErrorReporter.LogClosingException(ex, Me, sender, e)
             Throw

@@ -133,7 +133,7 @@ Partial Public NotInheritable Class DataEntryForm3
 
             ' This runs last, so it is applied only when every earlier step completed without
             ' an exception.
-            ProtectedHolder125.SetAllowClose(Me.CloseOptions, CommandKind.AllowClose())
+            ProtectedHolder125.SetVisible(Me.CloseOptions, CommandKind.AllowClose())
         Catch ex As Exception
             MessageBoxHelper.ShowMessage(ex.Message, MsgBoxStyle.Critical, SessionSettings.Value)
         End Try

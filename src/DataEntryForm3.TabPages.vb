@@ -82,7 +82,7 @@ Partial Public NotInheritable Class DataEntryForm3
             ElseIf SharedHolder048.Map(pageName, SharedInstanceHolder040.Invoke(ReportTabPage), EmbeddedData.ReadInt32(8684) <> 0) = EmbeddedData.ReadInt32(8688) Then
                 LoadReportData()
                 If DataAccess2.HasAccess(ExportContext.AuthCredentials.ReportAccess) Or CommandKind.IsAdministrator() Then
-                    ProtectedHolder125.SetAllowClose(ReportPanel, EmbeddedData.ReadInt32(8692) <> 0)
+                    ProtectedHolder125.SetVisible(ReportPanel, EmbeddedData.ReadInt32(8692) <> 0)
                 End If
             End If
         Catch ex As Exception

@@ -28,7 +28,7 @@ Partial Public NotInheritable Class DataEntryForm4
         Catch ex As Exception
             ' Errors are logged here and not rethrown, so a failure only means the menu does not
             ' appear.
-            InstanceHolder252.LogError(ex)
+            InstanceHolder252.SetError(ex)
             SharedInstanceHolder121.Reset()
         End Try
     End Sub
@@ -40,10 +40,10 @@ Partial Public NotInheritable Class DataEntryForm4
             ' record.
             rowId = InstanceHolder70.Convert2(ProtectedInstanceHolder026.GetCellValue(Me.MainGridView, ResourceStrings2.GetString2(16747)))
             Dim editForm As New GridEditForm(rowId)
-            ZoomLevels.Launch(editForm, TypeHolder53.GetParent(Me))
-            SharedHolder107.Activate(editForm)
+            ZoomLevels.SetMdiParent(editForm, TypeHolder53.GetMdiParent(Me))
+            SharedHolder107.Show(editForm)
         Catch ex As Exception
-            InstanceHolder252.LogError(ex)
+            InstanceHolder252.SetError(ex)
             SharedInstanceHolder121.Reset()
         End Try
     End Sub

@@ -67,13 +67,13 @@ Partial Public NotInheritable Class DataEntryForm4
         Dim hata As Exception
         Try
             Try
-                If If(SharedHolder048.Compare(SlotHolder025.GetName(SharedInstanceHolder082.GetColumn(e)), StringTable.GetString(79447), EmbeddedData.ReadInt32(94232) <> 0) = EmbeddedData.ReadInt32(94236), 1, 0) = EmbeddedData.ReadInt32(94240) Then
+                If If(SharedHolder048.Compare(SlotHolder025.GetFieldName(SharedInstanceHolder082.GetColumn(e)), StringTable.GetString(79447), EmbeddedData.ReadInt32(94232) <> 0) = EmbeddedData.ReadInt32(94236), 1, 0) = EmbeddedData.ReadInt32(94240) Then
                     Exit Sub
                 End If
 
                 gelenSatir = InstanceHolder70.Convert2(ProtectedInstanceHolder026.GetRowValue(Me.MainGridView, StringTable.GetString(16747)))
 
-                donenSatir = AppStartup.ExecuteCommand(DefaultHolder55.Wrap(InstanceHolder162.Concat(InstanceHolder162.Concat(InstanceHolder162.Concat(StringTable.GetString(392759), SharedHolder051.Map(PopoverHost.Convert(SlotHolder021.GetValue(e), EmbeddedData.ReadInt32(94244) <> 0, EmbeddedData.ReadInt32(94248) <> 0), EmbeddedData.ReadInt32(94252), EmbeddedData.ReadInt32(94256))), StringTable.GetString(122180)), gelenSatir)), CType(EmbeddedData.ReadInt32(94260), AccessFlags.DbConnection), "", EmbeddedData.ReadInt32(94264), "", Nothing, "", DefaultOptions.Value)
+                donenSatir = AppStartup.ExecuteCommand(DefaultHolder55.Wrap(InstanceHolder162.Concat(InstanceHolder162.Concat(InstanceHolder162.Concat(StringTable.GetString(392759), SharedHolder051.Map(PopoverHost.ObjectEquals(SlotHolder021.GetValue(e), EmbeddedData.ReadInt32(94244) <> 0, EmbeddedData.ReadInt32(94248) <> 0), EmbeddedData.ReadInt32(94252), EmbeddedData.ReadInt32(94256))), StringTable.GetString(122180)), gelenSatir)), CType(EmbeddedData.ReadInt32(94260), AccessFlags.DbConnection), "", EmbeddedData.ReadInt32(94264), "", Nothing, "", DefaultOptions.Value)
 
                 If donenSatir < EmbeddedData.ReadInt32(94268) Then MessageBoxHelper.ShowMessage(StringTable.GetString(40251), CType(EmbeddedData.ReadInt32(94272), MsgBoxStyle), SessionSettings.Value)
 
@@ -122,10 +122,10 @@ Partial Public NotInheritable Class DataEntryForm4
 
                 Dim tagString As String
 
-                If SharedHolder048.Compare(SlotHolder025.GetName(PhotoHolder102.GetColumn(Me.DocumentGridView)), StringTable.GetString(85717), EmbeddedData.ReadInt32(94292) <> 0) = EmbeddedData.ReadInt32(94296) Then
+                If SharedHolder048.Compare(SlotHolder025.GetFieldName(PhotoHolder102.GetColumn(Me.DocumentGridView)), StringTable.GetString(85717), EmbeddedData.ReadInt32(94292) <> 0) = EmbeddedData.ReadInt32(94296) Then
                     resim = ImageCaster.Cast(AccessFlags.ToImage(ByteArrayCaster.Cast(ProtectedInstanceHolder026.GetRowValue(Me.DocumentGridView, StringTable.GetString(85717)))))
                     frmPhoto = New PhotoPickerForm(resim, EmbeddedData.ReadInt32(94300) <> 0)
-                    ProtectedHolder125.SetAllowClose(frmPhoto.PreviewControl, EmbeddedData.ReadInt32(94304) <> 0)
+                    ProtectedHolder125.SetVisible(frmPhoto.PreviewControl, EmbeddedData.ReadInt32(94304) <> 0)
                     Falcon.ShowForm(frmPhoto)
                 Else
                     tagString = Sorgusu
@@ -225,7 +225,7 @@ Partial Public NotInheritable Class DataEntryForm4
             gelenRapor = InstanceHolder70.Convert2(ProtectedInstanceHolder026.GetRowValue(Me.MainGridView, StringTable.GetString(16747)))
 
             entryForm = New DataEntryForm(EmbeddedData.ReadInt32(94440), gelenRapor)
-            DialogService.ShowChild(entryForm, Me)
+            DialogService.ShowDialog(entryForm, Me)
         Catch ex As Exception
             ExceptionReporter.ReportFailure(ex, Me, sender, e, entryForm, gelenRapor)
             Throw

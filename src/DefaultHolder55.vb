@@ -35,9 +35,6 @@ Friend NotInheritable Class DefaultHolder55
     Public Shared Function Wrap(value As Object) As String
         Return CStr(value)
     End Function
-    Public Shared Function Trim(value As Object) As String
-        Return CStr(value)
-    End Function
     Public Shared Function ToSafeString(value As Object) As String
         Return CStr(value)
     End Function

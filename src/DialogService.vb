@@ -5,7 +5,4 @@ Friend NotInheritable Class DialogService
     Public Shared Function Invoke(form As Form, owner As IWin32Window) As DialogResult
         Return form.ShowDialog(owner)
     End Function
-    Public Shared Function ShowChild(form As Form, owner As IWin32Window) As DialogResult
-        Return form.ShowDialog(owner)
-    End Function
 End Class

@@ -32,7 +32,7 @@ Partial Public NotInheritable Class DownloadForm
             ' URL from _remoteVersion, with a suffix chosen by PlatformCheck.
             If LightHost.GetIndex(VersionSelector) = EmbeddedData.ReadInt32(18492) Then
                 downloadUri = SlotHolder034.CreateUri(_sourceUrl)
-            ElseIf PlatformCheck.IsMatch() Then
+            ElseIf PlatformCheck.Is64BitOperatingSystem() Then
                 _downloadPath = TextFormatter.Combine(StringTable.GetString(97399), _remoteVersion, StringTable.GetString(97506))
                 downloadUri = SlotHolder034.CreateUri(_downloadPath)
             Else

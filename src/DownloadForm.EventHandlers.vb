@@ -140,7 +140,7 @@ Partial Public NotInheritable Class DownloadForm
     ''' Every allow-close change in this form goes through this one helper.
     ''' </summary>
     Private Shared Sub SlotHolderSetAllowClose(ByVal target As Object, ByVal value As Boolean)
-        ProtectedHolder125.SetAllowClose(target, value)
+        ProtectedHolder125.SetVisible(target, value)
     End Sub
 
 End Class

@@ -8,11 +8,11 @@ Partial Public NotInheritable Class DownloadForm
         Try
 
             Dim table As DataTable
-            Dim condition As Boolean = PhotoHolder046.IsChecked()
+            Dim condition As Boolean = PhotoHolder046.IsDebuggerAttached()
             If condition Then
                 table = AppStartup.QueryTable(StringTable.GetString(99166),
                                               CType(EmbeddedData.ReadInt32(18648), AccessFlags.DbConnection),
-                                              TypeHolder78.Combine(TypeHolder78.Combine(TypeHolder78.Combine(DocumentFormatEnum.FilterText, StringTable.GetString(99199), StringTable.GetString(99216)), StringTable.GetString(99221), StringTable.GetString(99260)), StringTable.GetString(96393),
+                                              TypeHolder78.Replace(TypeHolder78.Replace(TypeHolder78.Replace(DocumentFormatEnum.FilterText, StringTable.GetString(99199), StringTable.GetString(99216)), StringTable.GetString(99221), StringTable.GetString(99260)), StringTable.GetString(96393),
                                                                    DefaultHolder55.ToText(InstanceHolder162.Append(InstanceHolder162.Append(ReaderHost.ReadText(cboField),
                                                                                                                                             SharedHolder051.Map(If(SharedHolder048.Compare(ReaderHost.ReadText(txtSearch), "", EmbeddedData.ReadInt32(18652) <> 0) = EmbeddedData.ReadInt32(18656), 1, 0) = EmbeddedData.ReadInt32(18660), StringTable.GetString(96400), "")),
                                                                                                                    ReaderHost.ReadText(txtSearch)))),
@@ -20,39 +20,39 @@ Partial Public NotInheritable Class DownloadForm
             Else
                 table = AppStartup.QueryTable(StringTable.GetString(99166),
                                               CType(EmbeddedData.ReadInt32(18668), AccessFlags.DbConnection),
-                                              TypeHolder78.Combine(TypeHolder78.Combine(TypeHolder78.Combine(DocumentFormatEnum.FilterText, StringTable.GetString(99199), StringTable.GetString(99216)), StringTable.GetString(99221), StringTable.GetString(99260)), StringTable.GetString(96393),
+                                              TypeHolder78.Replace(TypeHolder78.Replace(TypeHolder78.Replace(DocumentFormatEnum.FilterText, StringTable.GetString(99199), StringTable.GetString(99216)), StringTable.GetString(99221), StringTable.GetString(99260)), StringTable.GetString(96393),
                                                                    DefaultHolder55.ToText(InstanceHolder162.Append(InstanceHolder162.Append(StringTable.GetString(48356),
                                                                                                                                             SharedHolder051.Map(If(SharedHolder048.Compare(ReaderHost.ReadText(txtSearch), "", EmbeddedData.ReadInt32(18672) <> 0) = EmbeddedData.ReadInt32(18676), 1, 0) = EmbeddedData.ReadInt32(18680), StringTable.GetString(96400), "")),
                                                                                                                    ReaderHost.ReadText(txtSearch)))),
                                               EmbeddedData.ReadInt32(18684))
             End If
 
-            condition = If(QuartzHolder.HasRows(table), 1, 0) = EmbeddedData.ReadInt32(18688)
+            condition = If(QuartzHolder.IsMissing(table), 1, 0) = EmbeddedData.ReadInt32(18688)
             If condition Then
                 Try
-                    Dim innerCondition As Boolean = PhotoHolder046.IsChecked()
+                    Dim innerCondition As Boolean = PhotoHolder046.IsDebuggerAttached()
                     If innerCondition Then
                         ChoiceSet.TryApplyChange(StringTable.GetString(99199), StringTable.GetString(99221), StringTable.GetString(99297),
-                                                 TypeHolder78.Combine(TypeHolder78.Combine(TypeHolder78.Combine(DocumentFormatEnum.FilterText, StringTable.GetString(99199), StringTable.GetString(99216)), StringTable.GetString(99221), StringTable.GetString(99260)), StringTable.GetString(96393),
+                                                 TypeHolder78.Replace(TypeHolder78.Replace(TypeHolder78.Replace(DocumentFormatEnum.FilterText, StringTable.GetString(99199), StringTable.GetString(99216)), StringTable.GetString(99221), StringTable.GetString(99260)), StringTable.GetString(96393),
                                                                       DefaultHolder55.ToText(InstanceHolder162.Append(InstanceHolder162.Append(ReaderHost.ReadText(cboField),
                                                                                                                                                SharedHolder051.Map(If(SharedHolder048.Compare(ReaderHost.ReadText(txtSearch), "", EmbeddedData.ReadInt32(18692) <> 0) = EmbeddedData.ReadInt32(18696), 1, 0) = EmbeddedData.ReadInt32(18700), StringTable.GetString(96400), "")),
                                                                                                                       ReaderHost.ReadText(txtSearch)))))
                     Else
                         Dim changed As Boolean = ChoiceSet.TryApplyChange(StringTable.GetString(99199), StringTable.GetString(99221), StringTable.GetString(99297),
-                                                                          TypeHolder78.Combine(TypeHolder78.Combine(TypeHolder78.Combine(DocumentFormatEnum.FilterText, StringTable.GetString(99199), StringTable.GetString(99216)), StringTable.GetString(99221), StringTable.GetString(99260)), StringTable.GetString(96393),
+                                                                          TypeHolder78.Replace(TypeHolder78.Replace(TypeHolder78.Replace(DocumentFormatEnum.FilterText, StringTable.GetString(99199), StringTable.GetString(99216)), StringTable.GetString(99221), StringTable.GetString(99260)), StringTable.GetString(96393),
                                                                                                DefaultHolder55.ToText(InstanceHolder162.Append(InstanceHolder162.Append(StringTable.GetString(48356),
                                                                                                                                                                         SharedHolder051.Map(If(SharedHolder048.Compare(ReaderHost.ReadText(txtSearch), "", EmbeddedData.ReadInt32(18704) <> 0) = EmbeddedData.ReadInt32(18708), 1, 0) = EmbeddedData.ReadInt32(18712), StringTable.GetString(96400), "")),
                                                                                                                                                ReaderHost.ReadText(txtSearch)))))
                     End If
 
-                    innerCondition = PhotoHolder046.IsChecked()
+                    innerCondition = PhotoHolder046.IsDebuggerAttached()
                     If innerCondition Then
-                        DocumentFormatEnum.FilterText = TypeHolder78.Combine(DocumentFormatEnum.FilterText, StringTable.GetString(96393),
+                        DocumentFormatEnum.FilterText = TypeHolder78.Replace(DocumentFormatEnum.FilterText, StringTable.GetString(96393),
                                                                              DefaultHolder55.ToText(InstanceHolder162.Append(InstanceHolder162.Append(ReaderHost.ReadText(cboField),
                                                                                                                                                       SharedHolder051.Map(If(SharedHolder048.Compare(ReaderHost.ReadText(txtSearch), "", EmbeddedData.ReadInt32(18716) <> 0) = EmbeddedData.ReadInt32(18720), 1, 0) = EmbeddedData.ReadInt32(18724), StringTable.GetString(96400), "")),
                                                                                                                              ReaderHost.ReadText(txtSearch))))
                     Else
-                        DocumentFormatEnum.FilterText = TypeHolder78.Combine(DocumentFormatEnum.FilterText, StringTable.GetString(96393),
+                        DocumentFormatEnum.FilterText = TypeHolder78.Replace(DocumentFormatEnum.FilterText, StringTable.GetString(96393),
                                                                              DefaultHolder55.ToText(InstanceHolder162.Append(InstanceHolder162.Append(StringTable.GetString(48356),
                                                                                                                                                       SharedHolder051.Map(If(SharedHolder048.Compare(ReaderHost.ReadText(txtSearch), "", EmbeddedData.ReadInt32(18728) <> 0) = EmbeddedData.ReadInt32(18732), 1, 0) = EmbeddedData.ReadInt32(18736), StringTable.GetString(96400), "")),
                                                                                                                              ReaderHost.ReadText(txtSearch))))
@@ -84,7 +84,7 @@ Partial Public NotInheritable Class DownloadForm
                 End Try
             End If
 
-            Dim answer As MsgBoxResult = MessageBoxHelper.ShowMessage(TextFormatter.Format(StringTable.GetString(99314), ReaderHost.ReadText(txtSearch), StringTable.GetString(96678)),
+            Dim answer As MsgBoxResult = MessageBoxHelper.ShowMessage(TextFormatter.Concat(StringTable.GetString(99314), ReaderHost.ReadText(txtSearch), StringTable.GetString(96678)),
                                                                       CType(EmbeddedData.ReadInt32(18776), MsgBoxStyle),
                                                                       SessionSettings.Value)
             Return EmbeddedData.ReadInt32(18780) <> 0

@@ -180,7 +180,7 @@ Partial Public NotInheritable Class GridEditForm
             If SharedHolder048.Invoke(SlotHolder025.Invoke(PhotoHolder102.Invoke(GridView9)), StringTable.GetString(85717), EmbeddedData.ReadInt32(113292) <> 0) = EmbeddedData.ReadInt32(113296) Then
                 img = ImageCaster.Cast(AccessFlags.BytesToImage(ByteArrayCaster.Cast(ProtectedInstanceHolder026.Invoke(GridView9, StringTable.GetString(85717)))))
                 picker = New PhotoPickerForm(img, EmbeddedData.ReadInt32(113300) <> 0)
-                ProtectedHolder125.SetAllowClose(picker.ImageViewer, EmbeddedData.ReadInt32(113304) <> 0)
+                ProtectedHolder125.SetVisible(picker.ImageViewer, EmbeddedData.ReadInt32(113304) <> 0)
                 Falcon.Invoke(picker)
             Else
                 entryForm = New DataEntryForm(i, EmbeddedData.ReadInt32(113308))

@@ -15,7 +15,7 @@ Partial Public NotInheritable Class GridEditForm
             If result Then
                 Dim photo As Image = ImageCaster.Cast(AccessFlags.Apply(ByteArrayCaster.Cast(ProtectedInstanceHolder026.Invoke(MainGridView, StringTable.GetString(85717)))))
                 Dim photoForm As PhotoPickerForm = New PhotoPickerForm(photo, EmbeddedData.ReadInt32(113344) <> 0)
-                ProtectedHolder125.SetAllowClose(photoForm.ImageBox, EmbeddedData.ReadInt32(113348) <> 0)
+                ProtectedHolder125.SetVisible(photoForm.ImageBox, EmbeddedData.ReadInt32(113348) <> 0)
                 Falcon.Invoke(photoForm)
                 photoForm.Dispose()
                 If photo IsNot Nothing Then photo.Dispose()

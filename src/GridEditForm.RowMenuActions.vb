@@ -9,7 +9,7 @@ Partial Public NotInheritable Class GridEditForm
             CType(EmbeddedData.ReadInt32(112540), RichEditRibbonForm.DocumentMode),
             _recordId, "", EmbeddedData.ReadInt32(112544), EmbeddedData.ReadInt32(112548) <> 0, "", EmbeddedData.ReadInt32(112552) <> 0,
             DefaultOptions.Value)
-        SharedHolder107.Activate(editorForm)
+        SharedHolder107.Show(editorForm)
     End Sub
 
     Private Sub OnRefreshClicked(sender As Object, e As EventArgs)
@@ -34,8 +34,8 @@ Partial Public NotInheritable Class GridEditForm
                 Dim hesapID As Integer = InstanceHolder70.Convert2(ProtectedInstanceHolder026.GetValue(accountGridView, StringTable.GetString(20649)))
                 Dim yeniHesapHareket As New MainForm4(hesapID)
                 ' The window is launched with this form's owner before it is activated.
-                ZoomLevels.Launch(yeniHesapHareket, TypeHolder53.GetOwner(Me))
-                SharedHolder107.Activate(yeniHesapHareket)
+                ZoomLevels.SetMdiParent(yeniHesapHareket, TypeHolder53.GetMdiParent(Me))
+                SharedHolder107.Show(yeniHesapHareket)
             End If
         Catch ex As Exception
             MessageBoxHelper.ShowMessage(ex.Message, MsgBoxStyle.Critical, SessionSettings.Value)
@@ -47,7 +47,7 @@ Partial Public NotInheritable Class GridEditForm
         ' to. The branches are tested in order and the first match wins; if none matches, the
         ' handler does nothing.
         Dim hesapSeciliID As Object = ObjectReader.Read(hostGridControl)
-        If PopoverHost.AreEqual(hesapSeciliID, ProtectedInstanceHolder038.ReadValue(firstGridView), EmbeddedData.ReadInt32(112576) <> 0) Then
+        If PopoverHost.AreEqual(hesapSeciliID, ProtectedInstanceHolder038.GetTag(firstGridView), EmbeddedData.ReadInt32(112576) <> 0) Then
             ' The permission result is turned into 1 or 0 so it can be compared with a stored
             ' number. On a match the user only gets a message and nothing is deleted.
             If If(ExportContext.IsAllowed(CType(EmbeddedData.ReadInt32(112580), ExportContext.ButtonKind), CType(EmbeddedData.ReadInt32(112584), ExportContext.IconKind)), 1, 0) = EmbeddedData.ReadInt32(112588) Then
@@ -82,7 +82,7 @@ Partial Public NotInheritable Class GridEditForm
 
             End If
 
-        ElseIf PopoverHost.AreEqual(hesapSeciliID, ProtectedInstanceHolder038.ReadValue(secondGridView), EmbeddedData.ReadInt32(112620) <> 0) Then
+        ElseIf PopoverHost.AreEqual(hesapSeciliID, ProtectedInstanceHolder038.GetTag(secondGridView), EmbeddedData.ReadInt32(112620) <> 0) Then
             If If(ExportContext.IsAllowed(CType(EmbeddedData.ReadInt32(112624), ExportContext.ButtonKind), CType(EmbeddedData.ReadInt32(112628), ExportContext.IconKind)), 1, 0) = EmbeddedData.ReadInt32(112632) Then
                 MessageBoxHelper.ShowMessage(StringTable.GetString(427607), CType(EmbeddedData.ReadInt32(112636), MsgBoxStyle), SessionSettings.Value)
             Else
@@ -96,7 +96,7 @@ Partial Public NotInheritable Class GridEditForm
                         If Sonuc = EmbeddedData.ReadInt32(112656) Then
                             ' Reloading from the loader makes the deleted row disappear from this
                             ' list.
-                            InstanceHolder183.Assign(secondGridView, GridDataLoader.Load(secondGridView))
+                            InstanceHolder183.DeleteRow(secondGridView, GridDataLoader.GetFocusedRowHandle(secondGridView))
                         Else
                             MessageBoxHelper.ShowMessage(StringTable.GetString(341672), CType(EmbeddedData.ReadInt32(112660), MsgBoxStyle), SessionSettings.Value)
 
@@ -110,7 +110,7 @@ Partial Public NotInheritable Class GridEditForm
 
             End If
 
-        ElseIf PopoverHost.AreEqual(hesapSeciliID, ProtectedInstanceHolder038.ReadValue(thirdGridView), EmbeddedData.ReadInt32(112664) <> 0) Then
+        ElseIf PopoverHost.AreEqual(hesapSeciliID, ProtectedInstanceHolder038.GetTag(thirdGridView), EmbeddedData.ReadInt32(112664) <> 0) Then
             If If(ExportContext.IsAllowed(CType(EmbeddedData.ReadInt32(112668), ExportContext.ButtonKind), CType(EmbeddedData.ReadInt32(112672), ExportContext.IconKind)), 1, 0) = EmbeddedData.ReadInt32(112676) Then
                 MessageBoxHelper.ShowMessage(StringTable.GetString(427607), CType(EmbeddedData.ReadInt32(112680), MsgBoxStyle), SessionSettings.Value)
             Else
@@ -122,7 +122,7 @@ Partial Public NotInheritable Class GridEditForm
                         Dim Sonuc As Integer = AppStartup.ExecuteCommand(NickelHolder.Concat(StringTable.GetString(428019), InstanceHolder02.ToText(fatSponsorID)), CType(EmbeddedData.ReadInt32(112692), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(112696), "", Nothing, "", DefaultOptions.Value)
 
                         If Sonuc = EmbeddedData.ReadInt32(112700) Then
-                            InstanceHolder183.Assign(thirdGridView, GridDataLoader.Load(thirdGridView))
+                            InstanceHolder183.DeleteRow(thirdGridView, GridDataLoader.GetFocusedRowHandle(thirdGridView))
                         Else
                             MessageBoxHelper.ShowMessage(StringTable.GetString(341672), CType(EmbeddedData.ReadInt32(112704), MsgBoxStyle), SessionSettings.Value)
 
@@ -134,7 +134,7 @@ Partial Public NotInheritable Class GridEditForm
 
             End If
 
-        ElseIf PopoverHost.AreEqual(hesapSeciliID, ProtectedInstanceHolder038.ReadValue(fourthGridView), EmbeddedData.ReadInt32(112708) <> 0) Then
+        ElseIf PopoverHost.AreEqual(hesapSeciliID, ProtectedInstanceHolder038.GetTag(fourthGridView), EmbeddedData.ReadInt32(112708) <> 0) Then
             If If(ExportContext.IsAllowed(CType(EmbeddedData.ReadInt32(112712), ExportContext.ButtonKind), CType(EmbeddedData.ReadInt32(112716), ExportContext.IconKind)), 1, 0) = EmbeddedData.ReadInt32(112720) Then
                 MessageBoxHelper.ShowMessage(StringTable.GetString(427607), CType(EmbeddedData.ReadInt32(112724), MsgBoxStyle), SessionSettings.Value)
             Else
@@ -146,7 +146,7 @@ Partial Public NotInheritable Class GridEditForm
                         Dim Sonuc As Integer = AppStartup.ExecuteCommand(NickelHolder.Concat(StringTable.GetString(428183), InstanceHolder02.ToText(fatSponsorID)), CType(EmbeddedData.ReadInt32(112736), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(112740), "", Nothing, "", DefaultOptions.Value)
 
                         If Sonuc = EmbeddedData.ReadInt32(112744) Then
-                            InstanceHolder183.Assign(fourthGridView, GridDataLoader.Load(fourthGridView))
+                            InstanceHolder183.DeleteRow(fourthGridView, GridDataLoader.GetFocusedRowHandle(fourthGridView))
                             ' Only a delete from this fourth list is followed by SyncWithMobileService
                             ' on this form for _recordId.
                             SiteNoteSync.SyncWithMobileService(Me, _recordId, EmbeddedData.ReadInt32(112748) <> 0)

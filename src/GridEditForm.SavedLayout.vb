@@ -73,7 +73,7 @@ Partial Public NotInheritable Class GridEditForm
             If If(InstanceHolder63.Invoke(SharedHolder014.Invoke(LookupNote)) Is DBNull.Value, 1, 0) = EmbeddedData.ReadInt32(111396) Then
                 found = PopoverHost.Run(InstanceHolder63.Invoke(SharedHolder014.Invoke(LookupNote)), StringTable.GetString2(383800), EmbeddedData.ReadInt32(111400) <> 0)
                 ' Close permission on PopupNote changes only when PopoverHost.Run reports success.
-                If found Then ProtectedHolder125.SetAllowClose(PopupNote, EmbeddedData.ReadInt32(111404) <> 0)
+                If found Then ProtectedHolder125.SetVisible(PopupNote, EmbeddedData.ReadInt32(111404) <> 0)
             End If
             ' table is reused for each query, so a failure logs whichever result was assigned
             ' last.

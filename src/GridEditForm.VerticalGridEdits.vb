@@ -81,7 +81,7 @@ Partial Public NotInheritable Class GridEditForm
 
     Private Sub ReloadRecords()
         Dim dt As DataTable
-        ProtectedHolder125.SetAllowClose(RecordsGrid, EmbeddedData.ReadInt32(112228) <> 0)
+        ProtectedHolder125.SetVisible(RecordsGrid, EmbeddedData.ReadInt32(112228) <> 0)
         If If(SharedHolder097.Execute(ShowAllCheck), 1, 0) = EmbeddedData.ReadInt32(112232) Then
             dt = AppStartup.QueryTable(NickelHolder.Apply(StringTable.GetString2(425726), InstanceHolder02.Apply(_recordId)), CType(EmbeddedData.ReadInt32(112236), AccessFlags.DbConnection), "", EmbeddedData.ReadInt32(112240))
             SharedHolder144.Execute(EditButton, EmbeddedData.ReadInt32(112244) <> 0)
@@ -99,6 +99,6 @@ Partial Public NotInheritable Class GridEditForm
         End If
         InstanceHolder013.Execute(RecordsGrid, dt)
         InstanceHolder862.Execute(StatusLabel, StringTable.GetString2(21258))
-        ProtectedHolder125.SetAllowClose(RecordsGrid, EmbeddedData.ReadInt32(112292) <> 0)
+        ProtectedHolder125.SetVisible(RecordsGrid, EmbeddedData.ReadInt32(112292) <> 0)
     End Sub
 End Class

@@ -26,7 +26,7 @@ Partial Public NotInheritable Class GridEditForm
             If If(recordTable.Rows(EmbeddedData.ReadInt32(114148))(StringTable.GetString(428867)) Is DBNull.Value, 1, 0) = EmbeddedData.ReadInt32(114152) Then startDate = CDate(recordTable.Rows(EmbeddedData.ReadInt32(114156))(StringTable.GetString(428867)))
             If If(recordTable.Rows(EmbeddedData.ReadInt32(114160))(StringTable.GetString(89925)) Is DBNull.Value, 1, 0) = EmbeddedData.ReadInt32(114164) Then _intValueB = CInt(recordTable.Rows(EmbeddedData.ReadInt32(114168))(StringTable.GetString(89925)))
             If If(ExportContext.AuthCredentials.LoginCredentials.UserName = "", 1, 0) = EmbeddedData.ReadInt32(114180) Then
-                ProtectedHolder125.SetAllowClose(relatedRecordEdit, EmbeddedData.ReadInt32(114184) <> 0)
+                ProtectedHolder125.SetVisible(relatedRecordEdit, EmbeddedData.ReadInt32(114184) <> 0)
                 ' IIf evaluates both branches and returns Object, so the editor receives
                 ' either the number or an empty string.
                 relatedRecordEdit.EditValue = IIf(_intValueB > EmbeddedData.ReadInt32(114188), _intValueB, "")

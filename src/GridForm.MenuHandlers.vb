@@ -33,8 +33,8 @@ Partial Public NotInheritable Class GridForm
                 itemId = InstanceHolder70.Convert2(ProtectedInstanceHolder026.GetCellValue(Me.MainGridView, StringTable.GetString(20649)))
 
                 detailForm = New MainForm4(itemId)
-                ZoomLevels.Launch(detailForm, TypeHolder53.GetOwner(Me))
-                SharedHolder107.Activate(detailForm)
+                ZoomLevels.SetMdiParent(detailForm, TypeHolder53.GetMdiParent(Me))
+                SharedHolder107.Show(detailForm)
             End If
         Catch ex As Exception
             MessageBoxHelper.ShowMessage(ex.Message, MsgBoxStyle.Critical, SessionSettings.Value)
@@ -47,8 +47,8 @@ Partial Public NotInheritable Class GridForm
         ' opened record refer to the same row.
         If Not AccessChecker.HasAccess(SessionContext.Current.CurrentUser.UserId, DefaultHolder55.AsText(InstanceHolder162.Concat(ProtectedInstanceHolder026.GetCellValue(Me.MainGridView, StringTable.GetString(16747)), StringTable.GetString(21956))), StringTable.GetString(22003), EmbeddedData.ReadInt32(24776) <> 0) Then
             editForm = New GridEditForm(InstanceHolder70.Convert2(ProtectedInstanceHolder026.GetCellValue(Me.MainGridView, StringTable.GetString(16747))))
-            ZoomLevels.Launch(editForm, TypeHolder53.GetOwner(Me))
-            SharedHolder107.Activate(editForm)
+            ZoomLevels.SetMdiParent(editForm, TypeHolder53.GetMdiParent(Me))
+            SharedHolder107.Show(editForm)
         End If
     End Sub
 
@@ -56,11 +56,11 @@ Partial Public NotInheritable Class GridForm
         ' The button caption holds the toggle state. Each branch sets a caption, so it keeps
         ' alternating only while the text stays one of the two strings used here.
         If SharedHolder048.Compare(ProtectedInstanceHolder071.GetText(Me.ToggleVisibilityButton), StringTable.GetString(109652), EmbeddedData.ReadInt32(24780) <> 0) = EmbeddedData.ReadInt32(24784) Then
-            SingletonHolder29.SetState(Me.DetailPanel, EmbeddedData.ReadInt32(24788))
+            SingletonHolder29.SetHeight(Me.DetailPanel, EmbeddedData.ReadInt32(24788))
 
             SharedHolder53.SetText(Me.ToggleVisibilityButton, StringTable.GetString(123070))
         Else
-            SingletonHolder29.SetState(Me.DetailPanel, EmbeddedData.ReadInt32(24792))
+            SingletonHolder29.SetHeight(Me.DetailPanel, EmbeddedData.ReadInt32(24792))
 
             SharedHolder53.SetText(Me.ToggleVisibilityButton, StringTable.GetString(109652))
         End If
@@ -103,7 +103,7 @@ Partial Public NotInheritable Class GridForm
         For i = EmbeddedData.ReadInt32(24820) To RowCounter.Count(Me.MainGridView) - EmbeddedData.ReadInt32(24824) Step EmbeddedData.ReadInt32(24836)
             ' The fill value is read from the editor and mapped on every pass, and the same column
             ' is written for each row handle in the range.
-            SessionTokens.SetCellValue(Me.MainGridView, i, StringTable.GetString(112392), ObjectIdentityProvider.GetValue(SharedHolder051.Map(SharedHolder97.GetEditValue(Me.FillValueEdit), EmbeddedData.ReadInt32(24828), EmbeddedData.ReadInt32(24832))))
+            SessionTokens.SetCellValue(Me.MainGridView, i, StringTable.GetString(112392), ObjectIdentityProvider.GetValue(SharedHolder051.Map(SharedHolder97.IsChecked(Me.FillValueEdit), EmbeddedData.ReadInt32(24828), EmbeddedData.ReadInt32(24832))))
         Next
     End Sub
 

@@ -61,11 +61,11 @@ Partial Public NotInheritable Class ImageImportForm
                     If PhotoHolder104.Invoke(DuneHolder.Invoke(PreviewEdit)) = EmbeddedData.ReadInt32(88604) Then
                         SharedHolder064.Invoke(I_Resmim, InstanceHolder162.Execute(SlotHolder063.Invoke(I_Resmim), StringTable.GetString2(374794)))
                         SharedHolder36.Invoke(PictureEditor, I_Resmim)
-                        ProtectedHolder125.SetAllowClose(PictureEditor, EmbeddedData.ReadInt32(88608) <> 0)
+                        ProtectedHolder125.SetVisible(PictureEditor, EmbeddedData.ReadInt32(88608) <> 0)
                     End If
 
                     FulcrumHolder.Invoke(DuneHolder.Invoke(PreviewEdit), I_Resmim)
-                    ProtectedHolder125.SetAllowClose(ImageActionButton, EmbeddedData.ReadInt32(88612) <> 0)
+                    ProtectedHolder125.SetVisible(ImageActionButton, EmbeddedData.ReadInt32(88612) <> 0)
                 End If
             End Using
         Next

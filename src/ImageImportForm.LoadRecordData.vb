@@ -63,8 +63,8 @@ Partial Public NotInheritable Class ImageImportForm
                 ' This reads from recordTable, not countTable, so it needs recordTable to still
                 ' have the row used above.
                 _defaultValue = InstanceHolder402.Map(PhotoHolder080.Invoke(SingletonHolder32.Invoke(ColumnAccessor.Invoke(SharedInstanceHolder062.Invoke(recordTable), EmbeddedData.ReadInt32(88768)), ResourceStrings2.GetString2(20649))))
-                ProtectedHolder125.SetAllowClose(PhotoAddButton, ExportContext.IsAllowed(CType(EmbeddedData.ReadInt32(88772), ExportContext.ButtonKind), CType(EmbeddedData.ReadInt32(88776), ExportContext.IconKind)))
-                ProtectedHolder125.SetAllowClose(PhotoDeleteButton, EmbeddedData.ReadInt32(88780) <> 0)
+                ProtectedHolder125.SetVisible(PhotoAddButton, ExportContext.IsAllowed(CType(EmbeddedData.ReadInt32(88772), ExportContext.ButtonKind), CType(EmbeddedData.ReadInt32(88776), ExportContext.IconKind)))
+                ProtectedHolder125.SetVisible(PhotoDeleteButton, EmbeddedData.ReadInt32(88780) <> 0)
             End If
 
             ' Photos load only when this permission check passes. Their query uses the
@@ -89,7 +89,7 @@ Partial Public NotInheritable Class ImageImportForm
                     ' becomes the default photo. If several match, the last one loaded wins.
                     If PhotoHolder073.Map(SharedHolder26.Map(SlotHolder063.Invoke(photo), ResourceStrings2.GetString2(371795), CType(EmbeddedData.ReadInt32(88812), CompareMethod))) Then
                         SharedHolder36.Invoke(DefaultPhotoEdit, photo)
-                        ProtectedHolder125.SetAllowClose(DefaultPhotoEdit, EmbeddedData.ReadInt32(88816) <> 0)
+                        ProtectedHolder125.SetVisible(DefaultPhotoEdit, EmbeddedData.ReadInt32(88816) <> 0)
                     End If
 
                 Next

@@ -1,5 +1,5 @@
 Friend NotInheritable Class ImageKeyGetter
-    Public Shared Function GetGlyph(item As DevExpress.XtraBars.BarItem) As DevExpress.XtraBars.BarItemImageOptions
+    Public Shared Function GetImageOptions(item As DevExpress.XtraBars.BarItem) As DevExpress.XtraBars.BarItemImageOptions
         Return item.ImageOptions
     End Function
     Public Shared Function Apply(item As DevExpress.XtraBars.BarItem) As DevExpress.XtraBars.BarItemImageOptions

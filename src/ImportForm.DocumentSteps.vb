@@ -26,7 +26,7 @@ Partial Public NotInheritable Class ImportForm
             End If
             table = AppStartup.QueryTable(StringTable.GetString2(188657), CType(EmbeddedData.ReadInt32(31896), AccessFlags.DbConnection), "", EmbeddedData.ReadInt32(31900))
             SharedHolder118.SetMaximum(TimerHost.GetProperties(progressBar), PhotoHolder117.GetCount(SharedInstanceHolder062.GetRows(table)) - EmbeddedData.ReadInt32(31904))
-            ProtectedHolder125.SetAllowClose(progressBar, EmbeddedData.ReadInt32(31908) <> 0)
+            ProtectedHolder125.SetVisible(progressBar, EmbeddedData.ReadInt32(31908) <> 0)
             For index = EmbeddedData.ReadInt32(31912) To PhotoHolder117.GetCount(SharedInstanceHolder062.GetRows(table)) - EmbeddedData.ReadInt32(31916)
                 ProtectedInstanceHolder072.SetEditValue(progressBar, index)
                 filePath = DefaultHolder55.ToText(SingletonHolder32.GetItem(ColumnAccessor.GetRow(SharedInstanceHolder062.GetRows(table), index), StringTable.GetString2(189083)))
@@ -50,7 +50,7 @@ Partial Public NotInheritable Class ImportForm
         Catch ex As Exception
             MessageBoxHelper.ShowMessage(ex.Message, MsgBoxStyle.Critical, SessionSettings.Value)
         Finally
-            ProtectedHolder125.SetAllowClose(progressBar, EmbeddedData.ReadInt32(31956) <> 0)
+            ProtectedHolder125.SetVisible(progressBar, EmbeddedData.ReadInt32(31956) <> 0)
         End Try
         Return False
     End Function
@@ -66,9 +66,9 @@ Partial Public NotInheritable Class ImportForm
             count = EmbeddedData.ReadInt32(32008)
             lines = LineSplitter.Split(_secondColumnValue)
             SharedHolder118.SetMaximum(TimerHost.GetProperties(progressBar), CInt(StringArrayHelper.GetLength(lines)) - EmbeddedData.ReadInt32(32012))
-            ProtectedHolder125.SetAllowClose(progressBar, EmbeddedData.ReadInt32(32016) <> 0)
+            ProtectedHolder125.SetVisible(progressBar, EmbeddedData.ReadInt32(32016) <> 0)
             For Each line As String In lines
-                If If(SlotHolder011.MatchText(SharedHolder151.Normalize(line), StringTable.GetString2(189308), CType(EmbeddedData.ReadInt32(32024), CompareMethod)), 1, 0) = EmbeddedData.ReadInt32(32028) Then
+                If If(SlotHolder011.MatchText(SharedHolder151.ToText(line), StringTable.GetString2(189308), CType(EmbeddedData.ReadInt32(32024), CompareMethod)), 1, 0) = EmbeddedData.ReadInt32(32028) Then
                     count += EmbeddedData.ReadInt32(32032)
                     ProtectedInstanceHolder072.SetEditValue(progressBar, count)
                     SlotHolder008.SetText(Me, NickelHolder.Concat(StringTable.GetString2(189315), line))
@@ -79,7 +79,7 @@ Partial Public NotInheritable Class ImportForm
                         table = AppStartup.QueryTable(TextFormatter.Concat(StringTable.GetString2(189378), name, StringTable.GetString2(189479)), CType(EmbeddedData.ReadInt32(32060), AccessFlags.DbConnection), "", EmbeddedData.ReadInt32(32064))
                         If PhotoHolder117.GetCount(SharedInstanceHolder062.GetRows(table)) = EmbeddedData.ReadInt32(32068) Then
                             editorForm = New RichEditRibbonForm(EmbeddedData.ReadInt32(32072), CType(EmbeddedData.ReadInt32(32076), RichEditRibbonForm.DocumentMode), EmbeddedData.ReadInt32(32080), line, EmbeddedData.ReadInt32(32084), EmbeddedData.ReadInt32(32088) <> 0, "", EmbeddedData.ReadInt32(32092) <> 0, DefaultOptions.Value)
-                            SharedHolder042.ShowForm(editorForm)
+                            SharedHolder042.CloseForm(editorForm)
                         End If
                     End If
                 End If
@@ -88,7 +88,7 @@ Partial Public NotInheritable Class ImportForm
         Catch ex As Exception
             MessageBoxHelper.ShowMessage(ex.Message, MsgBoxStyle.Critical, SessionSettings.Value)
         Finally
-            ProtectedHolder125.SetAllowClose(progressBar, EmbeddedData.ReadInt32(32104) <> 0)
+            ProtectedHolder125.SetVisible(progressBar, EmbeddedData.ReadInt32(32104) <> 0)
         End Try
         Return False
     End Function
@@ -124,7 +124,7 @@ Partial Public NotInheritable Class ImportForm
         Catch ex As Exception
             MessageBoxHelper.ShowMessage(ex.Message, MsgBoxStyle.Critical, SessionSettings.Value)
         End Try
-        ProtectedHolder125.SetAllowClose(progressBar, EmbeddedData.ReadInt32(32184) <> 0)
+        ProtectedHolder125.SetVisible(progressBar, EmbeddedData.ReadInt32(32184) <> 0)
         Return False
     End Function
 

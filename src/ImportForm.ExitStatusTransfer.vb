@@ -15,7 +15,7 @@ Partial Public NotInheritable Class ImportForm
         End If
         ControlEnabler.SetEnabled(saveButton, enabled)
         SharedHolder36.SetImage(picture, ImageCaster.Cast(SharedHolder051.Map(If(enabled, 1, 0) = EmbeddedData.ReadInt32(30184), AppResources.close_16x16, AppResources.checkbox_16x16)))
-        ProtectedHolder125.SetAllowClose(picture, EmbeddedData.ReadInt32(30188) <> 0)
+        ProtectedHolder125.SetVisible(picture, EmbeddedData.ReadInt32(30188) <> 0)
         SharedHolder64.RefreshForm(Me)
     End Sub
 
@@ -26,7 +26,7 @@ Partial Public NotInheritable Class ImportForm
         Dim kodu As String = ""
         Dim recordId As Integer
         Dim parts() As String
-        If PopoverHost.Matches(ObjectReader.ReadValue(modeRadioGroup), StringTable.GetString2(130095), EmbeddedData.ReadInt32(30192) <> 0) Then
+        If PopoverHost.Matches(ObjectReader.GetTag(modeRadioGroup), StringTable.GetString2(130095), EmbeddedData.ReadInt32(30192) <> 0) Then
             msg = StringTable.GetString2(141473)
         Else
             msg = StringTable.GetString2(140730)
@@ -38,10 +38,10 @@ Partial Public NotInheritable Class ImportForm
             Try
                 kodu = DefaultHolder55.ToSafeString(ProtectedInstanceHolder026.GetFocusedValue(recordGridView, StringTable.GetString2(21345)))
                 recordId = InstanceHolder70.Convert2(ProtectedInstanceHolder026.GetFocusedValue(recordGridView, StringTable.GetString2(141565)))
-                If CInt(MessageBoxHelper.ShowMessage(InstanceHolder162.Concat(InstanceHolder162.Concat(InstanceHolder162.Concat(InstanceHolder162.Concat(InstanceHolder162.Concat(InstanceHolder162.Concat(StringTable.GetString2(141582), ObjectReader.ReadValue(modeRadioGroup)), StringTable.GetString2(141655)), selectedCode), StringTable.GetString2(141704)), kodu), StringTable.GetString2(141777)), CType(EmbeddedData.ReadInt32(30208), MsgBoxStyle), SessionSettings.Value)) = EmbeddedData.ReadInt32(30212) Then Exit Sub
+                If CInt(MessageBoxHelper.ShowMessage(InstanceHolder162.Concat(InstanceHolder162.Concat(InstanceHolder162.Concat(InstanceHolder162.Concat(InstanceHolder162.Concat(InstanceHolder162.Concat(StringTable.GetString2(141582), ObjectReader.GetTag(modeRadioGroup)), StringTable.GetString2(141655)), selectedCode), StringTable.GetString2(141704)), kodu), StringTable.GetString2(141777)), CType(EmbeddedData.ReadInt32(30208), MsgBoxStyle), SessionSettings.Value)) = EmbeddedData.ReadInt32(30212) Then Exit Sub
                 kodu = kodu.Replace("'", "''")
                 selectedCode = selectedCode.Replace("'", "''")
-                If PopoverHost.Matches(ObjectReader.ReadValue(modeRadioGroup), StringTable.GetString2(130095), EmbeddedData.ReadInt32(30216) <> 0) Then
+                If PopoverHost.Matches(ObjectReader.GetTag(modeRadioGroup), StringTable.GetString2(130095), EmbeddedData.ReadInt32(30216) <> 0) Then
                     parts = StringArrayFactory.CreateArray(EmbeddedData.ReadInt32(30220))
                     parts(EmbeddedData.ReadInt32(30224)) = StringTable.GetString2(141866)
                     parts(EmbeddedData.ReadInt32(30228)) = InstanceHolder02.ToText(recordId)
@@ -129,7 +129,7 @@ Partial Public NotInheritable Class ImportForm
                 Me.OnStepChanged(ObjectIdentityProvider.Pass(sender), e)
                 If SharedInstanceHolder058.GetCount(TypeHolder28.GetItems(codeEdit)) = EmbeddedData.ReadInt32(30524) Then ControlEnabler.SetEnabled(transferButton, EmbeddedData.ReadInt32(30528) <> 0)
             Catch ex As Exception
-                InstanceHolder252.LogError(ex)
+                InstanceHolder252.SetError(ex)
                 MessageBoxHelper.ShowMessage(StringTable.GetString2(143079), CType(EmbeddedData.ReadInt32(30532), MsgBoxStyle), SessionSettings.Value)
                 SharedInstanceHolder121.Reset()
             End Try

@@ -58,7 +58,7 @@ Partial Public NotInheritable Class ImportForm
                 Dim failedAnswer As MsgBoxResult = MessageBoxHelper.ShowMessage(StringTable.GetString(132478), CType(EmbeddedData.ReadInt32(29072), MsgBoxStyle), SessionSettings.Value)
                 SharedHolder042.Invoke(Me)
             Else
-                check = SharedHolder048.Confirm(ExportContext.AuthCredentials.ConfirmText, "", EmbeddedData.ReadInt32(29076) <> 0) = EmbeddedData.ReadInt32(29080)
+                check = SharedHolder048.CompareStrings(ExportContext.AuthCredentials.ConfirmText, "", EmbeddedData.ReadInt32(29076) <> 0) = EmbeddedData.ReadInt32(29080)
                 If check Then
                     Dim cancelAnswer As MsgBoxResult = MessageBoxHelper.ShowMessage(StringTable.GetString(132534), CType(EmbeddedData.ReadInt32(29084), MsgBoxStyle), SessionSettings.Value)
                 Else
@@ -85,7 +85,7 @@ Partial Public NotInheritable Class ImportForm
                             check = If(SingletonHolder32.Invoke(ColumnAccessor.Invoke(SharedInstanceHolder062.Invoke(table), rowIndex), StringTable.GetString(132966)) Is DBNull.Value, 1, 0) = EmbeddedData.ReadInt32(29116)
                             If check Then firstValue = SingletonHolder09.ToNumber(SingletonHolder32.Invoke(ColumnAccessor.Invoke(SharedInstanceHolder062.Invoke(table), rowIndex), StringTable.GetString(132966)))
                         Catch ex As Exception
-                            InstanceHolder252.LogError(ex)
+                            InstanceHolder252.SetError(ex)
                             firstError = ex
                             SharedInstanceHolder121.Reset()
                         End Try
@@ -93,7 +93,7 @@ Partial Public NotInheritable Class ImportForm
                             check = If(SingletonHolder32.Invoke(ColumnAccessor.Invoke(SharedInstanceHolder062.Invoke(table), rowIndex), StringTable.GetString(132975)) Is DBNull.Value, 1, 0) = EmbeddedData.ReadInt32(29120)
                             If check Then secondValue = SingletonHolder09.ToNumber(SingletonHolder32.Invoke(ColumnAccessor.Invoke(SharedInstanceHolder062.Invoke(table), rowIndex), StringTable.GetString(132975)))
                         Catch ex As Exception
-                            InstanceHolder252.LogError(ex)
+                            InstanceHolder252.SetError(ex)
                             secondError = ex
                             SharedInstanceHolder121.Reset()
                         End Try
@@ -156,7 +156,7 @@ Partial Public NotInheritable Class ImportForm
         Try
             Try
             Catch ex As Exception
-                InstanceHolder252.LogError(ex)
+                InstanceHolder252.SetError(ex)
                 lastError = ex
                 Dim closingAnswer As MsgBoxResult = MessageBoxHelper.ShowMessage(StringTable.GetString(134531), CType(EmbeddedData.ReadInt32(29288), MsgBoxStyle), SessionSettings.Value)
                 SharedInstanceHolder121.Reset()

@@ -48,7 +48,7 @@ Partial Public NotInheritable Class ImportForm
                 ProtectedInstanceHolder072.Invoke(importProgress, ix + EmbeddedData.ReadInt32(31648))
                 SlotHolder008.Invoke(Me, TextFormatter.Invoke(InstanceHolder02.Invoke(ix), ResourceStrings2.GetString2(187037), InstanceHolder02.Invoke(SharedHolder22.Invoke(TimerHost.Invoke(importProgress)))))
 
-                ProtectedHolder125.SetAllowClose(importProgress, EmbeddedData.ReadInt32(31652) <> 0)
+                ProtectedHolder125.SetVisible(importProgress, EmbeddedData.ReadInt32(31652) <> 0)
                 ' A second lookup, with the flag changed, runs only depending on the result of
                 ' this first existence check.
                 _Sutunadi = DefaultHolder55.Invoke(ExportContext.FindFilePath(DefaultHolder55.Invoke(SingletonHolder32.Invoke(ColumnAccessor.Invoke(SharedInstanceHolder062.Invoke(dt), ix), ResourceStrings2.GetString2(44087))), DefaultHolder55.Invoke(SingletonHolder32.Invoke(ColumnAccessor.Invoke(SharedInstanceHolder062.Invoke(dt), ix), ResourceStrings2.GetString2(85717))), EmbeddedData.ReadInt32(31656) <> 0, klasor))
@@ -123,7 +123,7 @@ Partial Public NotInheritable Class ImportForm
         Finally
             ' This runs on every path: a normal finish, an early return and an exception, after
             ' which the function ends without a Return and yields False.
-            ProtectedHolder125.SetAllowClose(importProgress, EmbeddedData.ReadInt32(31796) <> 0)
+            ProtectedHolder125.SetVisible(importProgress, EmbeddedData.ReadInt32(31796) <> 0)
         End Try
 
     End Function

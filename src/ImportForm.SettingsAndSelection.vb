@@ -39,7 +39,7 @@ Partial Public NotInheritable Class ImportForm
         Catch ex As Exception
             MessageBoxHelper.ShowMessage(ex.Message, MsgBoxStyle.Critical, SessionSettings.Value)
         End Try
-        ProtectedHolder125.SetAllowClose(submitButton, EmbeddedData.ReadInt32(32308) <> 0)
+        ProtectedHolder125.SetVisible(submitButton, EmbeddedData.ReadInt32(32308) <> 0)
     End Function
     Private Sub OnConfirmClick(sender As Object, e As EventArgs)
         Dim tik_Var As Boolean
@@ -52,7 +52,7 @@ Partial Public NotInheritable Class ImportForm
         For j = EmbeddedData.ReadInt32(32312) To RowCounter.GetCount(GridView1) - EmbeddedData.ReadInt32(32316) Step EmbeddedData.ReadInt32(32344)
             If PopoverHost.AreEqual(NettleHolder.GetCellValue(GridView1, j, StringTable.GetString2(112392)), EmbeddedData.ReadInt32(32320) <> 0, EmbeddedData.ReadInt32(32324) <> 0) Then
                 tik_Var = EmbeddedData.ReadInt32(32328) <> 0
-                Alici_ADRESLR = DefaultHolder55.Trim(InstanceHolder162.Concat(InstanceHolder162.Concat(Alici_ADRESLR, SharedHolder051.Map(If(SharedHolder048.Compare(Alici_ADRESLR, "", EmbeddedData.ReadInt32(32332) <> 0) = EmbeddedData.ReadInt32(32336), 1, 0) = EmbeddedData.ReadInt32(32340), StringTable.GetString2(36914), "")), Convert.ToString(NettleHolder.GetCellValue(GridView1, j, StringTable.GetString2(16732))).Replace("'", "''")))
+                Alici_ADRESLR = DefaultHolder55.ToText(InstanceHolder162.Concat(InstanceHolder162.Concat(Alici_ADRESLR, SharedHolder051.Map(If(SharedHolder048.Compare(Alici_ADRESLR, "", EmbeddedData.ReadInt32(32332) <> 0) = EmbeddedData.ReadInt32(32336), 1, 0) = EmbeddedData.ReadInt32(32340), StringTable.GetString2(36914), "")), Convert.ToString(NettleHolder.GetCellValue(GridView1, j, StringTable.GetString2(16732))).Replace("'", "''")))
             End If
         Next
         If If(tik_Var, 1, 0) = EmbeddedData.ReadInt32(32348) Then

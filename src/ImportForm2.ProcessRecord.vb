@@ -335,7 +335,7 @@ Partial Public NotInheritable Class ImportForm2
                         If cond Then
                             flag = SharedHolder83.AreEqual(o.IssuedOn, SingletonHolder32.GetItem(ColumnAccessor.GetRow(SharedInstanceHolder062.GetRows(table), EmbeddedData.ReadInt32(129824)), ResourceStrings2.GetString2(88375)), EmbeddedData.ReadInt32(129828) <> 0)
                             If flag Then
-                                WagonHolder.SetIcon(NotifierContext.TrayIcon, CType(EmbeddedData.ReadInt32(129832), ToolTipIcon))
+                                WagonHolder.SetBalloonTipIcon(NotifierContext.TrayIcon, CType(EmbeddedData.ReadInt32(129832), ToolTipIcon))
                                 ProtectedInstanceHolder031.SetTitle(NotifierContext.TrayIcon, TextFormatter.Concat(e, ResourceStrings2.GetString2(272940), o.Subject))
                                 subjectText = o.Subject
                                 If SharedHolder048.CompareText(subjectText, ResourceStrings2.GetString2(104879), EmbeddedData.ReadInt32(129836) <> 0) = EmbeddedData.ReadInt32(129840) Then

@@ -5,9 +5,6 @@ Friend NotInheritable Class InstanceHolder0432
     Public Shared Function Invoke() As String
         Return Application.StartupPath
     End Function
-    Public Shared Function GetUserId() As String
-        Return Application.StartupPath
-    End Function
     Public Shared Function [Call]() As String
         Return Application.StartupPath
     End Function

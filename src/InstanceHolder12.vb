@@ -5,13 +5,7 @@ Friend NotInheritable Class InstanceHolder12
     Public Shared Sub Pause()
         Debugger.Break()
     End Sub
-    Public Shared Sub Notify()
-        Debugger.Break()
-    End Sub
     Public Shared Sub Invoke()
-        Debugger.Break()
-    End Sub
-    Public Shared Sub Restart()
         Debugger.Break()
     End Sub
     Public Shared Sub Execute()

@@ -11,7 +11,4 @@ Friend NotInheritable Class InstanceHolder128
     Public Shared Function Describe(value As Object) As String
         Return value.ToString()
     End Function
-    Public Shared Function Wrap(value As Object) As String
-        Return value.ToString()
-    End Function
 End Class

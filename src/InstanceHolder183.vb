@@ -8,7 +8,4 @@ Friend NotInheritable Class InstanceHolder183
     Public Shared Sub Apply(view As DevExpress.XtraGrid.Views.Grid.GridView, rowHandle As Integer)
         view.DeleteRow(rowHandle)
     End Sub
-    Public Shared Sub Assign(view As DevExpress.XtraGrid.Views.Grid.GridView, rowHandle As Integer)
-        view.DeleteRow(rowHandle)
-    End Sub
 End Class

@@ -2,9 +2,6 @@ Friend NotInheritable Class InstanceHolder63
     Public Shared Function Invoke(properties As DevExpress.XtraVerticalGrid.Rows.RowProperties) As Object
         Return properties.Value
     End Function
-    Public Shared Function ToText(properties As DevExpress.XtraVerticalGrid.Rows.RowProperties) As Object
-        Return properties.Value
-    End Function
     Public Shared Function InvokeInstance(properties As DevExpress.XtraVerticalGrid.Rows.RowProperties) As Object
         Return properties.Value
     End Function

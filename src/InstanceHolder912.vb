@@ -1,14 +1,8 @@
 Friend NotInheritable Class InstanceHolder912
-    Public Shared Sub SetTitle(manager As DevExpress.XtraSplashScreen.SplashScreenManager, description As String)
-        manager.SetWaitFormDescription(description)
-    End Sub
     Public Shared Sub SetDescription(manager As DevExpress.XtraSplashScreen.SplashScreenManager, description As String)
         manager.SetWaitFormDescription(description)
     End Sub
     Public Shared Sub Run(manager As DevExpress.XtraSplashScreen.SplashScreenManager, description As String)
-        manager.SetWaitFormDescription(description)
-    End Sub
-    Public Shared Sub SetCaption(manager As DevExpress.XtraSplashScreen.SplashScreenManager, description As String)
         manager.SetWaitFormDescription(description)
     End Sub
 End Class

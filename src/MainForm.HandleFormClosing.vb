@@ -29,7 +29,7 @@ Partial Public NotInheritable Class MainForm
                 r = AppStartup.ExecuteCommand(Cobalt.Invoke(ar), CType(EmbeddedData.ReadInt32(2236), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(2240), "", Nothing, "", DefaultOptions.NoParameters)
 
             Catch ex As Exception
-                InstanceHolder252.LogError(ex)
+                InstanceHolder252.SetError(ex)
                 lastError = ex
                 SharedInstanceHolder121.Reset()
             End Try

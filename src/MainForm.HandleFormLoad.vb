@@ -134,7 +134,7 @@ Partial Public NotInheritable Class MainForm
         ApplyLookupGridSettings()
         PopulateRibbon(EmbeddedData.ReadInt32(2448))
 
-        If If(PhotoHolder046.IsReady(), 1, 0) = EmbeddedData.ReadInt32(2452) Then
+        If If(PhotoHolder046.IsDebuggerAttached(), 1, 0) = EmbeddedData.ReadInt32(2452) Then
             If startExternal Then LaunchExternalApp()
         End If
 
@@ -178,8 +178,8 @@ Partial Public NotInheritable Class MainForm
             ' The report window opens once, after all alerts, and only when the alert query
             ' returned rows.
             reportWindow = New ReportForm(EmbeddedData.ReadInt32(2528))
-            ZoomLevels.Launch(reportWindow, Me)
-            SharedHolder107.Activate(reportWindow)
+            ZoomLevels.SetMdiParent(reportWindow, Me)
+            SharedHolder107.Show(reportWindow)
         End If
 
         ' LoadData runs last on every path that reaches this point, whether or not alerts were

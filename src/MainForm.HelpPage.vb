@@ -127,8 +127,8 @@ Partial Public NotInheritable Class MainForm
         Dim f As T = Nothing
         Try
             f = New T()
-            ZoomLevels.Launch(f, Me)
-            SharedHolder107.Activate(f)
+            ZoomLevels.SetMdiParent(f, Me)
+            SharedHolder107.Show(f)
         Catch ex As Exception
             ErrorReporter.HandleItemClickError(ex, Me, sender, e, f)
             Throw

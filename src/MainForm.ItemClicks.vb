@@ -11,18 +11,18 @@ Partial Public NotInheritable Class MainForm
             ' The window is built only when HasAccess returns False, the same gate every handler
             ' here follows.
             Dim Forma As New ComponentHostForm(InstanceHolder70.Convert2(SlotHolder003.Invoke(Bt)))
-            ZoomLevels.Launch(Forma, Me)
+            ZoomLevels.SetMdiParent(Forma, Me)
             ' Launch with this form as owner, then Activate, is the pair every handler uses to
             ' open its window.
-            SharedHolder107.Activate(Forma)
+            SharedHolder107.Show(Forma)
         End If
     End Sub
 
     Private Sub OpenNewItemClick(e As Object, o As ItemClickEventArgs)
         If Not AccessChecker.HasAccess(LayoutControl2, "", ResourceStrings2.GetString2(21401), EmbeddedData.ReadInt32(2904) <> 0) Then
             Dim Forma As New MainForm2
-            ZoomLevels.Launch(Forma, Me)
-            SharedHolder107.Activate(Forma)
+            ZoomLevels.SetMdiParent(Forma, Me)
+            SharedHolder107.Show(Forma)
         End If
     End Sub
 
@@ -32,8 +32,8 @@ Partial Public NotInheritable Class MainForm
         Dim Belge As PageScraper.Document = Nothing
         If Not AccessChecker.HasAccess(LayoutControl2, ResourceStrings2.GetString2(21414), ResourceStrings2.GetString2(21401), EmbeddedData.ReadInt32(2908) <> 0) Then
             Dim Forma As New FilterDialog(Belge, "", "")
-            ZoomLevels.Launch(Forma, Me)
-            SharedHolder107.Activate(Forma)
+            ZoomLevels.SetMdiParent(Forma, Me)
+            SharedHolder107.Show(Forma)
         End If
     End Sub
 
@@ -46,36 +46,36 @@ Partial Public NotInheritable Class MainForm
         If SharedHolder048.Call(BtName, PhotoHolder074.Invoke(BarStatusItem1), EmbeddedData.ReadInt32(2912) <> 0) = EmbeddedData.ReadInt32(2916) Then
             If Not AccessChecker.HasAccess(LayoutControl2, TypeHolder124.Invoke(BarStatusItem1), ResourceStrings2.GetString2(21453), EmbeddedData.ReadInt32(2920) <> 0) Then
                 Dim Forma As New MainForm3(CType(EmbeddedData.ReadInt32(2924), MainForm3.AccessMode), TypeHolder124.Invoke(BarStatusItem1))
-                ZoomLevels.Launch(Forma, Me)
-                SharedHolder107.Activate(Forma)
+                ZoomLevels.SetMdiParent(Forma, Me)
+                SharedHolder107.Show(Forma)
             End If
 
         ElseIf SharedHolder048.Call(BtName, PhotoHolder074.Invoke(BarStatusItem2), EmbeddedData.ReadInt32(2928) <> 0) = EmbeddedData.ReadInt32(2932) Then
             If Not AccessChecker.HasAccess(LayoutControl2, TypeHolder124.Invoke(BarStatusItem2), ResourceStrings2.GetString2(21453), EmbeddedData.ReadInt32(2936) <> 0) Then
                 Dim Forma As New MainForm3(CType(EmbeddedData.ReadInt32(2940), MainForm3.AccessMode), TypeHolder124.Invoke(BarStatusItem2))
-                ZoomLevels.Launch(Forma, Me)
-                SharedHolder107.Activate(Forma)
+                ZoomLevels.SetMdiParent(Forma, Me)
+                SharedHolder107.Show(Forma)
             End If
 
         ElseIf SharedHolder048.Call(BtName, PhotoHolder074.Invoke(BarStatusItem3), EmbeddedData.ReadInt32(2944) <> 0) = EmbeddedData.ReadInt32(2948) Then
             If Not AccessChecker.HasAccess(LayoutControl2, TypeHolder124.Invoke(BarStatusItem3), ResourceStrings2.GetString2(21453), EmbeddedData.ReadInt32(2952) <> 0) Then
                 Dim Forma As New MainForm3(CType(EmbeddedData.ReadInt32(2956), MainForm3.AccessMode), TypeHolder124.Invoke(BarStatusItem3))
-                ZoomLevels.Launch(Forma, Me)
-                SharedHolder107.Activate(Forma)
+                ZoomLevels.SetMdiParent(Forma, Me)
+                SharedHolder107.Show(Forma)
             End If
 
         ElseIf SharedHolder048.Call(BtName, PhotoHolder074.Invoke(BarStatusItem4), EmbeddedData.ReadInt32(2960) <> 0) = EmbeddedData.ReadInt32(2964) Then
             If Not AccessChecker.HasAccess(LayoutControl2, TypeHolder124.Invoke(BarStatusItem4), ResourceStrings2.GetString2(21453), EmbeddedData.ReadInt32(2968) <> 0) Then
                 Dim Forma As New MainForm3(CType(EmbeddedData.ReadInt32(2972), MainForm3.AccessMode), TypeHolder124.Invoke(BarStatusItem4))
-                ZoomLevels.Launch(Forma, Me)
-                SharedHolder107.Activate(Forma)
+                ZoomLevels.SetMdiParent(Forma, Me)
+                SharedHolder107.Show(Forma)
             End If
 
         ElseIf SharedHolder048.Call(BtName, PhotoHolder074.Invoke(BarStatusItem5), EmbeddedData.ReadInt32(2976) <> 0) = EmbeddedData.ReadInt32(2980) Then
             If Not AccessChecker.HasAccess(LayoutControl2, TypeHolder124.Invoke(BarStatusItem5), ResourceStrings2.GetString2(21453), EmbeddedData.ReadInt32(2984) <> 0) Then
                 Dim Forma As New MainForm3(CType(EmbeddedData.ReadInt32(2988), MainForm3.AccessMode), TypeHolder124.Invoke(BarStatusItem5))
-                ZoomLevels.Launch(Forma, Me)
-                SharedHolder107.Activate(Forma)
+                ZoomLevels.SetMdiParent(Forma, Me)
+                SharedHolder107.Show(Forma)
             End If
         End If
     End Sub
@@ -111,8 +111,8 @@ Partial Public NotInheritable Class MainForm
             ' permission.
             If Not AccessChecker.HasAccess(LayoutControl2, NickelHolder.Call(IlkDeger, ResourceStrings2.GetString2(21482)), ResourceStrings2.GetString2(21401), EmbeddedData.ReadInt32(3052) <> 0) Then
                 Dim Forma As New FilterDialog(Belge, IlkDeger, IkinciDeger)
-                ZoomLevels.Launch(Forma, Me)
-                SharedHolder107.Activate(Forma)
+                ZoomLevels.SetMdiParent(Forma, Me)
+                SharedHolder107.Show(Forma)
             End If
         End If
     End Sub
@@ -141,8 +141,8 @@ Partial Public NotInheritable Class MainForm
     Private Sub OpenDetailItemClick(e As Object, o As ItemClickEventArgs)
         If Not AccessChecker.HasAccess(LayoutControl2, ResourceStrings2.GetString2(21528), ResourceStrings2.GetString2(21543), EmbeddedData.ReadInt32(3092) <> 0) Then
             Dim Forma As New ReportForm2(ResourceStrings2.GetString2(21528))
-            ZoomLevels.Launch(Forma, Me)
-            SharedHolder107.Activate(Forma)
+            ZoomLevels.SetMdiParent(Forma, Me)
+            SharedHolder107.Show(Forma)
         End If
     End Sub
 
@@ -163,8 +163,8 @@ Partial Public NotInheritable Class MainForm
     Private Sub OpenSettingsItemClick(e As Object, o As ItemClickEventArgs)
         If Not AccessChecker.HasAccess(LayoutControl2, ResourceStrings2.GetString2(21633), ResourceStrings2.GetString2(21668), EmbeddedData.ReadInt32(3108) <> 0) Then
             Dim Forma As New DataGridForm(ResourceStrings2.GetString2(21693))
-            ZoomLevels.Launch(Forma, Me)
-            SharedHolder107.Activate(Forma)
+            ZoomLevels.SetMdiParent(Forma, Me)
+            SharedHolder107.Show(Forma)
         End If
     End Sub
 

@@ -92,7 +92,7 @@ Public NotInheritable Partial Class MainForm
                                     CType(EmbeddedData.ReadInt32(3564), ExportContext.IconKind)), 1, 0)) > 
                                     CUInt(EmbeddedData.ReadInt32(3568))), DevExpress.XtraBars.BarItemVisibility))
             Catch ex As Exception
-                InstanceHolder252.LogError(ex)
+                InstanceHolder252.SetError(ex)
                 lastError = ex
                 MessageBoxHelper.ShowMessage(ResourceStrings2.GetString2(22147), CType(EmbeddedData.ReadInt32(3572), MsgBoxStyle), SessionSettings.Value)
                 DialogHost.EndSession()
@@ -111,8 +111,8 @@ Public NotInheritable Partial Class MainForm
             If Global.AccessChecker.HasAccess(Me.Name, ResourceStrings2.GetString2(22178), 
                             ResourceStrings2.GetString2(22241), EmbeddedData.ReadInt32(3576) <> 0) Then Exit Sub
             frm = New BankListForm()
-            ZoomLevels.Launch(frm, Me)
-            SharedHolder107.Activate(frm)
+            ZoomLevels.SetMdiParent(frm, Me)
+            SharedHolder107.Show(frm)
         Catch ex As Exception
             ErrorReporter.HandleItemClickError(ex, Me, e, o, frm)
             Throw
@@ -125,8 +125,8 @@ Public NotInheritable Partial Class MainForm
             If Global.AccessChecker.HasAccess(Me.Name, ResourceStrings2.GetString2(22260), 
                             ResourceStrings2.GetString2(21800), EmbeddedData.ReadInt32(3580) <> 0) Then Exit Sub
             frm = New DashboardForm(CType(EmbeddedData.ReadInt32(3584), DashboardForm.LoadMode))
-            ZoomLevels.Launch(frm, Me)
-            SharedHolder107.Activate(frm)
+            ZoomLevels.SetMdiParent(frm, Me)
+            SharedHolder107.Show(frm)
         Catch ex As Exception
             ErrorReporter.HandleItemClickError(ex, Me, e, o, frm)
             Throw
@@ -139,8 +139,8 @@ Public NotInheritable Partial Class MainForm
             If Global.AccessChecker.HasAccess(Me.Name, ResourceStrings2.GetString2(22295), 
                             ResourceStrings2.GetString2(22332), EmbeddedData.ReadInt32(3588) <> 0) Then Exit Sub
             frm = New ExtraInfoForm()
-            ZoomLevels.Launch(frm, Me)
-            SharedHolder107.Activate(frm)
+            ZoomLevels.SetMdiParent(frm, Me)
+            SharedHolder107.Show(frm)
         Catch ex As Exception
             ErrorReporter.HandleItemClickError(ex, Me, e, o, frm)
             Throw
@@ -153,8 +153,8 @@ Public NotInheritable Partial Class MainForm
             If Global.AccessChecker.HasAccess(Me.Name, ResourceStrings2.GetString2(8476), 
                             ResourceStrings2.GetString2(22363), EmbeddedData.ReadInt32(3592) <> 0) Then Exit Sub
             frm = New NotesForm()
-            ZoomLevels.Launch(frm, Me)
-            SharedHolder107.Activate(frm)
+            ZoomLevels.SetMdiParent(frm, Me)
+            SharedHolder107.Show(frm)
         Catch ex As Exception
             ErrorReporter.HandleItemClickError(ex, Me, e, o, frm)
             Throw
@@ -167,8 +167,8 @@ Public NotInheritable Partial Class MainForm
             If Global.AccessChecker.HasAccess(Me.Name, ResourceStrings2.GetString2(8716), 
                             ResourceStrings2.GetString2(22384), EmbeddedData.ReadInt32(3596) <> 0) Then Exit Sub
             frm = New CorrespondenceForm()
-            ZoomLevels.Launch(frm, Me)
-            SharedHolder107.Activate(frm)
+            ZoomLevels.SetMdiParent(frm, Me)
+            SharedHolder107.Show(frm)
         Catch ex As Exception
             ErrorReporter.HandleItemClickError(ex, Me, e, o, frm)
             Throw

@@ -10,8 +10,8 @@ Partial Public NotInheritable Class MainForm
             If AccessChecker.HasAccess(ModuleName, ResourceStrings2.GetString2(2692), ResourceStrings2.GetString2(21668), EmbeddedData.ReadInt32(3112) <> 0) Then
             Else
                 frm = New DataGridForm(ResourceStrings2.GetString2(21704))
-                ZoomLevels.Launch(frm, Me)
-                SharedHolder107.Activate(frm)
+                ZoomLevels.SetMdiParent(frm, Me)
+                SharedHolder107.Show(frm)
             End If
         Catch ex As Exception
             ' frm is still Nothing here when the failure happened before or during
@@ -28,8 +28,8 @@ Partial Public NotInheritable Class MainForm
             If AccessChecker.HasAccess(ModuleName, ResourceStrings2.GetString2(2841), ResourceStrings2.GetString2(21668), EmbeddedData.ReadInt32(3116) <> 0) Then
             Else
                 frm = New DataGridForm(ResourceStrings2.GetString2(21725))
-                ZoomLevels.Launch(frm, Me)
-                SharedHolder107.Activate(frm)
+                ZoomLevels.SetMdiParent(frm, Me)
+                SharedHolder107.Show(frm)
             End If
         Catch ex As Exception
             ErrorReporter.HandleItemClickError(ex, Me, e, o, frm)
@@ -42,8 +42,8 @@ Partial Public NotInheritable Class MainForm
             If AccessChecker.HasAccess(ModuleName, ResourceStrings2.GetString2(21740), ResourceStrings2.GetString2(21543), EmbeddedData.ReadInt32(3120) <> 0) Then
             Else
                 frm = New ReportForm2(ResourceStrings2.GetString2(21740))
-                ZoomLevels.Launch(frm, Me)
-                SharedHolder107.Activate(frm)
+                ZoomLevels.SetMdiParent(frm, Me)
+                SharedHolder107.Show(frm)
             End If
         Catch ex As Exception
             ErrorReporter.HandleItemClickError(ex, Me, e, o, frm)
@@ -59,8 +59,8 @@ Partial Public NotInheritable Class MainForm
                 ' The load mode comes from a stored integer. CType to an enum does not check that
                 ' the value is a defined member.
                 frm = New DashboardForm(CType(EmbeddedData.ReadInt32(3128), DashboardForm.LoadMode))
-                ZoomLevels.Launch(frm, Me)
-                SharedHolder107.Activate(frm)
+                ZoomLevels.SetMdiParent(frm, Me)
+                SharedHolder107.Show(frm)
             End If
         Catch ex As Exception
             ErrorReporter.HandleItemClickError(ex, Me, e, o, frm)
@@ -73,8 +73,8 @@ Partial Public NotInheritable Class MainForm
             If AccessChecker.HasAccess(ModuleName, ResourceStrings2.GetString2(4633), ResourceStrings2.GetString2(21823), EmbeddedData.ReadInt32(3132) <> 0) Then
             Else
                 frm = New GridForm2()
-                ZoomLevels.Launch(frm, Me)
-                SharedHolder107.Activate(frm)
+                ZoomLevels.SetMdiParent(frm, Me)
+                SharedHolder107.Show(frm)
 
             End If
         Catch ex As Exception
@@ -88,8 +88,8 @@ Partial Public NotInheritable Class MainForm
             If AccessChecker.HasAccess(ModuleName, ResourceStrings2.GetString2(4869), ResourceStrings2.GetString2(21866), EmbeddedData.ReadInt32(3136) <> 0) Then
             Else
                 frm = New DocumentDefinitionForm
-                ZoomLevels.Launch(frm, Me)
-                SharedHolder107.Activate(frm)
+                ZoomLevels.SetMdiParent(frm, Me)
+                SharedHolder107.Show(frm)
             End If
         Catch ex As Exception
             ErrorReporter.HandleItemClickError(ex, Me, e, o, frm)
@@ -173,8 +173,8 @@ Partial Public NotInheritable Class MainForm
                     ' this line is never reached because control jumps straight to the inner
                     ' catch.
                     frm = New GridEditForm(AyarGrupID)
-                    ZoomLevels.Launch(frm, Me)
-                    SharedHolder107.Activate(frm)
+                    ZoomLevels.SetMdiParent(frm, Me)
+                    SharedHolder107.Show(frm)
                 End If
             Catch ex
                 Throw
@@ -276,8 +276,8 @@ Partial Public NotInheritable Class MainForm
             If AccessChecker.HasAccess(ModuleName, ResourceStrings2.GetString2(22069), ResourceStrings2.GetString2(22116), EmbeddedData.ReadInt32(3296) <> 0) Then
             Else
                 frm = New AccountMovementForm()
-                ZoomLevels.Launch(frm, Me)
-                SharedHolder107.Activate(frm)
+                ZoomLevels.SetMdiParent(frm, Me)
+                SharedHolder107.Show(frm)
             End If
         Catch ex As Exception
             ErrorReporter.HandleItemClickError(ex, Me, e, o, frm)

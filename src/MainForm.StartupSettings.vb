@@ -28,7 +28,7 @@ Partial Public NotInheritable Class MainForm
     ''' </summary>
     Private Sub ApplyStartupSettings()
         ' Any nonzero stored value turns the flag on; only zero turns it off.
-        RoleMatrices.ApplyRibbonPermissions(MainRibbon, EmbeddedData.ReadInt32(2176) <> 0)
+        RoleMatrices.SetEnabled(MainRibbon, EmbeddedData.ReadInt32(2176) <> 0)
         Dim args As String() = StringArrayFactory.CreateArray(EmbeddedData.ReadInt32(2180))
         ' The stored index must fall inside the array, or this assignment throws
         ' IndexOutOfRangeException.

@@ -112,7 +112,7 @@ Partial Public NotInheritable Class MainForm2
         Try
             record = Nothing
             record.RowIndex = CInt(rowIndex)
-            record.Timestamp = SharedHolder021.ToText(NettleHolder.GetCellValue(RecordsView, CInt(rowIndex), ResourceStrings2.GetString2(20593)))
+            record.Timestamp = SharedHolder021.ToDate(NettleHolder.GetCellValue(RecordsView, CInt(rowIndex), ResourceStrings2.GetString2(20593)))
             Dim amount As Single
             ' The same column is tested five times with different flag pairs. Each test decides
             ' which group of fields gets filled.
@@ -167,7 +167,7 @@ Partial Public NotInheritable Class MainForm2
             If check Then
                 ' The file name is a prefix, then DocumentNo, then a suffix, so records with the
                 ' same DocumentNo map to the same path.
-                filePath = TypeHolder78.Combine(SharedHolder151.GetPath(SaveDirectoryProvider.GetFolder()), ResourceStrings2.GetString2(367354), TextFormatter.Concat(ResourceStrings2.GetString2(139984), InstanceHolder02.ToText(record.DocumentNo), ResourceStrings2.GetString2(367345)))
+                filePath = TypeHolder78.Replace(SharedHolder151.GetPath(SaveDirectoryProvider.GetFolder()), ResourceStrings2.GetString2(367354), TextFormatter.Concat(ResourceStrings2.GetString2(139984), InstanceHolder02.ToText(record.DocumentNo), ResourceStrings2.GetString2(367345)))
                 table = AppStartup.QueryTable(NickelHolder.Concat(ResourceStrings2.GetString2(475259), InstanceHolder02.ToText(record.ayarlar_infomasg)), CType(EmbeddedData.ReadInt32(134488), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(134492))
                 ' This takes one row, at a fixed index, from the query result and writes that
                 ' column's bytes to filePath. Any exception thrown here is handled by the Catch

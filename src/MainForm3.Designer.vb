@@ -15,7 +15,7 @@ Partial NotInheritable Class MainForm3
         Select Case CInt(CurrentState) - EmbeddedData.ReadInt32(123736)
             Case 0, 4, 5
             Case Else
-                ProtectedHolder125.SetAllowClose(Me.MainDockPanel, EmbeddedData.ReadInt32(123740) <> 0)
+                ProtectedHolder125.SetVisible(Me.MainDockPanel, EmbeddedData.ReadInt32(123740) <> 0)
         End Select
         InstanceHolder862.Invoke(Me.MainDockPanel, "")
         SlotHolder008.Invoke(Me, caption)

@@ -38,7 +38,7 @@ Partial Public NotInheritable Class MainForm3
                 Me.ApplyPermissions(DefaultHolder55.ToText(ProtectedInstanceHolder026.GetValue(GV, ResourceStrings2.GetString2(60493))))
                 ' The row under the pointer gets focus so commands that read the focused row
                 ' act on the clicked row.
-                SlotHolder031.SetFocusedColumn(GV, SharedInstanceHolder094.GetColumn(gridHInfo))
+                SlotHolder031.SetFocusedRowHandle(GV, SharedInstanceHolder094.GetRowHandle(gridHInfo))
 
                 SlotHolder013.SetState(primaryBarItem, ExportContext.IsAllowed(CType(EmbeddedData.ReadInt32(123096), ExportContext.ButtonKind), CType(EmbeddedData.ReadInt32(123100), ExportContext.IconKind)))
                 SlotHolder075.Apply(secondaryBarItem, CType(InstanceHolder70.Convert2(SharedHolder051.Map(ExportContext.IsAllowed(CType(EmbeddedData.ReadInt32(123104), ExportContext.ButtonKind), CType(EmbeddedData.ReadInt32(123108), ExportContext.IconKind)), CType(EmbeddedData.ReadInt32(123112), BarItemVisibility), CType(EmbeddedData.ReadInt32(123116), BarItemVisibility))), BarItemVisibility))
@@ -149,7 +149,7 @@ Partial Public NotInheritable Class MainForm3
         ' The editor takes one value from the master row and one from the detail row, so both
         ' views need a focused row.
         Dim f = New RichEditRibbonForm(InstanceHolder70.Convert2(ProtectedInstanceHolder026.GetValue(masterGridView, ResourceStrings2.GetString2(20649))), CType(EmbeddedData.ReadInt32(123372), RichEditRibbonForm.DocumentMode), InstanceHolder70.Convert2(ProtectedInstanceHolder026.GetValue(detailGridView, ResourceStrings2.GetString2(16747))), ResourceStrings2.GetString2(196778), EmbeddedData.ReadInt32(123376), EmbeddedData.ReadInt32(123380) <> 0, "", EmbeddedData.ReadInt32(123384) <> 0, DefaultOptions.Instance)
-        SharedHolder107.Activate(f)
+        SharedHolder107.Show(f)
     End Sub
     Private Sub OnMainViewDoubleClick(sender As Object, e As EventArgs)
         Dim frm As GridEditForm
@@ -165,8 +165,8 @@ Partial Public NotInheritable Class MainForm3
             ' The form is built from the focused row's value in the same column the access check
             ' read.
             frm = New GridEditForm(InstanceHolder70.Convert2(ProtectedInstanceHolder026.GetValue(GV, ResourceStrings2.GetString2(16747))))
-            ZoomLevels.Launch(frm, TypeHolder53.GetOwner(Me))
-            SharedHolder107.Activate(frm)
+            ZoomLevels.SetMdiParent(frm, TypeHolder53.GetMdiParent(Me))
+            SharedHolder107.Show(frm)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try

@@ -48,11 +48,11 @@ Partial Public NotInheritable Class MainForm3
                     form = New MainForm4(recordId)
                     ' The editor gets the same MDI parent as this form, so it opens as a
                     ' sibling window, not as a child of this form.
-                    ZoomLevels.Launch(form, TypeHolder53.GetMdiParent(Me))
-                    SharedHolder107.Activate(form)
+                    ZoomLevels.SetMdiParent(form, TypeHolder53.GetMdiParent(Me))
+                    SharedHolder107.Show(form)
                 End If
             Catch ex As Exception
-                InstanceHolder252.LogError(ex)
+                InstanceHolder252.SetError(ex)
                 caught = ex
                 SharedInstanceHolder121.Reset()
             End Try
@@ -96,7 +96,7 @@ Partial Public NotInheritable Class MainForm3
                     photo = ImageCaster.Cast(AccessFlags.FromBytes(ByteArrayCaster.Cast(ProtectedInstanceHolder026.GetCellValue(printView, StringTable.GetString(85717)))))
                     picker = New PhotoPickerForm(photo, EmbeddedData.ReadInt32(123420) <> 0)
 
-                    ProtectedHolder125.SetAllowClose(picker.ImageSelector, EmbeddedData.ReadInt32(123424) <> 0)
+                    ProtectedHolder125.SetVisible(picker.ImageSelector, EmbeddedData.ReadInt32(123424) <> 0)
                     ' Nothing is reloaded after the picker. Only the data-entry path refreshes
                     ' the grid.
                     Dim pickerResult As DialogResult = Falcon.ShowModal(picker)
@@ -112,7 +112,7 @@ Partial Public NotInheritable Class MainForm3
                     If matches Then PageScraper.LoadRecordsByDate(printResultGrid, EmbeddedData.ReadInt32(123440) <> 0, ownerId, DateTime.MinValue, EmbeddedData.ReadInt32(123444) <> 0)
                 End If
             Catch ex As Exception
-                InstanceHolder252.LogError(ex)
+                InstanceHolder252.SetError(ex)
                 caught = ex
                 SharedInstanceHolder121.Reset()
             End Try
@@ -149,7 +149,7 @@ Partial Public NotInheritable Class MainForm3
                     photo = ImageCaster.Cast(AccessFlags.FromBytes(ByteArrayCaster.Cast(ProtectedInstanceHolder026.GetCellValue(previewSourceView, StringTable.GetString(85717)))))
                     picker = New PhotoPickerForm(photo, EmbeddedData.ReadInt32(123464) <> 0)
 
-                    ProtectedHolder125.SetAllowClose(picker.ImageSelector, EmbeddedData.ReadInt32(123468) <> 0)
+                    ProtectedHolder125.SetVisible(picker.ImageSelector, EmbeddedData.ReadInt32(123468) <> 0)
                     Dim pickerResult As DialogResult = Falcon.ShowModal(picker)
                 Else
                     importForm = New ImageImportForm(recordId, EmbeddedData.ReadInt32(123472))
@@ -163,7 +163,7 @@ Partial Public NotInheritable Class MainForm3
                     End If
                 End If
             Catch ex As Exception
-                InstanceHolder252.LogError(ex)
+                InstanceHolder252.SetError(ex)
                 caught = ex
                 SharedInstanceHolder121.Reset()
             End Try
@@ -187,7 +187,7 @@ Partial Public NotInheritable Class MainForm3
         Dim caught As Exception
         Try
             Try
-                SharedHolder42.Track(menuBarManager)
+                SharedHolder42.BeginUpdate(menuBarManager)
 
                 Dim itemName As String
                 Dim flag As Boolean = asSubItem
@@ -197,13 +197,13 @@ Partial Public NotInheritable Class MainForm3
                     subItem = InstanceHolder015.CreateSubItem()
 
                     Dim subItemLink As BarItemLink = SharedHolder088.AddItem(contextMenu, subItem)
-                    ProtectedHolder26.SetImageName(subItem, imageName)
-                    ProtectedHolder114.SetCaption(subItem, caption)
-                    Talon.SetHint(subItem, hint)
+                    ProtectedHolder26.SetCaption(subItem, imageName)
+                    ProtectedHolder114.SetName(subItem, caption)
+                    Talon.SetTag(subItem, hint)
                     Dim subItemPosition As Integer = ItemPositionFinder.IndexOf(SharedHolder057.GetItems(menuBarManager), subItem)
                     InstanceHolder463.EndItemsUpdate(menuBarManager)
 
-                    ItemImageSetter.SetImage(InstanceHolder33.GetGlyph(subItem), glyph)
+                    ItemImageSetter.SetImage(InstanceHolder33.GetImageOptions(subItem), glyph)
 
                     ' The link is added between BeginUpdate and EndUpdate so menuGroup redraws
                     ' once.
@@ -218,9 +218,9 @@ Partial Public NotInheritable Class MainForm3
 
                 SharedHolder088.AddItem(contextMenu, button)
 
-                ProtectedInstanceHolder055.SetImageName(button, imageName)
-                ProtectedHolder114.SetCaption(button, caption)
-                Talon.SetHint(button, hint)
+                ProtectedInstanceHolder055.SetCaption(button, imageName)
+                ProtectedHolder114.SetName(button, caption)
+                Talon.SetTag(button, hint)
 
                 Dim buttonPosition As Integer = ItemPositionFinder.IndexOf(SharedHolder057.GetItems(menuBarManager), button)
                 InstanceHolder463.EndItemsUpdate(menuBarManager)
@@ -229,9 +229,9 @@ Partial Public NotInheritable Class MainForm3
                 ' useWordIcon is True and to the Excel icon otherwise.
                 flag = QuartzHolder.IsMissing(glyph)
                 If (flag) Then
-                    ItemImageSetter.SetImage(ImageKeyGetter.GetGlyph(button), ImageCaster.Cast(SharedHolder051.Map(useWordIcon, AppResources.Word_2_icon, AppResources.Excel_2_icon)))
+                    ItemImageSetter.SetImage(ImageKeyGetter.GetImageOptions(button), ImageCaster.Cast(SharedHolder051.Map(useWordIcon, AppResources.Word_2_icon, AppResources.Excel_2_icon)))
                 Else
-                    ItemImageSetter.SetImage(ImageKeyGetter.GetGlyph(button), glyph)
+                    ItemImageSetter.SetImage(ImageKeyGetter.GetImageOptions(button), glyph)
                 End If
 
                 flag = QuartzHolder.IsMissing(parentItem)
@@ -264,7 +264,7 @@ Partial Public NotInheritable Class MainForm3
                 result = button
 
             Catch ex As Exception
-                InstanceHolder252.LogError(ex)
+                InstanceHolder252.SetError(ex)
                 caught = ex
                 SharedInstanceHolder121.Reset()
             End Try

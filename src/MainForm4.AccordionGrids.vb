@@ -78,9 +78,9 @@ Partial Public NotInheritable Class MainForm4
         ' Only the second outcome binds the new table. On the first outcome the previously bound
         ' data stays and only the close permission changes.
         If PhotoHolder117.GetCount(SharedInstanceHolder062.GetRows(table)) = EmbeddedData.ReadInt32(66044) Then
-            ProtectedHolder125.SetAllowClose(NewTaskButton, ExportContext.IsAllowed(CType(EmbeddedData.ReadInt32(66048), ExportContext.ButtonKind), CType(EmbeddedData.ReadInt32(66052), ExportContext.IconKind)))
+            ProtectedHolder125.SetVisible(NewTaskButton, ExportContext.IsAllowed(CType(EmbeddedData.ReadInt32(66048), ExportContext.ButtonKind), CType(EmbeddedData.ReadInt32(66052), ExportContext.IconKind)))
         ElseIf PhotoHolder117.GetCount(SharedInstanceHolder062.GetRows(table)) = EmbeddedData.ReadInt32(66056) Then
-            ProtectedHolder125.SetAllowClose(NewTaskButton, EmbeddedData.ReadInt32(66060) <> 0)
+            ProtectedHolder125.SetVisible(NewTaskButton, EmbeddedData.ReadInt32(66060) <> 0)
             InstanceHolder013.SetDataSource(TasksGrid, table)
         End If
 

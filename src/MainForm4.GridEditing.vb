@@ -17,8 +17,8 @@ Partial Public NotInheritable Class MainForm4
         Try
             ID = InstanceHolder70.Convert2(ProtectedInstanceHolder026.Invoke(Me.RecordsView, StringTable.GetString2(336087)))
             frm = New MainForm4(ID)
-            ZoomLevels.Launch(frm, TypeHolder53.Invoke(Me))
-            SharedHolder107.Activate(frm)
+            ZoomLevels.SetMdiParent(frm, TypeHolder53.Invoke(Me))
+            SharedHolder107.Show(frm)
         Catch ex As Exception
             MessageBoxHelper.ShowMessage(ex.Message, MsgBoxStyle.Critical, SessionSettings.Value)
         End Try
@@ -30,7 +30,7 @@ Partial Public NotInheritable Class MainForm4
         Dim fle As RichEditRibbonForm
         fle = New RichEditRibbonForm(InstanceHolder70.Convert2(ProtectedInstanceHolder026.Invoke(Me.DocumentsView, StringTable.GetString2(20649))), CType(EmbeddedData.ReadInt32(65008), RichEditRibbonForm.DocumentMode), _recordId, "", _ownerId, EmbeddedData.ReadInt32(65012) <> 0, "", EmbeddedData.ReadInt32(65016) <> 0, DefaultOptions.Value)
 
-        SharedHolder107.Activate(fle)
+        SharedHolder107.Show(fle)
 
     End Sub
 

@@ -110,15 +110,15 @@ Partial Public NotInheritable Class MainForm4
                 ' text filled above, so it must stay after the editor fill.
                 t = If(SharedHolder048.Compare(ReaderHost.GetText(Edit1), "", EmbeddedData.ReadInt32(65832) <> 0) = EmbeddedData.ReadInt32(65836), 1, 0) = EmbeddedData.ReadInt32(65840) Or If(SharedHolder048.Compare(EditReader.GetText(Edit2), "", EmbeddedData.ReadInt32(65844) <> 0) = EmbeddedData.ReadInt32(65848), 1, 0) = EmbeddedData.ReadInt32(65852)
                 If t Then
-                    GridColumnBinder.SetFlag(SharedHolder86.GetView(MainGrid), DocumentFormatEnum.IsAllowed(CType(EmbeddedData.ReadInt32(65856), DocumentFormatEnum.ButtonKind), CType(EmbeddedData.ReadInt32(65860), DocumentFormatEnum.IconKind)))
-                    CellValueBinder.SetFlag(SlotHolder054.GetView(SubGrid), DocumentFormatEnum.IsAllowed(CType(EmbeddedData.ReadInt32(65864), DocumentFormatEnum.ButtonKind), CType(EmbeddedData.ReadInt32(65868), DocumentFormatEnum.IconKind)))
+                    GridColumnBinder.SetFlag(SharedHolder86.GetOptionsBehavior(MainGrid), DocumentFormatEnum.IsAllowed(CType(EmbeddedData.ReadInt32(65856), DocumentFormatEnum.ButtonKind), CType(EmbeddedData.ReadInt32(65860), DocumentFormatEnum.IconKind)))
+                    CellValueBinder.SetFlag(SlotHolder054.GetOptionsBehavior(SubGrid), DocumentFormatEnum.IsAllowed(CType(EmbeddedData.ReadInt32(65864), DocumentFormatEnum.ButtonKind), CType(EmbeddedData.ReadInt32(65868), DocumentFormatEnum.IconKind)))
                 Else
-                    GridColumnBinder.SetFlag(SharedHolder86.GetView(MainGrid), DocumentFormatEnum.IsAllowed(CType(EmbeddedData.ReadInt32(65872), DocumentFormatEnum.ButtonKind), CType(EmbeddedData.ReadInt32(65876), DocumentFormatEnum.IconKind)) Or DocumentFormatEnum.IsAllowed(CType(EmbeddedData.ReadInt32(65880), DocumentFormatEnum.ButtonKind), CType(EmbeddedData.ReadInt32(65884), DocumentFormatEnum.IconKind)))
-                    CellValueBinder.SetFlag(SlotHolder054.GetView(SubGrid), DocumentFormatEnum.IsAllowed(CType(EmbeddedData.ReadInt32(65888), DocumentFormatEnum.ButtonKind), CType(EmbeddedData.ReadInt32(65892), DocumentFormatEnum.IconKind)) Or DocumentFormatEnum.IsAllowed(CType(EmbeddedData.ReadInt32(65896), DocumentFormatEnum.ButtonKind), CType(EmbeddedData.ReadInt32(65900), DocumentFormatEnum.IconKind)))
+                    GridColumnBinder.SetFlag(SharedHolder86.GetOptionsBehavior(MainGrid), DocumentFormatEnum.IsAllowed(CType(EmbeddedData.ReadInt32(65872), DocumentFormatEnum.ButtonKind), CType(EmbeddedData.ReadInt32(65876), DocumentFormatEnum.IconKind)) Or DocumentFormatEnum.IsAllowed(CType(EmbeddedData.ReadInt32(65880), DocumentFormatEnum.ButtonKind), CType(EmbeddedData.ReadInt32(65884), DocumentFormatEnum.IconKind)))
+                    CellValueBinder.SetFlag(SlotHolder054.GetOptionsBehavior(SubGrid), DocumentFormatEnum.IsAllowed(CType(EmbeddedData.ReadInt32(65888), DocumentFormatEnum.ButtonKind), CType(EmbeddedData.ReadInt32(65892), DocumentFormatEnum.IconKind)) Or DocumentFormatEnum.IsAllowed(CType(EmbeddedData.ReadInt32(65896), DocumentFormatEnum.ButtonKind), CType(EmbeddedData.ReadInt32(65900), DocumentFormatEnum.IconKind)))
                 End If
                 ' LinkedGrid copies the flag read back from the MainGrid view, so this line
                 ' must follow the If block that sets that flag.
-                GridColumnBinder.SetFlag(SharedHolder86.GetView(LinkedGrid), ProtectedHolder133.GetFlag(SharedHolder86.GetView(MainGrid)))
+                GridColumnBinder.SetFlag(SharedHolder86.GetOptionsBehavior(LinkedGrid), ProtectedHolder133.GetFlag(SharedHolder86.GetOptionsBehavior(MainGrid)))
 
                 ' The key passed to FetchContent joins this form's name with a fixed string.
                 ' The editor's current value goes in as text as the last argument, and the
@@ -131,10 +131,10 @@ Partial Public NotInheritable Class MainForm4
                 t = PhotoHolder117.GetCount(SharedInstanceHolder062.GetRows(r)) = EmbeddedData.ReadInt32(65912)
                 If t Then
                     _limit = InstanceHolder402.Convert(PhotoHolder080.GetValue(SingletonHolder32.GetItem(ColumnAccessor.GetRow(SharedInstanceHolder062.GetRows(r), EmbeddedData.ReadInt32(65916)), StringTable.GetString(20649))))
-                    ProtectedHolder125.SetAllowClose(PaymentEdit, DocumentFormatEnum.IsAllowed(CType(EmbeddedData.ReadInt32(65920), DocumentFormatEnum.ButtonKind), CType(EmbeddedData.ReadInt32(65924), DocumentFormatEnum.IconKind)))
+                    ProtectedHolder125.SetVisible(PaymentEdit, DocumentFormatEnum.IsAllowed(CType(EmbeddedData.ReadInt32(65920), DocumentFormatEnum.ButtonKind), CType(EmbeddedData.ReadInt32(65924), DocumentFormatEnum.IconKind)))
                     ' PaymentCheck gets its setting from a stored value alone, with no
                     ' permission check.
-                    ProtectedHolder125.SetAllowClose(PaymentCheck, EmbeddedData.ReadInt32(65928) <> 0)
+                    ProtectedHolder125.SetVisible(PaymentCheck, EmbeddedData.ReadInt32(65928) <> 0)
                 End If
             End If
         Catch hi As Exception

@@ -32,7 +32,7 @@ Partial Public NotInheritable Class MainForm4
                 Catch ex As Exception
                     ' Errors here are logged and swallowed, not rethrown. lastError keeps the
                     ' exception for the outer report.
-                    InstanceHolder252.LogError(ex)
+                    InstanceHolder252.SetError(ex)
                     lastError = ex
                     SharedInstanceHolder121.Reset()
                 End Try
@@ -71,8 +71,8 @@ Partial Public NotInheritable Class MainForm4
             ' Buttons and _limit change only when the dialog reports this result. Otherwise the
             ' form state is left as it was.
             If CInt(SharedHolder104.Invoke(entryForm)) = EmbeddedData.ReadInt32(66192) Then
-                ProtectedHolder125.SetAllowClose(AddButton, EmbeddedData.ReadInt32(66196) <> 0)
-                ProtectedHolder125.SetAllowClose(EditButton, ExportContext.IsAllowed(CType(EmbeddedData.ReadInt32(66200), ExportContext.ButtonKind), CType(EmbeddedData.ReadInt32(66204), ExportContext.IconKind)))
+                ProtectedHolder125.SetVisible(AddButton, EmbeddedData.ReadInt32(66196) <> 0)
+                ProtectedHolder125.SetVisible(EditButton, ExportContext.IsAllowed(CType(EmbeddedData.ReadInt32(66200), ExportContext.ButtonKind), CType(EmbeddedData.ReadInt32(66204), ExportContext.IconKind)))
                 _limit = EmbeddedData.ReadInt32(66208)
             End If
             entryForm.Dispose()
@@ -99,8 +99,8 @@ Partial Public NotInheritable Class MainForm4
                 ' Editing replaces _limit with the value chosen in the dialog. Adding resets it to
                 ' a fixed value.
                 _limit = InstanceHolder402.Invoke(PhotoHolder085.Invoke(entryForm.SelectedValue))
-                ProtectedHolder125.SetAllowClose(EditButton, EmbeddedData.ReadInt32(66220) <> 0)
-                ProtectedHolder125.SetAllowClose(AddButton, ExportContext.IsAllowed(CType(EmbeddedData.ReadInt32(66224), ExportContext.ButtonKind), CType(EmbeddedData.ReadInt32(66228), ExportContext.IconKind)))
+                ProtectedHolder125.SetVisible(EditButton, EmbeddedData.ReadInt32(66220) <> 0)
+                ProtectedHolder125.SetVisible(AddButton, ExportContext.IsAllowed(CType(EmbeddedData.ReadInt32(66224), ExportContext.ButtonKind), CType(EmbeddedData.ReadInt32(66228), ExportContext.IconKind)))
             End If
             entryForm.Dispose()
         Catch ex As Exception

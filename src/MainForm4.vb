@@ -17,7 +17,7 @@ Partial Public NotInheritable Class MainForm4
 
         ' Runs after InitializeComponent so CloseItem exists; the permission is checked only once,
         ' at construction.
-        Call ProtectedHolder125.SetAllowClose(CloseItem, ExportContext.IsAllowed(CType(EmbeddedData.ReadInt32(66236), ExportContext.ButtonKind), CType(EmbeddedData.ReadInt32(66240), ExportContext.IconKind)))
+        Call ProtectedHolder125.SetVisible(CloseItem, ExportContext.IsAllowed(CType(EmbeddedData.ReadInt32(66236), ExportContext.ButtonKind), CType(EmbeddedData.ReadInt32(66240), ExportContext.IconKind)))
 
     End Sub
 

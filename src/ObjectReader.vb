@@ -11,7 +11,7 @@ Friend NotInheritable Class ObjectReader
     Public Shared Function Resolve(control As Control) As Object
         Return control.Tag
     End Function
-    Public Shared Function ReadValue(control As Control) As Object
+    Public Shared Function GetTag(control As Control) As Object
         Return control.Tag
     End Function
 End Class

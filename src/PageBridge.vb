@@ -117,7 +117,7 @@ Public NotInheritable Class PageBridge
                                 Dim cevap As MsgBoxResult = MessageBoxHelper.ShowMessage(StringTable.GetString(478665), EmbeddedData.ReadInt32(136048), SessionSettings.Value)
                                 Return ""
                             End If
-                            If If(SharedHolder048.Compare(data, "", EmbeddedData.ReadInt32(136052) <> 0) = EmbeddedData.ReadInt32(136056), 1, 0) = EmbeddedData.ReadInt32(136060) Then PageScraper.TryProcessReport(data, Trestle.Charts)
+                            If If(SharedHolder048.Compare(data, "", EmbeddedData.ReadInt32(136052) <> 0) = EmbeddedData.ReadInt32(136056), 1, 0) = EmbeddedData.ReadInt32(136060) Then PageScraper.TryProcessReport(data, Trestle.ImportForm2)
                         End If
                     Catch ex As Exception
                         hata2 = ex
@@ -178,12 +178,12 @@ Public NotInheritable Class PageBridge
             ElseIf SharedHolder048.Compare(gorevAdi, StringTable.GetString(478763), EmbeddedData.ReadInt32(136120) <> 0) = EmbeddedData.ReadInt32(136124) Then
                 ' ImportDocument runs before Nesnetip and Bekleniyor change, and its result does
                 ' not alter what follows.
-                If PageScraper.ImportDocument(data, Trestle.Charts) Then
+                If PageScraper.ImportDocument(data, Trestle.ImportForm2) Then
                 End If
                 _dialog.Nesnetip = EmbeddedData.ReadInt32(136128)
                 _dialog.Durum.Bekleniyor = EmbeddedData.ReadInt32(136132)
             ElseIf SharedHolder048.Compare(gorevAdi, StringTable.GetString(478792), EmbeddedData.ReadInt32(136136) <> 0) = EmbeddedData.ReadInt32(136140) Then
-                If PageScraper.ImportDocument(data, Trestle.Charts) Then
+                If PageScraper.ImportDocument(data, Trestle.ImportForm2) Then
                 End If
             ElseIf SharedHolder048.Compare(gorevAdi, StringTable.GetString(478833), EmbeddedData.ReadInt32(136144) <> 0) = EmbeddedData.ReadInt32(136148) Then
                 data = DragHandlers.Clean(data)
@@ -199,8 +199,8 @@ Public NotInheritable Class PageBridge
                 ' VB evaluates the For limit and step once, before the first pass, so the node
                 ' count is fixed when the loop starts.
                 For a = EmbeddedData.ReadInt32(136160) To rows_.Count() - EmbeddedData.ReadInt32(136164) Step EmbeddedData.ReadInt32(136184)
-                    If SharedHolder048.Compare(TypeHolder106.GetValue(SharedInstanceHolder069.GetAttributes(GlowEffects.Descendants(rows_.ElementAtOrDefault(a), StringTable.GetString(478946)).ElementAtOrDefault(EmbeddedData.ReadInt32(136168)))), StringTable.GetString(59153), EmbeddedData.ReadInt32(136172) <> 0) = EmbeddedData.ReadInt32(136176) Then
-                        url_ = TypeHolder106.GetValue(SharedInstanceHolder069.GetAttributes(GlowEffects.Descendants(rows_.ElementAtOrDefault(a), StringTable.GetString(478946)).ElementAtOrDefault(EmbeddedData.ReadInt32(136180))))
+                    If SharedHolder048.Compare(TypeHolder106.GetValue(SharedInstanceHolder069.GetInnerText(GlowEffects.Descendants(rows_.ElementAtOrDefault(a), StringTable.GetString(478946)).ElementAtOrDefault(EmbeddedData.ReadInt32(136168)))), StringTable.GetString(59153), EmbeddedData.ReadInt32(136172) <> 0) = EmbeddedData.ReadInt32(136176) Then
+                        url_ = TypeHolder106.GetValue(SharedInstanceHolder069.GetInnerText(GlowEffects.Descendants(rows_.ElementAtOrDefault(a), StringTable.GetString(478946)).ElementAtOrDefault(EmbeddedData.ReadInt32(136180))))
                         ' Only the first node whose attribute matches is used; later matches are
                         ' ignored.
                         Exit For
@@ -324,21 +324,21 @@ Public NotInheritable Class PageBridge
                             Dim cevap As MsgBoxResult = MessageBoxHelper.ShowMessage(StringTable.GetString(479339), EmbeddedData.ReadInt32(136356), SessionSettings.Value)
                             Return ""
                         End If
-                        izin = PageScraper.ParsePermit(data, Trestle.Charts)
+                        izin = PageScraper.ParsePermit(data, Trestle.ImportForm2)
                         ' An empty permit is logged and shown as an error notification, and the
                         ' export below still runs with it.
                         If QuartzHolder.IsEmpty(izin) Then
                             CommandKind.WriteLog(StringTable.GetString(479432), NickelHolder.Join(StringTable.GetString(479493), data), ExportContext.AuthCredentials.Kayit, ExportContext.AuthCredentials.Bilgi, Nothing, ErrorHolder.Error)
                             Dim gosterildi As Boolean = PageScraper.ShowBalloonTip(StringTable.GetString(479504), StringTable.GetString(479527), EmbeddedData.ReadInt32(136360), EmbeddedData.ReadInt32(136364), Nothing, ErrorNotificationHolder.ErrorNotification)
                         End If
-                        kayit = PageScraper.ExportPermitRecord(izin, Trestle.Charts)
+                        kayit = PageScraper.ExportPermitRecord(izin, Trestle.ImportForm2)
                         Return data
                     ElseIf SharedHolder048.Compare(adres, StringTable.GetString(469469), EmbeddedData.ReadInt32(136368) <> 0) = EmbeddedData.ReadInt32(136372) Then
                         If If(ExportContext.IsAllowed(EmbeddedData.ReadInt32(136376), EmbeddedData.ReadInt32(136380)), 1, 0) = EmbeddedData.ReadInt32(136384) Then
                             Dim cevap As MsgBoxResult = MessageBoxHelper.ShowMessage(StringTable.GetString(479606), EmbeddedData.ReadInt32(136388), SessionSettings.Value)
                             Return ""
                         End If
-                        Dim aktarildi As Boolean = PageScraper.ImportDocument(data, Trestle.Charts)
+                        Dim aktarildi As Boolean = PageScraper.ImportDocument(data, Trestle.ImportForm2)
                         ' The page gets data back with one fixed text replaced by another, not the
                         ' data it sent.
                         Return TypeHolder78.Replace(data, StringTable.GetString(479683), StringTable.GetString(479696))
@@ -356,7 +356,7 @@ Public NotInheritable Class PageBridge
                         End If
                         ' The same fixed text fills both fields that PageRead takes from
                         ' ilavebilgi and ParamYDS.
-                        bilgi = PageScraper.ParseHtmlRecord(data, StringTable.GetString(479883), StringTable.GetString(479883), Trestle.Charts)
+                        bilgi = PageScraper.ParseHtmlRecord(data, StringTable.GetString(479883), StringTable.GetString(479883), Trestle.ImportForm2)
                         oturumlar = PageScraper.ParseSessions(data, "")
                         If If(QuartzHolder.IsEmpty(oturumlar), 1, 0) = EmbeddedData.ReadInt32(136440) Then
                             Dim ilk As PageScraper.SessionInfo = InstanceHolder043.GetItem(oturumlar, EmbeddedData.ReadInt32(136444))
@@ -364,7 +364,7 @@ Public NotInheritable Class PageBridge
                             ' is already in bilgi when it is saved.
                             bilgi.Area = SharedHolder58.ToDecimal(ilk.Title)
                         End If
-                        Dim kaydedildi As Boolean = PageScraper.SaveRecord(bilgi, Trestle.Charts)
+                        Dim kaydedildi As Boolean = PageScraper.SaveRecord(bilgi, Trestle.ImportForm2)
                         If (If(QuartzHolder.IsEmpty(oturumlar), 1, 0) = EmbeddedData.ReadInt32(136448)) And (If(SharedHolder048.Compare(bilgi.ApplicationNo, "", EmbeddedData.ReadInt32(136452) <> 0) = EmbeddedData.ReadInt32(136456), 1, 0) = EmbeddedData.ReadInt32(136460)) Then
                             ' The batch holds a header line for the application plus one line per
                             ' session. Its length is the session count plus a stored extra. sira
@@ -526,7 +526,7 @@ Public NotInheritable Class PageBridge
 
             Dim sayfa As String = page
             If SharedHolder048.Compare(sayfa, StringTable.GetString(200765), EmbeddedData.ReadInt32(136924) <> 0) = EmbeddedData.ReadInt32(136928) Then
-                izin = PageScraper.ParsePermit(data, Trestle.Charts)
+                izin = PageScraper.ParsePermit(data, Trestle.ImportForm2)
                 If QuartzHolder.IsEmpty(izin) Then
                     Dim yazildi As Boolean = CommandKind.WriteLog(StringTable.GetString(482099), NickelHolder.Join(StringTable.GetString(479493), data), ExportContext.AuthCredentials.Kayit, ExportContext.AuthCredentials.Bilgi, Nothing, ErrorHolder.Error)
                     Dim gosterildi As Boolean = PageScraper.ShowBalloonTip(StringTable.GetString(482138), StringTable.GetString(482147), EmbeddedData.ReadInt32(136932), EmbeddedData.ReadInt32(136936), Nothing, ErrorNotificationHolder.ErrorNotification)
@@ -539,21 +539,21 @@ Public NotInheritable Class PageBridge
                 ' As in ModalSayfaAcildi, the export runs even after an empty permit was reported
                 ' above. Its result decides the second error notification, which names
                 ' izin.YibfNo.
-                kayit = PageScraper.ExportPermitRecord(izin, Trestle.Charts)
+                kayit = PageScraper.ExportPermitRecord(izin, Trestle.ImportForm2)
                 If If(kayit, 1, 0) = EmbeddedData.ReadInt32(136940) Then
                     Dim yazildi As Boolean = CommandKind.WriteLog(StringTable.GetString(482226), NickelHolder.Join(StringTable.GetString(479493), data), ExportContext.AuthCredentials.Kayit, ExportContext.AuthCredentials.Bilgi, Nothing, ErrorHolder.Error)
                     Dim gosterildi As Boolean = PageScraper.ShowBalloonTip(StringTable.GetString(482263), NickelHolder.Join(InstanceHolder02.ToText(izin.YibfNo), StringTable.GetString(482274)), EmbeddedData.ReadInt32(136944), EmbeddedData.ReadInt32(136948), Nothing, ErrorNotificationHolder.ErrorNotification)
                 End If
-                If (_dialog.Nesnetip = EmbeddedData.ReadInt32(136952)) And (SharedInstanceHolder058.Count(UriFactory.GetKeys(_dialog.Bekleyenler)) > EmbeddedData.ReadInt32(136956)) Then
-                    SharedInstanceHolder050.Remove(UriFactory.GetKeys(_dialog.Bekleyenler), InstanceHolder024.Find(UriFactory.GetKeys(_dialog.Bekleyenler), _dialog.Veritabanicagir))
+                If (_dialog.Nesnetip = EmbeddedData.ReadInt32(136952)) And (SharedInstanceHolder058.Count(UriFactory.GetItems(_dialog.Bekleyenler)) > EmbeddedData.ReadInt32(136956)) Then
+                    SharedInstanceHolder050.Remove(UriFactory.GetItems(_dialog.Bekleyenler), InstanceHolder024.Find(UriFactory.GetItems(_dialog.Bekleyenler), _dialog.Veritabanicagir))
                     _dialog.Nesnetip = EmbeddedData.ReadInt32(136960)
                     _dialog.Resimvarmi()
                 End If
             ElseIf SharedHolder048.Compare(sayfa, StringTable.GetString(200748), EmbeddedData.ReadInt32(136964) <> 0) = EmbeddedData.ReadInt32(136968) Then
                 ' ilavebilgi and ParamYDS come from the page call here. ModalSayfaAcildi passes
                 ' one fixed text for both instead.
-                bilgi = PageScraper.ParseHtmlRecord(data, ilavebilgi, ParamYDS, Trestle.Charts)
-                kaydedildi = PageScraper.SaveRecord(bilgi, Trestle.Charts)
+                bilgi = PageScraper.ParseHtmlRecord(data, ilavebilgi, ParamYDS, Trestle.ImportForm2)
+                kaydedildi = PageScraper.SaveRecord(bilgi, Trestle.ImportForm2)
             ElseIf SharedHolder048.Compare(sayfa, StringTable.GetString(478763), EmbeddedData.ReadInt32(136972) <> 0) = EmbeddedData.ReadInt32(136976) Then
             Else
                 ' The page name tested just above is also a task name in Gorevsonucu. Its empty

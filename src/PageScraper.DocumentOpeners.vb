@@ -21,7 +21,7 @@ Partial Public NotInheritable Class PageScraper
             Else
                 tips = docType
             End If
-            Dim dbc As DataTable = AppStartup.QueryTable(TextFormatter.Format(StringTable.GetString(829240), tips, StringTable.GetString(35428)), CType(EmbeddedData.ReadInt32(214716), AccessFlags.DbConnection), "", EmbeddedData.ReadInt32(214720))
+            Dim dbc As DataTable = AppStartup.QueryTable(TextFormatter.Concat(StringTable.GetString(829240), tips, StringTable.GetString(35428)), CType(EmbeddedData.ReadInt32(214716), AccessFlags.DbConnection), "", EmbeddedData.ReadInt32(214720))
             Dim idadd As Integer
             If PhotoHolder117.GetCount(SharedInstanceHolder062.GetRows(dbc)) = EmbeddedData.ReadInt32(214724) Then
                 idadd = CountMatchingRecords(tips)

@@ -145,7 +145,7 @@ Partial Public NotInheritable Class PageScraper
             resultHtml = doc.DocumentNode.OuterHtml
             Return resultHtml
         Catch ex As Exception
-            If PhotoHolder046.IsActive() Then
+            If PhotoHolder046.IsDebuggerAttached() Then
                 AccessFlags.Apply(EmbeddedData.ReadInt32(204312))
                 InstanceHolder12.Run()
             End If

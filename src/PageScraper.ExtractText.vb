@@ -61,10 +61,10 @@ Partial Public NotInheritable Class PageScraper
 					form.Step = EmbeddedData.ReadInt32(207820)
 					ProtectedInstanceHolder037.SetValue(form.StatusControl, EmbeddedData.ReadInt32(207824))
 					PhotoHolder127.SetEnabled(form.StatusControl, EmbeddedData.ReadInt32(207828) <> 0)
-					PrinterQueues.Refresh(form.StatusControl)
+					PrinterQueues.Start(form.StatusControl)
 					Return html
 				End If
-				ProtectedInstanceHolder032.GetNodeValue(rows(rowIndex))
+				ProtectedInstanceHolder032.GetOuterHtml(rows(rowIndex))
 			Next
 			' Compares every pending row, not just this call's rows, against the total read from
 			' the page.
@@ -72,18 +72,18 @@ Partial Public NotInheritable Class PageScraper
 				form.Step = EmbeddedData.ReadInt32(207836)
 				ProtectedInstanceHolder037.SetValue(form.StatusControl, EmbeddedData.ReadInt32(207840))
 				PhotoHolder127.SetEnabled(form.StatusControl, EmbeddedData.ReadInt32(207844) <> 0)
-				PrinterQueues.Refresh(form.StatusControl)
+				PrinterQueues.Start(form.StatusControl)
 			Else
 				If TypeHolder113.Count(addedActions) = EmbeddedData.ReadInt32(207848) Then
 					form.Step = EmbeddedData.ReadInt32(207852)
 					ProtectedInstanceHolder037.SetValue(form.StatusControl, EmbeddedData.ReadInt32(207856))
 					PhotoHolder127.SetEnabled(form.StatusControl, EmbeddedData.ReadInt32(207860) <> 0)
-					PrinterQueues.Refresh(form.StatusControl)
+					PrinterQueues.Start(form.StatusControl)
 				Else
 					form.Step = EmbeddedData.ReadInt32(207864)
 					ProtectedInstanceHolder037.SetValue(form.StatusControl, EmbeddedData.ReadInt32(207868))
 					PhotoHolder127.SetEnabled(form.StatusControl, EmbeddedData.ReadInt32(207872) <> 0)
-					PrinterQueues.Refresh(form.StatusControl)
+					PrinterQueues.Start(form.StatusControl)
 				End If
 			End If
 			Return html

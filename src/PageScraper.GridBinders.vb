@@ -56,7 +56,7 @@ Partial Public NotInheritable Class PageScraper
                 table = AppStartup.QueryTable(TextFormatter.Concat(sql, whereClause, ResourceStrings2.GetString2(821873)), EmbeddedData.ReadInt32(213612), "", EmbeddedData.ReadInt32(213616))
                 result = table
             Catch innerEx As Exception
-                InstanceHolder252.LogError(innerEx)
+                InstanceHolder252.SetError(innerEx)
                 lastError = innerEx
                 SharedInstanceHolder121.Reset()
             End Try

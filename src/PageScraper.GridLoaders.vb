@@ -179,9 +179,9 @@ Partial Public NotInheritable Class PageScraper
             ' load left on the grid. The comparison is strict: a value equal to the stored
             ' bound takes the Else branch.
             If PhotoHolder117.Invoke(SharedInstanceHolder062.Invoke(table)) > EmbeddedData.ReadInt32(213152) Then
-                ProtectedHolder125.SetAllowClose(grid, EmbeddedData.ReadInt32(213156) <> 0)
+                ProtectedHolder125.SetVisible(grid, EmbeddedData.ReadInt32(213156) <> 0)
             Else
-                ProtectedHolder125.SetAllowClose(grid, EmbeddedData.ReadInt32(213160) <> 0)
+                ProtectedHolder125.SetVisible(grid, EmbeddedData.ReadInt32(213160) <> 0)
             End If
             Return result
         Catch ex As Exception

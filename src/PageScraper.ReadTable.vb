@@ -56,9 +56,9 @@ Partial Public NotInheritable Class PageScraper
                         Dim test As String = TypeHolder106.Trim(SharedInstanceHolder069.GetInnerText(Enumerable.ElementAtOrDefault(GlowEffects.Elements(Enumerable.ElementAtOrDefault(GlowEffects.Elements(Enumerable.ElementAtOrDefault(r, rowIndex), StringTable.GetString(478946)), EmbeddedData.ReadInt32(203128)), StringTable.GetString(527627)), i)))
                         If SharedHolder048.Compare(test, StringTable.GetString(784372), EmbeddedData.ReadInt32(203132) <> 0) = EmbeddedData.ReadInt32(203136) Then
                             Dim sign As HtmlAgilityPack.HtmlNode = Enumerable.ElementAtOrDefault(GlowEffects.Elements(Enumerable.ElementAtOrDefault(GlowEffects.Elements(Enumerable.ElementAtOrDefault(r, rowIndex), StringTable.GetString(478946)), EmbeddedData.ReadInt32(203140)), StringTable.GetString(527627)), i)
-                            Dim m As Integer = TypeHolder69.IndexOf(SharedHolder151.GetInnerHtml(SingletonHolder01.GetFirstChild(sign)), StringTable.GetString(784385))
-                            Dim n As Integer = TypeHolder69.IndexOf(SharedHolder151.GetInnerHtml(SingletonHolder01.GetFirstChild(sign)), StringTable.GetString(299818))
-                            linkId = TypeHolder78.Replace(TypeHolder106.Trim(StringSlicer.Substring(SharedHolder151.GetInnerHtml(SingletonHolder01.GetFirstChild(sign)), m + EmbeddedData.ReadInt32(203144), n - m - EmbeddedData.ReadInt32(203148))), StringTable.GetString(784388), "")
+                            Dim m As Integer = TypeHolder69.IndexOf(SharedHolder151.ToText(SingletonHolder01.GetHtml(sign)), StringTable.GetString(784385))
+                            Dim n As Integer = TypeHolder69.IndexOf(SharedHolder151.ToText(SingletonHolder01.GetHtml(sign)), StringTable.GetString(299818))
+                            linkId = TypeHolder78.Replace(TypeHolder106.Trim(StringSlicer.Substring(SharedHolder151.ToText(SingletonHolder01.GetHtml(sign)), m + EmbeddedData.ReadInt32(203144), n - m - EmbeddedData.ReadInt32(203148))), StringTable.GetString(784388), "")
                             Exit For
                         End If
                     End If

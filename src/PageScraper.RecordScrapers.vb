@@ -41,9 +41,9 @@ Partial Public NotInheritable Class PageScraper
                 Return EmbeddedData.ReadInt32(202624) <> 0
             End If
         Catch ex As Exception
-            If PhotoHolder046.IsEnabled() Then
+            If PhotoHolder046.IsDebuggerAttached() Then
                 CommandKind.WriteStatus(EmbeddedData.ReadInt32(202628))
-                InstanceHolder12.Restart()
+                InstanceHolder12.Pause()
             End If
             If SlotHolder011.Contains(e, ResourceStrings2.GetString2(776439), EmbeddedData.ReadInt32(202632)) Then Return EmbeddedData.ReadInt32(202636) <> 0
             Return EmbeddedData.ReadInt32(202640) <> 0
@@ -56,7 +56,7 @@ Partial Public NotInheritable Class PageScraper
             e = DragHandlers.Normalize(e)
             Dim doc = ImageHost.Create()
             StripHost.LoadHtml(doc, SharedHolder151.GetPage(e))
-            Dim ngay_qd = VioletHolder.GetValue(AttributeReader.GetAttribute(PoplarHolder.GetAttributes(ProtectedHolder71.SelectNode(doc, ResourceStrings2.GetString2(463225))), ResourceStrings2.GetString2(773813)))
+            Dim ngay_qd = VioletHolder.GetValue(AttributeReader.GetAttribute(PoplarHolder.GetAttributes(ProtectedHolder71.GetElementById(doc, ResourceStrings2.GetString2(463225))), ResourceStrings2.GetString2(773813)))
             If Not (If(SharedHolder048.Compare(ngay_qd, "", EmbeddedData.ReadInt32(202692) <> 0) = EmbeddedData.ReadInt32(202696), 1, 0) = EmbeddedData.ReadInt32(202700)) Then
                 CommandKind.ReportError(ResourceStrings2.GetString2(783677), NickelHolder.Concat(ResourceStrings2.GetString2(783742), e), ExportContext.AuthCredentials.UserName, ExportContext.AuthCredentials.Password, Nothing, ErrorHolder.Error)
                 ShowBalloonTip(ResourceStrings2.GetString2(771771), ResourceStrings2.GetString2(479527), EmbeddedData.ReadInt32(202704), EmbeddedData.ReadInt32(202708), Nothing, ErrorNotificationHolder.ErrorNotification)
@@ -76,7 +76,7 @@ Partial Public NotInheritable Class PageScraper
                 tg = TypeHolder78.Replace(TypeHolder106.Trim(SharedInstanceHolder069.GetText(GlowEffects.GetDescendants(nodestr.ElementAtOrDefault(EmbeddedData.ReadInt32(202744)), ResourceStrings2.GetString2(478946)).ElementAtOrDefault(EmbeddedData.ReadInt32(202748)))), ResourceStrings2.GetString2(35428), "")
                 tt = TypeHolder78.Replace(TypeHolder106.Trim(SharedInstanceHolder069.GetText(GlowEffects.GetDescendants(nodestr.ElementAtOrDefault(EmbeddedData.ReadInt32(202752)), ResourceStrings2.GetString2(478946)).ElementAtOrDefault(EmbeddedData.ReadInt32(202756)))), ResourceStrings2.GetString2(35428), "")
             End If
-            Dim t = AppStartup.ExecuteCommand(SharedHolder432.Concat(ResourceStrings2.GetString2(748104), CommandKind.Format(Vortex.Clean(tg), ResourceStrings2.GetString2(19945)), ResourceStrings2.GetString2(107896), CommandKind.CleanText(ngay_qd)), EmbeddedData.ReadInt32(202760), "", EmbeddedData.ReadInt32(202764), "", Nothing, "", DefaultOptions.Value)
+            Dim t = AppStartup.ExecuteCommand(SharedHolder432.Concat(ResourceStrings2.GetString2(748104), CommandKind.Format(Vortex.ToDate(tg), ResourceStrings2.GetString2(19945)), ResourceStrings2.GetString2(107896), CommandKind.CleanText(ngay_qd)), EmbeddedData.ReadInt32(202760), "", EmbeddedData.ReadInt32(202764), "", Nothing, "", DefaultOptions.Value)
             If t < EmbeddedData.ReadInt32(202768) Then
                 MessageBoxHelper.ShowMessage(ResourceStrings2.GetString2(783575), EmbeddedData.ReadInt32(202772), SessionSettings.Value)
                 Return EmbeddedData.ReadInt32(202776) <> 0
@@ -84,9 +84,9 @@ Partial Public NotInheritable Class PageScraper
                 Return EmbeddedData.ReadInt32(202780) <> 0
             End If
         Catch ex As Exception
-            If PhotoHolder046.IsEnabled() Then
+            If PhotoHolder046.IsDebuggerAttached() Then
                 CommandKind.WriteStatus(EmbeddedData.ReadInt32(202784))
-                InstanceHolder12.Restart()
+                InstanceHolder12.Pause()
             End If
             If SlotHolder011.Contains(e, ResourceStrings2.GetString2(776439), EmbeddedData.ReadInt32(202788)) Then Return EmbeddedData.ReadInt32(202792) <> 0
             Return EmbeddedData.ReadInt32(202796) <> 0

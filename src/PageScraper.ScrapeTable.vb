@@ -146,8 +146,8 @@ Partial Public NotInheritable Class PageScraper
             ' unchanged on this path.
             If If(SharedHolder048.Compare(targetName, "", EmbeddedData.ReadInt32(203780) <> 0) = EmbeddedData.ReadInt32(203784), 1, 0) = EmbeddedData.ReadInt32(203788) And targetFound Then
                 ProtectedInstanceHolder037.SetValue(e.Indicator, EmbeddedData.ReadInt32(203792))
-                PhotoHolder127.SetVisible(e.Indicator, EmbeddedData.ReadInt32(203796) <> 0)
-                PrinterQueues.Refresh(e.Indicator)
+                PhotoHolder127.SetEnabled(e.Indicator, EmbeddedData.ReadInt32(203796) <> 0)
+                PrinterQueues.Start(e.Indicator)
                 Return StringTable.GetString(784821)
             End If
 
@@ -162,21 +162,21 @@ Partial Public NotInheritable Class PageScraper
                 End If
                 e.[Step] = CType(EmbeddedData.ReadInt32(203820), CellStatus)
                 ProtectedInstanceHolder037.SetValue(e.Indicator, EmbeddedData.ReadInt32(203824))
-                PhotoHolder127.SetVisible(e.Indicator, EmbeddedData.ReadInt32(203828) <> 0)
-                PrinterQueues.Refresh(e.Indicator)
+                PhotoHolder127.SetEnabled(e.Indicator, EmbeddedData.ReadInt32(203828) <> 0)
+                PrinterQueues.Start(e.Indicator)
             Else
                 ' When the total is not yet reached, this page's own row count chooses between the
                 ' two remaining step states.
                 If SelectionModels.Count(rows) = EmbeddedData.ReadInt32(203832) Then
                     e.[Step] = CType(EmbeddedData.ReadInt32(203836), CellStatus)
                     ProtectedInstanceHolder037.SetValue(e.Indicator, EmbeddedData.ReadInt32(203840))
-                    PhotoHolder127.SetVisible(e.Indicator, EmbeddedData.ReadInt32(203844) <> 0)
-                    PrinterQueues.Refresh(e.Indicator)
+                    PhotoHolder127.SetEnabled(e.Indicator, EmbeddedData.ReadInt32(203844) <> 0)
+                    PrinterQueues.Start(e.Indicator)
                 Else
                     e.[Step] = CType(EmbeddedData.ReadInt32(203848), CellStatus)
                     ProtectedInstanceHolder037.SetValue(e.Indicator, EmbeddedData.ReadInt32(203852))
-                    PhotoHolder127.SetVisible(e.Indicator, EmbeddedData.ReadInt32(203856) <> 0)
-                    PrinterQueues.Refresh(e.Indicator)
+                    PhotoHolder127.SetEnabled(e.Indicator, EmbeddedData.ReadInt32(203856) <> 0)
+                    PrinterQueues.Start(e.Indicator)
                 End If
             End If
 

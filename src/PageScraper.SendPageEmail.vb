@@ -14,7 +14,7 @@ Partial Public NotInheritable Class PageScraper
 
         Try
 
-            Sable.ShowStatus("Email Gönderiliyor")
+            Sable.Write("Email Gönderiliyor")
             html = DragHandlers.Normalize(html)
 
             Dim doc As HtmlDocument = New HtmlDocument()
@@ -42,7 +42,7 @@ Partial Public NotInheritable Class PageScraper
 
         Catch ex As Exception
 
-            If PhotoHolder046.IsActive() Then
+            If PhotoHolder046.IsDebuggerAttached() Then
                 CommandKind.SetErrorCode(999)
                 InstanceHolder12.Run()
             End If

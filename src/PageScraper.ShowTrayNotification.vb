@@ -16,9 +16,9 @@ Partial Public NotInheritable Class PageScraper
         Try
             Dim args As String()
             Try
-                If QuartzHolder.IsEmpty(form) Then Sable.ShowStatus(ResourceStrings2.GetString2(808431)) Else form.AppendNote(ResourceStrings2.GetString2(808431))
+                If QuartzHolder.IsEmpty(form) Then Sable.Write(ResourceStrings2.GetString2(808431)) Else form.AppendNote(ResourceStrings2.GetString2(808431))
                 ' The database command runs only when q passes this comparison.
-                If SharedHolder048.Compare(q, ResourceStrings2.GetString2(195827), EmbeddedData.ReadInt32(211464) <> 0) = EmbeddedData.ReadInt32(211468) Then affected = AppStartup.ExecuteCommand(TextFormatter.Format(ResourceStrings2.GetString2(808502), ExportContext.AuthCredentials.Current, ResourceStrings2.GetString2(35428)), CType(EmbeddedData.ReadInt32(211472), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(211476), "", Nothing, "", DefaultOptions.NoParameters)
+                If SharedHolder048.Compare(q, ResourceStrings2.GetString2(195827), EmbeddedData.ReadInt32(211464) <> 0) = EmbeddedData.ReadInt32(211468) Then affected = AppStartup.ExecuteCommand(TextFormatter.Concat(ResourceStrings2.GetString2(808502), ExportContext.AuthCredentials.Current, ResourceStrings2.GetString2(35428)), CType(EmbeddedData.ReadInt32(211472), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(211476), "", Nothing, "", DefaultOptions.NoParameters)
                 If sendMessage Then
                     ' Both branches send s, t and the current firm name; direct picks a direct message
                     ' over a broadcast.
@@ -47,7 +47,7 @@ Partial Public NotInheritable Class PageScraper
                 If endSession Then DialogHost.EndSession()
             Catch ex As Exception
                 ' Failures are logged and swallowed here, so callers never see them.
-                InstanceHolder252.LogError(ex)
+                InstanceHolder252.SetError(ex)
                 lastError = ex
                 If If(QuartzHolder.IsEmpty(form), 1, 0) = EmbeddedData.ReadInt32(211540) Then form.AppendNote(NickelHolder.Concat(ResourceStrings2.GetString2(807144), InstanceHolder403.Describe(lastError)))
                 SharedInstanceHolder121.Reset()

@@ -43,7 +43,7 @@ Partial Public NotInheritable Class PersonnelEditForm
                     Exit Sub
                 End If
                 Yollar = StringArrayFactory.CreateArray(EmbeddedData.ReadInt32(100348))
-                Yollar(EmbeddedData.ReadInt32(100352)) = DefaultHolder55.Convert(InstanceHolder162.Concat(InstanceHolder162.Concat(StringTable.GetString(403582), InstanceHolder63.ToText(SharedHolder014.GetValue(RecordControl))), StringTable.GetString(35428)))
+                Yollar(EmbeddedData.ReadInt32(100352)) = DefaultHolder55.Convert(InstanceHolder162.Concat(InstanceHolder162.Concat(StringTable.GetString(403582), InstanceHolder63.GetValue(SharedHolder014.GetValue(RecordControl))), StringTable.GetString(35428)))
                 Yollar(EmbeddedData.ReadInt32(100356)) = NickelHolder.Concat(StringTable.GetString(403728), InstanceHolder02.ToText(_selectedId))
                 Sonuc = AppStartup.ExecuteCommand("", CType(EmbeddedData.ReadInt32(100360), AccessFlags.DbConnection), "", EmbeddedData.ReadInt32(100364), "", Nothing, StringTable.GetString(403805), Yollar)
                 ' Only this result code closes the form; any other code leaves it open with no
@@ -58,7 +58,7 @@ Partial Public NotInheritable Class PersonnelEditForm
             Catch ex As Exception
                 ' Failures are logged and shown here and not rethrown, so the form stays
                 ' open for another try.
-                InstanceHolder252.LogError(ex)
+                InstanceHolder252.SetError(ex)
                 HataVar = ex
                 Dim Cevap As MsgBoxResult = MessageBoxHelper.ShowMessage(InstanceHolder403.GetMessage(HataVar), CType(EmbeddedData.ReadInt32(100376), MsgBoxStyle), SessionSettings.Value)
                 SharedInstanceHolder121.Reset()

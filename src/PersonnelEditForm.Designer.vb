@@ -87,7 +87,7 @@ Partial Public NotInheritable Class PersonnelEditForm
 
         Else
             z = _selectedId > EmbeddedData.ReadInt32(100680)
-            If z Then ProtectedHolder125.SetAllowClose(CloseButton, DocumentFormatEnum.IsAllowed(CType(EmbeddedData.ReadInt32(100684), DocumentFormatEnum.ButtonKind), CType(EmbeddedData.ReadInt32(100688), DocumentFormatEnum.IconKind)))
+            If z Then ProtectedHolder125.SetVisible(CloseButton, DocumentFormatEnum.IsAllowed(CType(EmbeddedData.ReadInt32(100684), DocumentFormatEnum.ButtonKind), CType(EmbeddedData.ReadInt32(100688), DocumentFormatEnum.IconKind)))
 
             Dim sjQuery3 As String = StringTable.GetString2(404935)
             Dim dtb4 As DataTable = AppStartup.QueryTable(sjQuery3, CType(EmbeddedData.ReadInt32(100692), AccessFlags.DbConnection), "", EmbeddedData.ReadInt32(100696))

@@ -8,9 +8,6 @@ Friend NotInheritable Class PhotoHolder127
     Public Shared Sub SetEnabled(timer As Timer, value As Boolean)
         timer.Enabled = value
     End Sub
-    Public Shared Sub SetVisible(timer As Timer, value As Boolean)
-        timer.Enabled = value
-    End Sub
     Public Shared Sub ApplyFlag(timer As Timer, value As Boolean)
         timer.Enabled = value
     End Sub

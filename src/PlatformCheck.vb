@@ -1,5 +1,5 @@
 Friend NotInheritable Class PlatformCheck
-    Public Shared Function IsMatch() As Boolean
+    Public Shared Function Is64BitOperatingSystem() As Boolean
         Return Environment.Is64BitOperatingSystem
     End Function
 End Class

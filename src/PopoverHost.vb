@@ -26,9 +26,6 @@ Friend NotInheritable Class PopoverHost
     Public Shared Function Compare(left As Object, right As Object, textCompare As Boolean) As Boolean
         Return CompilerServices.Operators.ConditionalCompareObjectEqual(left, right, textCompare)
     End Function
-    Public Shared Function Convert(left As Object, right As Object, textCompare As Boolean) As Boolean
-        Return CompilerServices.Operators.ConditionalCompareObjectEqual(left, right, textCompare)
-    End Function
     Public Shared Function Check(left As Object, right As Object, textCompare As Boolean) As Boolean
         Return CompilerServices.Operators.ConditionalCompareObjectEqual(left, right, textCompare)
     End Function

@@ -8,13 +8,10 @@ Friend NotInheritable Class PrinterQueues
     Public Shared Sub Start(timer As Timer)
         timer.Start()
     End Sub
-    Public Shared Sub Refresh(timer As Timer)
+    Public Shared Sub Apply(timer As Timer)
         timer.Start()
     End Sub
     Public Shared Sub Present(timer As Timer)
-        timer.Start()
-    End Sub
-    Public Shared Sub Apply(timer As Timer)
         timer.Start()
     End Sub
 End Class

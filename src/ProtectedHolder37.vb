@@ -1,5 +1,5 @@
 Friend NotInheritable Class ProtectedHolder37
-    Public Shared Sub SetEnabled(dialog As DevExpress.XtraEditors.XtraOpenFileDialog, value As Boolean)
+    Public Shared Sub SetMultiselect(dialog As DevExpress.XtraEditors.XtraOpenFileDialog, value As Boolean)
         dialog.Multiselect = value
     End Sub
     Public Shared Sub SetFlag(dialog As DevExpress.XtraEditors.XtraOpenFileDialog, value As Boolean)

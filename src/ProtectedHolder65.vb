@@ -1,7 +1,4 @@
 Friend NotInheritable Class ProtectedHolder65
-    Public Shared Function GetState(dialog As DevExpress.XtraEditors.XtraFileDialogBase) As DialogResult
-        Return dialog.ShowDialog()
-    End Function
     Public Shared Function ShowDialog(dialog As DevExpress.XtraEditors.XtraFileDialogBase) As DialogResult
         Return dialog.ShowDialog()
     End Function

@@ -5,9 +5,6 @@ Friend NotInheritable Class ProtectedHolder97
     Public Shared Function TextLength(text As String) As Integer
         Return Len(text)
     End Function
-    Public Shared Function ToNumber(text As String) As Integer
-        Return Len(text)
-    End Function
     Public Shared Function Apply(text As String) As Integer
         Return Len(text)
     End Function

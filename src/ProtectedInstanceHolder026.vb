@@ -23,9 +23,6 @@ Friend NotInheritable Class ProtectedInstanceHolder026
     Public Shared Function GetValue(view As DevExpress.XtraGrid.Views.Grid.GridView, fieldName As String) As Object
         Return view.GetFocusedRowCellValue(fieldName)
     End Function
-    Public Shared Function ReadSetting(view As DevExpress.XtraGrid.Views.Grid.GridView, fieldName As String) As Object
-        Return view.GetFocusedRowCellValue(fieldName)
-    End Function
     Public Shared Function Read(view As DevExpress.XtraGrid.Views.Grid.GridView, fieldName As String) As Object
         Return view.GetFocusedRowCellValue(fieldName)
     End Function

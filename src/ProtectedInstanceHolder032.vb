@@ -8,7 +8,4 @@ Friend NotInheritable Class ProtectedInstanceHolder032
     Public Shared Function GetHtml(node As HtmlAgilityPack.HtmlNode) As String
         Return node.OuterHtml
     End Function
-    Public Shared Function GetNodeValue(node As HtmlAgilityPack.HtmlNode) As String
-        Return node.OuterHtml
-    End Function
 End Class

@@ -1,7 +1,4 @@
 Friend NotInheritable Class ProtectedInstanceHolder037
-    Public Shared Sub SetPosition(timer As Timer, interval As Integer)
-        timer.Interval = interval
-    End Sub
     Public Shared Sub [Call](timer As Timer, interval As Integer)
         timer.Interval = interval
     End Sub
@@ -15,6 +12,9 @@ Friend NotInheritable Class ProtectedInstanceHolder037
         timer.Interval = interval
     End Sub
     Public Shared Sub Apply(timer As Timer, interval As Integer)
+        timer.Interval = interval
+    End Sub
+    Public Shared Sub SetPosition(timer As Timer, interval As Integer)
         timer.Interval = interval
     End Sub
 End Class

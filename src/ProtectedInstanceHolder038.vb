@@ -2,7 +2,7 @@ Friend NotInheritable Class ProtectedInstanceHolder038
     Public Shared Function Invoke(view As DevExpress.XtraGrid.Views.Base.BaseView) As Object
         Return view.Tag
     End Function
-    Public Shared Function ReadValue(view As DevExpress.XtraGrid.Views.Base.BaseView) As Object
+    Public Shared Function GetTag(view As DevExpress.XtraGrid.Views.Base.BaseView) As Object
         Return view.Tag
     End Function
 End Class

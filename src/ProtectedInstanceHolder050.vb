@@ -5,7 +5,4 @@ Friend NotInheritable Class ProtectedInstanceHolder050
     Public Shared Sub SetCaption(manager As DevExpress.XtraSplashScreen.SplashScreenManager, caption As String)
         manager.SetWaitFormCaption(caption)
     End Sub
-    Public Shared Sub Prepare(manager As DevExpress.XtraSplashScreen.SplashScreenManager, caption As String)
-        manager.SetWaitFormCaption(caption)
-    End Sub
 End Class

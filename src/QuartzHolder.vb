@@ -1,7 +1,4 @@
 Friend NotInheritable Class QuartzHolder
-    Public Shared Function IsReady(value As Object) As Boolean
-        Return IsNothing(value)
-    End Function
     Public Shared Function Invoke(value As Object) As Boolean
         Return IsNothing(value)
     End Function
@@ -20,13 +17,13 @@ Friend NotInheritable Class QuartzHolder
     Public Shared Function Evaluate(value As Object) As Boolean
         Return IsNothing(value)
     End Function
-    Public Shared Function HasRows(value As Object) As Boolean
+    Public Shared Function Execute(value As Object) As Boolean
         Return IsNothing(value)
     End Function
     Public Shared Function IsBusy(value As Object) As Boolean
         Return IsNothing(value)
     End Function
-    Public Shared Function Execute(value As Object) As Boolean
+    Public Shared Function IsReady(value As Object) As Boolean
         Return IsNothing(value)
     End Function
 End Class

@@ -54,8 +54,8 @@ Partial Public NotInheritable Class RecordImporter
             End If
         Catch ex As Exception
             Dim lReported As Boolean = AccessFlags.ReportError(NickelHolder.Combine(StringTable.GetString(751467), pn.Subject), pKayitTipi, DocumentFormatEnum.AuthCredentials.DefaultMode, DocumentFormatEnum.AuthCredentials.DefaultLevel, CType(Nothing, String()), ErrorHolder.Error)
-            If PhotoHolder046.IsSilent() Then
-                InstanceHolder12.Notify()
+            If PhotoHolder046.IsDebuggerAttached() Then
+                InstanceHolder12.Pause()
             Else
                 Dim lAnswer As MsgBoxResult = MessageBoxHelper.ShowMessage(StringTable.GetString(757006), CType(EmbeddedData.ReadInt32(189804), MsgBoxStyle), SessionSettings.Value)
             End If

@@ -222,7 +222,7 @@ Partial Public NotInheritable Class RecordImporter
                                             Veri(EmbeddedData.ReadInt32(191224)) = Cobalt.JoinAll(parts)
                                         End If
                                     Else
-                                        If PhotoHolder046.IsActive() Then
+                                        If PhotoHolder046.IsDebuggerAttached() Then
                                             Sable.Write(TextFormatter.Combine(ResourceStrings2.GetString2(760220), fieldName, ResourceStrings2.GetString2(509627)))
                                             Sable.Write(NickelHolder.Concat(ResourceStrings2.GetString2(760233), oldValue))
                                             Sable.Write(NickelHolder.Concat(ResourceStrings2.GetString2(760252), newValue))
@@ -662,7 +662,7 @@ Partial Public NotInheritable Class RecordImporter
                                                 If ShowWarnings Then Veri(EmbeddedData.ReadInt32(192692)) = DefaultHolder55.ToText(InstanceHolder162.Concat(InstanceHolder162.Concat(InstanceHolder162.Concat(NickelHolder.Concat(NickelHolder.Concat(ResourceStrings2.GetString2(424910), columnName), ResourceStrings2.GetString2(202760)), SharedHolder051.Map(SharedHolder048.CompareText(newValue, ResourceStrings2.GetString2(762326), EmbeddedData.ReadInt32(192696) <> 0) = EmbeddedData.ReadInt32(192700), EmbeddedData.ReadInt32(192704), EmbeddedData.ReadInt32(192708))), ResourceStrings2.GetString2(759468)), e.Revision))
                                             Else
                                                 CommandKind.LogEvent(NickelHolder.Concat(ResourceStrings2.GetString2(762335), e.Subject), raporismi, ExportContext.AuthCredentials.UserName, ExportContext.AuthCredentials.Password, Nothing, ErrorHolder.Error)
-                                                If PhotoHolder046.IsActive() Then
+                                                If PhotoHolder046.IsDebuggerAttached() Then
                                                     Sable.Write(TextFormatter.Combine(ResourceStrings2.GetString2(760220), fieldName, ResourceStrings2.GetString2(509627)))
                                                     Sable.Write(NickelHolder.Concat(ResourceStrings2.GetString2(760233), oldValue))
                                                     Sable.Write(NickelHolder.Concat(ResourceStrings2.GetString2(760252), newValue))
@@ -729,7 +729,7 @@ Partial Public NotInheritable Class RecordImporter
             End If
         Catch ex As Exception
             CommandKind.LogEvent(NickelHolder.Concat(ResourceStrings2.GetString2(751467), e.Subject), raporismi, ExportContext.AuthCredentials.UserName, ExportContext.AuthCredentials.Password, Nothing, ErrorHolder.Error)
-            If PhotoHolder046.IsActive() Then
+            If PhotoHolder046.IsDebuggerAttached() Then
                 InstanceHolder12.Pause()
             Else
                 MessageBoxHelper.ShowMessage(ResourceStrings2.GetString2(758820), CType(EmbeddedData.ReadInt32(192900), MsgBoxStyle), SessionSettings.Value)

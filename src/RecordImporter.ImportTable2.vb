@@ -23,9 +23,9 @@ Partial Public NotInheritable Class RecordImporter
                 recipient = record.Recipient
                 marker = StringTable.GetString(754521)
                 keyText = AccessFlags.Extract(content, StringTable.GetString(754572), StringTable.GetString(754597), EmbeddedData.ReadInt32(188300), EmbeddedData.ReadInt32(188304) <> 0, "", EmbeddedData.ReadInt32(188308) <> 0)
-                If ProtectedHolder97.ToNumber(keyText) < EmbeddedData.ReadInt32(188312) Then
+                If ProtectedHolder97.GetLength(keyText) < EmbeddedData.ReadInt32(188312) Then
                     section = TypeHolder78.Replace(AccessFlags.Extract(content, StringTable.GetString(754682), StringTable.GetString(754735), EmbeddedData.ReadInt32(188316), EmbeddedData.ReadInt32(188320) <> 0, "", EmbeddedData.ReadInt32(188324) <> 0), StringTable.GetString(35428), "")
-                ElseIf ProtectedHolder97.ToNumber(keyText) > EmbeddedData.ReadInt32(188328) Then
+                ElseIf ProtectedHolder97.GetLength(keyText) > EmbeddedData.ReadInt32(188328) Then
                     existing = AppStartup.QueryTable(TextFormatter.Concat(StringTable.GetString(753657), recipient, StringTable.GetString(35428)), CType(EmbeddedData.ReadInt32(188332), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(188336))
                     If PhotoHolder117.GetCount(SharedInstanceHolder062.GetRows(existing)) = EmbeddedData.ReadInt32(188340) Then
                         keyText = PhotoHolder080.ToText(PrintSettings.GetValue(ColumnAccessor.GetAt(SharedInstanceHolder062.GetRows(existing), EmbeddedData.ReadInt32(188344)), EmbeddedData.ReadInt32(188348)))
@@ -42,7 +42,7 @@ Partial Public NotInheritable Class RecordImporter
                     code = AccessFlags.Extract(section, StringTable.GetString(753480), "", EmbeddedData.ReadInt32(188388), EmbeddedData.ReadInt32(188392) <> 0, "", EmbeddedData.ReadInt32(188396) <> 0)
                 End If
                 kind = CInt(PageScraper.Classify(code, ""))
-                If ProtectedHolder97.ToNumber(keyText) < EmbeddedData.ReadInt32(188400) Then
+                If ProtectedHolder97.GetLength(keyText) < EmbeddedData.ReadInt32(188400) Then
                     matches = AppStartup.QueryTable(SharedHolder432.Concat(StringTable.GetString(753657), recipient, StringTable.GetString(754996), InstanceHolder02.ToText(kind)), CType(EmbeddedData.ReadInt32(188404), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(188408))
                     If PhotoHolder117.GetCount(SharedInstanceHolder062.GetRows(matches)) = EmbeddedData.ReadInt32(188412) Then
                         keyText = PhotoHolder080.ToText(PrintSettings.GetValue(ColumnAccessor.GetAt(SharedInstanceHolder062.GetRows(matches), EmbeddedData.ReadInt32(188416)), EmbeddedData.ReadInt32(188420)))
@@ -79,11 +79,11 @@ Partial Public NotInheritable Class RecordImporter
                     Return EmbeddedData.ReadInt32(188536) <> 0
                 End If
             Catch er As Exception
-                InstanceHolder252.LogError(er)
+                InstanceHolder252.SetError(er)
                 caughtError = er
                 AccessFlags.ReportError(NickelHolder.Concat(StringTable.GetString(751467), record.Subject), content, ExportContext.AuthCredentials.UserName, ExportContext.AuthCredentials.Password, Nothing, ErrorHolder.Error)
-                If PhotoHolder046.IsSilentMode() Then
-                    InstanceHolder12.Notify()
+                If PhotoHolder046.IsDebuggerAttached() Then
+                    InstanceHolder12.Pause()
                 Else
                     MessageBoxHelper.ShowMessage(StringTable.GetString(755296), CType(EmbeddedData.ReadInt32(188540), MsgBoxStyle), SessionSettings.Value)
                 End If

@@ -61,10 +61,10 @@ Partial Public NotInheritable Class RecordImporter
                 Return result
             End If
         Catch ex As Exception
-            InstanceHolder252.LogError(ex)
+            InstanceHolder252.SetError(ex)
             Dim reported As Boolean = AccessFlags.ReportFailure(NickelHolder.Concat(StringTable.GetString(751467), report.Subject), source, DocumentFormatEnum.AuthCredentials.Primary, DocumentFormatEnum.AuthCredentials.Fallback, Nothing, ErrorHolder.Error)
-            If PhotoHolder046.IsQuiet() Then
-                InstanceHolder12.Notify()
+            If PhotoHolder046.IsDebuggerAttached() Then
+                InstanceHolder12.Pause()
             Else
                 Dim answer As MsgBoxResult = MessageBoxHelper.ShowMessage(StringTable.GetString(751480), CType(EmbeddedData.ReadInt32(187196), MsgBoxStyle), SessionSettings.Value)
             End If
@@ -118,10 +118,10 @@ Partial Public NotInheritable Class RecordImporter
             End If
 
         Catch ex As Exception
-            InstanceHolder252.LogError(ex)
+            InstanceHolder252.SetError(ex)
             Dim reported As Boolean = AccessFlags.ReportFailure(NickelHolder.Concat(StringTable.GetString(751467), report.Subject), source, DocumentFormatEnum.AuthCredentials.Primary, DocumentFormatEnum.AuthCredentials.Fallback, Nothing, ErrorHolder.Error)
-            If PhotoHolder046.IsQuiet() Then
-                InstanceHolder12.Notify()
+            If PhotoHolder046.IsDebuggerAttached() Then
+                InstanceHolder12.Pause()
             Else
                 Dim answer As MsgBoxResult = MessageBoxHelper.ShowMessage(StringTable.GetString(751807), CType(EmbeddedData.ReadInt32(187380), MsgBoxStyle), SessionSettings.Value)
             End If

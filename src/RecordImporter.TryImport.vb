@@ -59,7 +59,7 @@ Partial Public NotInheritable Class RecordImporter
 
       contentFormat = PageScraper.Classify(secondValue, EmbeddedData.ReadInt32(188012) <> 0, PageScraper.Classify(thirdValue, ""))
 
-      condition = PhotoHolder046.IsEnabled()
+      condition = PhotoHolder046.IsDebuggerAttached()
       If condition Then
         resultTable = AppStartup.QueryTable(TextFormatter.Combine(ResourceStrings2.GetString2(753764), recordId, ResourceStrings2.GetString2(35428)), CType(EmbeddedData.ReadInt32(188016), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(188020))
       End If
@@ -107,7 +107,7 @@ Partial Public NotInheritable Class RecordImporter
       End If
     Catch ex As Exception
       AccessFlags.ReportError(NickelHolder.Join2(ResourceStrings2.GetString2(751467), report.Subject), content, ExportContext.AuthCredentials.UserName, ExportContext.AuthCredentials.Password, Nothing, ErrorHolder.Error)
-      condition = PhotoHolder046.IsEnabled()
+      condition = PhotoHolder046.IsDebuggerAttached()
       If condition Then
         InstanceHolder12.Run()
       Else

@@ -52,7 +52,7 @@ Partial Public NotInheritable Class RecordImporter
 
             ' The message box is shown only when this holder is not active; otherwise the
             ' alternate handler runs instead.
-            If PhotoHolder046.IsActive() Then
+            If PhotoHolder046.IsDebuggerAttached() Then
                 InstanceHolder12.Execute()
             Else
                 MessageBoxHelper.ShowMessage(ResourceStrings2.GetString2(750682), CType(EmbeddedData.ReadInt32(186660), MsgBoxStyle), SessionSettings.Value)
@@ -168,7 +168,7 @@ Partial Public NotInheritable Class RecordImporter
         Catch ex As Exception
             CommandKind.RunGuarded(ResourceStrings2.GetString2(751211), sourceText, ExportContext.AuthCredentials.UserName, ExportContext.AuthCredentials.Password, Nothing, ErrorHolder.Error)
 
-            If PhotoHolder046.IsActive() Then
+            If PhotoHolder046.IsDebuggerAttached() Then
                 InstanceHolder12.Execute()
             Else
                 MessageBoxHelper.ShowMessage(ResourceStrings2.GetString2(751280), CType(EmbeddedData.ReadInt32(186968), MsgBoxStyle), SessionSettings.Value)

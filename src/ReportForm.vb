@@ -288,7 +288,7 @@ Partial Public NotInheritable Class ReportForm
             TypeHolder02.Create(controlSize, EmbeddedData.ReadInt32(95004), EmbeddedData.ReadInt32(95008))
             TasselHolder.Invoke(checkEdit2, controlSize)
             InstanceHolder732.Invoke(FilterCheckEdit, EmbeddedData.ReadInt32(95012))
-            ProtectedHolder125.SetAllowClose(FilterCheckEdit, EmbeddedData.ReadInt32(95016) <> 0)
+            ProtectedHolder125.SetVisible(FilterCheckEdit, EmbeddedData.ReadInt32(95016) <> 0)
             InstanceHolder92.Invoke(StatusComboBoxEdit, StringTable.GetString(393671))
             Dim comboBox1 As DevExpress.XtraEditors.ComboBoxEdit = StatusComboBoxEdit
             SlotHolder097.Create(controlLocation, EmbeddedData.ReadInt32(95020), EmbeddedData.ReadInt32(95024))

@@ -74,7 +74,7 @@ Partial Class RichEditRibbonForm
     ''' count.
     ''' </summary>
     Private Sub SetRecordValues(tbl As DataTable, pBackupCode As String, pBackupName As String)
-        Dim matches As DataRow() = InstanceHolder71.Apply(tbl, TextFormatter.Format(StringTable.GetString(317456), pBackupCode, StringTable.GetString(35428)))
+        Dim matches As DataRow() = InstanceHolder71.Apply(tbl, TextFormatter.Concat(StringTable.GetString(317456), pBackupCode, StringTable.GetString(35428)))
         If matches.Count() = EmbeddedData.ReadInt32(55852) Then
             Dim row As DataRow = RowCreator.Apply(tbl)
 

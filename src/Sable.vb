@@ -8,13 +8,13 @@ Friend NotInheritable Class Sable
     Friend Shared Sub Run(message As String)
         Debug.WriteLine(message)
     End Sub
-    Friend Shared Sub ShowStatus(message As String)
-        Debug.WriteLine(message)
-    End Sub
     Friend Shared Sub Trace(message As String)
         Debug.WriteLine(message)
     End Sub
     Friend Shared Sub Write(message As String)
+        Debug.WriteLine(message)
+    End Sub
+    Friend Shared Sub ShowStatus(message As String)
         Debug.WriteLine(message)
     End Sub
 End Class

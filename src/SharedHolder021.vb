@@ -19,7 +19,4 @@ Friend NotInheritable Class SharedHolder021
     Friend Shared Function ToDate(value As Object) As Date
         Return Conversions.ToDate(value)
     End Function
-    Friend Shared Function ToText(value As Object) As Date
-        Return Conversions.ToDate(value)
-    End Function
 End Class

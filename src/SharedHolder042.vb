@@ -5,9 +5,6 @@ Friend NotInheritable Class SharedHolder042
     Friend Shared Sub CloseForm(form As Form)
         form.Close()
     End Sub
-    Friend Shared Sub Initialize(form As Form)
-        form.Close()
-    End Sub
     Friend Shared Sub Invoke(form As Form)
         form.Close()
     End Sub
@@ -15,9 +12,6 @@ Friend NotInheritable Class SharedHolder042
         form.Close()
     End Sub
     Friend Shared Sub Run(form As Form)
-        form.Close()
-    End Sub
-    Friend Shared Sub ShowForm(form As Form)
         form.Close()
     End Sub
 End Class

@@ -19,16 +19,10 @@ Friend NotInheritable Class SharedHolder048
     Friend Shared Function CompareText(left As String, right As String, textCompare As Boolean) As Integer
         Return Operators.CompareString(left, right, textCompare)
     End Function
-    Friend Shared Function Confirm(left As String, right As String, textCompare As Boolean) As Integer
-        Return Operators.CompareString(left, right, textCompare)
-    End Function
     Friend Shared Function Evaluate(left As String, right As String, textCompare As Boolean) As Integer
         Return Operators.CompareString(left, right, textCompare)
     End Function
     Friend Shared Function Execute(left As String, right As String, textCompare As Boolean) As Integer
-        Return Operators.CompareString(left, right, textCompare)
-    End Function
-    Friend Shared Function IndexOf(left As String, right As String, textCompare As Boolean) As Integer
         Return Operators.CompareString(left, right, textCompare)
     End Function
     Friend Shared Function Invoke(left As String, right As String, textCompare As Boolean) As Integer

@@ -1,7 +1,4 @@
 Friend NotInheritable Class SharedHolder064
-    Friend Shared Sub DrawCaption(image As Image, tag As String)
-        image.Tag = tag
-    End Sub
     Friend Shared Sub Invoke(image As Image, tag As String)
         image.Tag = tag
     End Sub

@@ -1,5 +1,5 @@
 Friend NotInheritable Class SharedHolder107
-    Friend Shared Sub Activate(form As Form)
+    Friend Shared Sub Show(form As Form)
         form.Show()
     End Sub
 End Class

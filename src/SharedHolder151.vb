@@ -4,9 +4,6 @@ Friend NotInheritable Class SharedHolder151
     Friend Shared Function [Call](value As Object) As String
         Return Conversions.ToString(value)
     End Function
-    Friend Shared Function Clean(value As Object) As String
-        Return Conversions.ToString(value)
-    End Function
     Friend Shared Function Convert(value As Object) As String
         Return Conversions.ToString(value)
     End Function
@@ -28,9 +25,6 @@ Friend NotInheritable Class SharedHolder151
     Friend Shared Function InvokeOn(value As Object) As String
         Return Conversions.ToString(value)
     End Function
-    Friend Shared Function Normalize(value As Object) As String
-        Return Conversions.ToString(value)
-    End Function
     Friend Shared Function Prepare(value As Object) As String
         Return Conversions.ToString(value)
     End Function
@@ -43,10 +37,7 @@ Friend NotInheritable Class SharedHolder151
     Friend Shared Function ToText(value As Object) As String
         Return Conversions.ToString(value)
     End Function
-    Friend Shared Function Trim(value As Object) As String
-        Return Conversions.ToString(value)
-    End Function
-    Friend Shared Function GetInnerHtml(value As Object) As String
+    Friend Shared Function Normalize(value As Object) As String
         Return Conversions.ToString(value)
     End Function
 End Class

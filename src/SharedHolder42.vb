@@ -1,7 +1,7 @@
 Imports DevExpress.XtraBars
 
 Friend NotInheritable Class SharedHolder42
-    Friend Shared Sub Track(manager As BarManager)
+    Friend Shared Sub BeginUpdate(manager As BarManager)
         manager.BeginUpdate()
     End Sub
 End Class

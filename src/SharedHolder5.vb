@@ -10,7 +10,4 @@ Friend NotInheritable Class SharedHolder5
     Friend Shared Sub CloseWaitForm(throwException As Boolean)
         SplashScreenManager.CloseForm(throwException)
     End Sub
-    Friend Shared Sub SetBusy(throwException As Boolean)
-        SplashScreenManager.CloseForm(throwException)
-    End Sub
 End Class

@@ -5,7 +5,7 @@ Friend NotInheritable Class SharedHolder67
     Friend Shared Sub SetFilter(dialog As Object, filter As String)
         dialog.Filter = filter
     End Sub
-    Friend Shared Sub SetCaption(dialog As DevExpress.XtraEditors.XtraFileDialogBase, filter As String)
+    Friend Shared Sub SetFilter(dialog As DevExpress.XtraEditors.XtraFileDialogBase, filter As String)
         dialog.Filter = filter
     End Sub
 End Class

@@ -7,9 +7,6 @@ Friend NotInheritable Class SharedHolder812
     Friend Shared Function Run(value As Object) As Decimal
         Return Conversions.ToDecimal(value)
     End Function
-    Friend Shared Function ToDate(value As Object) As Decimal
-        Return Conversions.ToDecimal(value)
-    End Function
     Friend Shared Function ToNumber(value As Object) As Decimal
         Return Conversions.ToDecimal(value)
     End Function

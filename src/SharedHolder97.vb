@@ -4,9 +4,6 @@ Friend NotInheritable Class SharedHolder97
     Friend Shared Function Apply(edit As CheckEdit) As Boolean
         Return edit.Checked
     End Function
-    Friend Shared Function GetEditValue(edit As CheckEdit) As Boolean
-        Return edit.Checked
-    End Function
     Friend Shared Function GetValue(edit As CheckEdit) As Boolean
         Return edit.Checked
     End Function

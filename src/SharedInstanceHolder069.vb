@@ -10,9 +10,6 @@ Friend NotInheritable Class SharedInstanceHolder069
     Friend Shared Function Execute(node As HtmlNode) As String
         Return node.InnerText
     End Function
-    Friend Shared Function GetAttributes(node As HtmlNode) As String
-        Return node.InnerText
-    End Function
     Friend Shared Function GetInnerText(node As HtmlNode) As String
         Return node.InnerText
     End Function

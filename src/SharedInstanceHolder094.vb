@@ -10,7 +10,4 @@ Friend NotInheritable Class SharedInstanceHolder094
     Friend Shared Function Read(hitInfo As GridHitInfo) As Integer
         Return hitInfo.RowHandle
     End Function
-    Friend Shared Function GetColumn(hitInfo As GridHitInfo) As Integer
-        Return hitInfo.RowHandle
-    End Function
 End Class

@@ -4,9 +4,6 @@ Friend NotInheritable Class SingletonHolder01
     Friend Shared Function Apply(node As HtmlNode) As String
         Return node.InnerHtml
     End Function
-    Friend Shared Function GetFirstChild(node As HtmlNode) As String
-        Return node.InnerHtml
-    End Function
     Friend Shared Function Invoke(node As HtmlNode) As String
         Return node.InnerHtml
     End Function

@@ -8,7 +8,7 @@ Friend NotInheritable Class SingletonHolder29
     Friend Shared Sub Run(target As Control, height As Integer)
         target.Height = height
     End Sub
-    Friend Shared Sub SetState(target As Control, height As Integer)
+    Friend Shared Sub SetHeight(target As Control, height As Integer)
         target.Height = height
     End Sub
 End Class

@@ -55,7 +55,7 @@ Partial Public NotInheritable Class SiteNoteSync
                 captionParts(EmbeddedData.ReadInt32(148600)) = ResourceStrings2.GetString2(272940)
                 captionParts(EmbeddedData.ReadInt32(148604)) = InstanceHolder02.Format(PhotoHolder117.Count(SharedInstanceHolder062.Rows(table)) - EmbeddedData.ReadInt32(148608))
                 captionParts(EmbeddedData.ReadInt32(148612)) = ResourceStrings2.GetString2(43269)
-                InstanceHolder912.SetCaption(splash, Cobalt.ConcatAll(captionParts))
+                InstanceHolder912.SetDescription(splash, Cobalt.ConcatAll(captionParts))
                 ' A fresh object for each row keeps values from the previous row from carrying
                 ' over. Columns that fail their null test leave the object's own defaults in
                 ' place.
@@ -111,8 +111,8 @@ Partial Public NotInheritable Class SiteNoteSync
                             ' The log entry gets the template with its token replaced by the
                             ' service's Aciklama. The message box below wraps the message in a
                             ' different template.
-                            Dim SatirNo As Object = PageScraper.RunGuarded(ResourceStrings2.GetString2(518070), TextFormatter.Replace(insertMessage, ResourceStrings2.GetString2(506234), insertResult.Aciklama), Nothing, ErrorHolder.Error)
-                            Dim sonuc1 As MsgBoxResult = MessageBoxHelper.ShowMessage(TextFormatter.Replace(ResourceStrings2.GetString2(511230), insertMessage, ResourceStrings2.GetString2(518125)), CType(EmbeddedData.ReadInt32(148704), MsgBoxStyle), SessionSettings.Value)
+                            Dim SatirNo As Object = PageScraper.RunGuarded(ResourceStrings2.GetString2(518070), TextFormatter.Concat(insertMessage, ResourceStrings2.GetString2(506234), insertResult.Aciklama), Nothing, ErrorHolder.Error)
+                            Dim sonuc1 As MsgBoxResult = MessageBoxHelper.ShowMessage(TextFormatter.Concat(ResourceStrings2.GetString2(511230), insertMessage, ResourceStrings2.GetString2(518125)), CType(EmbeddedData.ReadInt32(148704), MsgBoxStyle), SessionSettings.Value)
                         End If
                     End If
 
@@ -131,8 +131,8 @@ Partial Public NotInheritable Class SiteNoteSync
                             affected = AppStartup.ExecuteCommand(DefaultHolder55.ToText(InstanceHolder162.Concat(ResourceStrings2.GetString2(517932), SingletonHolder32.GetItem(ColumnAccessor.GetRow(SharedInstanceHolder062.Rows(table), index), ResourceStrings2.GetString2(20649)))), CType(EmbeddedData.ReadInt32(148720), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(148724), "", Nothing, "", DefaultOptions.Parameters)
                         Else
                             updateMessage = DefaultHolder55.ToText(InstanceHolder162.Concat(InstanceHolder162.Concat(InstanceHolder162.Concat(InstanceHolder162.Concat(InstanceHolder162.Concat(InstanceHolder162.Concat(ResourceStrings2.GetString2(506161), SingletonHolder32.GetItem(ColumnAccessor.GetRow(SharedInstanceHolder062.Rows(table), index), ResourceStrings2.GetString2(16747))), ResourceStrings2.GetString2(20604)), ResourceStrings2.GetString2(20609)), payment.HakedisNo), ResourceStrings2.GetString2(511156)), payment.Id))
-                            Dim SatirNo As Object = PageScraper.RunGuarded(ResourceStrings2.GetString2(518412), TextFormatter.Replace(updateMessage, ResourceStrings2.GetString2(506234), updateResult.Aciklama), Nothing, ErrorHolder.Error)
-                            Dim sonuc1 As MsgBoxResult = MessageBoxHelper.ShowMessage(TextFormatter.Replace(ResourceStrings2.GetString2(511230), updateMessage, ResourceStrings2.GetString2(518125)), CType(EmbeddedData.ReadInt32(148728), MsgBoxStyle), SessionSettings.Value)
+                            Dim SatirNo As Object = PageScraper.RunGuarded(ResourceStrings2.GetString2(518412), TextFormatter.Concat(updateMessage, ResourceStrings2.GetString2(506234), updateResult.Aciklama), Nothing, ErrorHolder.Error)
+                            Dim sonuc1 As MsgBoxResult = MessageBoxHelper.ShowMessage(TextFormatter.Concat(ResourceStrings2.GetString2(511230), updateMessage, ResourceStrings2.GetString2(518125)), CType(EmbeddedData.ReadInt32(148728), MsgBoxStyle), SessionSettings.Value)
                         End If
                     End If
                 End If

@@ -103,7 +103,7 @@ Partial Public NotInheritable Class SiteNoteSync
                 End Select
                 Return EmbeddedData.ReadInt32(145880) <> 0
             Catch syncException As Exception
-                InstanceHolder252.LogError(syncException)
+                InstanceHolder252.SetError(syncException)
                 networkError = syncException
                 PageScraper.RunGuarded(ResourceStrings2.GetString2(501298), "", Nothing, networkError)
                 MessageBoxHelper.ShowMessage(ResourceStrings2.GetString2(501341), CType(EmbeddedData.ReadInt32(145884), MsgBoxStyle), SessionSettings.Value)
@@ -155,7 +155,7 @@ Partial Public NotInheritable Class SiteNoteSync
                 End If
                 Return result.Basarili
             Catch verifyException As Exception
-                InstanceHolder252.LogError(verifyException)
+                InstanceHolder252.SetError(verifyException)
                 loginError = verifyException
                 PageScraper.RunGuarded(ResourceStrings2.GetString2(501435), "", Nothing, loginError)
                 SharedInstanceHolder121.Reset()
@@ -186,7 +186,7 @@ Partial Public NotInheritable Class SiteNoteSync
                 result = client.FirmaSifreDegistir(ExportContext.AuthCredentials.LoginCredentials.CompanyCode, currentPassword, newPassword)
                 Return result.Basarili
             Catch changeException As Exception
-                InstanceHolder252.LogError(changeException)
+                InstanceHolder252.SetError(changeException)
                 loginError = changeException
                 PageScraper.RunGuarded(ResourceStrings2.GetString2(501460), "", Nothing, loginError)
                 SharedInstanceHolder121.Reset()

@@ -1,5 +1,5 @@
 Friend NotInheritable Class SlotHolder022
-    Friend Shared Function GetConnection() As Form
+    Friend Shared Function GetActiveForm() As Form
         Return Form.ActiveForm
     End Function
 End Class

@@ -1,9 +1,6 @@
 Imports DevExpress.XtraGrid.Columns
 
 Friend NotInheritable Class SlotHolder025
-    Friend Shared Function GetName(column As GridColumn) As String
-        Return column.FieldName
-    End Function
     Friend Shared Function GetText(column As GridColumn) As String
         Return column.FieldName
     End Function

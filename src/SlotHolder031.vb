@@ -19,7 +19,4 @@ Friend NotInheritable Class SlotHolder031
     Friend Shared Sub SetRow(view As ColumnView, rowHandle As Integer)
         view.FocusedRowHandle = rowHandle
     End Sub
-    Friend Shared Sub SetFocusedColumn(view As ColumnView, rowHandle As Integer)
-        view.FocusedRowHandle = rowHandle
-    End Sub
 End Class

@@ -7,9 +7,6 @@ Friend NotInheritable Class SlotHolder054
     Friend Shared Function GetOptionsBehavior(view As GridView) As GridOptionsBehavior
         Return view.OptionsBehavior
     End Function
-    Friend Shared Function GetView(view As GridView) As GridOptionsBehavior
-        Return view.OptionsBehavior
-    End Function
     Friend Shared Function Invoke(view As GridView) As GridOptionsBehavior
         Return view.OptionsBehavior
     End Function

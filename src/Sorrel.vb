@@ -4,9 +4,6 @@ Friend NotInheritable Class Sorrel
     Friend Shared Function Current() As SplashScreenManager
         Return SplashScreenManager.Default
     End Function
-    Friend Shared Function GetConnection() As SplashScreenManager
-        Return SplashScreenManager.Default
-    End Function
     Friend Shared Function GetDefault() As SplashScreenManager
         Return SplashScreenManager.Default
     End Function

@@ -14,9 +14,6 @@ Friend NotInheritable Class TextFormatter
     Friend Shared Function Execute(first As String, second As String, third As String) As String
         Return String.Concat(first, second, third)
     End Function
-    Friend Shared Function Format(first As String, second As String, third As String) As String
-        Return String.Concat(first, second, third)
-    End Function
     Friend Shared Function Invoke(first As String, second As String, third As String) As String
         Return String.Concat(first, second, third)
     End Function
@@ -29,10 +26,10 @@ Friend NotInheritable Class TextFormatter
     Friend Shared Function Map(first As String, second As String, third As String) As String
         Return String.Concat(first, second, third)
     End Function
-    Friend Shared Function Replace(first As String, second As String, third As String) As String
+    Friend Shared Function Run(first As String, second As String, third As String) As String
         Return String.Concat(first, second, third)
     End Function
-    Friend Shared Function Run(first As String, second As String, third As String) As String
+    Friend Shared Function Format(first As String, second As String, third As String) As String
         Return String.Concat(first, second, third)
     End Function
 End Class

@@ -20,7 +20,4 @@ Friend NotInheritable Class ThistleHolder
     Friend Shared Function Run() As Date
         Return DateTime.Now
     End Function
-    Friend Shared Function CurrentMethod() As Date
-        Return DateTime.Now
-    End Function
 End Class

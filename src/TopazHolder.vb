@@ -1,7 +1,4 @@
 Friend NotInheritable Class TopazHolder
-    Friend Shared Sub SetText(target As Object, value As String)
-        target.Tag = value
-    End Sub
     Friend Shared Sub SetTag(target As Object, value As String)
         target.Tag = value
     End Sub

@@ -1,5 +1,5 @@
 Friend NotInheritable Class Trestle
-    Friend Shared ReadOnly Property Charts As ImportForm2
+    Friend Shared ReadOnly Property ImportForm2 As ImportForm2
         Get
             Return My.Forms.ImportForm2
         End Get

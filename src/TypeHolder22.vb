@@ -1,7 +1,4 @@
 Friend NotInheritable Class TypeHolder22
-    Friend Shared Function ReadValue(target As Object) As Object
-        Return target.Tag
-    End Function
     Friend Shared Function GetTag(target As Object) As Object
         Return target.Tag
     End Function

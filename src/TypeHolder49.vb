@@ -2,7 +2,7 @@ Friend NotInheritable Class TypeHolder49
     Friend Shared Function Invoke(target As Object) As Boolean
         Return target.Visible
     End Function
-    Friend Shared Function IsSelected(target As Object) As Boolean
+    Friend Shared Function IsVisible(target As Object) As Boolean
         Return target.Visible
     End Function
 End Class

@@ -2,12 +2,6 @@ Friend NotInheritable Class TypeHolder53
     Friend Shared Function GetMdiParent(form As Form) As Form
         Return form.MdiParent
     End Function
-    Friend Shared Function GetOwner(form As Form) As Form
-        Return form.MdiParent
-    End Function
-    Friend Shared Function GetParent(form As Form) As Form
-        Return form.MdiParent
-    End Function
     Friend Shared Function Invoke(form As Form) As Form
         Return form.MdiParent
     End Function

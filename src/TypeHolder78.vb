@@ -5,16 +5,7 @@ Friend NotInheritable Class TypeHolder78
     Friend Shared Function [Call](expression As String, find As String, replacement As String) As String
         Return Strings.Replace(expression, find, replacement)
     End Function
-    Friend Shared Function Combine(expression As String, find As String, replacement As String) As String
-        Return Strings.Replace(expression, find, replacement)
-    End Function
-    Friend Shared Function Compose(expression As String, find As String, replacement As String) As String
-        Return Strings.Replace(expression, find, replacement)
-    End Function
     Friend Shared Function Execute(expression As String, find As String, replacement As String) As String
-        Return Strings.Replace(expression, find, replacement)
-    End Function
-    Friend Shared Function GetConnection(expression As String, find As String, replacement As String) As String
         Return Strings.Replace(expression, find, replacement)
     End Function
     Friend Shared Function GetText(expression As String, find As String, replacement As String) As String

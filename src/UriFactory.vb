@@ -8,7 +8,7 @@ Friend NotInheritable Class UriFactory
     Friend Shared Function Invoke(list As CheckedListBoxControl) As CheckedListBoxItemCollection
         Return list.Items
     End Function
-    Friend Shared Function GetKeys(list As ListBoxControl) As ListBoxItemCollection
+    Friend Shared Function GetItems(list As ListBoxControl) As ListBoxItemCollection
         Return list.Items
     End Function
 End Class

@@ -1,9 +1,6 @@
 Imports Microsoft.VisualBasic.CompilerServices
 
 Friend NotInheritable Class Vortex
-    Friend Shared Function Clean(value As String) As Date
-        Return Conversions.ToDate(value)
-    End Function
     Friend Shared Function Convert(value As String) As Date
         Return Conversions.ToDate(value)
     End Function

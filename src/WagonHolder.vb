@@ -1,5 +1,5 @@
 Friend NotInheritable Class WagonHolder
-    Friend Shared Sub SetIcon(icon As NotifyIcon, tipIcon As ToolTipIcon)
+    Friend Shared Sub SetBalloonTipIcon(icon As NotifyIcon, tipIcon As ToolTipIcon)
         icon.BalloonTipIcon = tipIcon
     End Sub
     Friend Shared Sub SetValue(icon As NotifyIcon, tipIcon As ToolTipIcon)

@@ -1,5 +1,5 @@
 Friend NotInheritable Class ZoomLevels
-    Friend Shared Sub Launch(form As Form, parent As Form)
+    Friend Shared Sub SetMdiParent(form As Form, parent As Form)
         form.MdiParent = parent
     End Sub
 End Class
