@@ -31,7 +31,7 @@ Partial Public NotInheritable Class AuthorizedPersonForm
     ''' is not cleared. The parameter named e carries the sender object and o carries the EventArgs,
     ''' and both go to ErrorReporter in that order.
     ''' </summary>
-    Private Sub LoadRecordData(ByVal e As Object, ByVal o As System.EventArgs)
+    Private Sub LoadRecordData(ByVal sender As Object, ByVal e As System.EventArgs)
         ' Starts as Nothing so the Catch block can still pass dv along when QueryTable itself
         ' throws. In that case the reporter receives Nothing instead of a table.
         Dim dv As DataTable = Nothing
@@ -70,7 +70,7 @@ Partial Public NotInheritable Class AuthorizedPersonForm
         Catch ex As Exception
             ' The form, both event arguments and the table are handed over so the report covers
             ' the state at the time of failure.
-            ErrorReporter.HandleItemClickError(ex, Me, e, o, dv)
+            ErrorReporter.HandleItemClickError(ex, Me, sender, e, dv)
             ' Throw with no operand rethrows the same exception with its original stack trace, so
             ' the caller still sees the failure after it has been reported.
             Throw

@@ -1,7 +1,7 @@
 Partial Public NotInheritable Class ConfigurationForm
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private Sub OnOpenDialogClick(ByVal e As Object, ByVal o As System.EventArgs)
+    Private Sub OnOpenDialogClick(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim q As DataEntryForm2
         ' q is declared outside the Try so the catch can pass it on; it is Nothing if construction
         ' fails.
@@ -19,7 +19,7 @@ Partial Public NotInheritable Class ConfigurationForm
                 _initialMode = EmbeddedData.ReadInt32(79436)
             End If
         Catch y As Exception
-            ExceptionReporter.HandleItemClickError(y, Me, e, o, q)
+            ExceptionReporter.HandleItemClickError(y, Me, sender, e, q)
             ' Reported, then rethrown so the caller still sees the failure.
             Throw
         Finally
@@ -28,7 +28,7 @@ Partial Public NotInheritable Class ConfigurationForm
 
     End Sub
 
-    Private Sub OnActionButtonPressed(ByVal e As Object, ByVal o As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs)
+    Private Sub OnActionButtonPressed(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs)
         Try
             ' The Boolean becomes 1 or 0 before comparison with the stored integer.
             Dim q As Boolean = (If(SlotHolder061.Invoke(PathEdit), 1, 0) = EmbeddedData.ReadInt32(79440))
@@ -43,23 +43,23 @@ Partial Public NotInheritable Class ConfigurationForm
                 Dim ab As Boolean = AccessFlags.IsSet(ReaderHost.Invoke(PathEdit))
             End If
         Catch ac As Exception
-            ExceptionReporter.LogClosingException(ac, Me, e, o)
+            ExceptionReporter.LogClosingException(ac, Me, sender, e)
             Throw
         End Try
 
     End Sub
 
-    Private Sub OnCancelClick(ByVal e As Object, ByVal o As System.EventArgs)
+    Private Sub OnCancelClick(ByVal sender As Object, ByVal e As System.EventArgs)
         Try
             SharedHolder042.Invoke(Me)
         Catch q As Exception
-            ExceptionReporter.LogClosingException(q, Me, e, o)
+            ExceptionReporter.LogClosingException(q, Me, sender, e)
             Throw
         End Try
 
     End Sub
 
-    Private Sub OnOpenFileClick(ByVal e As Object, ByVal o As System.EventArgs)
+    Private Sub OnOpenFileClick(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim q As Exception
         Try
 
@@ -74,7 +74,7 @@ Partial Public NotInheritable Class ConfigurationForm
                 SharedInstanceHolder121.Reset()
             End Try
         Catch v As Exception
-            ExceptionReporter.HandleItemClickError(v, Me, e, o, q)
+            ExceptionReporter.HandleItemClickError(v, Me, sender, e, q)
             Throw
         End Try
 

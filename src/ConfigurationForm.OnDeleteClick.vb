@@ -11,7 +11,7 @@ Partial Public NotInheritable Class ConfigurationForm
     ''' Confirms, runs the delete command, optionally removes the related file, then reports the
     ''' outcome.
     ''' </summary>
-    Private Sub OnDeleteClick(e As Object, o As EventArgs)
+    Private Sub OnDeleteClick(sender As Object, e As EventArgs)
         Dim path As String, result As Integer, parameters As String()
         Dim lastError As Exception
         Try
@@ -55,7 +55,7 @@ Partial Public NotInheritable Class ConfigurationForm
             End If
         Catch ex As Exception
             ' Some of these locals may still be unset if the error came early.
-            ErrorReporter.ReportGridError(ex, Me, e, o, path, result, parameters, lastError)
+            ErrorReporter.ReportGridError(ex, Me, sender, e, path, result, parameters, lastError)
             Throw
         End Try
     End Sub

@@ -38,17 +38,17 @@ Partial Public NotInheritable Class DashboardForm
 
 #End Region
 
-    Private Sub HandleFormClosing(e As Object, o As FormClosingEventArgs)
+    Private Sub HandleFormClosing(sender As Object, e As FormClosingEventArgs)
         Dim sonuc As Boolean = AccessChecker.Check(gvListe, SharedInstanceHolder040.GetSource(Me), EmbeddedData.ReadInt32(70176) <> 0, EmbeddedData.ReadInt32(70180) <> 0)
     End Sub
-    Private Sub HandleFormLoad(e As Object, o As EventArgs)
+    Private Sub HandleFormLoad(sender As Object, e As EventArgs)
         Dim sonuc As Boolean = AccessChecker.Check(gvListe, SharedInstanceHolder040.GetSource(Me), EmbeddedData.ReadInt32(70184) <> 0, EmbeddedData.ReadInt32(70188) <> 0)
     End Sub
-    Private Sub HandleShown(e As Object, o As EventArgs)
+    Private Sub HandleShown(sender As Object, e As EventArgs)
         ' Shown fires after Load, so the grid state is restored before rows are filled.
         PopulateTaskGrid()
     End Sub
-    Private Sub HandleSaveRequest(e As Object, o As EventArgs)
+    Private Sub HandleSaveRequest(sender As Object, e As EventArgs)
         Try
             ' The last two arguments are left empty, where the export dialog passes text and a
             ' timestamp.
@@ -60,7 +60,7 @@ Partial Public NotInheritable Class DashboardForm
             MessageBox.Show(ex.Message)
         End Try
     End Sub
-    Private Sub HandleExportRequest(e As Object, o As EventArgs)
+    Private Sub HandleExportRequest(sender As Object, e As EventArgs)
         ' Unlike the save handler, nothing here is wrapped in Try, so a failed cell read or
         ' conversion reaches the caller.
         Dim fIptal As New DataEntryForm2(EmbeddedData.ReadInt32(70196), StringTable.GetString(317719), InstanceHolder70.Convert2(ProtectedInstanceHolder026.GetCellValue(gvListe, StringTable.GetString(16747))), InstanceHolder70.Convert2(ProtectedInstanceHolder026.GetCellValue(gvListe, StringTable.GetString(20649))), DefaultHolder55.ToText(InstanceHolder162.Combine(ProtectedInstanceHolder026.GetCellValue(gvListe, StringTable.GetString(84634)), StringTable.GetString(341709))), TimestampCapture.Normalize(ThistleHolder.Capture()))

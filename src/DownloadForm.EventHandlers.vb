@@ -13,22 +13,22 @@ Partial Public NotInheritable Class DownloadForm
     ''' </summary>
     Private _downloadedFile As String
 
-    Private Sub OnPopupMenuBeforeShow(ByVal e As Object, ByVal o As BeforeShowMenuEventArgs)
-        For Each item As DXMenuItem In ControlCollectionHelper.Invoke(SharedHolder1482.Invoke(o))
+    Private Sub OnPopupMenuBeforeShow(ByVal sender As Object, ByVal e As BeforeShowMenuEventArgs)
+        For Each item As DXMenuItem In ControlCollectionHelper.Invoke(SharedHolder1482.Invoke(e))
             If EqualityHelper.Invoke(ModeSelector) = EmbeddedData.ReadInt32(18220) Then
-                SlotHolder085.Invoke(ControlCollectionHelper.Invoke(SharedHolder1482.Invoke(o)))
+                SlotHolder085.Invoke(ControlCollectionHelper.Invoke(SharedHolder1482.Invoke(e)))
             End If
         Next
     End Sub
 
-    Private Sub UpdateProgressLabel(ByVal e As Object, ByVal o As EventArgs)
+    Private Sub UpdateProgressLabel(ByVal sender As Object, ByVal e As EventArgs)
         Dim label As LabelControl = ProgressLabel
         ' Parses the label text as a number, subtracts a stored amount and writes the result
         ' back, which changes the state ApplyControlStates reads.
         InstanceHolder332.Invoke(label, ApiEndpoints.Invoke(SharedHolder872.Invoke(PhotoHolder085.Invoke(label)) - EmbeddedData.ReadDouble(18228)))
     End Sub
 
-    Private Sub ApplyControlStates(ByVal e As Object, ByVal o As EventArgs)
+    Private Sub ApplyControlStates(ByVal sender As Object, ByVal e As EventArgs)
         Dim state As String
         ' All four panels are reset first, so the matching branch below only has to switch on
         ' its own panel.
@@ -79,7 +79,7 @@ Partial Public NotInheritable Class DownloadForm
         End If
     End Sub
 
-    Private Sub RefreshButtonStates(ByVal e As Object, ByVal o As EventArgs)
+    Private Sub RefreshButtonStates(ByVal sender As Object, ByVal e As EventArgs)
         ' Both option controls are reset for every mode; only the second mode sets them again.
         SlotHolderSetAllowClose(OptionControl1, EmbeddedData.ReadInt32(18348) <> 0)
         SlotHolderSetAllowClose(OptionControl2, EmbeddedData.ReadInt32(18352) <> 0)
@@ -98,20 +98,20 @@ Partial Public NotInheritable Class DownloadForm
         End If
     End Sub
 
-    Private Sub OnDownloadProgressChanged(ByVal e As Object, ByVal o As DownloadProgressChangedEventArgs)
+    Private Sub OnDownloadProgressChanged(ByVal sender As Object, ByVal e As DownloadProgressChangedEventArgs)
         Try
-            ProtectedInstanceHolder072.Invoke(DownloadProgressBar, ProtectedHolder87.Invoke(o))
+            ProtectedInstanceHolder072.Invoke(DownloadProgressBar, ProtectedHolder87.Invoke(e))
             ' Received and total bytes go through the same two divisions and the same helper,
             ' so both figures share one unit.
-            InstanceHolder332.Invoke(DownloadStatusLabel, StringFormatter.Invoke(StringTable.GetString(97025), ObjectConverter.Invoke(ProgressBytesReader.Invoke(o) / EmbeddedData.ReadDouble(18388) / EmbeddedData.ReadDouble(18396), EmbeddedData.ReadInt32(18404)), ObjectConverter.Invoke(SharedInstanceHolder143.Invoke(o) / EmbeddedData.ReadDouble(18408) / EmbeddedData.ReadDouble(18416), EmbeddedData.ReadInt32(18424))))
+            InstanceHolder332.Invoke(DownloadStatusLabel, StringFormatter.Invoke(StringTable.GetString(97025), ObjectConverter.Invoke(ProgressBytesReader.Invoke(e) / EmbeddedData.ReadDouble(18388) / EmbeddedData.ReadDouble(18396), EmbeddedData.ReadInt32(18404)), ObjectConverter.Invoke(SharedInstanceHolder143.Invoke(e) / EmbeddedData.ReadDouble(18408) / EmbeddedData.ReadDouble(18416), EmbeddedData.ReadInt32(18424))))
         Catch ex As Exception
             MessageBoxHelper.ShowMessage(InstanceHolder403.Invoke(ex), CType(EmbeddedData.ReadInt32(18428), MsgBoxStyle), StringTable.GetString(97056))
         End Try
     End Sub
 
-    Private Sub OnDownloadCompleted(ByVal e As Object, ByVal o As AsyncCompletedEventArgs)
+    Private Sub OnDownloadCompleted(ByVal sender As Object, ByVal e As AsyncCompletedEventArgs)
         Try
-            If ProtectedInstanceHolder087.Invoke(o) Is ErrorHolder.Error Then
+            If ProtectedInstanceHolder087.Invoke(e) Is ErrorHolder.Error Then
                 ' The download may complete without the file on disk, so its existence is
                 ' checked before the follow-up buttons are enabled.
                 If AccessFlags.FileExists(_downloadedFile) Then

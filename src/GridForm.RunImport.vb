@@ -1,7 +1,7 @@
 Partial Public NotInheritable Class GridForm
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private Sub RunImport(ByVal e As Object, ByVal o As EventArgs)
+    Private Sub RunImport(ByVal sender As Object, ByVal e As EventArgs)
         Dim statusText As String = Nothing
         Dim result As Integer
         Dim stockSql As String() = Nothing, extraSql As String() = Nothing, postingSql As String() = Nothing
@@ -156,8 +156,8 @@ Partial Public NotInheritable Class GridForm
         Catch ex As Exception
             Dim state As Object() = ObjectArrayFactory.CreateObjectArray(EmbeddedData.ReadInt32(24688))
             state(EmbeddedData.ReadInt32(24692)) = Me
-            state(EmbeddedData.ReadInt32(24696)) = e
-            state(EmbeddedData.ReadInt32(24700)) = o
+            state(EmbeddedData.ReadInt32(24696)) = sender
+            state(EmbeddedData.ReadInt32(24700)) = e
             state(EmbeddedData.ReadInt32(24704)) = statusText
             state(EmbeddedData.ReadInt32(24708)) = result
             state(EmbeddedData.ReadInt32(24712)) = stockSql

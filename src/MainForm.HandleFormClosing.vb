@@ -2,7 +2,7 @@ Partial Public NotInheritable Class MainForm
     Inherits DevExpress.XtraEditors.XtraForm
 
 
-    Private Sub HandleFormClosing(ByVal e As System.Object, ByVal o As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub HandleFormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
 
         Dim r As Integer
         Dim lastError As Exception = Nothing
@@ -35,7 +35,7 @@ Partial Public NotInheritable Class MainForm
             End Try
 
         Catch ex As Exception
-            ExceptionReporter.Report(ex, Me, e, o, r, lastError)
+            ExceptionReporter.Report(ex, Me, sender, e, r, lastError)
             Throw
         End Try
 

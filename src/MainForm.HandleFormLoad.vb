@@ -1,7 +1,7 @@
 Partial Public NotInheritable Class MainForm
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private Sub HandleFormLoad(e As Object, o As EventArgs)
+    Private Sub HandleFormLoad(sender As Object, e As EventArgs)
         Dim otherOption As Boolean
         Dim startExternal As Boolean
         Dim table As DataTable
@@ -92,7 +92,7 @@ Partial Public NotInheritable Class MainForm
                 ProtectedInstanceHolder037.SetInterval(IdleTimer, ExportContext.AuthCredentials.LoginCredentials.IdleMinutes * EmbeddedData.ReadInt32(2352) * EmbeddedData.ReadInt32(2356) * EmbeddedData.ReadInt32(2360))
                 PhotoHolder127.SetEnabled(IdleTimer, EmbeddedData.ReadInt32(2364) <> 0)
                 PrinterQueues.Start(IdleTimer)
-                OnIdleTimerTick(ValueConverter.Unwrap(e), o)
+                OnIdleTimerTick(ValueConverter.Unwrap(sender), e)
             End If
             ' startExternal and otherOption are assigned only in this single-row branch; on
             ' every other path they keep their default False, so LaunchExternalApp below

@@ -3,8 +3,8 @@ Imports DevExpress.XtraBars
 Partial Public NotInheritable Class MainForm
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private Sub OpenRecordItemClick(e As Object, o As ItemClickEventArgs)
-        Dim Bt As BarButtonItem = BarButtonItemCaster.TryCast(PhotoHolder120.Invoke(o))
+    Private Sub OpenRecordItemClick(sender As Object, e As ItemClickEventArgs)
+        Dim Bt As BarButtonItem = BarButtonItemCaster.TryCast(PhotoHolder120.Invoke(e))
         ' One handler serves several buttons: both the access key and the argument for the new
         ' window come from the clicked item, so no button is hard-wired here.
         If Not AccessChecker.HasAccess(LayoutControl2, TypeHolder124.Invoke(Bt), ResourceStrings2.GetString2(21352), EmbeddedData.ReadInt32(2900) <> 0) Then
@@ -18,7 +18,7 @@ Partial Public NotInheritable Class MainForm
         End If
     End Sub
 
-    Private Sub OpenNewItemClick(e As Object, o As ItemClickEventArgs)
+    Private Sub OpenNewItemClick(sender As Object, e As ItemClickEventArgs)
         If Not AccessChecker.HasAccess(LayoutControl2, "", ResourceStrings2.GetString2(21401), EmbeddedData.ReadInt32(2904) <> 0) Then
             Dim Forma As New MainForm2
             ZoomLevels.SetMdiParent(Forma, Me)
@@ -26,7 +26,7 @@ Partial Public NotInheritable Class MainForm
         End If
     End Sub
 
-    Private Sub OpenFilterDialogItemClick(e As Object, o As ItemClickEventArgs)
+    Private Sub OpenFilterDialogItemClick(sender As Object, e As ItemClickEventArgs)
         ' Belge stays Nothing, so FilterDialog opens with no document and two empty filter values,
         ' unlike the split-list path, which passes the parsed values.
         Dim Belge As PageScraper.Document = Nothing
@@ -37,8 +37,8 @@ Partial Public NotInheritable Class MainForm
         End If
     End Sub
 
-    Private Sub OpenStatusItemClick(e As Object, o As ItemClickEventArgs)
-        Dim Bt As BarButtonItem = BarButtonItemCaster.TryCast(PhotoHolder120.Invoke(o))
+    Private Sub OpenStatusItemClick(sender As Object, e As ItemClickEventArgs)
+        Dim Bt As BarButtonItem = BarButtonItemCaster.TryCast(PhotoHolder120.Invoke(e))
         Dim BtName As String = PhotoHolder074.Invoke(Bt)
 
         ' The first status item whose name matches wins. If none matches, the click does nothing.
@@ -80,24 +80,24 @@ Partial Public NotInheritable Class MainForm
         End If
     End Sub
 
-    Private Sub OpenDataEntryItemClick(e As Object, o As ItemClickEventArgs)
+    Private Sub OpenDataEntryItemClick(sender As Object, e As ItemClickEventArgs)
         ' Unlike the other handlers, this one runs no access check and hands the form to Falcon
         ' instead of Launch and Activate.
         Dim Forma As New DataEntryForm3(CType(EmbeddedData.ReadInt32(2992), DataEntryForm3.ActionChoice))
         Falcon.Invoke(Forma)
     End Sub
 
-    Private Sub SplitListItemClick(e As Object, o As ListItemClickEventArgs)
+    Private Sub SplitListItemClick(sender As Object, e As ListItemClickEventArgs)
         Dim Belge As PageScraper.Document = Nothing
 
         ' The same text is read twice and split with separately built separator arrays, one per
         ' value, so each value can use its own separator and index.
-        Dim IlkMetin As String = SharedInstanceHolder150.Invoke(PopupSettings.Invoke(BarFilterList), ProtectedInstanceHolder045.Invoke(o))
+        Dim IlkMetin As String = SharedInstanceHolder150.Invoke(PopupSettings.Invoke(BarFilterList), ProtectedInstanceHolder045.Invoke(e))
         Dim Ayirici As Char() = CharArrayFactory.CreateChars(EmbeddedData.ReadInt32(2996))
         Ayirici(EmbeddedData.ReadInt32(3000)) = ChrW(EmbeddedData.ReadInt32(3004))
         Dim IlkDeger As String = InstanceHolder773.Invoke(IlkMetin, Ayirici)(EmbeddedData.ReadInt32(3008))
 
-        Dim IkinciMetin As String = SharedInstanceHolder150.Invoke(PopupSettings.Invoke(BarFilterList), ProtectedInstanceHolder045.Invoke(o))
+        Dim IkinciMetin As String = SharedInstanceHolder150.Invoke(PopupSettings.Invoke(BarFilterList), ProtectedInstanceHolder045.Invoke(e))
         Ayirici = CharArrayFactory.CreateChars(EmbeddedData.ReadInt32(3012))
         Ayirici(EmbeddedData.ReadInt32(3016)) = ChrW(EmbeddedData.ReadInt32(3020))
         Dim IkinciDeger As String = InstanceHolder773.Invoke(IkinciMetin, Ayirici)(EmbeddedData.ReadInt32(3024))
@@ -138,7 +138,7 @@ Partial Public NotInheritable Class MainForm
         End Try
     End Function
 
-    Private Sub OpenDetailItemClick(e As Object, o As ItemClickEventArgs)
+    Private Sub OpenDetailItemClick(sender As Object, e As ItemClickEventArgs)
         If Not AccessChecker.HasAccess(LayoutControl2, ResourceStrings2.GetString2(21528), ResourceStrings2.GetString2(21543), EmbeddedData.ReadInt32(3092) <> 0) Then
             Dim Forma As New ReportForm2(ResourceStrings2.GetString2(21528))
             ZoomLevels.SetMdiParent(Forma, Me)
@@ -156,11 +156,11 @@ Partial Public NotInheritable Class MainForm
         End Try
     End Sub
 
-    Private Sub LaunchExternalAppClick(e As Object, o As ItemClickEventArgs)
+    Private Sub LaunchExternalAppClick(sender As Object, e As ItemClickEventArgs)
         LaunchExternalApp()
     End Sub
 
-    Private Sub OpenSettingsItemClick(e As Object, o As ItemClickEventArgs)
+    Private Sub OpenSettingsItemClick(sender As Object, e As ItemClickEventArgs)
         If Not AccessChecker.HasAccess(LayoutControl2, ResourceStrings2.GetString2(21633), ResourceStrings2.GetString2(21668), EmbeddedData.ReadInt32(3108) <> 0) Then
             Dim Forma As New DataGridForm(ResourceStrings2.GetString2(21693))
             ZoomLevels.SetMdiParent(Forma, Me)
@@ -168,7 +168,7 @@ Partial Public NotInheritable Class MainForm
         End If
     End Sub
 
-    Private Sub EmptyItemClick(e As Object, o As ItemClickEventArgs)
+    Private Sub EmptyItemClick(sender As Object, e As ItemClickEventArgs)
     End Sub
 
 End Class

@@ -105,7 +105,7 @@ Public NotInheritable Partial Class MainForm
         End Try
     End Sub
 
-    Private Sub OpenBankListItemClick(ByVal e As System.Object, ByVal o As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenBankListItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
         Dim frm As BankListForm = Nothing
         Try
             If Global.AccessChecker.HasAccess(Me.Name, ResourceStrings2.GetString2(22178), 
@@ -114,12 +114,12 @@ Public NotInheritable Partial Class MainForm
             ZoomLevels.SetMdiParent(frm, Me)
             SharedHolder107.Show(frm)
         Catch ex As Exception
-            ErrorReporter.HandleItemClickError(ex, Me, e, o, frm)
+            ErrorReporter.HandleItemClickError(ex, Me, sender, e, frm)
             Throw
         End Try
     End Sub
 
-    Private Sub OpenDashboardItemClick(ByVal e As System.Object, ByVal o As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenDashboardItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
         Dim frm As DashboardForm = Nothing
         Try
             If Global.AccessChecker.HasAccess(Me.Name, ResourceStrings2.GetString2(22260), 
@@ -128,12 +128,12 @@ Public NotInheritable Partial Class MainForm
             ZoomLevels.SetMdiParent(frm, Me)
             SharedHolder107.Show(frm)
         Catch ex As Exception
-            ErrorReporter.HandleItemClickError(ex, Me, e, o, frm)
+            ErrorReporter.HandleItemClickError(ex, Me, sender, e, frm)
             Throw
         End Try
     End Sub
 
-    Private Sub OpenExtraInfoItemClick(ByVal e As System.Object, ByVal o As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenExtraInfoItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
         Dim frm As ExtraInfoForm = Nothing
         Try
             If Global.AccessChecker.HasAccess(Me.Name, ResourceStrings2.GetString2(22295), 
@@ -142,12 +142,12 @@ Public NotInheritable Partial Class MainForm
             ZoomLevels.SetMdiParent(frm, Me)
             SharedHolder107.Show(frm)
         Catch ex As Exception
-            ErrorReporter.HandleItemClickError(ex, Me, e, o, frm)
+            ErrorReporter.HandleItemClickError(ex, Me, sender, e, frm)
             Throw
         End Try
     End Sub
 
-    Private Sub OpenNotesItemClick(ByVal e As System.Object, ByVal o As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenNotesItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
         Dim frm As NotesForm = Nothing
         Try
             If Global.AccessChecker.HasAccess(Me.Name, ResourceStrings2.GetString2(8476), 
@@ -156,12 +156,12 @@ Public NotInheritable Partial Class MainForm
             ZoomLevels.SetMdiParent(frm, Me)
             SharedHolder107.Show(frm)
         Catch ex As Exception
-            ErrorReporter.HandleItemClickError(ex, Me, e, o, frm)
+            ErrorReporter.HandleItemClickError(ex, Me, sender, e, frm)
             Throw
         End Try
     End Sub
 
-    Private Sub OpenCorrespondenceItemClick(ByVal e As System.Object, ByVal o As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenCorrespondenceItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
         Dim frm As CorrespondenceForm = Nothing
         Try
             If Global.AccessChecker.HasAccess(Me.Name, ResourceStrings2.GetString2(8716), 
@@ -170,7 +170,7 @@ Public NotInheritable Partial Class MainForm
             ZoomLevels.SetMdiParent(frm, Me)
             SharedHolder107.Show(frm)
         Catch ex As Exception
-            ErrorReporter.HandleItemClickError(ex, Me, e, o, frm)
+            ErrorReporter.HandleItemClickError(ex, Me, sender, e, frm)
             Throw
         End Try
     End Sub

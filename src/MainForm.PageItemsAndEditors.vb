@@ -2,7 +2,7 @@ Partial Public NotInheritable Class MainForm
     Inherits DevExpress.XtraEditors.XtraForm
 
 
-    Private Sub OpenDocumentItemClick(ByVal e As System.Object, ByVal o As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenDocumentItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
         Dim frm As DataGridForm = Nothing
         Try
             ' The screen opens only when HasAccess returns False; a True result leaves the handler
@@ -16,13 +16,13 @@ Partial Public NotInheritable Class MainForm
         Catch ex As Exception
             ' frm is still Nothing here when the failure happened before or during
             ' construction, so the reporter can receive a null form.
-            ErrorReporter.HandleItemClickError(ex, Me, e, o, frm)
+            ErrorReporter.HandleItemClickError(ex, Me, sender, e, frm)
             ' A bare Throw rethrows the same exception with its original stack trace after it has
             ' been reported.
             Throw
         End Try
     End Sub
-    Private Sub OpenAlternateDocumentClick(ByVal e As System.Object, ByVal o As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenAlternateDocumentClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
         Dim frm As DataGridForm = Nothing
         Try
             If AccessChecker.HasAccess(ModuleName, ResourceStrings2.GetString2(2841), ResourceStrings2.GetString2(21668), EmbeddedData.ReadInt32(3116) <> 0) Then
@@ -32,11 +32,11 @@ Partial Public NotInheritable Class MainForm
                 SharedHolder107.Show(frm)
             End If
         Catch ex As Exception
-            ErrorReporter.HandleItemClickError(ex, Me, e, o, frm)
+            ErrorReporter.HandleItemClickError(ex, Me, sender, e, frm)
             Throw
         End Try
     End Sub
-    Private Sub OpenSummaryItemClick(ByVal e As System.Object, ByVal o As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenSummaryItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
         Dim frm As ReportForm2 = Nothing
         Try
             If AccessChecker.HasAccess(ModuleName, ResourceStrings2.GetString2(21740), ResourceStrings2.GetString2(21543), EmbeddedData.ReadInt32(3120) <> 0) Then
@@ -46,11 +46,11 @@ Partial Public NotInheritable Class MainForm
                 SharedHolder107.Show(frm)
             End If
         Catch ex As Exception
-            ErrorReporter.HandleItemClickError(ex, Me, e, o, frm)
+            ErrorReporter.HandleItemClickError(ex, Me, sender, e, frm)
             Throw
         End Try
     End Sub
-    Private Sub OpenDetailItemClick2(ByVal e As System.Object, ByVal o As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenDetailItemClick2(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
         Dim frm As DashboardForm = Nothing
         Try
 
@@ -63,11 +63,11 @@ Partial Public NotInheritable Class MainForm
                 SharedHolder107.Show(frm)
             End If
         Catch ex As Exception
-            ErrorReporter.HandleItemClickError(ex, Me, e, o, frm)
+            ErrorReporter.HandleItemClickError(ex, Me, sender, e, frm)
             Throw
         End Try
     End Sub
-    Private Sub OpenNewRecordItemClick(ByVal e As System.Object, ByVal o As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenNewRecordItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
         Dim frm As GridForm2 = Nothing
         Try
             If AccessChecker.HasAccess(ModuleName, ResourceStrings2.GetString2(4633), ResourceStrings2.GetString2(21823), EmbeddedData.ReadInt32(3132) <> 0) Then
@@ -78,11 +78,11 @@ Partial Public NotInheritable Class MainForm
 
             End If
         Catch ex As Exception
-            ErrorReporter.HandleItemClickError(ex, Me, e, o, frm)
+            ErrorReporter.HandleItemClickError(ex, Me, sender, e, frm)
             Throw
         End Try
     End Sub
-    Private Sub OpenDocumentDefinitionsItemClick(ByVal e As System.Object, ByVal o As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenDocumentDefinitionsItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
         Dim frm As DocumentDefinitionForm = Nothing
         Try
             If AccessChecker.HasAccess(ModuleName, ResourceStrings2.GetString2(4869), ResourceStrings2.GetString2(21866), EmbeddedData.ReadInt32(3136) <> 0) Then
@@ -92,11 +92,11 @@ Partial Public NotInheritable Class MainForm
                 SharedHolder107.Show(frm)
             End If
         Catch ex As Exception
-            ErrorReporter.HandleItemClickError(ex, Me, e, o, frm)
+            ErrorReporter.HandleItemClickError(ex, Me, sender, e, frm)
             Throw
         End Try
     End Sub
-    Private Sub LaunchExternalProgram(ByVal e As System.Object, ByVal o As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub LaunchExternalProgram(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
         Dim ex As Exception = Nothing
         Try
             Try
@@ -109,7 +109,7 @@ Partial Public NotInheritable Class MainForm
             End Try
 
         Catch outerEx As Exception
-            ErrorReporter.HandleItemClickError(outerEx, Me, e, o, ex)
+            ErrorReporter.HandleItemClickError(outerEx, Me, sender, e, ex)
             Throw
         End Try
     End Sub
@@ -129,7 +129,7 @@ Partial Public NotInheritable Class MainForm
             Throw
         End Try
     End Sub
-    Private Sub RunStartupTask(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub RunStartupTask(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim Ayarlar As PageScraper.CellStatus = Nothing
         Dim AyarGrupID As Integer = 0
         Dim ex As Exception = Nothing
@@ -148,12 +148,12 @@ Partial Public NotInheritable Class MainForm
                 Throw
             End Try
         Catch outerEx As Exception
-            ErrorReporter.HandleEventError(outerEx, Me, e, o, Ayarlar, AyarGrupID, ex)
+            ErrorReporter.HandleEventError(outerEx, Me, sender, e, Ayarlar, AyarGrupID, ex)
             Throw
         End Try
 
     End Sub
-    Private Sub CheckAndOpenSession(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub CheckAndOpenSession(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim frm As GridEditForm = Nothing
         Dim AyarGrupID As Integer = 0
         Dim ex As Exception = Nothing
@@ -181,11 +181,11 @@ Partial Public NotInheritable Class MainForm
             End Try
 
         Catch outerEx As Exception
-            ErrorReporter.HandleEventError(outerEx, Me, e, o, frm, AyarGrupID, ex)
+            ErrorReporter.HandleEventError(outerEx, Me, sender, e, frm, AyarGrupID, ex)
             Throw
         End Try
     End Sub
-    Private Sub ApplyConfiguredFlags(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub ApplyConfiguredFlags(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim status As PageScraper.CellStatus = Nothing
         Try
 
@@ -213,64 +213,64 @@ Partial Public NotInheritable Class MainForm
             TextSetter.SetText(FlagsEditor, "")
 
         Catch ex As Exception
-            ErrorReporter.HandleItemClickError(ex, Me, e, o, status)
+            ErrorReporter.HandleItemClickError(ex, Me, sender, e, status)
             Throw
         End Try
 
     End Sub
-    Private Sub OpenMainPage(ByVal e As System.Object, ByVal o As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenMainPage(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
         Try
             PageScraper.ShowImportDialog(CType(EmbeddedData.ReadInt32(3248), PageScraper.CellStatus), ResourceStrings2.GetString2(21255), InstanceHolder212.GetOwner(Me), EmbeddedData.ReadInt32(3252) <> 0)
         Catch ex As Exception
             ' Errors here go through LogClosingException rather than the item-click reporter, and
             ' then propagate.
-            ErrorReporter.LogClosingException(ex, Me, e, o)
+            ErrorReporter.LogClosingException(ex, Me, sender, e)
             Throw
         End Try
 
     End Sub
-    Private Sub NavigateToBlankPage(ByVal e As System.Object, ByVal o As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub NavigateToBlankPage(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
         Try
             PageScraper.ShowImportDialog(CType(EmbeddedData.ReadInt32(3256), PageScraper.CellStatus), "", InstanceHolder212.GetOwner(Me), EmbeddedData.ReadInt32(3260) <> 0)
         Catch ex As Exception
-            ErrorReporter.LogClosingException(ex, Me, e, o)
+            ErrorReporter.LogClosingException(ex, Me, sender, e)
             Throw
         End Try
 
     End Sub
-    Private Sub NavigateToInboxPage(ByVal e As System.Object, ByVal o As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub NavigateToInboxPage(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
         Try
             PageScraper.ShowImportDialog(CType(EmbeddedData.ReadInt32(3264), PageScraper.CellStatus), "", InstanceHolder212.GetOwner(Me), EmbeddedData.ReadInt32(3268) <> 0)
         Catch ex As Exception
-            ErrorReporter.LogClosingException(ex, Me, e, o)
+            ErrorReporter.LogClosingException(ex, Me, sender, e)
             Throw
         End Try
     End Sub
-    Private Sub NavigateToReportsPage(ByVal e As System.Object, ByVal o As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub NavigateToReportsPage(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
         Try
             PageScraper.ShowImportDialog(CType(EmbeddedData.ReadInt32(3272), PageScraper.CellStatus), "", InstanceHolder212.GetOwner(Me), EmbeddedData.ReadInt32(3276) <> 0)
         Catch ex As Exception
-            ErrorReporter.LogClosingException(ex, Me, e, o)
+            ErrorReporter.LogClosingException(ex, Me, sender, e)
             Throw
         End Try
     End Sub
-    Private Sub NavigateToSettingsPage(ByVal e As System.Object, ByVal o As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub NavigateToSettingsPage(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
         Try
             PageScraper.ShowImportDialog(CType(EmbeddedData.ReadInt32(3280), PageScraper.CellStatus), "", InstanceHolder212.GetOwner(Me), EmbeddedData.ReadInt32(3284) <> 0)
         Catch ex As Exception
-            ErrorReporter.LogClosingException(ex, Me, e, o)
+            ErrorReporter.LogClosingException(ex, Me, sender, e)
             Throw
         End Try
     End Sub
-    Private Sub OpenStartPage(ByVal e As System.Object, ByVal o As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenStartPage(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
         Try
             PageScraper.ShowImportDialog(CType(EmbeddedData.ReadInt32(3288), PageScraper.CellStatus), ResourceStrings2.GetString2(21255), InstanceHolder212.GetOwner(Me), EmbeddedData.ReadInt32(3292) <> 0)
         Catch ex As Exception
-            ErrorReporter.LogClosingException(ex, Me, e, o)
+            ErrorReporter.LogClosingException(ex, Me, sender, e)
             Throw
         End Try
     End Sub
-    Private Sub OpenAccountMovementsItemClick(ByVal e As System.Object, ByVal o As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub OpenAccountMovementsItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
         Dim frm As AccountMovementForm = Nothing
         Try
             If AccessChecker.HasAccess(ModuleName, ResourceStrings2.GetString2(22069), ResourceStrings2.GetString2(22116), EmbeddedData.ReadInt32(3296) <> 0) Then
@@ -280,7 +280,7 @@ Partial Public NotInheritable Class MainForm
                 SharedHolder107.Show(frm)
             End If
         Catch ex As Exception
-            ErrorReporter.HandleItemClickError(ex, Me, e, o, frm)
+            ErrorReporter.HandleItemClickError(ex, Me, sender, e, frm)
             Throw
         End Try
     End Sub

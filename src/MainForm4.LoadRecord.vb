@@ -1,7 +1,7 @@
 Partial Public NotInheritable Class MainForm4
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private Sub LoadRecord(ByVal e As Object, ByVal o As EventArgs)
+    Private Sub LoadRecord(ByVal sender As Object, ByVal e As EventArgs)
         ' The three tables are declared before Try so the handler can pass all of them to
         ' ExceptionReporter. Any query that has not run yet is still Nothing at that point.
         Dim q As DataTable = Nothing, r As DataTable = Nothing, s As DataTable = Nothing
@@ -140,7 +140,7 @@ Partial Public NotInheritable Class MainForm4
         Catch hi As Exception
             ' r and s are passed even when they are still Nothing, for example when the owner
             ' query itself throws.
-            ExceptionReporter.Report(hi, Me, e, o, q, r, s)
+            ExceptionReporter.Report(hi, Me, sender, e, q, r, s)
             ' A bare Throw rethrows the same exception with its original stack trace, so the
             ' caller still sees the failure after it has been reported.
             Throw

@@ -5,7 +5,7 @@ Partial Public NotInheritable Class MainForm4
     ''' Runs the recalculation only after confirmation. On success it puts the editor's earlier
     ''' value back and exports the summary.
     ''' </summary>
-    Private Sub OnSaveButtonPressed(e As Object, o As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs)
+    Private Sub OnSaveButtonPressed(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs)
         Dim periodId As Integer
         Dim previousValue As Integer
         Dim result As Integer
@@ -39,30 +39,30 @@ Partial Public NotInheritable Class MainForm4
             End If
         Catch ex As Exception
             ' The locals still hold zero if the failure happened before they were assigned.
-            ErrorReporter.ReportGridError(ex, Me, e, o, periodId, previousValue, result, lastError)
+            ErrorReporter.ReportGridError(ex, Me, sender, e, periodId, previousValue, result, lastError)
             Throw
         End Try
     End Sub
 
-    Private Sub OnUydsButtonClick(e As Object, o As EventArgs)
+    Private Sub OnUydsButtonClick(sender As Object, e As EventArgs)
         Try
             If ValidateAndSave() Then PageScraper.ShowDatabaseDialog(_ownerId, ResourceStrings2.GetString2(272973), InstanceHolder212.Invoke(Me), EmbeddedData.ReadInt32(66180) <> 0)
         Catch ex As Exception
-            ErrorReporter.LogClosingException(ex, Me, e, o)
+            ErrorReporter.LogClosingException(ex, Me, sender, e)
             Throw
         End Try
     End Sub
 
-    Private Sub OnPrintInvoiceClick(e As Object, o As EventArgs)
+    Private Sub OnPrintInvoiceClick(sender As Object, e As EventArgs)
         Try
             PageScraper.ShowImportDialog(CType(EmbeddedData.ReadInt32(66184), PageScraper.CellStatus), InstanceHolder02.Invoke(_recordId), InstanceHolder212.Invoke(Me), EmbeddedData.ReadInt32(66188) <> 0)
         Catch ex As Exception
-            ErrorReporter.LogClosingException(ex, Me, e, o)
+            ErrorReporter.LogClosingException(ex, Me, sender, e)
             Throw
         End Try
     End Sub
 
-    Private Sub OnAddButtonClick(e As Object, o As EventArgs)
+    Private Sub OnAddButtonClick(sender As Object, e As EventArgs)
         Dim entryForm As DataEntryForm2 = Nothing
         Try
             ' A new record starts from the current _limit, an empty label and DateTime.MinValue.
@@ -78,12 +78,12 @@ Partial Public NotInheritable Class MainForm4
             entryForm.Dispose()
         Catch ex As Exception
             ' entryForm is Nothing here if the constructor itself threw.
-            ErrorReporter.HandleItemClickError(ex, Me, e, o, entryForm)
+            ErrorReporter.HandleItemClickError(ex, Me, sender, e, entryForm)
             Throw
         End Try
     End Sub
 
-    Private Sub OnEditButtonClick(e As Object, o As EventArgs)
+    Private Sub OnEditButtonClick(sender As Object, e As EventArgs)
         Dim entryForm As DataEntryForm2 = Nothing
         Try
             Dim initialLimit As Integer = EmbeddedData.ReadInt32(66212)
@@ -104,16 +104,16 @@ Partial Public NotInheritable Class MainForm4
             End If
             entryForm.Dispose()
         Catch ex As Exception
-            ErrorReporter.HandleItemClickError(ex, Me, e, o, entryForm)
+            ErrorReporter.HandleItemClickError(ex, Me, sender, e, entryForm)
             Throw
         End Try
     End Sub
 
-    Private Sub OnRefreshClick(e As Object, o As EventArgs)
+    Private Sub OnRefreshClick(sender As Object, e As EventArgs)
         Try
             OpenNewRecordWindow()
         Catch ex As Exception
-            ErrorReporter.LogClosingException(ex, Me, e, o)
+            ErrorReporter.LogClosingException(ex, Me, sender, e)
             Throw
         End Try
     End Sub
