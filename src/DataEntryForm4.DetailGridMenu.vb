@@ -21,10 +21,8 @@ Partial Public NotInheritable Class DataEntryForm4
                 ' menu opens on a row.
                 TypeHolder134.SetVisibility(Me.PopupButton1, ExportContext.IsAllowed(CType(EmbeddedData.ReadInt32(94448), ExportContext.ButtonKind), CType(EmbeddedData.ReadInt32(94452), ExportContext.IconKind)))
                 TypeHolder134.SetVisibility(Me.PopupButton2, ExportContext.IsAllowed(CType(EmbeddedData.ReadInt32(94456), ExportContext.ButtonKind), CType(EmbeddedData.ReadInt32(94460), ExportContext.IconKind)))
+                InstanceHolder372.ShowMenu(Me.RowPopupMenu, BorderPens.GetControl(view), SlotHolder052.GetPoint(e))
             End If
-            ' The menu opens for any right-click, not only on rows. Off a row, the two buttons
-            ' keep whatever visibility an earlier row click gave them.
-            InstanceHolder372.ShowMenu(Me.RowPopupMenu, BorderPens.GetControl(view), SlotHolder052.GetPoint(e))
         Catch ex As Exception
             ' Errors are logged here and not rethrown, so a failure only means the menu does not
             ' appear.
