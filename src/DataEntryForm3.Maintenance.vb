@@ -120,7 +120,7 @@ Partial Public NotInheritable Class DataEntryForm3
             FeldsparHolder.SetFileName(MainGridView, "")
             SharedHolder67.SetFilter(MainGridView, ResourceStrings2.GetString2(52602))
             If CInt(ProtectedHolder65.ShowDialog(MainGridView)) = EmbeddedData.ReadInt32(10300) Then
-                table = AppStartup.QueryTable(TextFormatter.Concat(ResourceStrings2.GetString2(52635), MaskHost.GetText(MainGridView), ResourceStrings2.GetString2(52718)), CType(EmbeddedData.ReadInt32(10304), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(10308))
+                table = AppStartup.QueryTable(TextFormatter.Concat(ResourceStrings2.GetString2(52635), CommandKind.CleanText(MaskHost.GetText(MainGridView)), ResourceStrings2.GetString2(52718)), CType(EmbeddedData.ReadInt32(10304), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(10308))
                 column = InstanceHolder0232.NewColumn()
                 TypeHolder58.SetColumnName(column, ResourceStrings2.GetString2(32639))
                 TypeHolder127.SetDataType(column, SharedHolder1042.ResolveType(ResourceStrings2.GetString2(52755)))
