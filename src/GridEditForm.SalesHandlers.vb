@@ -26,9 +26,9 @@ Partial Public NotInheritable Class GridEditForm
 
 
     Private Sub OnResize(ByVal e As Object, ByVal o As System.EventArgs)
-		' Net is total minus discount minus GT_GIAM, e.g. 1000 - 100 - 50 = 850; CDec throws on
-		' empty or non-numeric text.
-		LUONG_VND.Text = Format(CDec(TONGGIA_TIEN.Text) - CDec(GIAM_GIA_TIEN.Text) - GT_GIAM, FORMAT_VND)
+		' Net is total minus discount minus GT_GIAM, e.g. 1000 - 100 - 50 = 850; an empty or
+		' non-numeric box counts as 0.
+		LUONG_VND.Text = Format(If(IsNumeric(TONGGIA_TIEN.Text), CDec(TONGGIA_TIEN.Text), 0D) - If(IsNumeric(GIAM_GIA_TIEN.Text), CDec(GIAM_GIA_TIEN.Text), 0D) - GT_GIAM, FORMAT_VND)
     End Sub
 
 End Class
