@@ -49,8 +49,8 @@ Partial Public NotInheritable Class SiteNoteSync
                 If (SingletonHolder32.Field(ColumnAccessor.Row(SharedInstanceHolder062.Rows(table), index), StringTable.GetString(514286)) Is DBNull.Value) = False Then
                     Val.HatirlatmaTarihi = SingletonHolder32.Field(ColumnAccessor.Row(SharedInstanceHolder062.Rows(table), index), StringTable.GetString(514286))
                 End If
-                If (SingletonHolder32.Field(ColumnAccessor.Row(SharedInstanceHolder062.Rows(table), index), StringTable.GetString(514286)) Is DBNull.Value) = False Then
-                    Val.KayitTarihi = SharedHolder021.ToDate(SingletonHolder32.Field(ColumnAccessor.Row(SharedInstanceHolder062.Rows(table), index), StringTable.GetString(514286)))
+                If (SingletonHolder32.Field(ColumnAccessor.Row(SharedInstanceHolder062.Rows(table), index), StringTable.GetString(88198)) Is DBNull.Value) = False Then
+                    Val.KayitTarihi = SharedHolder021.ToDate(SingletonHolder32.Field(ColumnAccessor.Row(SharedInstanceHolder062.Rows(table), index), StringTable.GetString(88198)))
                 End If
                 If (SingletonHolder32.Field(ColumnAccessor.Row(SharedInstanceHolder062.Rows(table), index), StringTable.GetString(509356)) Is DBNull.Value) = False Then
                     Val.KaydedenId = SharedHolder523.ToNullable(InstanceHolder70.Convert2(SingletonHolder32.Field(ColumnAccessor.Row(SharedInstanceHolder062.Rows(table), index), StringTable.GetString(509356))))
