@@ -62,7 +62,7 @@ Partial Public NotInheritable Class SiteNoteSync 'Santiye
                     santiyeve.Belediye = Mid(dt.Rows(i)(StringTable.GetString(505671)).ToString, EmbeddedData.ReadInt32(146868), EmbeddedData.ReadInt32(146872))
                 End If
                 Dim tPayi As Decimal = 0
-                If santiyeve.DenetimYuzde < tPayi Then
+                If santiyeve.DenetimYuzde.GetValueOrDefault() <= tPayi Then
                     If dt.Rows(i)(StringTable.GetString(78426)) IsNot DBNull.Value Then
                         santiyeve.DenetimYuzde = CDec(dt.Rows(i)(StringTable.GetString(78426)))
                     End If
