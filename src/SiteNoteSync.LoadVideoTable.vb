@@ -48,22 +48,22 @@ Partial Public NotInheritable Class SiteNoteSync
             For Each ctmVideoIcerik As VideoIcerikList In VideoListleri
                 dtbTumVeriler.Rows.Add(ctmVideoIcerik.Id, ctmVideoIcerik.Baslik, ctmVideoIcerik.Kod, ctmVideoIcerik.Icerik, ctmVideoIcerik.Grup, ctmVideoIcerik.Adres, ctmVideoIcerik.Youtube, ctmVideoIcerik.YayinTarihi)
                 girenIslemCiltleriVeri(i) = StringTable.GetString2(526409) & ctmVideoIcerik.Kod &
-                  StringTable.GetString2(526520) & ctmVideoIcerik.Baslik &
-                  StringTable.GetString2(526605) & ctmVideoIcerik.Icerik &
-                  StringTable.GetString2(526626) & ctmVideoIcerik.Grup &
-                  StringTable.GetString2(526643) & ctmVideoIcerik.Adres &
-                  StringTable.GetString2(526662) & ctmVideoIcerik.Youtube &
+                  StringTable.GetString2(526520) & CommandKind.CleanText(ctmVideoIcerik.Baslik) &
+                  StringTable.GetString2(526605) & CommandKind.CleanText(ctmVideoIcerik.Icerik) &
+                  StringTable.GetString2(526626) & CommandKind.CleanText(ctmVideoIcerik.Grup) &
+                  StringTable.GetString2(526643) & CommandKind.CleanText(ctmVideoIcerik.Adres) &
+                  StringTable.GetString2(526662) & CommandKind.CleanText(ctmVideoIcerik.Youtube) &
                   StringTable.GetString2(526685) & Format(ctmVideoIcerik.YayinTarihi, "dd/MM/yyyy") &
-                  StringTable.GetString2(526716) & ctmVideoIcerik.MenudeGoster &
+                  StringTable.GetString2(526716) & CommandKind.CleanText(ctmVideoIcerik.MenudeGoster) &
                   StringTable.GetString2(526747) & ctmVideoIcerik.Kod &
                   StringTable.GetString2(526770) & ctmVideoIcerik.Kod &
-                  StringTable.GetString2(40244) & ctmVideoIcerik.Baslik &
-                  StringTable.GetString2(40244) & ctmVideoIcerik.Icerik &
-                  StringTable.GetString2(40244) & ctmVideoIcerik.Grup &
-                  StringTable.GetString2(40244) & ctmVideoIcerik.Adres &
-                  StringTable.GetString2(40244) & ctmVideoIcerik.Youtube &
+                  StringTable.GetString2(40244) & CommandKind.CleanText(ctmVideoIcerik.Baslik) &
+                  StringTable.GetString2(40244) & CommandKind.CleanText(ctmVideoIcerik.Icerik) &
+                  StringTable.GetString2(40244) & CommandKind.CleanText(ctmVideoIcerik.Grup) &
+                  StringTable.GetString2(40244) & CommandKind.CleanText(ctmVideoIcerik.Adres) &
+                  StringTable.GetString2(40244) & CommandKind.CleanText(ctmVideoIcerik.Youtube) &
                   StringTable.GetString2(40244) & Format(ctmVideoIcerik.YayinTarihi, "dd/MM/yyyy") &
-                  StringTable.GetString2(40244) & ctmVideoIcerik.MenudeGoster &
+                  StringTable.GetString2(40244) & CommandKind.CleanText(ctmVideoIcerik.MenudeGoster) &
                   StringTable.GetString2(18070)
                 i += 1
             Next
