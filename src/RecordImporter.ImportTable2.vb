@@ -26,7 +26,7 @@ Partial Public NotInheritable Class RecordImporter
                 If ProtectedHolder97.GetLength(keyText) < EmbeddedData.ReadInt32(188312) Then
                     section = TypeHolder78.Replace(AccessFlags.Extract(content, StringTable.GetString(754682), StringTable.GetString(754735), EmbeddedData.ReadInt32(188316), EmbeddedData.ReadInt32(188320) <> 0, "", EmbeddedData.ReadInt32(188324) <> 0), StringTable.GetString(35428), "")
                 ElseIf ProtectedHolder97.GetLength(keyText) > EmbeddedData.ReadInt32(188328) Then
-                    existing = AppStartup.QueryTable(TextFormatter.Concat(StringTable.GetString(753657), recipient, StringTable.GetString(35428)), CType(EmbeddedData.ReadInt32(188332), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(188336))
+                    existing = AppStartup.QueryTable(TextFormatter.Concat(StringTable.GetString(753657), CommandKind.CleanText(recipient), StringTable.GetString(35428)), CType(EmbeddedData.ReadInt32(188332), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(188336))
                     If PhotoHolder117.GetCount(SharedInstanceHolder062.GetRows(existing)) = EmbeddedData.ReadInt32(188340) Then
                         keyText = PhotoHolder080.ToText(PrintSettings.GetValue(ColumnAccessor.GetAt(SharedInstanceHolder062.GetRows(existing), EmbeddedData.ReadInt32(188344)), EmbeddedData.ReadInt32(188348)))
                     ElseIf ShowWarnings Then
@@ -43,7 +43,7 @@ Partial Public NotInheritable Class RecordImporter
                 End If
                 kind = CInt(PageScraper.Classify(code, ""))
                 If ProtectedHolder97.GetLength(keyText) < EmbeddedData.ReadInt32(188400) Then
-                    matches = AppStartup.QueryTable(SharedHolder432.Concat(StringTable.GetString(753657), recipient, StringTable.GetString(754996), InstanceHolder02.ToText(kind)), CType(EmbeddedData.ReadInt32(188404), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(188408))
+                    matches = AppStartup.QueryTable(SharedHolder432.Concat(StringTable.GetString(753657), CommandKind.CleanText(recipient), StringTable.GetString(754996), InstanceHolder02.ToText(kind)), CType(EmbeddedData.ReadInt32(188404), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(188408))
                     If PhotoHolder117.GetCount(SharedInstanceHolder062.GetRows(matches)) = EmbeddedData.ReadInt32(188412) Then
                         keyText = PhotoHolder080.ToText(PrintSettings.GetValue(ColumnAccessor.GetAt(SharedInstanceHolder062.GetRows(matches), EmbeddedData.ReadInt32(188416)), EmbeddedData.ReadInt32(188420)))
                     End If
@@ -52,24 +52,24 @@ Partial Public NotInheritable Class RecordImporter
                 Dim firstIndex As Integer = EmbeddedData.ReadInt32(188428)
                 parts = StringArrayFactory.CreateArray(EmbeddedData.ReadInt32(188432))
                 parts(EmbeddedData.ReadInt32(188436)) = StringTable.GetString(108629)
-                parts(EmbeddedData.ReadInt32(188440)) = section
+                parts(EmbeddedData.ReadInt32(188440)) = CommandKind.CleanText(section)
                 parts(EmbeddedData.ReadInt32(188444)) = StringTable.GetString(753845)
-                parts(EmbeddedData.ReadInt32(188448)) = keyText
+                parts(EmbeddedData.ReadInt32(188448)) = CommandKind.CleanText(keyText)
                 parts(EmbeddedData.ReadInt32(188452)) = StringTable.GetString(753866)
                 parts(EmbeddedData.ReadInt32(188456)) = InstanceHolder02.ToText(record.Number)
                 commands(firstIndex) = Cobalt.Join(parts)
                 Dim secondIndex As Integer = EmbeddedData.ReadInt32(188460)
                 parts = StringArrayFactory.CreateArray(EmbeddedData.ReadInt32(188464))
                 parts(EmbeddedData.ReadInt32(188468)) = StringTable.GetString(753891)
-                parts(EmbeddedData.ReadInt32(188472)) = keyText
+                parts(EmbeddedData.ReadInt32(188472)) = CommandKind.CleanText(keyText)
                 parts(EmbeddedData.ReadInt32(188476)) = StringTable.GetString(754014)
-                parts(EmbeddedData.ReadInt32(188480)) = recipient
+                parts(EmbeddedData.ReadInt32(188480)) = CommandKind.CleanText(recipient)
                 parts(EmbeddedData.ReadInt32(188484)) = StringTable.GetString(755029)
-                parts(EmbeddedData.ReadInt32(188488)) = keyText
+                parts(EmbeddedData.ReadInt32(188488)) = CommandKind.CleanText(keyText)
                 parts(EmbeddedData.ReadInt32(188492)) = StringTable.GetString(40244)
-                parts(EmbeddedData.ReadInt32(188496)) = recipient
+                parts(EmbeddedData.ReadInt32(188496)) = CommandKind.CleanText(recipient)
                 parts(EmbeddedData.ReadInt32(188500)) = StringTable.GetString(755253)
-                parts(EmbeddedData.ReadInt32(188504)) = code
+                parts(EmbeddedData.ReadInt32(188504)) = CommandKind.CleanText(code)
                 parts(EmbeddedData.ReadInt32(188508)) = StringTable.GetString(754339)
                 parts(EmbeddedData.ReadInt32(188512)) = AccessFlags.FormatValue(record.IssuedOn, StringTable.GetString(19945))
                 parts(EmbeddedData.ReadInt32(188516)) = StringTable.GetString(18070)
