@@ -49,7 +49,7 @@ Partial Public NotInheritable Class RecordImporter
         If condition Then
           recordId = PhotoHolder080.ToText(PrintSettings.GetField(ColumnAccessor.GetRow(SharedInstanceHolder062.GetRows(lookupTable), EmbeddedData.ReadInt32(187984)), EmbeddedData.ReadInt32(187988)))
         Else
-          lookupTable = AppStartup.QueryTable(TextFormatter.Combine(ResourceStrings2.GetString2(753657), recipient, ResourceStrings2.GetString2(35428)), CType(EmbeddedData.ReadInt32(187992), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(187996))
+          lookupTable = AppStartup.QueryTable(TextFormatter.Combine(ResourceStrings2.GetString2(753657), CommandKind.CleanText(recipient), ResourceStrings2.GetString2(35428)), CType(EmbeddedData.ReadInt32(187992), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(187996))
           condition = PhotoHolder117.GetCount(SharedInstanceHolder062.GetRows(lookupTable)) = EmbeddedData.ReadInt32(188000)
           If condition Then
             recordId = PhotoHolder080.ToText(PrintSettings.GetField(ColumnAccessor.GetRow(SharedInstanceHolder062.GetRows(lookupTable), EmbeddedData.ReadInt32(188004)), EmbeddedData.ReadInt32(188008)))
@@ -61,29 +61,29 @@ Partial Public NotInheritable Class RecordImporter
 
       condition = PhotoHolder046.IsDebuggerAttached()
       If condition Then
-        resultTable = AppStartup.QueryTable(TextFormatter.Combine(ResourceStrings2.GetString2(753764), recordId, ResourceStrings2.GetString2(35428)), CType(EmbeddedData.ReadInt32(188016), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(188020))
+        resultTable = AppStartup.QueryTable(TextFormatter.Combine(ResourceStrings2.GetString2(753764), CommandKind.CleanText(recordId), ResourceStrings2.GetString2(35428)), CType(EmbeddedData.ReadInt32(188016), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(188020))
       End If
 
       parts = StringArrayFactory.CreateArray(EmbeddedData.ReadInt32(188028))
       parts(EmbeddedData.ReadInt32(188032)) = ResourceStrings2.GetString2(108629)
       parts(EmbeddedData.ReadInt32(188036)) = sourceText
       parts(EmbeddedData.ReadInt32(188040)) = ResourceStrings2.GetString2(753845)
-      parts(EmbeddedData.ReadInt32(188044)) = recordId
+      parts(EmbeddedData.ReadInt32(188044)) = CommandKind.CleanText(recordId)
       parts(EmbeddedData.ReadInt32(188048)) = ResourceStrings2.GetString2(753866)
       parts(EmbeddedData.ReadInt32(188052)) = InstanceHolder02.NumberToText(report.Number)
       commandLines(EmbeddedData.ReadInt32(188024)) = Cobalt.Join(parts)
 
       parts = StringArrayFactory.CreateArray(EmbeddedData.ReadInt32(188060))
       parts(EmbeddedData.ReadInt32(188064)) = ResourceStrings2.GetString2(753891)
-      parts(EmbeddedData.ReadInt32(188068)) = recordId
+      parts(EmbeddedData.ReadInt32(188068)) = CommandKind.CleanText(recordId)
       parts(EmbeddedData.ReadInt32(188072)) = ResourceStrings2.GetString2(754014)
-      parts(EmbeddedData.ReadInt32(188076)) = recipient
+      parts(EmbeddedData.ReadInt32(188076)) = CommandKind.CleanText(recipient)
       parts(EmbeddedData.ReadInt32(188080)) = ResourceStrings2.GetString2(754045)
-      parts(EmbeddedData.ReadInt32(188084)) = recordId
+      parts(EmbeddedData.ReadInt32(188084)) = CommandKind.CleanText(recordId)
       parts(EmbeddedData.ReadInt32(188088)) = ResourceStrings2.GetString2(40244)
       parts(EmbeddedData.ReadInt32(188092)) = firstValue
       parts(EmbeddedData.ReadInt32(188096)) = ResourceStrings2.GetString2(40244)
-      parts(EmbeddedData.ReadInt32(188100)) = recipient
+      parts(EmbeddedData.ReadInt32(188100)) = CommandKind.CleanText(recipient)
       parts(EmbeddedData.ReadInt32(188104)) = ResourceStrings2.GetString2(40244)
       parts(EmbeddedData.ReadInt32(188108)) = secondValue
       parts(EmbeddedData.ReadInt32(188112)) = ResourceStrings2.GetString2(40244)
