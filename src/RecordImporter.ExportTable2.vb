@@ -34,11 +34,11 @@ Partial Public NotInheritable Class RecordImporter
                         ucuncuDeger = TypeHolder78.Apply(TypeHolder106.Apply(CommandKind.Extract(ikinciDeger, ResourceStrings2.GetString2(753480), "", EmbeddedData.ReadInt32(189048), EmbeddedData.ReadInt32(189052) <> 0, "", EmbeddedData.ReadInt32(189056) <> 0)), ResourceStrings2.GetString2(35428), "")
                     End If
 
-                    sorguTablosu = AppStartup.QueryTable(TextFormatter.Invoke(ResourceStrings2.GetString2(753550), ilkDeger, ResourceStrings2.GetString2(35428)), CType(EmbeddedData.ReadInt32(189060), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(189064))
+                    sorguTablosu = AppStartup.QueryTable(TextFormatter.Invoke(ResourceStrings2.GetString2(753550), CommandKind.CleanText(ilkDeger), ResourceStrings2.GetString2(35428)), CType(EmbeddedData.ReadInt32(189060), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(189064))
                     If PhotoHolder117.Apply(SharedInstanceHolder062.Apply(sorguTablosu)) = EmbeddedData.ReadInt32(189068) Then
                         ayiklanan = PhotoHolder080.Apply(PrintSettings.Apply(ColumnAccessor.Apply(SharedInstanceHolder062.Apply(sorguTablosu), EmbeddedData.ReadInt32(189072)), EmbeddedData.ReadInt32(189076)))
                     Else
-                        sorguTablosu = AppStartup.QueryTable(SharedHolder432.Invoke(ResourceStrings2.GetString2(753657), alici, ResourceStrings2.GetString2(754996), InstanceHolder02.Invoke(CInt(PageScraper.Classify(ucuncuDeger, "")))), CType(EmbeddedData.ReadInt32(189080), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(189084))
+                        sorguTablosu = AppStartup.QueryTable(SharedHolder432.Invoke(ResourceStrings2.GetString2(753657), CommandKind.CleanText(alici), ResourceStrings2.GetString2(754996), InstanceHolder02.Invoke(CInt(PageScraper.Classify(ucuncuDeger, "")))), CType(EmbeddedData.ReadInt32(189080), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(189084))
                         If PhotoHolder117.Apply(SharedInstanceHolder062.Apply(sorguTablosu)) = EmbeddedData.ReadInt32(189088) Then
                             ayiklanan = PhotoHolder080.Apply(PrintSettings.Apply(ColumnAccessor.Apply(SharedInstanceHolder062.Apply(sorguTablosu), EmbeddedData.ReadInt32(189092)), EmbeddedData.ReadInt32(189096)))
                         End If
@@ -52,7 +52,7 @@ Partial Public NotInheritable Class RecordImporter
             parcalar(EmbeddedData.ReadInt32(189120)) = ResourceStrings2.GetString2(108629)
             parcalar(EmbeddedData.ReadInt32(189124)) = ikinciDeger
             parcalar(EmbeddedData.ReadInt32(189128)) = ResourceStrings2.GetString2(753845)
-            parcalar(EmbeddedData.ReadInt32(189132)) = ayiklanan
+            parcalar(EmbeddedData.ReadInt32(189132)) = CommandKind.CleanText(ayiklanan)
             parcalar(EmbeddedData.ReadInt32(189136)) = ResourceStrings2.GetString2(108742)
             parcalar(EmbeddedData.ReadInt32(189140)) = InstanceHolder02.Invoke(Dosya.Number)
             Dizi(EmbeddedData.ReadInt32(189112)) = Cobalt.Invoke(parcalar)
