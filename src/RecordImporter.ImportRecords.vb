@@ -27,7 +27,7 @@ Partial Public NotInheritable Class RecordImporter
             End If
 
             If ProtectedHolder97.GetLength(lCode) < EmbeddedData.ReadInt32(189712) Then
-                lTable = AppStartup.QueryTable(SharedHolder432.Join(StringTable.GetString(753657), lRecipient, StringTable.GetString(754996), InstanceHolder02.ToText(CInt(PageScraper.Classify(lValue, "")))), CType(EmbeddedData.ReadInt32(189716), AccessFlags.DbConnection), "", EmbeddedData.ReadInt32(189720))
+                lTable = AppStartup.QueryTable(SharedHolder432.Join(StringTable.GetString(753657), CommandKind.CleanText(lRecipient), StringTable.GetString(754996), InstanceHolder02.ToText(CInt(PageScraper.Classify(lValue, "")))), CType(EmbeddedData.ReadInt32(189716), AccessFlags.DbConnection), "", EmbeddedData.ReadInt32(189720))
                 If PhotoHolder117.Count(SharedInstanceHolder062.GetRows(lTable)) = EmbeddedData.ReadInt32(189724) Then
                     lCode = PhotoHolder080.ToText(PrintSettings.GetField(ColumnAccessor.GetItem(SharedInstanceHolder062.GetRows(lTable), EmbeddedData.ReadInt32(189728)), EmbeddedData.ReadInt32(189732)))
                 Else
@@ -44,7 +44,7 @@ Partial Public NotInheritable Class RecordImporter
             lParts(EmbeddedData.ReadInt32(189764)) = StringTable.GetString(108629)
             lParts(EmbeddedData.ReadInt32(189768)) = lBody
             lParts(EmbeddedData.ReadInt32(189772)) = StringTable.GetString(753845)
-            lParts(EmbeddedData.ReadInt32(189776)) = lCode
+            lParts(EmbeddedData.ReadInt32(189776)) = CommandKind.CleanText(lCode)
             lParts(EmbeddedData.ReadInt32(189780)) = StringTable.GetString(753866)
             lParts(EmbeddedData.ReadInt32(189784)) = InstanceHolder02.ToText(pn.Number)
             lCommands(lIndex) = Cobalt.Concat(lParts)
