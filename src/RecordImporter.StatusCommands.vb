@@ -76,7 +76,7 @@ Partial Public NotInheritable Class RecordImporter
             ' This method always reads the bank table, whatever the account kind.
             balance = Replace(Trim(ISLEMLER.kasaSonBakiye(accountKind, "sys_banks", "", 0, False, "", False)), ResourceStrings2.GetString2(35428), "")
 
-            values(0) = ResourceStrings2.GetString2(758249) & currencyCode & ResourceStrings2.GetString2(108742) & gridSayi(report.Number)
+            values(0) = ResourceStrings2.GetString2(758249) & CommandKind.CleanText(currencyCode) & ResourceStrings2.GetString2(108742) & gridSayi(report.Number)
             values(1) = ResourceStrings2.GetString2(758362) & Format(report.IssuedOn, ResourceStrings2.GetString2(19945)) & ResourceStrings2.GetString2(461731) & balance & ResourceStrings2.GetString2(35428)
             values(2) = ResourceStrings2.GetString2(479890) & balance & ResourceStrings2.GetString2(35428)
             values(3) = ResourceStrings2.GetString2(758449) & balance & ResourceStrings2.GetString2(758727) & Format(report.IssuedOn, ResourceStrings2.GetString2(19945)) & ResourceStrings2.GetString2(35428)
