@@ -483,7 +483,7 @@ Partial Public NotInheritable Class RecordImporter
                                             parts(EmbeddedData.ReadInt32(192084)) = ResourceStrings2.GetString2(424814)
                                             parts(EmbeddedData.ReadInt32(192088)) = columnName
                                             parts(EmbeddedData.ReadInt32(192092)) = ResourceStrings2.GetString2(202760)
-                                            parts(EmbeddedData.ReadInt32(192096)) = newValue
+                                            parts(EmbeddedData.ReadInt32(192096)) = CommandKind.CleanText(newValue)
                                             parts(EmbeddedData.ReadInt32(192100)) = ResourceStrings2.GetString2(759468)
                                             parts(EmbeddedData.ReadInt32(192104)) = InstanceHolder02.ToText(e.Revision)
                                             Veri(EmbeddedData.ReadInt32(192076)) = Cobalt.JoinAll(parts)
@@ -495,7 +495,7 @@ Partial Public NotInheritable Class RecordImporter
                                             parts(EmbeddedData.ReadInt32(192124)) = ResourceStrings2.GetString2(424814)
                                             parts(EmbeddedData.ReadInt32(192128)) = columnName
                                             parts(EmbeddedData.ReadInt32(192132)) = ResourceStrings2.GetString2(202760)
-                                            parts(EmbeddedData.ReadInt32(192136)) = newValue
+                                            parts(EmbeddedData.ReadInt32(192136)) = CommandKind.CleanText(newValue)
                                             parts(EmbeddedData.ReadInt32(192140)) = ResourceStrings2.GetString2(759468)
                                             parts(EmbeddedData.ReadInt32(192144)) = InstanceHolder02.ToText(e.Revision)
                                             Veri(EmbeddedData.ReadInt32(192116)) = Cobalt.JoinAll(parts)
@@ -507,7 +507,7 @@ Partial Public NotInheritable Class RecordImporter
                                             parts(EmbeddedData.ReadInt32(192164)) = ResourceStrings2.GetString2(424814)
                                             parts(EmbeddedData.ReadInt32(192168)) = columnName
                                             parts(EmbeddedData.ReadInt32(192172)) = ResourceStrings2.GetString2(202760)
-                                            parts(EmbeddedData.ReadInt32(192176)) = newValue
+                                            parts(EmbeddedData.ReadInt32(192176)) = CommandKind.CleanText(newValue)
                                             parts(EmbeddedData.ReadInt32(192180)) = ResourceStrings2.GetString2(759468)
                                             parts(EmbeddedData.ReadInt32(192184)) = InstanceHolder02.ToText(e.Revision)
                                             Veri(EmbeddedData.ReadInt32(192156)) = Cobalt.JoinAll(parts)
@@ -519,7 +519,7 @@ Partial Public NotInheritable Class RecordImporter
                                             parts(EmbeddedData.ReadInt32(192204)) = ResourceStrings2.GetString2(424814)
                                             parts(EmbeddedData.ReadInt32(192208)) = columnName
                                             parts(EmbeddedData.ReadInt32(192212)) = ResourceStrings2.GetString2(202760)
-                                            parts(EmbeddedData.ReadInt32(192216)) = newValue
+                                            parts(EmbeddedData.ReadInt32(192216)) = CommandKind.CleanText(newValue)
                                             parts(EmbeddedData.ReadInt32(192220)) = ResourceStrings2.GetString2(759468)
                                             parts(EmbeddedData.ReadInt32(192224)) = InstanceHolder02.ToText(e.Revision)
                                             Veri(EmbeddedData.ReadInt32(192196)) = Cobalt.JoinAll(parts)
@@ -531,7 +531,7 @@ Partial Public NotInheritable Class RecordImporter
                                             parts(EmbeddedData.ReadInt32(192244)) = ResourceStrings2.GetString2(424814)
                                             parts(EmbeddedData.ReadInt32(192248)) = columnName
                                             parts(EmbeddedData.ReadInt32(192252)) = ResourceStrings2.GetString2(202760)
-                                            parts(EmbeddedData.ReadInt32(192256)) = newValue
+                                            parts(EmbeddedData.ReadInt32(192256)) = CommandKind.CleanText(newValue)
                                             parts(EmbeddedData.ReadInt32(192260)) = ResourceStrings2.GetString2(759468)
                                             parts(EmbeddedData.ReadInt32(192264)) = InstanceHolder02.ToText(e.Revision)
                                             Veri(EmbeddedData.ReadInt32(192236)) = Cobalt.JoinAll(parts)
@@ -543,7 +543,7 @@ Partial Public NotInheritable Class RecordImporter
                                             parts(EmbeddedData.ReadInt32(192284)) = ResourceStrings2.GetString2(424814)
                                             parts(EmbeddedData.ReadInt32(192288)) = columnName
                                             parts(EmbeddedData.ReadInt32(192292)) = ResourceStrings2.GetString2(202760)
-                                            parts(EmbeddedData.ReadInt32(192296)) = newValue
+                                            parts(EmbeddedData.ReadInt32(192296)) = CommandKind.CleanText(newValue)
                                             parts(EmbeddedData.ReadInt32(192300)) = ResourceStrings2.GetString2(759468)
                                             parts(EmbeddedData.ReadInt32(192304)) = InstanceHolder02.ToText(e.Revision)
                                             Veri(EmbeddedData.ReadInt32(192276)) = Cobalt.JoinAll(parts)
@@ -555,7 +555,7 @@ Partial Public NotInheritable Class RecordImporter
                                             parts(EmbeddedData.ReadInt32(192324)) = ResourceStrings2.GetString2(424814)
                                             parts(EmbeddedData.ReadInt32(192328)) = columnName
                                             parts(EmbeddedData.ReadInt32(192332)) = ResourceStrings2.GetString2(202760)
-                                            parts(EmbeddedData.ReadInt32(192336)) = newValue
+                                            parts(EmbeddedData.ReadInt32(192336)) = CommandKind.CleanText(newValue)
                                             parts(EmbeddedData.ReadInt32(192340)) = ResourceStrings2.GetString2(759468)
                                             parts(EmbeddedData.ReadInt32(192344)) = InstanceHolder02.ToText(e.Revision)
                                             Veri(EmbeddedData.ReadInt32(192316)) = Cobalt.JoinAll(parts)
@@ -567,7 +567,7 @@ Partial Public NotInheritable Class RecordImporter
                                             parts(EmbeddedData.ReadInt32(192364)) = ResourceStrings2.GetString2(424814)
                                             parts(EmbeddedData.ReadInt32(192368)) = columnName
                                             parts(EmbeddedData.ReadInt32(192372)) = ResourceStrings2.GetString2(202760)
-                                            parts(EmbeddedData.ReadInt32(192376)) = newValue
+                                            parts(EmbeddedData.ReadInt32(192376)) = CommandKind.CleanText(newValue)
                                             parts(EmbeddedData.ReadInt32(192380)) = ResourceStrings2.GetString2(759468)
                                             parts(EmbeddedData.ReadInt32(192384)) = InstanceHolder02.ToText(e.Revision)
                                             Veri(EmbeddedData.ReadInt32(192356)) = Cobalt.JoinAll(parts)
@@ -579,7 +579,7 @@ Partial Public NotInheritable Class RecordImporter
                                             parts(EmbeddedData.ReadInt32(192404)) = ResourceStrings2.GetString2(424814)
                                             parts(EmbeddedData.ReadInt32(192408)) = columnName
                                             parts(EmbeddedData.ReadInt32(192412)) = ResourceStrings2.GetString2(202760)
-                                            parts(EmbeddedData.ReadInt32(192416)) = newValue
+                                            parts(EmbeddedData.ReadInt32(192416)) = CommandKind.CleanText(newValue)
                                             parts(EmbeddedData.ReadInt32(192420)) = ResourceStrings2.GetString2(759468)
                                             parts(EmbeddedData.ReadInt32(192424)) = InstanceHolder02.ToText(e.Revision)
                                             Veri(EmbeddedData.ReadInt32(192396)) = Cobalt.JoinAll(parts)
@@ -591,7 +591,7 @@ Partial Public NotInheritable Class RecordImporter
                                             parts(EmbeddedData.ReadInt32(192444)) = ResourceStrings2.GetString2(424814)
                                             parts(EmbeddedData.ReadInt32(192448)) = columnName
                                             parts(EmbeddedData.ReadInt32(192452)) = ResourceStrings2.GetString2(202760)
-                                            parts(EmbeddedData.ReadInt32(192456)) = newValue
+                                            parts(EmbeddedData.ReadInt32(192456)) = CommandKind.CleanText(newValue)
                                             parts(EmbeddedData.ReadInt32(192460)) = ResourceStrings2.GetString2(759468)
                                             parts(EmbeddedData.ReadInt32(192464)) = InstanceHolder02.ToText(e.Revision)
                                             Veri(EmbeddedData.ReadInt32(192436)) = Cobalt.JoinAll(parts)
@@ -603,7 +603,7 @@ Partial Public NotInheritable Class RecordImporter
                                             parts(EmbeddedData.ReadInt32(192484)) = ResourceStrings2.GetString2(424814)
                                             parts(EmbeddedData.ReadInt32(192488)) = columnName
                                             parts(EmbeddedData.ReadInt32(192492)) = ResourceStrings2.GetString2(202760)
-                                            parts(EmbeddedData.ReadInt32(192496)) = newValue
+                                            parts(EmbeddedData.ReadInt32(192496)) = CommandKind.CleanText(newValue)
                                             parts(EmbeddedData.ReadInt32(192500)) = ResourceStrings2.GetString2(759468)
                                             parts(EmbeddedData.ReadInt32(192504)) = InstanceHolder02.ToText(e.Revision)
                                             Veri(EmbeddedData.ReadInt32(192476)) = Cobalt.JoinAll(parts)
@@ -615,7 +615,7 @@ Partial Public NotInheritable Class RecordImporter
                                             parts(EmbeddedData.ReadInt32(192524)) = ResourceStrings2.GetString2(424814)
                                             parts(EmbeddedData.ReadInt32(192528)) = columnName
                                             parts(EmbeddedData.ReadInt32(192532)) = ResourceStrings2.GetString2(202760)
-                                            parts(EmbeddedData.ReadInt32(192536)) = newValue
+                                            parts(EmbeddedData.ReadInt32(192536)) = CommandKind.CleanText(newValue)
                                             parts(EmbeddedData.ReadInt32(192540)) = ResourceStrings2.GetString2(759468)
                                             parts(EmbeddedData.ReadInt32(192544)) = InstanceHolder02.ToText(e.Revision)
                                             Veri(EmbeddedData.ReadInt32(192516)) = Cobalt.JoinAll(parts)
@@ -627,7 +627,7 @@ Partial Public NotInheritable Class RecordImporter
                                             parts(EmbeddedData.ReadInt32(192564)) = ResourceStrings2.GetString2(424814)
                                             parts(EmbeddedData.ReadInt32(192568)) = columnName
                                             parts(EmbeddedData.ReadInt32(192572)) = ResourceStrings2.GetString2(202760)
-                                            parts(EmbeddedData.ReadInt32(192576)) = newValue
+                                            parts(EmbeddedData.ReadInt32(192576)) = CommandKind.CleanText(newValue)
                                             parts(EmbeddedData.ReadInt32(192580)) = ResourceStrings2.GetString2(759468)
                                             parts(EmbeddedData.ReadInt32(192584)) = InstanceHolder02.ToText(e.Revision)
                                             Veri(EmbeddedData.ReadInt32(192556)) = Cobalt.JoinAll(parts)
@@ -639,7 +639,7 @@ Partial Public NotInheritable Class RecordImporter
                                             parts(EmbeddedData.ReadInt32(192604)) = ResourceStrings2.GetString2(425032)
                                             parts(EmbeddedData.ReadInt32(192608)) = columnName
                                             parts(EmbeddedData.ReadInt32(192612)) = ResourceStrings2.GetString2(202760)
-                                            parts(EmbeddedData.ReadInt32(192616)) = newValue
+                                            parts(EmbeddedData.ReadInt32(192616)) = CommandKind.CleanText(newValue)
                                             parts(EmbeddedData.ReadInt32(192620)) = ResourceStrings2.GetString2(759468)
                                             parts(EmbeddedData.ReadInt32(192624)) = InstanceHolder02.ToText(e.Revision)
                                             Veri(EmbeddedData.ReadInt32(192596)) = Cobalt.JoinAll(parts)
@@ -696,13 +696,13 @@ Partial Public NotInheritable Class RecordImporter
                                         parts(EmbeddedData.ReadInt32(192792)) = ResourceStrings2.GetString2(760815)
                                         parts(EmbeddedData.ReadInt32(192796)) = CommandKind.FormatDate(e.IssuedOn, ResourceStrings2.GetString2(19945))
                                         parts(EmbeddedData.ReadInt32(192800)) = ResourceStrings2.GetString2(40244)
-                                        parts(EmbeddedData.ReadInt32(192804)) = oldValue
+                                        parts(EmbeddedData.ReadInt32(192804)) = CommandKind.CleanText(oldValue)
                                         parts(EmbeddedData.ReadInt32(192808)) = ResourceStrings2.GetString2(40244)
-                                        parts(EmbeddedData.ReadInt32(192812)) = newValue
+                                        parts(EmbeddedData.ReadInt32(192812)) = CommandKind.CleanText(newValue)
                                         parts(EmbeddedData.ReadInt32(192816)) = ResourceStrings2.GetString2(760834)
-                                        parts(EmbeddedData.ReadInt32(192820)) = oldValue
+                                        parts(EmbeddedData.ReadInt32(192820)) = CommandKind.CleanText(oldValue)
                                         parts(EmbeddedData.ReadInt32(192824)) = ResourceStrings2.GetString2(760951)
-                                        parts(EmbeddedData.ReadInt32(192828)) = newValue
+                                        parts(EmbeddedData.ReadInt32(192828)) = CommandKind.CleanText(newValue)
                                         parts(EmbeddedData.ReadInt32(192832)) = ResourceStrings2.GetString2(760978)
                                         parts(EmbeddedData.ReadInt32(192836)) = InstanceHolder02.ToText(e.Revision)
                                         parts(EmbeddedData.ReadInt32(192840)) = ResourceStrings2.GetString2(760559)
