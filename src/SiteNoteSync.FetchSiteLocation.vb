@@ -27,7 +27,7 @@ Partial Public NotInheritable Class SiteNoteSync
             If String.IsNullOrEmpty(_Sonuc.Deger) Then
                 Return ""
             End If
-            Dim etkilenen As Integer = AppStartup.ExecuteCommand(StringTable.GetString(506873) & _Sonuc.Deger & StringTable.GetString(506960) & santiyeId, CType(EmbeddedData.ReadInt32(147224), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(147228), "", Nothing, "", DefaultOptions.Value)
+            Dim etkilenen As Integer = AppStartup.ExecuteCommand(StringTable.GetString(506873) & CommandKind.CleanText(_Sonuc.Deger) & StringTable.GetString(506960) & santiyeId, CType(EmbeddedData.ReadInt32(147224), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(147228), "", Nothing, "", DefaultOptions.Value)
             Return _Sonuc.Deger
         Catch ex As Exception
             PageScraper.RunGuarded(StringTable.GetString(507027), "", Nothing, ex)
