@@ -166,6 +166,9 @@ Partial Public NotInheritable Class MainForm3
             ' A bare Throw rethrows the same exception with its stack trace intact, so callers
             ' still see the failure after it is reported.
             Throw
+        Finally
+            ' The busy cursor set at the start is put back whether the rebuild succeeds or throws.
+            ProtectedInstanceHolder049.Invoke(Me, Cursors.Default)
         End Try
     End Sub
 End Class
