@@ -110,7 +110,7 @@ Partial Class DesignedReport
             '
             'XrTableCell3
             '
-            Me.XrTableCell3.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "FormatString('{0:MM.yy}', [INTERNAL_REFNO])")})
+            Me.XrTableCell3.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "FormatString('{0:MM.yy}', [OKUNACAK_DATE])")})
             Me.XrTableCell3.Multiline = True
             Me.XrTableCell3.Name = "XrTableCell3"
             Me.XrTableCell3.StyleName = "DetailDataStyle"
