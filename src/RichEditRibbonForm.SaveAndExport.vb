@@ -55,7 +55,7 @@ Partial Public NotInheritable Class RichEditRibbonForm
             Else
                 recordId = CStr(CurrentRecordId)
             End If
-            data = AppStartup.QueryTable(ResourceStrings2.GetString2(300603) & recordId & ResourceStrings2.GetString2(300692) & Replace(cboTable.EditValue, "'", "''") & ResourceStrings2.GetString2(35428) & IIf(_outputName <> "", ResourceStrings2.GetString2(300725) & _outputName & ResourceStrings2.GetString2(18070), ResourceStrings2.GetString2(43269)), CType(EmbeddedData.ReadInt32(54256), CommandKind.DbConnection), databaseKey, EmbeddedData.ReadInt32(54260))
+            data = AppStartup.QueryTable(ResourceStrings2.GetString2(300603) & recordId & ResourceStrings2.GetString2(300692) & Replace(cboTable.EditValue, "'", "''") & ResourceStrings2.GetString2(35428) & IIf(_outputName <> "", ResourceStrings2.GetString2(300725) & CommandKind.CleanText(_outputName) & ResourceStrings2.GetString2(18070), ResourceStrings2.GetString2(43269)), CType(EmbeddedData.ReadInt32(54256), CommandKind.DbConnection), databaseKey, EmbeddedData.ReadInt32(54260))
             If data.Rows.Count > EmbeddedData.ReadInt32(54264) Then
                 MsgBox(cboTable.EditValue & ResourceStrings2.GetString2(275688), CType(EmbeddedData.ReadInt32(54268), MsgBoxStyle), SessionSettings.Value)
                 Exit Function
