@@ -61,7 +61,7 @@ Partial Public NotInheritable Class RichEditRibbonForm
                 Exit Function
             End If
             If CDbl(recordId) = EmbeddedData.ReadDouble(54272) Then
-                result = AppStartup.ExecuteCommand(ResourceStrings2.GetString2(300758) & Replace(cboTable.EditValue, "'", "''") & ResourceStrings2.GetString2(40244) & Replace(cboColumn.EditValue, "'", "''") & ResourceStrings2.GetString2(184965) & _outputName & ResourceStrings2.GetString2(62809) & IIf(_isDraft, EmbeddedData.ReadInt32(54280), EmbeddedData.ReadInt32(54284)) & ResourceStrings2.GetString2(43269), CType(EmbeddedData.ReadInt32(54288), CommandKind.DbConnection), databaseKey, EmbeddedData.ReadInt32(54292), ResourceStrings2.GetString2(184999), bytes, "", DefaultOptions.Value)
+                result = AppStartup.ExecuteCommand(ResourceStrings2.GetString2(300758) & Replace(cboTable.EditValue, "'", "''") & ResourceStrings2.GetString2(40244) & Replace(cboColumn.EditValue, "'", "''") & ResourceStrings2.GetString2(184965) & CommandKind.CleanText(_outputName) & ResourceStrings2.GetString2(62809) & IIf(_isDraft, EmbeddedData.ReadInt32(54280), EmbeddedData.ReadInt32(54284)) & ResourceStrings2.GetString2(43269), CType(EmbeddedData.ReadInt32(54288), CommandKind.DbConnection), databaseKey, EmbeddedData.ReadInt32(54292), ResourceStrings2.GetString2(184999), bytes, "", DefaultOptions.Value)
                 txtRecordId.Text = CStr(result)
             Else
                 If sourceName <> ExportContext.AuthCredentials.DefaultDatabase Then
