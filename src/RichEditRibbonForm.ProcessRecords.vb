@@ -41,7 +41,7 @@ Partial Public NotInheritable Class RichEditRibbonForm
                                 If IsNothing(documentTable) Then documentTable = AppStartup.QueryTable(StringTable.GetString(299587) & _documentId, CType(EmbeddedData.ReadInt32(53672), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(53676))
                                 ' Only the first returned row supplies values.
                                 If documentTable.Rows.Count > 0 Then
-                                    If Not IsNothing(CStr(documentTable.Rows(0)(columnName))) Then
+                                    If Not IsDBNull(documentTable.Rows(0)(columnName)) Then
                                         If formatText <> "" And CStr(documentTable.Rows(0)(columnName)) <> "" Then
                                             value = String.Format(StringTable.GetString(299811) & formatText & StringTable.GetString(299818), documentTable.Rows(0)(columnName))
                                         Else
@@ -53,7 +53,7 @@ Partial Public NotInheritable Class RichEditRibbonForm
                             Case StringTable.GetString(299701)
                                 If IsNothing(detailTable) Then detailTable = AppStartup.QueryTable(StringTable.GetString(299724) & _selectedIndex, CType(EmbeddedData.ReadInt32(53784), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(53788))
                                 If detailTable.Rows.Count > 0 Then
-                                    If Not IsNothing(CStr(detailTable.Rows(0)(columnName))) Then
+                                    If Not IsDBNull(detailTable.Rows(0)(columnName)) Then
                                         If formatText <> "" And CStr(detailTable.Rows(0)(columnName)) <> "" Then
                                             ' The stored format text is wrapped between two
                                             ' fixed strings to form the composite format applied
@@ -68,7 +68,7 @@ Partial Public NotInheritable Class RichEditRibbonForm
                             Case StringTable.GetString(299821)
                                 If IsNothing(lineTable) Then lineTable = AppStartup.QueryTable(StringTable.GetString(299842) & _selectedIndex, CType(EmbeddedData.ReadInt32(53848), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(53852))
                                 If lineTable.Rows.Count > 0 Then
-                                    If Not IsNothing(CStr(lineTable.Rows(0)(columnName))) Then
+                                    If Not IsDBNull(lineTable.Rows(0)(columnName)) Then
                                         If formatText <> "" And CStr(lineTable.Rows(0)(columnName)) <> "" Then
                                             value = String.Format(StringTable.GetString(299811) & formatText & StringTable.GetString(299818), lineTable.Rows(0)(columnName))
                                         Else
@@ -80,7 +80,7 @@ Partial Public NotInheritable Class RichEditRibbonForm
                             Case StringTable.GetString(299927)
                                 If IsNothing(extraTable) Then extraTable = AppStartup.QueryTable(StringTable.GetString(299962) & _selectedIndex, CType(EmbeddedData.ReadInt32(53912), CommandKind.DbConnection), "", EmbeddedData.ReadInt32(53916))
                                 If extraTable.Rows.Count > 0 Then
-                                    If Not IsNothing(CStr(extraTable.Rows(0)(columnName))) Then
+                                    If Not IsDBNull(extraTable.Rows(0)(columnName)) Then
                                         If formatText <> "" And CStr(extraTable.Rows(0)(columnName)) <> "" Then
                                             value = String.Format(StringTable.GetString(299811) & formatText & StringTable.GetString(299818), extraTable.Rows(0)(columnName))
                                         Else
