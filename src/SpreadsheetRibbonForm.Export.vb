@@ -99,13 +99,13 @@ Partial Public NotInheritable Class SpreadsheetRibbonForm
             spreadsheetControl.SaveDocument(st, DevExpress.Spreadsheet.DocumentFormat.Xlsx)
             document = st.ToArray()
 
-            tblData = AppStartup.QueryTable(ResourceStrings2.GetString2(276185) & _fileName & ResourceStrings2.GetString2(35428),
+            tblData = AppStartup.QueryTable(ResourceStrings2.GetString2(276185) & CommandKind.CleanText(_fileName) & ResourceStrings2.GetString2(35428),
                                             CType(EmbeddedData.ReadInt32(47556), CommandKind.DbConnection), err, EmbeddedData.ReadInt32(47560))
 
             ' Kiểm tra đã tồn tại sổ
             If tblData.Rows.Count = EmbeddedData.ReadInt32(47564) Then
-                iRs = AppStartup.ExecuteCommand(CStr(ResourceStrings2.GetString2(276310) & Replace(_message, "'", "''") & ResourceStrings2.GetString2(40244) & _displayName &
-                                                     ResourceStrings2.GetString2(184965) & _fileName & ResourceStrings2.GetString2(62809) &
+                iRs = AppStartup.ExecuteCommand(CStr(ResourceStrings2.GetString2(276310) & Replace(_message, "'", "''") & ResourceStrings2.GetString2(40244) & CommandKind.CleanText(_displayName) &
+                                                     ResourceStrings2.GetString2(184965) & CommandKind.CleanText(_fileName) & ResourceStrings2.GetString2(62809) &
                                                      IIf(_includeHeader, EmbeddedData.ReadInt32(47568), EmbeddedData.ReadInt32(47572)) &
                                                      ResourceStrings2.GetString2(43269)),
                                                 CType(EmbeddedData.ReadInt32(47576), CommandKind.DbConnection), err, EmbeddedData.ReadInt32(47580),
