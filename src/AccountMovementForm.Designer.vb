@@ -88,7 +88,7 @@ Partial Public NotInheritable Class AccountMovementForm
         Me.colPoy.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
         Me.colPoy.FieldName = "poy"
         Me.colPoy.Name = "colPoy"
-        Me.colPoy.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Count, "poy", "n0")})
+        Me.colPoy.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "poy", "n0")})
         Me.colPoy.Visible = True
         Me.colPoy.VisibleIndex = 0
         Me.colPoy.Width = 60

@@ -28,7 +28,7 @@ Partial Public NotInheritable Class BuildingReportSender
         Try
 
             ' Becomes True once any report's analysis command returns below 1, so a single
-            ' accepted report makes the whole call succeed.
+            ' accepted report makes the whole call succeed, unless an exception ends the loop.
             Dim _baglantiyapilabildimi As Boolean = False
 
             Dim kullanici As New YapDenRaporKullanici
@@ -62,8 +62,8 @@ Partial Public NotInheritable Class BuildingReportSender
                 PageScraper.RunGuarded(StringTable.GetString2(766448), StringTable.GetString2(763541) & _celikSonuc.Aciklama, Nothing, ErrorHolder.Error)
                 Dim soru = MsgBox(StringTable.GetString2(501382) & _celikSonuc.Aciklama, MsgBoxStyle.Information, SessionSettings.Value)
             End If
-            ' An exception here ends the loop for the remaining reports; the result gathered so
-            ' far is still returned.
+            ' An exception here ends the loop for the remaining reports and counts as not sent,
+            ' so the saved time stays and the next run covers them again.
             Try
 
                 For Each _celik In _celikSonuc.Deger
@@ -110,6 +110,7 @@ Partial Public NotInheritable Class BuildingReportSender
                 Next
 
             Catch ex As Exception
+                _baglantiyapilabildimi = False
                 PageScraper.RunGuarded(StringTable.GetString2(766448), "", Nothing, ex)
             End Try
 

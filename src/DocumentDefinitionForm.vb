@@ -34,6 +34,7 @@ Public NotInheritable Class DocumentDefinitionForm
 
             If e.Column.FieldName = "Belge Türü" Then FillDocumentTypes()
         Catch ex As Exception
+            MsgBox("Kayıt güncellenemedi.", MsgBoxStyle.Critical)
         End Try
     End Sub
 

@@ -41,91 +41,96 @@ Partial Public NotInheritable Class ImportForm
                 If CInt(MessageBoxHelper.ShowMessage(InstanceHolder162.Concat(InstanceHolder162.Concat(InstanceHolder162.Concat(InstanceHolder162.Concat(InstanceHolder162.Concat(InstanceHolder162.Concat(StringTable.GetString2(141582), ObjectReader.GetTag(modeRadioGroup)), StringTable.GetString2(141655)), selectedCode), StringTable.GetString2(141704)), kodu), StringTable.GetString2(141777)), CType(EmbeddedData.ReadInt32(30208), MsgBoxStyle), SessionSettings.Value)) = EmbeddedData.ReadInt32(30212) Then Exit Sub
                 kodu = kodu.Replace("'", "''")
                 selectedCode = selectedCode.Replace("'", "''")
-                If PopoverHost.Matches(ObjectReader.GetTag(modeRadioGroup), StringTable.GetString2(130095), EmbeddedData.ReadInt32(30216) <> 0) Then
-                    parts = StringArrayFactory.CreateArray(EmbeddedData.ReadInt32(30220))
-                    parts(EmbeddedData.ReadInt32(30224)) = StringTable.GetString2(141866)
-                    parts(EmbeddedData.ReadInt32(30228)) = InstanceHolder02.ToText(recordId)
-                    parts(EmbeddedData.ReadInt32(30232)) = StringTable.GetString2(141965)
-                    parts(EmbeddedData.ReadInt32(30236)) = kodu
-                    parts(EmbeddedData.ReadInt32(30240)) = StringTable.GetString2(141984)
-                    parts(EmbeddedData.ReadInt32(30244)) = kodu
-                    parts(EmbeddedData.ReadInt32(30248)) = StringTable.GetString2(142007)
-                    parts(EmbeddedData.ReadInt32(30252)) = selectedCode
-                    parts(EmbeddedData.ReadInt32(30256)) = StringTable.GetString2(142042)
-                    parts(EmbeddedData.ReadInt32(30260)) = selectedCode
-                    parts(EmbeddedData.ReadInt32(30264)) = StringTable.GetString2(18070)
-                    sonuc = AppStartup.ExecuteCommand(Cobalt.Join(parts), CType(EmbeddedData.ReadInt32(30268), AccessFlags.DbConnection), "", EmbeddedData.ReadInt32(30272), "", Nothing, "", DefaultOptions.Value)
-                    If sonuc < EmbeddedData.ReadInt32(30276) Then
-                        MessageBoxHelper.ShowMessage(StringTable.GetString2(142071), CType(EmbeddedData.ReadInt32(30280), MsgBoxStyle), SessionSettings.Value)
-                        Exit Sub
+                ' The commands run in one transaction: a failed one exits before Complete,
+                ' so the commands before it are rolled back.
+                Using scope As New System.Transactions.TransactionScope(System.Transactions.TransactionScopeOption.Required, New System.Transactions.TransactionOptions With {.IsolationLevel = System.Transactions.IsolationLevel.ReadCommitted})
+                    If PopoverHost.Matches(ObjectReader.GetTag(modeRadioGroup), StringTable.GetString2(130095), EmbeddedData.ReadInt32(30216) <> 0) Then
+                        parts = StringArrayFactory.CreateArray(EmbeddedData.ReadInt32(30220))
+                        parts(EmbeddedData.ReadInt32(30224)) = StringTable.GetString2(141866)
+                        parts(EmbeddedData.ReadInt32(30228)) = InstanceHolder02.ToText(recordId)
+                        parts(EmbeddedData.ReadInt32(30232)) = StringTable.GetString2(141965)
+                        parts(EmbeddedData.ReadInt32(30236)) = kodu
+                        parts(EmbeddedData.ReadInt32(30240)) = StringTable.GetString2(141984)
+                        parts(EmbeddedData.ReadInt32(30244)) = kodu
+                        parts(EmbeddedData.ReadInt32(30248)) = StringTable.GetString2(142007)
+                        parts(EmbeddedData.ReadInt32(30252)) = selectedCode
+                        parts(EmbeddedData.ReadInt32(30256)) = StringTable.GetString2(142042)
+                        parts(EmbeddedData.ReadInt32(30260)) = selectedCode
+                        parts(EmbeddedData.ReadInt32(30264)) = StringTable.GetString2(18070)
+                        sonuc = AppStartup.ExecuteCommand(Cobalt.Join(parts), CType(EmbeddedData.ReadInt32(30268), AccessFlags.DbConnection), "", EmbeddedData.ReadInt32(30272), "", Nothing, "", DefaultOptions.Value)
+                        If sonuc < EmbeddedData.ReadInt32(30276) Then
+                            MessageBoxHelper.ShowMessage(StringTable.GetString2(142071), CType(EmbeddedData.ReadInt32(30280), MsgBoxStyle), SessionSettings.Value)
+                            Exit Sub
+                        End If
+                        parts = StringArrayFactory.CreateArray(EmbeddedData.ReadInt32(30284))
+                        parts(EmbeddedData.ReadInt32(30288)) = StringTable.GetString2(142118)
+                        parts(EmbeddedData.ReadInt32(30292)) = InstanceHolder02.ToText(recordId)
+                        parts(EmbeddedData.ReadInt32(30296)) = StringTable.GetString2(141965)
+                        parts(EmbeddedData.ReadInt32(30300)) = kodu
+                        parts(EmbeddedData.ReadInt32(30304)) = StringTable.GetString2(141984)
+                        parts(EmbeddedData.ReadInt32(30308)) = kodu
+                        parts(EmbeddedData.ReadInt32(30312)) = StringTable.GetString2(142217)
+                        parts(EmbeddedData.ReadInt32(30316)) = selectedCode
+                        parts(EmbeddedData.ReadInt32(30320)) = StringTable.GetString2(142042)
+                        parts(EmbeddedData.ReadInt32(30324)) = selectedCode
+                        parts(EmbeddedData.ReadInt32(30328)) = StringTable.GetString2(18070)
+                        sonuc = AppStartup.ExecuteCommand(Cobalt.Join(parts), CType(EmbeddedData.ReadInt32(30332), AccessFlags.DbConnection), "", EmbeddedData.ReadInt32(30336), "", Nothing, "", DefaultOptions.Value)
+                        If sonuc < EmbeddedData.ReadInt32(30340) Then
+                            MessageBoxHelper.ShowMessage(StringTable.GetString2(142298), CType(EmbeddedData.ReadInt32(30344), MsgBoxStyle), SessionSettings.Value)
+                            Exit Sub
+                        End If
+                        parts = StringArrayFactory.CreateArray(EmbeddedData.ReadInt32(30348))
+                        parts(EmbeddedData.ReadInt32(30352)) = StringTable.GetString2(142345)
+                        parts(EmbeddedData.ReadInt32(30356)) = InstanceHolder02.ToText(recordId)
+                        parts(EmbeddedData.ReadInt32(30360)) = StringTable.GetString2(142440)
+                        parts(EmbeddedData.ReadInt32(30364)) = kodu
+                        parts(EmbeddedData.ReadInt32(30368)) = StringTable.GetString2(142473)
+                        parts(EmbeddedData.ReadInt32(30372)) = selectedCode
+                        parts(EmbeddedData.ReadInt32(30376)) = StringTable.GetString2(35428)
+                        sonuc = AppStartup.ExecuteCommand(Cobalt.Join(parts), CType(EmbeddedData.ReadInt32(30380), AccessFlags.DbConnection), "", EmbeddedData.ReadInt32(30384), "", Nothing, "", DefaultOptions.Value)
+                        If sonuc < EmbeddedData.ReadInt32(30388) Then
+                            MessageBoxHelper.ShowMessage(StringTable.GetString2(142556), CType(EmbeddedData.ReadInt32(30392), MsgBoxStyle), SessionSettings.Value)
+                            Exit Sub
+                        End If
+                        parts = StringArrayFactory.CreateArray(EmbeddedData.ReadInt32(30396))
+                        parts(EmbeddedData.ReadInt32(30400)) = StringTable.GetString2(142603)
+                        parts(EmbeddedData.ReadInt32(30404)) = InstanceHolder02.ToText(recordId)
+                        parts(EmbeddedData.ReadInt32(30408)) = StringTable.GetString2(142440)
+                        parts(EmbeddedData.ReadInt32(30412)) = kodu
+                        parts(EmbeddedData.ReadInt32(30416)) = StringTable.GetString2(142473)
+                        parts(EmbeddedData.ReadInt32(30420)) = selectedCode
+                        parts(EmbeddedData.ReadInt32(30424)) = StringTable.GetString2(35428)
+                        sonuc = AppStartup.ExecuteCommand(Cobalt.Join(parts), CType(EmbeddedData.ReadInt32(30428), AccessFlags.DbConnection), "", EmbeddedData.ReadInt32(30432), "", Nothing, "", DefaultOptions.Value)
+                        If sonuc < EmbeddedData.ReadInt32(30436) Then
+                            MessageBoxHelper.ShowMessage(StringTable.GetString2(142698), CType(EmbeddedData.ReadInt32(30440), MsgBoxStyle), SessionSettings.Value)
+                            Exit Sub
+                        End If
+                    Else
+                        parts = StringArrayFactory.CreateArray(EmbeddedData.ReadInt32(30444))
+                        parts(EmbeddedData.ReadInt32(30448)) = StringTable.GetString2(142745)
+                        parts(EmbeddedData.ReadInt32(30452)) = InstanceHolder02.ToText(recordId)
+                        parts(EmbeddedData.ReadInt32(30456)) = StringTable.GetString2(142848)
+                        parts(EmbeddedData.ReadInt32(30460)) = selectedCode
+                        parts(EmbeddedData.ReadInt32(30464)) = StringTable.GetString2(35428)
+                        sonuc = AppStartup.ExecuteCommand(Cobalt.Join(parts), CType(EmbeddedData.ReadInt32(30468), AccessFlags.DbConnection), "", EmbeddedData.ReadInt32(30472), "", Nothing, "", DefaultOptions.Value)
+                        If sonuc < EmbeddedData.ReadInt32(30476) Then
+                            MessageBoxHelper.ShowMessage(StringTable.GetString2(142933), CType(EmbeddedData.ReadInt32(30480), MsgBoxStyle), SessionSettings.Value)
+                            Exit Sub
+                        End If
+                        parts = StringArrayFactory.CreateArray(EmbeddedData.ReadInt32(30484))
+                        parts(EmbeddedData.ReadInt32(30488)) = StringTable.GetString2(142976)
+                        parts(EmbeddedData.ReadInt32(30492)) = InstanceHolder02.ToText(recordId)
+                        parts(EmbeddedData.ReadInt32(30496)) = StringTable.GetString2(142848)
+                        parts(EmbeddedData.ReadInt32(30500)) = selectedCode
+                        parts(EmbeddedData.ReadInt32(30504)) = StringTable.GetString2(35428)
+                        sonuc = AppStartup.ExecuteCommand(Cobalt.Join(parts), CType(EmbeddedData.ReadInt32(30508), AccessFlags.DbConnection), "", EmbeddedData.ReadInt32(30512), "", Nothing, "", DefaultOptions.Value)
+                        If sonuc < EmbeddedData.ReadInt32(30516) Then
+                            MessageBoxHelper.ShowMessage(StringTable.GetString2(142933), CType(EmbeddedData.ReadInt32(30520), MsgBoxStyle), SessionSettings.Value)
+                            Exit Sub
+                        End If
                     End If
-                    parts = StringArrayFactory.CreateArray(EmbeddedData.ReadInt32(30284))
-                    parts(EmbeddedData.ReadInt32(30288)) = StringTable.GetString2(142118)
-                    parts(EmbeddedData.ReadInt32(30292)) = InstanceHolder02.ToText(recordId)
-                    parts(EmbeddedData.ReadInt32(30296)) = StringTable.GetString2(141965)
-                    parts(EmbeddedData.ReadInt32(30300)) = kodu
-                    parts(EmbeddedData.ReadInt32(30304)) = StringTable.GetString2(141984)
-                    parts(EmbeddedData.ReadInt32(30308)) = kodu
-                    parts(EmbeddedData.ReadInt32(30312)) = StringTable.GetString2(142217)
-                    parts(EmbeddedData.ReadInt32(30316)) = selectedCode
-                    parts(EmbeddedData.ReadInt32(30320)) = StringTable.GetString2(142042)
-                    parts(EmbeddedData.ReadInt32(30324)) = selectedCode
-                    parts(EmbeddedData.ReadInt32(30328)) = StringTable.GetString2(18070)
-                    sonuc = AppStartup.ExecuteCommand(Cobalt.Join(parts), CType(EmbeddedData.ReadInt32(30332), AccessFlags.DbConnection), "", EmbeddedData.ReadInt32(30336), "", Nothing, "", DefaultOptions.Value)
-                    If sonuc < EmbeddedData.ReadInt32(30340) Then
-                        MessageBoxHelper.ShowMessage(StringTable.GetString2(142298), CType(EmbeddedData.ReadInt32(30344), MsgBoxStyle), SessionSettings.Value)
-                        Exit Sub
-                    End If
-                    parts = StringArrayFactory.CreateArray(EmbeddedData.ReadInt32(30348))
-                    parts(EmbeddedData.ReadInt32(30352)) = StringTable.GetString2(142345)
-                    parts(EmbeddedData.ReadInt32(30356)) = InstanceHolder02.ToText(recordId)
-                    parts(EmbeddedData.ReadInt32(30360)) = StringTable.GetString2(142440)
-                    parts(EmbeddedData.ReadInt32(30364)) = kodu
-                    parts(EmbeddedData.ReadInt32(30368)) = StringTable.GetString2(142473)
-                    parts(EmbeddedData.ReadInt32(30372)) = selectedCode
-                    parts(EmbeddedData.ReadInt32(30376)) = StringTable.GetString2(35428)
-                    sonuc = AppStartup.ExecuteCommand(Cobalt.Join(parts), CType(EmbeddedData.ReadInt32(30380), AccessFlags.DbConnection), "", EmbeddedData.ReadInt32(30384), "", Nothing, "", DefaultOptions.Value)
-                    If sonuc < EmbeddedData.ReadInt32(30388) Then
-                        MessageBoxHelper.ShowMessage(StringTable.GetString2(142556), CType(EmbeddedData.ReadInt32(30392), MsgBoxStyle), SessionSettings.Value)
-                        Exit Sub
-                    End If
-                    parts = StringArrayFactory.CreateArray(EmbeddedData.ReadInt32(30396))
-                    parts(EmbeddedData.ReadInt32(30400)) = StringTable.GetString2(142603)
-                    parts(EmbeddedData.ReadInt32(30404)) = InstanceHolder02.ToText(recordId)
-                    parts(EmbeddedData.ReadInt32(30408)) = StringTable.GetString2(142440)
-                    parts(EmbeddedData.ReadInt32(30412)) = kodu
-                    parts(EmbeddedData.ReadInt32(30416)) = StringTable.GetString2(142473)
-                    parts(EmbeddedData.ReadInt32(30420)) = selectedCode
-                    parts(EmbeddedData.ReadInt32(30424)) = StringTable.GetString2(35428)
-                    sonuc = AppStartup.ExecuteCommand(Cobalt.Join(parts), CType(EmbeddedData.ReadInt32(30428), AccessFlags.DbConnection), "", EmbeddedData.ReadInt32(30432), "", Nothing, "", DefaultOptions.Value)
-                    If sonuc < EmbeddedData.ReadInt32(30436) Then
-                        MessageBoxHelper.ShowMessage(StringTable.GetString2(142698), CType(EmbeddedData.ReadInt32(30440), MsgBoxStyle), SessionSettings.Value)
-                        Exit Sub
-                    End If
-                Else
-                    parts = StringArrayFactory.CreateArray(EmbeddedData.ReadInt32(30444))
-                    parts(EmbeddedData.ReadInt32(30448)) = StringTable.GetString2(142745)
-                    parts(EmbeddedData.ReadInt32(30452)) = InstanceHolder02.ToText(recordId)
-                    parts(EmbeddedData.ReadInt32(30456)) = StringTable.GetString2(142848)
-                    parts(EmbeddedData.ReadInt32(30460)) = selectedCode
-                    parts(EmbeddedData.ReadInt32(30464)) = StringTable.GetString2(35428)
-                    sonuc = AppStartup.ExecuteCommand(Cobalt.Join(parts), CType(EmbeddedData.ReadInt32(30468), AccessFlags.DbConnection), "", EmbeddedData.ReadInt32(30472), "", Nothing, "", DefaultOptions.Value)
-                    If sonuc < EmbeddedData.ReadInt32(30476) Then
-                        MessageBoxHelper.ShowMessage(StringTable.GetString2(142933), CType(EmbeddedData.ReadInt32(30480), MsgBoxStyle), SessionSettings.Value)
-                        Exit Sub
-                    End If
-                    parts = StringArrayFactory.CreateArray(EmbeddedData.ReadInt32(30484))
-                    parts(EmbeddedData.ReadInt32(30488)) = StringTable.GetString2(142976)
-                    parts(EmbeddedData.ReadInt32(30492)) = InstanceHolder02.ToText(recordId)
-                    parts(EmbeddedData.ReadInt32(30496)) = StringTable.GetString2(142848)
-                    parts(EmbeddedData.ReadInt32(30500)) = selectedCode
-                    parts(EmbeddedData.ReadInt32(30504)) = StringTable.GetString2(35428)
-                    sonuc = AppStartup.ExecuteCommand(Cobalt.Join(parts), CType(EmbeddedData.ReadInt32(30508), AccessFlags.DbConnection), "", EmbeddedData.ReadInt32(30512), "", Nothing, "", DefaultOptions.Value)
-                    If sonuc < EmbeddedData.ReadInt32(30516) Then
-                        MessageBoxHelper.ShowMessage(StringTable.GetString2(142933), CType(EmbeddedData.ReadInt32(30520), MsgBoxStyle), SessionSettings.Value)
-                        Exit Sub
-                    End If
-                End If
+                    scope.Complete()
+                End Using
                 Me.OnStepChanged(ObjectIdentityProvider.Pass(sender), e)
                 If SharedInstanceHolder058.GetCount(TypeHolder28.GetItems(codeEdit)) = EmbeddedData.ReadInt32(30524) Then ControlEnabler.SetEnabled(transferButton, EmbeddedData.ReadInt32(30528) <> 0)
             Catch ex As Exception
